@@ -1,0 +1,2 @@
+Partial Class dsGenConConsultaRapida
+End Class

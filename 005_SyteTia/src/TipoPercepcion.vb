@@ -1,0 +1,50 @@
+Imports System.Xml.Serialization
+
+Partial Public Class SATCatalogos
+''' <summary>
+''' Tipos de percepciones permitidos
+''' </summary>
+Public Enum TipoPercepcion As Integer
+    ''' <summary>
+    ''' Each number is the perception's catalog key. Keys 7, 8 and 18 are absent and 0 matches no
+    ''' member, so don't fill the gaps by shifting later members. Doing so would change the meaning
+    ''' of stored values.
+    ''' </summary>
+    SUELDOS_Y_SALARIOS_RAYAS_Y_JORNALES = 1
+    AGUINALDO = 2
+    UTILIDADES_PTU = 3
+    REEMBOLSO_DE_GASTOS_MEDICOS_DENTALES_Y_HOSPITALARIOS = 4
+    FONDO_DE_AHORRO = 5
+    CAJA_DE_AHORRO = 6
+    CONTRIBUCIONES_A_CARGO_DEL_TRABAJADOR_PAGADAS_POR_EL_PATRON = 9
+    PREMIOS_POR_PUNTUALIDAD = 10
+    PRIMA_DE_SEGURO_DE_VIDA = 11
+    SEGURO_DE_GASTOS_MEDICOS_MAYORES = 12
+    CUOTAS_SINDICALES_PAGADAS_POR_EL_PATRON = 13
+    SUBSIDIOS_POR_INCAPACIDAD = 14
+    BECAS_PARA_TRABAJADORES_Y_O_HIJOS = 15
+    OTROS = 16
+    SUBSIDIO_PARA_EL_EMPLEO = 17
+    HORAS_EXTRA = 19
+    PRIMA_DOMINICAL = 20
+    PRIMA_VACACIONAL = 21
+    PRIMA_POR_ANTIGÜEDAD = 22
+    PAGOS_POR_SEPARACION = 23
+    SEGURO_DE_RETIRO = 24
+    INDEMNIZACIONES = 25
+    REEMBOLSO_POR_FUNERAL = 26
+    CUOTAS_DE_SEGURIDAD_SOCIAL_PAGADAS_POR_EL_PATRON = 27
+    COMISIONES = 28
+    VALES_DE_DESPENSA = 29
+    VALES_DE_RESTAURANTE = 30
+    VALES_DE_GASOLINA = 31
+    VALES_DE_ROPA = 32
+    AYUDA_PARA_RENTA = 33
+    AYUDA_PARA_ARTICULOS_ESCOLARES = 34
+    AYUDA_PARA_ANTEOJOS = 35
+    AYUDA_PARA_TRANSPORTE = 36
+    AYUDA_PARA_GASTOS_DE_FUNERAL = 37
+    OTROS_INGRESOS_POR_SALARIOS = 38
+    JUBILACIONES_PENSIONES_O_HABERES_DE_RETIRO = 39
+End Enum
+End Class

@@ -1,0 +1,6 @@
+Partial Class DepartamentosDS
+
+    Partial Public Class DepartamentosDTDataTable
+
+    End Class
+End Class

@@ -1,0 +1,2 @@
+Partial Class ListasPromocionesDS
+End Class

@@ -1,0 +1,2 @@
+Partial Class ResumenDiarioDS
+End Class

@@ -1,0 +1,2 @@
+Partial Class VentasListadoDS
+End Class

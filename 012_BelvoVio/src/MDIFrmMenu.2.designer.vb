@@ -1,0 +1,50 @@
+Partial Class mdiFrmMenu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents rbtMenu As Janus.Windows.Ribbon.Ribbon
+    Friend WithEvents rbtInicio As Janus.Windows.Ribbon.RibbonTab
+    Friend WithEvents gpoCaja As Janus.Windows.Ribbon.RibbonGroup
+    Friend WithEvents btnCapturaVentas As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents gpoCatalogos As Janus.Windows.Ribbon.RibbonGroup
+    Friend WithEvents btnABCProductos As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnDevolucionVenta As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnABCClientes As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnABCProveedores As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents gpoInventarios As Janus.Windows.Ribbon.RibbonGroup
+    Friend WithEvents gpoCompras As Janus.Windows.Ribbon.RibbonGroup
+    Friend WithEvents btnPedidoSugerido As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnCompra As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnTomaInventario As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnAjustesInventario As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnReporteMovimientos As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnDevolucionCompra As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnReporteVentas As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnResumenDiario As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnReporteCompras As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents gpoSeguridad As Janus.Windows.Ribbon.RibbonGroup
+    Friend WithEvents btnUsuarios As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnConfiguracionGeneral As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnInventarioIndividual As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents timMensajes As Timer
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents lblRespaldo As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblAvanceRespaldo As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents pbAvance As System.Windows.Forms.ProgressBar
+    Friend WithEvents pnlReimprimirTicket As System.Windows.Forms.Panel
+    Friend WithEvents txtTicket As C1.Win.C1Input.C1TextBox
+    Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents btnCambioContraseña As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents btnFacturacion As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents pnlNoMasTickets As System.Windows.Forms.Panel
+    Friend WithEvents lblNMTImprimirTicket As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtNMTCodigoPostal As C1.Win.C1Input.C1TextBox
+    Public WithEvents UltraLabel21 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents pbNMT As PictureBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class cajFrmCapturaVentas
+    Inherits BelvoVio.cnfFrmBase
+
+    Friend WithEvents rbCredito As Janus.Windows.EditControls.UIRadioButton
+    Friend WithEvents rbContado As Janus.Windows.EditControls.UIRadioButton
+    Friend WithEvents lblIndicacionTipoVenta As System.Windows.Forms.Label
+    Friend WithEvents pnlPagoConTarjeta As System.Windows.Forms.Panel
+    Public WithEvents lblMensaje As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblMontoAPagar As System.Windows.Forms.Label
+    Public WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblAhorro As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents pnlCapturaDatosSeguimiento As System.Windows.Forms.Panel
+    Friend WithEvents txtNombreDoctor As C1.Win.C1Input.C1TextBox
+    Friend WithEvents txtReceta As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
+    Public WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnCancelarSeguimiento As Janus.Windows.EditControls.UIButton
+    Friend WithEvents btnF9OKSeguimiento As Janus.Windows.EditControls.UIButton
+    Friend WithEvents UltraLabel6 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtCedula As C1.Win.C1Input.C1TextBox
+    Friend WithEvents lblcedula As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtDomicilioDoctor As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnCotizacion As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnRecetaElectronica As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents pnlRecetaElectronica As System.Windows.Forms.Panel
+    Friend WithEvents txtFolioReceta As C1.Win.C1Input.C1TextBox
+    Friend WithEvents UltraLabel9 As Infragistics.Win.Misc.UltraLabel
+    Public WithEvents UltraLabel11 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnCancelarReceta As Janus.Windows.EditControls.UIButton
+    Friend WithEvents btnF9BuscarReceta As Janus.Windows.EditControls.UIButton
+    Friend WithEvents rdbMedired As Janus.Windows.EditControls.UIRadioButton
+    Friend WithEvents rdbSalutis As Janus.Windows.EditControls.UIRadioButton
+    Friend WithEvents UltraLabel8 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnCambiarCajero As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents pnlVerificadorPrecios As System.Windows.Forms.Panel
+    Public WithEvents UltraLabel14 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel12 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtNombreProductoVP As C1.Win.C1Input.C1TextBox
+    Friend WithEvents UltraLabel13 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnCancelarVerificadorPrecios As Janus.Windows.EditControls.UIButton
+    Friend WithEvents btnF9VerificadorPrecios As Janus.Windows.EditControls.UIButton
+    Friend WithEvents txtPrecioVentaVP As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel15 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel16 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel17 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTipoProductoVP As System.Windows.Forms.Label
+    Friend WithEvents lblDepartamentoVP As System.Windows.Forms.Label
+    Friend WithEvents UltraLabel18 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtCodigoVP As C1.Win.C1Input.C1TextBox
+    Friend WithEvents txtImporteDescuentoVP As C1.Win.C1Input.C1TextBox
+    Friend WithEvents txtPrecioPublicoVP As C1.Win.C1Input.C1TextBox
+    Friend WithEvents txtPorcentajeDescuentoVP As C1.Win.C1Input.C1TextBox
+    Friend WithEvents btnProgramaBeneficios As Infragistics.Win.Misc.UltraButton
+End Class

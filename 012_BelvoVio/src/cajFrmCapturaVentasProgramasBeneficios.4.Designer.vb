@@ -1,0 +1,6 @@
+Partial Class cajFrmCapturaVentasProgramasBeneficios
+    Inherits cnfFrmBase
+
+    Public WithEvents pnlCSActualizarCliente As System.Windows.Forms.Panel
+    Public WithEvents pnlCSPanelNoProductos As System.Windows.Forms.Panel
+End Class

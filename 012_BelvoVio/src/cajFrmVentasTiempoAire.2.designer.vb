@@ -1,0 +1,51 @@
+Partial Class cajFrmVentasTiempoAire
+    Inherits BelvoVio.cnfFrmBase
+
+    Friend WithEvents pnlTelefonicas As System.Windows.Forms.Panel
+    Friend WithEvents grdTelefonicas As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents pbSelUnefon As System.Windows.Forms.PictureBox
+    Friend WithEvents pbSelIusacell As System.Windows.Forms.PictureBox
+    Friend WithEvents pbSelMovistar As System.Windows.Forms.PictureBox
+    Friend WithEvents pbSelTelcel As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlMonto As System.Windows.Forms.Panel
+    Friend WithEvents grdMontos As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents pbMonto As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlNumTelefono As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents pbNumeroTelefono As System.Windows.Forms.PictureBox
+    Friend WithEvents UiGroupBox1 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents ServiciosDS As ModuloVentas.ServiciosDS
+    Friend WithEvents VentasDS As ModuloVentas.VentasDS
+    Friend WithEvents txtTelefono2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtTelefono1 As System.Windows.Forms.TextBox
+    Friend WithEvents pnlRegistroPago As System.Windows.Forms.Panel
+    Friend WithEvents pbRegistroPago As System.Windows.Forms.PictureBox
+    Friend WithEvents lblCambio As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblCajero As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblImporteTotalVenta As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTotalVenta As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UiGroupBox2 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtImportePago As C1.Win.C1Input.C1TextBox
+    Friend WithEvents btnContinuar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnRegresar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lblComision As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnTelcel As System.Windows.Forms.Button
+    Friend WithEvents btnMovistar As System.Windows.Forms.Button
+    Friend WithEvents btnIusacell As System.Windows.Forms.Button
+    Friend WithEvents btnUnefon As System.Windows.Forms.Button
+    Friend WithEvents btnNextel As System.Windows.Forms.Button
+    Friend WithEvents lblSeleccionTelefonica As System.Windows.Forms.Label
+    Friend WithEvents gbSeleccionTelefonica As System.Windows.Forms.GroupBox
+    Friend WithEvents PHEDatalogic As System.Diagnostics.EventLog
+    Friend WithEvents btnVirgin As System.Windows.Forms.Button
+    Friend WithEvents btnMazTiempo As System.Windows.Forms.Button
+    Friend WithEvents btnTuenti As System.Windows.Forms.Button
+    Friend WithEvents btnCierto As System.Windows.Forms.Button
+    Friend WithEvents btnSaldoServyTAE As System.Windows.Forms.Button
+    Friend WithEvents btnSaldo3V As System.Windows.Forms.Button
+    Friend WithEvents gbConsultaSaldosST As System.Windows.Forms.GroupBox
+    Friend WithEvents btnMasRecarga As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,53 @@
+Partial Class catFrmABCdeProductosImportarExportar
+    Inherits BelvoVio.cnfFrmBase
+
+    Friend WithEvents pnlCargaPrevia As System.Windows.Forms.Panel
+    Friend WithEvents grdCargaPrevia As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents pnlImportarProductos As System.Windows.Forms.Panel
+    Friend WithEvents grdImportarProductos As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents pnlSeleccionarImportarExportar As System.Windows.Forms.Panel
+    Friend WithEvents btnExportarCatalogo As Janus.Windows.EditControls.UIButton
+    Friend WithEvents pnlExportarCatalogo As System.Windows.Forms.Panel
+    Friend WithEvents OptExportarSeleccion As System.Windows.Forms.RadioButton
+    Friend WithEvents gpoSeleccProductosExportar As System.Windows.Forms.GroupBox
+    Friend WithEvents chkSelExistencia As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSelTipoProducto As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSelEstatus As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSelGravaIVA As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSelSeguimiento As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSelDepartamento As System.Windows.Forms.CheckBox
+    Friend WithEvents cboSelDepartamento As System.Windows.Forms.ComboBox
+    Friend WithEvents OptExportarTodos As System.Windows.Forms.RadioButton
+    Friend WithEvents gpoExportar As System.Windows.Forms.GroupBox
+    Friend WithEvents gpoImportar As System.Windows.Forms.GroupBox
+    Friend WithEvents btnImpArchivo As Janus.Windows.EditControls.UIButton
+    Friend WithEvents btnImpArchivoProveedor As Janus.Windows.EditControls.UIButton
+    Friend WithEvents btnImpCatalogoCompartido As Janus.Windows.EditControls.UIButton
+    Friend WithEvents btnCargaPreviaContinuar As Janus.Windows.EditControls.UIButton
+    Friend WithEvents btnCargaPreviaRegresar As Janus.Windows.EditControls.UIButton
+    Friend WithEvents btnImportarProductosAceptar As Janus.Windows.EditControls.UIButton
+    Friend WithEvents btnImportarProductosRegresar As Janus.Windows.EditControls.UIButton
+    Friend WithEvents btnExportarProductosExportar As Janus.Windows.EditControls.UIButton
+    Friend WithEvents btnExportarProductosRegresar As Janus.Windows.EditControls.UIButton
+    Friend WithEvents grdCargaPreviaCabecero As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents cboEncabezados As C1.Win.C1List.C1Combo
+    Friend WithEvents rdbSeguimientoNo As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbSeguimientoSi As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlSeguimiento As System.Windows.Forms.Panel
+    Friend WithEvents pnlGravaIva As System.Windows.Forms.Panel
+    Friend WithEvents rdbGravaIvaNo As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbGravaIvaSi As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlExistencia As System.Windows.Forms.Panel
+    Friend WithEvents rdbConExistencia As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbSinExistencia As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlTipoProducto As System.Windows.Forms.Panel
+    Friend WithEvents rdbTipoProductoServicio As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbTipoProductoGramos As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbTipoProductoUnidad As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlEstatus As System.Windows.Forms.Panel
+    Friend WithEvents rdbEstatusInactivo As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbEstatusActivo As System.Windows.Forms.RadioButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtNombreProveedor As C1.Win.C1Input.C1TextBox
+    Friend WithEvents gpoProveedor As System.Windows.Forms.GroupBox
+End Class

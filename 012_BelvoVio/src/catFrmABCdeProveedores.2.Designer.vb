@@ -1,0 +1,54 @@
+Partial Class catFrmABCdeProveedores
+    Inherits BelvoVio.cnfFrmBaseCatalogos
+
+    Friend WithEvents C1TrueDBGrid2 As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents C1TrueDBGrid1 As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblSaldoCliente As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents chkActivo As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents txtTelefono As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblTelefono As System.Windows.Forms.Label
+    Friend WithEvents txtDireccion As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblDireccion As System.Windows.Forms.Label
+    Friend WithEvents txtNombreProveedor As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblNomb As System.Windows.Forms.Label
+    Friend WithEvents pnlDetalleAbonos As System.Windows.Forms.Panel
+    Friend WithEvents pnlCabeceroProveedor As System.Windows.Forms.Panel
+    Friend WithEvents lblImporteNotasCredito As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblNombreProveedor As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel18 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents pnlEstadoCuenta As System.Windows.Forms.Panel
+    Friend WithEvents pnlCapturaAbonos As System.Windows.Forms.Panel
+    Friend WithEvents UltraLabel10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents grdListadoProveedores As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents btnDetalleAbonos As System.Windows.Forms.Button
+    Friend WithEvents btnEstadoCuenta As System.Windows.Forms.Button
+    Friend WithEvents btnAbonar As System.Windows.Forms.Button
+    Friend WithEvents cboTipoProveedor As C1.Win.C1List.C1Combo
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents grdEstadoCuenta As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents grdDetalleEstadoCuenta As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents lblImporteSaldo As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents grdNotasCredito As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents grdAbonoCompras As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents UltraLabel9 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel8 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTotalCompras As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTotalNotaCredito As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblRestaSobra As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblFaltaPorPagar As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
+    Public WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnObservacionesAceptar As Janus.Windows.EditControls.UIButton
+    Friend WithEvents btnObservacionesCancelar As Janus.Windows.EditControls.UIButton
+    Friend WithEvents grdDetalleAbonos As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents btnCancelarPago As System.Windows.Forms.Button
+    Friend WithEvents pnlNotasCredito As System.Windows.Forms.Panel
+    Friend WithEvents btnNotasCreditoOK As Janus.Windows.EditControls.UIButton
+    Friend WithEvents btnNotasCredito As System.Windows.Forms.Button
+    Friend WithEvents btnNotasCreditoCancelar As Janus.Windows.EditControls.UIButton
+    Public WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+End Class

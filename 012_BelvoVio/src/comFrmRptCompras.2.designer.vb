@@ -1,0 +1,62 @@
+Partial Class comFrmRptCompras
+    Inherits BelvoVio.cnfFrmBase
+
+    Public WithEvents lblEncabezadoConfiguracion As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents barraBotones As Janus.Windows.ButtonBar.ButtonBar
+    Friend WithEvents pnlListadoCompras As System.Windows.Forms.Panel
+    Friend WithEvents pnlListadoDevoluciones As System.Windows.Forms.Panel
+    Friend WithEvents btnImprimir As System.Windows.Forms.Button
+    Friend WithEvents picBotonSeleccionado As Infragistics.Win.UltraWinEditors.UltraPictureBox
+    Friend WithEvents pnlListadoBonificacionesNC As System.Windows.Forms.Panel
+    Friend WithEvents optDetallado As System.Windows.Forms.RadioButton
+    Friend WithEvents optConcentrado As System.Windows.Forms.RadioButton
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents pnlFiltros As System.Windows.Forms.Panel
+    Friend WithEvents cboFiltroDato3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cboFiltroDato1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cboFiltroDato2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cboFiltro3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cboFiltro1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cboFiltro2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents pnlAgrupacion As System.Windows.Forms.Panel
+    Friend WithEvents cboGrupo3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cboGrupo1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cboGrupo2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents chkCambiarFiltros As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCambiarAgrupacion As System.Windows.Forms.CheckBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents dtpBonificacionesNCFechaFinal As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents dtpBonificacionesNCFechaInicial As System.Windows.Forms.DateTimePicker
+    Friend WithEvents optDetalladoCompras As System.Windows.Forms.RadioButton
+    Friend WithEvents optConcentradoCompras As System.Windows.Forms.RadioButton
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents pnlFiltrosCompras As System.Windows.Forms.Panel
+    Friend WithEvents cboFiltroDato3Compras As System.Windows.Forms.ComboBox
+    Friend WithEvents cboFiltroDato1Compras As System.Windows.Forms.ComboBox
+    Friend WithEvents cboFiltroDato2Compras As System.Windows.Forms.ComboBox
+    Friend WithEvents cboFiltro3Compras As System.Windows.Forms.ComboBox
+    Friend WithEvents cboFiltro1Compras As System.Windows.Forms.ComboBox
+    Friend WithEvents cboFiltro2Compras As System.Windows.Forms.ComboBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents pnlAgrupacionCompras As System.Windows.Forms.Panel
+    Friend WithEvents cboGrupo3Compras As System.Windows.Forms.ComboBox
+    Friend WithEvents cboGrupo1Compras As System.Windows.Forms.ComboBox
+    Friend WithEvents cboGrupo2Compras As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents chkCambiarFiltrosCompras As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCambiarAgrupacionCompras As System.Windows.Forms.CheckBox
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class invFrmTomaInventario
+    Inherits BelvoVio.cnfFrmBase
+
+    Friend WithEvents pnlListadoInventario As System.Windows.Forms.Panel
+    Friend WithEvents gpoInventarioSelectivo As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents gpoCantidadProductos As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents rbInventarioTotal As Janus.Windows.EditControls.UIRadioButton
+    Friend WithEvents rb50 As Janus.Windows.EditControls.UIRadioButton
+    Friend WithEvents rb20 As Janus.Windows.EditControls.UIRadioButton
+    Friend WithEvents rb10 As Janus.Windows.EditControls.UIRadioButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents rbInventarioSelectivo As Janus.Windows.EditControls.UIRadioButton
+    Friend WithEvents dtpFin As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpInicio As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents rbTodos As Janus.Windows.EditControls.UIRadioButton
+    Friend WithEvents pnlCaptura As System.Windows.Forms.Panel
+    Friend WithEvents btnDepartamento As System.Windows.Forms.Button
+    Friend WithEvents btnMasVendidos As System.Windows.Forms.Button
+    Friend WithEvents btnRangoPrecios As System.Windows.Forms.Button
+    Friend WithEvents gpoRangoFechas As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents gpoRangoPrecios As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents gpoDepartamento As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents grdMovimientos As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents btnF5Integrar As System.Windows.Forms.Button
+    Friend WithEvents btnF4Incidencias As System.Windows.Forms.Button
+    Friend WithEvents btnF3Movimientos As System.Windows.Forms.Button
+    Friend WithEvents btnF8Ajustar As System.Windows.Forms.Button
+    Friend WithEvents btnF6Listados As System.Windows.Forms.Button
+    Friend WithEvents btnF12Guardar As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblSalidas As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblEntradas As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents lblListado As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents UltraToolTipManager1 As Infragistics.Win.UltraWinToolTip.UltraToolTipManager
+    Friend WithEvents btnF6EliminarListado As System.Windows.Forms.Button
+    Friend WithEvents btnContinuar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cboDepartamento As C1.Win.C1List.C1Combo
+    Friend WithEvents txtPrecioFin As C1.Win.C1Input.C1TextBox
+    Friend WithEvents txtPrecioInicio As C1.Win.C1Input.C1TextBox
+    Friend WithEvents InventarioSelectivoDS1 As ModuloInventarios.InventarioSelectivoDS
+    Friend WithEvents InventariosDS1 As ModuloInventarios.InventariosDS
+    Friend WithEvents AbrirConteoElectronico As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents rbInventarioPendiente As Janus.Windows.EditControls.UIRadioButton
+    Friend WithEvents dtpFechaCaducidad As System.Windows.Forms.DateTimePicker
+    Friend WithEvents pnlPorcentaje As System.Windows.Forms.Panel
+    Friend WithEvents lblPorcentaje As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,68 @@
+Imports System.Net.Sockets
+
+Friend Class TimeOutSocket
+
+
+    Private Shared currenthost As String
+
+    Private Shared obj As New objCompartido
+
+
+    Public Shared Function Connect(ByVal host As String, ByVal port As Integer, ByVal timeoutMSec As Integer) As TcpClient
+
+        ' Create TimeoutObject.
+        obj.TimeoutObject.Reset()
+
+        ' Reset Exception 
+        obj.socketexception = Nothing
+
+        Dim tcpclient As New TcpClient()
+
+        ' Asynchronously connect to a remote host.
+        tcpclient.BeginConnect(host, port, AddressOf CallBackMethod, tcpclient)
+
+        ' CallBackMethod will be called when the asynchronous socket connection returns.
+        ' Wait until timeoutMSec, unless TimeoutObject is signaled.
+        If obj.TimeoutObject.WaitOne(timeoutMSec, False) Then
+            If obj.IsConnectionSuccessful Then
+                Return tcpclient
+            Else
+                Throw obj.socketexception
+            End If
+        Else
+            ' Connection was timeout.
+            tcpclient.Close()
+
+            Throw New TimeoutException("TimeOut Exception")
+        End If
+    End Function
+
+
+    Private Shared Sub CallBackMethod(ByVal asyncresult As IAsyncResult)
+
+        SyncLock obj
+
+            Try
+                obj.IsConnectionSuccessful = False
+                Dim tcpclientLocal As TcpClient = CType(asyncresult.AsyncState, TcpClient)
+
+                If (Not tcpclientLocal.Client Is Nothing And asyncresult.IsCompleted) Then
+                    tcpclientLocal.EndConnect(asyncresult)
+
+                    obj.IsConnectionSuccessful = True
+                End If
+
+            Catch ex As Exception
+
+                obj.IsConnectionSuccessful = False
+
+                obj.socketexception = ex
+
+            Finally
+                obj.TimeoutObject.Set()
+            End Try
+        End SyncLock
+    End Sub
+
+
+End Class
