@@ -1,0 +1,37 @@
+#!/usr/bin/env bash
+# Compila la solución completa y ejecuta las pruebas (xunit bajo Mono).
+# Termina con la línea "N passed, N failed"; sale con error si algo falla.
+set -uo pipefail
+cd "$(dirname "$0")"
+export MONO_IOMAP=all
+raiz=$(pwd)
+
+dotnet build BelvoVio.sln -c Release -nologo -v q -clp:ErrorsOnly || { echo "la compilación falló"; exit 1; }
+
+# --- servicios: inicio ---
+# --- servicios: fin ---
+
+paquetes=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
+consola="$paquetes/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+mkdir -p tests/resultados
+rm -f tests/resultados/*.xml
+error=0
+for dll in tests/*/bin/Release/net48/*.Tests.dll; do
+  [ -f "$dll" ] || continue
+  nombre=$(basename "$dll" .dll)
+  xvfb-run -a mono "$consola" "$dll" -noshadow -xml "tests/resultados/$nombre.xml" || error=1
+done
+
+# --- servicios: detener ---
+# --- servicios: detener fin ---
+
+python3 - "$raiz/tests/resultados" "$error" <<'PY'
+import glob, sys, xml.etree.ElementTree as ET
+aprobadas = fallidas = 0
+for f in glob.glob(sys.argv[1] + "/*.xml"):
+    for a in ET.parse(f).getroot().iter("assembly"):
+        aprobadas += int(a.get("passed", 0))
+        fallidas += int(a.get("failed", 0)) + int(a.get("errors", 0))
+print(f"{aprobadas} passed, {fallidas} failed")
+sys.exit(1 if fallidas or sys.argv[2] != "0" else 0)
+PY

@@ -1,0 +1,44 @@
+Imports Torvavan.ConexionSQL
+
+''' <summary>
+''' Reglas de captura de ClaseBase que usan las pantallas de venta y no necesitan servidor.
+''' </summary>
+Public Class ClaseBaseTest
+
+    Private ReadOnly base As New ClaseBase(New Conexion())
+
+    <Fact>
+    Public Sub ObtieneValoresSeparaCantidadYCodigo()
+        base.ObtieneValores("3*ABC123", 2)
+        Assert.Equal(3.0, base.prCantidad)
+        Assert.Equal("ABC123", base.prCodigoRelacionado)
+        Assert.Equal(0.0, base.prPrecio)
+    End Sub
+
+    <Fact>
+    Public Sub ObtieneValoresLeeDescuentoYRedondeaLaCantidad()
+        base.ObtieneValores("1.257*7501", 2)
+        Assert.Equal(1.26, base.prCantidad)
+        base.ObtieneValores("15%7501", 2)
+        Assert.Equal(15.0, base.prPorcentajeDescuento)
+        Assert.Equal("7501", base.prCodigoRelacionado)
+    End Sub
+
+    <Fact>
+    Public Sub CantidadRespetaEnterosYDecimales()
+        ' Un dígito más en la parte entera se rechaza; en la decimal, hasta Decimales.
+        Assert.Equal("", base.Cantidad("12", Keys.D1, 2, 2, 2))
+        Assert.Equal(ChrW(Keys.D1).ToString, base.Cantidad("1", Keys.D1, 2, 2, 1))
+        Assert.Equal("", base.Cantidad("1.25", Keys.D1, 2, 2, 4))
+        ' El punto (Keys.Delete = 46) no se acepta sin decimales ni dos veces.
+        Assert.Equal("", base.Cantidad("1", Keys.Delete, 2, 0, 1))
+        Assert.Equal("", base.Cantidad("1.2", Keys.Delete, 2, 2, 3))
+    End Sub
+
+    <Fact>
+    Public Sub ValidaGranelRechazaDosPuntos()
+        Assert.True(base.ValidaGranel("1.5"))
+        Assert.False(base.ValidaGranel("1.5.2"))
+    End Sub
+
+End Class
