@@ -1,0 +1,166 @@
+' Stand-in de los controles de ComponentOne: C1.Win.C1List sobre ComboBox.
+Namespace C1.Win.C1List
+
+    Public Enum LineStyleEnum
+        None
+        [Single]
+    End Enum
+
+    Public Enum FlatModeEnum
+        Flat
+        System
+    End Enum
+
+    Public Class Style
+        Public Property BackColor As Color
+        Public Property ForeColor As Color
+        Public Property Font As Font
+    End Class
+
+    Public Class GridLines
+        Public Property Color As Color
+        Public Property Style As LineStyleEnum
+    End Class
+
+    ' Columna de la lista: el combo muestra solo DisplayMember, el resto se guarda
+    Public Class C1DataColumn
+        Public Property Caption As String
+        Public Property Visible As Boolean = True
+        Public Property Width As Integer
+        Public Property AllowSizing As Boolean = True
+    End Class
+
+    Public Class C1ColumnCollection
+        Private mColumnas As New Dictionary(Of Object, C1DataColumn)
+
+        Default Public ReadOnly Property Item(ByVal indice As Object) As C1DataColumn
+            Get
+                If Not mColumnas.ContainsKey(indice) Then mColumnas(indice) = New C1DataColumn With {.Caption = CStr(indice)}
+                Return mColumnas(indice)
+            End Get
+        End Property
+    End Class
+
+    Public Class Split
+        Public ReadOnly Property DisplayColumns As New C1ColumnCollection
+    End Class
+
+    Public Class SplitCollection
+        Private mSplit As New Split
+
+        Default Public ReadOnly Property Item(ByVal indice As Integer) As Split
+            Get
+                Return mSplit
+            End Get
+        End Property
+    End Class
+
+    Public Class C1Combo
+        Inherits ComboBox
+
+        Public Property PropBag As String
+        Public Property Images As New List(Of Image)
+        Public Property Caption As String
+        Public Property CaptionHeight As Integer
+        Public Property CaptionVisible As Boolean
+        Public Property ColumnCaptionHeight As Integer
+        Public Property ColumnFooterHeight As Integer
+        Public Property ColumnHeaders As Boolean
+        Public Property ContentHeight As Integer
+        Public Property EditorHeight As Integer
+        Public Property GapHeight As Integer
+        Public Property DeadAreaBackColor As Color
+        Public Property RowSubDividerColor As Color
+        Public Property RowDivider As New GridLines
+        Public Property PartialRightColumn As Boolean
+        Public Property ExtendRightColumn As Boolean
+        Public Property MouseCursor As Cursor
+        Public Property MatchEntryTimeout As Long
+        Public Property AddItemSeparator As Char
+        Public Property CharacterCasing As CharacterCasing
+        Public Property BorderStyle As BorderStyle
+        Public Property AllowSort As Boolean
+        Public Property AllowColMove As Boolean
+        Public Property SuperBack As Boolean
+        Public Property LimitToList As Boolean
+        Public Property Style As New Style
+        Public Property SelectedStyle As New Style
+        Public Property OddRowStyle As New Style
+        Public Property EvenRowStyle As New Style
+        Public Property HighLightRowStyle As New Style
+        Public Property HeadingStyle As New Style
+        Public Property FooterStyle As New Style
+        Public Property CaptionStyle As New Style
+        Public ReadOnly Property Splits As New SplitCollection
+        Public ReadOnly Property Columns As New C1ColumnCollection
+
+        Public Property EditorBackColor As Color
+            Get
+                Return BackColor
+            End Get
+            Set(ByVal valor As Color)
+                BackColor = valor
+            End Set
+        End Property
+
+        Public Property EditorForeColor As Color
+            Get
+                Return ForeColor
+            End Get
+            Set(ByVal valor As Color)
+                ForeColor = valor
+            End Set
+        End Property
+
+        Public Property EditorFont As Font
+            Get
+                Return Font
+            End Get
+            Set(ByVal valor As Font)
+                Font = valor
+            End Set
+        End Property
+
+        Public Shadows Property FlatStyle As FlatModeEnum
+            Get
+                Return If(MyBase.FlatStyle = Windows.Forms.FlatStyle.Flat, FlatModeEnum.Flat, FlatModeEnum.System)
+            End Get
+            Set(ByVal valor As FlatModeEnum)
+                MyBase.FlatStyle = If(valor = FlatModeEnum.Flat, Windows.Forms.FlatStyle.Flat, Windows.Forms.FlatStyle.System)
+            End Set
+        End Property
+
+        Public Property AutoCompletion As Boolean
+            Get
+                Return AutoCompleteMode <> AutoCompleteMode.None
+            End Get
+            Set(ByVal valor As Boolean)
+                AutoCompleteSource = AutoCompleteSource.ListItems
+                AutoCompleteMode = If(valor, AutoCompleteMode.SuggestAppend, AutoCompleteMode.None)
+            End Set
+        End Property
+
+        Public ReadOnly Property ListCount As Integer
+            Get
+                Return Items.Count
+            End Get
+        End Property
+
+        ' Un valor nulo o que no está en la lista deja el combo sin selección
+        Public Shadows Property SelectedValue As Object
+            Get
+                Return MyBase.SelectedValue
+            End Get
+            Set(ByVal valor As Object)
+                If valor Is Nothing OrElse IsDBNull(valor) Then SelectedIndex = -1 Else MyBase.SelectedValue = valor
+            End Set
+        End Property
+
+        ' Con LimitToList el texto escrito debe ser un elemento de la lista
+        Protected Overrides Sub OnValidating(ByVal e As ComponentModel.CancelEventArgs)
+            If LimitToList AndAlso Text <> "" Then SelectedIndex = FindStringExact(Text)
+            MyBase.OnValidating(e)
+        End Sub
+    End Class
+
+End Namespace

@@ -1,0 +1,517 @@
+' Stand-in de los controles de ComponentOne: la rejilla C1TrueDBGrid sobre DataGridView.
+Namespace C1.Win.C1TrueDBGrid
+
+    Public Class C1TrueDBGrid
+        Inherits DataGridView
+
+        Public Event RowColChange As EventHandler(Of RowColChangeEventArgs)
+        Public Event FilterChange As EventHandler
+        Public Event BeforeColEdit As EventHandler(Of BeforeColEditEventArgs)
+        Public Event AfterColEdit As EventHandler(Of ColEventArgs)
+        Public Event BeforeColUpdate As EventHandler(Of BeforeColUpdateEventArgs)
+        Public Event AfterColUpdate As EventHandler(Of ColEventArgs)
+        Public Event BeforeUpdate As EventHandler(Of CancelEventArgs)
+        Public Event ColResize As EventHandler(Of ColResizeEventArgs)
+        Public Event FetchRowStyle As EventHandler(Of FetchRowStyleEventArgs)
+        Public Shadows Event [Error] As EventHandler(Of ErrorEventArgs)
+
+        Private mUltFila As Integer = -1, mUltCol As Integer = -1
+        Private mModificada As Boolean
+        Private mFiltros As New List(Of TextBox)
+        Private mFilterBar As Boolean
+        Private mMarquee As MarqueeEnum = MarqueeEnum.DottedCellBorder
+        Private mEstilos As New Dictionary(Of String, Style)
+
+        ' Valores de diseño que se aceptan tal cual
+        Public Property PropBag As String
+        Public Property Images As New List(Of Image)
+        Public Property PreviewInfo As New PreviewInfo
+        Public Property PrintInfo As New PrintInfo
+        Public Property RowDivider As New GridLines
+        Public Property RowSubDividerColor As Color
+        Public Property CaptionHeight As Integer
+        Public Property ColumnCaptionHeight As Integer
+        Public Property ColumnFooterHeight As Integer
+        Public Property GroupByCaption As String
+        Public Property AllowSort As Boolean = True
+        Public Property AllowFilter As Boolean = True
+        Public Property FilterActive As Boolean
+        Public Property AllowColSelect As Boolean = True
+        Public Property AllowRowSelect As Boolean = True
+        Public Property AllowDrag As Boolean
+        Public Property AllowHorizontalSplit As Boolean
+        Public Property AllowVerticalSplit As Boolean
+        Public Property EmptyRows As Boolean
+        Public Property ExtendRightColumn As Boolean
+        Public Property LinesPerRow As Integer = 1
+        Public Property FetchRowStyles As Boolean
+        Public Property ScrollTips As Boolean
+        Public Property DirectionAfterEnter As DirectionAfterEnterEnum = DirectionAfterEnterEnum.MoveRight
+        Public Property ChildGrid As C1TrueDBGrid
+        Public Property DataView As DataViewEnum
+        Public Shadows Property MultiSelect As MultiSelectEnum
+
+        Public Sub New()
+            RowDivider.Rejilla = Me
+            AllowUserToAddRows = False
+            AllowUserToDeleteRows = False
+        End Sub
+
+        Public ReadOnly Property Splits As New SplitCollection(Me)
+
+        Public Shadows ReadOnly Property Columns As C1DataColumnCollection
+            Get
+                Return New C1DataColumnCollection(Me)
+            End Get
+        End Property
+
+        Friend ReadOnly Property ColumnasBase As DataGridViewColumnCollection
+            Get
+                Return MyBase.Columns
+            End Get
+        End Property
+
+        ' Columna por índice, nombre, campo o título
+        Friend Function Columna(ByVal indice As Object) As C1DataColumn
+            Dim c As DataGridViewColumn = Nothing
+            If TypeOf indice Is String Then
+                c = MyBase.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(x) String.Equals(x.DataPropertyName, indice, StringComparison.OrdinalIgnoreCase) _
+                        OrElse String.Equals(x.Name, indice, StringComparison.OrdinalIgnoreCase) OrElse String.Equals(x.HeaderText, indice, StringComparison.OrdinalIgnoreCase))
+                If c Is Nothing Then Throw New ArgumentException("No existe la columna " & CStr(indice))
+            ElseIf TypeOf indice Is DataGridViewColumn Then
+                c = indice
+            Else
+                c = MyBase.Columns(CInt(indice))
+            End If
+            Return If(TryCast(c.Tag, C1DataColumn), New C1DataColumn(Me, c))
+        End Function
+
+        Friend ReadOnly Property Administrador As CurrencyManager
+            Get
+                If DataSource Is Nothing OrElse BindingContext Is Nothing Then Return Nothing
+                Return TryCast(BindingContext(DataSource, DataMember), CurrencyManager)
+            End Get
+        End Property
+
+        ' Valor de la celda: el texto en edición si es la celda actual, si no el de la fuente de datos
+        Friend Function Valor(ByVal fila As Integer, ByVal col As C1DataColumn) As Object
+            If IsCurrentCellInEditMode AndAlso CurrentCell.ColumnIndex = col.Columna.Index AndAlso fila = Row Then
+                Return EditingControl.Text
+            End If
+            Dim cm = Administrador
+            If cm Is Nothing OrElse fila < 0 OrElse fila >= cm.Count Then Return DBNull.Value
+            Dim p = cm.GetItemProperties().Find(col.DataField, True)
+            If p Is Nothing Then Return If(fila < RowCount, Rows(fila).Cells(col.Columna.Index).Value, DBNull.Value)
+            Return If(p.GetValue(cm.List(fila)), DBNull.Value)
+        End Function
+
+        Friend Sub AsignaValor(ByVal col As C1DataColumn, ByVal valor As Object)
+            Dim cm = Administrador
+            If IsCurrentCellInEditMode AndAlso CurrentCell.ColumnIndex = col.Columna.Index Then EditingControl.Text = Convert.ToString(valor)
+            If cm Is Nothing OrElse cm.Position < 0 Then Return
+            Dim p = cm.GetItemProperties().Find(col.DataField, True)
+            If valor Is Nothing OrElse (TypeOf valor Is String AndAlso valor = "" AndAlso p.PropertyType IsNot GetType(String)) Then valor = DBNull.Value
+            If Not IsDBNull(valor) AndAlso p.PropertyType IsNot GetType(Object) Then valor = Convert.ChangeType(valor, p.PropertyType)
+            p.SetValue(cm.Current, valor)
+            InvalidateRow(cm.Position)
+        End Sub
+
+        Default Public Shadows Property Item(ByVal fila As Integer, ByVal col As Object) As Object
+            Get
+                Return Valor(fila, Columna(col))
+            End Get
+            Set(ByVal valor As Object)
+                Me.Row = fila
+                AsignaValor(Columna(col), valor)
+            End Set
+        End Property
+
+        ' Renglón actual: la posición en la fuente de datos
+        Public Property Row As Integer
+            Get
+                Dim cm = Administrador
+                Return If(cm Is Nothing, -1, cm.Position)
+            End Get
+            Set(ByVal valor As Integer)
+                Dim cm = Administrador
+                If cm IsNot Nothing AndAlso valor >= 0 AndAlso valor < cm.Count Then cm.Position = valor
+            End Set
+        End Property
+
+        Public Property Col As Integer
+            Get
+                Return If(CurrentCell Is Nothing, 0, CurrentCell.ColumnIndex)
+            End Get
+            Set(ByVal valor As Integer)
+                Dim f = Row
+                If f >= 0 AndAlso f < RowCount AndAlso valor >= 0 AndAlso valor < ColumnCount AndAlso MyBase.Columns(valor).Visible Then CurrentCell = Rows(f).Cells(valor)
+            End Set
+        End Property
+
+        Public Property Bookmark As Integer
+            Get
+                Return Row
+            End Get
+            Set(ByVal valor As Integer)
+                Row = valor
+            End Set
+        End Property
+
+        Public ReadOnly Property VisibleRows As Integer
+            Get
+                Return DisplayedRowCount(False)
+            End Get
+        End Property
+
+        Public ReadOnly Property HScrollBar As ScrollBar
+            Get
+                Return HorizontalScrollBar
+            End Get
+        End Property
+
+        Public Property EditActive As Boolean
+            Get
+                Return IsCurrentCellInEditMode
+            End Get
+            Set(ByVal valor As Boolean)
+                If valor Then BeginEdit(True) Else EndEdit()
+            End Set
+        End Property
+
+        Public Sub UpdateData()
+            EndEdit()
+            Dim cm = Administrador
+            If cm IsNot Nothing Then cm.EndCurrentEdit()
+        End Sub
+
+        Public Shadows Sub Update()
+            UpdateData()
+        End Sub
+
+        Public Sub Delete()
+            Dim cm = Administrador
+            If cm IsNot Nothing AndAlso cm.Position >= 0 Then cm.RemoveAt(cm.Position)
+        End Sub
+
+        Public Sub MoveLast()
+            Dim cm = Administrador
+            If cm IsNot Nothing Then cm.Position = cm.Count - 1
+        End Sub
+
+        ' Permisos y apariencia que pasan a la DataGridView
+        Public Property AllowAddNew As Boolean
+            Get
+                Return AllowUserToAddRows
+            End Get
+            Set(ByVal valor As Boolean)
+                AllowUserToAddRows = valor
+            End Set
+        End Property
+
+        Public Property AllowDelete As Boolean
+            Get
+                Return AllowUserToDeleteRows
+            End Get
+            Set(ByVal valor As Boolean)
+                AllowUserToDeleteRows = valor
+            End Set
+        End Property
+
+        Public Property AllowUpdate As Boolean
+            Get
+                Return Not [ReadOnly]
+            End Get
+            Set(ByVal valor As Boolean)
+                [ReadOnly] = Not valor
+            End Set
+        End Property
+
+        Public Property AllowColMove As Boolean
+            Get
+                Return AllowUserToOrderColumns
+            End Get
+            Set(ByVal valor As Boolean)
+                AllowUserToOrderColumns = valor
+            End Set
+        End Property
+
+        Public Property AllowRowSizing As RowSizingEnum
+            Get
+                Return If(AllowUserToResizeRows, RowSizingEnum.IndividualRows, RowSizingEnum.None)
+            End Get
+            Set(ByVal valor As RowSizingEnum)
+                AllowUserToResizeRows = valor <> RowSizingEnum.None
+            End Set
+        End Property
+
+        Public Property AlternatingRows As Boolean
+
+        Public Property RecordSelectors As Boolean
+            Get
+                Return RowHeadersVisible
+            End Get
+            Set(ByVal valor As Boolean)
+                RowHeadersVisible = valor
+            End Set
+        End Property
+
+        Public Property RecordSelectorWidth As Integer
+            Get
+                Return RowHeadersWidth
+            End Get
+            Set(ByVal valor As Integer)
+                RowHeadersWidth = Math.Max(valor, 4)
+            End Set
+        End Property
+
+        Public Property ColumnHeaders As Boolean
+            Get
+                Return ColumnHeadersVisible
+            End Get
+            Set(ByVal valor As Boolean)
+                ColumnHeadersVisible = valor
+            End Set
+        End Property
+
+        Public Property RowHeight As Integer
+            Get
+                Return RowTemplate.Height
+            End Get
+            Set(ByVal valor As Integer)
+                RowTemplate.Height = valor
+            End Set
+        End Property
+
+        Public Property MarqueeStyle As MarqueeEnum
+            Get
+                Return mMarquee
+            End Get
+            Set(ByVal valor As MarqueeEnum)
+                mMarquee = valor
+                SelectionMode = If(valor = MarqueeEnum.HighlightRow OrElse valor = MarqueeEnum.HighlightRowRaiseCell, DataGridViewSelectionMode.FullRowSelect, DataGridViewSelectionMode.CellSelect)
+            End Set
+        End Property
+
+        Public Property TabAction As TabActionEnum
+            Get
+                Return If(StandardTab, TabActionEnum.ControlNavigation, TabActionEnum.GridNavigation)
+            End Get
+            Set(ByVal valor As TabActionEnum)
+                StandardTab = valor = TabActionEnum.ControlNavigation
+            End Set
+        End Property
+
+        ' Estilos: los que tienen par en la DataGridView se le enlazan
+        Private Function Estilo(ByVal nombre As String) As Style
+            If Not mEstilos.ContainsKey(nombre) Then EstiloAsigna(nombre, New Style)
+            Return mEstilos(nombre)
+        End Function
+
+        Private Sub EstiloAsigna(ByVal nombre As String, ByVal valor As Style)
+            mEstilos(nombre) = valor
+            Select Case nombre
+                Case "Style" : valor.Enlazar(DefaultCellStyle)
+                Case "HeadingStyle" : valor.Enlazar(ColumnHeadersDefaultCellStyle)
+                Case "EvenRowStyle" : valor.Enlazar(RowsDefaultCellStyle)
+                Case "OddRowStyle" : valor.Enlazar(AlternatingRowsDefaultCellStyle)
+                Case "RecordSelectorStyle" : valor.Enlazar(RowHeadersDefaultCellStyle)
+            End Select
+        End Sub
+
+        Public Shadows Property Style As Style
+            Get
+                Return Estilo("Style")
+            End Get
+            Set(ByVal valor As Style)
+                EstiloAsigna("Style", valor)
+            End Set
+        End Property
+
+        Public Property HeadingStyle As Style
+            Get
+                Return Estilo("HeadingStyle")
+            End Get
+            Set(ByVal valor As Style)
+                EstiloAsigna("HeadingStyle", valor)
+            End Set
+        End Property
+
+        Public Property EvenRowStyle As Style
+            Get
+                Return Estilo("EvenRowStyle")
+            End Get
+            Set(ByVal valor As Style)
+                EstiloAsigna("EvenRowStyle", valor)
+            End Set
+        End Property
+
+        Public Property OddRowStyle As Style
+            Get
+                Return Estilo("OddRowStyle")
+            End Get
+            Set(ByVal valor As Style)
+                EstiloAsigna("OddRowStyle", valor)
+            End Set
+        End Property
+
+        Public Property RecordSelectorStyle As Style
+            Get
+                Return Estilo("RecordSelectorStyle")
+            End Get
+            Set(ByVal valor As Style)
+                EstiloAsigna("RecordSelectorStyle", valor)
+            End Set
+        End Property
+
+        Public Property CaptionStyle As Style
+            Get
+                Return Estilo("CaptionStyle")
+            End Get
+            Set(ByVal valor As Style)
+                EstiloAsigna("CaptionStyle", valor)
+            End Set
+        End Property
+
+        Public Property FooterStyle As Style
+            Get
+                Return Estilo("FooterStyle")
+            End Get
+            Set(ByVal valor As Style)
+                EstiloAsigna("FooterStyle", valor)
+            End Set
+        End Property
+
+        Public Property HighLightRowStyle As Style
+            Get
+                Return Estilo("HighLightRowStyle")
+            End Get
+            Set(ByVal valor As Style)
+                EstiloAsigna("HighLightRowStyle", valor)
+            End Set
+        End Property
+
+        ' Barra de filtro: una caja de texto por columna al pie de los encabezados
+        Public Property FilterBar As Boolean
+            Get
+                Return mFilterBar
+            End Get
+            Set(ByVal valor As Boolean)
+                mFilterBar = valor
+                ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+                ColumnHeadersHeight = If(valor, 42, 23)
+                ColumnHeadersDefaultCellStyle.Padding = New Padding(0, 0, 0, If(valor, 20, 0))
+                UbicaFiltros()
+            End Set
+        End Property
+
+        Private Sub UbicaFiltros()
+            Do While mFiltros.Count < If(mFilterBar, ColumnCount, 0)
+                Dim t As New TextBox With {.BorderStyle = Windows.Forms.BorderStyle.None}
+                AddHandler t.TextChanged, AddressOf Filtro_TextChanged
+                mFiltros.Add(t)
+                Controls.Add(t)
+            Loop
+            For i As Integer = 0 To mFiltros.Count - 1
+                Dim t = mFiltros(i)
+                Dim r = If(mFilterBar AndAlso i < ColumnCount, GetCellDisplayRectangle(i, -1, True), Rectangle.Empty)
+                t.Visible = r.Width > 4
+                If t.Visible Then t.SetBounds(r.X + 1, r.Bottom - 20, r.Width - 2, 18)
+            Next
+        End Sub
+
+        Private Sub Filtro_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+            Dim i = mFiltros.IndexOf(sender)
+            If i >= ColumnCount Then Return
+            Columna(i).FilterText = CType(sender, TextBox).Text
+            RaiseEvent FilterChange(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            If mFilterBar Then UbicaFiltros()
+        End Sub
+
+        Protected Overrides Sub OnScroll(ByVal e As ScrollEventArgs)
+            MyBase.OnScroll(e)
+            If mFilterBar Then UbicaFiltros()
+        End Sub
+
+        Protected Overrides Sub OnColumnWidthChanged(ByVal e As DataGridViewColumnEventArgs)
+            MyBase.OnColumnWidthChanged(e)
+            If mFilterBar Then UbicaFiltros()
+            RaiseEvent ColResize(Me, New ColResizeEventArgs(Columna(e.Column)))
+        End Sub
+
+        ' Eventos de la rejilla a partir de los de la DataGridView
+        Protected Overrides Sub OnCurrentCellChanged(ByVal e As EventArgs)
+            MyBase.OnCurrentCellChanged(e)
+            Dim f = Row, c = Col
+            If f = mUltFila AndAlso c = mUltCol Then Return
+            Dim args As New RowColChangeEventArgs(mUltFila, mUltCol)
+            mUltFila = f
+            mUltCol = c
+            RaiseEvent RowColChange(Me, args)
+        End Sub
+
+        Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
+            MyBase.OnCellBeginEdit(e)
+            Dim args As New BeforeColEditEventArgs(Columna(e.ColumnIndex))
+            RaiseEvent BeforeColEdit(Me, args)
+            e.Cancel = e.Cancel OrElse args.Cancel
+        End Sub
+
+        Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
+            MyBase.OnCellValidating(e)
+            If Not (IsCurrentCellInEditMode AndAlso IsCurrentCellDirty) Then Return
+            Dim args As New BeforeColUpdateEventArgs(Columna(e.ColumnIndex), Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
+            RaiseEvent BeforeColUpdate(Me, args)
+            If args.Cancel Then e.Cancel = True Else mModificada = True
+        End Sub
+
+        Protected Overrides Sub OnCellValidated(ByVal e As DataGridViewCellEventArgs)
+            MyBase.OnCellValidated(e)
+            If Not mModificada Then Return
+            mModificada = False
+            RaiseEvent AfterColUpdate(Me, New ColEventArgs(Columna(e.ColumnIndex)))
+        End Sub
+
+        Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
+            MyBase.OnCellEndEdit(e)
+            RaiseEvent AfterColEdit(Me, New ColEventArgs(Columna(e.ColumnIndex)))
+        End Sub
+
+        Protected Overrides Sub OnRowValidating(ByVal e As DataGridViewCellCancelEventArgs)
+            MyBase.OnRowValidating(e)
+            If Not IsCurrentRowDirty Then Return
+            Dim args As New CancelEventArgs
+            RaiseEvent BeforeUpdate(Me, args)
+            e.Cancel = e.Cancel OrElse args.Cancel
+        End Sub
+
+        Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
+            e.ThrowException = False
+            Dim args As New ErrorEventArgs(e.Exception)
+            RaiseEvent [Error](Me, args)
+            If Not args.Handled Then MessageBox.Show(e.Exception.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Sub
+
+        Protected Overrides Sub OnCellFormatting(ByVal e As DataGridViewCellFormattingEventArgs)
+            MyBase.OnCellFormatting(e)
+            If Not FetchRowStyles OrElse e.RowIndex < 0 Then Return
+            Dim args As New FetchRowStyleEventArgs(e.RowIndex)
+            RaiseEvent FetchRowStyle(Me, args)
+            args.CellStyle.Aplicar(e.CellStyle)
+        End Sub
+
+        Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
+            MyBase.OnDataBindingComplete(e)
+            If mFilterBar Then UbicaFiltros()
+        End Sub
+    End Class
+
+    ' Lista desplegable de una columna: una rejilla más
+    Public Class C1TrueDBDropdown
+        Inherits C1TrueDBGrid
+    End Class
+
+End Namespace
