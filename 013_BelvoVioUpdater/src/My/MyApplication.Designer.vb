@@ -1,0 +1,20 @@
+Namespace My
+
+    'Arranque del actualizador: abre el asistente de actualización, como lo lanza mdiFrmMenu.
+    Partial Friend Class MyApplication
+
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.SaveMySettingsOnExit = True
+            Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.BelvoVioUpdater.cnfFrmAsistenteActualizacion
+        End Sub
+
+    End Class
+
+End Namespace
