@@ -20,7 +20,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://svr-prod.licensing.example/WsLicenciamiento/Service1.svc")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8096/WsLicenciamiento/Service1.svc")>  _
         Public ReadOnly Property solmeLia_ServicioActivacion_Service1() As String
             Get
                 Return CType(Me("solmeLia_ServicioActivacion_Service1"),String)
