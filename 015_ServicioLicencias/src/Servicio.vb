@@ -226,9 +226,9 @@ registryKeyAplicacionServidor, False)
     Private Sub ServidorDatosRecibidos(ByVal IDTerminal As System.Net.IPEndPoint, ByVal tipoMensaje As MensajesClienteServidor.utiposMensajeCliente, ByVal contenido As String) Handles servidor.DatosRecibidos
 
         Select Case tipoMensaje
-            Case MensajesClienteServidor.utiposMensajeCliente.ClienteSolicitacadenaconexion
+            Case MensajesClienteServidor.utiposMensajeCliente.SolicitudCadenaSql
                 servidor.EnviarCadenaConexion(IDTerminal)
-            Case "4|EnviarIDAplicacion"
+            Case MensajesClienteServidor.utiposMensajeCliente.EnviarIDAplicacion
                 servidor.AsignarIdAplicacion(IDTerminal, CInt(contenido))
         End Select
 
