@@ -84,5 +84,39 @@ Public Class Concepto
         End Set
     End Property
 
+    ''' <summary>
+    ''' Vista en arreglo de la misma informacion aduanera; el xml la escribe una sola vez.
+    ''' </summary>
+    <Xml.Serialization.XmlIgnore()> _
+    Public Property informacionAduaneras() As InfoAduanera() Implements IConcepto.informacionAduaneras
+        Get
+            If lInfoAduanera Is Nothing Then Return New InfoAduanera() {}
+            Return New InfoAduanera() {lInfoAduanera}
+        End Get
+        Set(ByVal value As InfoAduanera())
+            If value Is Nothing OrElse value.Length = 0 Then lInfoAduanera = Nothing Else lInfoAduanera = value(0)
+        End Set
+    End Property
+    Private lCuentaPredial As String
+    <Xml.Serialization.XmlIgnore()> _
+    Public Property cuentaPredial() As String Implements IConcepto.cuentaPredial
+        Get
+            Return lCuentaPredial
+        End Get
+        Set(ByVal value As String)
+            lCuentaPredial = value
+        End Set
+    End Property
+    Private lInfAdicional As String
+    <Xml.Serialization.XmlIgnore()> _
+    Public Property infAdicional() As String Implements IConcepto.infAdicional
+        Get
+            Return lInfAdicional
+        End Get
+        Set(ByVal value As String)
+            lInfAdicional = value
+        End Set
+    End Property
+
     Private lespecificaUnidad As Boolean
 End Class

@@ -46,30 +46,6 @@ Public Interface IDomicilioFiscal
     Property codigoPostal() As String
 End Interface
 
-<InterfaceType(ComInterfaceType.InterfaceIsIDispatch)> _
-<Guid("5D2058BA-F76C-4e95-81A3-0DB0D07BF68A")> _
-<ComVisible(True)> _
-Public Interface IConcepto
-    <DispId(1)> _
-    Property descripcion() As String
-    <DispId(2)> _
-    Property noIdentificacion() As String
-    <DispId(3)> _
-    Property cantidad() As Decimal
-    <DispId(4)> _
-    Property unidad() As String
-    <DispId(5)> _
-    Property valorUnitario() As Decimal
-    <DispId(6)> _
-    Property importe() As Decimal
-    <DispId(7)> _
-    Property informacionAduaneras() As InformacionAduaneras()
-    <DispId(8)> _
-    Property cuentaPredial() As String
-    <DispId(9)> _
-    Property infAdicional() As String
-End Interface
-
 <Guid("32CF668E-B882-4a0d-87D8-B096FB71B867")> _
 <InterfaceType(ComInterfaceType.InterfaceIsIDispatch)> _
 <ComVisible(True)> _

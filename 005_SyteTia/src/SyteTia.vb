@@ -251,6 +251,9 @@ Public Interface IConcepto
     <DispId(5), ComVisible(True)> Property valorUnitario() As Decimal
     <DispId(6), ComVisible(True)> Property importe() As Decimal
     <DispId(7), ComVisible(True)> Property InformacionAduanera() As InfoAduanera
+    <DispId(8), ComVisible(True)> Property informacionAduaneras() As InfoAduanera()
+    <DispId(9), ComVisible(True)> Property cuentaPredial() As String
+    <DispId(10), ComVisible(True)> Property infAdicional() As String
 End Interface
 
 <ComVisible(True), Guid("1B520D0A-1DFC-4381-A4A2-07783452672A"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)> _

@@ -13,13 +13,13 @@ Public Class Util
     ''' Returns the whole certificate file as Base64, byte for byte as read from disk.
     ''' </summary>
     Public Function tomaCerificado(ByVal sRutaCertiicado As String) As String
-        Dim lcert As New X509Certificate2()
+        Dim lcert As X509Certificate2
         Dim sRuta As String = sRutaCertiicado
         Dim binCert As Byte()
         binCert = My.Computer.FileSystem.ReadAllBytes(sRuta)
-        ' Import parses the bytes, so a file that is not a certificate throws here before any
-        ' Base64 is built.
-        lcert.Import(binCert)
+        ' The constructor parses the bytes, so a file that is not a certificate throws here before
+        ' any Base64 is built (Import is not supported on Mono).
+        lcert = New X509Certificate2(binCert)
         Dim sCert As String = Convert.ToBase64String(binCert)
         Return sCert
     End Function
@@ -62,22 +62,23 @@ Public Class Util
         ' The password goes through the environment, where env:OPENSSL_PASS reads it, so it never
         ' appears in the arguments.
         objprocess.StartInfo.EnvironmentVariables("OPENSSL_PASS") = sPass
-        ' FileName is relative, so openssl.exe and its DLLs must be in the working directory
-        ' before the first Start.
+        ' FileName es el openssl de la configuracion (RutaOpenSSL).
         verificarArchivosDeSellado()
-        objprocess.StartInfo.FileName = "openssl.exe"
+        objprocess.StartInfo.FileName = My.Settings.RutaOpenSSL
         objprocess.StartInfo.Arguments = "pkcs8 -inform DER -in " & key & " -passin env:OPENSSL_PASS -out " & key & ".pem"
         objprocess.Start()
         ' Each step reads the previous step's output, so each run must finish before the next one
         ' starts.
         objprocess.WaitForExit()
-        objprocess.StartInfo.FileName = "openssl.exe"
+        objprocess.StartInfo.FileName = My.Settings.RutaOpenSSL
         objprocess.StartInfo.Arguments = "x509 -inform DER -in " & cer & " -out " & cer & ".pem"
         objprocess.Start()
         objprocess.WaitForExit()
-        objprocess.StartInfo.FileName = "openssl.exe"
+        objprocess.StartInfo.FileName = My.Settings.RutaOpenSSL
         ' The export uses the same password, which lets sPass open final.p12 below.
-        objprocess.StartInfo.Arguments = "pkcs12 -export -inkey " & key & ".pem -in " & cer & ".pem -out final.p12 -passout env:OPENSSL_PASS"
+        ' El .p12 va cifrado con 3DES y SHA-1, que X509Certificate2 lee tambien en Mono (el AES que
+        ' openssl 3 usa por omision no lo lee).
+        objprocess.StartInfo.Arguments = "pkcs12 -export -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1 -inkey " & key & ".pem -in " & cer & ".pem -out final.p12 -passout env:OPENSSL_PASS"
         objprocess.Start()
         objprocess.WaitForExit()
         ' The fixed name in the working directory is shared by every call.
@@ -103,16 +104,16 @@ Public Class Util
         objprocess.StartInfo.UseShellExecute = False
         objprocess.StartInfo.CreateNoWindow = True
         objprocess.StartInfo.EnvironmentVariables("OPENSSL_PASS") = sPass
-        objprocess.StartInfo.FileName = "openssl.exe"
+        objprocess.StartInfo.FileName = My.Settings.RutaOpenSSL
         objprocess.StartInfo.Arguments = "pkcs8 -inform DER -in " & key & " -passin env:OPENSSL_PASS -out " & key & ".pem"
         objprocess.Start()
         objprocess.WaitForExit()
-        objprocess.StartInfo.FileName = "openssl.exe"
+        objprocess.StartInfo.FileName = My.Settings.RutaOpenSSL
         objprocess.StartInfo.Arguments = "x509 -inform DER -in " & cer & " -out " & cer & ".pem"
         objprocess.Start()
         objprocess.WaitForExit()
-        objprocess.StartInfo.FileName = "openssl.exe"
-        objprocess.StartInfo.Arguments = "pkcs12 -export -inkey " & key & ".pem -in " & cer & ".pem -out final.p12 -passout env:OPENSSL_PASS"
+        objprocess.StartInfo.FileName = My.Settings.RutaOpenSSL
+        objprocess.StartInfo.Arguments = "pkcs12 -export -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1 -inkey " & key & ".pem -in " & cer & ".pem -out final.p12 -passout env:OPENSSL_PASS"
         objprocess.Start()
         objprocess.WaitForExit()
         cert = New X509Certificate2("final.p12", sPass)
@@ -123,8 +124,7 @@ Public Class Util
     End Function
     ''' <summary>
     ''' carpetaArchivos is prefixed as is, so it must end in a separator; "C:\sello\" gives
-    ''' C:\sello\openssl.exe. This overload does not unpack openssl, so the folder must already
-    ''' contain it.
+    ''' C:\sello\final.p12. openssl is the one named by RutaOpenSSL.
     ''' </summary>
     Public Function sellodigitalSha1(ByVal key As String, ByVal cer As String, ByVal sPass As String, ByVal cadenaOriginal As String, ByVal carpetaArchivos As String) As String
         Dim rsaProvider As RSACryptoServiceProvider
@@ -137,18 +137,18 @@ Public Class Util
         objprocess.StartInfo.UseShellExecute = False
         objprocess.StartInfo.CreateNoWindow = True
         objprocess.StartInfo.EnvironmentVariables("OPENSSL_PASS") = sPass
-        objprocess.StartInfo.FileName = carpetaArchivos + "openssl.exe"
+        objprocess.StartInfo.FileName = My.Settings.RutaOpenSSL
         objprocess.StartInfo.Arguments = "pkcs8 -inform DER -in " & key & " -passin env:OPENSSL_PASS -out " & key & ".pem"
         objprocess.Start()
         objprocess.WaitForExit()
-        objprocess.StartInfo.FileName = carpetaArchivos + "openssl.exe"
+        objprocess.StartInfo.FileName = My.Settings.RutaOpenSSL
         objprocess.StartInfo.Arguments = "x509 -inform DER -in " & cer & " -out " & cer & ".pem"
         objprocess.Start()
         objprocess.WaitForExit()
-        objprocess.StartInfo.FileName = carpetaArchivos + "openssl.exe"
+        objprocess.StartInfo.FileName = My.Settings.RutaOpenSSL
         ' cer becomes part of the format string, so a certificate path containing { or } makes
         ' String.Format throw.
-        objprocess.StartInfo.Arguments = "pkcs12 -export -inkey " + key + ".pem -in " + String.Format(cer + ".pem -out {0}final.p12 -passout env:OPENSSL_PASS", carpetaArchivos)
+        objprocess.StartInfo.Arguments = "pkcs12 -export -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1 -inkey " + key + ".pem -in " + String.Format(cer + ".pem -out {0}final.p12 -passout env:OPENSSL_PASS", carpetaArchivos)
         objprocess.Start()
         objprocess.WaitForExit()
         Try
@@ -247,18 +247,19 @@ Public Class Util
         Return BarCodeImport.SetConfiguration(size, formato)
     End Function
     ''' <summary>
-    ''' Writes the bundled openssl.exe and its two DLLs only where they are missing. A file already
-    ''' present is never replaced.
+    ''' Writes the bundled openssl.exe and its two DLLs only where they are missing and the
+    ''' resources carry them. A file already present is never replaced. Sin ellos en los recursos
+    ''' se sella con el openssl del sistema (RutaOpenSSL).
     ''' </summary>
     Private Sub verificarArchivosDeSellado()
         Try
-            If Not File.Exists("ssleay32.dll") Then
+            If Not File.Exists("ssleay32.dll") AndAlso My.Resources.ssleay32 IsNot Nothing Then
                 File.WriteAllBytes("ssleay32.dll", My.Resources.ssleay32)
             End If
-            If Not File.Exists("libeay32.dll") Then
+            If Not File.Exists("libeay32.dll") AndAlso My.Resources.libeay32 IsNot Nothing Then
                 File.WriteAllBytes("libeay32.dll", My.Resources.libeay32)
             End If
-            If Not File.Exists("openssl.exe") Then
+            If Not File.Exists("openssl.exe") AndAlso My.Resources.openssl IsNot Nothing Then
                 File.WriteAllBytes("openssl.exe", My.Resources.openssl)
             End If
         Catch ex As System.Exception
@@ -362,16 +363,16 @@ Public Class Util
         objprocess.StartInfo.UseShellExecute = False
         objprocess.StartInfo.CreateNoWindow = True
         objprocess.StartInfo.EnvironmentVariables("OPENSSL_PASS") = Password
-        objprocess.StartInfo.FileName = "openssl.exe"
+        objprocess.StartInfo.FileName = My.Settings.RutaOpenSSL
         objprocess.StartInfo.Arguments = "pkcs8 -inform DER -in " & rutaKey & " -passin env:OPENSSL_PASS -out " & rutaKey & ".pem"
         objprocess.Start()
         objprocess.WaitForExit()
-        objprocess.StartInfo.FileName = "openssl.exe"
+        objprocess.StartInfo.FileName = My.Settings.RutaOpenSSL
         objprocess.StartInfo.Arguments = "x509 -inform DER -in " & rutaCertificado & " -out " & rutaCertificado & ".pem"
         objprocess.Start()
         objprocess.WaitForExit()
-        objprocess.StartInfo.FileName = "openssl.exe"
-        objprocess.StartInfo.Arguments = "pkcs12 -export -inkey " & rutaKey & ".pem -in " & rutaCertificado & ".pem -out cer_key.pfx -passout env:OPENSSL_PASS"
+        objprocess.StartInfo.FileName = My.Settings.RutaOpenSSL
+        objprocess.StartInfo.Arguments = "pkcs12 -export -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1 -inkey " & rutaKey & ".pem -in " & rutaCertificado & ".pem -out cer_key.pfx -passout env:OPENSSL_PASS"
         objprocess.Start()
         objprocess.WaitForExit()
         Dim bits As Byte()

@@ -107,6 +107,16 @@ Namespace My
                 Return CType(Me("SyteTia_CancelacionDiverza_BuzonFiscalCorporativoWS"),String)
             End Get
         End Property
+        
+        'Programa openssl con que se sella; en lugar del openssl.exe de Windows, el del sistema
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/usr/bin/openssl")>  _
+        Public ReadOnly Property RutaOpenSSL() As String
+            Get
+                Return CType(Me("RutaOpenSSL"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
