@@ -23,7 +23,7 @@ Partial Class cnfFrmAsistenteConfiguracion
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
-        Dim resources As System.Resources.ComponentResourceManager = New System.Resources.ComponentResourceManager(GetType(cnfFrmAsistenteConfiguracion))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(cnfFrmAsistenteConfiguracion))
         Me.Label3 = New System.Windows.Forms.Label
         Me.chkBaseDatos = New System.Windows.Forms.CheckBox
         Me.chkLDI = New System.Windows.Forms.CheckBox
