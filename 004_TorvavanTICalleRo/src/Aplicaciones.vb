@@ -1,4 +1,4 @@
-Imports Torvavan.TI.CalleRo.AplicacionesDS
+Imports Torvavan.TI.CalleRo.UsuarioRolDS
 Imports Torvavan.ConexionSQL
 
 ''' <summary>
@@ -262,7 +262,7 @@ Public Class Aplicaciones
     ''' </summary>
     Friend Sub LimpiarDatos()
         Try
-            ldtAplicaciones = New AplicacionesDS.AplicacionesDataTable()
+            ldtAplicaciones = New UsuarioRolDS.AplicacionesDataTable()
         Catch ex As Exception
             Throw New Exception("Error al limpiar los datos del objeto.", ex)
         End Try
@@ -275,7 +275,7 @@ Public Class Aplicaciones
             ' column names only supply the value and display fields for the combo.
             Call Me.FillCombo(cbo, bPreservaItemSeleccionado _
                                 , Me.TraeDatos(uTipoConsulta.vTodosRegistros, 0 _
-                                                , New AplicacionesDS.AplicacionesDataTable()) _
+                                                , New UsuarioRolDS.AplicacionesDataTable()) _
                                 , ldtAplicaciones.IDAplicacionColumn.ColumnName _
                                 , ldtAplicaciones.NombreAplicacionColumn.ColumnName)
         Catch ex As Exception

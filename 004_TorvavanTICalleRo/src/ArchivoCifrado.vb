@@ -184,7 +184,8 @@ Public Class ArchivoCifrado
     '************************************
     Private Function DirectorioUsuario(ByVal sRutaFija As String) As String
         Dim salSplitPathUserName() As String
-        Dim sPathUserName As String = System.Security.Principal.WindowsIdentity.GetCurrent().Name
+        'DOMINIO\usuario; con Mono la identidad de Windows trae solo el usuario, por eso se arma así
+        Dim sPathUserName As String = System.Environment.UserDomainName & "\" & System.Environment.UserName
         Dim sRegresa As String = ""
         'Separa la información del usuario actual de windows (su nombre).
         salSplitPathUserName = sPathUserName.Split(New Char() {"\"c})

@@ -159,8 +159,8 @@ Public Class segFrmAccesoSistema
                     'Si es la primera vez que se loguea la aplicacion o ya se ha logueado otra aplicacion
                     If lSegUsuarioLoguear.Loguear(txtUsuario.Text.Trim, txtPassword.Text.Trim, lAplicacion) Then
                         ' Success is recorded on the shared object; a failed or abandoned dialog
-                        ' leaves UsuarioValido unchanged here.
-                        lSegUsuarioLoguear.UsuarioValido = True
+                        ' leaves UsuarioLogueado unchanged here.
+                        lSegUsuarioLoguear.UsuarioLogueado = True
                         Me.Close()
                     Else
                         ' This only runs while lIntentos is below lMaxIntentos, so the Byte can

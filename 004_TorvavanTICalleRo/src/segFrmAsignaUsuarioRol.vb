@@ -154,7 +154,7 @@ Public Class segFrmAsignaUsuarioRol
         End Try
     End Sub
 
-    Private Function TraeDatos(ByVal IDUsuario As Integer) As Boolean
+    Private Overloads Function TraeDatos(ByVal IDUsuario As Integer) As Boolean
         Try
             Dim lResultado As Boolean = False
 

@@ -36,6 +36,10 @@ Public Class segFrmBase
             Throw New Exception("Error al tratar de instanciar la forma base de seguridad.", excep)
         End Try
     End Sub
+    'Constructor del diseñador y de las formas derivadas, sin conexión ni usuario
+    Public Sub New()
+        Me.New(Nothing, Nothing)
+    End Sub
 #End Region
 #Region "Operaciones del Cuadro de Dialogo"
     ''' <summary>
@@ -120,10 +124,10 @@ Public Class segFrmBase
             With ItemSeguridad
                 ' NombreFuncion keys every rights lookup below, so assign the item before
                 ' MenuActivar or TraeDatos run.
-                .NombreAplicacion = clsMenu.SepararItemSeguridad(Menu.DatosItem.NombreAplicacion, Datos)
-                .NombreModulo = clsMenu.SepararItemSeguridad(Menu.DatosItem.NombreModulo, Datos)
-                .NombreFuncion = clsMenu.SepararItemSeguridad(Menu.DatosItem.NombreFuncion, Datos)
-                .NombreForma = clsMenu.SepararItemSeguridad(Menu.DatosItem.NombreForma, Datos)
+                .NombreAplicacion = clsMenu.SepararItemSeguridad(Torvavan.TI.CalleRo.Menu.DatosItem.NombreAplicacion, Datos)
+                .NombreModulo = clsMenu.SepararItemSeguridad(Torvavan.TI.CalleRo.Menu.DatosItem.NombreModulo, Datos)
+                .NombreFuncion = clsMenu.SepararItemSeguridad(Torvavan.TI.CalleRo.Menu.DatosItem.NombreFuncion, Datos)
+                .NombreForma = clsMenu.SepararItemSeguridad(Torvavan.TI.CalleRo.Menu.DatosItem.NombreForma, Datos)
             End With
         Catch excep As Exception
             Throw New Exception("Error al tratar de asignar el item de seguridad.", excep)

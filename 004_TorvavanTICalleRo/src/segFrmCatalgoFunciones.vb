@@ -149,7 +149,7 @@ Public Class segFrmCatalgoFunciones
     End Sub
 
 
-    Private Function TraeDatos(ByVal IDAplicacion As Integer, ByVal IDModulo As Integer, ByVal IDFuncion As Integer) As Boolean
+    Private Overloads Function TraeDatos(ByVal IDAplicacion As Integer, ByVal IDModulo As Integer, ByVal IDFuncion As Integer) As Boolean
         Try
             Dim vResult As Boolean = False
             ' The overload without arguments must return True before any function is loaded;

@@ -235,7 +235,7 @@ Public Class segFrmCatalogoUsuariosRoles
     End Sub
 
     '''<seder>TraeDatos</seder> 
-    Public Function TraeDatos(ByVal IDUsuario As Integer) As Boolean
+    Public Overloads Function TraeDatos(ByVal IDUsuario As Integer) As Boolean
         Try
             Dim lTraeDatos As Boolean = False
 

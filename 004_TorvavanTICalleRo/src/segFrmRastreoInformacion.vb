@@ -230,7 +230,7 @@ Public Class segFrmRastreoInformacion
                                     ' Each field writes three rows: a field, an operation/field
                                     ' link and a function/operation link. An operation with 3
                                     ' fields therefore adds 9 rows.
-                                    For Each lCam In .Item(lOpe.IDOperacion)
+                                    For Each lCam In .CamposByOperacion(lOpe.IDOperacion)
                                         'Campos
                                         lCampos = New Campos(lConexionSQL)
                                         lCampos.AddItem(0, lCam.NombreCampo)
