@@ -24,29 +24,70 @@ Namespace C1.Win.C1List
 
     ' Columna de la lista: el combo muestra solo DisplayMember, el resto se guarda
     Public Class C1DataColumn
+        Friend Combo As C1Combo
+        Friend Nombre As String
         Public Property Caption As String
         Public Property Visible As Boolean = True
         Public Property Width As Integer
         Public Property AllowSizing As Boolean = True
+
+        ' El formato de la columna mostrada pasa al combo
+        Public Property NumberFormat As String
+            Get
+                Return If(String.Equals(Nombre, Combo.DisplayMember, StringComparison.OrdinalIgnoreCase), Combo.FormatString, "")
+            End Get
+            Set(ByVal valor As String)
+                If Not String.Equals(Nombre, Combo.DisplayMember, StringComparison.OrdinalIgnoreCase) Then Return
+                Combo.FormattingEnabled = True
+                Combo.FormatString = valor
+            End Set
+        End Property
     End Class
 
+    ' Columnas por nombre o índice de los campos de la fuente de datos
     Public Class C1ColumnCollection
-        Private mColumnas As New Dictionary(Of Object, C1DataColumn)
+        Private mCombo As C1Combo
+        Private mColumnas As New Dictionary(Of String, C1DataColumn)(StringComparer.OrdinalIgnoreCase)
+
+        Friend Sub New(ByVal combo As C1Combo)
+            mCombo = combo
+        End Sub
+
+        Private ReadOnly Property Campos As ComponentModel.PropertyDescriptorCollection
+            Get
+                Return If(mCombo.Administrador Is Nothing, New ComponentModel.PropertyDescriptorCollection(Nothing), mCombo.Administrador.GetItemProperties())
+            End Get
+        End Property
 
         Default Public ReadOnly Property Item(ByVal indice As Object) As C1DataColumn
             Get
-                If Not mColumnas.ContainsKey(indice) Then mColumnas(indice) = New C1DataColumn With {.Caption = CStr(indice)}
-                Return mColumnas(indice)
+                Dim nombre As String = If(TypeOf indice Is String, CStr(indice), Campos(CInt(indice)).Name)
+                If Not mColumnas.ContainsKey(nombre) Then mColumnas(nombre) = New C1DataColumn With {.Combo = mCombo, .Nombre = nombre, .Caption = nombre}
+                Return mColumnas(nombre)
+            End Get
+        End Property
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return Campos.Count
             End Get
         End Property
     End Class
 
     Public Class Split
-        Public ReadOnly Property DisplayColumns As New C1ColumnCollection
+        Public ReadOnly DisplayColumns As C1ColumnCollection
+
+        Friend Sub New(ByVal combo As C1Combo)
+            DisplayColumns = New C1ColumnCollection(combo)
+        End Sub
     End Class
 
     Public Class SplitCollection
-        Private mSplit As New Split
+        Private mSplit As Split
+
+        Friend Sub New(ByVal combo As C1Combo)
+            mSplit = New Split(combo)
+        End Sub
 
         Default Public ReadOnly Property Item(ByVal indice As Integer) As Split
             Get
@@ -91,8 +132,24 @@ Namespace C1.Win.C1List
         Public Property HeadingStyle As New Style
         Public Property FooterStyle As New Style
         Public Property CaptionStyle As New Style
-        Public ReadOnly Property Splits As New SplitCollection
-        Public ReadOnly Property Columns As New C1ColumnCollection
+        Public ReadOnly Property Splits As New SplitCollection(Me)
+        Public ReadOnly Property Columns As New C1ColumnCollection(Me)
+
+        Friend ReadOnly Property Administrador As CurrencyManager
+            Get
+                Return DataManager
+            End Get
+        End Property
+
+        ' Ancho de las columnas de la lista desplegable
+        Public Property ColumnWidth As Integer
+            Get
+                Return DropDownWidth
+            End Get
+            Set(ByVal valor As Integer)
+                If valor > 0 Then DropDownWidth = valor
+            End Set
+        End Property
 
         Public Property EditorBackColor As Color
             Get
@@ -152,7 +209,13 @@ Namespace C1.Win.C1List
                 Return MyBase.SelectedValue
             End Get
             Set(ByVal valor As Object)
-                If valor Is Nothing OrElse IsDBNull(valor) Then SelectedIndex = -1 Else MyBase.SelectedValue = valor
+                If valor IsNot Nothing AndAlso Not IsDBNull(valor) Then
+                    MyBase.SelectedValue = valor
+                Else
+                    ' Con fuente de datos la primera asignación de -1 deja el renglón 0
+                    SelectedIndex = -1
+                    SelectedIndex = -1
+                End If
             End Set
         End Property
 

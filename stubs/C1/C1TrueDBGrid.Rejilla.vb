@@ -16,11 +16,13 @@ Namespace C1.Win.C1TrueDBGrid
         Public Shadows Event [Error] As EventHandler(Of ErrorEventArgs)
 
         Private mUltFila As Integer = -1, mUltCol As Integer = -1
-        Private mModificada As Boolean
+        Private mModificada, mEditando As Boolean
+        Private mValorAnterior As Object, mTextoAnterior As String
         Private mFiltros As New List(Of TextBox)
         Private mFilterBar As Boolean
         Private mMarquee As MarqueeEnum = MarqueeEnum.DottedCellBorder
         Private mEstilos As New Dictionary(Of String, Style)
+        Private mEstiloFiltro As New DataGridViewCellStyle
 
         ' Valores de diseño que se aceptan tal cual
         Public Property PropBag As String
@@ -46,6 +48,8 @@ Namespace C1.Win.C1TrueDBGrid
         Public Property LinesPerRow As Integer = 1
         Public Property FetchRowStyles As Boolean
         Public Property ScrollTips As Boolean
+        Public Property AllowArrows As Boolean = True
+        Public Property AllowUpdateOnBlur As Boolean = True
         Public Property DirectionAfterEnter As DirectionAfterEnterEnum = DirectionAfterEnterEnum.MoveRight
         Public Property ChildGrid As C1TrueDBGrid
         Public Property DataView As DataViewEnum
@@ -126,6 +130,16 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
+        ' Valor de una columna en el renglón actual
+        Default Public Shadows Property Item(ByVal col As Object) As Object
+            Get
+                Return Valor(Row, Columna(col))
+            End Get
+            Set(ByVal valor As Object)
+                AsignaValor(Columna(col), valor)
+            End Set
+        End Property
+
         ' Renglón actual: la posición en la fuente de datos
         Public Property Row As Integer
             Get
@@ -161,6 +175,18 @@ Namespace C1.Win.C1TrueDBGrid
             Get
                 Return DisplayedRowCount(False)
             End Get
+        End Property
+
+        ' Inicio de la selección en el texto de la celda en edición
+        Public Property SelectionStart As Integer
+            Get
+                Dim t = TryCast(EditingControl, TextBox)
+                Return If(t Is Nothing, 0, t.SelectionStart)
+            End Get
+            Set(ByVal valor As Integer)
+                Dim t = TryCast(EditingControl, TextBox)
+                If t IsNot Nothing Then t.SelectionStart = valor
+            End Set
         End Property
 
         Public ReadOnly Property HScrollBar As ScrollBar
@@ -315,6 +341,8 @@ Namespace C1.Win.C1TrueDBGrid
                 Case "EvenRowStyle" : valor.Enlazar(RowsDefaultCellStyle)
                 Case "OddRowStyle" : valor.Enlazar(AlternatingRowsDefaultCellStyle)
                 Case "RecordSelectorStyle" : valor.Enlazar(RowHeadersDefaultCellStyle)
+                Case "HighLightRowStyle", "SelectedStyle" : valor.Enlazar(DefaultCellStyle, True)
+                Case "FilterBarStyle" : valor.Enlazar(mEstiloFiltro)
             End Select
         End Sub
 
@@ -390,6 +418,24 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
+        Public Property SelectedStyle As Style
+            Get
+                Return Estilo("SelectedStyle")
+            End Get
+            Set(ByVal valor As Style)
+                EstiloAsigna("SelectedStyle", valor)
+            End Set
+        End Property
+
+        Public Property FilterBarStyle As Style
+            Get
+                Return Estilo("FilterBarStyle")
+            End Get
+            Set(ByVal valor As Style)
+                EstiloAsigna("FilterBarStyle", valor)
+            End Set
+        End Property
+
         ' Barra de filtro: una caja de texto por columna al pie de los encabezados
         Public Property FilterBar As Boolean
             Get
@@ -416,6 +462,8 @@ Namespace C1.Win.C1TrueDBGrid
                 Dim r = If(mFilterBar AndAlso i < ColumnCount, GetCellDisplayRectangle(i, -1, True), Rectangle.Empty)
                 t.Visible = r.Width > 4
                 If t.Visible Then t.SetBounds(r.X + 1, r.Bottom - 20, r.Width - 2, 18)
+                If Not mEstiloFiltro.BackColor.IsEmpty Then t.BackColor = mEstiloFiltro.BackColor
+                If Not mEstiloFiltro.ForeColor.IsEmpty Then t.ForeColor = mEstiloFiltro.ForeColor
             Next
         End Sub
 
@@ -455,17 +503,49 @@ Namespace C1.Win.C1TrueDBGrid
 
         Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
             MyBase.OnCellBeginEdit(e)
-            Dim args As New BeforeColEditEventArgs(Columna(e.ColumnIndex))
+            mValorAnterior = Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+            mTextoAnterior = Convert.ToString(Rows(e.RowIndex).Cells(e.ColumnIndex).FormattedValue)
+            mEditando = True
+            Dim col = Columna(e.ColumnIndex)
+            Dim args As New BeforeColEditEventArgs(col)
             RaiseEvent BeforeColEdit(Me, args)
             e.Cancel = e.Cancel OrElse args.Cancel
+            If e.Cancel OrElse col.Editor Is Nothing Then Return
+            ' La columna se edita con su control externo, puesto sobre la celda
+            e.Cancel = True
+            Dim ed = col.Editor
+            If ed.Parent Is Nothing Then Parent.Controls.Add(ed)
+            Dim r = GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
+            ed.Bounds = New Rectangle(ed.Parent.PointToClient(PointToScreen(r.Location)), r.Size)
+            ed.Text = col.Text
+            ed.Visible = True
+            ed.BringToFront()
+            ed.Focus()
+        End Sub
+
+        ' Pasa el texto del control externo a la celda, con los eventos de actualización
+        Friend Sub TerminaEditor(ByVal col As C1DataColumn)
+            Dim ed = col.Editor
+            ed.Visible = False
+            Dim nuevo As Object = If(TypeOf ed Is DateTimePicker, CType(ed, DateTimePicker).Value, ed.Text)
+            Dim args As New BeforeColUpdateEventArgs(col, col.Value)
+            RaiseEvent BeforeColUpdate(Me, args)
+            If args.Cancel Then Return
+            col.Value = nuevo
+            RaiseEvent AfterColUpdate(Me, New ColEventArgs(col))
         End Sub
 
         Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
             MyBase.OnCellValidating(e)
-            If Not (IsCurrentCellInEditMode AndAlso IsCurrentCellDirty) Then Return
-            Dim args As New BeforeColUpdateEventArgs(Columna(e.ColumnIndex), Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
+            ' Solo cuando la edición cambió el texto de la celda
+            If Not mEditando Then Return
+            mEditando = False
+            If Convert.ToString(e.FormattedValue) = mTextoAnterior Then Return
+            Dim args As New BeforeColUpdateEventArgs(Columna(e.ColumnIndex), mValorAnterior)
             RaiseEvent BeforeColUpdate(Me, args)
-            If args.Cancel Then e.Cancel = True Else mModificada = True
+            e.Cancel = args.Cancel
+            mEditando = args.Cancel
+            mModificada = Not args.Cancel
         End Sub
 
         Protected Overrides Sub OnCellValidated(ByVal e As DataGridViewCellEventArgs)
@@ -501,6 +581,17 @@ Namespace C1.Win.C1TrueDBGrid
             Dim args As New FetchRowStyleEventArgs(e.RowIndex)
             RaiseEvent FetchRowStyle(Me, args)
             args.CellStyle.Aplicar(e.CellStyle)
+        End Sub
+
+        ' Las teclas escritas en la celda en edición llegan al KeyPress de la rejilla
+        Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
+            MyBase.OnEditingControlShowing(e)
+            RemoveHandler e.Control.KeyPress, AddressOf Editor_KeyPress
+            AddHandler e.Control.KeyPress, AddressOf Editor_KeyPress
+        End Sub
+
+        Private Sub Editor_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+            OnKeyPress(e)
         End Sub
 
         Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)

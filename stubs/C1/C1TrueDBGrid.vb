@@ -74,18 +74,28 @@ Namespace C1.Win.C1TrueDBGrid
         Private mFont As Font
         Private mHorz As AlignHorzEnum = AlignHorzEnum.General
         Private mVert As AlignVertEnum = AlignVertEnum.Center
-        Private mAlineado As Boolean
+        Private mAlineado, mSeleccion As Boolean
+        Public ReadOnly Property Borders As New GridBorder
+        Public Property BackgroundImage As Image
 
-        Friend Sub Enlazar(ByVal destino As DataGridViewCellStyle)
+        ' seleccion: los colores van a los de la selección del estilo destino
+        Friend Sub Enlazar(ByVal destino As DataGridViewCellStyle, Optional ByVal seleccion As Boolean = False)
             mDestino = destino
+            mSeleccion = seleccion
             Aplicar(destino)
         End Sub
 
         Friend Sub Aplicar(ByVal destino As DataGridViewCellStyle)
             If destino Is Nothing Then Return
+            If mSeleccion Then
+                If mBackColor.HasValue Then destino.SelectionBackColor = mBackColor.Value
+                If mForeColor.HasValue Then destino.SelectionForeColor = mForeColor.Value
+                Return
+            End If
             If mBackColor.HasValue Then destino.BackColor = mBackColor.Value
             If mForeColor.HasValue Then destino.ForeColor = mForeColor.Value
             If mFont IsNot Nothing Then destino.Font = mFont
+            ' General y Near a la izquierda, Center al centro, Far a la derecha
             If mAlineado Then destino.Alignment = CType(CInt(2 ^ (Math.Max(0, CInt(mHorz) - 1) Mod 3 + 4 * CInt(mVert))), DataGridViewContentAlignment)
         End Sub
 
@@ -142,6 +152,15 @@ Namespace C1.Win.C1TrueDBGrid
         End Property
     End Class
 
+    Public Class GridBorder
+        Public Property BorderType As BorderTypeEnum
+        Public Property Color As Color
+    End Class
+
+    Public Class ValueItems
+        Public Property Presentation As PresentationEnum
+    End Class
+
     ' Líneas divisorias de los renglones: el color pasa a GridColor
     Public Class GridLines
         Friend Rejilla As DataGridView
@@ -175,13 +194,42 @@ Namespace C1.Win.C1TrueDBGrid
         Friend Columna As DataGridViewColumn
         Friend Mostrar As C1DisplayColumn
         Public Property FilterText As String = ""
-        Public Property DataWidth As Integer
+        Public ReadOnly Property ValueItems As New ValueItems
+        Private mEditor As Control
 
         Friend Sub New(ByVal rejilla As C1TrueDBGrid, ByVal columna As DataGridViewColumn)
             Me.Rejilla = rejilla
             Me.Columna = columna
             columna.Tag = Me
             Mostrar = New C1DisplayColumn(Me)
+        End Sub
+
+        ' Ancho de captura: el largo máximo del texto en la celda
+        Public Property DataWidth As Integer
+            Get
+                Dim t = TryCast(Columna, DataGridViewTextBoxColumn)
+                Return If(t Is Nothing, 0, t.MaxInputLength)
+            End Get
+            Set(ByVal valor As Integer)
+                Dim t = TryCast(Columna, DataGridViewTextBoxColumn)
+                If t IsNot Nothing AndAlso valor > 0 Then t.MaxInputLength = valor
+            End Set
+        End Property
+
+        ' Control externo con el que se edita la columna
+        Public Property Editor As Control
+            Get
+                Return mEditor
+            End Get
+            Set(ByVal valor As Control)
+                If mEditor IsNot Nothing Then RemoveHandler mEditor.Leave, AddressOf Editor_Leave
+                mEditor = valor
+                If valor IsNot Nothing Then AddHandler valor.Leave, AddressOf Editor_Leave
+            End Set
+        End Property
+
+        Private Sub Editor_Leave(ByVal sender As Object, ByVal e As EventArgs)
+            If mEditor.Visible AndAlso Rejilla.Row >= 0 Then Rejilla.TerminaEditor(Me)
         End Sub
 
         Public Property Caption As String
@@ -193,10 +241,13 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
-        Public ReadOnly Property DataField As String
+        Public Property DataField As String
             Get
                 Return Columna.DataPropertyName
             End Get
+            Set(ByVal valor As String)
+                Columna.DataPropertyName = valor
+            End Set
         End Property
 
         Public Property NumberFormat As String
