@@ -13,7 +13,7 @@ Namespace C1.Win.C1TrueDBGrid
         Public Event BeforeUpdate As EventHandler(Of CancelEventArgs)
         Public Event ColResize As EventHandler(Of ColResizeEventArgs)
         Public Event FetchRowStyle As EventHandler(Of FetchRowStyleEventArgs)
-        Public Shadows Event [Error] As EventHandler(Of ErrorEventArgs)
+        Public Event [Error] As EventHandler(Of ErrorEventArgs)
 
         Private mUltFila As Integer = -1, mUltCol As Integer = -1
         Private mModificada, mEditando As Boolean
@@ -159,15 +159,6 @@ Namespace C1.Win.C1TrueDBGrid
             Set(ByVal valor As Integer)
                 Dim f = Row
                 If f >= 0 AndAlso f < RowCount AndAlso valor >= 0 AndAlso valor < ColumnCount AndAlso MyBase.Columns(valor).Visible Then CurrentCell = Rows(f).Cells(valor)
-            End Set
-        End Property
-
-        Public Property Bookmark As Integer
-            Get
-                Return Row
-            End Get
-            Set(ByVal valor As Integer)
-                Row = valor
             End Set
         End Property
 
@@ -495,7 +486,7 @@ Namespace C1.Win.C1TrueDBGrid
             MyBase.OnCurrentCellChanged(e)
             Dim f = Row, c = Col
             If f = mUltFila AndAlso c = mUltCol Then Return
-            Dim args As New RowColChangeEventArgs(mUltFila, mUltCol)
+            Dim args As New RowColChangeEventArgs(mUltFila)
             mUltFila = f
             mUltCol = c
             RaiseEvent RowColChange(Me, args)

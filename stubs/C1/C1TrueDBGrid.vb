@@ -493,11 +493,10 @@ Namespace C1.Win.C1TrueDBGrid
 
     Public Class RowColChangeEventArgs
         Inherits EventArgs
-        Public ReadOnly LastRow, LastCol As Integer
+        Public ReadOnly LastRow As Integer
 
-        Friend Sub New(ByVal fila As Integer, ByVal col As Integer)
+        Friend Sub New(ByVal fila As Integer)
             LastRow = fila
-            LastCol = col
         End Sub
     End Class
 
