@@ -318,7 +318,7 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
-        ' Estilos: los que tienen par en la DataGridView se le enlazan
+        ' Estilos: los que tienen par en la DataGridView se le enlazan; los de renglones pares e impares se aplican al dar formato
         Private Function Estilo(ByVal nombre As String) As Style
             If Not mEstilos.ContainsKey(nombre) Then EstiloAsigna(nombre, New Style)
             Return mEstilos(nombre)
@@ -328,9 +328,9 @@ Namespace C1.Win.C1TrueDBGrid
             mEstilos(nombre) = valor
             Select Case nombre
                 Case "Style" : valor.Enlazar(DefaultCellStyle)
-                Case "HeadingStyle" : valor.Enlazar(ColumnHeadersDefaultCellStyle)
-                Case "EvenRowStyle" : valor.Enlazar(RowsDefaultCellStyle)
-                Case "OddRowStyle" : valor.Enlazar(AlternatingRowsDefaultCellStyle)
+                Case "HeadingStyle"
+                    EnableHeadersVisualStyles = False
+                    valor.Enlazar(ColumnHeadersDefaultCellStyle)
                 Case "RecordSelectorStyle" : valor.Enlazar(RowHeadersDefaultCellStyle)
                 Case "HighLightRowStyle", "SelectedStyle" : valor.Enlazar(DefaultCellStyle, True)
                 Case "FilterBarStyle" : valor.Enlazar(mEstiloFiltro)
@@ -568,7 +568,10 @@ Namespace C1.Win.C1TrueDBGrid
 
         Protected Overrides Sub OnCellFormatting(ByVal e As DataGridViewCellFormattingEventArgs)
             MyBase.OnCellFormatting(e)
-            If Not FetchRowStyles OrElse e.RowIndex < 0 Then Return
+            If e.RowIndex < 0 Then Return
+            ' Renglones pares e impares con su estilo cuando se alternan
+            If AlternatingRows Then Estilo(If(e.RowIndex Mod 2 = 0, "EvenRowStyle", "OddRowStyle")).Aplicar(e.CellStyle)
+            If Not FetchRowStyles Then Return
             Dim args As New FetchRowStyleEventArgs(e.RowIndex)
             RaiseEvent FetchRowStyle(Me, args)
             args.CellStyle.Aplicar(e.CellStyle)
