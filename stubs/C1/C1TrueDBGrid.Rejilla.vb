@@ -37,7 +37,6 @@ Namespace C1.Win.C1TrueDBGrid
         Public Property GroupByCaption As String
         Public Property AllowSort As Boolean = True
         Public Property AllowFilter As Boolean = True
-        Public Property FilterActive As Boolean
         Public Property AllowColSelect As Boolean = True
         Public Property AllowRowSelect As Boolean = True
         Public Property AllowDrag As Boolean
@@ -456,6 +455,29 @@ Namespace C1.Win.C1TrueDBGrid
                 If Not mEstiloFiltro.BackColor.IsEmpty Then t.BackColor = mEstiloFiltro.BackColor
                 If Not mEstiloFiltro.ForeColor.IsEmpty Then t.ForeColor = mEstiloFiltro.ForeColor
             Next
+        End Sub
+
+        ' Edición en la barra de filtro: la caja de la columna actual tiene el foco
+        Public Property FilterActive As Boolean
+            Get
+                Return mFiltros.Any(Function(t) t.Focused)
+            End Get
+            Set(ByVal valor As Boolean)
+                If valor AndAlso mFilterBar AndAlso Col < mFiltros.Count Then
+                    mFiltros(Col).Focus()
+                ElseIf Not valor AndAlso FilterActive Then
+                    Focus()
+                End If
+            End Set
+        End Property
+
+        ' La tecla que activó el filtro se escribe en él
+        Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+            MyBase.OnKeyPress(e)
+            Dim t = mFiltros.FirstOrDefault(Function(x) x.Focused)
+            If e.Handled OrElse t Is Nothing OrElse Char.IsControl(e.KeyChar) Then Return
+            t.SelectedText = e.KeyChar
+            e.Handled = True
         End Sub
 
         Private Sub Filtro_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
