@@ -1,5 +1,4 @@
 ' Stand-in de los controles de ComponentOne: C1.Win.C1TrueDBGrid sobre DataGridView.
-Imports System.ComponentModel
 
 Namespace C1.Win.C1TrueDBGrid
 
