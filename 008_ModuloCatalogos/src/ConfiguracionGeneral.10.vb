@@ -235,7 +235,7 @@ Partial Public Class ConfiguracionGeneral
             ' image.
             ReDim imagenCBB(0)
 
-            filasAfectadas = afectarBD("cnfConfiguracionFacturaElectronicaCnf", "upMConfiguracionFacturaElectronica", "", 2, "imagenCBB", imagenCBB)
+            filasAfectadas = MyBase.afectarBD("cnfConfiguracionFacturaElectronicaCnf", "upMConfiguracionFacturaElectronica", "", 2, "imagenCBB", imagenCBB)
 
             ' Any nonzero count gives True, including a negative one.
             Return CBool(filasAfectadas)
@@ -397,7 +397,7 @@ Partial Public Class ConfiguracionGeneral
         Dim resultado As Integer
         Try
             resultado = 0
-            resultado = afectarBD("cnfRegistroProducto", "upIRegistroProducto", "", 0, "numeroLicencia", numeroLicencia, "actualizarDatosCliente", actualizarDatosCliente, "IDActualizacion", IDActualizacion)
+            resultado = MyBase.afectarBD("cnfRegistroProducto", "upIRegistroProducto", "", 0, "numeroLicencia", numeroLicencia, "actualizarDatosCliente", actualizarDatosCliente, "IDActualizacion", IDActualizacion)
             ' Only a positive affected-row count counts as success.
             Return resultado > 0
         Catch ex As Exception
@@ -409,7 +409,7 @@ Partial Public Class ConfiguracionGeneral
         Dim resultado As Integer
         Try
             resultado = 0
-            resultado = afectarBD("cnfRegistroProducto", "upMRegistroProducto", "", 2, "actualizarDatosCliente", actualizar)
+            resultado = MyBase.afectarBD("cnfRegistroProducto", "upMRegistroProducto", "", 2, "actualizarDatosCliente", actualizar)
             Return resultado > 0
         Catch ex As Exception
             Throw New Exception("Error al tratar de actualizar los datos del cliente", ex)

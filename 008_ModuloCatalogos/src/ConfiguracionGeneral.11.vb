@@ -23,6 +23,7 @@ Partial Public Class ConfiguracionGeneral
     Friend Enum Consulta As Integer
         Catalogo = 1
         Reporte = 2
+        Configuracion = 2
     End Enum
     ''' <summary>
     ''' Each payment type keeps its number if members are reordered, because every value is set

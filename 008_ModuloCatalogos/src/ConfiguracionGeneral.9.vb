@@ -261,7 +261,7 @@ Partial Public Class ConfiguracionGeneral
     ''' Loads the configuration through dbo.upCConfiguracionGeneral for the given opcion. A new
     ''' table is built on each call, so earlier results are never mixed in.
     ''' </summary>
-    Public Function traeDatos(ByVal opcion As Short) As ConfiguracionGeneralDS.ConfiguracionGeneralDTDataTable
+    Public Overloads Function traeDatos(ByVal opcion As Short) As ConfiguracionGeneralDS.ConfiguracionGeneralDTDataTable
         Dim ldtResultado As ConfiguracionGeneralDS.ConfiguracionGeneralDTDataTable
         Try
             ldtResultado = New ConfiguracionGeneralDS.ConfiguracionGeneralDTDataTable
@@ -368,11 +368,6 @@ Partial Public Class ConfiguracionGeneral
             Throw New Exception("Error al tratar de consultar el dato.", ex)
         End Try
     End Function
-
-    Enum Consulta
-        Catalogo = 1
-        Configuracion = 2
-    End Enum
 
 
     ''' <summary>

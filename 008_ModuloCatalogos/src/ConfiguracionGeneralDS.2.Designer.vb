@@ -5,7 +5,7 @@ Partial Public Class ConfiguracionGeneralDS
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableConfiguracionGeneralDT = CType(MyBase.Tables("ConfiguracionGeneralDT"),ConfiguracionGeneralDTDataTable)
         If (initTable = true) Then
             If (Not (Me.tableConfiguracionGeneralDT) Is Nothing) Then

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports ProyectoBase
 Imports ModuloCatalogos.DepartamentosDS
-Public Class Departamentos
+Partial Public Class Departamentos
     Inherits ClaseBase
 #Region "Consultar Datos"
     ''' <summary>

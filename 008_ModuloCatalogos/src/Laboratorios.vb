@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports ProyectoBase
 Imports ModuloCatalogos.LaboratoriosDS
-Public Class Laboratorios
+Partial Public Class Laboratorios
     Inherits ClaseBase
 #Region "Consutar Datos"
     ''' <summary>
