@@ -9,6 +9,21 @@ raiz=$(pwd)
 dotnet build BelvoVio.sln -c Release -nologo -v q -clp:ErrorsOnly || { echo "la compilación falló"; exit 1; }
 
 # --- servicios: inicio ---
+# MariaDB con un directorio de datos propio (puerto 3307), la base del proyecto (db/) y el
+# suplente de SQL Server (stubs/SqlServer) en 127.0.0.1:1433, al que apuntan los ajustes.
+dir_bd=$(mktemp -d /tmp/belvovio-bd.XXXXXX)
+mariadb-install-db --no-defaults --user=root --datadir="$dir_bd/datos" --auth-root-authentication-method=socket >"$dir_bd/instalacion.log" 2>&1
+mariadbd --no-defaults --user=root --datadir="$dir_bd/datos" --socket="$dir_bd/mysqld.sock" --port=3307 \
+  --bind-address=127.0.0.1 --pid-file="$dir_bd/mysqld.pid" --character-set-server=utf8mb4 \
+  --collation-server=utf8mb4_general_ci --lower-case-table-names=1 >"$dir_bd/mysqld.log" 2>&1 &
+pid_mariadb=$!
+for _ in $(seq 120); do mariadb-admin --socket="$dir_bd/mysqld.sock" -uroot ping >/dev/null 2>&1 && break; sleep 0.5; done
+for f in db/*.sql; do
+  mariadb --socket="$dir_bd/mysqld.sock" -uroot <"$f" || { echo "db: falló $f"; error_bd=1; }
+done
+mono stubs/SqlServer/bin/Release/net48/SqlServerSuplente.exe >"$dir_bd/suplente.log" 2>&1 &
+pid_suplente=$!
+for _ in $(seq 120); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.5; done
 # --- servicios: fin ---
 
 paquetes=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
@@ -23,6 +38,11 @@ for dll in tests/*/bin/Release/net48/*.Tests.dll; do
 done
 
 # --- servicios: detener ---
+kill "$pid_suplente" 2>/dev/null
+mariadb-admin --socket="$dir_bd/mysqld.sock" -uroot shutdown >/dev/null 2>&1 || kill "$pid_mariadb" 2>/dev/null
+wait "$pid_suplente" "$pid_mariadb" 2>/dev/null
+[ -z "${error_bd:-}" ] || error=1
+rm -rf "$dir_bd"
 # --- servicios: detener fin ---
 
 python3 - "$raiz/tests/resultados" "$error" <<'PY'

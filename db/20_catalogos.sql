@@ -28,7 +28,7 @@ CREATE OR REPLACE PROCEDURE upIDepartamentos(INOUT `@codigoDepartamento` INT, IN
                                              IN `@diasInventario` SMALLINT)
 BEGIN
     IF IFNULL(`@codigoDepartamento`, 0) = 0 THEN
-        SELECT IFNULL(MAX(codigoDepartamento), 0) + 1 INTO `@codigoDepartamento` FROM catDepartamentosCat;
+        SET `@codigoDepartamento` = (SELECT IFNULL(MAX(codigoDepartamento), 0) + 1 FROM catDepartamentosCat);
     ELSEIF EXISTS (SELECT 1 FROM catDepartamentosCat WHERE codigoDepartamento = `@codigoDepartamento`) THEN
         SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'El departamento ya existe';
     END IF;

@@ -28,7 +28,7 @@ Friend Class Sesion
     Public Sub Atender()
         Try
             Do
-                Dim estado As Byte
+                Dim estado As Byte = 0
                 Dim tipo As Integer
                 Dim mensaje As Byte() = LeerMensaje(tipo, estado)
                 If mensaje Is Nothing Then Exit Do
@@ -75,7 +75,7 @@ Friend Class Sesion
             ms.Write(datos, 0, datos.Length)
             If (cab(1) And 1) <> 0 Then Exit Do
         Loop
-        If Programa.Traza Then Programa.Bitacora("<- " & tipo & ": " & BitConverter.ToString(ms.ToArray()))
+        If Programa.Traza Then Programa.Bitacora("<- " & tipo & "/" & estado & ": " & BitConverter.ToString(ms.ToArray()))
         Return ms.ToArray()
     End Function
 
@@ -383,6 +383,10 @@ Friend Class Sesion
                 Dim cuenta As Long = EjecutarSentencia(CStr(parametros(0).Valor), lista, w, &HFF)
                 If cuenta >= 0 Then Done(w, &HFF, &H11, &HC3, cuenta)
             Else
+                'la sentencia que recibe UP_Select es T-SQL
+                If nombre.Equals("UP_Select", StringComparison.OrdinalIgnoreCase) AndAlso parametros.Count > 0 AndAlso TypeOf parametros(0).Valor Is String Then
+                    parametros(0).Valor = Traductor.Traducir(CStr(parametros(0).Valor))
+                End If
                 estadoRetorno = LlamarProcedimiento(nombre, parametros, w)
             End If
         Catch ex As Exception

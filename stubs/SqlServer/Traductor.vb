@@ -12,7 +12,7 @@ Friend Module Traductor
         {New Regex("\bSCOPE_IDENTITY\s*\(\s*\)|@@IDENTITY\b", RegexOptions.IgnoreCase), "LAST_INSERT_ID()"},
         {New Regex("\bBEGIN\s+TRAN(SACTION)?\b", RegexOptions.IgnoreCase), "START TRANSACTION"},
         {New Regex("\b(COMMIT|ROLLBACK)\s+TRAN(SACTION)?\b", RegexOptions.IgnoreCase), "$1"},
-        {New Regex("\bdbo\.", RegexOptions.IgnoreCase), ""}}
+        {New Regex("(\bdbo|`dbo`)\.", RegexOptions.IgnoreCase), ""}}
 
     ''' <summary>
     ''' Quita las opciones SET propias de SQL Server; devuelve las que encontro (nombre, valor)
