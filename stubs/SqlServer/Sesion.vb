@@ -283,7 +283,7 @@ Friend Class Sesion
             tipos(i) = TipoTds.DeColumna(rd.GetFieldType(i), Entero(c("ColumnSize")), Entero(c("NumericPrecision")), Entero(c("NumericScale")))
             Dim banderas As Integer = &H8
             'sin nulos los tipos numericos y de fecha van en su forma de longitud fija
-            If CBool(c("AllowDBNull")) OrElse fmtOnly Then banderas = banderas Or 1 Else tipos(i).QuitarNulos()
+            If CBool(c("AllowDBNull")) Then banderas = banderas Or 1 Else tipos(i).QuitarNulos()
             If Verdadero(c("IsAutoIncrement")) Then banderas = banderas Or &H10
             w.Write(0) : w.Write(CUShort(banderas))
             tipos(i).Escribir(w)
