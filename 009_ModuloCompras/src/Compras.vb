@@ -19,7 +19,7 @@ Partial Public Class Compras
         End Try
     End Sub
 
-    Public Overrides Sub limpiarDatos() 'Inicializar los datos
+    Public Overloads Sub limpiarDatos() 'Inicializar los datos
         Try
             MyBase.limpiarDatos()
             ' The old detail table is replaced, not emptied. References taken earlier through

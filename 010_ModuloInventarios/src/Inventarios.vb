@@ -13,18 +13,18 @@ Public Class Inventarios
     Private lbExistenciaNegativo As Boolean
 
     Public Enum ReportesInventario
-        Total = 1
-        Departamentos
-        DepartamentosTodos
+        Total = 1 : ReporteDetallado = 1
+        Departamentos = 2 : ReportePorDepartamento = 2
+        DepartamentosTodos = 3 : ReportePorDepartamentoTodos = 3
     End Enum
 
     Public Enum TipoMovimiento
-        EntradaPorAjuste = 1
-        SalidaPorAjuste
+        EntradaPorAjuste = 1 : Entrada = 1 : Entradas = 1 : AjusteEntrada = 1 : EntradaSobrante = 1 : EntradasajusteInventarios = 1
+        SalidaPorAjuste = 2 : Salida = 2 : Salidas = 2 : AjusteSalida = 2 : SalidaFaltante = 2
         SalidaPorVenta = 11
-        EntradaPorDevolucionVenta = 12
-        EntradaPorCompra = 16
-        SalidaPorDevolucionCompra = 18
+        EntradaPorDevolucionVenta = 12 : CJ_Dev_Ventas = 12
+        EntradaPorCompra = 16 : Compra = 16
+        SalidaPorDevolucionCompra = 18 : DevolucionCompra = 18
     End Enum
 
     Public Enum Consulta
@@ -36,9 +36,9 @@ Public Class Inventarios
     End Enum
 
     Public Enum TraeDatosInventario
-        MovimientosUnProducto = 1
-        ExistenciaUnProducto
-        CostoPromedioUnProducto
+        MovimientosUnProducto = 1 : Todo = 1 : UnElemento = 1
+        ExistenciaUnProducto = 2 : PorCodigoProducto = 2 : EnExistencia = 2 : ExistenciaAfectada = 2
+        CostoPromedioUnProducto = 3 : undProducto = 3 : Transito = 3
     End Enum
 
     Public Enum RespuestaTraerDatos

@@ -603,8 +603,8 @@ Public Class InventariosLote
     ''' Guardar maps entrada to "E" and salida to "S" in the movement log.
     ''' </summary>
     Public Enum uTipoMovimiento
-        entrada = 1
-        salida = 2
+        entrada = 1 : Entradas = 1 : Compra = 1 : AltasAlInventario = 1 : SDV = 1
+        salida = 2 : Salidas = 2 : Venta = 2 : DevolucionCompra = 2
     End Enum
 
 End Class
