@@ -172,6 +172,7 @@ Public Class segFrmAccesoSistema
                     Existe = True
                     obj.Instanciar(frmNuevo, "cajFrmCapturaVentas", New Object() {lcnConexion, Me.lClsConfiguracionGeneral}, mdiFrmMenu)
                     mdiFrmMenu.rbtMenu.Enabled = True
+                    mdiFrmMenu.ConstruirMenu()
                     mdiFrmMenu.gPuedeRealizarRespaldo = True
                 Else
                     Existe = False

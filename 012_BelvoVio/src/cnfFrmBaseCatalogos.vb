@@ -118,7 +118,7 @@ Public Class cnfFrmBaseCatalogos
             ' keys that do nothing here.
             Dim f2 As Object = Me
             '----------------------------------
-            Dim usRol As New UsuariosRoles(lcnConexion)
+            Dim usRol As New ModuloCatalogos.UsuariosRoles(lcnConexion)
             Dim usuario As New UsuarioLogueado(lcnConexion, LLAVECifrar)
             Dim dtUsuariosAsig As New UsuarioRolDS.UsuariosAsignadosDecifradosDataTable
             Dim i As Integer
@@ -353,7 +353,7 @@ Public Class cnfFrmBaseCatalogos
                 End If
             Next
 
-            Dim usRol As New UsuariosRoles(lcnConexion)
+            Dim usRol As New ModuloCatalogos.UsuariosRoles(lcnConexion)
             Dim usuario As New UsuarioLogueado(lcnConexion, LLAVECifrar)
             Dim dtUsuariosAsig As New UsuarioRolDS.UsuariosAsignadosDecifradosDataTable
             Dim i As Integer

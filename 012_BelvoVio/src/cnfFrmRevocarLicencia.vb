@@ -24,7 +24,7 @@ Public Class cnfFrmRevocarLicencia
     Public Delegate Sub delegadoMensaje(ByVal msj As String, ByVal EsError As Boolean)
 
     Private linicio As Boolean = True
-    Private lUtilCls As ProyectoBase.UtilCls
+    Private lUtilCls As solmeLia.UtilCls
 
     Public Sub New(ByVal urlservicioActivacion As String)
         Try
@@ -33,7 +33,7 @@ Public Class cnfFrmRevocarLicencia
 
             ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
             linicio = False
-            lUtilCls = New ProyectoBase.UtilCls
+            lUtilCls = New solmeLia.UtilCls
 
             lurlServicioActivacion = urlservicioActivacion
             Me.DialogResult = Windows.Forms.DialogResult.Cancel
@@ -61,12 +61,12 @@ Public Class cnfFrmRevocarLicencia
                     ' If the licence archive is missing, this read throws. The catch then reports
                     ' it before any local licence data is touched.
                     IO.File.ReadAllBytes(Environment.GetEnvironmentVariable("windir") + "\system32\" + Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(lserial)) + ".zip")
-                    ProyectoBase.UtilCls.RespaldarRegistrosDeInstalacion(lserial)
+                    solmeLia.UtilCls.RespaldarRegistrosDeInstalacion(lserial)
                     ' The file name is the Base64 of the UTF-8 serial. Four 4-character fields
                     ' give 16 ASCII bytes, which is a 24-character name.
                     Dim mstream As New System.IO.MemoryStream(IO.File.ReadAllBytes(Environment.GetEnvironmentVariable("windir") + "\system32\" + Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(lserial)) + ".zip"))
-                    ProyectoBase.UtilCls.EliminarRespaldoLicencia(lserial)
-                    ProyectoBase.UtilCls.EliminarRegistroWindows(lserial)
+                    solmeLia.UtilCls.EliminarRespaldoLicencia(lserial)
+                    solmeLia.UtilCls.EliminarRegistroWindows(lserial)
                     ' Passing Nothing removes the machine-level variable. Writing at machine level
                     ' needs administrative rights, and a denial lands in the catch.
                     Environment.SetEnvironmentVariable("Serial", Nothing, EnvironmentVariableTarget.Machine)
@@ -243,7 +243,7 @@ Public Class cnfFrmRevocarLicencia
             lrequestarevocar.prUsuario = New Usuario
             animarEnvioInformacion()
             lrequestarevocar.prUsuario.prCorreo = txtREVCorreo.Text.Trim
-            lrequestarevocar.prUsuario.prPwd = ProyectoBase.UtilCls.convetirASha1(txtREVPassword.Text)
+            lrequestarevocar.prUsuario.prPwd = solmeLia.UtilCls.convetirASha1(txtREVPassword.Text)
             lrequestarevocar.prRevocacion = New Revocacion
             lrequestarevocar.prRevocacion.prComentarios = "NINGUNO"
             lrequestarevocar.prRevocacion.prMotivo = txtREVMotivo.Text.Trim

@@ -499,16 +499,6 @@ Partial Public Class mdiFrmMenu
     Dim cerradoActualizacion As Boolean = True
     Dim ActualizarSistema As Boolean = False
     Dim Contador As Integer = 0
-    ''' <summary>
-    ''' Only Iniciar and Detener are used in this constructor.
-    ''' </summary>
-    Private Enum uTipoAccionServicio
-        Iniciar
-        Detener
-        Reiniciar
-        InStalar
-        Desinstalar
-    End Enum
 #End Region
 
 End Class

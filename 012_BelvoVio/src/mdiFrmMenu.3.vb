@@ -76,13 +76,13 @@ Partial Public Class mdiFrmMenu
         Try
             Dim ctr As New Control
             Select Case tipomensaje
-                Case MensajesClienteServidor.utiposMensajeServidor.conexion
+                Case MensajesClienteServidor.utiposMensajeServidor.EnviarCadenaSql
                     ' The connection string sent by the license server is kept here for later
                     ' database access.
                     conexionCadena = mensaje
-                Case MensajesClienteServidor.utiposMensajeServidor.otro
+                Case MensajesClienteServidor.utiposMensajeServidor.EnviarSaludo
 
-                Case MensajesClienteServidor.utiposMensajeServidor.mensajeLimite
+                Case MensajesClienteServidor.utiposMensajeServidor.ConexionDenegada
                     ' When the connection limit is reached, the notice is shown and the process
                     ' ends.
                     cnfFrmBase.mostrarMensaje("Limite de conexiones alcanzado", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoInfomacion)

@@ -38,7 +38,7 @@ Partial Public Class mdiFrmMenu
     ''' and the form repainted first so the message is visible during the wait. Every exception is
     ''' swallowed, so the close always proceeds.
     ''' </summary>
-    Private Sub mdiFrmMenu_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub mdiFrmMenu_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             If (lClsConfiguracionGeneral.prRespaldarAutomaticamente And gPuedeRealizarRespaldo = True) Then
                 Panel1.Visible = True
@@ -433,7 +433,7 @@ Partial Public Class mdiFrmMenu
     ''' The login form opens only after the menu is shown, with the connection already obtained.
     ''' Errors opening it are ignored.
     ''' </summary>
-    Private Sub mdiFrmMenu_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mdiFrmMenu_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
             lformaGeneral = Nothing
             lCreaInstancia.Instanciar(lformaGeneral, "segFrmAccesoSistema", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me)

@@ -40,7 +40,7 @@ Partial Public Class mdiFrmMenu
                     lfrmMDI.Nuevo()
                     Exit Select
                 Case btnGuardar.Key
-                    Dim lderechoGuardar As segClaseBase.Derecho
+                    Dim lderechoGuardar As Derecho
 
                     ' The module and function come from the active child's ItemSeguridad, so one
                     ' ribbon button is checked against whichever screen is in front.
@@ -50,9 +50,9 @@ Partial Public Class mdiFrmMenu
 
                     ' Only Ejecutar runs the operation. Negado or Oculto shows a message. Any
                     ' other right value does nothing and gives no feedback.
-                    If lderechoGuardar = segClaseBase.Derecho.Ejecutar Then
+                    If lderechoGuardar = Derecho.DerPermi Then
                         lfrmMDI.Guardar()
-                    ElseIf lderechoGuardar = Derecho.Negado Or lderechoGuardar = Derecho.Oculto Then
+                    ElseIf lderechoGuardar = Derecho.DerDeneg Or lderechoGuardar = Derecho.DerIndet Then
                         MessageBox.Show("El usuario " & lClsConfiguracionGeneral.prUsuarioLogueado.LogIn &
                                         " No tiene derecho a la operación Guardar.",
                                         Application.ProductName,
@@ -62,7 +62,7 @@ Partial Public Class mdiFrmMenu
 
                     Exit Select
                 Case btnBuscar.Key
-                    Dim lderechoBuscar As segClaseBase.Derecho
+                    Dim lderechoBuscar As Derecho
 
                     ' Same rule as Guardar: Ejecutar runs, Negado or Oculto warns, anything else
                     ' is silently ignored.
@@ -70,9 +70,9 @@ Partial Public Class mdiFrmMenu
                                                                                                   lfrmMDI.ItemSeguridad.NombreFuncion,
                                                                                                   "Buscar", True, False)
 
-                    If lderechoBuscar = segClaseBase.Derecho.Ejecutar Then
+                    If lderechoBuscar = Derecho.DerPermi Then
                         lfrmMDI.Buscar()
-                    ElseIf lderechoBuscar = Derecho.Negado Or lderechoBuscar = Derecho.Oculto Then
+                    ElseIf lderechoBuscar = Derecho.DerDeneg Or lderechoBuscar = Derecho.DerIndet Then
                         MessageBox.Show("El usuario " & lClsConfiguracionGeneral.prUsuarioLogueado.LogIn &
                                         " No tiene derecho a la operación Buscar.",
                                         Application.ProductName,
@@ -82,16 +82,16 @@ Partial Public Class mdiFrmMenu
 
                     Exit Select
                 Case btnCancelar.Key
-                    Dim lderechoCancelar As segClaseBase.Derecho
+                    Dim lderechoCancelar As Derecho
 
                     ' Same rule as Guardar, for the Cancelar operation.
                     lderechoCancelar = lClsConfiguracionGeneral.prUsuarioLogueado.Derecho_Operacion(lfrmMDI.ItemSeguridad.NombreModulo,
                                                                                                     lfrmMDI.ItemSeguridad.NombreFuncion,
                                                                                                     "Cancelar", True, False)
 
-                    If lderechoCancelar = segClaseBase.Derecho.Ejecutar Then
+                    If lderechoCancelar = Derecho.DerPermi Then
                         lfrmMDI.Cancelar()
-                    ElseIf lderechoCancelar = Derecho.Negado Or lderechoCancelar = Derecho.Oculto Then
+                    ElseIf lderechoCancelar = Derecho.DerDeneg Or lderechoCancelar = Derecho.DerIndet Then
                         MessageBox.Show("El usuario " & lClsConfiguracionGeneral.prUsuarioLogueado.LogIn &
                                         " No tiene derecho a la operación Cancelar.",
                                         Application.ProductName,
@@ -101,16 +101,16 @@ Partial Public Class mdiFrmMenu
 
                     Exit Select
                 Case btnEliminar.Key
-                    Dim lderechoEliminar As segClaseBase.Derecho
+                    Dim lderechoEliminar As Derecho
 
                     ' Same rule as Guardar, for the Eliminar operation.
                     lderechoEliminar = lClsConfiguracionGeneral.prUsuarioLogueado.Derecho_Operacion(lfrmMDI.ItemSeguridad.NombreModulo,
                                                                                                     lfrmMDI.ItemSeguridad.NombreFuncion,
                                                                                                     "Eliminar", True, False)
 
-                    If lderechoEliminar = segClaseBase.Derecho.Ejecutar Then
+                    If lderechoEliminar = Derecho.DerPermi Then
                         lfrmMDI.Eliminar()
-                    ElseIf lderechoEliminar = Derecho.Negado Or lderechoEliminar = Derecho.Oculto Then
+                    ElseIf lderechoEliminar = Derecho.DerDeneg Or lderechoEliminar = Derecho.DerIndet Then
                         MessageBox.Show("El usuario " & lClsConfiguracionGeneral.prUsuarioLogueado.LogIn &
                                         " No tiene derecho a la operación Eliminar.",
                                         Application.ProductName,
@@ -120,16 +120,16 @@ Partial Public Class mdiFrmMenu
 
                     Exit Select
                 Case btnImprimir.Key
-                    Dim lderechoImprimir As segClaseBase.Derecho
+                    Dim lderechoImprimir As Derecho
 
                     ' Same rule as Guardar, for the Imprimir operation.
                     lderechoImprimir = lClsConfiguracionGeneral.prUsuarioLogueado.Derecho_Operacion(lfrmMDI.ItemSeguridad.NombreModulo,
                                                                                                     lfrmMDI.ItemSeguridad.NombreFuncion,
                                                                                                     "Imprimir", True, False)
 
-                    If lderechoImprimir = segClaseBase.Derecho.Ejecutar Then
+                    If lderechoImprimir = Derecho.DerPermi Then
                         lfrmMDI.Imprimir()
-                    ElseIf lderechoImprimir = Derecho.Negado Or lderechoImprimir = Derecho.Oculto Then
+                    ElseIf lderechoImprimir = Derecho.DerDeneg Or lderechoImprimir = Derecho.DerIndet Then
                         MessageBox.Show("El usuario " & lClsConfiguracionGeneral.prUsuarioLogueado.LogIn &
                                         " No tiene derecho a la operación Imprimir.",
                                         Application.ProductName,
@@ -157,9 +157,9 @@ Partial Public Class mdiFrmMenu
                     Dim lform As Object
 
                     lClsConfiguracionGeneral.prUsuarioLogueado.Derechos(True, 1)
-                    ' The Tag string carries several parts. Item3 is the form name, and it must
+                    ' The Tag string carries several parts. NombreForma is the form name, and it must
                     ' equal both a Case below and the Name of the form once it is open.
-                    lmFormularioNuevo = lsegClaseMenu.SepararItemSeguridad(Torvavan.TI.CalleRo.Menu.DatosItem.Item3, CType(e.Command.Tag, String))
+                    lmFormularioNuevo = lsegClaseMenu.SepararItemSeguridad(Torvavan.TI.CalleRo.Menu.DatosItem.NombreForma, CType(e.Command.Tag, String))
 
                     ' The flag is reset here because it is shared by every command branch.
                     lbEncontroFormulario = False
@@ -278,7 +278,7 @@ Partial Public Class mdiFrmMenu
 
                         Case "segFrmConfiguracionConexionBD"
                             '-Ruta relativa a las conexiones
-                            lCreaInstancia.Instanciar("Torvavan.TI.CalleRo", lsegFrmConfiguracionConexionBD, lmFormularioNuevo, New Object() {Torvavan.TI.CalleRo.ArchivoCifrado.UbicacionArchivosConexion.RutaRelativa, lsPathArchivosConexion, "<clave_cifrado>", True, lClsConfiguracionGeneral.prUsuarioLogueado, lcnConexion}, Me)
+                            lCreaInstancia.Instanciar("Torvavan.TI.CalleRo", lsegFrmConfiguracionConexionBD, lmFormularioNuevo, New Object() {Torvavan.TI.CalleRo.ArchivoCifrado.UbicacionArchivosConexion.UAC_RutaFija, lsPathArchivosConexion, "<clave_cifrado>", True, lClsConfiguracionGeneral.prUsuarioLogueado, lcnConexion}, Me)
                             lsegFrmConfiguracionConexionBD.TagAdicional = CType(e.Command.Tag, String)
                             lsegFrmConfiguracionConexionBD.AsignaItemSeguridad(CType(e.Command.Tag, String), lsegClaseMenu)
                             lsegFrmConfiguracionConexionBD.MenuActivar(1, True)

@@ -313,9 +313,7 @@ Namespace ServicioLicencias
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387"),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387")>  _
     Public Delegate Sub VerificarExisteProductoPorHuellaDigitalCompletedEventHandler(ByVal sender As Object, ByVal e As VerificarExisteProductoPorHuellaDigitalCompletedEventArgs)
     
     '''<remarks/>
@@ -355,9 +353,7 @@ Namespace ServicioLicencias
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387"),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387")>  _
     Public Delegate Sub ActivarProductoCompletedEventHandler(ByVal sender As Object, ByVal e As ActivarProductoCompletedEventArgs)
     
     '''<remarks/>
@@ -386,9 +382,7 @@ Namespace ServicioLicencias
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387"),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387")>  _
     Public Delegate Sub RevocarLicenciaCompletedEventHandler(ByVal sender As Object, ByVal e As RevocarLicenciaCompletedEventArgs)
     
     '''<remarks/>
@@ -415,9 +409,7 @@ Namespace ServicioLicencias
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387"),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387")>  _
     Public Delegate Sub registrarClienteCompletedEventHandler(ByVal sender As Object, ByVal e As registrarClienteCompletedEventArgs)
     
     '''<remarks/>
@@ -446,9 +438,7 @@ Namespace ServicioLicencias
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387"),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387")>  _
     Public Delegate Sub ActualizarLicenciasClienteCompletedEventHandler(ByVal sender As Object, ByVal e As ActualizarLicenciasClienteCompletedEventArgs)
     
     '''<remarks/>
@@ -475,9 +465,7 @@ Namespace ServicioLicencias
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387"),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387")>  _
     Public Delegate Sub ObtenerDatosServidorLicenciaCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenerDatosServidorLicenciaCompletedEventArgs)
     
     '''<remarks/>
@@ -504,9 +492,7 @@ Namespace ServicioLicencias
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387"),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387")>  _
     Public Delegate Sub CrearClienteConSerialCompletedEventHandler(ByVal sender As Object, ByVal e As CrearClienteConSerialCompletedEventArgs)
     
     '''<remarks/>
@@ -535,9 +521,7 @@ Namespace ServicioLicencias
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387"),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387")>  _
     Public Delegate Sub RegistrarUsuarioActivarLicenciaCompletedEventHandler(ByVal sender As Object, ByVal e As RegistrarUsuarioActivarLicenciaCompletedEventArgs)
     
     '''<remarks/>
@@ -564,9 +548,7 @@ Namespace ServicioLicencias
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387"),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387")>  _
     Public Delegate Sub RegresaLicenciasAnterioresCompletedEventHandler(ByVal sender As Object, ByVal e As RegresaLicenciasAnterioresCompletedEventArgs)
     
     '''<remarks/>
