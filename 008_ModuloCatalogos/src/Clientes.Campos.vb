@@ -92,6 +92,27 @@ Partial Public Class Clientes
         NoHayInformacion = 1
     End Enum
 
+    ''' <summary>
+    ''' Cliente que se carga al iniciar la venta: el cliente general (código 1).
+    ''' </summary>
+    Public Enum uOrdenamiento
+        Ninguno = 1
+    End Enum
+
+    ''' <summary>
+    ''' Filtro de código de FillDataListadoClientes: 0 son todos los clientes.
+    ''' </summary>
+    Public Enum Activo
+        todos = 0
+    End Enum
+
+    ''' <summary>
+    ''' Opción de dbo.upCClientes para FillDataListadoClientes: 2 es el listado completo.
+    ''' </summary>
+    Public Enum uOrden
+        Todos = 2
+    End Enum
+
     Public Enum Consulta As Integer
         Catalogo = 1
         Reporte = 2

@@ -14,6 +14,26 @@ Public Class Productos
         Reporte = 2
     End Enum
 
+    ''' <summary>
+    ''' Valores que las pantallas pasan a FillDataListadoProductos y fillData: código de producto 0
+    ''' (todos), cliente general (1), opción 1 del listado y opción 4 de upCProductosCodigos.
+    ''' </summary>
+    Public Enum TipoFiltrado
+        Ninguno = 0
+    End Enum
+    Public Enum MostrarRegistros
+        SBaja = 1
+    End Enum
+    Public Enum vcEstatus
+        Activo = 1
+    End Enum
+    Public Enum uOrdenamiento
+        CodigoBarra = 1
+    End Enum
+    Public Enum campoRelacionado
+        codigoRelacionado = 4
+    End Enum
+
 
 #End Region
     ''' <summary>
@@ -30,6 +50,10 @@ Public Class Productos
         Catch ex As Exception
             Throw New Exception("Error al tratar de instanciar la clase productos.", ex)
         End Try
+    End Sub
+
+    Public Sub New(ByVal cn As Torvavan.ConexionSQL.Conexion)
+        Me.New(cn, uTipoConsulta.vUnRegistro)
     End Sub
 
 #Region "Metodos"

@@ -68,7 +68,7 @@ Public Class Ticket
     ''' </summary>
     Public Sub EncabezadoTicketGeneral(Optional ByVal reimpresion As Boolean = False, Optional ByVal prueba As Boolean = False)
         Try
-            AnadirLineaCabeza(centrarTexto(cambiarCaracteres(lClsConfiguracionGeneral.prNombreSucursal.Trim.ToUpper)))
+            AnadirLineaCabeza(centrarTexto(cambiarCaracteres((lClsConfiguracionGeneral.prNombreSucursal & "").Trim.ToUpper)))
             If reimpresion Then
                 AnadirLineaCabeza(centrarTexto("*** REIMPRESION ***"))
             End If
