@@ -221,12 +221,19 @@ Public Class Ticket
     ''' lanza la excepción "239" (el mensaje de impresora no encontrada).
     ''' </summary>
     Public Sub ImprimirTicket()
-        Dim documento As New PrintDocument
+        Dim documento As PrintDocument = Nothing
         Try
-            documento.PrinterSettings.PrinterName = lClsConfiguracionGeneral.prRutaImpresora
-            If Not documento.PrinterSettings.IsValid Then
+            ' Igual que existeImpresora: el nombre debe ser el de una impresora instalada.
+            Dim impresora As String = lClsConfiguracionGeneral.prRutaImpresora
+            Dim instalada As Boolean = False
+            For Each nombre As String In PrinterSettings.InstalledPrinters
+                If nombre = impresora Then instalada = True
+            Next
+            If Not instalada Then
                 Throw New Exception("239")
             End If
+            documento = New PrintDocument
+            documento.PrinterSettings.PrinterName = impresora
             documento.DocumentName = "Ticket"
             lRenglonesImpresion = New List(Of String)
             lRenglonesImpresion.AddRange(lLineasCabeza)
@@ -239,7 +246,7 @@ Public Class Ticket
         Catch ex As Exception
             Throw New Exception("Error al tratar de imprimir el ticket", ex)
         Finally
-            documento.Dispose()
+            If documento IsNot Nothing Then documento.Dispose()
         End Try
     End Sub
 
