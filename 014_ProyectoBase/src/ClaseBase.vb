@@ -1090,6 +1090,12 @@ Public Class ClaseBase
     Public Enum uTipoConsulta
         vUnRegistro = 1
         vTodosRegistros = 2
+        'nombres con que las clases y pantallas piden un registro o todos
+        Uno = 1 : UnObjeto = 1 : Singular = 1 : Simple = 1 : Individual = 1 : Registro = 1 : Un_Registro = 1 : PorID = 1
+        Muchos = 2 : VariosObjetos = 2 : Multiple = 2 : Listado = 2
+        'modos propios de algunas clases, distintos de uno y de muchos
+        Normal = 3 : Catalogo = 4 : DatosEstructura = 5 : SoloDatos = 6 : Desglozado = 7 : utcFiltro = 8
+        sinTran = 9 : Consulta = 10 : consultaIndividual = 11 : Asignacion = 12
     End Enum
 
     Public Enum uTipoStored
@@ -1100,11 +1106,18 @@ Public Class ClaseBase
     Public Enum uTipoActualizacion
         vGuardar = 1
         vEliminar = 2
+        'nombres con que las clases guardan (alta o cambio) y eliminan
+        Insertar = 1 : Inserta = 1 : AltaRegistro = 1 : Actualizar = 1 : Modificar = 1 : Modificacion = 1
+        Baja = 2 : Borrar = 2 : Elimina = 2
     End Enum
 
     Public Enum uTipoFecha
         vFechaHora = 1
         vFecha = 2
+        'nombres con que las pantallas piden la fecha con hora o solo la fecha del servidor
+        FechaHora = 1 : utfFechaHora = 1 : DateTime = 1 : FechaFull = 1 : Completa = 1 : DiaHora = 1
+        FechaHoraServidor = 1 : Servidor = 1 : fechamaquina = 1 : fechaLocal = 1
+        Fecha = 2 : FechaCorta = 2 : fcCorta = 2 : Corta = 2 : Sin_Hora = 2 : SoloFecha = 2 : fechaActualAnio = 2
     End Enum
 
 #End Region
