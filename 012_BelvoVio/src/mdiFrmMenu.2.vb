@@ -359,9 +359,13 @@ Partial Public Class mdiFrmMenu
             Catch ex As Exception
                 ' Any unexpected failure during the license check shows the full exception, waits
                 ' so the buttonless message stays visible, and ends the process.
-                cnfFrmBase.mostrarMensaje(ex.ToString, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-                Threading.Thread.Sleep(1500)
-                End
+                Try
+                    cnfFrmBase.mostrarMensaje(ex.ToString, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                    Threading.Thread.Sleep(1500)
+                Finally
+                    'Aunque el mensaje no se pueda mostrar, la licencia no se da por buena
+                    End
+                End Try
             End Try
 
             lCreaInstancia = New Instanciador

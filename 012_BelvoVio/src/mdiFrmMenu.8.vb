@@ -474,9 +474,9 @@ Partial Public Class mdiFrmMenu
                     For i As Integer = 0 To dtTiket.DevolucionDT.Rows.Count - 1
                         With dtTiket.DevolucionDT(i)
                             ' lprod is reused, so each line overwrites the previous product's
-                            ' record before tieneIVA is read.
+                            ' record before gravaIVA is read.
                             lprod.fillData(.Codigo)
-                            If lprod.prUnRegistro(ModuloCatalogos.Productos.campo.tieneIVA) = True Then
+                            If lprod.prUnRegistro(ModuloCatalogos.Productos.campo.gravaIVA) = True Then
                                 porcentajeIva = lClsConfiguracionGeneral.prTasaIVASucursal
                             Else
                                 porcentajeIva = 0
