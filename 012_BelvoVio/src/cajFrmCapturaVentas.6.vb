@@ -310,7 +310,7 @@ Partial Public Class cajFrmCapturaVentas
         Dim drFiltro() As FormasPagoDS.FormasPagoCapturaDTRow
 
         Try
-            clsFormasPago = New FormasPago(PubClsConexion)
+            clsFormasPago = New FormasPago(lcnConexion)
 
             ' The payment list is cleared first, so each call rebuilds it from scratch.
             FormasPagoDS1.FormasPagoCapturaDT.Clear()

@@ -203,6 +203,7 @@ Partial Public Class cajFrmCapturaVentas
     ''' </summary>
     Private lclsPagoTarjeta As cpIntegracionEMV.clsCpIntegracionEMV
     Private tmrPagoTarjeta As Windows.Forms.Timer
+    Private lReimpresion As Boolean
 
 #End Region
 

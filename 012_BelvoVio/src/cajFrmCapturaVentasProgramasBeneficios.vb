@@ -23,15 +23,6 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
         Public laboratorio As String
     End Class
 
-    ''' <summary>
-    ''' Picks which panel the constructor shows first.
-    ''' </summary>
-    Enum tipoValidacion
-        capturaTarjeta
-        validacionCirculoDeLaSalud
-        circuloSinProductos
-    End Enum
-
 #Region "Propiedades privadas"
 
     Public Property prNumeroTarjeta() As String

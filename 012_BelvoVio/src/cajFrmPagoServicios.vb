@@ -1097,7 +1097,7 @@ Public Class cajFrmPagoServicios
                 Dim lFechaTerminal As Date
 
                 Dim oSAT() As ModuloVentas.WSDatalogic.cCampo = Nothing
-                Dim Comando As New BelvoVio.WSDatalogic.PxUniversal
+                Dim Comando As New ModuloVentas.WSDatalogic.PxUniversal
                 Dim p As New PXSecurity.Datalogic.Classes.PXCryptography
 
                 Dim sMensajeError As String = ""

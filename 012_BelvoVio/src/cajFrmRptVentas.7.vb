@@ -11,7 +11,7 @@ Partial Public Class cajFrmRptVentas
     Private Sub configuraComboRitmoDeVentas()
         Try
             Dim clases As New ConfiguracionGeneralDS.RitmoDeVentasDTDataTable
-            lClsConfiguracionGeneral.fillDataRitmoDeVentas(gPrCodigoSucursal, "", clases, 2)
+            lClsConfiguracionGeneral.fillDataRitmoDeVentas(lClsConfiguracionGeneral.prCodigoSucursal, "", clases, 2)
             ' SelectedValue on cboRVAnio returns codigoSucursal, not the period that is displayed.
             Dim id As String = clases.codigoSucursalColumn.ColumnName
             Dim descripcion As String = clases.periodoColumn.ColumnName

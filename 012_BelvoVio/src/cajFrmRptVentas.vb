@@ -93,7 +93,7 @@ Partial Public Class cajFrmRptVentas
     Private lClsClientes As Clientes
     Private lClsProductos As Productos
     Private lClsDepartamentos As Departamentos
-    Private lClsUsuarios As UsuariosRoles
+    Private lClsUsuarios As ModuloCatalogos.UsuariosRoles
 
     Private lSeccionSeleccionada As SeccionReporte
     Private lUsuarioTemporal As UsuarioLogueado

@@ -10,13 +10,7 @@ Imports System.Xml.Serialization
 
 Namespace CirculoDeLaSaludWS
     
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.6387"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="BelvoVio")>  _
     Partial Public Class ResponseActivateCard
-        Inherits ResponseBase
         
         ''' <summary>
         ''' XmlSerializer matches XML elements to property names in the BelvoVio namespace.
@@ -37,13 +31,7 @@ Namespace CirculoDeLaSaludWS
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.6387"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="BelvoVio")>  _
     Partial Public Class ResponseInfoProductCard
-        Inherits ResponseBase
         
         ''' <summary>
         ''' The ñ in campaña_id and nombre_campaña is part of the XML element name and has to match
@@ -132,13 +120,7 @@ Namespace CirculoDeLaSaludWS
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.6387"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="BelvoVio")>  _
     Partial Public Class Tarjeta
-        Inherits Object
         
         ''' <summary>
         ''' Tarjeta derives from Object, not ResponseBase, so nothing declared on ResponseBase is
@@ -475,13 +457,7 @@ Namespace CirculoDeLaSaludWS
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.6387"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="BelvoVio")>  _
     Partial Public Class ResponseGetInfoMessages
-        Inherits ResponseBase
         
         ''' <summary>
         ''' messages is Nothing when the response has no messages element, so check for Nothing
@@ -552,13 +528,7 @@ Namespace CirculoDeLaSaludWS
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.6387"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="BelvoVio")>  _
     Partial Public Class ResponseBonus
-        Inherits ResponseBase
         
         ''' <summary>
         ''' The puntos_ and precio_ pairs are independent Decimal values that default to 0. Nothing
@@ -614,13 +584,7 @@ Namespace CirculoDeLaSaludWS
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.6387"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="BelvoVio")>  _
     Partial Public Class ResponseBonusList
-        Inherits ResponseBase
         
         ''' <summary>
         ''' This class has the same four members as ResponseBonus, but it is a separate XML type. An
@@ -764,13 +728,7 @@ Namespace CirculoDeLaSaludWS
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.6387"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="BelvoVio")>  _
     Partial Public Class ResponseProductosSuman
-        Inherits ResponseBase
         
         ''' <summary>
         ''' product_code and description are element names the service defines in English, while the
@@ -842,13 +800,7 @@ Namespace CirculoDeLaSaludWS
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.6387"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="BelvoVio")>  _
     Partial Public Class ResponseProductosRedimen
-        Inherits ResponseBase
         
         ''' <summary>
         ''' Compared with ResponseProductosSuman, this class holds precio_ fields instead of puntos_
@@ -916,13 +868,7 @@ Namespace CirculoDeLaSaludWS
     End Class
     
     '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.6387"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="BelvoVio")>  _
     Partial Public Class ResponseInfoProductosPrograma
-        Inherits ResponseBase
         
         ''' <summary>
         ''' product_programs may be Nothing or empty. Each element is a ProductoProgram, matched to

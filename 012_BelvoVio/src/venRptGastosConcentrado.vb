@@ -1,0 +1,22 @@
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>
+''' Reporte incrustado venRptGastosConcentrado.rpt, como los demás reportes de la aplicación.
+''' </summary>
+Public Class venRptGastosConcentrado
+    Inherits ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "venRptGastosConcentrado.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' No hace nada
+        End Set
+    End Property
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+End Class

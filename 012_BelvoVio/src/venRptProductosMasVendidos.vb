@@ -1,0 +1,22 @@
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>
+''' Reporte incrustado venRptProductosMasVendidos.rpt, como los demás reportes de la aplicación.
+''' </summary>
+Public Class venRptProductosMasVendidos
+    Inherits ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "venRptProductosMasVendidos.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' No hace nada
+        End Set
+    End Property
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+End Class
