@@ -32,7 +32,11 @@ Public Class ServicioWindowsBelvoVio
         PharmacyLog.Source = "PharmacySource"
         PharmacyLog.Log = "PharmacyLog"
 
-        PharmacyLog.ModifyOverflowPolicy(Diagnostics.OverflowAction.OverwriteAsNeeded, 1)
+        Try
+            PharmacyLog.ModifyOverflowPolicy(Diagnostics.OverflowAction.OverwriteAsNeeded, 1)
+        Catch ex As NotSupportedException
+            'el registro de eventos de Mono no maneja la política de desbordamiento
+        End Try
 
         lConexion = New Torvavan.ConexionSQL.Conexion
 

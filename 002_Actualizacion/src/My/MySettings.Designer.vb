@@ -57,5 +57,25 @@ Namespace My
                 Return CType(Me("Actualizacion_ActualizacionWS_wsActualizacion"), String)
             End Get
         End Property
+
+        'El cliente del servicio web, compartido con BelvoVioUpdater, lee la dirección con este nombre.
+        Public ReadOnly Property BelvoVioUpdater_ActualizacionWS_wsActualizacion() As String
+            Get
+                Return Me.Actualizacion_ActualizacionWS_wsActualizacion
+            End Get
+        End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As Global.Actualizacion.My.MySettings
+            Get
+                Return Global.Actualizacion.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
