@@ -81,7 +81,7 @@ Public Class Facturas
         Try
             ' The default mode is single-record. In this mode only the one-row fill methods are
             ' allowed, and each AddItem accepts only one row.
-            muTipoConsulta = uTipoConsulta.vUnRegistro
+            muTipoConsulta = uTipoConsulta.uno
         Catch ex As Exception
             Throw New Exception("Error al tratar de instanciar la clase Facturacion")
         End Try
@@ -102,19 +102,19 @@ Public Class Facturas
     End Sub
 
     ''' <summary>
-    ''' These values mirror uTipoConsulta, so Catalogo means vUnRegistro and Reportes means vTodosRegistros.
+    ''' These values mirror uTipoConsulta, so Catalogo means uno and Reportes means muchos.
     ''' </summary>
     Friend Enum Consulta As Integer
 
         ''' <summary>
         ''' Consulta de un solo registro del catalogo
         ''' </summary>
-        Catalogo = uTipoConsulta.vUnRegistro
+        Catalogo = uTipoConsulta.uno
 
         ''' <summary>
         ''' Consulta multiple del catalogo
         ''' </summary>
-        Reportes = uTipoConsulta.vTodosRegistros
+        Reportes = uTipoConsulta.muchos
 
     End Enum
 
@@ -409,7 +409,7 @@ Public Class Facturas
         Try
             ' Single-record loads refuse to run in the many-records mode. This keeps the row-0
             ' properties tied to exactly one loaded record.
-            If muTipoConsulta = uTipoConsulta.vTodosRegistros Then
+            If muTipoConsulta = uTipoConsulta.muchos Then
                 Throw New Exception("No se puede consultar un registro si se selecciono la consulta de muchos")
             End If
 
@@ -429,7 +429,7 @@ Public Class Facturas
         Try
             ' Multi-record loads refuse to run in single-record mode. The caller's table is
             ' cleared first, so any old rows are lost even if no new rows come back.
-            If muTipoConsulta = uTipoConsulta.vUnRegistro Then
+            If muTipoConsulta = uTipoConsulta.uno Then
                 Throw New Exception("No se puede consultar varios registros si se selecciono la consulta de uno")
             End If
 
@@ -447,7 +447,7 @@ Public Class Facturas
     Public Function fillDataCab(ByVal fechaInicial As Date, ByVal fechaFinal As Date, ByVal RFC As String, ByVal codigoSucursal As Integer, ByVal dtFacturasCab As FacturasDS.FacturasCabDTDataTable) As Boolean
 
         Try
-            If muTipoConsulta = uTipoConsulta.vUnRegistro Then
+            If muTipoConsulta = uTipoConsulta.uno Then
                 Throw New Exception("No se puede consultar varios registros si se selecciono la consulta de uno")
             End If
 
@@ -471,7 +471,7 @@ Public Class Facturas
     Public Function fillDataElectronica(ByVal folioFactura As String, ByVal codigoSucursal As Integer) As Boolean
 
         Try
-            If muTipoConsulta = uTipoConsulta.vTodosRegistros Then
+            If muTipoConsulta = uTipoConsulta.muchos Then
                 Throw New Exception("No se puede consultar un registro si se selecciono la consulta de muchos")
             End If
 
@@ -533,7 +533,7 @@ Public Class Facturas
     Public Function fillDataDet(ByVal folioFactura As String, ByVal codigoSucursal As Integer) As Boolean
 
         Try
-            If muTipoConsulta = uTipoConsulta.vTodosRegistros Then
+            If muTipoConsulta = uTipoConsulta.muchos Then
                 Throw New Exception("No se puede consultar un registro si se selecciono la consulta de muchos")
             End If
 
@@ -551,7 +551,7 @@ Public Class Facturas
     Public Function fillDataDetVentas(ByVal folioFactura As String, ByVal codigoSucursal As Integer) As Boolean
 
         Try
-            If muTipoConsulta = uTipoConsulta.vTodosRegistros Then
+            If muTipoConsulta = uTipoConsulta.muchos Then
                 Throw New Exception("No se puede consultar un registro si se selecciono la consulta de muchos")
             End If
 
@@ -636,7 +636,7 @@ Public Class Facturas
 
         Try
             Dim dtClientesFacturasContado As New FacturasDS.ClientesFacturasContadoDTDataTable
-            If muTipoConsulta = uTipoConsulta.vTodosRegistros Then
+            If muTipoConsulta = uTipoConsulta.muchos Then
                 Throw New Exception("No se puede consultar un registro si se seleccionó la consulta de muchos")
             End If
 
@@ -667,7 +667,7 @@ Public Class Facturas
 
             ' In single-record mode a second header is rejected. In many-records mode there is no
             ' limit on the number of rows.
-            If muTipoConsulta = uTipoConsulta.vUnRegistro Then
+            If muTipoConsulta = uTipoConsulta.uno Then
                 If ldtFacturasCab.Rows.Count > 0 Then
                     Throw New Exception("Solo se puede agregar un solo registro a la vez")
                 End If
@@ -687,7 +687,7 @@ Public Class Facturas
 
         Try
 
-            If muTipoConsulta = uTipoConsulta.vUnRegistro Then
+            If muTipoConsulta = uTipoConsulta.uno Then
                 If ldtFacturasElectronicas.Rows.Count > 0 Then
                     Throw New Exception("Solo se puede agregar un solo registro a la vez")
                 End If
@@ -706,7 +706,7 @@ Public Class Facturas
 
         Try
 
-            If muTipoConsulta = uTipoConsulta.vUnRegistro Then
+            If muTipoConsulta = uTipoConsulta.uno Then
                 If ldtClientesContado.Rows.Count > 0 Then
                     Throw New Exception("Solo se puede agregar un solo registro a la vez")
                 End If
