@@ -346,7 +346,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
     ''' </summary>
     Public Sub llenaComboProgramas()
         Try
-            lClsConfiguracionGeneral.fillDataComboProgramas(ldtComboProgramas)
+            lClsConfiguracionGeneral.fillDataComboProgramas(ldtComboProgramas, 2)
             If ldtComboProgramas.Rows.Count > 0 Then
                 cboProgramaBeneficios.DataSource = Nothing
                 configuraComboProgramasBeneficios()
@@ -393,7 +393,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
     ''' </summary>
     Private Sub llenaCombo()
         Try
-            lClsConfiguracionGeneral.TraeImpresoras(1, "", 0, 0, ldtImpresoras)
+            lClsConfiguracionGeneral.TraeImpresoras(1, "", 0, 0, ldtImpresoras, 1)
             cboImpresora.DataSource = Nothing
             If ldtImpresoras.Rows.Count > 0 Then
                 ' configuraCombo also binds the country, state, municipality and colony combos.

@@ -192,7 +192,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
                 lPath = Environment.GetEnvironmentVariable("Serial", EnvironmentVariableTarget.Machine)
                 Try
-                    Dim respuestaServicio As solmeLia.ServicioActivacion.ObtenerDatosServidorLicenciasResponse = solmeLia.UtilCls.obtenerLicenciaServidor("http://licencias.example/wslicenciamiento/service1.svc", lPath)
+                    Dim respuestaServicio As solmeLia.ServicioActivacion.ObtenerDatosServidorLicenciasResponse = solmeLia.UtilCls.obtenerLicenciaServidor(My.MySettings.Default.BelvoVio_ServicioLicencias_Service1, lPath)
                     Dim LicenseServiceConfigServer As New ServidorLicenciasDll.LicenseServiceConfig()
 
                     LicenseServiceConfigServer.cargarDesdeTexto(LicenseServiceConfigServer _
@@ -270,7 +270,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
             Dim lPath As String
             Try
-                lFormaRevocacion = New cnfFrmRevocarLicencia("http://licencias.example/wslicenciamiento/service1.svc")
+                lFormaRevocacion = New cnfFrmRevocarLicencia(My.MySettings.Default.BelvoVio_ServicioLicencias_Service1)
             Catch ex As Exception
                 Me.mostrarMensaje("No se pudo conectar con el servidor web. Verifique su conexión a internet.", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                 Exit Sub

@@ -1,5 +1,5 @@
 Imports Torvavan.ConexionSQL
-Imports BelvoVio.ModuloCatalogos
+Imports ModuloCatalogos
 Imports BelvoVio.ModuloCatalogos.General
 Imports ProyectoBase.Clases.Utilidades
 Imports ProyectoBase.Forms.Formularios
@@ -35,7 +35,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
     ''' <summary>
     ''' Created with the form, before the constructor body runs.
     ''' </summary>
-    Private WithEvents lFormaRevocacion As New cnfFrmRevocarLicencia("http://licencias.example/wslicenciamiento/service1.svc")
+    Private WithEvents lFormaRevocacion As New cnfFrmRevocarLicencia(My.MySettings.Default.BelvoVio_ServicioLicencias_Service1)
     Private lFormaActivada As Boolean = False
 
     Private lbandera As Short = 0 'Esta variable la utilizo para el datagrid de Impresoras

@@ -59,7 +59,7 @@ Public Class segFrmUsuarios
     Public Sub Imprimir()
         Try
             If Me.pnlListadoCatalogo.Visible = True Then
-                If fnReporte(ParentForm, lClsConfiguracionGeneral.prNombreSucursal + " - BelvoVio 1.9", lClsBase.FechaActual(lcnConexion), "", 6) = False Then
+                If fnReporte(ParentForm, lClsConfiguracionGeneral.prNombreSucursal + " - BelvoVio 1.9", lClsBase.FechaActual(lcnConexion, ProyectoBase.ClaseBase.uTipoFecha.FechaHora), "", 6) = False Then
                     mostrarMensaje(7)
                 End If
             Else
