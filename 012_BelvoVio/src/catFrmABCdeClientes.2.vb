@@ -293,7 +293,7 @@ Partial Public Class catFrmABCdeClientes
     ''' <summary>
     ''' Delegates to the overload that checks the controls on the detail panel.
     ''' </summary>
-    Private Function cambios() As Boolean
+    Private Overloads Function cambios() As Boolean
         Try
             Return cambios(Me.pnlDetalleCatalogo.Controls)
         Catch ex As Exception

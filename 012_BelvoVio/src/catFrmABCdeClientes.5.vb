@@ -47,6 +47,20 @@ Partial Public Class catFrmABCdeClientes
         nombreCliente
         limiteCredito
     End Enum
+    'Método de pago de la factura: el valor (DataValue) de cada renglón de cboMetodoPagoFactura, en el orden del combo
+    Private Enum enuFormasdePago
+        Efectivo = 1
+        Que = 2
+        TDC = 3
+        Valee = 6
+        TDD = 7
+        Transf = 8
+        Dol = 9
+        Socio = 10
+        Otro = 11
+        RC = 99
+        VentaCred = 100
+    End Enum
 
 
     Private Sub grdListadoClientes_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles grdListadoClientes.KeyPress

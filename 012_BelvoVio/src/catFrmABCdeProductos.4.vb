@@ -186,7 +186,7 @@ Partial Public Class catFrmABCdeProductos
     ''' True when anything differs from the baseline: the related codes, the supplier codes, the
     ''' lCargado flag, then the panel controls.
     ''' </summary>
-    Private Function cambios() As Boolean
+    Private Overloads Function cambios() As Boolean
         Try
             ' Counts are compared first so the index-by-index loop cannot run past the end of the
             ' Temp table. The loop is order-sensitive: the same codes in another order count as a

@@ -231,34 +231,34 @@ Partial Public Class catFrmABCdeProductos
                             .prProductosCodigosDT.Clear()
                             .prProductosCodigosDT.AddProductosCodigosDTRow(.prUnRegistro(0), txtCodigoBarras.Text.Trim, 1, 1, True)
 
-                            .prUnRegistro(campo.descripcionProducto) = txtDescripcion.Text.Trim
-                            .prUnRegistro(campo.codigoDepartamento) = cboDepartamento.SelectedValue
-                            .prUnRegistro(campo.codigoLaboratorio) = cboLaboratorio.SelectedValue
+                            .prUnRegistro(ModuloCatalogos.Productos.campo.descripcionProducto) = txtDescripcion.Text.Trim
+                            .prUnRegistro(ModuloCatalogos.Productos.campo.codigoDepartamento) = cboDepartamento.SelectedValue
+                            .prUnRegistro(ModuloCatalogos.Productos.campo.codigoLaboratorio) = cboLaboratorio.SelectedValue
                             ' A missing message is stored as an empty string, not as Nothing.
                             If cboMensajes.SelectedValue = Nothing Then
-                                .prUnRegistro(campo.codigoMensaje) = ""
+                                .prUnRegistro(ModuloCatalogos.Productos.campo.codigoMensaje) = ""
                             Else
-                                .prUnRegistro(campo.codigoMensaje) = cboMensajes.SelectedValue
+                                .prUnRegistro(ModuloCatalogos.Productos.campo.codigoMensaje) = cboMensajes.SelectedValue
                             End If
-                            .prUnRegistro(campo.lleva_Seguimiento) = chkSeguimiento.Checked
-                            .prUnRegistro(campo.lleva_Caducidad) = chkCaducidad.Checked
+                            .prUnRegistro(ModuloCatalogos.Productos.campo.lleva_Seguimiento) = chkSeguimiento.Checked
+                            .prUnRegistro(ModuloCatalogos.Productos.campo.lleva_Caducidad) = chkCaducidad.Checked
 
                             ' Servicio ("S") is the fallback whenever neither Unidad nor Granel is
                             ' checked.
                             If rdbUnidad.Checked = True Then
-                                .prUnRegistro(campo.tipoProducto) = "U"
+                                .prUnRegistro(ModuloCatalogos.Productos.campo.tipoProducto) = "U"
                             ElseIf rdbGranel.Checked = True Then
-                                .prUnRegistro(campo.tipoProducto) = "G"
+                                .prUnRegistro(ModuloCatalogos.Productos.campo.tipoProducto) = "G"
                             Else
-                                .prUnRegistro(campo.tipoProducto) = "S"
+                                .prUnRegistro(ModuloCatalogos.Productos.campo.tipoProducto) = "S"
                             End If
 
-                            .prUnRegistro(campo.precioNController) = txtPrecioDos.Text
-                            .prUnRegistro(campo.precioCosto) = txtCosto.Text
-                            .prUnRegistro(campo.precioUno) = txtPrecioUno.Text
-                            .prUnRegistro(campo.precioMaximoPublico) = txtPrecioMaximoPublico.Text
-                            .prUnRegistro(campo.gravado) = chkGravaIVA.Checked
-                            .prUnRegistro(campo.Estado) = IIf(chkActivo.Checked, "A", "I")
+                            .prUnRegistro(ModuloCatalogos.Productos.campo.precioNController) = txtPrecioDos.Text
+                            .prUnRegistro(ModuloCatalogos.Productos.campo.precioCosto) = txtCosto.Text
+                            .prUnRegistro(ModuloCatalogos.Productos.campo.precioUno) = txtPrecioUno.Text
+                            .prUnRegistro(ModuloCatalogos.Productos.campo.precioMaximoPublico) = txtPrecioMaximoPublico.Text
+                            .prUnRegistro(ModuloCatalogos.Productos.campo.gravado) = chkGravaIVA.Checked
+                            .prUnRegistro(ModuloCatalogos.Productos.campo.Estado) = IIf(chkActivo.Checked, "A", "I")
                             If ldtProductosCodigos.Rows.Count > 0 Then
                                 For i As Integer = 0 To ldtProductosCodigos.Rows.Count - 1
                                     With ldtProductosCodigos(i)
@@ -290,7 +290,7 @@ Partial Public Class catFrmABCdeProductos
                             ' well.
                             If txtExistencia.Value > 0 Then
                                 If lComponentesInicializados = True Then
-                                    dtMovimientoInventarioDet.AddMovimientosInventarioDetDTRow(lclsProductos.prUnRegistro(campo.codigoProducto), txtCodigoBarras.Text, 1, txtExistencia.Text, txtCosto.Text)
+                                    dtMovimientoInventarioDet.AddMovimientosInventarioDetDTRow(lclsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.codigoProducto), txtCodigoBarras.Text, 1, txtExistencia.Text, txtCosto.Text)
 
                                     'Guarda el movimiento Inventario de alllenado del inventario
                                     If Not lclsInventarios.GuardaMovimientosDeInventario(lClsConfiguracionGeneral.prCodigoSucursal, Inventarios.TipoMovimiento.AltasAlInventario, lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado, "Alta de Producto", dtMovimientoInventarioDet, Nothing, InventariosLote.uTipoMovimiento.AltasAlInventario) Then

@@ -142,6 +142,73 @@ Partial Public Class catFrmABCdeProductos
             mostrarMensaje(ex)
         End Try
     End Sub
+    Private Sub cboDepartamento_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboDepartamento.KeyDown
+        Try
+            Select Case e.KeyCode
+                Case Keys.Back
+                    'Retroceso limpia la selección, como en los combos de mensajes y laboratorios
+                    cboDepartamento.SelectedValue = DBNull.Value
+            End Select
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' El descuento sobre el precio máximo al público da el precio uno y su margen (lo inverso de txtPrecioUno_Validating).
+    ''' </summary>
+    Private Sub txtDescuento1_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtDescuento1.Validating
+        Dim dPrecio As Double
+        Try
+            If txtPrecioMaximoPublico.Value > 0 Then
+                txtPrecioUno.Value = txtPrecioMaximoPublico.Value * (1 - (txtDescuento1.Value / 100))
+                dPrecio = txtPrecioUno.Value / (1 + (IIf(chkGravaIVA.Checked, lClsConfiguracionGeneral.prTasaIVASucursal, 0) / 100))
+                lAbortaChange = True
+                txtMargenPrecioUno.Value = lclsProductos.Margen(txtCosto.Value, dPrecio)
+                lAbortaChange = False
+            End If
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Igual que txtDescuento1_Validating, para el precio dos.
+    ''' </summary>
+    Private Sub txtDescuento2_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtDescuento2.Validating
+        Dim dPrecio As Double
+        Try
+            If txtPrecioMaximoPublico.Value > 0 Then
+                txtPrecioDos.Value = txtPrecioMaximoPublico.Value * (1 - (txtDescuento2.Value / 100))
+                dPrecio = txtPrecioDos.Value / (1 + (IIf(chkGravaIVA.Checked, lClsConfiguracionGeneral.prTasaIVASucursal, 0) / 100))
+                lAbortaChange = True
+                txtMargenPrecioDos.Value = lclsProductos.Margen(txtCosto.Value, dPrecio)
+                lAbortaChange = False
+            End If
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Un nuevo precio máximo al público recalcula los dos descuentos como al cargar el producto (traeDatos).
+    ''' </summary>
+    Private Sub txtPrecioMaximoPublico_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtPrecioMaximoPublico.Validating
+        Try
+            If txtPrecioMaximoPublico.Value = 0 Then
+                txtDescuento1.Value = 0
+                txtDescuento2.Value = 0
+            Else
+                txtDescuento1.Value = (1 - (txtPrecioUno.Value / txtPrecioMaximoPublico.Value)) * 100
+                txtDescuento2.Value = (1 - (txtPrecioDos.Value / txtPrecioMaximoPublico.Value)) * 100
+            End If
+            txtDescuento1.Tag = txtDescuento1.Text
+            txtDescuento2.Tag = txtDescuento2.Text
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
     Private Sub catFrmABCdeProductos_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             ' Each function key acts only while its button is enabled, so the shortcuts follow the
@@ -654,6 +721,55 @@ Partial Public Class catFrmABCdeProductos
     Private Sub grdCodigosProveedor_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdCodigosProveedor.GotFocus
         ' HighlightCell marks only the current cell rather than the whole row.
         Me.grdCodigosProveedor.MarqueeStyle = C1.Win.C1TrueDBGrid.MarqueeEnum.HighlightCell
+    End Sub
+
+    ''' <summary>
+    ''' Como en el grid de códigos de barras: Supr quita el renglón del proveedor y F2 evita el cambio de la celda actual.
+    ''' </summary>
+    Private Sub grdCodigosProveedor_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdCodigosProveedor.KeyDown
+        Try
+            Select Case e.KeyCode
+                Case Keys.Delete
+                    If ldtProductosProveedoresCodigos.Rows.Count > 0 Then
+                        'Un renglón sin proveedor no se borra
+                        If grdCodigosProveedor.Item(grdCodigosProveedor.Row, colProv.codigoProveedor).ToString.Trim.Length = 0 Then
+                            e.Handled = True
+                        Else
+                            grdCodigosProveedor.Delete()
+                            ldtProductosProveedoresCodigos.AcceptChanges()
+                        End If
+                        Exit Sub
+                    End If
+                Case Keys.F2
+                    lAbortaChange = True
+            End Select
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
+    Private Sub grdCodigosProveedor_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles grdCodigosProveedor.KeyPress
+        Try
+            'El código del producto con el proveedor es alfanumérico
+            If grdCodigosProveedor.Col = colProv.codigoProductoProveedor Then
+                lclsProductos.CampoAlfanumerico(e.KeyChar, "")
+            End If
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' El combo es el editor de la columna del proveedor; sin proveedor seleccionado se oculta al salir, como en BeforeColUpdate.
+    ''' </summary>
+    Private Sub cboProveedores_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboProveedores.LostFocus
+        Try
+            If cboProveedores.SelectedValue Is Nothing Then
+                cboProveedores.Visible = False
+            End If
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
     End Sub
 
 #End Region

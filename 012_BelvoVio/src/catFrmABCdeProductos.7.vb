@@ -186,6 +186,179 @@ Partial Public Class catFrmABCdeProductos
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Abre el catálogo de mensajes como los de departamentos y laboratorios: no se abre sobre el de
+    ''' departamentos ni sobre el cambio de precios.
+    ''' </summary>
+    Private Sub btnMensajes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMensajes.Click
+        Try
+            If pnlDepartamentos.Visible = True Or pnlCambioPrecios.Visible = True Then
+                Exit Sub
+            End If
+
+            configuraGridMsg()
+
+            CerrarPantallaEsc = False
+            If pnlListadoCatalogo.Visible = True Then
+                pnlListadoCatalogo.Enabled = False
+            ElseIf pnlDetalleCatalogo.Visible = True Then
+                pnlDetalleCatalogo.Enabled = False
+            End If
+            btnGuardar.Enabled = False
+            btnNuevo.Enabled = False
+            btnModificar.Enabled = False
+            btnImpExpCatalogo.Enabled = False
+            btnImprimir.Enabled = False
+            btnBuscar.Enabled = False
+            btnDepartamentos.Enabled = False
+            btnCambioPrecios.Enabled = False
+            btnLaboratorios.Enabled = False
+
+            pnlMensajes.Visible = True
+            pnlMensajes.BringToFront()
+            grdMensajes.Visible = True
+            grdMensajes.Focus()
+            grdMensajes.Row = 0
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' F9 del catálogo de mensajes: si todos tienen texto se guardan (Guardar) y el panel se cierra como con Esc.
+    ''' </summary>
+    Private Sub btnF9Mensajes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnF9Mensajes.Click
+        Try
+            If ActualizaGridMSG() = False Then
+                Exit Sub
+            End If
+            Guardar(DialogResult.None)
+            btnESCMensajes_Click(btnESCMensajes, e)
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
+    Private Sub pnlMensajes_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlMensajes.Paint
+
+    End Sub
+
+    ''' <summary>
+    ''' Un código vacío o repetido regresa el anterior (mensaje 181); un mensaje vacío o repetido también
+    ''' (mensajes 183 y 182). Con el código aceptado el cursor pasa al mensaje, y con el mensaje al siguiente renglón.
+    ''' </summary>
+    Private Sub grdMensajes_AfterColUpdate(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.ColEventArgs) Handles grdMensajes.AfterColUpdate
+        Dim lValor As String
+        Try
+            With grdMensajes
+                Select Case e.ColIndex
+                    Case colMsg.codigoMensaje
+                        lValor = .Item(.Row, colMsg.codigoMensaje).ToString.Trim
+                        If lValor = "" Then
+                            .Item(.Row, colMsg.codigoMensaje) = lcodigoMensajeAnterior
+                        ElseIf lValor <> lcodigoMensajeAnterior AndAlso ProductosDS1.MensajesGridDT.Select("codigoMensaje='" & lValor.Replace("'", "''") & "'").Length > 0 Then
+                            mostrarMensaje(181)
+                            .Item(.Row, colMsg.codigoMensaje) = lcodigoMensajeAnterior
+                        Else
+                            .Col = colMsg.mensaje
+                        End If
+                    Case colMsg.mensaje
+                        lValor = .Item(.Row, colMsg.mensaje).ToString.Trim
+                        If lValor = "" Then
+                            mostrarMensaje(183)
+                            .Item(.Row, colMsg.mensaje) = lMensajeAnterior
+                        ElseIf lValor <> lMensajeAnterior AndAlso ProductosDS1.MensajesGridDT.Select("mensaje='" & lValor.Replace("'", "''") & "'").Length > 0 Then
+                            mostrarMensaje(182)
+                            .Item(.Row, colMsg.mensaje) = lMensajeAnterior
+                        Else
+                            .Row += 1
+                            .Col = colMsg.codigoMensaje
+                        End If
+                End Select
+            End With
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' El código de un mensaje ya guardado (Modificar distinto de 0) no se edita, y el mensaje no se
+    ''' escribe antes que su código.
+    ''' </summary>
+    Private Sub grdMensajes_BeforeColEdit(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.BeforeColEditEventArgs) Handles grdMensajes.BeforeColEdit
+        Try
+            With grdMensajes
+                Select Case e.ColIndex
+                    Case colMsg.codigoMensaje
+                        If .Item(.Row, colMsg.Modificar).ToString <> "" AndAlso .Item(.Row, colMsg.Modificar).ToString <> "0" Then
+                            e.Cancel = True
+                        End If
+                    Case colMsg.mensaje
+                        If .Item(.Row, colMsg.codigoMensaje).ToString.Trim.Length = 0 Then
+                            e.Cancel = True
+                        End If
+                End Select
+            End With
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
+    Private Sub grdMensajes_BeforeColUpdate(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.BeforeColUpdateEventArgs) Handles grdMensajes.BeforeColUpdate
+        Try
+            'El valor anterior se guarda para regresarlo en AfterColUpdate
+            Select Case e.ColIndex
+                Case colMsg.codigoMensaje
+                    lcodigoMensajeAnterior = IIf(IsDBNull(e.OldValue), "", e.OldValue.ToString)
+                Case colMsg.mensaje
+                    lMensajeAnterior = IIf(IsDBNull(e.OldValue), "", e.OldValue.ToString)
+            End Select
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
+    Private Sub grdMensajes_Error(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.ErrorEventArgs) Handles grdMensajes.Error
+        Try
+            e.Handled = True
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Supr quita sólo un renglón que aún no se guarda (Modificar en 0), como en laboratorios.
+    ''' </summary>
+    Private Sub grdMensajes_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdMensajes.KeyDown
+        Try
+            If e.KeyCode = Keys.Delete Then
+                If grdMensajes.Item(grdMensajes.Row, colMsg.Modificar).ToString = "" Then
+                    Exit Sub
+                End If
+                If grdMensajes.Item(grdMensajes.Row, colMsg.Modificar) = 0 Then
+                    grdMensajes.EditActive = False
+                    ProductosDS1.MensajesGridDT.Rows(grdMensajes.Row).Delete()
+                    grdMensajes.Refresh()
+                End If
+            End If
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
+    Private Sub grdMensajes_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles grdMensajes.PreviewKeyDown
+        Try
+            'F9 guarda también lo que se está escribiendo en la celda
+            If e.KeyCode = Keys.F9 Then
+                If grdMensajes.EditActive Then
+                    grdMensajes.UpdateData()
+                End If
+            End If
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
 #End Region
 
 #Region "Botones Cambio de Precios"
@@ -419,6 +592,39 @@ Partial Public Class catFrmABCdeProductos
 #End Region
 
 #Region "Buscar Producto"
+    Private Sub txtCodigoBarras_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCodigoBarras.KeyPress
+        Try
+            'Como en el grid de códigos de barras, sólo números
+            lclsProductos.CampoNumerico(e.KeyChar, "")
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Enter (el lector lo manda tras el código) pasa al siguiente control; al salir, txtCodigoBarras_Validating busca el producto.
+    ''' </summary>
+    Private Sub txtCodigoBarras_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles txtCodigoBarras.PreviewKeyDown
+        Try
+            If e.KeyCode = Keys.Enter Then
+                pnlDetalleCatalogo.SelectNextControl(txtCodigoBarras, True, True, True, True)
+            End If
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Botón de pruebas (oculto al iniciar): revisa los datos capturados del producto sin guardarlos.
+    ''' </summary>
+    Private Sub btnPruebas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPruebas.Click
+        Try
+            validaDatos()
+        Catch ex As Exception
+            mostrarMensaje(ex)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' The search runs only for non-blank text and only after lComponentesInicializados is set, so
     ''' validation during loading does not search. Focus moves to the description only when

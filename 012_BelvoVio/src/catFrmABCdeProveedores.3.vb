@@ -345,7 +345,7 @@ Partial Public Class catFrmABCdeProveedores
         End Try
     End Function
 
-    Private Function cambios() As Boolean
+    Private Overloads Function cambios() As Boolean
         Try
             ' Delegates to the overload that inspects the controls of the detail panel.
             cambios = cambios(pnlDetalleCatalogo.Controls)

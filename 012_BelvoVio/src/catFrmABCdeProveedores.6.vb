@@ -96,7 +96,7 @@ Partial Public Class catFrmABCdeProveedores
                 If _Result = MsgBoxResult.Yes Then
                     ' The record id is read before the controls are cleared. It is needed to
                     ' reload the same supplier afterwards.
-                    _unRegistro = _Proveedores.prUnRegistro
+                    _unRegistro = _Proveedores.prUnRegistro(Proveedores.campo.codigoProveedor)
                     If _Proveedores.cancelarPago(True, grdDetalleAbonos.Item(grdDetalleAbonos.Row, colAbonos.folioPago), lClsConfiguracionGeneral.prCodigoSucursal, _unRegistro, grdDetalleAbonos.Item(grdDetalleAbonos.Row, colAbonos.importePago), lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado) Then
                         Me.mostrarMensaje(10)
 
@@ -392,7 +392,7 @@ Partial Public Class catFrmABCdeProveedores
             ' reloaded before the panel opens. Otherwise a search runs, and the panel opens only
             ' if it succeeds.
             If Not lComponentesInicializados Then
-                _unRegistro = CType(claseCatalogos, Proveedores).prUnRegistro
+                _unRegistro = CType(claseCatalogos, Proveedores).prUnRegistro(Proveedores.campo.codigoProveedor)
             Else
                 If Me.Buscar Then
                     Me.mostrarPanelRegNotasCredito(True)
@@ -427,7 +427,7 @@ Partial Public Class catFrmABCdeProveedores
             Dim _unRegistro As Integer
             ' When this branch is skipped the table stays empty and the loop below adds nothing.
             If Not lComponentesInicializados Then
-                _unRegistro = CType(claseCatalogos, Proveedores).prUnRegistro
+                _unRegistro = CType(claseCatalogos, Proveedores).prUnRegistro(Proveedores.campo.codigoProveedor)
                 Dim _catFrmABCdeProveedoresBonificacionesBuscar As New catFrmABCdeProveedoresBonificacionesBuscar(lcnConexion, lClsConfiguracionGeneral, _
                                                                                            _unRegistro, ldtbonificacionesscumplidas)
                 _catFrmABCdeProveedoresBonificacionesBuscar.ShowInTaskbar = False
@@ -466,7 +466,7 @@ Partial Public Class catFrmABCdeProveedores
             Dim _unRegistro As Integer
             Dim respuesta As DialogResult
 
-            _unRegistro = CType(claseCatalogos, Proveedores).prUnRegistro
+            _unRegistro = CType(claseCatalogos, Proveedores).prUnRegistro(Proveedores.campo.codigoProveedor)
             _Result = Me.GuardarNotaCredito(respuesta)
 
             ' This grouping matches the one in btnRegNotasCredito_Click. In any other outcome the

@@ -92,6 +92,12 @@ Public Class catFrmConsultaVademecum
 #End Region
 
 #Region "Enumeradores"
+    'Columnas de la consulta rápida (código oculto y nombre)
+    Private Enum FilaGridConsultaRapida
+        Codigo
+        Nombre
+    End Enum
+
     Private Enum ColumnaGridConsultaClientes
 
         codigoCliente

@@ -50,6 +50,11 @@ Public Class catFrmCotizaciones
     ''' Positions in the client list used by the quick lookup. Column 1 is read as the name in the
     ''' lookup handlers.
     ''' </summary>
+    'Opción de dbo.upCClientes para FillDataListadoClientes: 2 es el listado completo
+    Private Enum enuTipoBusquedaCliente
+        TodosClientes = 2
+    End Enum
+
     Private Enum ColumnaGridConsultaClientes
         codigoCliente = 0
         nombreCliente = 1

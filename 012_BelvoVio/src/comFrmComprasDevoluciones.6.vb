@@ -98,7 +98,7 @@ Partial Public Class comFrmComprasDevoluciones
             End If
 
             '****************** Verificamos si es necesario quitar el codigo de barras
-            If Right(Me.txtConsultaProducto.Text, 1) = "*" Then
+            If Strings.Right(Me.txtConsultaProducto.Text, 1) = "*" Then
                 Me.txtConsultaProducto.Value = Mid(Me.txtConsultaProducto.Text, 1, (Me.txtConsultaProducto.Text.Trim.Length - 1))
                 Me.txtConsultaProducto.SelectionStart = Me.txtConsultaProducto.Text.Trim.Length
                 InicializaObjetos()

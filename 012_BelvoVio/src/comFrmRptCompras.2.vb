@@ -19,16 +19,6 @@ Partial Public Class comFrmRptCompras
     Private lClsConfiguracionGeneral As ModuloCatalogos.ConfiguracionGeneral
 
     ''' <summary>
-    ''' The members take the default values 0, 1 and 2 in declaration order. Reordering them changes
-    ''' those values.
-    ''' </summary>
-    Private Enum SeccionReporte
-        ReporteCompras
-        ReporteDevoluciones
-        ListadoPedidos
-    End Enum
-
-    ''' <summary>
     ''' These are fixed pixel measurements, kept as instance fields with these starting values.
     ''' </summary>
     Private lPanelHeight As Integer = 519

@@ -30,7 +30,7 @@ Partial Public Class comFrmRptCompras
                         .DisplayMember = lProveedores.prListadoDT.nombreProveedorColumn.ColumnName
                     End With
                 Case 2
-                    Dim departamentos As New ModuloCatalogos.Departamentos
+                    Dim departamentos As New ModuloCatalogos.Departamentos(lcnConexion)
                     departamentos.fillData()
                     With cboFiltroDato
                         .DataSource = departamentos.prDepartamentosDT

@@ -86,14 +86,8 @@ Partial Public Class comFrmRptCompras
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents chkAgruparPedidos As System.Windows.Forms.CheckBox
 
-    ''' <summary>
-    ''' In a Dim list the trailing As Int16 applies to all four names, so each field holds only
-    ''' -32768 to 32767. Storing a larger position or size here throws OverflowException.
-    ''' </summary>
-    Dim lPanelTop, lPanelLeft, _
-        lPanelWidth, lPanelHeight As Int16
     Private lProveedores As Proveedores
-    Private lDevoluciones As Devoluciones
+    Private lDevoluciones As ModuloCompras.Devoluciones
     Private lCompras As Compras
     Private lAbortaChange As Boolean
     ''' <summary>
@@ -103,7 +97,7 @@ Partial Public Class comFrmRptCompras
     Dim lSeccionSeleccionada As SeccionReporte
     Private lDepartamentos As Departamentos
     Private lProductos As Productos
-    Private lUsuarios As UsuariosRoles
+    Private lUsuarios As ModuloCatalogos.UsuariosRoles
     Dim lBonificaciones As BonificacionesNC
     Private lPedidos As Pedidos
     Private lUsuarioTemporal As UsuarioLogueado

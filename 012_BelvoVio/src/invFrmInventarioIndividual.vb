@@ -536,7 +536,7 @@ Public Class invFrmInventarioIndividual
                         ' The lot is looked up again at save time, so the count is compared with
                         ' the lot's current stock rather than the system quantity loaded when the
                         ' product was shown.
-                        lbEncontreNumeroLote = Me.lClsInventariosLote.fillData(lCodigoProducto, "", lClsConfiguracionGeneral.prCodigoSucursal, .numeroLote, .fechaCaducidad)
+                        lbEncontreNumeroLote = Me.lClsInventariosLote.fillData(CInt(lCodigoProducto), "", lClsConfiguracionGeneral.prCodigoSucursal, .numeroLote, .fechaCaducidad)
                         If lbEncontreNumeroLote = True Then
                             If .existenciaFisica > Me.lClsInventariosLote.prExistenciaActual Then
                                 ' The quantity shown here is the lot stock divided by the

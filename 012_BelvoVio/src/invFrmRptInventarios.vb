@@ -366,7 +366,7 @@ Public Class invFrmRptInventarios
     ''' </summary>
     Function ReporteMovimientosAjustes(ByRef tabla As InventariosDS.ReporteAjustesDTDataTable, ByVal forma As Form, ByVal Titulo As String, ByVal Aplicacion As String, ByVal Modulo As String, ByVal Fecha As String, ByVal Periodo As String) As Boolean
         Dim rptMovimientos As New invRptMovimientosAjustes
-        Dim usrR As New UsuariosRoles(lcnConexion)
+        Dim usrR As New ModuloCatalogos.UsuariosRoles(lcnConexion)
         ' Loads the full user list once, so each row is matched against memory rather than with
         ' its own query.
         usrR.FillDataListadoTodos()

@@ -9,11 +9,6 @@ Partial Public Class invFrmTomaInventario
     Dim lContador As Int32 = 0
     Dim lNumeroListado As Integer = 0
 
-    Const lCTipoAjuste As Integer = 12
-    Const lCNoLeido As Integer = 13
-    Const lCCapturaAbortada As Integer = 14
-    Const lCcodigoRelacionadoAnterior As Integer = 15
-    Const lCcostoArchvo As Integer = 17
 
     Dim lRutaArchivo As String = ""
 

@@ -7,11 +7,6 @@ Partial Public Class invFrmTomaInventario
 
 #Region "Declaraciones"
 
-    ''' <summary>
-    ''' Last index of the zero-based pick loop for the 20-product sample, so 0 to 19 gives 20
-    ''' products.
-    ''' </summary>
-    Private Const lCagregado As Integer = 19
 
 #End Region
     

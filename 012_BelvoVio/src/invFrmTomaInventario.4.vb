@@ -6,10 +6,6 @@ Imports ProyectoBase
 Partial Public Class invFrmTomaInventario
     Inherits cnfFrmBase
 
-    ''' <summary>
-    ''' Movement type passed to AfectarInventario for the header movement of a lot adjustment.
-    ''' </summary>
-    Private Const lCagregado As Integer = 19
 
     ''' <summary>
     ''' Saves the listing detail rows held in InventarioSelectivoDS1 in one transaction, then

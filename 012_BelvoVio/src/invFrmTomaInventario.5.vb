@@ -7,8 +7,6 @@ Partial Public Class invFrmTomaInventario
 
 #Region "Declaraciones"
 
-    Private Const lCNoLeido As Integer = 13
-    Private Const lCcodigoRelacionadoAnterior As Integer = 15
 
 #End Region
 

@@ -6,11 +6,6 @@ Imports ModuloCatalogos
 Partial Public Class invFrmTomaInventario
     Inherits cnfFrmBase
 
-    ''' <summary>
-    ''' Grid column read by eliminarProducto; only rows whose value in this column is True can be
-    ''' removed one by one.
-    ''' </summary>
-    Const lCagregado As Integer = 19
 
     ''' <summary>
     ''' Looks up a code typed in the grid. If the product is in the current list and has expiry

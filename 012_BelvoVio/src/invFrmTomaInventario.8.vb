@@ -5,20 +5,6 @@ Imports ModuloInventarios
 Partial Public Class invFrmTomaInventario
     Inherits BelvoVio.cnfFrmBase
 
-    ''' <summary>
-    ''' This is the maximum number of characters a related code keeps in the incidents report.
-    ''' </summary>
-    Private Const lCNoLeido As Integer = 13
-    ''' <summary>
-    ''' This is the grid column holding the flag that decides whether lot and expiry may be edited
-    ''' on existing rows.
-    ''' </summary>
-    Private Const lCcaducidad As Integer = 18
-    ''' <summary>
-    ''' This is the grid column that is DBNull on rows where a product code may still be typed, and
-    ''' 0 on rows that came from the list.
-    ''' </summary>
-    Private Const lCagregado As Integer = 19
 
 #Region "Grid para movimientos"
 
