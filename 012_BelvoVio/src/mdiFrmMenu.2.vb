@@ -21,8 +21,9 @@ Partial Public Class mdiFrmMenu
     ''' setup after the outer Try only runs once one of the license paths below has finished.
     ''' </summary>
     Public Sub New()
+        'Fuera del Try: si la forma no se puede armar, no se llega a la ventana sin pasar por la licencia
+        InitializeComponent()
         Try
-            InitializeComponent()
             My.Application.ChangeUICulture("es-MX")
             Dim datefecha As Date
             Dim fechaServidor As Date
