@@ -785,7 +785,7 @@ Public Class ClaseBase
     ''' Same as the overload above, but through lcnConexion, so it also overwrites that shared
     ''' command.
     ''' </summary>
-    Public Function FechaActual(ByVal TipoFecha As uTipoFecha) As Date
+    Public Function FechaActual(Optional ByVal TipoFecha As uTipoFecha = uTipoFecha.vFechaHora) As Date
         Try
             Dim prDtDatos As DataTable
             Dim prFechaActual As Date
@@ -948,7 +948,7 @@ Public Class ClaseBase
     ''' has no Try, so a null Caracteres_Adicionales fails on Trim as a plain
     ''' NullReferenceException.
     ''' </summary>
-    Public Sub CampoNumerico(ByRef Keyascii As Char, ByVal Caracteres_Adicionales As String)
+    Public Sub CampoNumerico(ByRef Keyascii As Char, Optional ByVal Caracteres_Adicionales As String = "")
         Dim lcCadena_Caracteres_Adicionales As String
 
         If Caracteres_Adicionales.Trim = "" Then
@@ -1003,7 +1003,7 @@ Public Class ClaseBase
     ''' <summary>
     ''' Same rule over digits plus lcLETRAS.
     ''' </summary>
-    Public Sub CampoAlfanumerico(ByRef Keyascii As Char, ByVal Caracteres_Adicionales As String)
+    Public Sub CampoAlfanumerico(ByRef Keyascii As Char, Optional ByVal Caracteres_Adicionales As String = "")
         Try
             Dim lcCadena_Caracteres_Adicionales As String
             If Caracteres_Adicionales = "" Then
@@ -1021,6 +1021,15 @@ Public Class ClaseBase
             Throw New Exception("Error al tratar de validar un campo alfanumerico", ex)
 
         End Try
+    End Sub
+
+    'Las pantallas también pasan el evento KeyPress completo
+    Public Sub CampoNumerico(ByVal e As KeyPressEventArgs, Optional ByVal Caracteres_Adicionales As String = "")
+        CampoNumerico(e.KeyChar, Caracteres_Adicionales)
+    End Sub
+
+    Public Sub CampoAlfanumerico(ByVal e As KeyPressEventArgs, Optional ByVal Caracteres_Adicionales As String = "")
+        CampoAlfanumerico(e.KeyChar, Caracteres_Adicionales)
     End Sub
 
     Private Const lcNUMEROS As String = "0123456789"
@@ -1117,7 +1126,7 @@ Public Class ClaseBase
         'nombres con que las pantallas piden la fecha con hora o solo la fecha del servidor
         FechaHora = 1 : utfFechaHora = 1 : DateTime = 1 : FechaFull = 1 : Completa = 1 : DiaHora = 1
         FechaHoraServidor = 1 : Servidor = 1 : fechamaquina = 1 : fechaLocal = 1
-        Fecha = 2 : FechaCorta = 2 : fcCorta = 2 : Corta = 2 : Sin_Hora = 2 : SoloFecha = 2 : fechaActualAnio = 2
+        Fecha = 2 : FechaCorta = 2 : fcCorta = 2 : Corta = 2 : Sin_Hora = 2 : SoloFecha = 2 : fechaActualAnio = 2 : [Date] = 2
     End Enum
 
 #End Region

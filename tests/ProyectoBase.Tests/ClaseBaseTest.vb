@@ -36,6 +36,20 @@ Public Class ClaseBaseTest
     End Sub
 
     <Fact>
+    Public Sub CampoNumericoDescartaLetrasDelEvento()
+        ' Como lo llaman las pantallas: con el evento KeyPress y sin caracteres adicionales.
+        Dim letra As New KeyPressEventArgs("a"c)
+        base.CampoNumerico(letra)
+        Assert.Equal(ChrW(0), letra.KeyChar)
+        Dim digito As New KeyPressEventArgs("7"c)
+        base.CampoNumerico(digito)
+        Assert.Equal("7"c, digito.KeyChar)
+        Dim punto As New KeyPressEventArgs("."c)
+        base.CampoNumerico(punto, ".")
+        Assert.Equal("."c, punto.KeyChar)
+    End Sub
+
+    <Fact>
     Public Sub ValidaGranelRechazaDosPuntos()
         Assert.True(base.ValidaGranel("1.5"))
         Assert.False(base.ValidaGranel("1.5.2"))
