@@ -29,6 +29,13 @@ Namespace C1.Win.C1Input
     ' Caja de texto con valor tipado y formato propio
     Public Class C1TextBox
         Inherits TextBox
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         Public Property DataType As Type = GetType(String)
         Public Property FormatType As FormatTypeEnum

@@ -98,6 +98,13 @@ Namespace C1.Win.C1List
 
     Public Class C1Combo
         Inherits ComboBox
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         Public Property PropBag As String
         Public Property Images As New List(Of Image)
