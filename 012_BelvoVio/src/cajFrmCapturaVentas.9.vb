@@ -456,7 +456,7 @@ Partial Public Class cajFrmCapturaVentas
                     ' the captured payments and goes back to the sale view.
                     If lesCotizacion Then
                         Dim ldiRes As DialogResult
-                        ldiRes = mostrarMensaje(cnfFrmMensajes.MENSAJES.CAJAFRMCAPTURAVENTAS_cancelarCotizacion)
+                        ldiRes = mostrarMensaje(198)
                         If ldiRes = Windows.Forms.DialogResult.OK Then
                             Limpiar()
                             MostrarVenta()
