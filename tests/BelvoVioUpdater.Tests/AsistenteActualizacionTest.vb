@@ -28,7 +28,10 @@ Public Class AsistenteActualizacionTest
 
     <Fact>
     Public Sub CadenaConexionSaleDelRegistro()
-        Dim ruta As String = If(IntPtr.Size = 8, "SOFTWARE\Wow6432Node\Torvavan\BelvoVio\ConexionSQL", "SOFTWARE\Torvavan\BelvoVio\ConexionSQL")
+        Dim raiz As String = If(IntPtr.Size = 8, "SOFTWARE\Wow6432Node\Torvavan", "SOFTWARE\Torvavan")
+        Dim ruta As String = raiz & "\BelvoVio\ConexionSQL"
+        ' Lo que la prueba crea en el registro lo quita al final, para no cambiar lo que ve el programa.
+        Dim borrar As String = If(Registry.LocalMachine.OpenSubKey(raiz) Is Nothing, raiz, ruta)
         Using forma As New cnfFrmAsistenteActualizacion
             Try
                 Using llave As RegistryKey = Registry.LocalMachine.CreateSubKey(ruta)
@@ -50,7 +53,7 @@ Public Class AsistenteActualizacionTest
                 Registry.LocalMachine.OpenSubKey(ruta, True).SetValue("autenticacionWindows", "True")
                 Assert.StartsWith("Integrated Security=SSPI", Invocar(forma, "obtenerCadenaConexion"))
             Finally
-                Registry.LocalMachine.DeleteSubKeyTree(ruta, False)
+                Registry.LocalMachine.DeleteSubKeyTree(borrar, False)
             End Try
         End Using
     End Sub
