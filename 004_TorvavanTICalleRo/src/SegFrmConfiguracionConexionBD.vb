@@ -347,6 +347,8 @@ Public Class segFrmConfiguracionConexionBD
 
                 Me.cboServidor.Items.Add(servidor & instancia)
             Next
+        Catch ex As NotImplementedException
+            'Mono no enumera los servidores de la red: la lista queda vacía y el servidor se escribe
         Catch ex As Exception
             Throw New System.Exception("Error al tratar de obteenr los servidores.", ex)
         End Try
