@@ -19,7 +19,7 @@ BEGIN
         SELECT codigoDepartamento, descripcionDepartamento, diasInventario FROM catDepartamentosCat
          WHERE codigoDepartamento = `@codigoDepartamento`;
     ELSEIF `@opcion` = 3 THEN
-        SELECT 0 AS cantidadProductos;
+        SELECT COUNT(*) AS cantidadProductos FROM catProductosCat WHERE codigoDepartamento = `@codigoDepartamento`;
     END IF;
 END //
 

@@ -248,8 +248,8 @@ Public Class Util
     End Function
     ''' <summary>
     ''' Writes the bundled openssl.exe and its two DLLs only where they are missing and the
-    ''' resources carry them. A file already present is never replaced. Sin ellos en los recursos
-    ''' se sella con el openssl del sistema (RutaOpenSSL).
+    ''' resources carry them. A file already present is never replaced. Without them, sealing
+    ''' runs the system openssl named by RutaOpenSSL.
     ''' </summary>
     Private Sub verificarArchivosDeSellado()
         Try

@@ -404,10 +404,6 @@ Public Class Ventas
         Return DSVentas.VentasCabDT.Rows.Count > 0
     End Function
 
-    Public Overloads Function FechaActual() As Date
-        Return FechaActual(uTipoFecha.vFechaHora)
-    End Function
-
     ''' <summary>
     ''' Ingresos de caja (formas de pago) de una venta.
     ''' </summary>

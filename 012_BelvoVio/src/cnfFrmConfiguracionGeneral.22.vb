@@ -171,7 +171,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
     ''' </summary>
     Private Sub validaCampoNumerico_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFolioInicial.KeyPress, txtFolioFinal.KeyPress, txtConsecutivo.KeyPress, txtAñoAprobacion.KeyPress, txtRVAño.KeyPress
         Try
-            lClsConfiguracionGeneral.CampoNumerico(e.KeyChar, "")
+            lClsConfiguracionGeneral.CampoNumerico(e.KeyChar)
 
         Catch ex As Exception
             mostrarMensaje(ex)
@@ -528,7 +528,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
     ''' </summary>
     Private Sub txtColumnasTicket_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtColumnasTicket.KeyPress
         Try
-            lClsBase.CampoNumerico(e.KeyChar, "")
+            lClsBase.CampoNumerico(e.KeyChar)
 
         Catch ex As Exception
             mostrarMensaje(ex)

@@ -77,13 +77,6 @@ Partial Public Class configuracionSPDT
             End Get
         End Property
 
-        Public Overloads Function AddcamposTablaDTRow(ByVal nombreCampo As String, ByVal tipoDato As String, ByVal longitudDato As Integer) As camposTablaDTRow
-            Dim rowcamposTablaDTRow As camposTablaDTRow = CType(Me.NewRow, camposTablaDTRow)
-            rowcamposTablaDTRow.ItemArray = New Object() {nombreCampo, tipoDato, longitudDato}
-            Me.Rows.Add(rowcamposTablaDTRow)
-            Return rowcamposTablaDTRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As camposTablaDTDataTable = CType(MyBase.Clone, camposTablaDTDataTable)
             cln.InitVars()
@@ -108,10 +101,6 @@ Partial Public Class configuracionSPDT
             Me.columnlongitudDato = New Global.System.Data.DataColumn("longitudDato", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnlongitudDato)
         End Sub
-
-        Public Function NewcamposTablaDTRow() As camposTablaDTRow
-            Return CType(Me.NewRow, camposTablaDTRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New camposTablaDTRow(builder)

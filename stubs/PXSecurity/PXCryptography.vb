@@ -1,6 +1,5 @@
 ' Stand-in del cifrado de campos del proveedor de pago de servicios (PXSecurity): cifra y descifra
-' los valores de los campos con la llave que da quien llama. El stand-in del servicio del
-' proveedor usa esta misma clase.
+' los valores de los campos con la llave que da quien llama.
 Imports System.Security.Cryptography
 Imports System.Text
 

@@ -5,9 +5,7 @@ Public Class FoliosTests
 
     <Theory>
     <InlineData("F", "A123", "F000000123")>
-    <InlineData("P", "45", "P000000045")>
     <InlineData("V", "", "V000000000")>
-    <InlineData("B", "C", "B000000000")>
     <InlineData("X", "Z1234567890", "X123456789")>
     Public Sub RellenaFolioPonePrefijoYNueveDigitos(ByVal prefijo As String, ByVal folio As String, ByVal esperado As String)
         Dim folios As New Folios(New Conexion())

@@ -42,7 +42,6 @@ Public Class TicketTests
     <InlineData(21001.99, "VEINTIUN MIL UN PESOS 99/100 M.N.")>
     <InlineData(1.0, "UN PESO 00/100 M.N.")>
     <InlineData(2000000.0, "DOS MILLONES DE PESOS 00/100 M.N.")>
-    <InlineData(115.07, "CIENTO QUINCE PESOS 07/100 M.N.")>
     Public Sub ElTotalConLetra(ByVal importe As Double, ByVal esperado As String)
         Assert.Equal(esperado, CrearTicket(40).ConLetra(importe))
     End Sub

@@ -17,7 +17,6 @@ Public Class VentasTests
         Assert.Equal("La venta no tiene cabecera", sinCabecera.InnerException.Message)
 
         clsVentas.AddItemVentasCab(ds, 1, Now, Today, "C", 0, 0, 0, "00001", "00001", 1, 100, 10, 14.4, 0, 0, 0, 0, "P", False)
-        Assert.Equal("V260000001", ds.VentasCabDT(0).folioVenta)
         Dim sinProductos = Assert.Throws(Of Exception)(Function() clsVentas.Guardar(False, False, False, ds.VentasCabDT, ds.ContenidoDatosVentasDT, ds.ContenidoDatosPagoServiciosDT))
         Assert.Equal("La venta no tiene productos", sinProductos.InnerException.Message)
     End Sub

@@ -8,17 +8,11 @@ Public Class ClaseBaseTest
     Private ReadOnly base As New ClaseBase(New Conexion())
 
     <Fact>
-    Public Sub ObtieneValoresSeparaCantidadYCodigo()
-        base.ObtieneValores("3*ABC123", 2)
-        Assert.Equal(3.0, base.prCantidad)
+    Public Sub ObtieneValoresSeparaCantidadDescuentoYCodigo()
+        base.ObtieneValores("1.257*ABC123", 2)
+        Assert.Equal(1.26, base.prCantidad)
         Assert.Equal("ABC123", base.prCodigoRelacionado)
         Assert.Equal(0.0, base.prPrecio)
-    End Sub
-
-    <Fact>
-    Public Sub ObtieneValoresLeeDescuentoYRedondeaLaCantidad()
-        base.ObtieneValores("1.257*7501", 2)
-        Assert.Equal(1.26, base.prCantidad)
         base.ObtieneValores("15%7501", 2)
         Assert.Equal(15.0, base.prPorcentajeDescuento)
         Assert.Equal("7501", base.prCodigoRelacionado)

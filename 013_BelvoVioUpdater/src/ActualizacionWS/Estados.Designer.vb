@@ -78,13 +78,6 @@ Namespace ActualizacionWS
                 End Get
             End Property
 
-            Public Overloads Function AddEstadosDTRow(ByVal codigoPais As Integer, ByVal codigoEstado As Integer, ByVal nombreEstado As String) As EstadosDTRow
-                Dim rowEstadosDTRow As EstadosDTRow = CType(Me.NewRow, EstadosDTRow)
-                rowEstadosDTRow.ItemArray = New Object() {codigoPais, codigoEstado, nombreEstado}
-                Me.Rows.Add(rowEstadosDTRow)
-                Return rowEstadosDTRow
-            End Function
-
             Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
                 Return Me.Rows.GetEnumerator
             End Function
@@ -113,10 +106,6 @@ Namespace ActualizacionWS
                 Me.columnnombreEstado = New Global.System.Data.DataColumn("nombreEstado", GetType(String), Nothing, Global.System.Data.MappingType.Element)
                 MyBase.Columns.Add(Me.columnnombreEstado)
             End Sub
-
-            Public Function NewEstadosDTRow() As EstadosDTRow
-                Return CType(Me.NewRow, EstadosDTRow)
-            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
                 Return New EstadosDTRow(builder)

@@ -72,13 +72,6 @@ Namespace ActualizacionWS
                 End Get
             End Property
 
-            Public Overloads Function AddImagenesDTRow(ByVal nombreFoto As String) As ImagenesDTRow
-                Dim rowImagenesDTRow As ImagenesDTRow = CType(Me.NewRow, ImagenesDTRow)
-                rowImagenesDTRow.ItemArray = New Object() {nombreFoto}
-                Me.Rows.Add(rowImagenesDTRow)
-                Return rowImagenesDTRow
-            End Function
-
             Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
                 Return Me.Rows.GetEnumerator
             End Function
@@ -101,10 +94,6 @@ Namespace ActualizacionWS
                 Me.columnnombreFoto = New Global.System.Data.DataColumn("nombreFoto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
                 MyBase.Columns.Add(Me.columnnombreFoto)
             End Sub
-
-            Public Function NewImagenesDTRow() As ImagenesDTRow
-                Return CType(Me.NewRow, ImagenesDTRow)
-            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
                 Return New ImagenesDTRow(builder)
@@ -182,13 +171,6 @@ Namespace ActualizacionWS
                 End Get
             End Property
 
-            Public Overloads Function AddFotosPublicidadDTRow(ByVal nombreFoto As String, ByVal foto As Byte()) As FotosPublicidadDTRow
-                Dim rowFotosPublicidadDTRow As FotosPublicidadDTRow = CType(Me.NewRow, FotosPublicidadDTRow)
-                rowFotosPublicidadDTRow.ItemArray = New Object() {nombreFoto, foto}
-                Me.Rows.Add(rowFotosPublicidadDTRow)
-                Return rowFotosPublicidadDTRow
-            End Function
-
             Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
                 Return Me.Rows.GetEnumerator
             End Function
@@ -214,10 +196,6 @@ Namespace ActualizacionWS
                 Me.columnfoto = New Global.System.Data.DataColumn("foto", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
                 MyBase.Columns.Add(Me.columnfoto)
             End Sub
-
-            Public Function NewFotosPublicidadDTRow() As FotosPublicidadDTRow
-                Return CType(Me.NewRow, FotosPublicidadDTRow)
-            End Function
 
             Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
                 Return New FotosPublicidadDTRow(builder)
