@@ -212,7 +212,7 @@ Partial Public Class mdiFrmMenu
                     postcode = IIf(txtNMTCodigoPostal.Text = "0", Nothing, CInt(txtNMTCodigoPostal.Text))
 
                     lNMT = New NoMasTickets.POService
-                    lNMT.Url = "https://ws.nomastickets.com/v2/POService.svc"
+                    lNMT.Url = My.MySettings.Default.BelvoVio_NoMasTickets_TicketOnlineService
 
                     Dim lResultadoWsNMT As Object = New NoMasTickets.ResultType()
 
@@ -454,7 +454,7 @@ Partial Public Class mdiFrmMenu
 
 
                     lNMT = New NoMasTickets.POService
-                    lNMT.Url = "https://ws.nomastickets.com/v2/POService.svc"
+                    lNMT.Url = My.MySettings.Default.BelvoVio_NoMasTickets_TicketOnlineService
 
                     Dim lResultadoWsNMT As Object = New NoMasTickets.ResultType()
 
