@@ -429,7 +429,7 @@ Partial Public Class cajFrmCapturaVentas
             ' Only this program sends an order, and only when lAplicaBeneficios is True.
             Select Case lProgramaBeneficiosSeleccionado
 
-                Case ModuloCatalogos.ProgramasBeneficios.CirculoSalud
+                Case cajFrmCapturaVentasProgramasBeneficios.ProgramaBeneficios.circuloDeLaSalud
                     If lAplicaBeneficios = True Then
                         Dim lDTCirculoDeLaSalud As DataTable
                         lDTCirculoDeLaSalud = New DataTable

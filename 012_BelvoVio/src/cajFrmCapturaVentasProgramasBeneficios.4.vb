@@ -21,6 +21,14 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
         ''' </summary>
         circuloSinProductos = 5
     End Enum
+
+    ''' <summary>
+    ''' Opción con que fillDataComboProgramas trae los programas: 3 son los de lealtad, los mismos que
+    ''' ofrece la captura de ventas.
+    ''' </summary>
+    Public Enum UsoDelPrograma
+        lealtad = 3
+    End Enum
 #Region "Variables"
 
 #End Region
