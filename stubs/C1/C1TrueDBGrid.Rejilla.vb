@@ -91,10 +91,63 @@ Namespace C1.Win.C1TrueDBGrid
 
         Friend ReadOnly Property Administrador As CurrencyManager
             Get
-                If DataSource Is Nothing OrElse BindingContext Is Nothing Then Return Nothing
+                If DataSource Is Nothing OrElse BindingContext Is Nothing OrElse mMiembroPendiente IsNot Nothing Then Return Nothing
                 Return TryCast(BindingContext(DataSource, DataMember), CurrencyManager)
             End Get
         End Property
+
+        ' Mono no enlaza una ruta de relaciones (Tabla.FK_...) mientras la tabla padre está vacía
+        ' (lanza IndexOutOfRangeException); el enlace se completa cuando la tabla padre tiene renglones.
+        ' La rejilla guarda el miembro pedido: al quitar la fuente, DataGridView lo borra.
+        Private mMiembro As String = "", mMiembroPendiente As String
+
+        Public Shadows Property DataSource As Object
+            Get
+                Return MyBase.DataSource
+            End Get
+            Set(ByVal value As Object)
+                Enlazar(value, mMiembro)
+            End Set
+        End Property
+
+        Public Shadows Property DataMember As String
+            Get
+                Return mMiembro
+            End Get
+            Set(ByVal value As String)
+                Enlazar(MyBase.DataSource, If(value, ""))
+            End Set
+        End Property
+
+        Private Sub Enlazar(ByVal fuente As Object, ByVal miembro As String)
+            mMiembro = miembro
+            mMiembroPendiente = Nothing
+            Dim ds As DataSet = TryCast(fuente, DataSet)
+            Try
+                If ds IsNot Nothing AndAlso miembro.Contains(".") Then
+                    Dim padre As DataTable = ds.Tables(miembro.Split("."c)(0))
+                    If padre IsNot Nothing AndAlso padre.Rows.Count = 0 Then
+                        ' Sin renglón padre: se enlaza solo la fuente y la ruta espera a los datos
+                        MyBase.DataSource = fuente
+                        MyBase.DataMember = ""
+                        mMiembroPendiente = miembro
+                        AddHandler padre.DefaultView.ListChanged, AddressOf EnlazarPendiente
+                        Return
+                    End If
+                End If
+                ' Mono borra el miembro al cambiar la fuente: primero la fuente, luego el miembro
+                MyBase.DataSource = fuente
+                If fuente IsNot Nothing Then MyBase.DataMember = miembro
+            Catch ex As IndexOutOfRangeException
+                mMiembroPendiente = miembro
+            End Try
+        End Sub
+
+        Private Sub EnlazarPendiente(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+            If CType(sender, DataView).Count = 0 Then Return
+            RemoveHandler CType(sender, DataView).ListChanged, AddressOf EnlazarPendiente
+            If mMiembroPendiente IsNot Nothing Then Enlazar(MyBase.DataSource, mMiembro)
+        End Sub
 
         ' Valor de la celda: el texto en edición si es la celda actual, si no el de la fuente de datos
         Friend Function Valor(ByVal fila As Integer, ByVal col As C1DataColumn) As Object
