@@ -283,6 +283,11 @@ Public Class UsuarioLogueado
         End Try
     End Function
 
+    'Tipo de acceso por ID que piden los tickets: el usuario sin contraseña (aplicación 1)
+    Public Enum constTipoLoguearID
+        UsuarioSinPass = 1
+    End Enum
+
     ''' <summary>
     ''' The result is returned as a string: CStr gives "True" or "False", so callers must compare
     ''' text, not a Boolean.

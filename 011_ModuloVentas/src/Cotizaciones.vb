@@ -389,7 +389,7 @@ Public Class Cotizaciones
 
             ' Needs at least one header row. If TraeDatosCotizaciones loaded nothing, reading row
             ' 0 here throws and no ticket is printed.
-            If (usuarioCajero.LoguearByID(DSCotizacionesTicket.venCotizaconesCab(0).codigousUarioCajero, 1) = "True") Then
+            If (usuarioCajero.LoguearByID(DSCotizacionesTicket.venCotizaconesCab(0).codigousUarioCajero, UsuarioLogueado.constTipoLoguearID.UsuarioSinPass) = "True") Then
                 nombreUsuario = usuarioCajero.NombUsuario
             End If
 
