@@ -18,6 +18,14 @@ Public Class Comprobante
     ''' </summary>
     Dim cValido As Boolean = True
 
+    ''' <summary>
+    ''' Proveedor de timbrado (prProveedorTimbrado de la configuración general): 0 Diverza, 1 PAX.
+    ''' </summary>
+    Public Enum tipoProveedorPac
+        diverza = 0
+        pax = 1
+    End Enum
+
     Public Sub New()
         ' Deserialization calls this constructor first, so attributes missing from a loaded file
         ' keep these defaults: version "2.0" and the current time.

@@ -42,7 +42,7 @@ Partial Public Class Clientes
     ''' </summary>
     Public Enum campo
         codigoCliente = 0 : idCliente = 0 : CodCliente = 0 : codigo = 0
-        nombreCliente = 1 : nombre = 1 : NombreCompleto = 1 : cliente = 1 : nombreRazonSocial = 1 : concatenar = 1
+        nombreCliente = 1 : nombre = 1 : NombreCompleto = 1 : cliente = 1 : nombreRazonSocial = 1 : concatenar = 1 : descripcion = 1
         aliasCliente = 2
         RFC = 3
         fechaAlta = 4
@@ -73,7 +73,7 @@ Partial Public Class Clientes
         descuentoGeneral = 4
         emitirContraVales = 5
         limitarCredito = 6
-        suspendido = 7 : clienteBloqueado = 7 : Estado = 7
+        suspendido = 7 : clienteBloqueado = 7 : Estado = 7 : Inhabilitado = 7
         porcentajeCopago = 8
         importeCopago = 9
         saldo = 10 : montoACredito = 10 : MontoDevuelto = 10

@@ -1304,6 +1304,19 @@ Public Class Productos
         seguimiento
         codigoMensaje
         caducidad
+        ' Otros nombres con que las pantallas de caja piden las mismas columnas
+        codigo = codigoProducto : codigoInterno = codigoProducto : prIdProducto = codigoProducto
+        descripcion = descripcionProducto
+        tieneIva = gravaIVA : Grava_IVA = gravaIVA : precio = gravaIVA
+        CostoSinIVA = tipoProducto : resurtible = tipoProducto : agrupadoPor = tipoProducto : prTipoUM = tipoProducto
+        precioFinal = precioFinalVenta : precio1 = precioFinalVenta : precioVentaIVA = precioFinalVenta
+        precioNormal = precioPublicoVenta : precio2 = precioPublicoVenta
+        precioVentaConIVA = precioFarmaciaCompra
+        precioEspecial = precioEspecialVenta
+        costo = ultimoCosto : costoUnitario = ultimoCosto : costoActual = ultimoCosto
+        codigoBarras = codigoMensaje
+        controlarInventario = seguimiento
+        pedirLoteCaducidad = caducidad : manejaLoteCaducidad = caducidad
     End Enum
     ''' <summary>
     ''' Reads or writes one column of the first product row only. With no rows loaded, both get and

@@ -35,6 +35,13 @@ Public Class Inventarios
         ExistenciaFinal = 5
     End Enum
 
+    ''' <summary>
+    ''' Opción de traerExistencias: el almacén de la sucursal (la opción de catálogo).
+    ''' </summary>
+    Public Enum tipoAlmacen
+        Almacen = Consulta.Catalogo
+    End Enum
+
     Public Enum TraeDatosInventario
         MovimientosUnProducto = 1 : Todo = 1 : UnElemento = 1
         ExistenciaUnProducto = 2 : PorCodigoProducto = 2 : EnExistencia = 2 : ExistenciaAfectada = 2

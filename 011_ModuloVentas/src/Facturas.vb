@@ -31,6 +31,10 @@ Public Class Facturas
         estatus
         fechaCancelacion
         observaciones
+        ' Otros nombres con que las pantallas piden las mismas columnas; la retención no tiene columna propia
+        numeroFactura = folioFactura : fechaHora = fechaFactura : tipoComprobante = tipoFactura : prcCaptura = RFC
+        descuento = importeDescuento : importeImpuesto = importeIVA : importeRetencion = importeRedondeo
+        estado = estatus : observacion = observaciones
     End Enum
     Enum facturasDet
         folioFactura
@@ -57,6 +61,11 @@ Public Class Facturas
         fechaCancelacion
         codigousuarioCancelacion
         observaciones
+        numeroFactura = folioFactura : folioFacturacion = folioFactura : prcFolio = folioFactura
+        fechaHora = fechaFactura : fechaCertificacion = fechaFactura : usuario = codigoUsuario
+        tipoComprobante = estatus : tipoTrans = estatus : prcStatus = estatus : Estado = estatus
+        ' El XML del comprobante
+        codigoBidimencional = factura : comprobanteXML = factura : prcComprobante = factura : XMLSat = factura : facturaElectronica = factura
     End Enum
     Enum clientesContado
         RFC
@@ -67,6 +76,15 @@ Public Class Facturas
         ciudad
         estado
         municipioDelegacion
+        nombre = nombreCliente : razonSocial = nombreCliente
+        municipio = municipioDelegacion : delegacionMunicipio = municipioDelegacion
+    End Enum
+
+    ''' <summary>
+    ''' Cliente con que se factura lo vendido en la caja: el cliente general (código 1)
+    ''' </summary>
+    Public Enum tipoCliente
+        caja = 1
     End Enum
 
 #End Region

@@ -1820,23 +1820,44 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         Datalogic = 3
         Digital3V = 4
         ServyTAE = 5
+        V3Digital = Digital3V
     End Enum
     Public Enum ProveedorPagoServicios
         Pagatodo = 1
         LDI = 2
         PrepagoIntegral = 3
         Datalogic = 4
+        TelmexDatalogic = Datalogic
+        Diestel = 5
     End Enum
     'Servicios Electronicos
     Public Enum TipoServicio
         TAE = 1
         PagoServicio = 2
+        TiempoAire = TAE : Servicicos = PagoServicio
     End Enum
 
     Public Enum OperacionDatalogic
         Recarga = 1
         PagoServicio = 2
         Reversa = 3
+        ' La consulta de un servicio no es recarga, pago ni reverso
+        Consulta = 0 : VentaTAE = Recarga : Pago = PagoServicio
+    End Enum
+
+    ''' <summary>
+    ''' Proveedor y opción de dbo.upCConciliacion para las conciliaciones de servicios electrónicos
+    ''' (los proveedores con los valores de ProveeedorTAE: IVAN es 3V Digital, TELCO es ServyTAE).
+    ''' </summary>
+    Public Enum eProveedoresServiciosElectronicos
+        Datalogic = ProveeedorTAE.Datalogic
+        IVAN = ProveeedorTAE.Digital3V
+        TELCO = ProveeedorTAE.ServyTAE
+    End Enum
+    Public Enum eTipoConciliacionServiciosElectronicos
+        Datalogic = 1
+        IVAN = 2
+        TELCO = 3
     End Enum
 
     Public Enum pOperacionDatalogic
@@ -2512,12 +2533,14 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         TiempoAire = 1
         ServicioNips = 2
         PagoEmpresas = 3
+        ComprarAire = TiempoAire : TiempoAireElectronico = TiempoAire
     End Enum
 
     Public Enum UTipoTransaccionPagaTodo
         PT_TipoMensaje_Registro = 1
         PT_TipoMensaje_ReversoRegistroTx = 2
         PT_TipoMensaje_Devolucion = 6
+        Venta = PT_TipoMensaje_Registro : VentaServicio = PT_TipoMensaje_Registro
     End Enum
 
     Public Enum WsTipoDato
@@ -2527,6 +2550,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         NM = 2
         NE = 1
         ND = 5
+        Numerico = NM : Texto = AN
     End Enum
 
     ''' <summary>
@@ -2623,6 +2647,9 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         [Maxcom] = 1850
         [Te_Creemos] = 2500
         [Telnor] = 2700
+        ' Los que pide el pago de servicios; cada uno vale el tipo de servicio que envía
+        IAVE = 3 : TELEFONICAACATEL = 100 : TELEFONICAMOVISTAR = 150 : TELEFONICAUNEFON = 250 : TELEFONICATELCEL = 500
+        TELEFONICAIUSACELL = 650 : TELEFONICATIMIFONICA = 800 : TELEFONICAVIRGIN = 1700 : TELEFONICAMETROPCS = 2700
     End Enum
 
 
@@ -2654,6 +2681,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         Iusacell = 0
         Unefon = 1
         Nextel = 3
+        LDI_SVA_TRX = 0
     End Enum
 
     ''' <summary>
@@ -2675,6 +2703,13 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         Pago_Servicios = 241
         Nextel_Recarga = 461
         Venta_Tarjeta_Banorte = 411
+        ' Otros nombres que usan las pantallas de caja
+        LDI_SVA_TRX = Venta_Tarjeta_Banorte
+        ServicioElectronicos = Pago_Servicios : VentasTelefonicas = 611 : TELMEX = 611
+        TiempoAiren_Tae_TelcelExpress = Telcel_Recarga : TiempoAiren_Tae_Movistar = Movistar_Recarga
+        TiempoAiren_Tae_Iusacell = Iusacell_Unefon_Recarga : TiempoAiren_Tae_Nextel = Nextel_Recarga
+        ' Ninguna venta la asigna: no coincide con otra transacción
+        TiempoAiren_Tae_NextelDirecto = -1
     End Enum
     ''' <summary>
     ''' Tipos de sub-transacción en Recargas
@@ -2743,6 +2778,13 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         AfiliacionFieldId = 172
         ServidorInternoLDI = 175
         PrintVoucherEnPinPad = 179
+        ' Campos de la respuesta con los nombres que leen las pantallas de caja
+        PROD_User5 = SeliaResponseCodeFieldId : ReferenciaServicio = SeliaResponseCodeFieldId : ModuloVentas_Ventas_LDI_CampoMsgRespuesta = SeliaResponseCodeFieldId
+        RespMsg = SeliaResponseDataFieldId : ModuloVentas_Ventas_LDI_XT_MsgLegendForClient = SeliaResponseDataFieldId
+        MensajeError = SeliaErrorDescriptionFieldId : ModuloVentas_Ventas_LDI_CampoMsgError = SeliaErrorDescriptionFieldId
+        AuthCode = SeliaAuthorizationCodeId : IDTransaccionLDI = SeliaAuthorizationCodeId : ModuloVentas_Ventas_LDI_CampoAuth = SeliaAuthorizationCodeId
+        ModuloVentas_Ventas_LDI_CampoTxnref = SeliaAuthorizationReferenceId
+        STAN = OperationNumberFieldId : NumeroCuenta = DataValueFieldId : ReceiptData = SolicitarTicketVoucher
     End Enum
 #End Region
 

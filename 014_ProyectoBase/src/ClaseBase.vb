@@ -742,7 +742,7 @@ Public Class ClaseBase
     ''' Command parameters are cleared and reused. With no rows it falls back to the local
     ''' clock. A TipoFecha other than the two enum values returns the default Date.
     ''' </summary>
-    Public Function FechaActual(ByVal cn As Conexion, ByVal TipoFecha As uTipoFecha) As Date
+    Public Function FechaActual(ByVal cn As Conexion, Optional ByVal TipoFecha As uTipoFecha = uTipoFecha.vFechaHora) As Date
         Try
             Dim prDtDatos As DataTable
             Dim prCn As Conexion
