@@ -233,7 +233,7 @@ Partial Public Class cajFrmCapturaVentas
                     Exit Sub
                 End If
 
-                urlReceta = "http://203.0.113.16:8080/RecetasServlet/GetRecetasServlet?usuario=" & Me.lClsConfiguracionGeneral.prUsuarioRecetaSALUTIS & "&password=" & Me.lClsConfiguracionGeneral.prContraseñaRecetaSALUTIS & "&recetaId="
+                urlReceta = My.MySettings.Default.BelvoVio_RecetasSALUTIS & "?usuario=" & Me.lClsConfiguracionGeneral.prUsuarioRecetaSALUTIS & "&password=" & Me.lClsConfiguracionGeneral.prContraseñaRecetaSALUTIS & "&recetaId="
                 urlReceta &= Me.txtFolioReceta.Text
 
             Else

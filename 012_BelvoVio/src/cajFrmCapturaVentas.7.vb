@@ -390,7 +390,7 @@ Partial Public Class cajFrmCapturaVentas
                     ' A fresh table is built for each line, so one line's laboratory never carries
                     ' over to the next. A product with no match gets an empty laboratory.
                     ldtLabs = New ModuloCatalogos.LaboratoriosDS.LaboratoriosGridDTDataTable
-                    lclsLaboratorios.fillData(dr2.codigoProducto, ldtLabs, Laboratorios.tipoConsulta.Busqueda_Codigo_Provedor_Tabla_Productos)
+                    lclsLaboratorios.fillData(dr2.codigoProducto, ldtLabs, ModuloCatalogos.Laboratorios.tipoConsulta.Busqueda_Codigo_Provedor_Tabla_Productos)
                     If ldtLabs.Rows.Count > 0 Then
                         lLaboratorioVenta = ldtLabs.Rows(0).Item(1).ToString
                     Else
@@ -744,7 +744,7 @@ Partial Public Class cajFrmCapturaVentas
                     lNMT = New NoMasTickets.POService
                     ' The endpoint is fixed in code. Configuration supplies only the credentials
                     ' and store data.
-                    lNMT.Url = "https://ws.nomastickets.com/v2/POService.svc"
+                    lNMT.Url = My.MySettings.Default.BelvoVio_NoMasTickets_TicketOnlineService
 
                     Dim lResultadoNMT As Object = New NoMasTickets.ResultType
 

@@ -703,7 +703,7 @@ Public Class cnfFrmBase
                     ' 165 when there are none.
                     Case 87
                         Dim lClsVentas As New Ventas(lcnConexion)
-                        Dim lc1FrmCapturaVentas As Object = Nothing
+                        Dim lc1FrmCapturaVentas As cajFrmCapturaVentas = Nothing
                         lCreaInstancia.Instanciar(lc1FrmCapturaVentas, "cajFrmCapturaVentas", New Object() {lcnConexion}, MdiParent)
                         Dim dtVentasPendientes As New ventasDS.ventasPendientesCabDataTable
                         lClsVentas.FillDataVentasPendientesCab(0, lClsConfiguracionGeneral.prCodigoSucursal, dtVentasPendientes, 1)

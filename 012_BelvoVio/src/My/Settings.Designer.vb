@@ -40,5 +40,14 @@ Namespace My
                 Return CType(Me("BelvoVioUpdater_ActualizacionWS_wsActualizacion"), String)
             End Get
         End Property
+
+        'Consulta de recetas de SALUTIS (cajFrmCapturaVentas)
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8080/RecetasServlet/GetRecetasServlet")> _
+        Public ReadOnly Property BelvoVio_RecetasSALUTIS() As String
+            Get
+                Return CType(Me("BelvoVio_RecetasSALUTIS"), String)
+            End Get
+        End Property
     End Class
 End Namespace
