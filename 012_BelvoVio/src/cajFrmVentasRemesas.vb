@@ -122,7 +122,7 @@ Public Class cajFrmVentasRemesas
         End If
 #End Region
 
-        lClsServiciosElectronicos.FillDataListadoTelefonicas(0, 0, proveedor, ServiciosDS.telefonicasDT)
+        lClsServiciosElectronicos.FillDataListadoTelefonicas(0, 0, proveedor, ServiciosDS.telefonicasDT, 1)
         lblImporteTotalVenta.Text = "$ 0.00"
         lblCambio.Text = "$ 0.00"
         txtImportePago.Value = ""
@@ -555,7 +555,7 @@ Public Class cajFrmVentasRemesas
             lblEncabezadoForma.Text = "Remesas - PONI Pin"
             pnlSeleccionMonto.Visible = True
             pnlEmpresasRemesas.Visible = False
-            lClsServiciosElectronicos.FillDataDetalleRemesas(0, 0, proveedor, ServiciosDS.remesasDT)
+            lClsServiciosElectronicos.FillDataDetalleRemesas(0, 0, proveedor, ServiciosDS.remesasDT, 2)
 
 
             ConfiguracComboMontoRemesas()
@@ -1003,9 +1003,9 @@ Public Class cajFrmVentasRemesas
                         lDSConfigTicket.TotalesDT.Clear()
 
 
-                        lClsConfigTicket.TraeDatosEncabezado(ModuloCatalogos.ClaseBase.uTipoConsulta.utcFiltro, "C", "E", lDSConfigTicket.EncabezadoDT)
-                        lClsConfigTicket.TraeDatosDetalle(ModuloCatalogos.ClaseBase.uTipoConsulta.utcFiltro, "C", "D", lDSConfigTicket.DetalleDT)
-                        lClsConfigTicket.TraeDatosTotales(ModuloCatalogos.ClaseBase.uTipoConsulta.utcFiltro, "C", "T", lDSConfigTicket.TotalesDT)
+                        lClsConfigTicket.TraeDatosEncabezado(ProyectoBase.ClaseBase.uTipoConsulta.utcFiltro, "C", "E", lDSConfigTicket.EncabezadoDT)
+                        lClsConfigTicket.TraeDatosDetalle(ProyectoBase.ClaseBase.uTipoConsulta.utcFiltro, "C", "D", lDSConfigTicket.DetalleDT)
+                        lClsConfigTicket.TraeDatosTotales(ProyectoBase.ClaseBase.uTipoConsulta.utcFiltro, "C", "T", lDSConfigTicket.TotalesDT)
 
                         If lClsConfigTicket.HayDatos(lDSConfigTicket.EncabezadoDT, lDSConfigTicket.DetalleDT, lDSConfigTicket.TotalesDT) = False Then
                             mostrarMensaje(43) 'Mensaje 43: Aun no se configura el formato del ticket
