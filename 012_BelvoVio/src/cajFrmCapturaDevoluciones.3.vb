@@ -472,7 +472,7 @@ Partial Public Class cajFrmCapturaDevoluciones
                     lImprimirTicket = chkNMTImprimirTicket.Checked
 
                     lNMT = New POService
-                    lNMT.Url = "https://ws.nomastickets.com/v2/POService.svc"
+                    lNMT.Url = My.MySettings.Default.BelvoVio_NoMasTickets_TicketOnlineService
 
                     Dim lResultadoNMT As Object = New NoMasTickets.ResultType
                     Dim lConteoDets As Integer = 0
