@@ -704,7 +704,7 @@ Public Class cnfFrmBase
                     Case 87
                         Dim lClsVentas As New Ventas(lcnConexion)
                         Dim lc1FrmCapturaVentas As cajFrmCapturaVentas = Nothing
-                        lCreaInstancia.Instanciar(lc1FrmCapturaVentas, "cajFrmCapturaVentas", New Object() {lcnConexion}, MdiParent)
+                        lCreaInstancia.Instanciar(lc1FrmCapturaVentas, "cajFrmCapturaVentas", New Object() {lcnConexion, lClsConfiguracionGeneral}, MdiParent)
                         Dim dtVentasPendientes As New ventasDS.ventasPendientesCabDataTable
                         lClsVentas.FillDataVentasPendientesCab(0, lClsConfiguracionGeneral.prCodigoSucursal, dtVentasPendientes, 1)
                         ' A lookup grid left open on the capture form is closed, and its entry
