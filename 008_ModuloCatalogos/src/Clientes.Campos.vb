@@ -53,13 +53,13 @@ Partial Public Class Clientes
         codigoPostal = 9 : codigoPostalCliente = 9
         ciudad = 10 : ciudadCliente = 10
         municipioDelegacion = 11 : municipio = 11
-        estado = 12 : estadoCliente = 12
+        estado = 12 : estadoCliente = 12 : estadoLugar = 12
         telefono = 13
         observaciones = 14
         mensaje = 15
-        tipoPrecio = 16 : precio = 16 : preciosAVender = 16 : listaPrecios = 16 : Mop_ID = 16
+        tipoPrecio = 16 : precio = 16 : preciosAVender = 16 : listaPrecios = 16 : Mop_ID = 16 : estadoPrecio = 16
         correoElectronico = 17
-        codigoFormaPagoFacturaCredito = 18 : codigoFormaPago = 18 : metodoPagoFactura = 18 : codigoTarjeta = 18
+        codigoFormaPagoFacturaCredito = 18 : codigoFormaPago = 18 : metodoPagoFactura = 18 : codigoTarjeta = 18 : codigoMetodoPagoFactura = 18
     End Enum
 
     ''' <summary>
