@@ -1317,6 +1317,16 @@ Public Class Productos
         codigoBarras = codigoMensaje
         controlarInventario = seguimiento
         pedirLoteCaducidad = caducidad : manejaLoteCaducidad = caducidad
+        ' Y con que los piden las pantallas de catálogos, compras e inventarios
+        estado = estatus : codNumerico = codigoProducto : codRelacionado = codigoProducto
+        producto = descripcionProducto : nombre = descripcionProducto : nombreProducto = descripcionProducto
+        tasaIVA = gravaIVA : generaIVA = gravaIVA : gravado = gravaIVA
+        compuesto = tipoProducto : tipoVenta = tipoProducto : unidadMedida = tipoProducto
+        descuento1 = sinDescuento : unidadesCaja = paquete
+        precioUno = precioFinalVenta : precioNController = precioPublicoVenta : precioMaximoPublico = precioPublicoVenta
+        precioCompraEspecial = precioEspecialVenta : costoPromedio = ultimoCosto : precioCosto = ultimoCosto
+        ubicacionInventario = codigoUbicacion : codigoDescripcionDepto = codigoDepartamento : lleva_Seguimiento = seguimiento
+        loteCaducidad = caducidad : manejaCaducidad = caducidad : controlarLoteCaducidad = caducidad : unLote = caducidad : lleva_Caducidad = caducidad
     End Enum
     ''' <summary>
     ''' Reads or writes one column of the first product row only. With no rows loaded, both get and
