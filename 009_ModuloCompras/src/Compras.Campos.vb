@@ -47,6 +47,8 @@ Partial Public Class Compras
         nombreProveedor = 15 : codigoProveedorAdicional = 15
         descripcionLaboratorio = 16 : ubicacionUno = 16
         RFCProveedor = 17 : ubicacionDosCodigoSuperior = 17
+        'La devolución de compra lo lleva como su estatus
+        usuarioCreacion = 12
     End Enum
 #End Region
 

@@ -25,6 +25,8 @@ Public Class Inventarios
         EntradaPorDevolucionVenta = 12 : CJ_Dev_Ventas = 12
         EntradaPorCompra = 16 : Compra = 16
         SalidaPorDevolucionCompra = 18 : DevolucionCompra = 18
+        'Existencia inicial al dar de alta un producto
+        AltasAlInventario = 1
     End Enum
 
     Public Enum Consulta
@@ -51,6 +53,15 @@ Public Class Inventarios
     Public Enum RespuestaTraerDatos
         TodoOK
         NoHayInformacion
+        ConDatos = TodoOK
+        SinDatos = NoHayInformacion
+    End Enum
+
+    ''' <summary>
+    ''' Códigos de los mensajes de cnfFrmMensajes que muestran las pantallas de inventario.
+    ''' </summary>
+    Public Enum MensajesError
+        NoExistenDiferencias = 155
     End Enum
 
     ''' <summary>

@@ -607,4 +607,11 @@ Public Class InventariosLote
         salida = 2 : Salidas = 2 : Venta = 2 : DevolucionCompra = 2
     End Enum
 
+    ''' <summary>
+    ''' Códigos de los mensajes de cnfFrmMensajes que muestran las pantallas de lotes.
+    ''' </summary>
+    Public Enum MensajeError
+        existeEstelote = 244
+    End Enum
+
 End Class
