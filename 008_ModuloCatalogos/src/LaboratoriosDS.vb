@@ -94,6 +94,12 @@ Partial Public Class LaboratoriosDS
 
     Public Class LaboratoriosGridDTDataTable
         Inherits LaboratoriosTablaBase
+        Implements IEnumerable
+
+        ' Para recorrer la tabla con For Each renglón por renglón
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator()
+        End Function
 
         Public Sub New()
             MyBase.New("LaboratoriosGridDT")

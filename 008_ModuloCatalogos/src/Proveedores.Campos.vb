@@ -44,7 +44,7 @@ Partial Public Class Proveedores
     ''' </summary>
     Public Enum campo
         codigoProveedor = 0 : codigoSuperior = 0
-        nombreProveedor = 1 : nombre = 1 : descripcion = 1 : razonSocial = 1 : nombreComercial = 1
+        nombreProveedor = 1 : nombre = 1 : descripcion = 1 : razonSocial = 1 : nombreComercial = 1 : nombreComercialProveedor = 1
         aliasProveedor = 2
         RFC = 3 : rfcProveedor = 3
         fechaAlta = 4

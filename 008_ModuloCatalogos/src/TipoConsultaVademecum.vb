@@ -4,6 +4,7 @@
 Public Enum TipoConsultaVademecum
     Marca = 1
     PrincipoActivo = 2
+    principioActivo = 2
     Indicaciones = 3
     ContraIndicaciones = 4
     ContraIndicacionesPorMarca = 5
