@@ -296,9 +296,9 @@ Partial Public Class comFrmCompras
                                     End If
                                     With lclsProductos
                                         lDescripcion = .prUnRegistro(Productos.campo.nombreProducto)
-                                        lPrecioCompraVenta = .prUnRegistro(Productos.campo.precio) * lUnidadEmpaque
+                                        lPrecioCompraVenta = .prUnRegistro(Productos.campo.precioFarmaciaCompra) * lUnidadEmpaque
                                         lPrecioFarmacia = .prUnRegistro(Productos.campo.tieneIVA)
-                                        lPrecioVenta = .prUnRegistro(Productos.campo.precio) * lUnidadEmpaque
+                                        lPrecioVenta = .prUnRegistro(Productos.campo.precioFarmaciaCompra) * lUnidadEmpaque
                                         lDescuento1 = .prUnRegistro(Productos.campo.descuento1) * lUnidadEmpaque
                                         lPrecioCompraEspecial = .prUnRegistro(Productos.campo.precioCompraEspecial) * lUnidadEmpaque
                                         cantPiezasCaja = lclsProductos.prUnRegistro(Productos.campo.unidadesCaja) * lUnidadEmpaque
@@ -391,9 +391,9 @@ Partial Public Class comFrmCompras
                             With lclsProductos
                                 lcodigoBonificacion = .prUnRegistro(Productos.campo.codigoProducto)
                                 lDescripcion = .prUnRegistro(Productos.campo.nombreProducto)
-                                lPrecioVenta = .prUnRegistro(Productos.campo.precio) * lUnidadEmpaque
+                                lPrecioVenta = .prUnRegistro(Productos.campo.precioFarmaciaCompra) * lUnidadEmpaque
                                 lPrecioFarmacia = .prUnRegistro(Productos.campo.tieneIVA)
-                                lPrecioCompraVenta = .prUnRegistro(Productos.campo.precio) * lUnidadEmpaque
+                                lPrecioCompraVenta = .prUnRegistro(Productos.campo.precioFarmaciaCompra) * lUnidadEmpaque
                                 lDescuento1 = .prUnRegistro(Productos.campo.descuento1) * lUnidadEmpaque
                                 lPrecioCompraEspecial = .prUnRegistro(Productos.campo.precioCompraEspecial) * lUnidadEmpaque
                                 cantPiezasCaja = lclsProductos.prUnRegistro(Productos.campo.unidadesCaja) * lUnidadEmpaque
@@ -462,9 +462,9 @@ Partial Public Class comFrmCompras
                             lCodigoProducto = .prUnRegistro(Productos.campo.codigoProducto)
                             lDescripcion = .prUnRegistro(Productos.campo.nombreProducto)
                             lPrecioVenta = .prUnRegistro(Productos.campo.descuento1) * lUnidadEmpaque
-                            lPrecioUnitario = .prUnRegistro(Productos.campo.precio) * lUnidadEmpaque
+                            lPrecioUnitario = .prUnRegistro(Productos.campo.precioFarmaciaCompra) * lUnidadEmpaque
                             lPrecioFarmacia = .prUnRegistro(Productos.campo.tieneIVA)
-                            lPrecioCompraVenta = .prUnRegistro(Productos.campo.precio) * lUnidadEmpaque
+                            lPrecioCompraVenta = .prUnRegistro(Productos.campo.precioFarmaciaCompra) * lUnidadEmpaque
                             lDescuento1 = .prUnRegistro(Productos.campo.descuento1) * lUnidadEmpaque
                             lPrecioCompraEspecial = .prUnRegistro(Productos.campo.precioCompraEspecial) * lUnidadEmpaque
                             lCantPiezasCajas = lclsProductos.prUnRegistro(Productos.campo.unidadesCaja) * lUnidadEmpaque
