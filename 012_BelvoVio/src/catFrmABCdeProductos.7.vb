@@ -550,14 +550,14 @@ Partial Public Class catFrmABCdeProductos
         Try
 
             If chkPreciosTodos.Checked Then
-                For Each lrow As ProductosDS.CambioPreciosGridDTRow In ProductosDS1.CambioPreciosGridDT
+                For Each lrow As ModuloCatalogos.ProductosDS.CambioPreciosGridDTRow In ProductosDS1.CambioPreciosGridDT
                     lrow.seleccionado = True
                 Next
                 grdCambioPrecios.Update()
                 grdCambioPrecios.UpdateData()
                 ProductosDS1.CambioPreciosGridDT.AcceptChanges()
             Else
-                For Each lrow As ProductosDS.CambioPreciosGridDTRow In ProductosDS1.CambioPreciosGridDT
+                For Each lrow As ModuloCatalogos.ProductosDS.CambioPreciosGridDTRow In ProductosDS1.CambioPreciosGridDT
                     lrow.seleccionado = False
                 Next
                 grdCambioPrecios.Update()
