@@ -889,16 +889,17 @@ Public Class Productos
 
     End Sub
     ''' <summary>
-    ''' Loads barcodes by related code with an option chosen by the caller.
+    ''' Loads barcodes by related code with an option chosen by the caller; True when rows came back.
     ''' </summary>
-    Public Sub FillDataProductosCodigos(ByVal codigoRelacionado As String, ByRef DTProductosCodigos As ProductosDS.ProductosCodigosDTDataTable, ByVal opcion As Integer)
+    Public Function FillDataProductosCodigos(ByVal codigoRelacionado As String, ByRef DTProductosCodigos As ProductosDS.ProductosCodigosDTDataTable, ByVal opcion As Integer) As Boolean
         Try
             Dim renglon As Short = 0
             TraeDatosProductosCodigos(codigoRelacionado, DTProductosCodigos, renglon, opcion)
+            Return DTProductosCodigos.Rows.Count > 0
         Catch ex As Exception
             Throw New Exception("Error al tratar de cargar los datos de productos codigos", ex)
         End Try
-    End Sub
+    End Function
 
 
     Public Function HayDatosProductosCodigos() As Boolean
