@@ -158,31 +158,24 @@ Partial Public Class catFrmABCdeProductos
     ''' El descuento sobre el precio máximo al público da el precio uno y su margen (lo inverso de txtPrecioUno_Validating).
     ''' </summary>
     Private Sub txtDescuento1_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtDescuento1.Validating
-        Dim dPrecio As Double
-        Try
-            If txtPrecioMaximoPublico.Value > 0 Then
-                txtPrecioUno.Value = txtPrecioMaximoPublico.Value * (1 - (txtDescuento1.Value / 100))
-                dPrecio = txtPrecioUno.Value / (1 + (IIf(chkGravaIVA.Checked, lClsConfiguracionGeneral.prTasaIVASucursal, 0) / 100))
-                lAbortaChange = True
-                txtMargenPrecioUno.Value = lclsProductos.Margen(txtCosto.Value, dPrecio)
-                lAbortaChange = False
-            End If
-        Catch ex As Exception
-            mostrarMensaje(ex)
-        End Try
+        precioDesdeDescuento(txtDescuento1, txtPrecioUno, txtMargenPrecioUno)
     End Sub
 
     ''' <summary>
     ''' Igual que txtDescuento1_Validating, para el precio dos.
     ''' </summary>
     Private Sub txtDescuento2_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtDescuento2.Validating
+        precioDesdeDescuento(txtDescuento2, txtPrecioDos, txtMargenPrecioDos)
+    End Sub
+
+    Private Sub precioDesdeDescuento(ByVal txtDescuento As C1.Win.C1Input.C1TextBox, ByVal txtPrecio As C1.Win.C1Input.C1TextBox, ByVal txtMargen As Infragistics.Win.UltraWinEditors.UltraNumericEditor)
         Dim dPrecio As Double
         Try
             If txtPrecioMaximoPublico.Value > 0 Then
-                txtPrecioDos.Value = txtPrecioMaximoPublico.Value * (1 - (txtDescuento2.Value / 100))
-                dPrecio = txtPrecioDos.Value / (1 + (IIf(chkGravaIVA.Checked, lClsConfiguracionGeneral.prTasaIVASucursal, 0) / 100))
+                txtPrecio.Value = txtPrecioMaximoPublico.Value * (1 - (txtDescuento.Value / 100))
+                dPrecio = txtPrecio.Value / (1 + (IIf(chkGravaIVA.Checked, lClsConfiguracionGeneral.prTasaIVASucursal, 0) / 100))
                 lAbortaChange = True
-                txtMargenPrecioDos.Value = lclsProductos.Margen(txtCosto.Value, dPrecio)
+                txtMargen.Value = lclsProductos.Margen(txtCosto.Value, dPrecio)
                 lAbortaChange = False
             End If
         Catch ex As Exception
