@@ -23,7 +23,7 @@ Public Class Devoluciones
 
 #Region "Grabar"
     ''' <summary>
-    ''' Graba la cabecera de la devolucion y descuenta su importe del saldo del proveedor
+    ''' Graba la cabecera de la devolucion
     ''' </summary>
     ''' <returns>Devuelve el folio grabado, o "" en caso de que algo salio mal</returns>
     Public Function GrabaDevolucionCab(ByVal folioDevolucion As String, ByVal codigoSucursal As Integer, ByVal codigoProveedor As Integer, ByVal fechaDevolucion As Date, ByVal folioCompra As String, ByVal documento As String, ByVal subTotal As Double, ByVal importeOferta As Double, ByVal importeFinanciero As Double, ByVal importeIVA As Double, ByVal estatus As String, ByVal folioNota As String, ByVal importeBonificacion As Double) As String
@@ -34,9 +34,6 @@ Public Class Devoluciones
                          "estatus", estatus, "folioNota", folioNota, "importeBonificacion", importeBonificacion) <= 0 Then
                 Return ""
             End If
-            'el proveedor deja de cobrar lo devuelto (la compra se lo suma con la misma opcion)
-            afectarBD("catProveedoresCat", "upMProveedores", "", 2, "codigoProveedor", codigoProveedor,
-                      "saldo", -(subTotal - importeOferta - importeFinanciero + importeIVA))
             Return folioDevolucion
         Catch ex As Exception
             Throw New Exception("Error al intentar grabar la devolucion de compra", ex)
