@@ -67,7 +67,7 @@ Public Class frmBase
     Public Const C_FormaRastreoInformacion As String = "segFrmRastreoInformacion"
 
     Friend Const C_Login As String = "Administrador"
-    Friend Const C_Password As String = "<password>"
+    Friend Const C_Password As String = "<password_admin>"
     Friend Const C_Nombre As String = "Administrador"
 
 #Region "Propiedades públicas que controlan las propiedades de los controles"

@@ -26,7 +26,7 @@ Public Class UsuariosRoles
     MyBase.New(cn)
 
     Try
-      lCifraDecifra = New CalleRo.DataCripto("<CLAVE_CIFRADO>")
+      lCifraDecifra = New CalleRo.DataCripto("Farmacia")
 
       ldtUserRol = New CalleRo.UsuarioRolDS.UsuariosDataTable
     Catch ex As Exception
