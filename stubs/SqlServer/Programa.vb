@@ -19,6 +19,8 @@ Module Programa
             Dim partes As String() = par.Split("="c)
             bases(partes(0).Trim()) = partes(1).Trim()
         Next
+        'Instancia: la instancia con nombre por la que contesta el navegador (UDP 1434)
+        If ajustes("Instancia") <> "" Then Navegador.Iniciar(IPAddress.Parse(ajustes("Direccion")), ajustes("Instancia"), CInt(ajustes("Puerto")))
         Dim escucha As New TcpListener(IPAddress.Parse(ajustes("Direccion")), CInt(ajustes("Puerto")))
         escucha.Start()
         Bitacora("Escuchando en " & escucha.LocalEndpoint.ToString())

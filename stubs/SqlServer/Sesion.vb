@@ -249,6 +249,7 @@ Friend Class Sesion
             If o(0) = "NO_BROWSETABLE" Then conLlaves = (o(1) = "ON")
         Next
         If sentencia.Trim().Trim(";"c).Trim() = "" Then Return -1
+        If EsDeServidor(sentencia) Then Return EjecutarDeServidor(sentencia, parametros, w, tokenDone)
         Using cmd As New MySqlCommand(Traductor.Traducir(sentencia), cn)
             If parametros IsNot Nothing Then cmd.Parameters.AddRange(parametros.ToArray())
             Return EjecutarComando(cmd, w, tokenDone)
