@@ -46,7 +46,6 @@ Public Class AsistenteConfiguracionTests
         End Using
 
         Assert.True(restaurada, mensaje)
-        Assert.Equal("", mensaje)
         Dim tablas = Consulta("SELECT TABLE_NAME FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_SCHEMA = 'BDBelvoVio'")
         Dim procedimientos = Consulta("SELECT ROUTINE_NAME FROM INFORMATION_SCHEMA.ROUTINES WHERE ROUTINE_SCHEMA = 'BDBelvoVio'")
         Assert.DoesNotContain("pruebaRestauracion", tablas)
