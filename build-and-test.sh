@@ -19,7 +19,7 @@ mariadbd --no-defaults --user=root --datadir="$dir_bd/datos" --socket="$dir_bd/m
 pid_mariadb=$!
 for _ in $(seq 120); do mariadb-admin --socket="$dir_bd/mysqld.sock" -uroot ping >/dev/null 2>&1 && break; sleep 0.5; done
 for f in db/*.sql; do
-  mariadb --socket="$dir_bd/mysqld.sock" -uroot <"$f" || { echo "db: falló $f"; error_bd=1; }
+  mariadb --default-character-set=utf8mb4 --socket="$dir_bd/mysqld.sock" -uroot <"$f" || { echo "db: falló $f"; error_bd=1; }
 done
 mono stubs/SqlServer/bin/Release/net48/SqlServerSuplente.exe >"$dir_bd/suplente.log" 2>&1 &
 pid_suplente=$!

@@ -180,7 +180,7 @@ Partial Friend Class Sesion
         Ejecutar("DROP DATABASE IF EXISTS `" & bd & "`")
         Ejecutar("CREATE DATABASE `" & bd & "`")
         Dim csb As New MySqlConnectionStringBuilder(Programa.CadenaMariaDB)
-        Dim psi As New ProcessStartInfo("mariadb", String.Format("--host={0} --port={1} --user={2} {3}", csb.Server, csb.Port, csb.UserID, bd))
+        Dim psi As New ProcessStartInfo("mariadb", String.Format("--default-character-set=utf8mb4 --host={0} --port={1} --user={2} {3}", csb.Server, csb.Port, csb.UserID, bd))
         psi.UseShellExecute = False
         psi.RedirectStandardInput = True : psi.RedirectStandardOutput = True : psi.RedirectStandardError = True
         psi.EnvironmentVariables("MYSQL_PWD") = csb.Password
