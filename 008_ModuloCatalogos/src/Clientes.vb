@@ -289,6 +289,12 @@ Partial Public Class Clientes
             ' removed ones and update for modified ones.
             For Each rowClientes As ClientesDS.ClientesDTRow In ldtGeneral.Rows
                 With rowClientes
+                    ' A deleted row can only be read in its original version: upEClientes gets its
+                    ' code and removes the customer with its credit information.
+                    If .RowState = DataRowState.Deleted Then
+                        MyBase.afectarBD("catClientesCat", "upEClientes", "", 1, "codigoCliente", .Item("codigoCliente", DataRowVersion.Original))
+                        Continue For
+                    End If
 
                     If .RowState = DataRowState.Added Then
                         _Tabla = "upIClientes"
@@ -331,6 +337,9 @@ Partial Public Class Clientes
 
             For Each rowClientesInformacionCredito As ClientesDS.ClientesInformacionCreditoDTRow In ldtClientesInformacionCredito
                 With rowClientesInformacionCredito
+                    ' Deleted credit rows went away with their customer (upEClientes); unchanged ones
+                    ' have nothing to write.
+                    If .RowState = DataRowState.Deleted OrElse .RowState = DataRowState.Unchanged Then Continue For
 
                     If .RowState = DataRowState.Added Then
                         _Tabla = "upIClientesInformacionCredito"

@@ -37,15 +37,16 @@ Public Class Productos
 
 #End Region
     ''' <summary>
-    ''' Creates the barcode, listing and supplier-code tables empty and keeps the query type. Any
-    ''' failure is wrapped in a single construction error.
+    ''' Creates the product, barcode, listing, supplier-code and message tables empty and keeps the
+    ''' query type. Any failure is wrapped in a single construction error.
     ''' </summary>
     Public Sub New(ByVal cn As Torvavan.ConexionSQL.Conexion, ByVal tipoConsulta As uTipoConsulta)
-        MyBase.new(cn)
+        MyBase.new(cn, New ProductosDS.ProductosDTDataTable)
         Try
             ldtProductosCodigos = New ProductosDS.ProductosCodigosDTDataTable
             ldtProductosListado = New ProductosDS.ListadoConsultaDTDataTable
             ldtProductosProveedoresCodigos = New ProductosDS.ProveedoresCodigosDTDataTable
+            ldtProductosMensajes = New ProductosDS.MensajesDTDataTable
             muTipoConsulta = tipoConsulta
         Catch ex As Exception
             Throw New Exception("Error al tratar de instanciar la clase productos.", ex)
@@ -462,6 +463,12 @@ Public Class Productos
 
 
                 With ldrProductos
+                    ' A deleted row can only be read in its original version: upEProductos gets its
+                    ' code and removes the product with its codes.
+                    If .RowState = DataRowState.Deleted Then
+                        MyBase.afectarBD("catProductosCat", "upEProductos", "", 1, "codigoProducto", .Item("codigoProducto", DataRowVersion.Original))
+                        Continue For
+                    End If
                     ' Procedure choice by row state. Added rows, and Modified rows with
                     ' codigoProducto 0, are inserted and read back the key. Deleted rows go to
                     ' upEProductos and other modified rows go to upMProductos. resultado is 0 for

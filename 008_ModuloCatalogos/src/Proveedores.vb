@@ -17,6 +17,12 @@ Partial Public Class Proveedores
             ' reuses the previous row's procedure.
             For Each loRow In ldtGeneral.Rows
                 With loRow
+                    ' A deleted row can only be read in its original version: upEProveedores gets
+                    ' its code.
+                    If .RowState = DataRowState.Deleted Then
+                        afectarBD("catProveedoresCat", "upEProveedores", "", 1, "codigoProveedor", .Item("codigoProveedor", DataRowVersion.Original))
+                        Continue For
+                    End If
                     If .RowState = DataRowState.Added Then
                         lsProcALeerFolio = "upIProveedores"
                         lsParametroAReturn = "codigoProveedor"
