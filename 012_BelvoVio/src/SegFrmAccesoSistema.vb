@@ -50,8 +50,11 @@ Public Class segFrmAccesoSistema
     Private Sub segFrmAccesoSistema_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' Closing this form without a successful login ends the application. Nothing else can
-            ' be reached without a logged-in user.
-            If Me.lValidaAcceso = False Then
+            ' be reached without a logged-in user. Application.Exit closes this form itself, directly
+            ' or through the menu that holds it: those closings do not call it again, and the one
+            ' that called it stops so it does not finish on a form Exit already closed.
+            If Me.lValidaAcceso = False AndAlso e.CloseReason <> CloseReason.ApplicationExitCall AndAlso e.CloseReason <> CloseReason.MdiFormClosing Then
+                e.Cancel = True
                 System.Windows.Forms.Application.Exit()
             End If
         Catch ex As Exception
