@@ -57,8 +57,11 @@ Public Class AsistenteConfiguracionTests
             For Each m As Match In Regex.Matches(fuera, "CREATE\s+TABLE\s+(?:IF\s+NOT\s+EXISTS\s+)?`?(\w+)", RegexOptions.IgnoreCase)
                 Assert.Contains(m.Groups(1).Value, tablas)
             Next
+            'los procedimientos que el mismo script borra (los de apoyo de la semilla) no quedan
             For Each m As Match In Regex.Matches(texto, "CREATE\s+(?:OR\s+REPLACE\s+)?PROCEDURE\s+`?(\w+)", RegexOptions.IgnoreCase)
-                Assert.Contains(m.Groups(1).Value, procedimientos)
+                If Not Regex.IsMatch(texto, "DROP\s+PROCEDURE\s+(?:IF\s+EXISTS\s+)?`?" & m.Groups(1).Value & "\b", RegexOptions.IgnoreCase) Then
+                    Assert.Contains(m.Groups(1).Value, procedimientos)
+                End If
             Next
             For Each m As Match In Regex.Matches(fuera, "INSERT\s+(?:IGNORE\s+)?INTO\s+`?(\w+)", RegexOptions.IgnoreCase)
                 Assert.NotEmpty(Consulta("SELECT 'renglon' FROM " & m.Groups(1).Value))
