@@ -92,7 +92,7 @@ Namespace C1.Win.C1TrueDBGrid
         Friend ReadOnly Property Administrador As CurrencyManager
             Get
                 If DataSource Is Nothing OrElse BindingContext Is Nothing OrElse mMiembroPendiente IsNot Nothing Then Return Nothing
-                Return TryCast(BindingContext(DataSource, DataMember), CurrencyManager)
+                Return TryCast(BindingContext(DataSource, MyBase.DataMember), CurrencyManager)
             End Get
         End Property
 
@@ -122,6 +122,9 @@ Namespace C1.Win.C1TrueDBGrid
         Private Sub Enlazar(ByVal fuente As Object, ByVal miembro As String)
             mMiembro = miembro
             mMiembroPendiente = Nothing
+            ' Un miembro con el nombre de la tabla enlazada es la tabla misma
+            Dim tabla As DataTable = If(TryCast(fuente, DataTable), If(TryCast(fuente, DataView) IsNot Nothing, CType(fuente, DataView).Table, Nothing))
+            If tabla IsNot Nothing AndAlso String.Equals(miembro, tabla.TableName, StringComparison.OrdinalIgnoreCase) Then miembro = ""
             Dim ds As DataSet = TryCast(fuente, DataSet)
             Try
                 If ds IsNot Nothing AndAlso miembro.Contains(".") Then
