@@ -25,7 +25,6 @@ Namespace C1.Win.C1TrueDBGrid
         Private mEstiloFiltro As New DataGridViewCellStyle
 
         ' Valores de diseño que se aceptan tal cual
-        Public Property PropBag As String
         Public Property Images As New List(Of Image)
         Public Property PreviewInfo As New PreviewInfo
         Public Property PrintInfo As New PrintInfo
@@ -70,13 +69,46 @@ Namespace C1.Win.C1TrueDBGrid
 
         Friend ReadOnly Property ColumnasBase As DataGridViewColumnCollection
             Get
+                AsegurarEnlace()
                 Return MyBase.Columns
             End Get
+        End Property
+
+        ' La DataGridView crea las columnas de su fuente cuando tiene BindingContext, y el de la forma
+        ' nace hasta que alguien lo pide: se pide aquí, cuando la rejilla ya está en su forma
+        Private Sub AsegurarEnlace()
+            If MyBase.DataSource Is Nothing OrElse MyBase.BindingContext IsNot Nothing Then Return
+            Dim raiz As Control = Me
+            Do While raiz.Parent IsNot Nothing
+                raiz = raiz.Parent
+            Loop
+            ' Pedírselo a la forma lo crea y lo pasa a sus controles
+            If TypeOf raiz Is ContainerControl Then
+                Dim contexto As BindingContext = raiz.BindingContext
+            End If
+        End Sub
+
+        ' Diseño de la rejilla (recurso de la forma): un renglón por columna, «nombre|título|campo».
+        ' Las columnas existen desde el diseño y el enlace las llena por su campo.
+        Private mDiseno As String = ""
+
+        Public Property PropBag As String
+            Get
+                Return mDiseno
+            End Get
+            Set(ByVal valor As String)
+                mDiseno = If(valor, "")
+                For Each renglon As String In mDiseno.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+                    Dim partes As String() = (renglon & "||").Split("|"c)
+                    MyBase.Columns.Add(New DataGridViewTextBoxColumn With {.Name = partes(0).Trim, .HeaderText = partes(1).Trim, .DataPropertyName = partes(2).Trim})
+                Next
+            End Set
         End Property
 
         ' Columna por índice, nombre, campo o título
         Friend Function Columna(ByVal indice As Object) As C1DataColumn
             Dim c As DataGridViewColumn = Nothing
+            AsegurarEnlace()
             If TypeOf indice Is String Then
                 c = MyBase.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(x) String.Equals(x.DataPropertyName, indice, StringComparison.OrdinalIgnoreCase) _
                         OrElse String.Equals(x.Name, indice, StringComparison.OrdinalIgnoreCase) OrElse String.Equals(x.HeaderText, indice, StringComparison.OrdinalIgnoreCase))
@@ -91,6 +123,7 @@ Namespace C1.Win.C1TrueDBGrid
 
         Friend ReadOnly Property Administrador As CurrencyManager
             Get
+                AsegurarEnlace()
                 If DataSource Is Nothing OrElse BindingContext Is Nothing OrElse mMiembroPendiente IsNot Nothing Then Return Nothing
                 Return TryCast(BindingContext(DataSource, MyBase.DataMember), CurrencyManager)
             End Get
@@ -135,6 +168,7 @@ Namespace C1.Win.C1TrueDBGrid
                         MyBase.DataMember = ""
                         mMiembroPendiente = miembro
                         AddHandler padre.DefaultView.ListChanged, AddressOf EnlazarPendiente
+                        ColumnasDeRuta(ds, miembro)
                         Return
                     End If
                 End If
@@ -144,6 +178,27 @@ Namespace C1.Win.C1TrueDBGrid
             Catch ex As IndexOutOfRangeException
                 mMiembroPendiente = miembro
             End Try
+        End Sub
+
+        ' Mientras la ruta espera, las columnas de la tabla hija ya existen, como con el enlace;
+        ' al completarse el enlace la DataGridView las llena por su campo
+        Private Sub ColumnasDeRuta(ByVal ds As DataSet, ByVal ruta As String)
+            Dim partes As String() = ruta.Split("."c)
+            Dim tabla As DataTable = ds.Tables(partes(0))
+            For i As Integer = 1 To partes.Length - 1
+                If tabla Is Nothing OrElse Not tabla.ChildRelations.Contains(partes(i)) Then Return
+                tabla = tabla.ChildRelations(partes(i)).ChildTable
+            Next
+            If tabla Is Nothing Then Return
+            For Each c As DataColumn In tabla.Columns
+                If MyBase.Columns.Cast(Of DataGridViewColumn).Any(Function(x) String.Equals(x.DataPropertyName, c.ColumnName, StringComparison.OrdinalIgnoreCase)) Then Continue For
+                Dim col As DataGridViewColumn = If(c.DataType Is GetType(Boolean), New DataGridViewCheckBoxColumn, New DataGridViewTextBoxColumn)
+                col.Name = c.ColumnName
+                col.HeaderText = c.ColumnName
+                col.DataPropertyName = c.ColumnName
+                col.ValueType = c.DataType
+                MyBase.Columns.Add(col)
+            Next
         End Sub
 
         Private Sub EnlazarPendiente(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
