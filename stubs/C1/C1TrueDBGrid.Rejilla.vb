@@ -57,6 +57,7 @@ Namespace C1.Win.C1TrueDBGrid
             RowDivider.Rejilla = Me
             AllowUserToAddRows = False
             AllowUserToDeleteRows = False
+            AutoGenerateColumns = False
         End Sub
 
         Public ReadOnly Property Splits As New SplitCollection(Me)
@@ -69,29 +70,31 @@ Namespace C1.Win.C1TrueDBGrid
 
         Friend ReadOnly Property ColumnasBase As DataGridViewColumnCollection
             Get
-                AsegurarEnlace()
                 Return MyBase.Columns
             End Get
         End Property
 
-        ' La DataGridView crea las columnas de su fuente cuando tiene BindingContext, y el de la forma
-        ' nace hasta que alguien lo pide: se pide aquí, cuando la rejilla ya está en su forma
+        ' El CurrencyManager sale del BindingContext, y el de la forma nace hasta que alguien lo pide:
+        ' se pide aquí, cuando la rejilla ya está en su forma
         Private Sub AsegurarEnlace()
             If MyBase.DataSource Is Nothing OrElse MyBase.BindingContext IsNot Nothing Then Return
             Dim raiz As Control = Me
             Do While raiz.Parent IsNot Nothing
                 raiz = raiz.Parent
             Loop
-            ' Pedírselo a la forma lo crea y lo pasa a sus controles
             If TypeOf raiz Is ContainerControl Then
                 Dim contexto As BindingContext = raiz.BindingContext
             End If
         End Sub
 
-        ' Diseño de la rejilla (recurso de la forma): un renglón por columna, «nombre|título|campo».
-        ' Las columnas existen desde el diseño y el enlace las llena por su campo.
+        ' Columnas: las del diseño de la forma y las que crea el enlace, una por campo de la fuente que
+        ' el diseño no tenga. La rejilla las crea al enlazarse (la DataGridView no las genera: las
+        ' suyas se rehacen, sin su formato, cada vez que cambia el BindingContext) y las conserva
+        ' mientras la fuente traiga los mismos campos.
+        Private mGeneradas As New List(Of DataGridViewColumn)
         Private mDiseno As String = ""
 
+        ' Diseño de la rejilla (recurso de la forma): un renglón por columna, «nombre|título|campo»
         Public Property PropBag As String
             Get
                 Return mDiseno
@@ -102,13 +105,63 @@ Namespace C1.Win.C1TrueDBGrid
                     Dim partes As String() = (renglon & "||").Split("|"c)
                     MyBase.Columns.Add(New DataGridViewTextBoxColumn With {.Name = partes(0).Trim, .HeaderText = partes(1).Trim, .DataPropertyName = partes(2).Trim})
                 Next
+                GenerarColumnas(mFuente, mMiembro, True)
             End Set
         End Property
+
+        ' Campos de la fuente con su título y tipo: los de la tabla (también al final de una ruta de
+        ' relaciones de un DataSet) o las propiedades de los elementos de la lista
+        Private Function Campos(ByVal fuente As Object, ByVal miembro As String) As List(Of Tuple(Of String, String, Type))
+            Dim tabla As DataTable = If(TryCast(fuente, DataTable), If(TryCast(fuente, DataView) IsNot Nothing, CType(fuente, DataView).Table, Nothing))
+            Dim ds As DataSet = TryCast(fuente, DataSet)
+            If ds IsNot Nothing Then
+                If miembro = "" Then Return Nothing
+                Dim partes As String() = miembro.Split("."c)
+                tabla = ds.Tables(partes(0))
+                For i As Integer = 1 To partes.Length - 1
+                    If tabla Is Nothing OrElse Not tabla.ChildRelations.Contains(partes(i)) Then Return Nothing
+                    tabla = tabla.ChildRelations(partes(i)).ChildTable
+                Next
+                If tabla Is Nothing Then Return Nothing
+            End If
+            If tabla IsNot Nothing Then Return (From c As DataColumn In tabla.Columns Select Tuple.Create(c.ColumnName, c.ColumnName, c.DataType)).ToList
+            If fuente Is Nothing OrElse miembro <> "" Then Return Nothing
+            Return (From p As ComponentModel.PropertyDescriptor In ListBindingHelper.GetListItemProperties(fuente)
+                    Where p.IsBrowsable AndAlso Not GetType(IList).IsAssignableFrom(p.PropertyType)
+                    Select Tuple.Create(p.Name, p.DisplayName, p.PropertyType)).ToList
+        End Function
+
+        Private Sub GenerarColumnas(ByVal fuente As Object, ByVal miembro As String, Optional ByVal rehacer As Boolean = False)
+            Dim lista = Campos(fuente, miembro)
+            If lista Is Nothing Then Return
+            Dim disenadas = (From c As DataGridViewColumn In MyBase.Columns Where Not mGeneradas.Contains(c) Select c.DataPropertyName).ToList
+            lista = lista.Where(Function(x) Not disenadas.Contains(x.Item1, StringComparer.OrdinalIgnoreCase)).ToList
+            If Not rehacer AndAlso mGeneradas.Select(Function(c) c.DataPropertyName).SequenceEqual(lista.Select(Function(x) x.Item1), StringComparer.OrdinalIgnoreCase) Then Return
+            For Each c In mGeneradas
+                MyBase.Columns.Remove(c)
+            Next
+            mGeneradas.Clear()
+            For Each campo In lista
+                Dim col As DataGridViewColumn
+                If campo.Item3 Is GetType(Boolean) Then
+                    col = New DataGridViewCheckBoxColumn
+                ElseIf campo.Item3 Is GetType(Byte()) OrElse GetType(Image).IsAssignableFrom(campo.Item3) Then
+                    col = New DataGridViewImageColumn
+                Else
+                    col = New DataGridViewTextBoxColumn
+                End If
+                col.Name = campo.Item1
+                col.HeaderText = campo.Item2
+                col.DataPropertyName = campo.Item1
+                col.ValueType = campo.Item3
+                MyBase.Columns.Add(col)
+                mGeneradas.Add(col)
+            Next
+        End Sub
 
         ' Columna por índice, nombre, campo o título
         Friend Function Columna(ByVal indice As Object) As C1DataColumn
             Dim c As DataGridViewColumn = Nothing
-            AsegurarEnlace()
             If TypeOf indice Is String Then
                 c = MyBase.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(x) String.Equals(x.DataPropertyName, indice, StringComparison.OrdinalIgnoreCase) _
                         OrElse String.Equals(x.Name, indice, StringComparison.OrdinalIgnoreCase) OrElse String.Equals(x.HeaderText, indice, StringComparison.OrdinalIgnoreCase))
@@ -124,19 +177,19 @@ Namespace C1.Win.C1TrueDBGrid
         Friend ReadOnly Property Administrador As CurrencyManager
             Get
                 AsegurarEnlace()
-                If DataSource Is Nothing OrElse BindingContext Is Nothing OrElse mMiembroPendiente IsNot Nothing Then Return Nothing
-                Return TryCast(BindingContext(DataSource, MyBase.DataMember), CurrencyManager)
+                If MyBase.DataSource Is Nothing OrElse BindingContext Is Nothing OrElse mMiembroPendiente IsNot Nothing Then Return Nothing
+                Return TryCast(BindingContext(MyBase.DataSource, MyBase.DataMember), CurrencyManager)
             End Get
         End Property
 
         ' Mono no enlaza una ruta de relaciones (Tabla.FK_...) mientras la tabla padre está vacía
         ' (lanza IndexOutOfRangeException); el enlace se completa cuando la tabla padre tiene renglones.
-        ' La rejilla guarda el miembro pedido: al quitar la fuente, DataGridView lo borra.
-        Private mMiembro As String = "", mMiembroPendiente As String
+        ' La rejilla guarda la fuente y el miembro pedidos: al quitar la fuente, DataGridView borra el miembro.
+        Private mMiembro As String = "", mMiembroPendiente As String, mFuente As Object
 
         Public Shadows Property DataSource As Object
             Get
-                Return MyBase.DataSource
+                Return mFuente
             End Get
             Set(ByVal value As Object)
                 Enlazar(value, mMiembro)
@@ -148,27 +201,27 @@ Namespace C1.Win.C1TrueDBGrid
                 Return mMiembro
             End Get
             Set(ByVal value As String)
-                Enlazar(MyBase.DataSource, If(value, ""))
+                Enlazar(mFuente, If(value, ""))
             End Set
         End Property
 
         Private Sub Enlazar(ByVal fuente As Object, ByVal miembro As String)
+            mFuente = fuente
             mMiembro = miembro
             mMiembroPendiente = Nothing
             ' Un miembro con el nombre de la tabla enlazada es la tabla misma
             Dim tabla As DataTable = If(TryCast(fuente, DataTable), If(TryCast(fuente, DataView) IsNot Nothing, CType(fuente, DataView).Table, Nothing))
             If tabla IsNot Nothing AndAlso String.Equals(miembro, tabla.TableName, StringComparison.OrdinalIgnoreCase) Then miembro = ""
+            GenerarColumnas(fuente, miembro)
             Dim ds As DataSet = TryCast(fuente, DataSet)
             Try
                 If ds IsNot Nothing AndAlso miembro.Contains(".") Then
                     Dim padre As DataTable = ds.Tables(miembro.Split("."c)(0))
                     If padre IsNot Nothing AndAlso padre.Rows.Count = 0 Then
-                        ' Sin renglón padre: se enlaza solo la fuente y la ruta espera a los datos
-                        MyBase.DataSource = fuente
-                        MyBase.DataMember = ""
+                        ' Sin renglón padre no hay renglones: la ruta espera a los datos
+                        MyBase.DataSource = Nothing
                         mMiembroPendiente = miembro
                         AddHandler padre.DefaultView.ListChanged, AddressOf EnlazarPendiente
-                        ColumnasDeRuta(ds, miembro)
                         Return
                     End If
                 End If
@@ -180,31 +233,10 @@ Namespace C1.Win.C1TrueDBGrid
             End Try
         End Sub
 
-        ' Mientras la ruta espera, las columnas de la tabla hija ya existen, como con el enlace;
-        ' al completarse el enlace la DataGridView las llena por su campo
-        Private Sub ColumnasDeRuta(ByVal ds As DataSet, ByVal ruta As String)
-            Dim partes As String() = ruta.Split("."c)
-            Dim tabla As DataTable = ds.Tables(partes(0))
-            For i As Integer = 1 To partes.Length - 1
-                If tabla Is Nothing OrElse Not tabla.ChildRelations.Contains(partes(i)) Then Return
-                tabla = tabla.ChildRelations(partes(i)).ChildTable
-            Next
-            If tabla Is Nothing Then Return
-            For Each c As DataColumn In tabla.Columns
-                If MyBase.Columns.Cast(Of DataGridViewColumn).Any(Function(x) String.Equals(x.DataPropertyName, c.ColumnName, StringComparison.OrdinalIgnoreCase)) Then Continue For
-                Dim col As DataGridViewColumn = If(c.DataType Is GetType(Boolean), New DataGridViewCheckBoxColumn, New DataGridViewTextBoxColumn)
-                col.Name = c.ColumnName
-                col.HeaderText = c.ColumnName
-                col.DataPropertyName = c.ColumnName
-                col.ValueType = c.DataType
-                MyBase.Columns.Add(col)
-            Next
-        End Sub
-
         Private Sub EnlazarPendiente(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
             If CType(sender, DataView).Count = 0 Then Return
             RemoveHandler CType(sender, DataView).ListChanged, AddressOf EnlazarPendiente
-            If mMiembroPendiente IsNot Nothing Then Enlazar(MyBase.DataSource, mMiembro)
+            If mMiembroPendiente IsNot Nothing Then Enlazar(mFuente, mMiembro)
         End Sub
 
         ' Valor de la celda: el texto en edición si es la celda actual, si no el de la fuente de datos
