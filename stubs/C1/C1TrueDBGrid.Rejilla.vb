@@ -76,16 +76,15 @@ Namespace C1.Win.C1TrueDBGrid
 
         ' El CurrencyManager sale del BindingContext, y el de la forma nace hasta que alguien lo pide:
         ' se pide aquí, cuando la rejilla ya está en su forma
-        Private Sub AsegurarEnlace()
-            If MyBase.DataSource Is Nothing OrElse MyBase.BindingContext IsNot Nothing Then Return
+        Private Function Contexto() As BindingContext
+            If MyBase.BindingContext IsNot Nothing Then Return MyBase.BindingContext
             Dim raiz As Control = Me
             Do While raiz.Parent IsNot Nothing
                 raiz = raiz.Parent
             Loop
-            If TypeOf raiz Is ContainerControl Then
-                Dim contexto As BindingContext = raiz.BindingContext
-            End If
-        End Sub
+            If TypeOf raiz Is ContainerControl Then Return raiz.BindingContext
+            Return Nothing
+        End Function
 
         ' Columnas: las del diseño de la forma y las que crea el enlace, una por campo de la fuente que
         ' el diseño no tenga. La rejilla las crea al enlazarse (la DataGridView no las genera: las
@@ -176,8 +175,7 @@ Namespace C1.Win.C1TrueDBGrid
 
         Friend ReadOnly Property Administrador As CurrencyManager
             Get
-                AsegurarEnlace()
-                If MyBase.DataSource Is Nothing OrElse BindingContext Is Nothing OrElse mMiembroPendiente IsNot Nothing Then Return Nothing
+                If MyBase.DataSource Is Nothing OrElse Contexto() Is Nothing OrElse mMiembroPendiente IsNot Nothing Then Return Nothing
                 Return TryCast(BindingContext(MyBase.DataSource, MyBase.DataMember), CurrencyManager)
             End Get
         End Property
@@ -186,6 +184,7 @@ Namespace C1.Win.C1TrueDBGrid
         ' (lanza IndexOutOfRangeException); el enlace se completa cuando la tabla padre tiene renglones.
         ' La rejilla guarda la fuente y el miembro pedidos: al quitar la fuente, DataGridView borra el miembro.
         Private mMiembro As String = "", mMiembroPendiente As String, mFuente As Object
+        Private mPadre As CurrencyManager, mTablaPadre As DataTable
 
         Public Shadows Property DataSource As Object
             Get
@@ -206,6 +205,7 @@ Namespace C1.Win.C1TrueDBGrid
         End Property
 
         Private Sub Enlazar(ByVal fuente As Object, ByVal miembro As String)
+            DejarDeEsperar()
             mFuente = fuente
             mMiembro = miembro
             mMiembroPendiente = Nothing
@@ -221,7 +221,7 @@ Namespace C1.Win.C1TrueDBGrid
                         ' Sin renglón padre no hay renglones: la ruta espera a los datos
                         MyBase.DataSource = Nothing
                         mMiembroPendiente = miembro
-                        AddHandler padre.DefaultView.ListChanged, AddressOf EnlazarPendiente
+                        EsperarPadre(ds, padre)
                         Return
                     End If
                 End If
@@ -233,10 +233,38 @@ Namespace C1.Win.C1TrueDBGrid
             End Try
         End Sub
 
-        Private Sub EnlazarPendiente(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
-            If CType(sender, DataView).Count = 0 Then Return
-            RemoveHandler CType(sender, DataView).ListChanged, AddressOf EnlazarPendiente
+        ' La ruta se enlaza cuando la tabla padre ya tiene renglón actual: con el CurrencyManager de la
+        ' tabla padre si la rejilla ya está en su forma (al enlazar dentro del aviso de la tabla, el
+        ' CurrencyManager aún no se mueve), si no con la vista de la tabla
+        Private Sub EsperarPadre(ByVal ds As DataSet, ByVal padre As DataTable)
+            Dim bc As BindingContext = Contexto()
+            If bc IsNot Nothing Then
+                mPadre = CType(bc(ds, padre.TableName), CurrencyManager)
+                AddHandler mPadre.PositionChanged, AddressOf EnlazarPendiente
+            Else
+                AddHandler padre.DefaultView.ListChanged, AddressOf EnlazarPendiente
+            End If
+            mTablaPadre = padre
+        End Sub
+
+        Private Sub EnlazarPendiente(ByVal sender As Object, ByVal e As EventArgs)
+            If mTablaPadre Is Nothing OrElse mTablaPadre.Rows.Count = 0 Then Return
+            If mPadre Is Nothing AndAlso Contexto() IsNot Nothing Then
+                ' La rejilla ya está en su forma: sigue esperando al CurrencyManager
+                Dim padre As DataTable = mTablaPadre
+                DejarDeEsperar()
+                EsperarPadre(CType(mFuente, DataSet), padre)
+            End If
+            If mPadre IsNot Nothing AndAlso mPadre.Position < 0 Then Return
+            DejarDeEsperar()
             If mMiembroPendiente IsNot Nothing Then Enlazar(mFuente, mMiembro)
+        End Sub
+
+        Private Sub DejarDeEsperar()
+            If mPadre IsNot Nothing Then RemoveHandler mPadre.PositionChanged, AddressOf EnlazarPendiente
+            If mTablaPadre IsNot Nothing Then RemoveHandler mTablaPadre.DefaultView.ListChanged, AddressOf EnlazarPendiente
+            mPadre = Nothing
+            mTablaPadre = Nothing
         End Sub
 
         ' Valor de la celda: el texto en edición si es la celda actual, si no el de la fuente de datos
