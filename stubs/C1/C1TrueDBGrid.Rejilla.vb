@@ -123,12 +123,26 @@ Namespace C1.Win.C1TrueDBGrid
                 Next
                 If tabla Is Nothing Then Return Nothing
             End If
-            If tabla IsNot Nothing Then Return (From c As DataColumn In tabla.Columns Select Tuple.Create(c.ColumnName, c.ColumnName, c.DataType)).ToList
+            If tabla IsNot Nothing Then
+                ' Una tabla que recibe sus columnas ya enlazada (al llenarla) rehace las de la rejilla
+                If tabla IsNot mTablaEsquema Then
+                    If mTablaEsquema IsNot Nothing Then RemoveHandler mTablaEsquema.Columns.CollectionChanged, AddressOf CambioEsquema
+                    mTablaEsquema = tabla
+                    AddHandler tabla.Columns.CollectionChanged, AddressOf CambioEsquema
+                End If
+                Return (From c As DataColumn In tabla.Columns Select Tuple.Create(c.ColumnName, c.ColumnName, c.DataType)).ToList
+            End If
             If fuente Is Nothing OrElse miembro <> "" Then Return Nothing
             Return (From p As ComponentModel.PropertyDescriptor In ListBindingHelper.GetListItemProperties(fuente)
                     Where p.IsBrowsable AndAlso Not GetType(IList).IsAssignableFrom(p.PropertyType)
                     Select Tuple.Create(p.Name, p.DisplayName, p.PropertyType)).ToList
         End Function
+
+        Private mTablaEsquema As DataTable
+
+        Private Sub CambioEsquema(ByVal sender As Object, ByVal e As ComponentModel.CollectionChangeEventArgs)
+            GenerarColumnas(mFuente, mMiembro)
+        End Sub
 
         Private Sub GenerarColumnas(ByVal fuente As Object, ByVal miembro As String, Optional ByVal rehacer As Boolean = False)
             Dim lista = Campos(fuente, miembro)
