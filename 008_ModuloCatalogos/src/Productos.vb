@@ -1331,7 +1331,7 @@ Public Class Productos
         tasaIVA = gravaIVA : generaIVA = gravaIVA : gravado = gravaIVA
         compuesto = tipoProducto : tipoVenta = tipoProducto : unidadMedida = tipoProducto
         descuento1 = sinDescuento : unidadesCaja = paquete
-        precioUno = precioFinalVenta : precioNController = precioPublicoVenta : precioMaximoPublico = precioPublicoVenta
+        precioUno = precioFinalVenta : precioNController = precioEspecialVenta : precioMaximoPublico = precioPublicoVenta
         precioCompraEspecial = precioEspecialVenta : costoPromedio = ultimoCosto : precioCosto = ultimoCosto
         ubicacionInventario = codigoUbicacion : codigoDescripcionDepto = codigoDepartamento : lleva_Seguimiento = seguimiento
         loteCaducidad = caducidad : manejaCaducidad = caducidad : controlarLoteCaducidad = caducidad : unLote = caducidad : lleva_Caducidad = caducidad

@@ -48,7 +48,7 @@ Partial Public Class catFrmABCdeProductos
                         txtDescripcion.Value = .prUnRegistro(Productos.campo.producto)
                         txtDescripcion.Tag = txtDescripcion.Text
 
-                        cboDepartamento.SelectedValue = .prUnRegistro(Productos.campo.codigoFamilia)
+                        cboDepartamento.SelectedValue = .prUnRegistro(Productos.campo.codigoDepartamento)
                         cboDepartamento.Tag = cboDepartamento.Text
 
                         cboLaboratorio.SelectedValue = .prUnRegistro(Productos.campo.codigoLaboratorio)
@@ -66,7 +66,7 @@ Partial Public Class catFrmABCdeProductos
                         txtMargenPrecioUno.Value = .Margen(txtCosto.Value, lprecioBase)
                         txtMargenPrecioUno.Tag = txtMargenPrecioUno.Text
 
-                        lprecioBase = .prUnRegistro(Productos.campo.precio2) / (1 + (IIf(chkGravaIVA.Checked = True, lClsConfiguracionGeneral.prTasaIVASucursal, 0)) / 100)
+                        lprecioBase = .prUnRegistro(Productos.campo.precioNController) / (1 + (IIf(chkGravaIVA.Checked = True, lClsConfiguracionGeneral.prTasaIVASucursal, 0)) / 100)
 
                         txtMargenPrecioDos.Value = .Margen(txtCosto.Value, lprecioBase)
                         txtMargenPrecioDos.Tag = txtMargenPrecioDos.Text
@@ -77,7 +77,7 @@ Partial Public Class catFrmABCdeProductos
                         txtPrecioUno.Value = .prUnRegistro(Productos.campo.precio1)
                         txtPrecioUno.Tag = txtPrecioUno.Text
 
-                        txtPrecioDos.Value = .prUnRegistro(Productos.campo.precio2)
+                        txtPrecioDos.Value = .prUnRegistro(Productos.campo.precioNController)
                         txtPrecioDos.Tag = txtPrecioDos.Text
 
                         ' A zero maximum public price would divide by zero, so the discount is
@@ -240,7 +240,7 @@ Partial Public Class catFrmABCdeProductos
                         txtDescripcion.Value = .prUnRegistro(Productos.campo.producto)
                         txtDescripcion.Tag = txtDescripcion.Text
 
-                        cboDepartamento.SelectedValue = .prUnRegistro(Productos.campo.codigoFamilia)
+                        cboDepartamento.SelectedValue = .prUnRegistro(Productos.campo.codigoDepartamento)
                         cboDepartamento.Tag = cboDepartamento.Text
 
                         txtCosto.Value = .prUnRegistro(Productos.campo.costoActual)
@@ -253,7 +253,7 @@ Partial Public Class catFrmABCdeProductos
                         txtMargenPrecioUno.Value = .Margen(txtCosto.Value, lprecioBase)
                         txtMargenPrecioUno.Tag = txtMargenPrecioUno.Text
 
-                        lprecioBase = .prUnRegistro(Productos.campo.precio2) / (1 + (IIf(chkGravaIVA.Checked = True, lClsConfiguracionGeneral.prTasaIVASucursal, 0)) / 100)
+                        lprecioBase = .prUnRegistro(Productos.campo.precioNController) / (1 + (IIf(chkGravaIVA.Checked = True, lClsConfiguracionGeneral.prTasaIVASucursal, 0)) / 100)
 
                         txtMargenPrecioDos.Value = .Margen(txtCosto.Value, lprecioBase)
                         txtMargenPrecioDos.Tag = txtMargenPrecioDos.Text
@@ -264,7 +264,7 @@ Partial Public Class catFrmABCdeProductos
                         txtPrecioUno.Value = .prUnRegistro(Productos.campo.precio1)
                         txtPrecioUno.Tag = txtPrecioUno.Text
 
-                        txtPrecioDos.Value = .prUnRegistro(Productos.campo.precio2)
+                        txtPrecioDos.Value = .prUnRegistro(Productos.campo.precioNController)
                         txtPrecioDos.Tag = txtPrecioDos.Text
 
                         ' A maximum public price of zero gives a discount of 0 instead of a
