@@ -189,16 +189,18 @@ Namespace C1.Win.C1TrueDBGrid
 
         Friend ReadOnly Property Administrador As CurrencyManager
             Get
+                If mMiembroPendiente IsNot Nothing AndAlso Contexto() IsNot Nothing Then Enlazar(mFuente, mMiembro)
+                If mRuta IsNot Nothing Then Return mRuta.Administrador
                 If MyBase.DataSource Is Nothing OrElse Contexto() Is Nothing OrElse mMiembroPendiente IsNot Nothing Then Return Nothing
                 Return TryCast(BindingContext(MyBase.DataSource, MyBase.DataMember), CurrencyManager)
             End Get
         End Property
 
-        ' Mono no enlaza una ruta de relaciones (Tabla.FK_...) mientras la tabla padre está vacía
-        ' (lanza IndexOutOfRangeException); el enlace se completa cuando la tabla padre tiene renglones.
-        ' La rejilla guarda la fuente y el miembro pedidos: al quitar la fuente, DataGridView borra el miembro.
+        ' La rejilla guarda la fuente y el miembro pedidos: al quitar la fuente, DataGridView borra el
+        ' miembro. Una ruta de relaciones (Tabla.FK_...) se enlaza a la vista que lleva su RutaRelacion,
+        ' que sale del BindingContext de la forma: sin él, espera (mMiembroPendiente).
         Private mMiembro As String = "", mMiembroPendiente As String, mFuente As Object
-        Private mPadre As CurrencyManager, mTablaPadre As DataTable
+        Private WithEvents mRuta As RutaRelacion
 
         Public Shadows Property DataSource As Object
             Get
@@ -219,66 +221,45 @@ Namespace C1.Win.C1TrueDBGrid
         End Property
 
         Private Sub Enlazar(ByVal fuente As Object, ByVal miembro As String)
-            DejarDeEsperar()
             mFuente = fuente
             mMiembro = miembro
             mMiembroPendiente = Nothing
+            mRuta = Nothing
             ' Un miembro con el nombre de la tabla enlazada es la tabla misma
             Dim tabla As DataTable = If(TryCast(fuente, DataTable), If(TryCast(fuente, DataView) IsNot Nothing, CType(fuente, DataView).Table, Nothing))
             If tabla IsNot Nothing AndAlso String.Equals(miembro, tabla.TableName, StringComparison.OrdinalIgnoreCase) Then miembro = ""
             GenerarColumnas(fuente, miembro)
             Dim ds As DataSet = TryCast(fuente, DataSet)
-            Try
-                If ds IsNot Nothing AndAlso miembro.Contains(".") Then
-                    Dim padre As DataTable = ds.Tables(miembro.Split("."c)(0))
-                    If padre IsNot Nothing AndAlso padre.Rows.Count = 0 Then
-                        ' Sin renglón padre no hay renglones: la ruta espera a los datos
-                        MyBase.DataSource = Nothing
-                        mMiembroPendiente = miembro
-                        EsperarPadre(ds, padre)
-                        Return
-                    End If
+            If ds IsNot Nothing AndAlso miembro.Contains(".") Then
+                Dim bc As BindingContext = Contexto()
+                If bc Is Nothing Then
+                    MyBase.DataSource = Nothing
+                    mMiembroPendiente = miembro
+                Else
+                    mRuta = RutaRelacion.Obtener(bc, ds, miembro)
+                    MyBase.DataSource = mRuta.Vista
                 End If
-                ' Mono borra el miembro al cambiar la fuente: primero la fuente, luego el miembro
-                MyBase.DataSource = fuente
-                If fuente IsNot Nothing Then MyBase.DataMember = miembro
-            Catch ex As IndexOutOfRangeException
-                mMiembroPendiente = miembro
+                Return
+            End If
+            ' Mono borra el miembro al cambiar la fuente: primero la fuente, luego el miembro
+            MyBase.DataSource = fuente
+            If fuente IsNot Nothing Then MyBase.DataMember = miembro
+        End Sub
+
+        Private Sub mRuta_CambioVista(ByVal sender As Object, ByVal e As EventArgs) Handles mRuta.CambioVista
+            MyBase.DataSource = mRuta.Vista
+        End Sub
+
+        ' Ya en su forma, la ruta que esperaba se enlaza; con otra forma, la ruta es la de esa forma.
+        ' Al volver a enlazarse con la fila de alta vacía, la DataGridView de Mono intenta poner la
+        ' celda actual en una fila que aún no crea (ArgumentOutOfRangeException): el enlace ya quedó
+        ' hecho y la rejilla se queda sin celda actual, como una lista vacía.
+        Protected Overrides Sub OnBindingContextChanged(ByVal e As EventArgs)
+            Try
+                MyBase.OnBindingContextChanged(e)
+            Catch ex As ArgumentOutOfRangeException
             End Try
-        End Sub
-
-        ' La ruta se enlaza cuando la tabla padre ya tiene renglón actual: con el CurrencyManager de la
-        ' tabla padre si la rejilla ya está en su forma (al enlazar dentro del aviso de la tabla, el
-        ' CurrencyManager aún no se mueve), si no con la vista de la tabla
-        Private Sub EsperarPadre(ByVal ds As DataSet, ByVal padre As DataTable)
-            Dim bc As BindingContext = Contexto()
-            If bc IsNot Nothing Then
-                mPadre = CType(bc(ds, padre.TableName), CurrencyManager)
-                AddHandler mPadre.PositionChanged, AddressOf EnlazarPendiente
-            Else
-                AddHandler padre.DefaultView.ListChanged, AddressOf EnlazarPendiente
-            End If
-            mTablaPadre = padre
-        End Sub
-
-        Private Sub EnlazarPendiente(ByVal sender As Object, ByVal e As EventArgs)
-            If mTablaPadre Is Nothing OrElse mTablaPadre.Rows.Count = 0 Then Return
-            If mPadre Is Nothing AndAlso Contexto() IsNot Nothing Then
-                ' La rejilla ya está en su forma: sigue esperando al CurrencyManager
-                Dim padre As DataTable = mTablaPadre
-                DejarDeEsperar()
-                EsperarPadre(CType(mFuente, DataSet), padre)
-            End If
-            If mPadre IsNot Nothing AndAlso mPadre.Position < 0 Then Return
-            DejarDeEsperar()
-            If mMiembroPendiente IsNot Nothing Then Enlazar(mFuente, mMiembro)
-        End Sub
-
-        Private Sub DejarDeEsperar()
-            If mPadre IsNot Nothing Then RemoveHandler mPadre.PositionChanged, AddressOf EnlazarPendiente
-            If mTablaPadre IsNot Nothing Then RemoveHandler mTablaPadre.DefaultView.ListChanged, AddressOf EnlazarPendiente
-            mPadre = Nothing
-            mTablaPadre = Nothing
+            If (mMiembroPendiente IsNot Nothing OrElse mRuta IsNot Nothing) AndAlso Contexto() IsNot Nothing Then Enlazar(mFuente, mMiembro)
         End Sub
 
         ' Valor de la celda: el texto en edición si es la celda actual, si no el de la fuente de datos
