@@ -145,3 +145,37 @@ VALUES (1, 'Sucursal 1', 'A', 484, 'México', 484, 'México');
 INSERT IGNORE INTO cnfConfiguracionGeneralCnf (codigoSucursal, nivel, permitirMultiplesSesiones, permitirDevolucionesCredito,
                                                TasaIVA, codigoImpresora, columnasTicket)
 VALUES (1, 1, 1, 1, 16, 1, 40);
+
+-- -------------------------------------------------------------------------------------------
+-- Foliadores (ConfiguracionesEspeciales.Foliadores; 21 las compras y 29 el pago electrónico de
+-- servicios, como los piden Compras y cajFrmPagoServicios). El prefijo es la letra con que
+-- mdiFrmMenu.BuscaTicket reconoce el documento: V venta, S servicio electrónico, P pedido,
+-- D devolución, L listado de inventario, C ingreso o retiro de caja, A abono de cliente, Z cotización.
+-- -------------------------------------------------------------------------------------------
+INSERT IGNORE INTO cnfFoliosCnf (codigoFolio, descripcionFolio, prefijoFolio, consecutivo) VALUES
+    (1, 'Inventarios', 'I', 0), (2, 'Ventas', 'V', 0), (3, 'Inventario', 'I', 0), (4, 'Toma de inventario', 'L', 0),
+    (5, 'Devoluciones', 'D', 0), (6, 'Cotizaciones', 'Z', 0), (7, 'Pagos de clientes', 'A', 0),
+    (8, 'Pagos a proveedores', 'G', 0), (9, 'Pago de servicios', 'S', 0), (10, 'Movimientos de lote', 'T', 0),
+    (11, 'Movimientos', 'M', 0), (12, 'Inventario individual', 'M', 0), (13, 'Devoluciones compra', 'E', 0),
+    (14, 'Bonificaciones y NC', 'N', 0), (15, 'Ajustes', 'J', 0), (16, 'Movimientos de caja', 'C', 0),
+    (17, 'Recargas', 'S', 0), (18, 'Teléfono a facturar', 'F', 0), (19, 'Pedidos', 'P', 0), (21, 'Compras', 'K', 0),
+    (29, 'Pago electrónico', 'S', 0);
+
+-- Formas de pago con los números que usan la captura de ventas y de devoluciones: 1 efectivo,
+-- 2 y 3 tarjeta, 4 crédito (la cuenta del cliente), 5 tarjeta en la terminal, 6 dólares
+INSERT IGNORE INTO catFormasPagoCat (codigoFormaPago, descripcionFormaPago, teclaRapida, estatus, abrirCajon, divisa,
+                                     tipoCambio, requiereDocumento, requiereAutorizacion, restringirCambio0) VALUES
+    (1, 'Efectivo', 'E', 'A', 1, 0, 0, 0, 0, 0),
+    (2, 'Tarjeta de crédito', 'T', 'A', 0, 0, 0, 1, 1, 1),
+    (3, 'Tarjeta de débito', 'D', 'A', 0, 0, 0, 1, 1, 1),
+    (4, 'Crédito', 'C', 'A', 0, 0, 0, 0, 0, 1),
+    (5, 'Tarjeta en terminal', 'P', 'A', 0, 0, 0, 0, 0, 1),
+    (6, 'Dólares', 'U', 'A', 1, 1, 17, 0, 0, 0);
+INSERT IGNORE INTO catFormasPagoDenominacionesCat (codigoFormaPago, codigoDenominacion, valorDenominacion) VALUES
+    (1, 1, 1000), (1, 2, 500), (1, 3, 200), (1, 4, 100), (1, 5, 50), (1, 6, 20), (1, 7, 10), (1, 8, 5), (1, 9, 2),
+    (1, 10, 1), (1, 11, 0.5), (6, 1, 100), (6, 2, 50), (6, 3, 20), (6, 4, 10), (6, 5, 5), (6, 6, 1);
+
+-- Programa de beneficios que atiende la venta (cajFrmCapturaVentasProgramasBeneficios pide el 1);
+-- inactivo hasta que la configuración le pone sus datos de acceso
+INSERT IGNORE INTO cnfProgramasBeneficiosCnf (codigoProgramaBeneficios, descripcionProgramaBeneficios, estatus)
+VALUES (1, 'Círculo de la Salud', 0);

@@ -18,9 +18,11 @@ Public Class ConfiguracionesEspeciales
     ''' Código de cada foliador en la tabla de folios (dbo.upCFolios / dbo.upMFolios). Pedidos es
     ''' el 19 y PagoElectronicoServicios el 29, como los usan las pantallas por número.
     ''' </summary>
+    ' Inventarios es el 1: con ese número piden el folio de sus movimientos de inventario las
+    ' compras y el inventario individual
     Public Enum Foliadores As Short
-        Ventas = 1
-        Inventarios = 2
+        Inventarios = 1
+        Ventas = 2
         Inventario = 3
         invTomaInventario = 4
         cjDevoluciones = 5
