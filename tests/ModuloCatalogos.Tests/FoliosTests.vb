@@ -18,3 +18,36 @@ Public Class FoliosTests
         Assert.Throws(Of Exception)(Function() folios.RellenaFolio(19, "F", "A12B"))
     End Sub
 End Class
+
+''' <summary>
+''' Cada foliador (ConfiguracionesEspeciales.Foliadores) da su siguiente número, con su prefijo y sin
+''' mover a los demás, contra el suplente de SQL Server; cada contador vuelve a donde estaba.
+''' </summary>
+<Collection("BaseDeDatos")>
+Public Class FoliosContadorTests
+
+    <Fact>
+    Public Sub CadaFoliadorAvanzaSuPropioConsecutivo()
+        Dim lFolios As New Folios(New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente"))
+        Dim lFoliadores = [Enum].GetValues(GetType(ConfiguracionesEspeciales.Foliadores)).Cast(Of ConfiguracionesEspeciales.Foliadores)().Distinct().ToList()
+        Dim lPrimeros As New Dictionary(Of ConfiguracionesEspeciales.Foliadores, String)
+        Try
+            For Each lFoliador In lFoliadores
+                lPrimeros(lFoliador) = lFolios.GeneraFolio(lFoliador)
+            Next
+            For Each lFoliador In lFoliadores
+                Dim lsPrimero As String = lPrimeros(lFoliador)
+                Dim lsSegundo As String = lFolios.GeneraFolio(lFoliador)
+                Assert.Equal(10, lsSegundo.Length)
+                Assert.Equal(lsPrimero.Substring(0, 1), lsSegundo.Substring(0, 1))
+                Assert.Equal(CInt(lsPrimero.Substring(1)) + 1, CInt(lsSegundo.Substring(1)))
+            Next
+            Assert.StartsWith("V", lPrimeros(ConfiguracionesEspeciales.Foliadores.Ventas))
+        Finally
+            For Each lPrimero In lPrimeros
+                lFolios.ActualizaConsecutivo(lPrimero.Key, CInt(lPrimero.Value.Substring(1)) - 1, 2)
+            Next
+        End Try
+    End Sub
+
+End Class

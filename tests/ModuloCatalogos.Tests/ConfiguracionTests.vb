@@ -1,0 +1,45 @@
+Imports ModuloCatalogos
+Imports Torvavan.ConexionSQL
+
+''' <summary>
+''' La configuración general que guarda cnfFrmConfiguracionGeneral y lee el arranque (FillData(1)),
+''' con su factura electrónica. La prueba cambia la configuración 1 y la deja como estaba.
+''' </summary>
+<Collection("BaseDeDatos")>
+Public Class ConfiguracionTests
+
+    Private Function NuevaConexion() As Conexion
+        Return New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
+    End Function
+
+    <Fact>
+    Public Sub LaConfiguracionGuardadaSeLeeAlVolverAAbrir()
+        Dim cn As Conexion = NuevaConexion()
+        Dim lConfiguracion As New ConfiguracionGeneral(cn)
+        lConfiguracion.FillData(2)
+        Assert.True(lConfiguracion.HayDatos())
+        Dim lsRuta As String = lConfiguracion.prRutaRespaldo
+        Dim liColumnas As Short = lConfiguracion.prColumnasTicket
+        Dim lsSerie As String = lConfiguracion.prFEserie
+        Try
+            lConfiguracion.prRutaRespaldo = "/tmp/respaldos"
+            lConfiguracion.prColumnasTicket = 38
+            lConfiguracion.prFEserie = "PR"
+            lConfiguracion.Guardar(True)
+
+            Dim lLeida As New ConfiguracionGeneral(NuevaConexion())
+            lLeida.FillData(1)
+            Assert.Equal("/tmp/respaldos", lLeida.prRutaRespaldo)
+            Assert.Equal(38S, lLeida.prColumnasTicket)
+            Assert.Equal("PR", lLeida.prFEserie)
+        Finally
+            Dim lRestaura As New ConfiguracionGeneral(NuevaConexion())
+            lRestaura.FillData(2)
+            lRestaura.prRutaRespaldo = lsRuta
+            lRestaura.prColumnasTicket = liColumnas
+            lRestaura.prFEserie = lsSerie
+            lRestaura.Guardar(True)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,41 @@
+Imports Torvavan.TI.CalleRo
+Imports Torvavan.ConexionSQL
+
+''' <summary>
+''' Acceso al sistema (UsuarioLogueado) contra el suplente de SQL Server y la base de db/, con la
+''' llave de datos del programa. El Administrador lo crea UsuarioLogueado la primera vez.
+''' </summary>
+Public Class AccesoTests
+
+    Private Const Llave As String = "Farmacia"
+
+    Private Function NuevaConexion() As Conexion
+        Return New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
+    End Function
+
+    <Fact>
+    Public Sub ElAdministradorEntraConSuContraseñaYConTodosLosDerechos()
+        Dim lUsuario As New UsuarioLogueado(NuevaConexion(), Llave)
+
+        Assert.True(lUsuario.Loguear("Administrador", "<password_admin>", 1))
+        Assert.Equal("Administrador", lUsuario.NombUsuario)
+        Assert.Equal(segClaseBase.Derecho.DerPermi, lUsuario.Derecho_Operacion("Seguridad", "Asignación de derechos", "Guardar", True))
+        Assert.Equal(segClaseBase.Derecho.DerPermi, lUsuario.Derecho_Operacion("Caja", "Resumen Diario", "Ejecutar_Acceso", False))
+    End Sub
+
+    <Fact>
+    Public Sub OtraContraseñaNoEntraYElAdministradorNoSeCreaDosVeces()
+        Dim cn As Conexion = NuevaConexion()
+        Dim lPrimero As New UsuarioLogueado(cn, Llave)
+        Dim lSegundo As New UsuarioLogueado(cn, Llave)
+        Dim lsMensaje As String = ""
+
+        Assert.False(lSegundo.LoguearHuella("Administrador", "otra", 1, lsMensaje))
+        Assert.Equal("Usuario incorrecto", lsMensaje)
+
+        Dim dtUsuarios As New UsuarioRolDS.UsuariosConsRapidaDescifradaDataTable
+        Call New UsuariosRoles(cn, Llave).FillDataSoloUsuarios(dtUsuarios)
+        Assert.Single(dtUsuarios.Select("LogIn = 'Administrador'"))
+    End Sub
+
+End Class
