@@ -125,7 +125,10 @@ Partial Public Class ConfiguracionGeneral
 
             ' An empty array or data in an unknown format throws here, and the result stays
             ' Nothing. Bitmap detects the format from the data, so both PNG and JPEG bytes decode.
-            img = New Bitmap(ms)
+            ' Mono crea el Bitmap sin leer los datos: leer su ancho hace que los que no son imagen
+            ' fallen aquí, como en .NET.
+            Dim lImagen As New Bitmap(ms)
+            If lImagen.Width > 0 Then img = lImagen
         Catch ex As Exception
 
         End Try
