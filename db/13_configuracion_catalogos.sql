@@ -395,12 +395,20 @@ END //
 -- 2: recargas o remesas activas del proveedor (de una telefónica, o de todas con telefónica 0);
 -- 3, 7, 11: pago de servicios de Pagatodo (1), LDI (2) y Datalogic (4); 4: un servicio;
 -- 5 y 6: los servicios de Pagatodo y de LDI para activarlos en la configuración; 8: el catálogo
--- completo (servicio de actualización); 9: las telefónicas del proveedor con su servidor (LDI)
+-- completo (servicio de actualización); 9: las telefónicas del catálogo con servicios del proveedor y su
+-- servidor (LDI)
 CREATE OR REPLACE PROCEDURE upCServiciosElectronicos(IN `@codigoServicioElectronico` INT, IN `@telefonica` INT,
                                                      IN `@proveedor` INT, IN `@opcion` TINYINT)
 BEGIN
     CASE
-    WHEN `@opcion` IN (1, 12, 9) THEN
+    WHEN `@opcion` = 9 THEN
+        -- la dirección sale de su columna para que la rejilla la deje cambiar; el puerto lo abre el código
+        SELECT t.codigoTelefonica, t.telefonica, t.direccionIP, t.numeroPuerto + 0 AS numeroPuerto
+          FROM catTelefonicasCat t
+         WHERE EXISTS (SELECT 1 FROM catServiciosElectronicosCat s
+                        WHERE s.telefonica = t.codigoTelefonica AND s.status = 'A' AND s.proveedor = `@proveedor`)
+         ORDER BY t.codigoTelefonica;
+    WHEN `@opcion` IN (1, 12) THEN
         SELECT DISTINCT s.telefonica AS codigoTelefonica, IFNULL(t.telefonica, CAST(s.telefonica AS CHAR)) AS Telefonica,
                IFNULL(t.telefonica, CAST(s.telefonica AS CHAR)) AS telefonica, IFNULL(t.direccionIP, '') AS direccionIP,
                IFNULL(t.numeroPuerto, 0) AS numeroPuerto

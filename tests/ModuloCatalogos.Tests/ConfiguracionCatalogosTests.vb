@@ -1,0 +1,73 @@
+Imports ModuloCatalogos
+Imports Torvavan.ConexionSQL
+
+''' <summary>
+''' Los catálogos que cnfFrmConfiguracionGeneral guarda fuera de la configuración 1: los gastos con
+''' su monto del mes y el servidor de cada telefónica de las recargas de LDI. Cada prueba borra lo
+''' que agregó.
+''' </summary>
+<Collection("BaseDeDatos")>
+Public Class ConfiguracionCatalogosTests
+
+    Private Function NuevaConexion() As Conexion
+        Return New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
+    End Function
+
+    <Fact>
+    Public Sub ElGastoNuevoTomaSuMontoDelMes()
+        Dim cn As Conexion = NuevaConexion()
+        Dim lConfiguracion As New ConfiguracionGeneral(cn)
+        Dim ldtGastos As New ConfiguracionGeneralDS.catalagoGastosDTDataTable
+        lConfiguracion.FillDataCatalagoGastos(ldtGastos)
+        Dim liGasto As Integer = ldtGastos.Rows.Count + 901
+        Try
+            ' Como la rejilla: el renglón nuevo con su número y 0 en Modificar
+            ldtGastos.AddcatalagoGastosDTRow(liGasto, "Gasto de prueba", 0)
+            lConfiguracion.AfectaBDCatalagoGastos(ldtGastos)
+
+            Dim ldtMes As New ConfiguracionGeneralDS.configuracionGastosDTDataTable
+            lConfiguracion.FillDataConfiguracionGastos(1, "2031", 3, ldtMes, 0)
+            Dim lRenglon As ConfiguracionGeneralDS.configuracionGastosDTRow =
+                ldtMes.Cast(Of ConfiguracionGeneralDS.configuracionGastosDTRow)().Where(Function(r) r.descripcionGasto = "Gasto de prueba").Single()
+            Assert.Equal(0.0, lRenglon.monto)
+            lRenglon.monto = 1234.5
+            lConfiguracion.AfectaBDConfiguracionGastos(ldtMes)
+
+            Dim ldtLeida As New ConfiguracionGeneralDS.configuracionGastosDTDataTable
+            Call New ConfiguracionGeneral(NuevaConexion()).FillDataConfiguracionGastos(1, "2031", 3, ldtLeida, 0)
+            Assert.Equal(1234.5, ldtLeida.Cast(Of ConfiguracionGeneralDS.configuracionGastosDTRow)().Where(Function(r) r.descripcionGasto = "Gasto de prueba").Single().monto)
+        Finally
+            cn.ExecScalar("DELETE FROM cnfConfiguracionGastosCnf WHERE idGasto = " & liGasto)
+            cn.ExecScalar("DELETE FROM cnfCatalagoGastosCat WHERE idGasto = " & liGasto)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LaTelefonicaDeLDIGuardaSuServidor()
+        Dim cn As Conexion = NuevaConexion()
+        Try
+            cn.ExecScalar("INSERT INTO catTelefonicasCat (codigoTelefonica, telefonica) VALUES (201, 'Telefónica de prueba')")
+            cn.ExecScalar("INSERT INTO catServiciosElectronicosCat (codigoServicioElectronico, SKU, descripcion, tipoServicioTAE, telefonica, proveedor, importe, status) " &
+                          "VALUES (9201, 'PRUEBA50', 'Recarga de prueba', 1, 201, 2, 50, 'A')")
+            Dim lConfiguracion As New ConfiguracionGeneral(cn)
+            Dim ldtTelefonicas As New ConfiguracionGeneralDS.telefonicasLDI_DTDataTable
+            Assert.True(lConfiguracion.FillDataTelefonicasLDI(ldtTelefonicas))
+            Dim lRenglon As ConfiguracionGeneralDS.telefonicasLDI_DTRow =
+                ldtTelefonicas.Cast(Of ConfiguracionGeneralDS.telefonicasLDI_DTRow)().Where(Function(r) r.codigoTelefonica = 201).Single()
+            ' La rejilla escribe la dirección y el puerto en el renglón
+            lRenglon.direccionIP = "10.0.0.7"
+            lRenglon.numeroPuerto = 8081
+            Assert.True(lConfiguracion.GuardarConfiguracionTelefonicas(3, ldtTelefonicas))
+
+            Dim ldtLeidas As New ConfiguracionGeneralDS.telefonicasLDI_DTDataTable
+            Call New ConfiguracionGeneral(NuevaConexion()).FillDataTelefonicasLDI(ldtLeidas)
+            Dim lLeido As ConfiguracionGeneralDS.telefonicasLDI_DTRow = ldtLeidas.Cast(Of ConfiguracionGeneralDS.telefonicasLDI_DTRow)().Where(Function(r) r.codigoTelefonica = 201).Single()
+            Assert.Equal("10.0.0.7", lLeido.direccionIP)
+            Assert.Equal(8081, lLeido.numeroPuerto)
+        Finally
+            cn.ExecScalar("DELETE FROM catServiciosElectronicosCat WHERE codigoServicioElectronico = 9201")
+            cn.ExecScalar("DELETE FROM catTelefonicasCat WHERE codigoTelefonica = 201")
+        End Try
+    End Sub
+
+End Class
