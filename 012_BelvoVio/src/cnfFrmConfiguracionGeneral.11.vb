@@ -341,14 +341,17 @@ Partial Public Class cnfFrmConfiguracionGeneral
     End Sub
 
     ''' <summary>
-    ''' The combo is rebound only when rows exist. An empty result leaves the previous binding in
-    ''' place.
+    ''' The combo is rebound only when rows exist. The refill only adds or updates rows, so once
+    ''' the table has rows it keeps them.
     ''' </summary>
     Public Sub llenaComboProgramas()
         Try
+            ' The combo lets go of the table before the refill: bound, the combo changes its
+            ' selection while the rows load and its handler queries the connection that is still
+            ' reading them.
+            cboProgramaBeneficios.DataSource = Nothing
             lClsConfiguracionGeneral.fillDataComboProgramas(ldtComboProgramas, 2)
             If ldtComboProgramas.Rows.Count > 0 Then
-                cboProgramaBeneficios.DataSource = Nothing
                 configuraComboProgramasBeneficios()
             Else
 
