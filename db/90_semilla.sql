@@ -145,6 +145,10 @@ VALUES (1, 'Sucursal 1', 'A', 484, 'México', 484, 'México');
 INSERT IGNORE INTO cnfConfiguracionGeneralCnf (codigoSucursal, nivel, permitirMultiplesSesiones, permitirDevolucionesCredito,
                                                TasaIVA, codigoImpresora, columnasTicket)
 VALUES (1, 1, 1, 1, 16, 1, 40);
+-- La factura electrónica, sin facturar ('N'): al guardar sin ella la pantalla copia los valores que
+-- leyó al abrir, y sin renglón no leyó ninguno
+INSERT INTO cnfConfiguracionFacturaElectronicaCnf (tipoFacturacion)
+SELECT 'N' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM cnfConfiguracionFacturaElectronicaCnf);
 
 -- -------------------------------------------------------------------------------------------
 -- Foliadores (ConfiguracionesEspeciales.Foliadores; 21 las compras y 29 el pago electrónico de
@@ -179,3 +183,15 @@ INSERT IGNORE INTO catFormasPagoDenominacionesCat (codigoFormaPago, codigoDenomi
 -- inactivo hasta que la configuración le pone sus datos de acceso
 INSERT IGNORE INTO cnfProgramasBeneficiosCnf (codigoProgramaBeneficios, descripcionProgramaBeneficios, estatus)
 VALUES (1, 'Círculo de la Salud', 0);
+
+-- Cliente 0, el público en general: la venta empieza con él (cajFrmCapturaVentas) y la configuración
+-- guarda en su tipoPrecio la lista de precios de la tienda (cnfFrmConfiguracionGeneral). El 0 no se
+-- puede dar a una columna AUTO_INCREMENT sin NO_AUTO_VALUE_ON_ZERO.
+SET @semillaModo = @@SESSION.sql_mode;
+SET SESSION sql_mode = CONCAT(@@SESSION.sql_mode, ',NO_AUTO_VALUE_ON_ZERO');
+INSERT IGNORE INTO catClientesCat (codigoCliente, nombreCliente, aliasCliente, RFC, fechaAlta, estatus, tipoCliente, direccion,
+                                   colonia, codigoPostal, ciudad, municipioDelegacion, estado, telefono, observaciones,
+                                   mensaje, tipoPrecio, correoElectronico, codigoFormaPagoFacturaCredito)
+VALUES (0, 'Público en general', 'Público en general', 'XAXX010101000', NOW(), 'A', 'C', '', '', '', '', '', '', '', '',
+        '', 0, '', 0);
+SET SESSION sql_mode = @semillaModo;
