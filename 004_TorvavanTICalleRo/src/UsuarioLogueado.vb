@@ -497,7 +497,7 @@ Public Class UsuarioLogueado
             Dim bEsta As Boolean = False
 
             'Consulta los usuarios y veriica si se encuentra el administrador
-            lAdmin = New UsuariosRoles(lcnConexion, "Farmacia")
+            lAdmin = New UsuariosRoles(lcnConexion, "torvavan")
             dtUsuario = New UsuarioRolDS.UsuariosConsRapidaDescifradaDataTable
             lAdmin.FillDataSoloUsuarios(dtUsuario)
             ' The scan stops at the first match. The comparison is exact and case-sensitive, so a

@@ -258,7 +258,7 @@ Public Class segFrmRastreoInformacion
 
                 Next
                 'Después de insertar, crear el usaurio administrador y darle todos los derechos
-                lUsuarios = New UsuariosRoles(lConexionSQL, "Farmacia")
+                lUsuarios = New UsuariosRoles(lConexionSQL, "torvavan")
                 ' Creates the Administrador account only when this lookup finds no data.
                 lUsuarios.FillDataByLogIn("Administrador", C_Password)
                 If lUsuarios.HayDatos = False Then

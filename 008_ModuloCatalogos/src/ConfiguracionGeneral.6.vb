@@ -485,7 +485,7 @@ Partial Public Class ConfiguracionGeneral
             ldtProgramasBeneficios = New ProgramasBeneficiosDS.programasBeneficiosDTDataTable
             ' Query mode is set before the logged-in user is built and before LimpiarDatos runs.
             Me.muTipoConsulta = uTipoConsulta.Normal
-            lUsuarioLogueado = New Torvavan.TI.CalleRo.UsuarioLogueado(cn, "Farmacia")
+            lUsuarioLogueado = New Torvavan.TI.CalleRo.UsuarioLogueado(cn, "torvavan")
             LimpiarDatos()
         Catch ex As Exception
             ' Any constructor failure, including one from UsuarioLogueado or LimpiarDatos, is

@@ -26,7 +26,7 @@ Public Class UsuariosRoles
     MyBase.New(cn)
 
     Try
-      lCifraDecifra = New CalleRo.DataCripto("Farmacia")
+      lCifraDecifra = New CalleRo.DataCripto("torvavan")
 
       ldtUserRol = New CalleRo.UsuarioRolDS.UsuariosDataTable
     Catch ex As Exception

@@ -31,7 +31,7 @@ Public Class cnfFrmBase
 
     Public Const CLIENTEPublicoGeneral As Integer = 1
     Public Const NOMBREProyecto As String = "BelvoVio 1.9"
-    Friend Const LLAVECifrar As String = "Farmacia"
+    Friend Const LLAVECifrar As String = "torvavan"
     Public Const pcIDAplicacion As Integer = 1
     Public Const pcAplicacion As String = "Principal"
     ''' <summary>

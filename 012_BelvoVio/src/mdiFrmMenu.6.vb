@@ -152,7 +152,7 @@ Partial Public Class mdiFrmMenu
                         Me.Close()
                     End If
                 Case Else
-                    Dim lClsDataCripto As New Torvavan.TI.CalleRo.DataCripto("Farmacia")
+                    Dim lClsDataCripto As New Torvavan.TI.CalleRo.DataCripto("torvavan")
                     Dim lmFormularioNuevo As String
                     Dim lform As Object
 
@@ -184,7 +184,7 @@ Partial Public Class mdiFrmMenu
                         Case "segFrmAsignaDerechos"
                             ' The constructor arguments differ per screen in count and order. Keep
                             ' each array as it is for its form.
-                            lCreaInstancia.Instanciar("Torvavan.TI.CalleRo", lsegFrmAsignaDerechos, lmFormularioNuevo, New Object() {lcnConexion, lClsConfiguracionGeneral.prUsuarioLogueado, "Farmacia", Drawing.Color.LightSteelBlue}, Me)
+                            lCreaInstancia.Instanciar("Torvavan.TI.CalleRo", lsegFrmAsignaDerechos, lmFormularioNuevo, New Object() {lcnConexion, lClsConfiguracionGeneral.prUsuarioLogueado, "torvavan", Drawing.Color.LightSteelBlue}, Me)
                             With lsegFrmAsignaDerechos
                                 .TagAdicional = CType(e.Command.Tag, String)
                                 .AsignaItemSeguridad(CType(e.Command.Tag, String), lsegClaseMenu)
@@ -205,7 +205,7 @@ Partial Public Class mdiFrmMenu
                             End With
 
                         Case "segFrmAsignaUsuarioRol"
-                            lCreaInstancia.Instanciar("Torvavan.TI.CalleRo", lsegFrmAsignaUsuarioRol, lmFormularioNuevo, New Object() {lcnConexion, lClsConfiguracionGeneral.prUsuarioLogueado, "Farmacia", Drawing.Color.LightSteelBlue}, Me)
+                            lCreaInstancia.Instanciar("Torvavan.TI.CalleRo", lsegFrmAsignaUsuarioRol, lmFormularioNuevo, New Object() {lcnConexion, lClsConfiguracionGeneral.prUsuarioLogueado, "torvavan", Drawing.Color.LightSteelBlue}, Me)
                             lsegFrmAsignaUsuarioRol.TagAdicional = CType(e.Command.Tag, String)
                             lsegFrmAsignaUsuarioRol.AsignaItemSeguridad(CType(e.Command.Tag, String), lsegClaseMenu)
                             lsegFrmAsignaUsuarioRol.MenuActivar(1, False)
@@ -227,7 +227,7 @@ Partial Public Class mdiFrmMenu
                             End With
 
                         Case "segFrmCambioContraseña"
-                            lCreaInstancia.Instanciar("Torvavan.TI.CalleRo", lsegFrmCambioContraseña, lmFormularioNuevo, New Object() {lcnConexion, lClsConfiguracionGeneral.prUsuarioLogueado, "Farmacia"}, Me)
+                            lCreaInstancia.Instanciar("Torvavan.TI.CalleRo", lsegFrmCambioContraseña, lmFormularioNuevo, New Object() {lcnConexion, lClsConfiguracionGeneral.prUsuarioLogueado, "torvavan"}, Me)
                             lsegFrmCambioContraseña.TagAdicional = CType(e.Command.Tag, String)
                             lsegFrmCambioContraseña.AsignaItemSeguridad(CType(e.Command.Tag, String), lsegClaseMenu)
                             lsegFrmCambioContraseña.MenuActivar(1, True)
@@ -262,7 +262,7 @@ Partial Public Class mdiFrmMenu
                             End With
 
                         Case "segFrmCatalogoUsuariosRoles"
-                            lCreaInstancia.Instanciar("Torvavan.TI.CalleRo", lsegFrmCatalogoUsuariosRoles, lmFormularioNuevo, New Object() {lcnConexion, lClsConfiguracionGeneral.prUsuarioLogueado, "Farmacia"}, Me)
+                            lCreaInstancia.Instanciar("Torvavan.TI.CalleRo", lsegFrmCatalogoUsuariosRoles, lmFormularioNuevo, New Object() {lcnConexion, lClsConfiguracionGeneral.prUsuarioLogueado, "torvavan"}, Me)
                             lsegFrmCatalogoUsuariosRoles.TagAdicional = CType(e.Command.Tag, String)
                             lsegFrmCatalogoUsuariosRoles.AsignaItemSeguridad(CType(e.Command.Tag, String), lsegClaseMenu)
                             lsegFrmCatalogoUsuariosRoles.MenuActivar(1, False)
@@ -278,7 +278,7 @@ Partial Public Class mdiFrmMenu
 
                         Case "segFrmConfiguracionConexionBD"
                             '-Ruta relativa a las conexiones
-                            lCreaInstancia.Instanciar("Torvavan.TI.CalleRo", lsegFrmConfiguracionConexionBD, lmFormularioNuevo, New Object() {Torvavan.TI.CalleRo.ArchivoCifrado.UbicacionArchivosConexion.UAC_RutaFija, lsPathArchivosConexion, "Farmacia", True, lClsConfiguracionGeneral.prUsuarioLogueado, lcnConexion}, Me)
+                            lCreaInstancia.Instanciar("Torvavan.TI.CalleRo", lsegFrmConfiguracionConexionBD, lmFormularioNuevo, New Object() {Torvavan.TI.CalleRo.ArchivoCifrado.UbicacionArchivosConexion.UAC_RutaFija, lsPathArchivosConexion, "torvavan", True, lClsConfiguracionGeneral.prUsuarioLogueado, lcnConexion}, Me)
                             lsegFrmConfiguracionConexionBD.TagAdicional = CType(e.Command.Tag, String)
                             lsegFrmConfiguracionConexionBD.AsignaItemSeguridad(CType(e.Command.Tag, String), lsegClaseMenu)
                             lsegFrmConfiguracionConexionBD.MenuActivar(1, True)

@@ -34,7 +34,7 @@ Public Class MenuTests
             Assert.Empty(Menus(cn, lUsuario.IDUsuarioCifrado))
 
             Dim dtRoles As New UsuarioRolDS.UsuariosAsignadosDecifradosDataTable
-            dtRoles.AddUsuariosAsignadosDecifradosRow(3, True, "", "", New DataCripto("Farmacia").Cifrar("3    "), "", "")
+            dtRoles.AddUsuariosAsignadosDecifradosRow(3, True, "", "", New DataCripto("torvavan").Cifrar("3    "), "", "")
             lUsuario.GuardarUsuariosAsignados(dtRoles, True)
 
             Dim lsMenus As String() = Menus(cn, lUsuario.IDUsuarioCifrado)

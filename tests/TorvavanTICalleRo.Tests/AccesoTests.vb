@@ -7,7 +7,7 @@ Imports Torvavan.ConexionSQL
 ''' </summary>
 Public Class AccesoTests
 
-    Private Const Llave As String = "Farmacia"
+    Private Const Llave As String = "torvavan"
 
     Private Function NuevaConexion() As Conexion
         Return New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
