@@ -140,7 +140,7 @@ Partial Class catFrmABCdeClientes
         End Try
     End Sub
 
-    Private Sub catFrmABCdeClientes_Load(sender As Object, e As System.EventArgs)
+    Private Sub catFrmABCdeClientes_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         Try
             pnlCabeceroCliente.Width = pnlListadoCatalogo.Width
             pnlCabeceroCliente.Height = 115

@@ -36,4 +36,23 @@ Partial Public Class catFrmABCdeClientes
     ''' </summary>
     Dim lclsClientesListado As ModuloCatalogos.Clientes
 
+    ''' <summary>
+    ''' Como el menú abre los catálogos: con la conexión y la configuración general. Una clase de
+    ''' clientes lleva el cliente en captura (claseCatalogos) y otra el listado.
+    ''' </summary>
+    Public Sub New(ByVal cn As Torvavan.ConexionSQL.Conexion, ByVal cnf As ModuloCatalogos.ConfiguracionGeneral)
+        MyBase.New(cn)
+        Try
+            InitializeComponent()
+            CerrarPantallaEsc = True
+            lClsConfiguracionGeneral = cnf
+            Me.claseCatalogos = New ModuloCatalogos.Clientes(cn, ProyectoBase.ClaseBase.uTipoConsulta.UnObjeto)
+            lclsClientesListado = New ModuloCatalogos.Clientes(cn, ProyectoBase.ClaseBase.uTipoConsulta.VariosObjetos)
+            limpiar()
+            Me.mostrarPanelListado()
+        Catch ex As Exception
+            Throw New Exception("Error al tratar de intanciar el catalogo de clientes", ex)
+        End Try
+    End Sub
+
 End Class

@@ -124,7 +124,7 @@ Partial Public Class catFrmABCdeProveedores
 
 #Region "Datos de Ventana"
 
-    Private Sub catFrmABCdeProveedores_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub catFrmABCdeProveedores_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
 
             ' Layout is fixed at load. Statement, payment capture and payment detail share one

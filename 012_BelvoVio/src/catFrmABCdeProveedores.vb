@@ -82,4 +82,30 @@ Partial Public Class catFrmABCdeProveedores
     Dim ldtNotasCreditoTemp As ModuloCatalogos.ProveedoresDS.NotasCreditoDTDataTable
 
     Dim ldtBonificacionesListadoCab As ModuloCatalogos.ProveedoresDS.ListadoBonificacionesCabDTDataTable
+
+    ''' <summary>
+    ''' Como el menú abre los catálogos: con la conexión y la configuración general. Una clase de
+    ''' proveedores lleva el proveedor en captura (claseCatalogos) y otra el listado y los tipos.
+    ''' </summary>
+    Public Sub New(ByVal cn As Torvavan.ConexionSQL.Conexion, ByVal cnf As ModuloCatalogos.ConfiguracionGeneral)
+        MyBase.New(cn)
+        Try
+            InitializeComponent()
+            CerrarPantallaEsc = True
+            lClsConfiguracionGeneral = cnf
+            Me.claseCatalogos = New ModuloCatalogos.Proveedores(cn, ProyectoBase.ClaseBase.uTipoConsulta.Uno)
+            lclsProveedoresListado = New ModuloCatalogos.Proveedores(cn, ProyectoBase.ClaseBase.uTipoConsulta.Listado)
+            ldtTiposProveedor = New ModuloCatalogos.ProveedoresDS.TiposProveedorDTDataTable
+            ldtMovimientosCaja = New ModuloCatalogos.ProveedoresDS.ListadoMovimientosCajaDTDataTable
+            ldtMovimientosCajaTemp = New ModuloCatalogos.ProveedoresDS.ListadoMovimientosCajaDTDataTable
+            ldtNotasCreditoTemp = New ModuloCatalogos.ProveedoresDS.NotasCreditoDTDataTable
+            ldtBonificacionesListadoCab = New ModuloCatalogos.ProveedoresDS.ListadoBonificacionesCabDTDataTable
+            llenaCombo()
+            configuraCombo()
+            limpiar()
+            Me.mostrarPanelListado()
+        Catch ex As Exception
+            Throw New Exception("Error al tratar de intanciar el catalogo de proveedores", ex)
+        End Try
+    End Sub
 End Class
