@@ -169,7 +169,7 @@ Partial Public Class catFrmABCdeClientes
                     ' value as displayed, which serves as the baseline for detecting edits.
                     txtNombreCliente.Tag = txtNombreCliente.Text
                     ' Only "A" counts as active. Any other status code loads as inactive.
-                    If .prUnRegistro(campo.estado) = "A" Then
+                    If .prUnRegistro(campo.estatus) = "A" Then
                         chkActivo.Checked = True
                     Else
                         chkActivo.Checked = False
@@ -251,8 +251,9 @@ Partial Public Class catFrmABCdeClientes
                     Me.lblSaldo.Text = "$ " + Format(.prInformacionCredito(credito.saldo), "###,##0.00")
                     Me.lblSaldoAFavor.Text = "$ " + Format(.prInformacionCredito(credito.saldoAfavor), "###,##0.00")
                     ' Available credit is worked out by claseCatalogos for the loaded customer's
-                    ' code, not read from the credit information.
-                    Me.lblDisponible.Text = "$ " + .creditoDisponible(.prUnRegistro(campo.codigoCliente)).ToString("##,##0.00")
+                    ' code, not read from the credit information. The call is early-bound: Mono's
+                    ' late binder takes the format of ToString for an Integer argument.
+                    Me.lblDisponible.Text = "$ " + CType(Me.claseCatalogos, ModuloCatalogos.Clientes).creditoDisponible(.prUnRegistro(campo.codigoCliente)).ToString("##,##0.00")
                     ' Each grid's DataSource is cleared and configuraGrid is run again, so the
                     ' grids rebind to the tables FillData just refreshed and the column layout is
                     ' applied again.
