@@ -16,6 +16,9 @@ Friend Class Sesion
     Private enTransaccion As Boolean
     Private descriptor As Long
     Private version As Byte() = {&H74, 0, 0, 4}
+    'tabla de la carga masiva (insert bulk) cuyos renglones llegan en el mensaje siguiente
+    Private tablaCarga As String
+    Private Shared ReadOnly rxInsertBulk As New Regex("^\s*insert\s+bulk\s+([^\s(]+)", RegexOptions.IgnoreCase)
 
     Public Sub New(ByVal c As TcpClient)
         cliente = c
@@ -40,6 +43,7 @@ Friend Class Sesion
                         Case &H10 : If Not Login(mensaje, w) Then Enviar(w) : Exit Do
                         Case &H1 : Lote(mensaje, w)
                         Case &H3 : Rpc(mensaje, w)
+                        Case &H7 : CargaMasiva(mensaje, w)
                         Case &HE : Transaccion(mensaje, w)
                         Case &H6 : Done(w, &HFD, &H20, 0, 0)
                         Case Else : Throw New NotSupportedException("Mensaje TDS no soportado: " & tipo)
@@ -236,6 +240,12 @@ Friend Class Sesion
     Private Sub Lote(ByVal m As Byte(), ByVal w As BinaryWriter)
         Dim r As BinaryReader = Lector(m)
         Dim sentencia As String = Encoding.Unicode.GetString(m, CInt(r.BaseStream.Position), CInt(m.Length - r.BaseStream.Position))
+        Dim bulk As Match = rxInsertBulk.Match(sentencia)
+        If bulk.Success Then
+            tablaCarga = bulk.Groups(1).Value.Split("."c).Last().Trim("["c, "]"c, ChrW(34))
+            Done(w, &HFD, 0, 0, 0)
+            Return
+        End If
         Dim cuenta As Long = EjecutarSentencia(sentencia, Nothing, w, &HFD)
         Done(w, &HFD, If(cuenta >= 0, &H10, 0), &HC3, Math.Max(cuenta, 0))
     End Sub
@@ -343,6 +353,51 @@ Friend Class Sesion
     Private Shared Function Verdadero(ByVal v As Object) As Boolean
         Return Not IsDBNull(v) AndAlso v IsNot Nothing AndAlso CBool(v)
     End Function
+#End Region
+
+#Region "Carga masiva"
+    ''' <summary>
+    ''' Renglones de SqlBulkCopy (mensaje de carga masiva): COLMETADATA, un ROW por renglon y DONE;
+    ''' se insertan en la tabla que dio el insert bulk anterior
+    ''' </summary>
+    Private Sub CargaMasiva(ByVal m As Byte(), ByVal w As BinaryWriter)
+        Dim r As New BinaryReader(New MemoryStream(m), Encoding.Unicode)
+        Dim columnas As New List(Of String)
+        Dim tipos As New List(Of TipoTds)
+        Dim cuenta As Long = 0
+        If tablaCarga Is Nothing Then Throw New ErrorTds(4804, 16, "No hay una carga masiva pendiente (insert bulk)")
+        Do While r.BaseStream.Position < r.BaseStream.Length
+            Dim token As Byte = r.ReadByte()
+            If token = &H81 Then
+                Dim n As Integer = r.ReadUInt16()
+                If n = &HFFFF Then n = 0
+                For i As Integer = 1 To n
+                    r.ReadUInt32() : r.ReadUInt16()
+                    Dim t As TipoTds = TipoTds.Leer(r)
+                    'texto, ntext e imagen llevan el nombre de su tabla
+                    If t.Tipo = &H22 OrElse t.Tipo = &H23 OrElse t.Tipo = &H63 Then
+                        For p As Integer = 1 To r.ReadByte() : r.ReadBytes(r.ReadUInt16() * 2) : Next
+                    End If
+                    tipos.Add(t)
+                    columnas.Add(Encoding.Unicode.GetString(r.ReadBytes(r.ReadByte() * 2)))
+                Next
+            ElseIf token = &HD1 Then
+                Using cmd As New MySqlCommand("INSERT INTO `" & tablaCarga & "` (" & String.Join(", ", columnas.Select(Function(c) "`" & c & "`")) &
+                                              ") VALUES (" & String.Join(", ", columnas.Select(Function(c, i) "@p" & i)) & ")", cn)
+                    For i As Integer = 0 To tipos.Count - 1
+                        cmd.Parameters.AddWithValue("@p" & i, tipos(i).LeerValor(r))
+                    Next
+                    cmd.ExecuteNonQuery()
+                End Using
+                cuenta += 1
+            ElseIf token = &HFD Then
+                Exit Do
+            Else
+                Throw New NotSupportedException("Token de carga masiva no soportado: 0x" & Hex(token))
+            End If
+        Loop
+        Done(w, &HFD, &H10, &HC3, cuenta)
+    End Sub
 #End Region
 
 #Region "RPC"

@@ -12,7 +12,10 @@ Friend Module Traductor
         {New Regex("\bSCOPE_IDENTITY\s*\(\s*\)|@@IDENTITY\b", RegexOptions.IgnoreCase), "LAST_INSERT_ID()"},
         {New Regex("\bBEGIN\s+TRAN(SACTION)?\b", RegexOptions.IgnoreCase), "START TRANSACTION"},
         {New Regex("\b(COMMIT|ROLLBACK)\s+TRAN(SACTION)?\b", RegexOptions.IgnoreCase), "$1"},
-        {New Regex("(\bdbo|`dbo`)\.", RegexOptions.IgnoreCase), ""}}
+        {New Regex("(\bdbo|`dbo`)\.", RegexOptions.IgnoreCase), ""},
+        {New Regex("@@trancount\b", RegexOptions.IgnoreCase), "@@in_transaction"}}
+    'exec BD..sp_tablecollations_100 N'esquema.[tabla]' (consulta inicial de SqlBulkCopy)
+    Private ReadOnly rxColaciones As New Regex("\bexec\s+[\w\[\]]*\.\.sp_tablecollations(?:_\d+)?\s+N?'((?:[^']|'')*)'", RegexOptions.IgnoreCase)
 
     ''' <summary>
     ''' Quita las opciones SET propias de SQL Server; devuelve las que encontro (nombre, valor)
@@ -30,6 +33,9 @@ Friend Module Traductor
     ''' Traduce una sentencia de T-SQL; las cadenas entre comillas se dejan como vienen
     ''' </summary>
     Public Function Traducir(ByVal sentencia As String) As String
+        'en T-SQL el exec empieza otra sentencia; en MariaDB la separa un punto y coma
+        Dim original As String = sentencia
+        sentencia = rxColaciones.Replace(sentencia, Function(c) If(original.Substring(0, c.Index).Trim() = "", "", "; ") & Colaciones(c))
         Dim sb As New StringBuilder
         Dim i As Integer = 0
         Dim tramo As New StringBuilder
@@ -61,6 +67,17 @@ Friend Module Traductor
         Dim m As Match = rxTop.Match(res)
         If m.Success Then res = res.Substring(0, m.Index) & m.Groups(1).Value & res.Substring(m.Index + m.Length).TrimEnd().TrimEnd(";"c) & " LIMIT " & m.Groups(2).Value
         Return res
+    End Function
+
+    ''' <summary>
+    ''' Las columnas de una tabla con su colacion, como las da sp_tablecollations: colid, name,
+    ''' tds_collation y collation_name
+    ''' </summary>
+    Private Function Colaciones(ByVal m As Match) As String
+        Dim tabla As String = m.Groups(1).Value.Replace("''", "'").Split("."c).Last().Trim("["c, "]"c, ChrW(34))
+        Return "SELECT ORDINAL_POSITION AS colid, COLUMN_NAME AS name, CAST(NULL AS BINARY(5)) AS tds_collation_100, " &
+               "COLLATION_NAME AS collation_name FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = '" &
+               tabla.Replace("'", "''") & "' ORDER BY ORDINAL_POSITION"
     End Function
 
     Private Function TraducirTramo(ByVal s As String) As String
