@@ -97,7 +97,7 @@ CREATE TABLE IF NOT EXISTS catProductosIntegracionTemp (
     claveMensaje VARCHAR(8) NULL,
     mensaje VARCHAR(200) NULL,
     caducidad VARCHAR(10) NULL,
-    estatus VARCHAR(10) NULL
+    estatus VARCHAR(30) NULL
 );
 
 -- Departamentos (DepartamentosDT)

@@ -304,9 +304,9 @@ Partial Public Class catFrmABCdeProductosImportarExportar
 
             If File.Exists(ruta) Then
 
-                ' The ACE connection is created for the text path too, but never opened there. It
-                ' exists so the Finally block can test its state without a Nothing check.
-                ConexionExcel = New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & ruta & ";Extended Properties=Excel 8.0;")
+                ' The ACE connection is created only for a workbook: the text path never opens it,
+                ' and where there is no OLE DB provider creating it already fails.
+                ConexionExcel = Nothing
                 lcnConexionSql = Nothing
                 Dim i, filas, c As Integer
 
@@ -315,6 +315,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
                     If archivoExcel Then
 
                         ' Conexión al archivo
+                        ConexionExcel = New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & ruta & ";Extended Properties=Excel 8.0;")
                         Comando = New OleDb.OleDbCommand("SELECT * FROM [Hoja1$];", ConexionExcel)
                         Consulta = New OleDb.OleDbDataAdapter
                         ConexionExcel.Open()
@@ -412,7 +413,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
                 Finally
                     ' This also runs on the Return False paths inside the Try, so both connections
                     ' are closed on every exit.
-                    If ConexionExcel.State <> ConnectionState.Closed Then ConexionExcel.Close()
+                    If ConexionExcel IsNot Nothing AndAlso ConexionExcel.State <> ConnectionState.Closed Then ConexionExcel.Close()
                     If lcnConexionSql IsNot Nothing AndAlso lcnConexionSql.State <> ConnectionState.Closed Then lcnConexionSql.Close()
                 End Try
 
