@@ -434,8 +434,8 @@ Partial Public Class catFrmABCdeProductosImportarExportar
 
                         AvanzarControlEnter = False
                         If (lsCadenaBusCod <> "") Then
-                            'Busca la Información del Proveedor
-                            If (lclsProveedor.FillData(lsCadenaBusCod)) Then
+                            'Busca la Información del Proveedor por su código (el texto es el código)
+                            If (lclsProveedor.FillData(CInt(lsCadenaBusCod))) Then
                                 ' The string code is converted implicitly to Integer. A
                                 ' non-numeric code throws, and the Catch below reports it.
                                 lCodigoProveedor = lsCadenaBusCod
