@@ -77,34 +77,47 @@ CALL semillaForma('Principal', 'Seguridad', 'Configuración de conexión a la ba
 DROP PROCEDURE semillaForma;
 
 -- -------------------------------------------------------------------------------------------
--- Roles que esperan las pantallas (cnfFrmBase: el rol de administradores es el 2 y el de
--- operadores el 3). Los campos van cifrados por DataCripto con la llave de datos, como los
--- guarda UsuariosRoles: clave, login, contraseña, nombre, rol "T", expiraciones "F" y
--- 19000101, estatus "T"; en hexadecimal, bytes de la página 1252 (latin1 de MariaDB).
+-- El usuario 1, Administrador, y los roles que esperan las pantallas. El código toma al usuario 1
+-- por el administrador (SegFrmAccesoSistema, cnfFrmBaseCatalogos, los listados que lo dejan fuera)
+-- y cnfFrmBase al rol 2 por el de administradores y al 3 por el de operadores; el usuario 1 no
+-- necesita ser del rol 2, porque esas pantallas no buscan sus roles. Los campos van cifrados por
+-- DataCripto con la llave de datos, como los guarda UsuariosRoles: clave, login, contraseña,
+-- nombre, rol ("F" el usuario, "T" los roles), expiraciones "F" y 19000101, estatus "T"; en
+-- hexadecimal, bytes de la página 1252 (latin1 de MariaDB). La contraseña del Administrador es
+-- la primera que le da UsuarioLogueado.ChecaUsuarioAdministrador, que lo vuelve a crear (con
+-- todos los derechos) si la tabla de usuarios ya no lo tiene.
 -- -------------------------------------------------------------------------------------------
 INSERT IGNORE INTO segUsuariosRoles (IDUsuario, LogIn, Password, NombUsuario, Rol, ExpiraPassword, FechaExpiracionPassword,
-                                     ExpiraVigencia, FechaVigencia, Estatus, Id)
-VALUES (CONVERT(_latin1 X'A68F929681' USING utf8mb4),
+                                     ExpiraVigencia, FechaVigencia, Estatus, Id, Foto, HuellaDactilar, ImagenHuella)
+VALUES (CONVERT(_latin1 X'A58F929681' USING utf8mb4),
+        CONVERT(_latin1 X'B5D3DFDFCFDFD4E8E1D3DAD0E881948F9296819681948F9296819681948F9296819681948F9296819681948F929681968194' USING utf8mb4),
+        CONVERT(_latin1 X'B0DFD3E9D4EDD0E6D3D1D7C5E3CAE2AD9296819681948F9296819681948F9296819681948F9296819681948F929681968194' USING utf8mb4),
+        CONVERT(_latin1 X'B5D3DFDFCFDFD4E8E1D3DAD0E881948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F' USING utf8mb4),
+        CONVERT(_latin1 X'BA' USING utf8mb4), CONVERT(_latin1 X'BA' USING utf8mb4),
+        CONVERT(_latin1 X'A5A8A2A691A791A5' USING utf8mb4), CONVERT(_latin1 X'BA' USING utf8mb4),
+        CONVERT(_latin1 X'A5A8A2A691A791A5' USING utf8mb4), CONVERT(_latin1 X'C8' USING utf8mb4), 1, X'', X'', X''),
+       (CONVERT(_latin1 X'A68F929681' USING utf8mb4),
         CONVERT(_latin1 X'B5D3DFDFCFDFD4E8E1D3DAD0E8C6E78F9296819681948F9296819681948F9296819681948F9296819681948F929681968194' USING utf8mb4),
         CONVERT(_latin1 X'948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F929681968194' USING utf8mb4),
         CONVERT(_latin1 X'B5D3DFDFCFDFD4E8E1D3DAD0E8C6E78F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F' USING utf8mb4),
         CONVERT(_latin1 X'C8' USING utf8mb4), CONVERT(_latin1 X'BA' USING utf8mb4),
         CONVERT(_latin1 X'A5A8A2A691A791A5' USING utf8mb4), CONVERT(_latin1 X'BA' USING utf8mb4),
-        CONVERT(_latin1 X'A5A8A2A691A791A5' USING utf8mb4), CONVERT(_latin1 X'C8' USING utf8mb4), 2),
+        CONVERT(_latin1 X'A5A8A2A691A791A5' USING utf8mb4), CONVERT(_latin1 X'C8' USING utf8mb4), 2, NULL, NULL, NULL),
        (CONVERT(_latin1 X'A78F929681' USING utf8mb4),
         CONVERT(_latin1 X'C3DFD7E8C2DAD0E6D4E596819681948F9296819681948F9296819681948F9296819681948F9296819681948F929681968194' USING utf8mb4),
         CONVERT(_latin1 X'948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F929681968194' USING utf8mb4),
         CONVERT(_latin1 X'C3DFD7E8C2DAD0E6D4E596819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F' USING utf8mb4),
         CONVERT(_latin1 X'C8' USING utf8mb4), CONVERT(_latin1 X'BA' USING utf8mb4),
         CONVERT(_latin1 X'A5A8A2A691A791A5' USING utf8mb4), CONVERT(_latin1 X'BA' USING utf8mb4),
-        CONVERT(_latin1 X'A5A8A2A691A791A5' USING utf8mb4), CONVERT(_latin1 X'C8' USING utf8mb4), 3);
+        CONVERT(_latin1 X'A5A8A2A691A791A5' USING utf8mb4), CONVERT(_latin1 X'C8' USING utf8mb4), 3, NULL, NULL, NULL);
 
--- Administradores: todo. Operadores: la caja (sin el resumen diario), las opciones generales de
+-- El Administrador y el rol de administradores: todo, como GuardaDerechosAdministrador. Operadores: la caja (sin el resumen diario), las opciones generales de
 -- venta y caja (sin los saldos por cobrar y por pagar) y el cambio de su contraseña; el resumen
 -- diario y los saldos de clientes los abren según la configuración (usuario operativo).
 INSERT IGNORE INTO segDerechos (IDUsuario, IDAplicacion, IDModulo, IDFuncion, IDOperacion, IDCampo, Derecho)
-SELECT CONVERT(_latin1 X'A68F929681' USING utf8mb4), IDAplicacion, IDModulo, IDFuncion, IDOperacion, IDCampo, 1
-  FROM segFuncionesOperaciones;
+SELECT u.IDUsuario, o.IDAplicacion, o.IDModulo, o.IDFuncion, o.IDOperacion, o.IDCampo, 1
+  FROM segFuncionesOperaciones o
+  JOIN segUsuariosRoles u ON u.IDUsuario IN (CONVERT(_latin1 X'A58F929681' USING utf8mb4), CONVERT(_latin1 X'A68F929681' USING utf8mb4));
 INSERT IGNORE INTO segDerechos (IDUsuario, IDAplicacion, IDModulo, IDFuncion, IDOperacion, IDCampo, Derecho)
 SELECT CONVERT(_latin1 X'A78F929681' USING utf8mb4), o.IDAplicacion, o.IDModulo, o.IDFuncion, o.IDOperacion, o.IDCampo, 1
   FROM segFuncionesOperaciones o
