@@ -147,6 +147,16 @@ INSERT IGNORE INTO cnfImpresorasCat (codigoImpresora, nombreImpresora, secuencia
     (1, 'Impresora de texto', '', '', '', '', '', '', ''),
     (2, 'Impresora térmica ESC/POS', '27,112,0,25,250', '29,86,66,0', '27,33,1', '27,33,0', '27,33,48', '29,107,4', '0');
 
+-- Formato de los tickets de venta de contado (C) y de crédito (R) que leen la venta, el pago de
+-- servicios y las remesas (TicketVentaContado): sin renglón de encabezado (E), detalle (D) y
+-- totales (T) no se imprime el ticket (mensaje 43). Un renglón por sección con el campo de la
+-- venta que encabeza cada una; lo demás lo arma Ventas.TicketVenta.
+INSERT IGNORE INTO cnfImpresionTicketsCnf (tipoTicket, seccion, renglon, etiqueta, formula, columna, saltos) VALUES
+    ('C', 'E', 1, 'FOLIO: ', 'folioVenta', 0, 1), ('C', 'D', 1, 'DESCRIPCION', 'descripcion', 0, 1),
+    ('C', 'T', 1, 'TOTAL: ', 'subTotal - importeDescuento + importeIVA + importeRedondeo', 0, 1),
+    ('R', 'E', 1, 'FOLIO: ', 'folioVenta', 0, 1), ('R', 'D', 1, 'DESCRIPCION', 'descripcion', 0, 1),
+    ('R', 'T', 1, 'TOTAL: ', 'subTotal - importeDescuento + importeIVA + importeRedondeo', 0, 1);
+
 -- -------------------------------------------------------------------------------------------
 -- Sucursal 1 y su configuración. La pantalla de configuración (cnfFrmConfiguracionGeneral) las
 -- crea en el primer arranque cuando puede abrirse; mientras tanto se siembran con los valores
