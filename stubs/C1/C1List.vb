@@ -226,6 +226,13 @@ Namespace C1.Win.C1List
             End Set
         End Property
 
+        ' Con fuente de datos el valor es el del ValueMember: mientras no se conoce, el control real no
+        ' avisa cambios de valor (se avisa al fijarlo)
+        Protected Overrides Sub OnSelectedValueChanged(ByVal e As EventArgs)
+            If DataSource IsNot Nothing AndAlso String.IsNullOrEmpty(ValueMember) Then Return
+            MyBase.OnSelectedValueChanged(e)
+        End Sub
+
         ' Con LimitToList el texto escrito debe ser un elemento de la lista
         Protected Overrides Sub OnValidating(ByVal e As ComponentModel.CancelEventArgs)
             If LimitToList AndAlso Text <> "" Then SelectedIndex = FindStringExact(Text)
