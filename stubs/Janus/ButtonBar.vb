@@ -91,8 +91,10 @@ Namespace Janus.Windows.ButtonBar
         End Property
     End Class
 
+    ' No es un Panel, como el control real: las pantallas acomodan, muestran y ocultan sus secciones
+    ' recorriendo los Panel de la forma, y la barra queda fuera de ellos
     Public Class ButtonBar
-        Inherits FlowLayoutPanel
+        Inherits ScrollableControl
         Implements ISupportInitialize
 
         Private mTamañoImagen As New Size(32, 32)
@@ -110,8 +112,6 @@ Namespace Janus.Windows.ButtonBar
 
         Public Sub New()
             Groups = New ColeccionJanus(Of ButtonBarGroup)(Me, AddressOf Reconstruir)
-            FlowDirection = FlowDirection.TopDown
-            WrapContents = False
             AutoScroll = True
         End Sub
 
@@ -131,8 +131,9 @@ Namespace Janus.Windows.ButtonBar
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
-        ' Un botón por cada elemento visible de cada grupo, en su orden
+        ' Un botón por cada elemento visible de cada grupo, en su orden, uno debajo del otro
         Private Sub Reconstruir()
+            Dim lArriba As Integer = AutoScrollPosition.Y
             SuspendLayout()
             While Controls.Count > 0
                 Controls(0).Dispose()
@@ -144,6 +145,8 @@ Namespace Janus.Windows.ButtonBar
                             .TextImageRelation = TextImageRelation.ImageAboveText, .Height = mTamañoImagen.Height + 2 * Font.Height + 8}
                         If lItem.Icon IsNot Nothing Then lBoton.Image = New Bitmap(lItem.Icon.ToBitmap(), mTamañoImagen)
                         lBoton.Width = ClientSize.Width - lBoton.Margin.Horizontal
+                        lBoton.Location = New Point(lBoton.Margin.Left, lArriba + lBoton.Margin.Top)
+                        lArriba += lBoton.Height + lBoton.Margin.Vertical
                         AddHandler lBoton.Click, AddressOf ClickBoton
                         Controls.Add(lBoton)
                     End If
