@@ -52,3 +52,111 @@ Public Class InventariosTest
     End Sub
 
 End Class
+
+''' <summary>
+''' Ajustes y toma de inventario contra la base, por las clases de 010 como las unen sus pantallas.
+''' </summary>
+Public Class InventariosBDTest
+
+    Private Function Ajustar(ByVal datos As DatosPrueba, ByVal cn As Torvavan.ConexionSQL.Conexion, ByVal tipo As Inventarios.TipoMovimiento,
+                             ByVal cantidad As Double, Optional ByVal lotes As InventariosLoteDS.ExistenciasLoteDTDataTable = Nothing) As Boolean
+        ' lo que hace invFrmAjustes al guardar: todo en una transacción
+        Dim productos As New InventariosDS.MovimientosInventarioDetDTDataTable
+        productos.AddMovimientosInventarioDetDTRow(datos.Producto, datos.Codigo, 1, cantidad, 40)
+        Dim inv As New Inventarios(cn)
+        cn.BeginTran()
+        Try
+            Dim resultado As Boolean = inv.GuardaMovimientosDeInventario(DatosPrueba.Sucursal, tipo, "ADMIN", "PRUEBA " & datos.Producto, productos,
+                If(lotes, New InventariosLoteDS.ExistenciasLoteDTDataTable),
+                If(tipo = Inventarios.TipoMovimiento.AjusteEntrada, InventariosLote.uTipoMovimiento.entrada, InventariosLote.uTipoMovimiento.salida))
+            cn.CommitTran()
+            Return resultado
+        Catch
+            cn.RollbackTran()
+            Throw
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub AjusteMueveExistenciaYEscribeSuMovimiento()
+        Using datos As New DatosPrueba()
+            Dim cn As Torvavan.ConexionSQL.Conexion = datos.NuevaConexion()
+            Assert.True(Ajustar(datos, cn, Inventarios.TipoMovimiento.AjusteEntrada, 12))
+            Assert.True(Ajustar(datos, cn, Inventarios.TipoMovimiento.AjusteSalida, 5))
+            Assert.Equal(7D, datos.Existencia())
+
+            ' el kardex del producto: entrada de 12 y salida de 5, con la existencia que dejó cada una
+            Dim inv As New Inventarios(cn)
+            Dim respuesta As Inventarios.RespuestaTraerDatos
+            Dim kardex As DataTable = inv.ConsultaMovimientos(DatosPrueba.Sucursal, datos.Producto, Today, Today, 0,
+                                                                      Inventarios.TraeDatosInventario.MovimientosUnProducto, respuesta)
+            Assert.Equal(Inventarios.RespuestaTraerDatos.TodoOK, respuesta)
+            Assert.Equal(2, kardex.Rows.Count)
+            Assert.Equal(12D, CDec(kardex.Rows(0)("Entrada")))
+            Assert.Equal(5D, CDec(kardex.Rows(1)("Salida")))
+            Assert.Equal(7D, CDec(kardex.Rows(1)("Existencia")))
+
+            ' y los dos ajustes salen en su reporte con sus observaciones
+            Dim reporte As New InventariosDS.ReporteAjustesDTDataTable
+            Assert.True(inv.ReporteAjustes(reporte, Today, Today, DatosPrueba.Sucursal, 0, 3))
+            Assert.Equal(2, reporte.Select("observaciones = 'PRUEBA " & datos.Producto & "'").Length)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SalidaMayorQueElLoteSeRechazaConSuMensajeYNoMueveNada()
+        Using datos As New DatosPrueba(True)
+            Dim cn As Torvavan.ConexionSQL.Conexion = datos.NuevaConexion()
+            Dim lote As String = "L" & datos.Producto
+            Dim lotes As New InventariosLoteDS.ExistenciasLoteDTDataTable
+            lotes.AddExistenciasLoteDTRow(datos.Producto, datos.Codigo, DatosPrueba.Sucursal, lote, Today.AddMonths(6), 3)
+            Assert.True(Ajustar(datos, cn, Inventarios.TipoMovimiento.AjusteEntrada, 3, lotes))
+
+            lotes = New InventariosLoteDS.ExistenciasLoteDTDataTable
+            lotes.AddExistenciasLoteDTRow(datos.Producto, datos.Codigo, DatosPrueba.Sucursal, lote, Today.AddMonths(6), 4)
+            Dim ex As Exception = Assert.ThrowsAny(Of Exception)(Function() Ajustar(datos, cn, Inventarios.TipoMovimiento.AjusteSalida, 4, lotes))
+            Assert.Contains("no tiene existencia suficiente para la salida", ex.GetBaseException().Message)
+            Assert.Equal(3D, datos.Existencia())
+            Dim lotesProducto As New InventariosLote(cn)
+            Assert.True(lotesProducto.fillData(datos.Producto, datos.Codigo, DatosPrueba.Sucursal, lote, Today.AddMonths(6)))
+            Assert.Equal(3.0, lotesProducto.prExistenciaActual)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TomaDeInventarioCerradaDejaLaExistenciaContada()
+        Using datos As New DatosPrueba()
+            Dim cn As Torvavan.ConexionSQL.Conexion = datos.NuevaConexion()
+            Assert.True(Ajustar(datos, cn, Inventarios.TipoMovimiento.AjusteEntrada, 10))
+            Dim folio As String = "T" & datos.Producto
+
+            ' el listado con su renglón, como lo guarda invFrmTomaInventario
+            Dim selectivo As New InventarioSelectivo(cn)
+            selectivo.AddItem(folio, DatosPrueba.Sucursal, "Departamento : PRUEBA", Now, "D", 0, 0, datos.Departamento, Now, Now, 4, "V")
+            Assert.True(selectivo.Guardar(True))
+            selectivo.AddItemDetalle(folio, datos.Producto, datos.Codigo, 1, CDec(datos.Existencia()), 0, False, "", New Date(1900, 1, 1))
+            Assert.True(selectivo.GuardarDetalle(True))
+
+            ' se carga el listado pendiente, se cuentan 7 y se cierra: el ajuste es la diferencia
+            Dim ds As New InventarioSelectivoDS
+            selectivo.fnFillDataListados(folio, DatosPrueba.Sucursal, 0, Now, Now, Today.Year.ToString, 4, ds)
+            Assert.Equal(1, ds.invListadosInventarioDetDT.Rows.Count)
+            Dim renglon As InventarioSelectivoDS.invListadosInventarioDetDTRow = ds.invListadosInventarioDetDT(0)
+            Assert.Equal(10D, renglon.existenciaTeorica)
+            renglon.existenciaFisica = 7
+            Dim inv As New Inventarios(cn)
+            cn.BeginTran()
+            Assert.True(inv.AfectarInventario("M" & datos.Producto, renglon.codigoProducto, DatosPrueba.Sucursal, Now, Inventarios.TipoMovimiento.Salidas,
+                                                      folio, renglon.codigoRelacionado, 1, (renglon.existenciaTeorica - renglon.existenciaFisica) * renglon.unidad,
+                                                      renglon.costoPromedio, "ADMIN"))
+            cn.CommitTran()
+            selectivo.eliminarListados(folio)
+
+            Assert.Equal(7D, datos.Existencia())
+            ds = New InventarioSelectivoDS
+            selectivo.fnFillDataListados("", DatosPrueba.Sucursal, 0, Now, Now, Today.Year.ToString, 3, ds)
+            Assert.Empty(ds.invListadosInventarioCabDT.Select("folioListado = '" & folio & "'"))
+        End Using
+    End Sub
+
+End Class
