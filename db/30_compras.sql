@@ -307,19 +307,24 @@ BEGIN
          WHERE C.documento = TRIM(`@documento`) AND C.codigoSucursal = `@codigoSucursal` AND C.codigoProveedor = `@codigoProveedor`
            AND C.estatus <> 'C';
     ELSEIF `@opcion` IN (3, 4) THEN
-        SELECT folioCompra, codigoSucursal, codigoProveedor, documento, fechaCompra, importe,
-               CASE WHEN `@opcion` = 3 THEN abonos ELSE 0 END AS abonos,
-               CASE WHEN `@opcion` = 4 THEN 0 ELSE NULL END AS pago,
-               importe - abonos AS saldo
-          FROM (SELECT C.folioCompra, C.codigoSucursal, C.codigoProveedor, C.documento, C.fechaCompra,
-                       C.subTotal - C.importeOferta - C.importeFinanciero + C.importeIVA AS importe,
-                       IFNULL((SELECT SUM(G.importePago) FROM comPagos G
-                                WHERE G.folioCompra = C.folioCompra AND G.codigoSucursal = C.codigoSucursal
-                                  AND G.codigoProveedor = C.codigoProveedor AND G.cancelado = 0), 0) AS abonos
-                  FROM comComprasCab C
-                 WHERE C.codigoProveedor = `@codigoProveedor` AND C.codigoSucursal = `@codigoSucursal` AND C.estatus <> 'C') X
-         WHERE `@opcion` = 3 OR importe - abonos > 0
-         ORDER BY fechaCompra, folioCompra;
+        DROP TEMPORARY TABLE IF EXISTS tmpComprasCredito;
+        CREATE TEMPORARY TABLE tmpComprasCredito AS
+            SELECT C.folioCompra, C.codigoSucursal, C.codigoProveedor, C.documento, C.fechaCompra,
+                   C.subTotal - C.importeOferta - C.importeFinanciero + C.importeIVA AS importe,
+                   IFNULL((SELECT SUM(G.importePago) FROM comPagos G
+                            WHERE G.folioCompra = C.folioCompra AND G.codigoSucursal = C.codigoSucursal
+                              AND G.codigoProveedor = C.codigoProveedor AND G.cancelado = 0), 0) AS abonos
+              FROM comComprasCab C
+             WHERE C.codigoProveedor = `@codigoProveedor` AND C.codigoSucursal = `@codigoSucursal` AND C.estatus <> 'C';
+        IF `@opcion` = 3 THEN
+            SELECT folioCompra, codigoSucursal, codigoProveedor, documento, fechaCompra, importe, abonos, importe - abonos AS saldo
+              FROM tmpComprasCredito ORDER BY fechaCompra, folioCompra;
+        ELSE
+            SELECT folioCompra, codigoSucursal, codigoProveedor, documento, fechaCompra, importe, CAST(0 AS DECIMAL(19,4)) AS pago,
+                   importe - abonos AS saldo
+              FROM tmpComprasCredito WHERE importe - abonos > 0 ORDER BY fechaCompra, folioCompra;
+        END IF;
+        DROP TEMPORARY TABLE IF EXISTS tmpComprasCredito;
     END IF;
 END //
 
@@ -1229,7 +1234,7 @@ CREATE OR REPLACE PROCEDURE upCPagosCompras(IN `@folioPago` VARCHAR(10), IN `@co
                                             IN `@codigoUsuarioCancelacion` VARCHAR(5), IN `@opcion` TINYINT)
 BEGIN
     SELECT folioPago, codigoSucursal, codigoProveedor, MAX(fechaPago) AS fechaPago, SUM(importePago) AS importePago,
-           MAX(cancelado) AS cancelado, MAX(IFNULL(fechaCancelacion, '1900-01-01')) AS fechaCancelacion
+           MAX(cancelado) AS cancelado, MAX(IFNULL(fechaCancelacion, TIMESTAMP '1900-01-01 00:00:00')) AS fechaCancelacion
       FROM comPagos
      WHERE `@opcion` = 1 AND codigoProveedor = `@codigoProveedor` AND codigoSucursal = `@codigoSucursal`
      GROUP BY folioPago, codigoSucursal, codigoProveedor
