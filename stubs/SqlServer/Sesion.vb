@@ -40,6 +40,7 @@ Friend Class Sesion
                         Case &H10 : If Not Login(mensaje, w) Then Enviar(w) : Exit Do
                         Case &H1 : Lote(mensaje, w)
                         Case &H3 : Rpc(mensaje, w)
+                        Case &H7 : CargaMasiva(mensaje, w)
                         Case &HE : Transaccion(mensaje, w)
                         Case &H6 : Done(w, &HFD, &H20, 0, 0)
                         Case Else : Throw New NotSupportedException("Mensaje TDS no soportado: " & tipo)
@@ -236,6 +237,7 @@ Friend Class Sesion
     Private Sub Lote(ByVal m As Byte(), ByVal w As BinaryWriter)
         Dim r As BinaryReader = Lector(m)
         Dim sentencia As String = Encoding.Unicode.GetString(m, CInt(r.BaseStream.Position), CInt(m.Length - r.BaseStream.Position))
+        If CopiaMasiva(sentencia, w) Then Done(w, &HFD, 0, &HC3, 0) : Return
         Dim cuenta As Long = EjecutarSentencia(sentencia, Nothing, w, &HFD)
         Done(w, &HFD, If(cuenta >= 0, &H10, 0), &HC3, Math.Max(cuenta, 0))
     End Sub
@@ -461,6 +463,80 @@ Friend Class Sesion
             End Using
         End Using
     End Function
+#End Region
+
+#Region "Copia masiva"
+    'SqlBulkCopy: la consulta inicial (transaccion abierta, columnas de la tabla y sus intercalaciones)
+    'y el "insert bulk" que nombra las columnas que llegaran en el paquete de carga
+    Private Shared ReadOnly rxInicioCopia As New Regex("^\s*select\s+@@trancount\s*;\s*SET\s+FMTONLY\s+ON\s+select\s+\*\s+from\s+(.+?)\s+SET\s+FMTONLY\s+OFF\b", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+    Private Shared ReadOnly rxInsertBulk As New Regex("^\s*insert\s+bulk\s+(.+?)\s*\((.*)\)(\s*with\s*\(.*\))?\s*$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+    Private tablaCopia As String
+    Private ReadOnly columnasCopia As New List(Of String)
+
+    Private Function CopiaMasiva(ByVal sentencia As String, ByVal w As BinaryWriter) As Boolean
+        Dim m As Match = rxInicioCopia.Match(sentencia)
+        If m.Success Then
+            Dim tabla As String = Traductor.NombreProcedimiento(m.Groups(1).Value)
+            'la transaccion abierta: un entero sin nulos
+            Dim entero As New TipoTds(&H26, 4)
+            entero.QuitarNulos()
+            w.Write(CByte(&H81)) : w.Write(CUShort(1)) : w.Write(0) : w.Write(CUShort(0))
+            entero.Escribir(w) : BVarchar(w, "")
+            w.Write(CByte(&HD1)) : entero.EscribirValor(w, If(enTransaccion, 1, 0))
+            Done(w, &HFD, &H11, &HC1, 1)
+            Using cmd As New MySqlCommand("SELECT * FROM `" & tabla & "` LIMIT 0", cn)
+                EjecutarComando(cmd, w, &HFD)
+            End Using
+            Using cmd As New MySqlCommand("SELECT CAST(ORDINAL_POSITION AS SIGNED) AS colid, COLUMN_NAME AS name, CAST(NULL AS BINARY(5)) AS tds_collation_100, " &
+                                          "CAST(NULL AS CHAR(128)) AS collation_name FROM information_schema.COLUMNS " &
+                                          "WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = @tabla ORDER BY ORDINAL_POSITION", cn)
+                cmd.Parameters.AddWithValue("@tabla", tabla)
+                EjecutarComando(cmd, w, &HFD)
+            End Using
+            Return True
+        End If
+        m = rxInsertBulk.Match(sentencia)
+        If Not m.Success Then Return False
+        tablaCopia = Traductor.NombreProcedimiento(m.Groups(1).Value)
+        columnasCopia.Clear()
+        For Each c As Match In Regex.Matches(m.Groups(2).Value, "(?:^|,)\s*\[([^\]]+)\]")
+            columnasCopia.Add(c.Groups(1).Value)
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Paquete de carga masiva: COLMETADATA y renglones, que se insertan en la tabla del "insert bulk"
+    ''' </summary>
+    Private Sub CargaMasiva(ByVal m As Byte(), ByVal w As BinaryWriter)
+        Dim r As New BinaryReader(New MemoryStream(m), Encoding.Unicode)
+        Dim tipos As New List(Of TipoTds)
+        Dim cuenta As Long = 0
+        Dim insertar As String = "INSERT INTO `" & tablaCopia & "` (" & String.Join(", ", columnasCopia.Select(Function(c) "`" & c & "`")) &
+                                 ") VALUES (" & String.Join(", ", columnasCopia.Select(Function(c, i) "@p" & i)) & ")"
+        Do While r.BaseStream.Position < m.Length
+            Select Case r.ReadByte()
+                Case &H81
+                    For i As Integer = 1 To r.ReadUInt16()
+                        r.ReadUInt32() : r.ReadUInt16()
+                        tipos.Add(TipoTds.Leer(r))
+                        r.ReadBytes(r.ReadByte() * 2)
+                    Next
+                Case &HD1
+                    Using cmd As New MySqlCommand(insertar, cn)
+                        For i As Integer = 0 To tipos.Count - 1
+                            cmd.Parameters.AddWithValue("@p" & i, tipos(i).LeerValor(r))
+                        Next
+                        cuenta += cmd.ExecuteNonQuery()
+                    End Using
+                Case &HFD
+                    Exit Do
+                Case Else
+                    Throw New NotSupportedException("Token de carga masiva no soportado")
+            End Select
+        Loop
+        Done(w, &HFD, &H10, 0, cuenta)
+    End Sub
 #End Region
 
 #Region "Transacciones"
