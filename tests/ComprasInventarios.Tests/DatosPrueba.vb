@@ -80,6 +80,7 @@ Public Class DatosPrueba
                                      "pedPedidosCab", "catProveedoresCat"}
             Ejecutar("DELETE FROM " & tabla & " WHERE codigoProveedor = @p", "@p", Proveedor)
         Next
+        Ejecutar("DELETE FROM conResumenDiarioMovimientos WHERE codigoRelacionado = @c", "@c", Codigo)
         Ejecutar("DELETE FROM catDepartamentosCat WHERE codigoDepartamento = @d", "@d", Departamento)
     End Sub
 End Class
