@@ -366,7 +366,7 @@ Partial Public Class comFrmCompras
                 ldtExistenciasLote.AcceptChanges()
                 Dim lfrmCapturaLoteCaducidad As New invFrmCapturaLoteCaducidad(lcnConexion, lClsConfiguracionGeneral, _
                                                                                codigoProducto, codigoRelacionado, _
-                                                                               cantidad, lclsProductos.prUnRegistro(Productos.campo.codigoProducto).Trim(), _
+                                                                               cantidad, lclsProductos.prUnRegistro(Productos.campo.descripcionProducto).Trim(), _
                                                                                ltipoMovimiento, ldtExistenciasMovimiento, "", "")
                 With lfrmCapturaLoteCaducidad
                     .ShowInTaskbar = False
