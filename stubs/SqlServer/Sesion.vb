@@ -518,6 +518,7 @@ Friend Class Sesion
     End Function
 #End Region
 
+
 #Region "Transacciones"
     Private Sub Transaccion(ByVal m As Byte(), ByVal w As BinaryWriter)
         Dim r As BinaryReader = Lector(m)
