@@ -275,7 +275,7 @@ Friend Class TipoTds
                 Dim d As Decimal = CDec(v)
                 Dim partes As Integer() = Decimal.GetBits(Math.Abs(d))
                 Dim escalaValor As Integer = (partes(3) >> 16) And &HFF
-                Dim mag As BigInteger = (New BigInteger(CUInt(partes(2))) << 64) Or (New BigInteger(CUInt(partes(1))) << 32) Or New BigInteger(CUInt(partes(0)))
+                Dim mag As BigInteger = (New BigInteger(CUInt(partes(2) And &HFFFFFFFFL)) << 64) Or (New BigInteger(CUInt(partes(1) And &HFFFFFFFFL)) << 32) Or New BigInteger(CUInt(partes(0) And &HFFFFFFFFL))
                 If escalaValor < Escala Then mag *= BigInteger.Pow(10, Escala - escalaValor) Else mag /= BigInteger.Pow(10, escalaValor - Escala)
                 Dim res(Longitud - 1) As Byte
                 res(0) = If(d < 0, CByte(0), CByte(1))
