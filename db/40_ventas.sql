@@ -1108,7 +1108,7 @@ CREATE OR REPLACE PROCEDURE upCCxCConsultas(IN `@codigoSucursal` INT, IN `@codig
 BEGIN
     SELECT c.nombreCliente, i.saldo - i.saldoAFavor AS saldoNeto, i.limiteCredito,
            IFNULL((SELECT MAX(v.fechaVenta) FROM venVentasCredito v WHERE v.codigoCliente = c.codigoCliente
-                    AND (IFNULL(`@codigoSucursal`, 0) = 0 OR v.codigoSucursal = `@codigoSucursal`)), '1900-01-01') AS fechaUltimaVenta,
+                    AND (IFNULL(`@codigoSucursal`, 0) = 0 OR v.codigoSucursal = `@codigoSucursal`)), CAST('1900-01-01' AS DATETIME)) AS fechaUltimaVenta,
            IFNULL((SELECT SUM(v.importeNeto) FROM venVentasCredito v WHERE v.codigoCliente = c.codigoCliente
                     AND (IFNULL(`@codigoSucursal`, 0) = 0 OR v.codigoSucursal = `@codigoSucursal`)), 0) AS ventaAcumulada,
            i.saldo, i.saldoAFavor, i.limiteCredito - i.saldo + i.saldoAFavor AS creditoDisponible, c.codigoCliente
@@ -1952,7 +1952,7 @@ CREATE OR REPLACE PROCEDURE upCReporteRitmoDeVentas(IN `@codigoSucursal` INT, IN
 BEGIN
     DECLARE vPresupuesto DECIMAL(19,4) DEFAULT 0;
     SELECT IFNULL(MAX(ELT(`@mes`, enero, febrero, marzo, abril, mayo, junio, julio, agosto, septiembre, octubre, noviembre, diciembre)), 0)
-      INTO vPresupuesto FROM cnfRitmoDeVentas WHERE codigoSucursal = `@codigoSucursal` AND TRIM(periodo) = CAST(`@anio` AS CHAR);
+      INTO vPresupuesto FROM cnfRitmoDeVentasCnf WHERE codigoSucursal = `@codigoSucursal` AND TRIM(periodo) = CAST(`@anio` AS CHAR);
     SELECT t.dias, t.contadoCredito, t.total, SUM(t.total) OVER (ORDER BY t.dias) AS acumulado,
            ROUND(vPresupuesto * t.dias / `@numeroDias`, 2) AS presupuesto,
            IF(vPresupuesto = 0, 0, ROUND(SUM(t.total) OVER (ORDER BY t.dias) * 100 / (vPresupuesto * t.dias / `@numeroDias`), 2)) AS porcentaje
@@ -1972,7 +1972,7 @@ END //
 CREATE OR REPLACE PROCEDURE upCReporteGastosMensual(IN `@codigoSucursal` INT, IN `@mes` INT, IN `@anio` INT, IN `@opcion` INT)
 BEGIN
     SELECT IFNULL(MIN(k.descripcionGasto), CONCAT('GASTO ', g.idGasto)) AS descripcionGasto, SUM(g.monto) AS monto
-      FROM cnfConfiguracionGastos g LEFT JOIN cnfCatalogoGastos k ON k.idGasto = g.idGasto
+      FROM cnfConfiguracionGastosCnf g LEFT JOIN cnfCatalagoGastosCat k ON k.idGasto = g.idGasto
      WHERE g.codigoSucursal = `@codigoSucursal` AND TRIM(g.periodo) = CAST(`@anio` AS CHAR) AND g.mesPeriodo = `@mes`
      GROUP BY g.idGasto ORDER BY descripcionGasto;
 END //
