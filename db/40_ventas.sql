@@ -1619,9 +1619,17 @@ BEGIN
 END //
 
 -- ============================== Resumen diario de caja ==============================
+-- Como cuenta la caja una forma de pago (catalogo del area 10): E efectivo (la forma 1 y las divisas),
+-- T tarjeta, C cheque, O otra (el credito a la cuenta del cliente)
+CREATE OR REPLACE FUNCTION apoyoTipoFormaPago(vForma SMALLINT) RETURNS CHAR(1) READS SQL DATA
+RETURN IFNULL((SELECT CASE WHEN f.codigoFormaPago = 1 OR f.divisa = 1 THEN 'E'
+                           WHEN f.descripcionFormaPago LIKE '%tarjeta%' THEN 'T'
+                           WHEN f.descripcionFormaPago LIKE '%cheque%' THEN 'C' ELSE 'O' END
+                 FROM catFormasPagoCat f WHERE f.codigoFormaPago = vForma), IF(vForma = 1, 'E', 'O')) //
+
 -- Ventas y devoluciones de las fechas (y del cajero, si vUsuario no esta en blanco) y los movimientos de
 -- efectivo de la caja (tmpVentasDia, tmpDevolucionesDia, tmpCaja: I ingresos, E egresos) para el resumen
--- diario y el reporte de gastos. Formas de pago de la caja: 1 efectivo, 2, 3 y 5 tarjetas, 4 cheque, 6 dolares.
+-- diario y el reporte de gastos.
 CREATE OR REPLACE PROCEDURE apoyoMovimientosCaja(IN vDel DATE, IN vAl DATE, IN vUsuario VARCHAR(5))
 BEGIN
     DROP TEMPORARY TABLE IF EXISTS tmpVentasDia;
@@ -1644,7 +1652,7 @@ BEGIN
     INSERT INTO tmpCaja
     SELECT 1, 'I', 'VENTAS EN EFECTIVO', i.folioVenta, i.importePago * i.tipoCambio
       FROM venIngresosCaja i JOIN tmpVentasDia v ON v.folioVenta = i.folioVenta AND v.codigoSucursal = i.codigoSucursal
-     WHERE i.codigoFormaPago IN (1, 6);
+     WHERE apoyoTipoFormaPago(i.codigoFormaPago) = 'E';
     INSERT INTO tmpCaja
     SELECT 2, 'I', 'ABONOS DE CLIENTES', p.folioPago, p.importePago
       FROM venPagos p
@@ -1659,7 +1667,7 @@ BEGIN
     INSERT INTO tmpCaja
     SELECT 5, 'E', 'DEVOLUCIONES', e.folioDevolucion, e.importePago * e.tipoCambio
       FROM venDevolucionesEgresos e JOIN tmpDevolucionesDia d ON d.folioDevolucion = e.folioDevolucion
-     WHERE e.codigoFormaPago IN (1, 6);
+     WHERE apoyoTipoFormaPago(e.codigoFormaPago) = 'E';
 END //
 
 -- Lo del dia (y del cajero, si @codigoUsuario no esta en blanco). opcion 1: ventas de contado, a
@@ -1694,7 +1702,7 @@ BEGIN
     ELSE
         SELECT IFNULL(SUM(i.importePago * i.tipoCambio), 0) AS importePago
           FROM venIngresosCaja i JOIN tmpVentasDia v ON v.folioVenta = i.folioVenta AND v.codigoSucursal = i.codigoSucursal
-         WHERE (`@opcion` = 4 AND i.codigoFormaPago IN (2, 3, 5)) OR (`@opcion` = 7 AND i.codigoFormaPago = 4);
+         WHERE apoyoTipoFormaPago(i.codigoFormaPago) = IF(`@opcion` = 4, 'T', 'C');
     END IF;
     DROP TEMPORARY TABLE tmpCaja;
     DROP TEMPORARY TABLE tmpDevolucionesDia;
@@ -1985,8 +1993,8 @@ BEGIN
     DECLARE vDel DATE DEFAULT DATE(`@fechaMes`) - INTERVAL (DAY(`@fechaMes`) - 1) DAY;
     CALL apoyoMovimientosCaja(vDel, LAST_DAY(vDel), TRIM(IFNULL(`@codigoUsuario`, '')));
     IF `@opcion` = 1 THEN
-        SELECT IFNULL(SUM(IF(i.codigoFormaPago = 4, i.importePago, 0)), 0) AS importePago,
-               IFNULL(SUM(IF(i.codigoFormaPago IN (2, 3, 5), i.importePago, 0)), 0) AS tarjeta
+        SELECT IFNULL(SUM(IF(apoyoTipoFormaPago(i.codigoFormaPago) = 'C', i.importePago, 0)), 0) AS importePago,
+               IFNULL(SUM(IF(apoyoTipoFormaPago(i.codigoFormaPago) = 'T', i.importePago, 0)), 0) AS tarjeta
           FROM venIngresosCaja i JOIN tmpVentasDia v ON v.folioVenta = i.folioVenta AND v.codigoSucursal = i.codigoSucursal;
     ELSE
         SELECT CAST(MIN(orden) AS CHAR) AS orden, Concepto AS concepto, SUM(Importe) AS importe
