@@ -1,0 +1,214 @@
+Imports ModuloVentas
+Imports ModuloInventarios
+Imports Torvavan.ConexionSQL
+
+''' <summary>
+''' Los trabajos de la caja por las clases de 011 contra el suplente de SQL Server (la base de db/):
+''' cada prueba da de alta su producto y su cliente, y borra al final lo que dejó.
+''' </summary>
+Public Class CajaTests
+    Implements IDisposable
+
+    Private ReadOnly cn As New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
+    Private Shared siguiente As Integer = CInt(Now.Ticks Mod 100000) * 10
+    Private ReadOnly clave As Integer = Threading.Interlocked.Increment(siguiente)
+    Private ReadOnly producto As Integer = 9000000 + clave
+    Private ReadOnly cliente As Integer = 9000000 + clave
+    Private ReadOnly codigo As String = "75" & (9000000 + clave).ToString("00000000000")
+    Private ReadOnly usuario As String = "P" & (clave Mod 10000).ToString("0000")
+    Private ReadOnly folios As New List(Of String)
+
+    Public Sub New()
+        Ejecutar("INSERT INTO catProductosCat (codigoProducto, descripcionProducto, gravaIVA, tipoProducto, codigoDepartamento) VALUES (" & producto & ", 'PRUEBA CAJA " & clave & "', 1, 'U', 0)")
+        Ejecutar("INSERT INTO catProductosCodigosCat (codigoProducto, codigoRelacionado, renglon, unidad, codigoPedido) VALUES (" & producto & ", '" & codigo & "', 1, 1, 0)")
+        Ejecutar("INSERT INTO catClientesCat (codigoCliente, nombreCliente, fechaAlta, tipoCliente) VALUES (" & cliente & ", 'CLIENTE PRUEBA " & clave & "', NOW(), 'R')")
+        Ejecutar("INSERT INTO catClientesInformacionCredito (codigoCliente, limiteCredito) VALUES (" & cliente & ", 1000)")
+        Assert.True(New Inventarios(cn).AfectarInventario(Folio("J"), producto, 1, Now, Inventarios.TipoMovimiento.EntradaPorAjuste, "INICIAL", codigo, 1, 10, 20, usuario))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim lista As String = "'" & String.Join("','", folios) & "'"
+        For Each tabla As String In {"venVentasDet", "venIngresosCaja", "venVentasCredito", "venVentasCab"}
+            Ejecutar("DELETE FROM " & tabla & " WHERE folioVenta IN (" & lista & ")")
+        Next
+        Ejecutar("DELETE FROM venDevolucionesDet WHERE folioDevolucion IN (" & lista & ")")
+        Ejecutar("DELETE FROM venDevolucionesEgresos WHERE folioDevolucion IN (" & lista & ")")
+        Ejecutar("DELETE FROM venDevolucionesCab WHERE folioDevolucion IN (" & lista & ")")
+        Ejecutar("DELETE FROM venCotizacionesDet WHERE folioCotizacion IN (" & lista & ")")
+        Ejecutar("DELETE FROM venCotizacionesCab WHERE folioCotizacion IN (" & lista & ")")
+        Ejecutar("DELETE FROM venMovimientosCaja WHERE codigoUsuario = '" & usuario & "'")
+        Ejecutar("DELETE FROM venPagos WHERE codigoCliente = " & cliente)
+        Ejecutar("DELETE FROM invMovimientosInventarioGeneral WHERE codigoProducto = " & producto)
+        Ejecutar("DELETE FROM invExistencias WHERE codigoProducto = " & producto)
+        Ejecutar("DELETE FROM catProductosCodigosCat WHERE codigoProducto = " & producto)
+        Ejecutar("DELETE FROM catProductosCat WHERE codigoProducto = " & producto)
+        Ejecutar("DELETE FROM catClientesInformacionCredito WHERE codigoCliente = " & cliente)
+        Ejecutar("DELETE FROM catClientesCat WHERE codigoCliente = " & cliente)
+        cn.Conection.Close()
+    End Sub
+
+    Private Sub Ejecutar(ByVal sentencia As String)
+        cn.ExecCmd(sentencia).Close()
+    End Sub
+
+    Private Function Folio(ByVal prefijo As String) As String
+        Dim f As String = prefijo & (clave * 10 + folios.Count).ToString("000000000")
+        folios.Add(f)
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Una venta como la graba la caja: cabecera, un producto a 58.00 con IVA (8.00 de IVA por pieza),
+    ''' sus formas de pago, y la salida de inventario de lo vendido.
+    ''' </summary>
+    Private Function Vender(ByVal tipoVenta As String, ByVal cantidad As Integer, ByVal pagos As Double(), Optional ByVal cambio As Double = 0) As String
+        Dim ventas As New Ventas(cn)
+        Dim ds As New VentasDS
+        ventas.prFolioVenta = Folio("V")
+        ventas.AddItemVentasCab(ds, 1, Now, Today, tipoVenta, cliente, 0, 0, usuario, usuario, 1, 50 * cantidad, 0, 8 * cantidad, 0, 0, cambio, 0, "P", False)
+        ds.VentasDetDT.AddVentasDetDTRow(ventas.prFolioVenta, 1, producto, 1, "PRUEBA", codigo, cantidad, 58, 0, 0, 0, 1, 16, 8, 20, False, False, "", 0,
+                                         58 * cantidad, 1, 58, 0, 58, False, "", 50, 0, 0)
+        ventas.prVentasDet = ds.VentasDetDT
+        For i As Integer = 0 To pagos.Length - 1
+            ds.IngresosCajaDT.AddIngresosCajaDTRow(ventas.prFolioVenta, CShort(i + 1), 1, 1, usuario, Today, Now, "", "", pagos(i), 1)
+        Next
+        ventas.prIngresosCaja = ds.IngresosCajaDT
+        Assert.True(ventas.Guardar(False, False, True, ds.VentasCabDT, ds.ContenidoDatosVentasDT, ds.ContenidoDatosPagoServiciosDT))
+        Assert.True(New Inventarios(cn).AfectarInventario(Folio("I"), producto, 1, Now, Inventarios.TipoMovimiento.SalidaPorVenta, ventas.prFolioVenta, codigo, 1, cantidad, 20, usuario))
+        Return ventas.prFolioVenta
+    End Function
+
+    Private Function Existencia() As Double
+        Dim dt As New InventariosDS.ExistenciasDTDataTable
+        Assert.True(New Inventarios(cn).traerExistencias(producto, 1, Today.Year.ToString, dt))
+        Return dt(0).existenciaActual
+    End Function
+
+    <Fact>
+    Public Sub VentaDeContadoConDosFormasDePagoBajaLaExistenciaYGrabaSusRenglones()
+        Dim folioVenta As String = Vender("C", 3, {150, 50}, 26)
+
+        Dim ds As New VentasDS
+        Dim ventas As New Ventas(cn)
+        ventas.FillData(folioVenta, 1, False, ds)
+        Assert.True(ventas.hayDatos(ds))
+        Assert.Equal("C", ds.VentasCabDT(0).tipoVenta)
+        Assert.Equal(26.0, ds.VentasCabDT(0).importeCambioEfectivo)
+        Assert.Equal(3.0, ds.VentasDetDT(0).cantidad)
+        Assert.Equal("PRUEBA CAJA " & clave, ds.VentasDetDT(0).descripcion)
+        Dim ingresos As New VentasDS.IngresosCajaDTDataTable
+        ventas.fillDataIngresosFormaDePago(folioVenta, ingresos)
+        Assert.Equal(200.0, CDbl(ingresos.Compute("SUM(importePago)", "")))
+        Assert.Equal(7.0, Existencia())
+    End Sub
+
+    ''' <summary>
+    ''' La venta a crédito sube el saldo del cliente por su importe neto (174 de 3 piezas); un pago lo
+    ''' baja y se aplica a la venta; lo que un pago deja de más queda a favor del cliente.
+    ''' </summary>
+    <Fact>
+    Public Sub VentaACreditoSubeElSaldoYLosPagosLoBajan()
+        Dim clientes As New ModuloCatalogos.Clientes(cn)
+        Dim folioVenta As String = Vender("R", 3, {174})
+        Assert.Equal(1000 - 174, clientes.creditoDisponible(cliente))
+
+        Dim cnf As New ModuloCatalogos.ConfiguracionGeneral(cn)
+        cnf.prUsuarioLogueado = New Torvavan.TI.CalleRo.UsuarioLogueado(cn, "Farmacia")
+        Assert.True(cnf.prUsuarioLogueado.Loguear("Administrador", "<password_admin>", 1))
+        Dim folioPago As String = ""
+        Assert.True(clientes.GuardarPago(True, 1, cliente, Now, 100, cnf, folioPago))
+        Dim cuenta As New ModuloCatalogos.ClientesDS.VentasCreditoCabDTDataTable
+        clientes.traeDatos("venVentasCredito", "upCVentasCredito", cuenta, 1, "folioVenta", folioVenta, "codigoSucursal", 1)
+        Assert.Equal(74.0, cuenta(0).saldo)
+        Assert.Equal(folioPago, cuenta(0).folioPago)
+        Assert.Equal(1000 - 74, clientes.creditoDisponible(cliente))
+
+        Assert.True(clientes.GuardarPago(True, 1, cliente, Now, 100, cnf, folioPago))
+        Dim credito As New ModuloCatalogos.ClientesDS.ClientesInformacionCreditoDTDataTable
+        clientes.traeDatos("catClientesInformacionCredito", "upCClientesInformacionCredito", credito, 1, "codigoCliente", cliente)
+        Assert.Equal(0.0, credito(0).saldo)
+        Assert.Equal(26.0, credito(0).saldoAFavor)
+    End Sub
+
+    ''' <summary>
+    ''' Devolver parte de la venta regresa esas piezas al inventario y deja la venta en "parcial"; al
+    ''' devolver el resto queda en "total", y la pantalla ya no la deja devolver.
+    ''' </summary>
+    <Fact>
+    Public Sub DevolucionRegresaLaExistenciaYMarcaLaVenta()
+        Dim folioVenta As String = Vender("C", 3, {174})
+        Dim devoluciones As New Devoluciones(cn)
+        Assert.Equal("ninguna", devoluciones.EstadoDevolucion(1, folioVenta))
+
+        For Each piezas As Integer In {1, 2}
+            Dim folioDevolucion As String = Folio("D")
+            Assert.Equal(folioDevolucion, devoluciones.GrabaDevolucionCab(folioDevolucion, 1, Devoluciones.TipoDevolucion.Contado, folioVenta, cliente, 1, usuario, usuario, 50 * piezas, 0, 8 * piezas, 0, 0))
+            Assert.True(devoluciones.GrabaDevolucionDet(folioDevolucion, 1, producto, "1", codigo, piezas, 20, 50, 0, 0, 1, 16, 8))
+            Assert.True(devoluciones.GrabaDevolucionEgreso(folioDevolucion, 1, 1, 1, usuario, Today, Now, "", "", 58 * piezas, 1))
+            Assert.True(New Inventarios(cn).AfectarInventario(Folio("I"), producto, 1, Now, Inventarios.TipoMovimiento.EntradaPorDevolucionVenta, folioDevolucion, codigo, 1, piezas, 20, usuario))
+            Assert.Equal(If(piezas = 1, "parcial", "total"), devoluciones.EstadoDevolucion(1, folioVenta))
+        Next
+        Assert.Equal(10.0, Existencia())
+        Dim egresos As New DevolucionesDS.DevolucionesEgresosDTDataTable
+        Assert.True(devoluciones.fillDataDevolucionesEgresosDeVenta(folioVenta, egresos))
+        Assert.Equal(174.0, CDbl(egresos(0).importePago))
+    End Sub
+
+    ''' <summary>
+    ''' Una devolución de una venta a crédito baja el importe de la cuenta y el saldo del cliente.
+    ''' </summary>
+    <Fact>
+    Public Sub DevolucionACreditoBajaElSaldoDelCliente()
+        Dim folioVenta As String = Vender("R", 3, {174})
+        Dim folioDevolucion As String = Folio("D")
+        Assert.Equal(folioDevolucion, New Devoluciones(cn).GrabaDevolucionCab(folioDevolucion, 1, Devoluciones.TipoDevolucion.Credito, folioVenta, cliente, 1, usuario, usuario, 50, 0, 8, 0, 0))
+        Assert.Equal(1000 - 116, New ModuloCatalogos.Clientes(cn).creditoDisponible(cliente))
+    End Sub
+
+    <Fact>
+    Public Sub IngresoYRetiroDeCajaSalenEnElResumenDiario()
+        Dim ventas As New Ventas(cn)
+        Assert.True(ventas.GuardarMovimientosCaja(Folio("C"), 1, "I", 1, usuario, Now, "FONDO", 500, True))
+        Assert.True(ventas.GuardarMovimientosCaja(Folio("C"), 1, "E", 1, usuario, Now, "GARRAFON", 120.5, True))
+        Vender("C", 1, {100}, 42)
+
+        Dim ingresos As New ResumenDiarioDS.IngresosDTDataTable
+        ventas.FillDataResumenDiarioIngresos(Today, ingresos, usuario)
+        Assert.Equal(500.0, ingresos.Select("Concepto = 'INGRESOS A CAJA'")(0)("Importe"))
+        Assert.Equal(100.0, ingresos.Select("Concepto = 'VENTAS EN EFECTIVO'")(0)("Importe"))
+        Dim egresos As New ResumenDiarioDS.EgresosDTDataTable
+        ventas.FillDataResumenDiarioEgresos(Today, egresos, usuario)
+        Assert.Equal(120.5, egresos.Select("Concepto = 'RETIROS DE CAJA'")(0)("Importe"))
+        Assert.Equal(42.0, egresos.Select("Concepto = 'CAMBIO ENTREGADO'")(0)("Importe"))
+    End Sub
+
+    ''' <summary>
+    ''' Una cotización guardada se lee de nuevo con sus renglones, se vende con ellos y queda cobrada
+    ''' con el folio de la venta.
+    ''' </summary>
+    <Fact>
+    Public Sub CotizacionSeVuelveVentaConSusRenglones()
+        Dim cotizaciones As New Cotizaciones(cn)
+        Dim folioCotizacion As String = Folio("Z")
+        Dim ds As New CotizacionesDS
+        ds.venCotizaconesCab.AddvenCotizaconesCabRow(folioCotizacion, 1, Now, Now.AddHours(48), "C", cliente, 0, 0, usuario, usuario, 1, 100, 0, 16, 0, 0, "P", "V", "", "", New Date(1900, 1, 1))
+        ds.venCotizacionesDet.AddvenCotizacionesDetRow(folioCotizacion, 1, producto, 1, "", codigo, 2, 58, 0, 0, 0, 1, 16, 8, 20)
+        Assert.True(cotizaciones.Guardar(True, ds.venCotizaconesCab, ds.venCotizacionesDet))
+
+        Dim leida As New CotizacionesDS
+        cotizaciones.FillData(folioCotizacion, 1, False, leida)
+        Assert.Equal("V", leida.venCotizaconesCab(0).estatus)
+        Assert.Equal(2.0, leida.venCotizacionesDet(0).cantidad)
+        Dim folioVenta As String = Vender("C", CInt(leida.venCotizacionesDet(0).cantidad), {116})
+        Assert.True(cotizaciones.Modificar(True, folioCotizacion, "1", "P", folioVenta, usuario, Now, 2))
+
+        Dim listado As CotizacionesDS = cotizaciones.FillData(Today, Today, 0, 1, folioCotizacion, 2)
+        Assert.Equal("P", listado.ListadoCotizacionesCab(0).estatus)
+        Assert.Equal(codigo, listado.ListadoCotizacionesDet(0).codigoRelacionado)
+        Dim cobrada As New CotizacionesDS
+        cotizaciones.FillData(folioCotizacion, 1, False, cobrada)
+        Assert.Equal(folioVenta, cobrada.venCotizaconesCab(0).folioVenta)
+        Assert.Equal(8.0, Existencia())
+    End Sub
+
+End Class
