@@ -706,8 +706,8 @@ Public Class Ventas
     End Sub
 
     ''' <summary>
-    ''' Dos renglones por producto: código con descripción, y cantidad, precio con IVA, % de
-    ''' descuento e importe. Acumula el ahorro (descuento con IVA) en totalDescuento.
+    ''' Dos renglones por producto: código con descripción, y cantidad, precio (la caja lo guarda
+    ''' con IVA), % de descuento e importe. Acumula en totalDescuento el descuento por porcentaje.
     ''' </summary>
     Private Sub DetalleTicketVenta(ByVal clsTicket As ModuloCatalogos.Ticket, ByRef totalDescuento As Double, ByVal dtVentasDet As VentasDS.VentasDetDTDataTable)
         Try
@@ -726,7 +726,7 @@ Public Class Ventas
                     linea = (.codigoRelacionado & Space(13)).Substring(0, 13) & " " & Left(.descripcion.Trim.ToUpper, columnas - 14)
                     clsTicket.AnadirElemento(ModuloCatalogos.Ticket.cambiarCaracteres(linea))
 
-                    precioConIVA = .precioUnitario * (1 + .porcentajeTasaIVA / 100)
+                    precioConIVA = .precioUnitario
                     precioNeto = precioConIVA - precioConIVA * (.porcentajeDescuento / 100)
                     totalDescuento += precioConIVA * (.porcentajeDescuento / 100) * .cantidad
 
@@ -742,8 +742,9 @@ Public Class Ventas
     End Sub
 
     ''' <summary>
-    ''' Subtotal antes del ahorro, ahorro, redondeo y total (subTotal - descuento + IVA +
-    ''' redondeo), el IVA si se pide, las formas de pago y el cambio.
+    ''' Subtotal antes del ahorro, ahorro (el descuento de la venta más el de los renglones),
+    ''' redondeo y total (subTotal - descuento + IVA + redondeo), el IVA si se pide, las formas de
+    ''' pago con su descripción y el cambio.
     ''' </summary>
     Private Sub TotalesTicketVenta(ByVal clsTicket As ModuloCatalogos.Ticket, ByVal totalDescuento As Double, ByVal imprimirIVA As Boolean, ByVal DSVentas As VentasDS)
         Try
@@ -751,6 +752,9 @@ Public Class Ventas
 
             With DSVentas.VentasCabDT(0)
                 Dim totalNumerico As Double = Math.Round(.subTotal - .importeDescuento + .importeIVA + .importeRedondeo, 2)
+                Dim formasPago As New VentasDS.IngresosFormaPagoDTDataTable
+                totalDescuento += .importeDescuento
+                If DSVentas.IngresosCajaDT.Rows.Count > 0 Then TraeIngresosFormasDePago(.folioVenta, formasPago)
 
                 clsTicket.AnadirTotal(clsTicket.alinearTextoDerecha(StrDup(9, "-"c), columnas))
                 clsTicket.AnadirTotal(clsTicket.alinearTextoDerecha("SUBTOTAL:      " & Right(Space(10) & Math.Round(totalNumerico - .importeRedondeo + totalDescuento, 2).ToString("###,###,##0.00"), 10), columnas))
@@ -765,8 +769,8 @@ Public Class Ventas
                 clsTicket.AnadirTotal("Son: (" & clsTicket.ConLetra(totalNumerico) & ")")
                 clsTicket.AnadirTotal(" ")
 
-                For Each drIngreso As VentasDS.IngresosCajaDTRow In DSVentas.IngresosCajaDT
-                    clsTicket.AnadirTotal(clsTicket.alinearTextoDerecha("FORMA DE PAGO " & drIngreso.codigoFormaPago & ": " & Right(Space(10) & drIngreso.importePago.ToString("###,###,##0.00"), 10), columnas))
+                For Each drIngreso As VentasDS.IngresosFormaPagoDTRow In formasPago
+                    clsTicket.AnadirTotal(clsTicket.alinearTextoDerecha(ModuloCatalogos.Ticket.cambiarCaracteres(drIngreso.descripcionFormaPago.Trim.ToUpper) & ": " & Right(Space(10) & drIngreso.importePago.ToString("###,###,##0.00"), 10), columnas))
                 Next
                 If .importeCambioEfectivo > 0 Then
                     clsTicket.AnadirTotal(clsTicket.alinearTextoDerecha("CAMBIO:        " & Right(Space(10) & .importeCambioEfectivo.ToString("###,###,##0.00"), 10), columnas))
