@@ -345,7 +345,7 @@ Partial Public Class cajFrmCapturaVentas
     ''' </summary>
     Private Function existeFacturaGlobal() As Boolean
         Try
-            Dim lClsFacturas As New ModuloVentas.Facturas(lcnConexion)
+            Dim lClsFacturas As New ModuloVentas.Facturas(lcnConexion, ProyectoBase.ClaseBase.uTipoConsulta.Muchos)
             Dim lclsClientes As New ModuloCatalogos.Clientes(lcnConexion)
             Dim ldtFacturasCab As New ModuloVentas.FacturasDS.FacturasCabDTDataTable
             Dim lFecha As Date = lClsFacturas.FechaActual(lcnConexion)
@@ -374,7 +374,7 @@ Partial Public Class cajFrmCapturaVentas
     ''' </summary>
     Private Function existeFacturaGlobalMensual(ByVal fecha As Date) As Boolean
         Try
-            Dim lClsFacturas As New ModuloVentas.Facturas(lcnConexion)
+            Dim lClsFacturas As New ModuloVentas.Facturas(lcnConexion, ProyectoBase.ClaseBase.uTipoConsulta.Muchos)
             Dim lclsClientes As New ModuloCatalogos.Clientes(lcnConexion)
             Dim ldtFacturasCab As New ModuloVentas.FacturasDS.FacturasCabDTDataTable
             Dim lFechaInicial As Date

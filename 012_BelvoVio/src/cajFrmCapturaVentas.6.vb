@@ -421,7 +421,7 @@ Partial Public Class cajFrmCapturaVentas
                 drFormasPago = FormasPagoDS1.FormasPagoCapturaDT.Select("codigoFormaPago = 4")
 
                 ' A label that is not numeric puts zero in the amount.
-                drFormasPago(0).importeCantidad = Math.Round(IIf(IsNumeric(lblImporteTotalVenta.Text), lblImporteTotalVenta.Text, 0), 2)
+                drFormasPago(0).importeCantidad = Math.Round(CDbl(IIf(IsNumeric(lblImporteTotalVenta.Text), lblImporteTotalVenta.Text, 0)), 2)
                 drFormasPago(0).importe = drFormasPago(0).importeCantidad.ToString("###,###,##0.00")
             ElseIf lTipoVenta = "C" Then
                 esCredito = False
@@ -429,7 +429,7 @@ Partial Public Class cajFrmCapturaVentas
                 ' throws.
                 drFormasPago2 = FormasPagoDS1.FormasPagoCapturaDT.Select("codigoFormaPago = 1")
 
-                drFormasPago2(0).importeCantidad = Math.Round(IIf(IsNumeric(lblImporteTotalVenta.Text), lblImporteTotalVenta.Text, 0), 2)
+                drFormasPago2(0).importeCantidad = Math.Round(CDbl(IIf(IsNumeric(lblImporteTotalVenta.Text), lblImporteTotalVenta.Text, 0)), 2)
                 drFormasPago2(0).importe = drFormasPago2(0).importeCantidad.ToString("###,###,##0.00")
                 ' Amounts are accepted before CalculaPagos runs on them.
                 FormasPagoDS1.FormasPagoCapturaDT.AcceptChanges()

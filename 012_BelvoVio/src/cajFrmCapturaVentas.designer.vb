@@ -173,6 +173,15 @@ Partial Class cajFrmCapturaVentas
         Me.Name = "cajFrmCapturaVentas"
         Me.Text = "Captura de Ventas"
         Me.tmrHora.Interval = 1000
+        ' Los productos de la venta y sus formas de pago: la captura los lee de la rejilla por columna
+        Me.grdProductos.DataSource = Me.VentasDS1
+        Me.grdProductos.DataMember = "VentasDetDT"
+        Me.grdFormasPago.DataSource = Me.FormasPagoDS1
+        Me.grdFormasPago.DataMember = "FormasPagoCapturaDT"
+        ' La consulta de productos, las ventas pendientes y los clientes se muestran cuando la captura los pide
+        Me.grdConsulta.Visible = False
+        Me.grdVentasPendientes.Visible = False
+        Me.grdClientes.Visible = False
         agregarControles(Me.pnlPagoConTarjeta, 420, Me.lblMensaje, Me.lblMontoAPagar, Me.UltraLabel1)
         agregarControles(Me.pnlCapturaDatosSeguimiento, 420, Me.UltraLabel3, Me.txtReceta, Me.UltraLabel5, Me.txtNombreDoctor, Me.lblcedula, Me.txtCedula, Me.UltraLabel7, Me.txtDomicilioDoctor, Me.UltraLabel6, Me.btnF9OKSeguimiento, Me.btnCancelarSeguimiento)
         agregarControles(Me.pnlRecetaElectronica, 420, Me.UltraLabel8, Me.rdbMedired, Me.rdbSalutis, Me.UltraLabel9, Me.txtFolioReceta, Me.UltraLabel11, Me.btnF9BuscarReceta, Me.btnCancelarReceta)
