@@ -620,7 +620,8 @@ BEGIN
 END //
 
 -- Listado de ventas (cabeceras y productos). opcion 1: por fechas y cliente (0 todos); 2: por folio;
--- 3: las no facturadas de las fechas (factura global)
+-- 3: las no facturadas de las fechas (factura global). El precio de los productos va sin IVA (la
+-- devolucion le suma el IVA) y precioConIVA es el neto que pago el cliente.
 CREATE OR REPLACE PROCEDURE upCListadoVentas(IN `@fechaInicial` DATETIME, IN `@fechaFinal` DATETIME, IN `@codigoCliente` INT,
     IN `@codigoSucursal` INT, IN `@folioVenta` VARCHAR(10), IN `@opcion` INT)
 BEGIN
@@ -643,8 +644,8 @@ BEGIN
            IFNULL((SELECT SUM(dd.cantidad) FROM venDevolucionesDet dd JOIN venDevolucionesCab dc ON dc.folioDevolucion = dd.folioDevolucion
                     WHERE dc.folioVenta = d.folioVenta AND dd.codigoProducto = d.codigoProducto
                       AND dd.codigoRelacionado = d.codigoRelacionado), 0) AS devuelto,
-           d.precioUnitario AS PrecioUnitario, d.porcentajeDescuento, d.importeDescuento, d.codigoTasaIVA, d.porcentajeTasaIVA,
-           d.importeTasaIVA, d.precioUnitario - d.importeDescuento AS precioConIVA
+           d.precioUnitario - d.importeTasaIVA AS PrecioUnitario, d.porcentajeDescuento, d.importeDescuento, d.codigoTasaIVA,
+           d.porcentajeTasaIVA, d.importeTasaIVA, d.precioUnitario - d.importeDescuento AS precioConIVA
       FROM tmpListadoVentas t JOIN venVentasDet d ON d.folioVenta = t.folioVenta AND d.codigoSucursal = t.codigoSucursal
       LEFT JOIN catProductosCat p ON p.codigoProducto = d.codigoProducto
      ORDER BY d.folioVenta, d.renglon;
