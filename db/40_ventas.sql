@@ -1635,8 +1635,7 @@ CREATE OR REPLACE PROCEDURE apoyoMovimientosCaja(IN vDel DATE, IN vAl DATE, IN v
 BEGIN
     DROP TEMPORARY TABLE IF EXISTS tmpVentasDia;
     CREATE TEMPORARY TABLE tmpVentasDia AS
-    SELECT c.folioVenta, c.codigoSucursal, c.tipoVenta, c.importeCambioEfectivo,
-           c.subTotal - c.importeDescuento + c.importeIVA + c.importeRedondeo AS importe,
+    SELECT c.folioVenta, c.codigoSucursal, c.tipoVenta, c.importeCambioEfectivo, c.subTotal - c.importeDescuento AS importe,
            IFNULL((SELECT SUM(d.cantidad * d.costoUnitario) FROM venVentasDet d
                     WHERE d.folioVenta = c.folioVenta AND d.codigoSucursal = c.codigoSucursal), 0) AS costo
       FROM venVentasCab c
@@ -1644,7 +1643,7 @@ BEGIN
        AND (vUsuario = '' OR c.codigoUsuarioCajero = vUsuario OR c.codigoUsuarioVendedor = vUsuario);
     DROP TEMPORARY TABLE IF EXISTS tmpDevolucionesDia;
     CREATE TEMPORARY TABLE tmpDevolucionesDia AS
-    SELECT dc.folioDevolucion, dc.folioVenta, dc.tipoDevolucion, dc.subTotal - dc.importeDescuento + dc.importeIVA AS importe,
+    SELECT dc.folioDevolucion, dc.folioVenta, dc.tipoDevolucion, dc.subTotal - dc.importeDescuento AS importe,
            IFNULL((SELECT SUM(dd.cantidad * dd.costoUnitario) FROM venDevolucionesDet dd WHERE dd.folioDevolucion = dc.folioDevolucion), 0) AS costo
       FROM venDevolucionesCab dc
      WHERE DATE(dc.fechaDevolucion) BETWEEN vDel AND vAl AND (vUsuario = '' OR dc.codigoUsuarioCajero = vUsuario);
@@ -1672,7 +1671,7 @@ BEGIN
 END //
 
 -- Lo del dia (y del cajero, si @codigoUsuario no esta en blanco). opcion 1: ventas de contado, a
--- credito, devoluciones y total con su costo y utilidad; 2: ingresos de efectivo (ventas, abonos de
+-- credito, devoluciones y total, sin IVA, con su costo y utilidad; 2: ingresos de efectivo (ventas, abonos de
 -- clientes, ingresos a caja); 3: egresos de efectivo (cambio entregado, retiros, devoluciones);
 -- 4: lo cobrado con tarjeta; 5 y 6: ingresos y egresos con su detalle (reporte); 7: lo cobrado con cheque.
 CREATE OR REPLACE PROCEDURE upCResumenDiario(IN `@fecha` DATETIME, IN `@codigoUsuario` VARCHAR(5), IN `@opcion` INT)
