@@ -665,7 +665,7 @@ Partial Public Class Clientes
                                 Optional ByVal abrirCajon As Boolean = False) As Boolean
         Try
             Dim Ticket As New Ticket(clsConfiguracionGeneral)
-            Dim usuario As New Torvavan.TI.CalleRo.UsuarioLogueado(lcnConexion, "Farmacia")
+            Dim usuario As New Torvavan.TI.CalleRo.UsuarioLogueado(lcnConexion, "torvavan")
             Dim strNombCliente, strCajero As String
             Dim codigoCliente As Integer
             Dim codigoUsuario As String
