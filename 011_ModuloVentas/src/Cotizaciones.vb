@@ -61,7 +61,7 @@ Public Class Cotizaciones
             ldtPrecioProducto = New VentasDS.precioProductosDTDataTable
             lDTvenCotizacionesDet = New CotizacionesDS.venCotizacionesDetDataTable
             lDTContenidoDatosVentas = New VentasDS.ContenidoDatosVentasDTDataTable
-            lUsuarioTemporal = New UsuarioLogueado(cn, "Farmacia")
+            lUsuarioTemporal = New UsuarioLogueado(cn, "torvavan")
         Catch ex As Exception
             Throw New Exception("Error al tratar de instanciar el objeto ventas.", ex)
         End Try
@@ -385,7 +385,7 @@ Public Class Cotizaciones
                 drCotizacionesCab = DSCotizacionesTicket.venCotizaconesCab.Rows(0)
             End If
 
-            Dim usuarioCajero As New UsuarioLogueado(lcnConexion, "Farmacia")
+            Dim usuarioCajero As New UsuarioLogueado(lcnConexion, "torvavan")
 
             ' Needs at least one header row. If TraeDatosCotizaciones loaded nothing, reading row
             ' 0 here throws and no ticket is printed.

@@ -561,7 +561,7 @@ Public Class Devoluciones
                 DSDevoluciones.DevolucionDT.AddDevolucionDTRow(1, "PRODUCTO DE PRUEBA", "", 1, 100, 20, 80, "0000000000001")
             End If
 
-            Dim clsUsuarioLogueado As New Torvavan.TI.CalleRo.UsuarioLogueado(lcnConexion, "Farmacia")
+            Dim clsUsuarioLogueado As New Torvavan.TI.CalleRo.UsuarioLogueado(lcnConexion, "torvavan")
             ' The cashier name is filled only when LoguearByID returns the string "True";
             ' otherwise it prints blank. Index 0 requires the header query to have found the
             ' return.

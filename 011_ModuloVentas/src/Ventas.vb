@@ -658,7 +658,7 @@ Public Class Ventas
                                                        0, 1, 16, 14.4, 0, False, False, "", 0, 100, 1, 116, 11.6, 116, False, "", 116, 10, 11.6)
             End If
 
-            Dim usuarioCajero As New Torvavan.TI.CalleRo.UsuarioLogueado(lcnConexion, "Farmacia")
+            Dim usuarioCajero As New Torvavan.TI.CalleRo.UsuarioLogueado(lcnConexion, "torvavan")
             If usuarioCajero.LoguearByID(DSVentas.VentasCabDT(0).codigoUsuarioCajero, 1) = "True" Then nombreUsuario = usuarioCajero.NombUsuario
 
             EncabezadoTicketVenta(clsTicket, reimpresion, folioVenta = "", nombreUsuario, DSVentas.VentasCabDT(0))
@@ -858,7 +858,7 @@ Public Class Ventas
                         fecha = CDate(.Item("fechaMovimiento"))
                         If reimpresion Then
                             importe = CDbl(.Item("importe"))
-                            Dim usuario As New Torvavan.TI.CalleRo.UsuarioLogueado(lcnConexion, "Farmacia")
+                            Dim usuario As New Torvavan.TI.CalleRo.UsuarioLogueado(lcnConexion, "torvavan")
                             If usuario.LoguearByID(.Item("codigoUsuario").ToString, 1) = "True" Then nombreUsuario = usuario.NombUsuario
                         End If
                     End With
