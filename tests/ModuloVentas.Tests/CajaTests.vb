@@ -113,7 +113,7 @@ Public Class CajaTests
         Assert.Equal(1000 - 174, clientes.creditoDisponible(cliente))
 
         Dim cnf As New ModuloCatalogos.ConfiguracionGeneral(cn)
-        cnf.prUsuarioLogueado = New Torvavan.TI.CalleRo.UsuarioLogueado(cn, "Farmacia")
+        cnf.prUsuarioLogueado = New Torvavan.TI.CalleRo.UsuarioLogueado(cn, "torvavan")
         Assert.True(cnf.prUsuarioLogueado.Loguear("Administrador", "<password_admin>", 1))
         Dim folioPago As String = ""
         Assert.True(clientes.GuardarPago(True, 1, cliente, Now, 100, cnf, folioPago))
