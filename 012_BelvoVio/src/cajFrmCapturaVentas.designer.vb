@@ -173,7 +173,7 @@ Partial Class cajFrmCapturaVentas
         Me.Name = "cajFrmCapturaVentas"
         Me.Text = "Captura de Ventas"
         Me.tmrHora.Interval = 1000
-        ' Los productos de la venta y sus formas de pago: la captura los lee de la rejilla por columna
+        'los renglones de la venta y las formas de pago que captura la pantalla
         Me.grdProductos.DataSource = Me.VentasDS1
         Me.grdProductos.DataMember = "VentasDetDT"
         Me.grdFormasPago.DataSource = Me.FormasPagoDS1
