@@ -1486,7 +1486,8 @@ BEGIN
      ORDER BY d.renglon;
 END //
 
--- Listado de cotizaciones (cabeceras y productos). opcion 1: por fechas y cliente (0 todos); 2: por folio
+-- Listado de cotizaciones (cabeceras y productos). opcion 1: por fechas y cliente (0 todos); 2: por folio.
+-- La cotizacion guarda el precio sin IVA; precioConIVA es el neto por pieza con su IVA.
 CREATE OR REPLACE PROCEDURE upCCotizaciones(IN `@fechaInicial` DATETIME, IN `@fechaFinal` DATETIME, IN `@codigoCliente` INT,
     IN `@codigoSucursal` INT, IN `@folioCotizacion` VARCHAR(10), IN `@opcion` INT)
 BEGIN
@@ -1507,7 +1508,8 @@ BEGIN
      ORDER BY c.fechaCotizacion DESC;
     SELECT d.folioCotizacion, CAST(d.codigoProducto AS CHAR) AS codigoProducto, d.codigoRelacionado,
            IFNULL(p.descripcionProducto, '') AS descripcionProducto, d.cantidad, d.precioUnitario, d.porcentajeDescuento,
-           d.importeDescuento, d.codigoTasaIVA, d.porcentajeTasaIVA, d.importeTasaIVA, d.precioUnitario - d.importeDescuento AS precioConIVA
+           d.importeDescuento, d.codigoTasaIVA, d.porcentajeTasaIVA, d.importeTasaIVA,
+           d.precioUnitario - d.importeDescuento + d.importeTasaIVA AS precioConIVA
       FROM tmpListadoCotizaciones t JOIN venCotizacionesDet d ON d.folioCotizacion = t.folioCotizacion AND d.codigoSucursal = `@codigoSucursal`
       LEFT JOIN catProductosCat p ON p.codigoProducto = d.codigoProducto
      ORDER BY d.folioCotizacion, d.renglon;
