@@ -1487,7 +1487,8 @@ BEGIN
 END //
 
 -- Listado de cotizaciones (cabeceras y productos). opcion 1: por fechas y cliente (0 todos); 2: por folio.
--- La cotizacion guarda el precio sin IVA; precioConIVA es el neto por pieza con su IVA.
+-- La cotizacion guarda el precio sin IVA; precioConIVA es el neto por pieza con su IVA. Una vigente (V) cuya
+-- vigencia ya paso se lista vencida (E); con 0 horas de vigencia en la configuracion no vence.
 CREATE OR REPLACE PROCEDURE upCCotizaciones(IN `@fechaInicial` DATETIME, IN `@fechaFinal` DATETIME, IN `@codigoCliente` INT,
     IN `@codigoSucursal` INT, IN `@folioCotizacion` VARCHAR(10), IN `@opcion` INT)
 BEGIN
@@ -1502,7 +1503,7 @@ BEGIN
     SELECT c.folioCotizacion, c.fechaCotizacion, c.fechaVigencia,
            c.subTotal - c.importeDescuento + c.importeIVA + c.importeRedondeo AS importe, c.codigoCliente,
            IFNULL(cl.nombreCliente, '') AS nombreCliente,
-           IF(c.estatus = 'V' AND c.fechaVigencia < NOW(), 'E', c.estatus) AS estatus, 0 AS marcar
+           IF(c.estatus = 'V' AND c.fechaVigencia > c.fechaCotizacion AND c.fechaVigencia < NOW(), 'E', c.estatus) AS estatus, 0 AS marcar
       FROM tmpListadoCotizaciones t JOIN venCotizacionesCab c ON c.folioCotizacion = t.folioCotizacion AND c.codigoSucursal = `@codigoSucursal`
       LEFT JOIN catClientesCat cl ON cl.codigoCliente = c.codigoCliente
      ORDER BY c.fechaCotizacion DESC;
