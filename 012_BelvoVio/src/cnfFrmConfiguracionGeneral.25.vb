@@ -301,7 +301,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
         Dim respuesta As Net.WebResponse
         Dim peticion As Net.WebRequest
 
-        Dim direccion As New System.Uri("http://actualizaciones.example/")
+        Dim direccion As New System.Uri(My.MySettings.Default.BelvoVio_PruebaConexion)
 
         peticion = System.Net.WebRequest.Create(direccion)
         Try

@@ -46,7 +46,7 @@ Partial Public Class mdiFrmMenu
                                 cnfFrmBase.mostrarMensaje("No hay conexión a internet o no se puede conectar al servidor de licencias, por favor intente más tarde.", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)
                                 End
                             End If
-                            Dim fregistro As cnfFrmRegistroLicencia = New cnfFrmRegistroLicencia("http://licencias.example/wslicenciamiento/service1.svc", "<clave-licenciamiento>", Encripta, Solucion)
+                            Dim fregistro As cnfFrmRegistroLicencia = New cnfFrmRegistroLicencia(My.MySettings.Default.BelvoVio_ServicioLicencias_Service1, "<clave-licenciamiento>", Encripta, Solucion)
                             AddHandler fregistro.mensaje, AddressOf MensajeLicencia
                             Dim res As DialogResult = fregistro.ShowDialog()
                             ' Any result other than OK ends the process, so an unregistered serial
@@ -136,7 +136,7 @@ Partial Public Class mdiFrmMenu
                                     If fechaServidor.Date > DateAdd(DateInterval.Day, dias, datefechaRestriccion) Then
                                         System.IO.File.WriteAllText(Environment.GetEnvironmentVariable("windir") & "\System32\bitacoraServicio.txt", String.Format("Licencia vencida, no se puede iniciar el servicio"))
                                         cnfFrmBase.mostrarMensaje("Licencia vencida. Contacte a su distribuidor para adquirir una licencia permanente.", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoInfomacion)
-                                        Dim fregistro As cnfFrmRegistroLicencia = New cnfFrmRegistroLicencia("http://licencias.example/wslicenciamiento/service1.svc", "<clave-licenciamiento>", Encripta, Solucion)
+                                        Dim fregistro As cnfFrmRegistroLicencia = New cnfFrmRegistroLicencia(My.MySettings.Default.BelvoVio_ServicioLicencias_Service1, "<clave-licenciamiento>", Encripta, Solucion)
                                         AddHandler fregistro.mensaje, AddressOf MensajeLicencia
                                         Dim res As DialogResult = fregistro.ShowDialog()
                                         ' An expired license lets startup continue only if
@@ -271,7 +271,7 @@ Partial Public Class mdiFrmMenu
                         End If
                         Dim result As Windows.Forms.DialogResult
                         Try
-                            Dim fregistro As cnfFrmRegistroLicencia = New cnfFrmRegistroLicencia("http://licencias.example/wslicenciamiento/service1.svc", "<clave-licenciamiento>", Encripta, Solucion)
+                            Dim fregistro As cnfFrmRegistroLicencia = New cnfFrmRegistroLicencia(My.MySettings.Default.BelvoVio_ServicioLicencias_Service1, "<clave-licenciamiento>", Encripta, Solucion)
                             AddHandler fregistro.mensaje, AddressOf MensajeLicencia
                             result = fregistro.ShowDialog()
                         Catch ex As Exception
@@ -291,7 +291,7 @@ Partial Public Class mdiFrmMenu
                                 ' User limits come from the online license service. If that call
                                 ' or the writes after it fail, the handler uses the limits stored
                                 ' under the serial's key instead.
-                                Dim licencia As solmeLia.ServicioActivacion.ObtenerDatosServidorLicenciasResponse = UtilCls.obtenerLicenciaServidor("http://licencias.example/wslicenciamiento/service1.svc", Serial)
+                                Dim licencia As solmeLia.ServicioActivacion.ObtenerDatosServidorLicenciasResponse = UtilCls.obtenerLicenciaServidor(My.MySettings.Default.BelvoVio_ServicioLicencias_Service1, Serial)
 
                                 Dim config As New LicenseServiceConfig()
                                 config.cargarDesdeTexto(config, CType(loskey2.GetValue("NombreArchivoConfiguracionServidor"), String))

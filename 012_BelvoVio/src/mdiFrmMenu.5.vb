@@ -22,7 +22,7 @@ Partial Public Class mdiFrmMenu
         Dim myResponse As WebResponse
         Dim myrequest As WebRequest
         ' Se crea un Uri el cual contiene la cadena a verificar  
-        Dim myUri As New System.Uri("http://servicio.example/")
+        Dim myUri As New System.Uri(My.MySettings.Default.BelvoVio_PruebaConexion)
         myrequest = WebRequest.Create(myUri)
         Try
             myResponse = myrequest.GetResponse()

@@ -49,5 +49,14 @@ Namespace My
                 Return CType(Me("BelvoVio_RecetasSALUTIS"), String)
             End Get
         End Property
+
+        'Dirección que prueban mdiFrmMenu y cnfFrmConfiguracionGeneral (HayConexion) antes de llamar al servicio de licencias
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8096/")> _
+        Public ReadOnly Property BelvoVio_PruebaConexion() As String
+            Get
+                Return CType(Me("BelvoVio_PruebaConexion"), String)
+            End Get
+        End Property
     End Class
 End Namespace
