@@ -2,7 +2,8 @@
 ' solmeLia.ServicioActivacion.Service1. Escucha en esta máquina (http://127.0.0.1:8096/ por omisión,
 ' la dirección del ajuste solmeLia_ServicioActivacion_Service1) y RECHAZA SIEMPRE: toda operación
 ' (activar, registrar, revocar, actualizar, datos del servidor, verificar) recibe un SOAP Fault.
-' No activa, no registra y no entrega licencias.
+' No activa, no registra y no entrega licencias. Un GET sencillo (la prueba de conexión HayConexion del
+' programa, ajuste BelvoVio_PruebaConexion) recibe una página breve: el servicio está en línea.
 Imports System.IO
 Imports System.Net
 Imports System.Text
@@ -21,6 +22,13 @@ Module ServicioActivacion
         While True
             Dim contexto As HttpListenerContext = escucha.GetContext()
             Try
+                If contexto.Request.HttpMethod = "GET" Then
+                    Dim pagina As Byte() = Encoding.UTF8.GetBytes("Servicio de activación sustituto: en línea; rechaza toda solicitud.")
+                    contexto.Response.ContentType = "text/plain; charset=utf-8"
+                    contexto.Response.OutputStream.Write(pagina, 0, pagina.Length)
+                    contexto.Response.Close()
+                    Continue While
+                End If
                 Dim accion As String = If(contexto.Request.Headers("SOAPAction"), "").Trim(""""c)
                 Dim operacion As String = accion.Substring(accion.LastIndexOf("/"c) + 1)
                 Console.WriteLine("{0} {1}: rechazada", Now.ToString("s"), operacion)
