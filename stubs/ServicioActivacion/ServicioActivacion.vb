@@ -23,6 +23,7 @@ Module ServicioActivacion
             Dim contexto As HttpListenerContext = escucha.GetContext()
             Try
                 If contexto.Request.HttpMethod = "GET" Then
+                    Console.WriteLine("{0} GET {1}: en línea", Now.ToString("s"), contexto.Request.Url.AbsolutePath)
                     Dim pagina As Byte() = Encoding.UTF8.GetBytes("Servicio de activación sustituto: en línea; rechaza toda solicitud.")
                     contexto.Response.ContentType = "text/plain; charset=utf-8"
                     contexto.Response.OutputStream.Write(pagina, 0, pagina.Length)
