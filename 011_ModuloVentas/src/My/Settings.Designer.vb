@@ -53,7 +53,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("https://www.integracionesqapx.com.mx/wsUniversal/pxUniversal.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8101/wsUniversal/pxUniversal.asmx")>  _
         Public ReadOnly Property ModuloVentas_WSDatalogic_PxUniversal() As String
             Get
                 Return CType(Me("ModuloVentas_WSDatalogic_PxUniversal"),String)
@@ -63,7 +63,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("https://h2h.m3rcurio.com/wsTransactions.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8102/wsTransactions.asmx")>  _
         Public ReadOnly Property ModuloVentas_WSPrepago_wsTransactions() As String
             Get
                 Return CType(Me("ModuloVentas_WSPrepago_wsTransactions"),String)
@@ -73,7 +73,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("https://www.vybxsoft.com/servicios/connection/adrp/ServiceVYB.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8103/ServiceVYB.asmx")>  _
         Public ReadOnly Property ModuloVentas_Digital3V_ServiceVYB() As String
             Get
                 Return CType(Me("ModuloVentas_Digital3V_ServiceVYB"),String)
@@ -83,7 +83,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("https://www.pepxsoft.com/servicios/connection/sfyt/servicePEP.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8104/servicePEP.asmx")>  _
         Public ReadOnly Property ModuloVentas_ServyTAE_ServicePEP() As String
             Get
                 Return CType(Me("ModuloVentas_ServyTAE_ServicePEP"),String)
