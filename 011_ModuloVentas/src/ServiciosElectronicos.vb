@@ -1262,7 +1262,11 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
             End If
             registroEventos.Source = "PharmacySourceDigital"
             registroEventos.Log = "LogDigital"
-            registroEventos.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+            Try
+                registroEventos.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+            Catch exPolitica As NotSupportedException
+                'el registro de eventos de Mono no maneja la política de desbordamiento
+            End Try
             Dim referencia, telefono As String
             Dim diferencia As TimeSpan
             Dim tiempoEspera As Integer
@@ -1453,7 +1457,11 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
             End If
             registroEventos.Source = "PharmacySourceDigital"
             registroEventos.Log = "LogDigital"
-            registroEventos.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+            Try
+                registroEventos.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+            Catch exPolitica As NotSupportedException
+                'el registro de eventos de Mono no maneja la política de desbordamiento
+            End Try
             Dim tiempoEspera As Integer
             Dim usuario As String = usuarioST
             contrasena = contrasenaST
