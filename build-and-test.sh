@@ -21,6 +21,13 @@ for _ in $(seq 120); do mariadb-admin --socket="$dir_bd/mysqld.sock" -uroot ping
 for f in db/*.sql; do
   mariadb --default-character-set=utf8mb4 --socket="$dir_bd/mysqld.sock" -uroot <"$f" || { echo "db: falló $f"; error_bd=1; }
 done
+# Sustitutos de los proveedores de servicios electrónicos: SOAP (Datalogic, Prepago, 3V Digital y ServyTAE en
+# 127.0.0.1:8101-8104) y por socket (LDI en 3700, PagaTodo en 9096).
+mono stubs/ServiciosElectronicosSOAP/bin/Release/net48/ServiciosElectronicosSOAP.exe >"$dir_bd/servicios-soap.log" 2>&1 &
+pid_soap=$!
+mono stubs/ServiciosElectronicosTCP/bin/Release/net48/ServiciosElectronicosTCP.exe >"$dir_bd/servicios-tcp.log" 2>&1 &
+pid_tcp=$!
+for _ in $(seq 120); do (exec 3<>/dev/tcp/127.0.0.1/8104 && exec 4<>/dev/tcp/127.0.0.1/9096) 2>/dev/null && break; sleep 0.5; done
 mono stubs/SqlServer/bin/Release/net48/SqlServerSuplente.exe >"$dir_bd/suplente.log" 2>&1 &
 pid_suplente=$!
 for _ in $(seq 120); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.5; done
@@ -43,6 +50,7 @@ mariadb-admin --socket="$dir_bd/mysqld.sock" -uroot shutdown >/dev/null 2>&1 || 
 wait "$pid_suplente" "$pid_mariadb" 2>/dev/null
 [ -z "${error_bd:-}" ] || error=1
 rm -rf "$dir_bd"
+kill "$pid_soap" "$pid_tcp" 2>/dev/null; wait "$pid_soap" "$pid_tcp" 2>/dev/null
 # --- servicios: detener fin ---
 
 python3 - "$raiz/tests/resultados" "$error" <<'PY'
