@@ -78,7 +78,11 @@ Partial Public Class cajFrmVentasTiempoAire : Inherits cnfFrmBase
         PHEDatalogic.Source = "PharmacySourceDatalogic"
         PHEDatalogic.Log = "PHEDatalogic"
         ' When the log is full, the oldest entries are overwritten instead of new writes failing.
-        PHEDatalogic.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+        Try
+            PHEDatalogic.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+        Catch ex As NotSupportedException
+            'el registro de eventos de Mono no maneja la política de desbordamiento
+        End Try
 
         lClsConfiguracionGeneral = cnf
         lClsServiciosElectronicos = New ModuloVentas.ServiciosElectronicos(cn, cnf)
