@@ -81,7 +81,11 @@ Public Class cajFrmVentasRemesas
         PHEPrepagoIntegral.Log = "PHEPrepagoIntegral"
         ' When the log is full, the oldest entries are overwritten, so a full log does not stop
         ' new entries.
-        PHEPrepagoIntegral.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+        Try
+            PHEPrepagoIntegral.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+        Catch ex As NotSupportedException
+            'el registro de eventos de Mono no maneja la política de desbordamiento
+        End Try
 
         lClsConfiguracionGeneral = cnf
 
