@@ -58,7 +58,7 @@ Public Class LDI
         SyncLock Me
             respuesta = Atiende(campos)
         End SyncLock
-        Console.WriteLine("{0} LDI tipo {1} ticket {2}: {3} {4}", Now.ToString("s"), Campo(campos, 7), Campo(campos, 19), respuesta(0), respuesta(1))
+        Console.WriteLine("{0} LDI tipo {1} ticket {2}: {3} {4}", Now.ToString("s"), Campo(campos, 7), Campo(campos, 19), respuesta(0), respuesta(1).Replace(vbLf, " "))
         respuesta.Add("19:" & Campo(campos, 19))
         Return "{" & String.Join(";", respuesta) & "}"
     End Function
