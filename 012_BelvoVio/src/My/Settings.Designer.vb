@@ -25,7 +25,7 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl), _
-         Global.System.Configuration.DefaultSettingValueAttribute("https://ws.nomastickets.com/v2/POService.svc")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8097/v2/POService.svc")> _
         Public ReadOnly Property BelvoVio_NoMasTickets_TicketOnlineService() As String
             Get
                 Return CType(Me("BelvoVio_NoMasTickets_TicketOnlineService"), String)
@@ -43,7 +43,7 @@ Namespace My
 
         'Consulta de recetas de SALUTIS (cajFrmCapturaVentas)
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8080/RecetasServlet/GetRecetasServlet")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8099/RecetasServlet/GetRecetasServlet")> _
         Public ReadOnly Property BelvoVio_RecetasSALUTIS() As String
             Get
                 Return CType(Me("BelvoVio_RecetasSALUTIS"), String)
