@@ -215,11 +215,12 @@ Public Class VademecumProducto
 End Class
 
 Public Class Vademecum
-    Private USER_SISTEM As String = "SYSTEM_USER"
-    Private USER_SISTE_PASS As String = "SYSTEM_PASSWORD"
-    Private USER_LOGIN As String = "LOGIN_USER"
-    Private USER_LOGIN_PASS As String = "LOGIN_PASSWORD"
-    Private Const USER_ACCOUNT As String = "{SYSTEM_USER}/{SYSTEM_PASSWORD}/{LOGIN_USER}/{LOGIN_PASSWORD}"
+    Private USER_SISTEM As String = My.MySettings.Default.VademecumUsuarioSistema
+    Private USER_SISTE_PASS As String = My.MySettings.Default.VademecumContraseñaSistema
+    Private USER_LOGIN As String = My.MySettings.Default.VademecumUsuario
+    Private USER_LOGIN_PASS As String = My.MySettings.Default.VademecumContraseña
+    Private ReadOnly USER_ACCOUNT As String = "{" & USER_SISTEM & "}/{" & USER_SISTE_PASS & "}/{" & USER_LOGIN & "}/{" & USER_LOGIN_PASS & "}"
+    Private ReadOnly URL_SERVICIO As String = My.MySettings.Default.VademecumServicio
 
     Private lInformacionGeneral As List(Of ResultadoBusqueda) = New List(Of ResultadoBusqueda)
 
@@ -319,7 +320,7 @@ Public Class Vademecum
 
 
     Public Function ValidarCredenciales() As ValidaCredencialesResult
-        lresult.LoadXml(ExecuteRequest("http://testws.medicamentos.com.mx/WCFServicemobile/wsMobile.svc/validacredencialesX/" & USER_ACCOUNT))
+        lresult.LoadXml(ExecuteRequest(URL_SERVICIO & "validacredencialesX/" & USER_ACCOUNT))
         lnodeList = lresult.GetElementsByTagName("ValidaCredencialesXResult")
         If lnodeList.Count > 0 Then
             Return New ValidaCredencialesResult(lnodeList(0).ChildNodes(0).InnerXml, lnodeList(0).ChildNodes(1).InnerXml)
@@ -329,7 +330,7 @@ Public Class Vademecum
 
     Public Function ObtenerInformacionPorMarca(ByVal texto As String) As Boolean
         Me.lInformacionGeneral = New List(Of ResultadoBusqueda)
-        lresult.LoadXml(ExecuteRequest("http://testws.medicamentos.com.mx/WCFServicemobile/wsMobile.svc/GetMarcaListX/" & USER_ACCOUNT & "/{" & Uri.EscapeDataString(texto) & "}/{2}"))
+        lresult.LoadXml(ExecuteRequest(URL_SERVICIO & "GetMarcaListX/" & USER_ACCOUNT & "/{" & Uri.EscapeDataString(texto) & "}/{2}"))
         lnodeList = lresult.GetElementsByTagName("a:Product")
         If lnodeList.Count > 0 Then
             Dim contador As Integer = 1
@@ -345,24 +346,24 @@ Public Class Vademecum
     End Function
 
     Public Function ObtenerInformacionPorPrincipio(ByVal texto As String) As Boolean
-        lresult.LoadXml(ExecuteRequest("http://testws.medicamentos.com.mx/WCFServicemobile/wsMobile.svc/GetPrincipioXmarcaListX/" & USER_ACCOUNT & "/{" & Uri.EscapeDataString(texto) & "}/{2}"))
+        lresult.LoadXml(ExecuteRequest(URL_SERVICIO & "GetPrincipioXmarcaListX/" & USER_ACCOUNT & "/{" & Uri.EscapeDataString(texto) & "}/{2}"))
         Return LoadInformationFromMultipleValues("a:PrincipioActivo", "a:LSINGREDIENTE", texto)
     End Function
 
     Public Function ObtenerInformacionPorIndicaciones(ByVal texto As String) As Boolean
-        lresult.LoadXml(ExecuteRequest("http://testws.medicamentos.com.mx/WCFServicemobile/wsMobile.svc/GetIndicacionXmarcaListX/" & USER_ACCOUNT & "/{" & Uri.EscapeDataString(texto) & "}/{2}"))
+        lresult.LoadXml(ExecuteRequest(URL_SERVICIO & "GetIndicacionXmarcaListX/" & USER_ACCOUNT & "/{" & Uri.EscapeDataString(texto) & "}/{2}"))
         Return LoadInformationFromMultipleValues("a:Indicacion", "a:LSINDICACION", texto)
     End Function
 
     Public Function ObtenerInforamcionPorContraIndiciones(ByVal texto As String)
-        lresult.LoadXml(ExecuteRequest("http://testws.medicamentos.com.mx/WCFServicemobile/wsMobile.svc/GetContraIndicacionXmarcaListX/" & USER_ACCOUNT & "/{" & Uri.EscapeDataString(texto) & "}/{2}"))
+        lresult.LoadXml(ExecuteRequest(URL_SERVICIO & "GetContraIndicacionXmarcaListX/" & USER_ACCOUNT & "/{" & Uri.EscapeDataString(texto) & "}/{2}"))
         Return LoadInformationFromMultipleValues("a:ContraIndicacion", "a:LSCONTRAINDICACION", texto)
 
     End Function
 
     Public Function ObtenerInformacionPorInteracciones(ByVal texto As String) As Boolean
         Me.lInformacionGeneral = New List(Of ResultadoBusqueda)
-        lresult.LoadXml(ExecuteRequest("http://testws.medicamentos.com.mx/WCFServicemobile/wsMobile.svc/GetInteraccionXmarcaListX/" & USER_ACCOUNT & "/{" & Uri.EscapeDataString(texto) & "}/{2}"))
+        lresult.LoadXml(ExecuteRequest(URL_SERVICIO & "GetInteraccionXmarcaListX/" & USER_ACCOUNT & "/{" & Uri.EscapeDataString(texto) & "}/{2}"))
         lnodeList = lresult.GetElementsByTagName("a:Interaccion")
         If lnodeList.Count > 0 Then
             Dim contador As Integer = 1

@@ -66,5 +66,41 @@ Namespace My
                 Return CType(Me("BDBelvoVioDesarrolloConnectionString"), String)
             End Get
         End Property
+
+        'Consulta de medicamentos (Vademecum): dirección del servicio y cuenta; apuntan al sustituto de esta máquina.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8100/WCFServicemobile/wsMobile.svc/")> _
+        Public ReadOnly Property VademecumServicio() As String
+            Get
+                Return CType(Me("VademecumServicio"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("farmacia")> _
+        Public ReadOnly Property VademecumUsuarioSistema() As String
+            Get
+                Return CType(Me("VademecumUsuarioSistema"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("sistema-suplente")> _
+        Public ReadOnly Property VademecumContraseñaSistema() As String
+            Get
+                Return CType(Me("VademecumContraseñaSistema"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("mostrador")> _
+        Public ReadOnly Property VademecumUsuario() As String
+            Get
+                Return CType(Me("VademecumUsuario"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("consulta-suplente")> _
+        Public ReadOnly Property VademecumContraseña() As String
+            Get
+                Return CType(Me("VademecumContraseña"), String)
+            End Get
+        End Property
     End Class
 End Namespace
