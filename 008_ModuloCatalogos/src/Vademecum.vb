@@ -442,6 +442,7 @@ Public Class Vademecum
         Dim response As HttpWebResponse = request.GetResponse()
         reader = New StreamReader(response.GetResponseStream())
         Dim Result As String = reader.ReadToEnd()
+        response.Close()
         Return Result
     End Function
 
