@@ -20,6 +20,10 @@ Module NoMasTickets
     Private lenviados As HashSet(Of String)
 
     Public Sub Atender(ByVal contexto As HttpListenerContext)
+        If Not contexto.Request.Url.AbsolutePath.Equals("/v2/POService.svc", StringComparison.OrdinalIgnoreCase) Then
+            Responder(contexto, 404, "text/plain; charset=utf-8", "Servicio no encontrado")
+            Exit Sub
+        End If
         Dim peticion As XElement = OperacionSoap(contexto)
         Dim operacion As String = peticion.Name.LocalName
         Dim codigo As Integer

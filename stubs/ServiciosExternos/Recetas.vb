@@ -13,7 +13,7 @@ Module Recetas
     Private ReadOnly ldatos As XElement = XElement.Load(Path.Combine(CarpetaDatos, "Recetas.xml"))
 
     Public Sub AtenderMedired(ByVal contexto As HttpListenerContext)
-        If contexto.Request.HttpMethod = "POST" Then
+        If contexto.Request.HttpMethod = "POST" AndAlso contexto.Request.Url.AbsolutePath.Equals("/pharmacy.asmx", StringComparison.OrdinalIgnoreCase) Then
             Dim peticion As XElement = OperacionSoap(contexto)
             Dim folio As String = Valor(peticion, "folio").Trim()
             Dim direccion As String = String.Format("http://{0}/receta/{1}", contexto.Request.Url.Authority, Uri.EscapeDataString(folio))
@@ -40,6 +40,10 @@ Module Recetas
     End Sub
 
     Public Sub AtenderSalutis(ByVal contexto As HttpListenerContext)
+        If Not contexto.Request.Url.AbsolutePath.Equals("/RecetasServlet/GetRecetasServlet", StringComparison.OrdinalIgnoreCase) Then
+            Responder(contexto, 404, "text/html; charset=utf-8", Html("Página no encontrada", ""))
+            Exit Sub
+        End If
         Dim consulta As Specialized.NameValueCollection = contexto.Request.QueryString
         Dim usuario As String = If(consulta("usuario"), "")
         Dim contrasena As String = If(consulta("password"), "")
