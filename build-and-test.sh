@@ -24,6 +24,10 @@ done
 mono stubs/SqlServer/bin/Release/net48/SqlServerSuplente.exe >"$dir_bd/suplente.log" 2>&1 &
 pid_suplente=$!
 for _ in $(seq 120); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.5; done
+# Sustitutos de No Más Tickets, recetas electrónicas y consulta de medicamentos (8097 a 8100).
+mono stubs/ServiciosExternos/bin/Release/net48/ServiciosExternos.exe >"$dir_bd/servicios-externos.log" 2>&1 &
+pid_servicios=$!
+for _ in $(seq 120); do (exec 3<>/dev/tcp/127.0.0.1/8100) 2>/dev/null && break; sleep 0.5; done
 # --- servicios: fin ---
 
 paquetes=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
@@ -38,9 +42,9 @@ for dll in tests/*/bin/Release/net48/*.Tests.dll; do
 done
 
 # --- servicios: detener ---
-kill "$pid_suplente" 2>/dev/null
+kill "$pid_suplente" "$pid_servicios" 2>/dev/null
 mariadb-admin --socket="$dir_bd/mysqld.sock" -uroot shutdown >/dev/null 2>&1 || kill "$pid_mariadb" 2>/dev/null
-wait "$pid_suplente" "$pid_mariadb" 2>/dev/null
+wait "$pid_suplente" "$pid_servicios" "$pid_mariadb" 2>/dev/null
 [ -z "${error_bd:-}" ] || error=1
 rm -rf "$dir_bd"
 # --- servicios: detener fin ---
