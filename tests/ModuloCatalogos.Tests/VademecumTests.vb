@@ -11,16 +11,18 @@ Public Class VademecumTests
     Public Sub PorMarcaListaSusIngredientesIndicacionesYContraindicaciones()
         Dim vademecum As New Vademecum
         Assert.Equal(1, vademecum.ValidarCredenciales().Codigo)
+        ' Una fila por presentación de la marca; la ficha es la de la presentación elegida.
         Assert.True(vademecum.ObtenerInformacionPorMarca("FEBRI"))
-        Dim marca As ResultadoBusqueda = Assert.Single(vademecum.prInformacionGeneral)
-        Assert.Equal("FEBRIDOL", marca.prDescripcion)
+        Assert.Equal(New String() {"TABLETAS 500 MG, CAJA CON 20", "SUSPENSIÓN 160 MG/5 ML, FRASCO CON 120 ML"}, _
+            vademecum.prInformacionGeneral.Select(Function(m) m.prPresentacion).ToArray())
+        Assert.All(vademecum.prInformacionGeneral, Sub(m) Assert.Equal("FEBRIDOL", m.prDescripcion))
 
-        Dim producto As VademecumProducto = vademecum.ObtenerProducto(marca.prDescripcion, marca.prPresentacion, TipoConsultaVademecum.Marca)
+        Dim producto As VademecumProducto = vademecum.ObtenerProducto("FEBRIDOL", "TABLETAS 500 MG, CAJA CON 20", TipoConsultaVademecum.Marca)
         Assert.Equal("PARACETAMOL", producto.prIngredientes)
+        Assert.Equal("0123M2001 SSA IV", producto.prRegistro)
         Assert.Contains("FIEBRE", producto.prIndicaciones)
         Assert.Equal("15/01/2024", producto.prFechaActualizacion)
-        Assert.Equal(New String() {"HIPERSENSIBILIDAD AL PARACETAMOL", "INSUFICIENCIA HEPÁTICA GRAVE"}, _
-            vademecum.ContraindicacionesPorMarcas("FEBRIDOL").Select(Function(c) c.prDescripcion).ToArray())
+        Assert.Equal("HIPERSENSIBILIDAD AL PARACETAMOL; INSUFICIENCIA HEPÁTICA GRAVE", producto.prContraindicaciones)
     End Sub
 
     <Fact>
@@ -28,8 +30,8 @@ Public Class VademecumTests
         Dim vademecum As New Vademecum
         Assert.True(vademecum.ObtenerInformacionPorPrincipio("PARACETAMOL"))
         Assert.Equal("PARACETAMOL", Assert.Single(vademecum.prInformacionGeneral).prDescripcion)
-        Assert.Equal("FEBRIDOL", Assert.Single(vademecum.MarcasPorPrincipioActivo("PARACETAMOL", True)).prDescripcion)
-        Assert.Equal("RESFRIX", Assert.Single(vademecum.MarcasPorPrincipioActivo("PARACETAMOL", False)).prDescripcion)
+        Assert.Equal(New String() {"FEBRIDOL", "FEBRIDOL"}, vademecum.MarcasPorPrincipioActivo("PARACETAMOL", True).Select(Function(m) m.prDescripcion).ToArray())
+        Assert.Equal(New String() {"RESFRIX", "DOLOFLEX"}, vademecum.MarcasPorPrincipioActivo("PARACETAMOL", False).Select(Function(m) m.prDescripcion).ToArray())
     End Sub
 
 End Class
