@@ -84,29 +84,29 @@ DROP PROCEDURE semillaForma;
 -- -------------------------------------------------------------------------------------------
 INSERT IGNORE INTO segUsuariosRoles (IDUsuario, LogIn, Password, NombUsuario, Rol, ExpiraPassword, FechaExpiracionPassword,
                                      ExpiraVigencia, FechaVigencia, Estatus, Id)
-VALUES (CONVERT(_latin1 X'7881928D81' USING utf8mb4),
-        CONVERT(_latin1 X'87C5DFD6CFCCDCBAD3D3D1D0D5CEB981928D8183896681928D8183896681928D8183896681928D8183896681928D81838966' USING utf8mb4),
-        CONVERT(_latin1 X'6681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D81838966' USING utf8mb4),
-        CONVERT(_latin1 X'87C5DFD6CFCCDCBAD3D3D1D0D5CEB981928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681' USING utf8mb4),
-        CONVERT(_latin1 X'9A' USING utf8mb4), CONVERT(_latin1 X'8C' USING utf8mb4),
-        CONVERT(_latin1 X'779AA29D91949977' USING utf8mb4), CONVERT(_latin1 X'8C' USING utf8mb4),
-        CONVERT(_latin1 X'779AA29D91949977' USING utf8mb4), CONVERT(_latin1 X'9A' USING utf8mb4), 2),
-       (CONVERT(_latin1 X'7981928D81' USING utf8mb4),
-        CONVERT(_latin1 X'95D1D7DFC2C7D8B8C6E58D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D81838966' USING utf8mb4),
-        CONVERT(_latin1 X'6681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D81838966' USING utf8mb4),
-        CONVERT(_latin1 X'95D1D7DFC2C7D8B8C6E58D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681928D8183896681' USING utf8mb4),
-        CONVERT(_latin1 X'9A' USING utf8mb4), CONVERT(_latin1 X'8C' USING utf8mb4),
-        CONVERT(_latin1 X'779AA29D91949977' USING utf8mb4), CONVERT(_latin1 X'8C' USING utf8mb4),
-        CONVERT(_latin1 X'779AA29D91949977' USING utf8mb4), CONVERT(_latin1 X'9A' USING utf8mb4), 3);
+VALUES (CONVERT(_latin1 X'A68F929681' USING utf8mb4),
+        CONVERT(_latin1 X'B5D3DFDFCFDFD4E8E1D3DAD0E8C6E78F9296819681948F9296819681948F9296819681948F9296819681948F929681968194' USING utf8mb4),
+        CONVERT(_latin1 X'948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F929681968194' USING utf8mb4),
+        CONVERT(_latin1 X'B5D3DFDFCFDFD4E8E1D3DAD0E8C6E78F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F' USING utf8mb4),
+        CONVERT(_latin1 X'C8' USING utf8mb4), CONVERT(_latin1 X'BA' USING utf8mb4),
+        CONVERT(_latin1 X'A5A8A2A691A791A5' USING utf8mb4), CONVERT(_latin1 X'BA' USING utf8mb4),
+        CONVERT(_latin1 X'A5A8A2A691A791A5' USING utf8mb4), CONVERT(_latin1 X'C8' USING utf8mb4), 2),
+       (CONVERT(_latin1 X'A78F929681' USING utf8mb4),
+        CONVERT(_latin1 X'C3DFD7E8C2DAD0E6D4E596819681948F9296819681948F9296819681948F9296819681948F9296819681948F929681968194' USING utf8mb4),
+        CONVERT(_latin1 X'948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F929681968194' USING utf8mb4),
+        CONVERT(_latin1 X'C3DFD7E8C2DAD0E6D4E596819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F9296819681948F' USING utf8mb4),
+        CONVERT(_latin1 X'C8' USING utf8mb4), CONVERT(_latin1 X'BA' USING utf8mb4),
+        CONVERT(_latin1 X'A5A8A2A691A791A5' USING utf8mb4), CONVERT(_latin1 X'BA' USING utf8mb4),
+        CONVERT(_latin1 X'A5A8A2A691A791A5' USING utf8mb4), CONVERT(_latin1 X'C8' USING utf8mb4), 3);
 
 -- Administradores: todo. Operadores: la caja (sin el resumen diario), las opciones generales de
 -- venta y caja (sin los saldos por cobrar y por pagar) y el cambio de su contraseña; el resumen
 -- diario y los saldos de clientes los abren según la configuración (usuario operativo).
 INSERT IGNORE INTO segDerechos (IDUsuario, IDAplicacion, IDModulo, IDFuncion, IDOperacion, IDCampo, Derecho)
-SELECT CONVERT(_latin1 X'7881928D81' USING utf8mb4), IDAplicacion, IDModulo, IDFuncion, IDOperacion, IDCampo, 1
+SELECT CONVERT(_latin1 X'A68F929681' USING utf8mb4), IDAplicacion, IDModulo, IDFuncion, IDOperacion, IDCampo, 1
   FROM segFuncionesOperaciones;
 INSERT IGNORE INTO segDerechos (IDUsuario, IDAplicacion, IDModulo, IDFuncion, IDOperacion, IDCampo, Derecho)
-SELECT CONVERT(_latin1 X'7981928D81' USING utf8mb4), o.IDAplicacion, o.IDModulo, o.IDFuncion, o.IDOperacion, o.IDCampo, 1
+SELECT CONVERT(_latin1 X'A78F929681' USING utf8mb4), o.IDAplicacion, o.IDModulo, o.IDFuncion, o.IDOperacion, o.IDCampo, 1
   FROM segFuncionesOperaciones o
   JOIN segModulosCat m ON m.IDAplicacion = o.IDAplicacion AND m.IDModulo = o.IDModulo
   JOIN segFuncionesCat f ON f.IDAplicacion = o.IDAplicacion AND f.IDModulo = o.IDModulo AND f.IDFuncion = o.IDFuncion
@@ -145,3 +145,53 @@ VALUES (1, 'Sucursal 1', 'A', 484, 'México', 484, 'México');
 INSERT IGNORE INTO cnfConfiguracionGeneralCnf (codigoSucursal, nivel, permitirMultiplesSesiones, permitirDevolucionesCredito,
                                                TasaIVA, codigoImpresora, columnasTicket)
 VALUES (1, 1, 1, 1, 16, 1, 40);
+-- La factura electrónica, sin facturar ('N'): al guardar sin ella la pantalla copia los valores que
+-- leyó al abrir, y sin renglón no leyó ninguno
+INSERT INTO cnfConfiguracionFacturaElectronicaCnf (tipoFacturacion)
+SELECT 'N' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM cnfConfiguracionFacturaElectronicaCnf);
+
+-- -------------------------------------------------------------------------------------------
+-- Foliadores (ConfiguracionesEspeciales.Foliadores; 21 las compras y 29 el pago electrónico de
+-- servicios, como los piden Compras y cajFrmPagoServicios). El prefijo es la letra con que
+-- mdiFrmMenu.BuscaTicket reconoce el documento: V venta, S servicio electrónico, P pedido,
+-- D devolución, L listado de inventario, C ingreso o retiro de caja, A abono de cliente, Z cotización.
+-- -------------------------------------------------------------------------------------------
+INSERT IGNORE INTO cnfFoliosCnf (codigoFolio, descripcionFolio, prefijoFolio, consecutivo) VALUES
+    (1, 'Inventarios', 'I', 0), (2, 'Ventas', 'V', 0), (3, 'Inventario', 'I', 0), (4, 'Toma de inventario', 'L', 0),
+    (5, 'Devoluciones', 'D', 0), (6, 'Cotizaciones', 'Z', 0), (7, 'Pagos de clientes', 'A', 0),
+    (8, 'Pagos a proveedores', 'G', 0), (9, 'Pago de servicios', 'S', 0), (10, 'Movimientos de lote', 'T', 0),
+    (11, 'Movimientos', 'M', 0), (12, 'Inventario individual', 'M', 0), (13, 'Devoluciones compra', 'E', 0),
+    (14, 'Bonificaciones y NC', 'N', 0), (15, 'Ajustes', 'J', 0), (16, 'Movimientos de caja', 'C', 0),
+    (17, 'Recargas', 'S', 0), (18, 'Teléfono a facturar', 'F', 0), (19, 'Pedidos', 'P', 0), (21, 'Compras', 'K', 0),
+    (29, 'Pago electrónico', 'S', 0);
+
+-- Formas de pago con los números que usan la captura de ventas y de devoluciones: 1 efectivo,
+-- 2 y 3 tarjeta, 4 crédito (la cuenta del cliente), 5 tarjeta en la terminal, 6 dólares
+INSERT IGNORE INTO catFormasPagoCat (codigoFormaPago, descripcionFormaPago, teclaRapida, estatus, abrirCajon, divisa,
+                                     tipoCambio, requiereDocumento, requiereAutorizacion, restringirCambio0) VALUES
+    (1, 'Efectivo', 'E', 'A', 1, 0, 0, 0, 0, 0),
+    (2, 'Tarjeta de crédito', 'T', 'A', 0, 0, 0, 1, 1, 1),
+    (3, 'Tarjeta de débito', 'D', 'A', 0, 0, 0, 1, 1, 1),
+    (4, 'Crédito', 'C', 'A', 0, 0, 0, 0, 0, 1),
+    (5, 'Tarjeta en terminal', 'P', 'A', 0, 0, 0, 0, 0, 1),
+    (6, 'Dólares', 'U', 'A', 1, 1, 17, 0, 0, 0);
+INSERT IGNORE INTO catFormasPagoDenominacionesCat (codigoFormaPago, codigoDenominacion, valorDenominacion) VALUES
+    (1, 1, 1000), (1, 2, 500), (1, 3, 200), (1, 4, 100), (1, 5, 50), (1, 6, 20), (1, 7, 10), (1, 8, 5), (1, 9, 2),
+    (1, 10, 1), (1, 11, 0.5), (6, 1, 100), (6, 2, 50), (6, 3, 20), (6, 4, 10), (6, 5, 5), (6, 6, 1);
+
+-- Programa de beneficios que atiende la venta (cajFrmCapturaVentasProgramasBeneficios pide el 1);
+-- inactivo hasta que la configuración le pone sus datos de acceso
+INSERT IGNORE INTO cnfProgramasBeneficiosCnf (codigoProgramaBeneficios, descripcionProgramaBeneficios, estatus)
+VALUES (1, 'Círculo de la Salud', 0);
+
+-- Cliente 0, el público en general: la venta empieza con él (cajFrmCapturaVentas) y la configuración
+-- guarda en su tipoPrecio la lista de precios de la tienda (cnfFrmConfiguracionGeneral). El 0 no se
+-- puede dar a una columna AUTO_INCREMENT sin NO_AUTO_VALUE_ON_ZERO.
+SET @semillaModo = @@SESSION.sql_mode;
+SET SESSION sql_mode = CONCAT(@@SESSION.sql_mode, ',NO_AUTO_VALUE_ON_ZERO');
+INSERT IGNORE INTO catClientesCat (codigoCliente, nombreCliente, aliasCliente, RFC, fechaAlta, estatus, tipoCliente, direccion,
+                                   colonia, codigoPostal, ciudad, municipioDelegacion, estado, telefono, observaciones,
+                                   mensaje, tipoPrecio, correoElectronico, codigoFormaPagoFacturaCredito)
+VALUES (0, 'Público en general', 'Público en general', 'XAXX010101000', NOW(), 'A', 'C', '', '', '', '', '', '', '', '',
+        '', 0, '', 0);
+SET SESSION sql_mode = @semillaModo;
