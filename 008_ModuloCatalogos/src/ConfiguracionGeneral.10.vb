@@ -510,9 +510,7 @@ Partial Public Class ConfiguracionGeneral
             ' with the message below.
             Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\RutaImpresora", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree)
             registroPC = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\RutaImpresora\", True)
-            ' Registry value names are not case-sensitive, so "Ruta_impresora" is the same value
-            ' that TraerRutaImpresora reads as "Ruta_Impresora".
-            registroPC.SetValue("Ruta_impresora", rutaImpresora)
+            registroPC.SetValue("Ruta_Impresora", rutaImpresora)
             Return True
         Catch ex As Exception
             Throw New Exception("Error al tratar de guardar la ruta de la impresora.", ex)
