@@ -31,6 +31,10 @@ for _ in $(seq 120); do (exec 3<>/dev/tcp/127.0.0.1/8104 && exec 4<>/dev/tcp/127
 mono stubs/SqlServer/bin/Release/net48/SqlServerSuplente.exe >"$dir_bd/suplente.log" 2>&1 &
 pid_suplente=$!
 for _ in $(seq 120); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.5; done
+# Sustitutos de No Más Tickets, recetas electrónicas y consulta de medicamentos (8097 a 8100).
+mono stubs/ServiciosExternos/bin/Release/net48/ServiciosExternos.exe >"$dir_bd/servicios-externos.log" 2>&1 &
+pid_servicios=$!
+for _ in $(seq 120); do (exec 3<>/dev/tcp/127.0.0.1/8100) 2>/dev/null && break; sleep 0.5; done
 # --- servicios: fin ---
 
 paquetes=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
@@ -45,9 +49,9 @@ for dll in tests/*/bin/Release/net48/*.Tests.dll; do
 done
 
 # --- servicios: detener ---
-kill "$pid_suplente" 2>/dev/null
+kill "$pid_suplente" "$pid_servicios" 2>/dev/null
 mariadb-admin --socket="$dir_bd/mysqld.sock" -uroot shutdown >/dev/null 2>&1 || kill "$pid_mariadb" 2>/dev/null
-wait "$pid_suplente" "$pid_mariadb" 2>/dev/null
+wait "$pid_suplente" "$pid_servicios" "$pid_mariadb" 2>/dev/null
 [ -z "${error_bd:-}" ] || error=1
 rm -rf "$dir_bd"
 kill "$pid_soap" "$pid_tcp" 2>/dev/null; wait "$pid_soap" "$pid_tcp" 2>/dev/null
