@@ -39,13 +39,17 @@ CREATE TABLE IF NOT EXISTS catFormasPagoDenominacionesCat (
 
 DELIMITER //
 
--- Opcion 1: el foliador (FoliosDT); 4: el folio siguiente, prefijo y nueve dígitos (FolioConsecutivoDT)
+-- Opcion 1: el foliador (FoliosDT); 4: el folio siguiente, prefijo y nueve dígitos (FolioConsecutivoDT).
+-- Los foliadores que comparten prefijo (recargas, pagos de servicios y pagos electrónicos van a la misma
+-- tabla y los busca la letra S) siguen un solo consecutivo: el mayor de los del mismo prefijo, más uno.
 CREATE OR REPLACE PROCEDURE upCFolios(IN `@codigoFolio` SMALLINT, IN `@descripcionFolio` VARCHAR(20),
                                       IN `@tipoConsulta` TINYINT, IN `@consulta` TINYINT, IN `@opcion` TINYINT)
 BEGIN
     IF `@opcion` = 4 THEN
-        SELECT CONCAT(LEFT(prefijoFolio, 1), LPAD(consecutivo + 1, 9, '0')) AS Folio
-          FROM cnfFoliosCnf WHERE codigoFolio = `@codigoFolio`;
+        SELECT CONCAT(LEFT(f.prefijoFolio, 1), LPAD(MAX(o.consecutivo) + 1, 9, '0')) AS Folio
+          FROM cnfFoliosCnf f JOIN cnfFoliosCnf o ON LEFT(o.prefijoFolio, 1) = LEFT(f.prefijoFolio, 1)
+         WHERE f.codigoFolio = `@codigoFolio`
+         GROUP BY f.prefijoFolio;
     ELSE
         SELECT codigoFolio, descripcionFolio, prefijoFolio, consecutivo FROM cnfFoliosCnf
          WHERE `@tipoConsulta` <> 1 OR codigoFolio = `@codigoFolio`

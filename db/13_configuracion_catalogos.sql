@@ -424,7 +424,8 @@ BEGIN
          WHERE status = 'A' AND proveedor = `@proveedor` AND (IFNULL(`@telefonica`, 0) = 0 OR telefonica = `@telefonica`)
          ORDER BY importe, codigoServicioElectronico;
     WHEN `@opcion` IN (3, 7, 11) THEN
-        SELECT codigoServicioElectronico, SKU, descripcion, proveedor, cobrarComision, CAST(importeComision AS DOUBLE) AS importeComision,
+        -- en los pagos de LDI (7) la pantalla lee en proveedor el servicio de LDI con que se cobra
+        SELECT codigoServicioElectronico, SKU, descripcion, IF(`@opcion` = 7, proveedorServicio, proveedor) AS proveedor, cobrarComision, CAST(importeComision AS DOUBLE) AS importeComision,
                CAST(tasaIVAComision AS DOUBLE) AS tasaIVAComision, CAST(longitudReferencia AS CHAR) AS longitudReferencia
           FROM catServiciosElectronicosCat
          WHERE status = 'A' AND tipoServicioTAE = 0

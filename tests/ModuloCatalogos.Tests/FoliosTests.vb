@@ -27,20 +27,22 @@ End Class
 Public Class FoliosContadorTests
 
     <Fact>
-    Public Sub CadaFoliadorAvanzaSuPropioConsecutivo()
+    Public Sub CadaFoliadorAvanzaSuConsecutivoSinRepetirFolios()
         Dim lFolios As New Folios(New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente"))
         Dim lFoliadores = [Enum].GetValues(GetType(ConfiguracionesEspeciales.Foliadores)).Cast(Of ConfiguracionesEspeciales.Foliadores)().Distinct().ToList()
         Dim lPrimeros As New Dictionary(Of ConfiguracionesEspeciales.Foliadores, String)
+        Dim lDados As New HashSet(Of String)
         Try
+            'los foliadores que comparten prefijo (recargas, pagos de servicios) no repiten folios entre sí
             For Each lFoliador In lFoliadores
-                lPrimeros(lFoliador) = lFolios.GeneraFolio(lFoliador)
-            Next
-            For Each lFoliador In lFoliadores
-                Dim lsPrimero As String = lPrimeros(lFoliador)
+                Dim lsPrimero As String = lFolios.GeneraFolio(lFoliador)
+                lPrimeros(lFoliador) = lsPrimero
                 Dim lsSegundo As String = lFolios.GeneraFolio(lFoliador)
                 Assert.Equal(10, lsSegundo.Length)
                 Assert.Equal(lsPrimero.Substring(0, 1), lsSegundo.Substring(0, 1))
                 Assert.Equal(CInt(lsPrimero.Substring(1)) + 1, CInt(lsSegundo.Substring(1)))
+                Assert.True(lDados.Add(lsPrimero), lsPrimero)
+                Assert.True(lDados.Add(lsSegundo), lsSegundo)
             Next
             Assert.StartsWith("V", lPrimeros(ConfiguracionesEspeciales.Foliadores.Ventas))
         Finally
