@@ -995,6 +995,7 @@ Public Class ComprobanteCFDI2012
 
 
         Using servicioedicom As New EdicomCFDIWS.CFDiService()
+            servicioedicom.Url = urlServicio
             Dim respw As Byte()
             If Test Then
                 Try
