@@ -3,7 +3,7 @@ Imports System.Security.Cryptography
 Imports System.Security.Cryptography.X509Certificates
 Imports SyteTia
 
-Public Class ComprobanteCFDI2012Tests
+Partial Public Class ComprobanteCFDI2012Tests
     Private Shared ReadOnly carpeta As String = Path.Combine(Path.GetTempPath(), "sytetia-pruebas-" & Guid.NewGuid().ToString("N"))
 
     Shared Sub New()
