@@ -24,6 +24,10 @@ done
 mono stubs/SqlServer/bin/Release/net48/SqlServerSuplente.exe >"$dir_bd/suplente.log" 2>&1 &
 pid_suplente=$!
 for _ in $(seq 120); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.5; done
+# El sustituto de los PAC (stubs/PAC) en 127.0.0.1:8111-8115, las direcciones de timbrado de 005.
+mono stubs/PAC/bin/Release/net48/PAC.exe >"$dir_bd/pac.log" 2>&1 &
+pid_pac=$!
+for _ in $(seq 120); do (exec 3<>/dev/tcp/127.0.0.1/8114) 2>/dev/null && break; sleep 0.5; done
 # --- servicios: fin ---
 
 paquetes=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
@@ -38,9 +42,9 @@ for dll in tests/*/bin/Release/net48/*.Tests.dll; do
 done
 
 # --- servicios: detener ---
-kill "$pid_suplente" 2>/dev/null
+kill "$pid_suplente" "$pid_pac" 2>/dev/null
 mariadb-admin --socket="$dir_bd/mysqld.sock" -uroot shutdown >/dev/null 2>&1 || kill "$pid_mariadb" 2>/dev/null
-wait "$pid_suplente" "$pid_mariadb" 2>/dev/null
+wait "$pid_suplente" "$pid_pac" "$pid_mariadb" 2>/dev/null
 [ -z "${error_bd:-}" ] || error=1
 rm -rf "$dir_bd"
 # --- servicios: detener fin ---
