@@ -31,6 +31,10 @@ for _ in $(seq 120); do (exec 3<>/dev/tcp/127.0.0.1/8104 && exec 4<>/dev/tcp/127
 mono stubs/SqlServer/bin/Release/net48/SqlServerSuplente.exe >"$dir_bd/suplente.log" 2>&1 &
 pid_suplente=$!
 for _ in $(seq 120); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.5; done
+# El sustituto de Círculo de la Salud (stubs/CirculoDeLaSalud) en 127.0.0.1:8105, la dirección de su ajuste en 012.
+mono stubs/CirculoDeLaSalud/bin/Release/net48/CirculoDeLaSalud.exe >"$dir_bd/circulo.log" 2>&1 &
+pid_circulo=$!
+for _ in $(seq 120); do (exec 3<>/dev/tcp/127.0.0.1/8105) 2>/dev/null && break; sleep 0.5; done
 # Sustitutos de No Más Tickets, recetas electrónicas y consulta de medicamentos (8097 a 8100).
 mono stubs/ServiciosExternos/bin/Release/net48/ServiciosExternos.exe >"$dir_bd/servicios-externos.log" 2>&1 &
 pid_servicios=$!
@@ -54,6 +58,7 @@ done
 
 # --- servicios: detener ---
 kill "$pid_suplente" "$pid_servicios" "$pid_pac" 2>/dev/null
+kill "$pid_circulo" 2>/dev/null; wait "$pid_circulo" 2>/dev/null
 mariadb-admin --socket="$dir_bd/mysqld.sock" -uroot shutdown >/dev/null 2>&1 || kill "$pid_mariadb" 2>/dev/null
 wait "$pid_suplente" "$pid_servicios" "$pid_pac" "$pid_mariadb" 2>/dev/null
 [ -z "${error_bd:-}" ] || error=1
