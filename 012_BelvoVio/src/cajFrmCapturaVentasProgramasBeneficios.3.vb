@@ -135,6 +135,9 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
             If Me.pnlActivarTarjeta.Enabled And Me.pnlActivarTarjeta.Visible Then
                 Exit Sub
             End If
+            ' Mono también valida el control activo al cerrar un diálogo modal: con su resultado ya
+            ' puesto el diálogo se está cerrando y la tarjeta no se vuelve a consultar.
+            If Me.DialogResult <> Windows.Forms.DialogResult.None Then Exit Sub
 
             ValidarTarjeta()
         Catch ex As Exception
