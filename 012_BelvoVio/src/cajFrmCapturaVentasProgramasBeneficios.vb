@@ -117,6 +117,17 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
     Private Sub configurarGrid()
         Try
 
+            'información productos: existe antes de enlazar grdProductos, cuyo cambio de renglón la llena
+            Me.ldtProductosInformacion = New DataTable()
+            ' Grid column indexes 0 to 3 follow the order of these Add calls. Reordering them
+            ' would put the captions and widths on the wrong data.
+            With Me.ldtProductosInformacion
+                .Columns.Add("precioOferta", GetType(Double))
+                .Columns.Add("precioSistema", GetType(Double))
+                .Columns.Add("piezasPorEntregrar", GetType(Double))
+                .Columns.Add("existencia", GetType(Double))
+            End With
+
             With Me.grdProductos
                 .DataSource = Me.ldtProductos
 
@@ -165,17 +176,6 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
                 .Columns(3).Caption = "Gratis"
                 .Columns(4).Caption = "Acum."
                 .Columns(5).Caption = "Pend."
-            End With
-
-            'información productos
-            Me.ldtProductosInformacion = New DataTable()
-            ' Grid column indexes 0 to 3 follow the order of these Add calls. Reordering them
-            ' would put the captions and widths on the wrong data.
-            With Me.ldtProductosInformacion
-                .Columns.Add("precioOferta", GetType(Double))
-                .Columns.Add("precioSistema", GetType(Double))
-                .Columns.Add("piezasPorEntregrar", GetType(Double))
-                .Columns.Add("existencia", GetType(Double))
             End With
 
             With Me.grdInformacionProducto
