@@ -132,7 +132,7 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
                 .Rfc = IIf(txtCSRFCAct.Text = "", "", txtCSRFCAct.Text)
                 .Curp = IIf(txtCSCurpAct.Text = "", "", txtCSCurpAct.Text)
 
-                .Sexo = IIf(rbATMasculino.Checked, "M", "F")
+                .Sexo = IIf(rbCSMasculinoAct.Checked, "M", "F")
                 .EstadoCivil = estadoCivil
                 .Direccion = txtCSDireccionAct.Text
                 .Colonia = txtCSColoniaAct.Text
@@ -502,7 +502,9 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
         Try
             ' This runs only when the current row actually changes. grdProductos.Row is used as an
             ' index into ldtProductos, so the grid's row order must match the table's.
-            If e.LastRow <> grdProductos.Row Then
+            ' La venta vacía esa tabla al terminar y el diálogo ya cerrado sigue enlazado a ella: sin
+            ' renglón actual no hay producto que mostrar.
+            If e.LastRow <> grdProductos.Row And grdProductos.Row >= 0 Then
                 ' ldtProductosInformacion holds a single row that mirrors the selected product.
                 ' The first time, that row is created with its first two columns set to 0.
                 If ldtProductosInformacion.Rows.Count = 0 Then
