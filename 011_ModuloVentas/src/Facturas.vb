@@ -1411,7 +1411,9 @@ Public Class Facturas
             qrCodeEncoder.QRCodeForegroundColor = System.Drawing.Color.Black
             Dim img As Drawing.Bitmap = qrCodeEncoder.Encode(codigoBidimensional, System.Text.Encoding.UTF8)
 
-            img.Save(filename, System.Drawing.Imaging.ImageFormat.Jpeg)
+            Using archivo As New IO.FileStream(filename, IO.FileMode.Create)
+                img.Save(archivo, System.Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
 
             Return True
         Catch ex As Exception

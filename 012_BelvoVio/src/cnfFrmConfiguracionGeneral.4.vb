@@ -410,7 +410,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                                     '******************************************************************************
                                     lClsConfiguracionGeneral.prFEURLTimbradoPAX = txtPAXRutaTimbre.Text
                                     lClsConfiguracionGeneral.prFEUsuarioTimbradoPAX = txtPAXUsuarioTimbrado.Text
-                                    lClsConfiguracionGeneral.prFEContrasenaTimbradoPAX = txtPAXContrasenaCancelacion.Text
+                                    lClsConfiguracionGeneral.prFEContrasenaTimbradoPAX = txtPAXContrasenaTimbrado.Text
                                     lClsConfiguracionGeneral.prFEURLCancelacionPAX = txtPAXURLCancelacion.Text
                                     lClsConfiguracionGeneral.prFEUsuarioCancelacionPAX = txtPAXUsuarioCancelacion.Text
                                     lClsConfiguracionGeneral.prFEContrasenaCancelacionPAX = txtPAXContrasenaCancelacion.Text
@@ -425,7 +425,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                                     '******************************************************************************
                                     lClsConfiguracionGeneral.prFEURLTimbradoPAX = txtPAXRutaTimbre.Text
                                     lClsConfiguracionGeneral.prFEUsuarioTimbradoPAX = txtPAXUsuarioTimbrado.Text
-                                    lClsConfiguracionGeneral.prFEContrasenaTimbradoPAX = txtPAXContrasenaCancelacion.Text
+                                    lClsConfiguracionGeneral.prFEContrasenaTimbradoPAX = txtPAXContrasenaTimbrado.Text
                                     lClsConfiguracionGeneral.prFEURLCancelacionPAX = txtPAXURLCancelacion.Text
                                     lClsConfiguracionGeneral.prFEUsuarioCancelacionPAX = txtPAXUsuarioCancelacion.Text
                                     lClsConfiguracionGeneral.prFEContrasenaCancelacionPAX = txtPAXContrasenaCancelacion.Text
@@ -448,7 +448,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                                     '******************************************************************************
                                     lClsConfiguracionGeneral.prFEURLTimbradoPAX = txtPAXRutaTimbre.Text
                                     lClsConfiguracionGeneral.prFEUsuarioTimbradoPAX = txtPAXUsuarioTimbrado.Text
-                                    lClsConfiguracionGeneral.prFEContrasenaTimbradoPAX = txtPAXContrasenaCancelacion.Text
+                                    lClsConfiguracionGeneral.prFEContrasenaTimbradoPAX = txtPAXContrasenaTimbrado.Text
                                     lClsConfiguracionGeneral.prFEURLCancelacionPAX = txtPAXURLCancelacion.Text
                                     lClsConfiguracionGeneral.prFEUsuarioCancelacionPAX = txtPAXUsuarioCancelacion.Text
                                     lClsConfiguracionGeneral.prFEContrasenaCancelacionPAX = txtPAXContrasenaCancelacion.Text
@@ -466,7 +466,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                                     '******************************************************************************
                                     lClsConfiguracionGeneral.prFEURLTimbradoPAX = txtPAXRutaTimbre.Text
                                     lClsConfiguracionGeneral.prFEUsuarioTimbradoPAX = txtPAXUsuarioTimbrado.Text
-                                    lClsConfiguracionGeneral.prFEContrasenaTimbradoPAX = txtPAXContrasenaCancelacion.Text
+                                    lClsConfiguracionGeneral.prFEContrasenaTimbradoPAX = txtPAXContrasenaTimbrado.Text
                                     lClsConfiguracionGeneral.prFEURLCancelacionPAX = txtPAXURLCancelacion.Text
                                     lClsConfiguracionGeneral.prFEUsuarioCancelacionPAX = txtPAXUsuarioCancelacion.Text
                                     lClsConfiguracionGeneral.prFEContrasenaCancelacionPAX = txtPAXContrasenaCancelacion.Text
