@@ -536,7 +536,8 @@ Public Class cnfFrmAsistenteActualizacion
             Next
             Return False
         Catch ex As Exception
-            If ex.InnerException.GetType().Name = "Win32Exception" Then
+            'sin administrador de servicios (Mono fuera de Windows no lo implementa) el servicio no se controla desde aqui
+            If TypeOf ex Is NotImplementedException OrElse ex.InnerException.GetType().Name = "Win32Exception" Then
                 Return False
             End If
             Throw New Exception("Error al tratar de iniciar/detener un servicio de Windows", ex)
