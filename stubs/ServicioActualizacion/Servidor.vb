@@ -60,16 +60,19 @@ Public Class Servidor
     End Sub
 
     Public Sub Detener()
+        lActivo = False
         lEscucha.Close()
     End Sub
 
+    Private lActivo As Boolean = True
+
     Private Sub Escuchar()
-        While lEscucha.IsListening
+        While lActivo
             Try
                 Dim contexto As HttpListenerContext = lEscucha.GetContext()
                 ThreadPool.QueueUserWorkItem(Sub() Atender(contexto))
             Catch ex As Exception
-                If lEscucha.IsListening Then Console.WriteLine("error al recibir: {0}", ex.Message)
+                If lActivo Then Console.WriteLine("error al recibir: {0}", ex.Message)
             End Try
         End While
     End Sub
