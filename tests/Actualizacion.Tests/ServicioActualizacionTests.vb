@@ -112,4 +112,45 @@ Public Class ServicioActualizacionTests
             End If
         End Try
     End Sub
+
+    <Fact>
+    Public Sub LoPendienteDeEnviarEsLoDesdeElUltimoEnvioYCadaLoteDeProductosSeMarcaEnviado()
+        Dim registro As DataTable = Consultar("SELECT numeroLicencia, actualizarDatosCliente, IDActualizacion FROM cnfRegistroProducto")
+        Try
+            cn.ExecScalar("DELETE FROM cnfRegistroProducto")
+            cn.ExecScalar("INSERT INTO cnfRegistroProducto (numeroLicencia) VALUES ('LIC-002')")
+            cn.ExecScalar("INSERT INTO conResumenDiarioMovimientos (fecha, codigoRelacionado, cantidadVendida) VALUES ('2031-05-10', '7509502000011', 3), ('2031-05-08', '7509502000011', 7)")
+            cn.ExecScalar("INSERT INTO catProductosCat (codigoProducto, descripcionProducto) VALUES (9502001, 'Producto de prueba 002')")
+            Assert.True(servicio.EstablecerConexionBD())
+
+            ' El día del último envío se vuelve a mandar (con lo que sumó después); los anteriores no
+            Dim resumen As New DataTable
+            servicio.LlenaInformacion(#5/10/2031 6:00:00 PM#, resumen, 1)
+            Dim dia As DataRow = resumen.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("codigoRelacionado")) = "7509502000011")
+            Assert.Equal(#5/10/2031#, CDate(dia("fecha")))
+            Assert.Equal("LIC-002", CStr(dia("numeroLicencia")))
+
+            ' El ciclo del catálogo termina: el lote enviado ya no vuelve
+            Dim productos As New DataTable
+            Do
+                productos = New DataTable
+                servicio.LlenaInformacion(Now, productos, 2)
+                If productos.Rows.Cast(Of DataRow)().Any(Function(r) CInt(r("codigoProducto")) = 9502001) Then Exit Do
+                Assert.NotEqual(0, productos.Rows.Count)
+                servicio.ActualizarProductos(1)
+            Loop
+            servicio.ActualizarProductos(1)
+            productos = New DataTable
+            servicio.LlenaInformacion(Now, productos, 2)
+            Assert.DoesNotContain(productos.Rows.Cast(Of DataRow)(), Function(r) CInt(r("codigoProducto")) = 9502001)
+        Finally
+            cn.ExecScalar("DELETE FROM conProductosEnviados WHERE codigoProducto = 9502001")
+            cn.ExecScalar("DELETE FROM catProductosCat WHERE codigoProducto = 9502001")
+            cn.ExecScalar("DELETE FROM conResumenDiarioMovimientos WHERE codigoRelacionado = '7509502000011'")
+            cn.ExecScalar("DELETE FROM cnfRegistroProducto")
+            For Each renglon As DataRow In registro.Rows
+                cn.ExecScalar(String.Format("INSERT INTO cnfRegistroProducto (numeroLicencia, actualizarDatosCliente, IDActualizacion) VALUES ('{0}', {1}, {2})", renglon(0), CInt(renglon(1)), renglon(2)))
+            Next
+        End Try
+    End Sub
 End Class
