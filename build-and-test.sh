@@ -14,7 +14,7 @@ dotnet build BelvoVio.sln -c Release -nologo -v q -clp:ErrorsOnly || { echo "la 
 dir_bd=$(mktemp -d /tmp/belvovio-bd.XXXXXX)
 mariadb-install-db --no-defaults --user=root --datadir="$dir_bd/datos" --auth-root-authentication-method=socket >"$dir_bd/instalacion.log" 2>&1
 mariadbd --no-defaults --user=root --datadir="$dir_bd/datos" --socket="$dir_bd/mysqld.sock" --port=3307 \
-  --bind-address=127.0.0.1 --pid-file="$dir_bd/mysqld.pid" --character-set-server=utf8mb4 \
+  --bind-address=127.0.0.1 --pid-file="$dir_bd/mysqld.pid" --tmpdir="$dir_bd" --character-set-server=utf8mb4 \
   --collation-server=utf8mb4_general_ci --lower-case-table-names=1 >"$dir_bd/mysqld.log" 2>&1 &
 pid_mariadb=$!
 for _ in $(seq 120); do mariadb-admin --socket="$dir_bd/mysqld.sock" -uroot ping >/dev/null 2>&1 && break; sleep 0.5; done

@@ -218,3 +218,12 @@ INSERT IGNORE INTO catClientesCat (codigoCliente, nombreCliente, aliasCliente, R
 VALUES (0, 'Público en general', 'Público en general', 'XAXX010101000', NOW(), 'A', 'C', '', '', '', '', '', '', '', '',
         '', 0, '', 0);
 SET SESSION sql_mode = @semillaModo;
+
+-- -------------------------------------------------------------------------------------------
+-- Envíos del servicio de actualizaciones (002, ejecutaTodo): cada tipo con su último envío y su
+-- intervalo en horas; sin estos renglones el servicio no tiene qué revisar. El primer envío sale
+-- en la primera vuelta del servicio.
+-- -------------------------------------------------------------------------------------------
+INSERT IGNORE INTO conConfiguracionEnviosCnf (tipoMovimiento, fechaUltimoEnvio, intervaloHoras) VALUES
+    ('resumenMovimientos', '2000-01-01', 24), ('resumenServiciosElec', '2000-01-01', 24),
+    ('imagenesPublicidad', '2000-01-01', 24), ('mensajesBanner', '2000-01-01', 24);

@@ -320,8 +320,9 @@ Partial Public Class mdiFrmMenu
             Return False
         Catch ex As Exception
             ' A Win32Exception inside, such as access denied, is swallowed, and the function
-            ' returns its default False. Any other error is rethrown wrapped.
-            If ex.InnerException.GetType.Name = "Win32Exception" Then
+            ' returns its default False, as without a service manager (Mono outside Windows does not
+            ' implement it). Any other error is rethrown wrapped.
+            If TypeOf ex Is NotImplementedException OrElse ex.InnerException.GetType.Name = "Win32Exception" Then
                 'le devolvemos false para evitarnos el error, el accesso denegado
             Else
                 Throw New Exception("Error al tratar de iniciar/detener un servicio de Windows", ex)
