@@ -227,7 +227,7 @@ Namespace C1.Win.C1TrueDBGrid
             mRuta = Nothing
             ' Un miembro con el nombre de la tabla enlazada es la tabla misma
             Dim tabla As DataTable = If(TryCast(fuente, DataTable), If(TryCast(fuente, DataView) IsNot Nothing, CType(fuente, DataView).Table, Nothing))
-            If tabla IsNot Nothing AndAlso String.Equals(miembro, tabla.TableName, StringComparison.OrdinalIgnoreCase) Then miembro = ""
+            If tabla IsNot Nothing AndAlso Not tabla.ChildRelations.Contains(miembro) Then miembro = ""
             GenerarColumnas(fuente, miembro)
             Dim ds As DataSet = TryCast(fuente, DataSet)
             If ds IsNot Nothing AndAlso miembro.Contains(".") Then
