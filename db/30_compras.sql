@@ -484,6 +484,8 @@ BEGIN
 END //
 
 -- Reporte de compras por renglon, con filtros (0, 2 o 'T' = todos) y hasta tres agrupadores
+-- (sale de una tabla temporal: la pantalla escribe en sus renglones el nombre del usuario, de hasta 100
+-- caracteres, y los agrupadores; las columnas de una expresion llegan de solo lectura)
 CREATE OR REPLACE PROCEDURE upCComprasReporte(IN `@codigoSucursal` INT, IN `@codigoProveedor` INT, IN `@fechaInicio` DATETIME,
                                               IN `@fechaFinal` DATETIME, IN `@folioCompra` VARCHAR(10), IN `@agrupador1` SMALLINT,
                                               IN `@agrupador2` SMALLINT, IN `@agrupador3` SMALLINT, IN `@codigoDepartamento` SMALLINT,
@@ -491,6 +493,8 @@ CREATE OR REPLACE PROCEDURE upCComprasReporte(IN `@codigoSucursal` INT, IN `@cod
                                               IN `@tipoProducto` VARCHAR(3), IN `@codigoUsuario` VARCHAR(5), IN `@caducidad` SMALLINT,
                                               IN `@opcion` INT)
 BEGIN
+    DROP TEMPORARY TABLE IF EXISTS tmpReporteComprasVista;
+    CREATE TEMPORARY TABLE tmpReporteComprasVista AS
     SELECT folioCompra, documento, codigoEAN, fechaFactura, nombreProveedor, codigoUsuarioCajero, descripcionProducto, cantidad,
            precioUnitario, importeOferta, importeFinanciero, importeTasaIVA, subTotal, total, devoluciones, seguimiento,
            tipoProducto, gravaIVA, departamento, caducable,
@@ -499,9 +503,9 @@ BEGIN
            fnAgrupadorCompras(`@agrupador3`, nombreProveedor, departamento, gravaIVA, descripcionProducto, seguimiento, tipoProducto, codigoUsuarioCajero, caducable) AS agrupador3
       FROM (SELECT C.folioCompra, C.documento, D.codigoRelacionado AS codigoEAN, C.fechaCompra AS fechaFactura,
                    IFNULL(P.nombreProveedor, '') AS nombreProveedor,
-                   IFNULL((SELECT M.codigoUsuario FROM invMovimientosInventarioGeneral M
-                            WHERE M.referencia = C.folioCompra AND M.codigoSucursal = C.codigoSucursal AND M.codigoTipoMovimiento = 16
-                            LIMIT 1), '') AS codigoUsuarioCajero,
+                   CAST(IFNULL((SELECT M.codigoUsuario FROM invMovimientosInventarioGeneral M
+                                 WHERE M.referencia = C.folioCompra AND M.codigoSucursal = C.codigoSucursal AND M.codigoTipoMovimiento = 16
+                                 LIMIT 1), '') AS VARCHAR(100)) AS codigoUsuarioCajero,
                    IFNULL(MAX(PR.descripcionProducto), '') AS descripcionProducto, SUM(D.cantidadCompra) AS cantidad,
                    MAX(D.precioUnitario) AS precioUnitario, SUM(D.cantidadCompra * D.importeOferta) AS importeOferta,
                    SUM(D.cantidadCompra * D.importeFinanciero) AS importeFinanciero, SUM(D.cantidadCompra * D.importeTasaIVA) AS importeTasaIVA,
@@ -531,8 +535,9 @@ BEGIN
        AND (IFNULL(`@seguimiento`, 2) = 2 OR (IFNULL(valorSeguimiento, 0) <> 0) = (`@seguimiento` <> 0))
        AND (IFNULL(`@tipoProducto`, 'T') IN ('T', '') OR tipoProducto = `@tipoProducto`)
        AND (IFNULL(`@codigoUsuario`, 'T') IN ('T', '') OR codigoUsuarioCajero = `@codigoUsuario`)
-       AND (IFNULL(`@caducidad`, 2) = 2 OR IFNULL(valorCaducidad, 0) = `@caducidad`)
-     ORDER BY folioCompra, codigoEAN;
+       AND (IFNULL(`@caducidad`, 2) = 2 OR IFNULL(valorCaducidad, 0) = `@caducidad`);
+    SELECT * FROM tmpReporteComprasVista ORDER BY folioCompra, codigoEAN;
+    DROP TEMPORARY TABLE tmpReporteComprasVista;
 END //
 
 -- Facturas del proveedor para capturar la compra: 1 por documento (folio de factura)
@@ -668,6 +673,8 @@ BEGIN
 END //
 
 -- Reporte de devoluciones de compra por renglon, con los filtros y agrupadores del de compras
+-- (sale de una tabla temporal: la pantalla escribe en sus renglones el nombre del usuario, de hasta 100
+-- caracteres, y los agrupadores; las columnas de una expresion llegan de solo lectura)
 CREATE OR REPLACE PROCEDURE upCDevolucionesCompraReporte(IN `@codigoSucursal` INT, IN `@codigoProveedor` INT, IN `@fechaInicio` DATETIME,
                                                          IN `@fechaFinal` DATETIME, IN `@folioDevolucion` VARCHAR(10),
                                                          IN `@agrupador1` SMALLINT, IN `@agrupador2` SMALLINT, IN `@agrupador3` SMALLINT,
@@ -675,6 +682,8 @@ CREATE OR REPLACE PROCEDURE upCDevolucionesCompraReporte(IN `@codigoSucursal` IN
                                                          IN `@seguimiento` SMALLINT, IN `@tipoProducto` VARCHAR(3),
                                                          IN `@codigoUsuario` VARCHAR(5), IN `@caducidad` SMALLINT, IN `@opcion` INT)
 BEGIN
+    DROP TEMPORARY TABLE IF EXISTS tmpDevolucionesCompraReporte;
+    CREATE TEMPORARY TABLE tmpDevolucionesCompraReporte AS
     SELECT folioDevolucion, documento, codigoRelacionado, fechaDevolucion, nombreProveedor, codigoUsuarioCajero, descripcionProducto,
            cantidad, precioUnitario, importeOferta, importeFinanciero, importeBonificacion, importeTasaIVA, total, seguimiento,
            tipoProducto, gravaIVA, departamento, caducable,
@@ -682,9 +691,9 @@ BEGIN
            fnAgrupadorCompras(`@agrupador2`, nombreProveedor, departamento, gravaIVA, descripcionProducto, seguimiento, tipoProducto, codigoUsuarioCajero, caducable) AS agrupador2,
            fnAgrupadorCompras(`@agrupador3`, nombreProveedor, departamento, gravaIVA, descripcionProducto, seguimiento, tipoProducto, codigoUsuarioCajero, caducable) AS agrupador3
       FROM (SELECT C.folioDevolucion, C.documento, D.codigoRelacionado, C.fechaDevolucion, IFNULL(P.nombreProveedor, '') AS nombreProveedor,
-                   IFNULL((SELECT M.codigoUsuario FROM invMovimientosInventarioGeneral M
-                            WHERE M.referencia = C.folioDevolucion AND M.codigoSucursal = C.codigoSucursal AND M.codigoTipoMovimiento = 18
-                            LIMIT 1), '') AS codigoUsuarioCajero,
+                   CAST(IFNULL((SELECT M.codigoUsuario FROM invMovimientosInventarioGeneral M
+                                 WHERE M.referencia = C.folioDevolucion AND M.codigoSucursal = C.codigoSucursal AND M.codigoTipoMovimiento = 18
+                                 LIMIT 1), '') AS VARCHAR(100)) AS codigoUsuarioCajero,
                    IFNULL(MAX(PR.descripcionProducto), '') AS descripcionProducto, SUM(D.cantidad) AS cantidad,
                    MAX(D.precioUnitario) AS precioUnitario, SUM(D.cantidad * D.importeOferta) AS importeOferta,
                    SUM(D.cantidad * D.importeFinanciero) AS importeFinanciero, SUM(D.cantidad * D.importeBonificacion) AS importeBonificacion,
@@ -713,8 +722,9 @@ BEGIN
        AND (IFNULL(`@seguimiento`, 2) = 2 OR (IFNULL(valorSeguimiento, 0) <> 0) = (`@seguimiento` <> 0))
        AND (IFNULL(`@tipoProducto`, 'T') IN ('T', '') OR tipoProducto = `@tipoProducto`)
        AND (IFNULL(`@codigoUsuario`, 'T') IN ('T', '') OR codigoUsuarioCajero = `@codigoUsuario`)
-       AND (IFNULL(`@caducidad`, 2) = 2 OR IFNULL(valorCaducidad, 0) = `@caducidad`)
-     ORDER BY folioDevolucion, codigoRelacionado;
+       AND (IFNULL(`@caducidad`, 2) = 2 OR IFNULL(valorCaducidad, 0) = `@caducidad`);
+    SELECT * FROM tmpDevolucionesCompraReporte ORDER BY folioDevolucion, codigoRelacionado;
+    DROP TEMPORARY TABLE tmpDevolucionesCompraReporte;
 END //
 
 -- ----------------------------------------------------------------------------------------------
