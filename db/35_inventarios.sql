@@ -575,8 +575,9 @@ BEGIN
          WHERE D.folioListado = TRIM(`@folioListado`)
          ORDER BY D.renglon;
     ELSE
-        SELECT folioListado, codigoSucursal, descripcionListado, fecha, tipoListado, precioInicial, precioFinal, codigoDepartamento, fechaInicial,
-               fechaFinal, cantidadArticulosMostrar, estatus
+        SELECT folioListado, codigoSucursal, descripcionListado, fecha, tipoListado, IFNULL(precioInicial, 0) AS precioInicial,
+               IFNULL(precioFinal, 0) AS precioFinal, IFNULL(codigoDepartamento, 0) AS codigoDepartamento,
+               IFNULL(fechaInicial, fecha) AS fechaInicial, IFNULL(fechaFinal, fecha) AS fechaFinal, cantidadArticulosMostrar, estatus
           FROM invListadoTomaInventarioCab
          WHERE folioListado = TRIM(`@folioListado`);
     END IF;
@@ -668,15 +669,17 @@ END //
 
 -- Listados de toma de inventario de la sucursal: 1 los vigentes (encabezados, renglones y los
 -- productos con sus codigos y lotes, para integrar el conteo); 2 los vigentes de inventario total;
--- 3 los vigentes; 4 los renglones de un listado con su costo, unidad y caducidad
+-- 3 los vigentes; 4 los renglones de un listado con su costo, unidad y caducidad. Los encabezados
+-- dan 0 y la fecha del listado donde su tipo no guarda precios, departamento o periodo: la pantalla
+-- los lee todos; el renglon sin lote ni caducidad los da en '' (la pantalla los compara con '')
 CREATE OR REPLACE PROCEDURE upCTomaInventario(IN `@folioListado` VARCHAR(10), IN `@codigoSucursal` INT, IN `@codigoDepartamento` INT,
                                               IN `@fechaInicial` DATETIME, IN `@fechaFinal` DATETIME, IN `@periodo` VARCHAR(4),
                                               IN `@opcion` INT)
 BEGIN
     IF `@opcion` IN (1, 2, 3) THEN
         SELECT folioListado, codigoSucursal, descripcionListado, fecha, tipoListado, IFNULL(precioInicial, 0) AS precioInicial,
-               IFNULL(precioFinal, 0) AS precioFinal, IFNULL(codigoDepartamento, 0) AS codigoDepartamento, fechaInicial, fechaFinal,
-               cantidadArticulosMostrar, estatus
+               IFNULL(precioFinal, 0) AS precioFinal, IFNULL(codigoDepartamento, 0) AS codigoDepartamento,
+               IFNULL(fechaInicial, fecha) AS fechaInicial, IFNULL(fechaFinal, fecha) AS fechaFinal, cantidadArticulosMostrar, estatus
           FROM invListadoTomaInventarioCab
          WHERE codigoSucursal = `@codigoSucursal` AND estatus = 'V' AND (`@opcion` <> 2 OR tipoListado = 'T')
          ORDER BY fecha, folioListado;
@@ -690,8 +693,8 @@ BEGIN
                         AND PC.codigoRelacionado = D.codigoRelacionado LIMIT 1), 1) AS unidad,
                IFNULL(D.Ajuste, 0) AS Ajuste, IFNULL(D.tipoAjuste, '') AS tipoAjuste, IFNULL(D.noLeido, 0) AS NoLeido,
                D.capturaAbortada, IFNULL(D.codigoRelacionadoAnterior, '') AS codigoRelacionadoAnterior,
-               IFNULL(D.codigoRelacionadoSiguiente, '') AS codigoRelacionadoSiguiente, D.costoArchivo, D.numeroLote,
-               CASE WHEN D.fechaCaducidad IS NULL OR YEAR(D.fechaCaducidad) <= 1900 THEN NULL
+               IFNULL(D.codigoRelacionadoSiguiente, '') AS codigoRelacionadoSiguiente, D.costoArchivo, IFNULL(D.numeroLote, '') AS numeroLote,
+               CASE WHEN D.fechaCaducidad IS NULL OR YEAR(D.fechaCaducidad) <= 1900 THEN ''
                     ELSE DATE_FORMAT(D.fechaCaducidad, '%Y-%m-%d') END AS fechaCaducidad,
                IFNULL(P.caducidad, 0) AS caducidad, 0 AS agregado
           FROM invListadoTomaInventarioDet D
