@@ -76,6 +76,11 @@ Public Class ComprasBDTest
             Assert.True(encontrada.FillData("DOC" & datos.Producto, DatosPrueba.Sucursal, datos.Proveedor))
             Assert.Equal(compra(Compras.campo.folioCompra), encontrada(Compras.campo.folioCompra))
             Assert.Equal(10D, encontrada.prCOmprasDetDT(0).cantidadCompra)
+            ' y sale en su reporte, donde comFrmRptCompras escribe el nombre del usuario en lugar de su código
+            Dim reporte As New ComprasDS.ReporteComprasVistaDTDataTable
+            encontrada.traeDatosReporteComprasVista(DatosPrueba.Sucursal, datos.Proveedor, Today, Today, "", 0, 0, 0, 0, 2, 0, 2, "T", "T", 2, 1, reporte)
+            Assert.Equal(1, reporte.Rows.Count)
+            reporte(0).codigoUsuarioCajero = "Administrador de la farmacia"
         End Using
     End Sub
 
@@ -126,6 +131,7 @@ Public Class ComprasBDTest
             Dim reporte As New DevolucionesDS.ReporteDevolucionesVistaDTDataTable
             devoluciones.traeDatosReporteDevolucionesVista(DatosPrueba.Sucursal, datos.Proveedor, Today, Today, "", 0, 0, 0, 0, 2, 0, 2, "T", "T", 2, 2, reporte)
             Assert.Equal(10.0, reporte.Compute("SUM(cantidad)", ""))
+            reporte.Rows(0).Item(5) = "Administrador de la farmacia"
         End Using
     End Sub
 

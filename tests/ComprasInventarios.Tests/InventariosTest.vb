@@ -143,6 +143,14 @@ Public Class InventariosBDTest
             Assert.Equal(1, ds.invListadosInventarioDetDT.Rows.Count)
             Dim renglon As InventarioSelectivoDS.invListadosInventarioDetDTRow = ds.invListadosInventarioDetDT(0)
             Assert.Equal(10D, renglon.existenciaTeorica)
+            ' invFrmTomaInventario lee encabezado y renglón con sus accesores: el listado por departamento no
+            ' guarda precios ni periodo, y el renglón sin lote compara su caducidad con ""
+            Assert.Equal("", renglon.fechaCaducidad)
+            Dim encabezados As New InventarioSelectivoDS
+            selectivo.fnFillDataListados("", DatosPrueba.Sucursal, 0, Now, Now, Today.Year.ToString, 1, encabezados)
+            Dim encabezado As InventarioSelectivoDS.invListadosInventarioCabDTRow = CType(encabezados.invListadosInventarioCabDT.Select("folioListado = '" & folio & "'")(0), InventarioSelectivoDS.invListadosInventarioCabDTRow)
+            Assert.Equal(0.0, CDbl(encabezado.precioInicial))
+            Assert.Equal(encabezado.fecha, encabezado.fechaInicial)
             renglon.existenciaFisica = 7
             Dim inv As New Inventarios(cn)
             cn.BeginTran()
