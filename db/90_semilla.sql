@@ -177,14 +177,15 @@ SELECT 'N' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM cnfConfiguracionFacturaElec
 -- Foliadores (ConfiguracionesEspeciales.Foliadores; 21 las compras y 29 el pago electrónico de
 -- servicios, como los piden Compras y cajFrmPagoServicios). El prefijo es la letra con que
 -- mdiFrmMenu.BuscaTicket reconoce el documento: V venta, S servicio electrónico, P pedido,
--- D devolución, L listado de inventario, C ingreso o retiro de caja, A abono de cliente, Z cotización.
+-- D devolución, L listado de inventario, C ingreso o retiro de caja, A abono de cliente, Z cotización;
+-- Proveedores reconoce por su letra la bonificación (B) y la devolución de compra (D) que liga a una nota.
 -- -------------------------------------------------------------------------------------------
 INSERT IGNORE INTO cnfFoliosCnf (codigoFolio, descripcionFolio, prefijoFolio, consecutivo) VALUES
     (1, 'Inventarios', 'I', 0), (2, 'Ventas', 'V', 0), (3, 'Inventario', 'I', 0), (4, 'Toma de inventario', 'L', 0),
     (5, 'Devoluciones', 'D', 0), (6, 'Cotizaciones', 'Z', 0), (7, 'Pagos de clientes', 'A', 0),
     (8, 'Pagos a proveedores', 'G', 0), (9, 'Pago de servicios', 'S', 0), (10, 'Movimientos de lote', 'T', 0),
-    (11, 'Movimientos', 'M', 0), (12, 'Inventario individual', 'M', 0), (13, 'Devoluciones compra', 'E', 0),
-    (14, 'Bonificaciones y NC', 'N', 0), (15, 'Ajustes', 'J', 0), (16, 'Movimientos de caja', 'C', 0),
+    (11, 'Movimientos', 'M', 0), (12, 'Inventario individual', 'M', 0), (13, 'Devoluciones compra', 'D', 0),
+    (14, 'Bonificaciones y NC', 'B', 0), (15, 'Ajustes', 'J', 0), (16, 'Movimientos de caja', 'C', 0),
     (17, 'Recargas', 'S', 0), (18, 'Teléfono a facturar', 'F', 0), (19, 'Pedidos', 'P', 0), (21, 'Compras', 'K', 0),
     (29, 'Pago electrónico', 'S', 0);
 
