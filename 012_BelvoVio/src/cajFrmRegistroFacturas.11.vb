@@ -324,7 +324,7 @@ Partial Public Class cajFrmRegistroFacturas
                             If lclsFacturasElectronicas.fillDataElectronica(.Item(.Row, 0).ToString, lClsConfiguracionGeneral.prCodigoSucursal) Then
                                 xDoc.LoadXml(lclsFacturasElectronicas.prFacturasElectronicas(ModuloVentas.Facturas.facturasEletronicas.prcComprobante))
                                 xNodo = xDoc.DocumentElement
-                                xVersionNodo = xNodo.Attributes.Item("version").Value
+                                xVersionNodo = xNodo.Attributes("version").Value
 
                                 ' The version attribute of the root picks the parser. Any version
                                 ' not listed here, including an unexpected one, goes to
@@ -468,7 +468,7 @@ Partial Public Class cajFrmRegistroFacturas
             If lclsFacturacion.fillDataElectronica(lblFolioFactura.Text, lClsConfiguracionGeneral.prCodigoSucursal) Then
                 xDoc.LoadXml(lclsFacturacion.prFacturasElectronicas(ModuloVentas.Facturas.facturasEletronicas.prcComprobante))
                 Dim xNodo As XmlNode = xDoc.DocumentElement
-                Dim version As String = xNodo.Attributes.Item("version").Value
+                Dim version As String = xNodo.Attributes("version").Value
                 ' Only 3.0 and 3.2 comprobantes go through the stamping provider. Both are parsed
                 ' with the 2012 class below. Any other version is cancelled in the local records
                 ' only.
