@@ -1714,11 +1714,14 @@ END //
 
 -- ============================== Reportes de ventas ==============================
 -- Renglones vendidos entre las fechas con los datos por los que se agrupan y filtran los reportes
--- (tmpLineasVentas); con @ventasNetas 1 la cantidad ya trae restado lo devuelto
+-- (tmpLineasVentas); con @ventasNetas 1 la cantidad ya trae restado lo devuelto.
+-- Las columnas que la pantalla de reportes reescribe (el cajero cifrado por su nombre) salen de una
+-- tabla con lugar para el nombre: una columna calculada llega de solo lectura a la DataTable que
+-- se llena con su esquema, y una de la tabla de ventas con el largo del codigo (5).
 CREATE OR REPLACE PROCEDURE apoyoLineasVentas(IN vSucursal INT, IN vDel DATETIME, IN vAl DATETIME, IN vNetas TINYINT)
 BEGIN
     DROP TEMPORARY TABLE IF EXISTS tmpLineasVentas;
-    CREATE TEMPORARY TABLE tmpLineasVentas AS
+    CREATE TEMPORARY TABLE tmpLineasVentas (codigoUsuarioCajero VARCHAR(100)) AS
     SELECT c.folioVenta, c.fechaVenta, c.tipoVenta, c.codigoCliente, IFNULL(cl.nombreCliente, '') AS nombreCliente,
            c.codigoUsuarioCajero, d.codigoProducto, d.codigoRelacionado, IFNULL(p.descripcionProducto, '') AS descripcionProducto,
            d.cantidad - IF(vNetas = 1, IFNULL((SELECT SUM(dd.cantidad) FROM venDevolucionesDet dd
@@ -1763,13 +1766,17 @@ BEGIN
          WHERE l.cantidad > 0
          ORDER BY l.fechaVenta, l.folioVenta;
     ELSE
+        DROP TEMPORARY TABLE IF EXISTS tmpReporteVentas;
+        CREATE TEMPORARY TABLE tmpReporteVentas (codigoUsuarioCajero VARCHAR(100)) AS
         SELECT l.folioVenta, MIN(l.fechaVenta) AS fechaVenta, IF(MIN(l.tipoVenta) = 'R', 'CREDITO', 'CONTADO') AS tipoVenta,
                MIN(l.nombreCliente) AS nombreCliente, MIN(l.codigoUsuarioCajero) AS codigoUsuarioCajero,
                SUM(l.cantidad * (l.precioUnitario - l.importeTasaIVA)) AS SubTotal, SUM(l.cantidad * l.importeTasaIVA) AS IVA,
                SUM(l.cantidad * (l.precioUnitario - l.importeDescuento)) AS Total, SUM(l.cantidad * l.importeDescuento) AS importeDescuento
           FROM tmpLineasVentas l
-         GROUP BY l.folioVenta HAVING SUM(l.cantidad) > 0
-         ORDER BY MIN(l.fechaVenta);
+         GROUP BY l.folioVenta HAVING SUM(l.cantidad) > 0;
+        SELECT folioVenta, fechaVenta, tipoVenta, nombreCliente, codigoUsuarioCajero, SubTotal, IVA, Total, importeDescuento
+          FROM tmpReporteVentas ORDER BY fechaVenta;
+        DROP TEMPORARY TABLE tmpReporteVentas;
     END IF;
     DROP TEMPORARY TABLE tmpLineasVentas;
 END //
@@ -1781,6 +1788,9 @@ CREATE OR REPLACE PROCEDURE upCReporteVentasVista(IN `@codigoSucursal` INT, IN `
     IN `@tipoVenta` VARCHAR(1), IN `@codigoUsuario` VARCHAR(5), IN `@caducidad` INT, IN `@ventasNetas` TINYINT, IN `@opcion` INT)
 BEGIN
     CALL apoyoLineasVentas(`@codigoSucursal`, `@fechaInicial`, `@fechaFinal`, `@ventasNetas`);
+    -- los agrupadores por usuario tambien los reescribe la pantalla
+    DROP TEMPORARY TABLE IF EXISTS tmpReporteVentasVista;
+    CREATE TEMPORARY TABLE tmpReporteVentasVista (agrupador1 VARCHAR(100), agrupador2 VARCHAR(100), agrupador3 VARCHAR(100)) AS
     SELECT folioVenta, codigoRelacionado AS codigoEAN, fechaVenta, IF(tipoVenta = 'R', 'CREDITO', 'CONTADO') AS tipoVenta, nombreCliente,
            codigoUsuarioCajero, descripcionProducto, cantidad, precioUnitario, importeDescuento AS importeDescuentoUnitario,
            importeTasaIVA AS importeIVAUnitario, precioUnitario - importeDescuento AS importeUnitario, seguimiento, tipoProducto,
@@ -1798,8 +1808,12 @@ BEGIN
        AND (IFNULL(`@tipoProducto`, 'T') = 'T' OR tipoProducto = `@tipoProducto`)
        AND (IFNULL(`@tipoVenta`, 'T') = 'T' OR tipoVenta = `@tipoVenta`)
        AND (IFNULL(`@codigoUsuario`, 'T') = 'T' OR codigoUsuarioCajero = `@codigoUsuario`)
-       AND (IFNULL(`@caducidad`, 2) = 2 OR caducidad = IF(`@caducidad` = 1, 'SI', 'NO'))
-     ORDER BY agrupador1, agrupador2, agrupador3, fechaVenta;
+       AND (IFNULL(`@caducidad`, 2) = 2 OR caducidad = IF(`@caducidad` = 1, 'SI', 'NO'));
+    SELECT folioVenta, codigoEAN, fechaVenta, tipoVenta, nombreCliente, codigoUsuarioCajero, descripcionProducto, cantidad, precioUnitario,
+           importeDescuentoUnitario, importeIVAUnitario, importeUnitario, seguimiento, tipoProducto, gravaIVA, departamento,
+           agrupador1, agrupador2, agrupador3
+      FROM tmpReporteVentasVista ORDER BY agrupador1, agrupador2, agrupador3, fechaVenta;
+    DROP TEMPORARY TABLE tmpReporteVentasVista;
     DROP TEMPORARY TABLE tmpLineasVentas;
 END //
 
@@ -1809,6 +1823,10 @@ CREATE OR REPLACE PROCEDURE upCReporteDevolucionesVista(IN `@codigoSucursal` INT
     IN `@codigoDepartamento` INT, IN `@gravaIVA` INT, IN `@codigoProducto` INT, IN `@seguimiento` INT, IN `@tipoProducto` VARCHAR(1),
     IN `@tipoDevolucion` VARCHAR(1), IN `@codigoUsuario` VARCHAR(5), IN `@caducidad` INT)
 BEGIN
+    -- el cajero y los agrupadores por usuario los reescribe la pantalla con el nombre (ver apoyoLineasVentas)
+    DROP TEMPORARY TABLE IF EXISTS tmpReporteDevolucionesVista;
+    CREATE TEMPORARY TABLE tmpReporteDevolucionesVista (codigoUsuarioCajero VARCHAR(100), agrupador1 VARCHAR(100),
+        agrupador2 VARCHAR(100), agrupador3 VARCHAR(100)) AS
     SELECT t.*,
            apoyoAgrupador(`@agrupador1`, t.nombreCliente, t.departamento, t.gravaIVA, t.descripcionProducto, t.seguimiento, t.tipoProducto, t.tipo, t.codigoUsuarioCajero, t.caducable) AS agrupador1,
            apoyoAgrupador(`@agrupador2`, t.nombreCliente, t.departamento, t.gravaIVA, t.descripcionProducto, t.seguimiento, t.tipoProducto, t.tipo, t.codigoUsuarioCajero, t.caducable) AS agrupador2,
@@ -1839,8 +1857,12 @@ BEGIN
        AND (IFNULL(`@tipoProducto`, 'T') = 'T' OR t.tipoProducto = `@tipoProducto`)
        AND (IFNULL(`@tipoDevolucion`, 'T') = 'T' OR t.tipo = `@tipoDevolucion`)
        AND (IFNULL(`@codigoUsuario`, 'T') = 'T' OR t.codigoUsuarioCajero = `@codigoUsuario`)
-       AND (IFNULL(`@caducidad`, 2) = 2 OR t.caducable = IF(`@caducidad` = 1, 'SI', 'NO'))
-     ORDER BY agrupador1, agrupador2, agrupador3, t.fechaDevolucion;
+       AND (IFNULL(`@caducidad`, 2) = 2 OR t.caducable = IF(`@caducidad` = 1, 'SI', 'NO'));
+    SELECT folioDevolucion, folioVenta, codigoRelacionado, fechaDevolucion, nombreCliente, codigoUsuarioCajero, descripcionProducto,
+           cantidad, precioUnitario, importeDescuento, importeTasaIVA, total, seguimiento, tipoProducto, gravaIVA, departamento,
+           caducable, agrupador1, agrupador2, agrupador3, tipo, codigoCliente, codigoDepartamento, codigoProducto
+      FROM tmpReporteDevolucionesVista ORDER BY agrupador1, agrupador2, agrupador3, fechaDevolucion;
+    DROP TEMPORARY TABLE tmpReporteDevolucionesVista;
 END //
 
 -- Venta neta (sin IVA), costo y utilidad por producto
@@ -1888,6 +1910,10 @@ END //
 CREATE OR REPLACE PROCEDURE upCReporteSeguimientoCofepris(IN `@codigoSucursal` INT, IN `@fechaInicial` DATETIME,
     IN `@fechaFinal` DATETIME, IN `@opcion` INT)
 BEGIN
+    -- la existencia despues de cada salida la pone la pantalla con los movimientos del inventario: sale
+    -- de una tabla (una columna calculada llega de solo lectura, ver apoyoLineasVentas)
+    DROP TEMPORARY TABLE IF EXISTS tmpReporteCofepris;
+    CREATE TEMPORARY TABLE tmpReporteCofepris (existencia DOUBLE NOT NULL DEFAULT 0) AS
     SELECT s.folioVenta AS folioMovimiento, s.folioVenta AS referencia, CAST(NULL AS DATETIME) AS fechaEntrada, c.fechaVenta AS fechaSalida,
            s.codigoProducto, s.codigoRelacionado, IFNULL(p.descripcionProducto, '') AS descripcionProducto, d.cantidad,
            s.nombreMedico, s.cedula, s.domicilioDoctor AS domicilioMedico, s.receta, s.consecutivo, s.consecutivoReceta,
@@ -1897,12 +1923,15 @@ BEGIN
              GROUP BY folioVenta, codigoSucursal, codigoProducto) d
         ON d.folioVenta = s.folioVenta AND d.codigoSucursal = s.codigoSucursal AND d.codigoProducto = s.codigoProducto
       LEFT JOIN catProductosCat p ON p.codigoProducto = s.codigoProducto
-     WHERE s.codigoSucursal = `@codigoSucursal` AND c.fechaVentaSinHora BETWEEN DATE(`@fechaInicial`) AND DATE(`@fechaFinal`)
-     ORDER BY s.consecutivo, c.fechaVenta;
+     WHERE s.codigoSucursal = `@codigoSucursal` AND c.fechaVentaSinHora BETWEEN DATE(`@fechaInicial`) AND DATE(`@fechaFinal`);
+    SELECT folioMovimiento, referencia, fechaEntrada, fechaSalida, codigoProducto, codigoRelacionado, descripcionProducto, cantidad,
+           nombreMedico, cedula, domicilioMedico, receta, consecutivo, consecutivoReceta, existencia
+      FROM tmpReporteCofepris ORDER BY consecutivo, fechaSalida;
+    DROP TEMPORARY TABLE tmpReporteCofepris;
 END //
 
 -- Facturas de las fechas: opcion 1 todas, 2 vigentes, 3 canceladas; el metodo de pago son las formas
--- de pago de sus ventas
+-- de pago de sus ventas, por su nombre
 CREATE OR REPLACE PROCEDURE upCReporteListadoFacturas(IN `@codigoSucursal` INT, IN `@fechaInicial` DATETIME, IN `@fechaFinal` DATETIME,
     IN `@opcion` INT)
 BEGIN
@@ -1911,8 +1940,9 @@ BEGIN
                   IFNULL((SELECT k.nombreCliente FROM catClientesFacturasContado k WHERE k.RFC = f.RFC), '')) AS nombreCliente,
            f.RFC, f.subTotal, f.importeDescuento AS Descuento, f.importeIVA AS IVA,
            f.subTotal - f.importeDescuento + f.importeIVA + f.importeRedondeo AS total,
-           IFNULL((SELECT GROUP_CONCAT(DISTINCT i.codigoFormaPago ORDER BY i.codigoFormaPago)
+           IFNULL((SELECT GROUP_CONCAT(DISTINCT IFNULL(fp.descripcionFormaPago, i.codigoFormaPago) ORDER BY i.codigoFormaPago SEPARATOR ', ')
                      FROM venIngresosCaja i JOIN venVentasDet d ON d.folioVenta = i.folioVenta AND d.codigoSucursal = f.codigoSucursal
+                     LEFT JOIN catFormasPagoCat fp ON fp.codigoFormaPago = i.codigoFormaPago
                     WHERE d.folioFactura = f.folioFactura), '') AS metodoPago,
            IF(f.estatus = 'C', 'CANCELADA', 'VIGENTE') AS estatus
       FROM venFacturasCab f
