@@ -1952,7 +1952,8 @@ BEGIN
 END //
 
 -- Servicios electronicos vendidos: tiempo aire del proveedor @proveedorTAE y pagos de servicios del
--- proveedor @proveedorPS (0: de todos); sin los reversos
+-- proveedor @proveedorPS (0: de todos); sin los reversos. opcion 1: solo tiempo aire; 2: solo pagos de
+-- servicios (y remesas); 3: ambos
 CREATE OR REPLACE PROCEDURE upCReporteVentasServiciosElectronicos(IN `@codigoSucursal` INT, IN `@fechaInicial` DATETIME,
     IN `@fechaFinal` DATETIME, IN `@proveedorTAE` INT, IN `@proveedorPS` INT, IN `@opcion` INT)
 BEGIN
@@ -1960,8 +1961,8 @@ BEGIN
       FROM venPagosServiciosDet p LEFT JOIN catServiciosElectronicosCat s ON s.codigoServicioElectronico = p.codigoServicioElectronico
      WHERE p.codigoSucursal = `@codigoSucursal` AND p.esReversoDevol = 0
        AND DATE(p.fechaHoraTransaccion) BETWEEN DATE(`@fechaInicial`) AND DATE(`@fechaFinal`)
-       AND ((p.tipoServicio = 1 AND (IFNULL(`@proveedorTAE`, 0) = 0 OR s.proveedor = `@proveedorTAE`))
-         OR (p.tipoServicio <> 1 AND (IFNULL(`@proveedorPS`, 0) = 0 OR s.proveedor = `@proveedorPS`)))
+       AND ((p.tipoServicio = 1 AND IFNULL(`@opcion`, 3) <> 2 AND (IFNULL(`@proveedorTAE`, 0) = 0 OR s.proveedor = `@proveedorTAE`))
+         OR (p.tipoServicio <> 1 AND IFNULL(`@opcion`, 3) <> 1 AND (IFNULL(`@proveedorPS`, 0) = 0 OR s.proveedor = `@proveedorPS`)))
      ORDER BY p.fechaHoraTransaccion;
 END //
 
