@@ -1671,11 +1671,17 @@ BEGIN
     SELECT 5, 'E', 'DEVOLUCIONES', e.folioDevolucion, e.importePago * e.tipoCambio
       FROM venDevolucionesEgresos e JOIN tmpDevolucionesDia d ON d.folioDevolucion = e.folioDevolucion
      WHERE apoyoTipoFormaPago(e.codigoFormaPago) = 'E';
+    -- tiempo aire, pagos de servicios y remesas: se cobran en efectivo (importe y comision, ya sin el cambio)
+    INSERT INTO tmpCaja
+    SELECT 6, 'I', 'SERVICIOS ELECTRONICOS', p.folioPago, p.importe + p.cargoXServicio + p.IVACargoXServicio
+      FROM venPagosServiciosDet p
+     WHERE DATE(p.fechaHoraTransaccion) BETWEEN vDel AND vAl AND p.esReversoDevol = 0
+       AND (vUsuario = '' OR p.codigoUsuarioCajero = vUsuario);
 END //
 
 -- Lo del dia (y del cajero, si @codigoUsuario no esta en blanco). opcion 1: ventas de contado, a
 -- credito, devoluciones y total, sin IVA, con su costo y utilidad; 2: ingresos de efectivo (ventas, abonos de
--- clientes, ingresos a caja); 3: egresos de efectivo (cambio entregado, retiros, devoluciones);
+-- clientes, ingresos a caja, servicios electronicos); 3: egresos de efectivo (cambio entregado, retiros, devoluciones);
 -- 4: lo cobrado con tarjeta; 5 y 6: ingresos y egresos con su detalle (reporte); 7: lo cobrado con cheque.
 CREATE OR REPLACE PROCEDURE upCResumenDiario(IN `@fecha` DATETIME, IN `@codigoUsuario` VARCHAR(5), IN `@opcion` INT)
 BEGIN
