@@ -144,7 +144,11 @@ Public Class cajFrmPagoServicios
         PHEDatalogic.Log = "PHEDatalogic"
         ' With OverwriteAsNeeded, the oldest entries are dropped when the log is full. The
         ' retention-days argument only matters for OverwriteOlder.
-        PHEDatalogic.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+        ' Mono's event logs (files or none) have no overflow policy and refuse to change it.
+        Try
+            PHEDatalogic.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+        Catch ex As NotSupportedException
+        End Try
 
         ' Add any initialization after the InitializeComponent() call.
         lClsConfiguracionGeneral = CType(cnf, ConfiguracionGeneral)

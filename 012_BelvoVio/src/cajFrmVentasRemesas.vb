@@ -81,7 +81,11 @@ Public Class cajFrmVentasRemesas
         PHEPrepagoIntegral.Log = "PHEPrepagoIntegral"
         ' When the log is full, the oldest entries are overwritten, so a full log does not stop
         ' new entries.
-        PHEPrepagoIntegral.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+        ' Mono's event logs (files or none) have no overflow policy and refuse to change it.
+        Try
+            PHEPrepagoIntegral.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+        Catch ex As NotSupportedException
+        End Try
 
         lClsConfiguracionGeneral = cnf
 

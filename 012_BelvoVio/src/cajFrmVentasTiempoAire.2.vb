@@ -78,7 +78,11 @@ Partial Public Class cajFrmVentasTiempoAire : Inherits cnfFrmBase
         PHEDatalogic.Source = "PharmacySourceDatalogic"
         PHEDatalogic.Log = "PHEDatalogic"
         ' When the log is full, the oldest entries are overwritten instead of new writes failing.
-        PHEDatalogic.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+        ' Mono's event logs (files or none) have no overflow policy and refuse to change it.
+        Try
+            PHEDatalogic.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
+        Catch ex As NotSupportedException
+        End Try
 
         lClsConfiguracionGeneral = cnf
         lClsServiciosElectronicos = New ModuloVentas.ServiciosElectronicos(cn, cnf)
