@@ -31,7 +31,6 @@ Partial Public Class cajFrmVentasTiempoAire : Inherits cnfFrmBase
 
     Private WithEvents lControl As Control
     Private lUltimoControl As Control
-    Dim lcnConexion As Conexion
 
 
     Private lImpresora As String
