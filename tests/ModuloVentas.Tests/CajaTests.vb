@@ -16,6 +16,7 @@ Public Class CajaTests
     Private ReadOnly cliente As Integer = 9000000 + clave
     Private ReadOnly codigo As String = "75" & (9000000 + clave).ToString("00000000000")
     Private ReadOnly usuario As String = "P" & (clave Mod 10000).ToString("0000")
+    Private ReadOnly rfc As String = "PRU" & (clave Mod 10000000).ToString("0000000") & "AB1"
     Private ReadOnly folios As New List(Of String)
 
     Public Sub New()
@@ -36,6 +37,11 @@ Public Class CajaTests
         Ejecutar("DELETE FROM venDevolucionesCab WHERE folioDevolucion IN (" & lista & ")")
         Ejecutar("DELETE FROM venCotizacionesDet WHERE folioCotizacion IN (" & lista & ")")
         Ejecutar("DELETE FROM venCotizacionesCab WHERE folioCotizacion IN (" & lista & ")")
+        Ejecutar("DELETE FROM venPagosServiciosDet WHERE folioPago IN (" & lista & ")")
+        Ejecutar("DELETE FROM venFacturasDet WHERE folioFactura IN (" & lista & ")")
+        Ejecutar("DELETE FROM venFacturasElectronicas WHERE folioFactura IN (" & lista & ")")
+        Ejecutar("DELETE FROM venFacturasCab WHERE folioFactura IN (" & lista & ")")
+        Ejecutar("DELETE FROM catClientesFacturasContado WHERE RFC = '" & rfc & "'")
         Ejecutar("DELETE FROM venMovimientosCaja WHERE codigoUsuario = '" & usuario & "'")
         Ejecutar("DELETE FROM venPagos WHERE codigoCliente = " & cliente)
         Ejecutar("DELETE FROM invMovimientosInventarioGeneral WHERE codigoProducto = " & producto)
@@ -209,6 +215,110 @@ Public Class CajaTests
         cotizaciones.FillData(folioCotizacion, 1, False, cobrada)
         Assert.Equal(folioVenta, cobrada.venCotizaconesCab(0).folioVenta)
         Assert.Equal(8.0, Existencia())
+    End Sub
+
+    ''' <summary>
+    ''' Los reportes de ventas dejan a la pantalla poner el nombre del cajero (y del agrupador por
+    ''' usuario) en lugar de su código cifrado: esas columnas llegan escribibles y con lugar para el nombre.
+    ''' </summary>
+    <Fact>
+    Public Sub ReportesDeVentasDejanPonerElNombreDelCajero()
+        Dim folioVenta As String = Vender("C", 1, {58})
+        Dim ventas As New Ventas(cn)
+        Dim concentrado As New VentasDS.ReporteVentasDTDataTable
+        ventas.TraeDatosReporteVentas(1, Today, Today, concentrado, 1, 0)
+        Dim renglon As DataRow = concentrado.Select("folioVenta = '" & folioVenta & "'")(0)
+        Assert.Equal(50.0, CDbl(renglon("SubTotal")))
+        Assert.Equal(58.0, CDbl(renglon("Total")))
+        renglon("codigoUsuarioCajero") = "CAJERO CON UN NOMBRE LARGO"
+
+        Dim vista As New VentasDS.ReporteVentasVistaDTDataTable
+        ventas.TraeDatosReporteVentasVista(1, Today, Today, vista, 8, 0, 0, 0, 0, 2, producto, 2, "T", "T", "T", 2, 1, 0)
+        Assert.Equal(1, vista.Rows.Count)
+        Assert.Equal(usuario, vista.Rows(0).Item(16).ToString)
+        vista.Rows(0).Item(5) = "CAJERO CON UN NOMBRE LARGO"
+        vista.Rows(0).Item(16) = "CAJERO CON UN NOMBRE LARGO"
+    End Sub
+
+    ''' <summary>
+    ''' Un pago de servicio (como lo graban tiempo aire, pago de servicios y remesas tras la respuesta del
+    ''' proveedor) entra al efectivo del resumen diario por su importe y comisión, y sale en el reporte de
+    ''' servicios electrónicos como pago de servicios, no como tiempo aire.
+    ''' </summary>
+    <Fact>
+    Public Sub PagoDeServicioEntraAlResumenDiarioYAlReporte()
+        Dim ventas As New Ventas(cn)
+        Dim ds As New VentasDS
+        Dim folioPago As String = Folio("S")
+        ds.PagosServiciosDetDT.AddPagosServiciosDetDTRow(folioPago, 201, 1, 1, 2, Now, "0000000000201", "123456", "OP1", "AUT1", 350, 0, "", "", "", "00",
+                                                        8.62, 1.38, 0, 0, 40, usuario)
+        ds.IngresosCajaDT.AddIngresosCajaDTRow(folioPago, 1, 1, 1, usuario, Today, Now, "", "", 400, 1)
+        ventas.prIngresosCaja = ds.IngresosCajaDT
+        Assert.True(ventas.GuardarPagoServicios(True, True, True, ds.PagosServiciosDetDT))
+
+        Dim ingresos As New ResumenDiarioDS.IngresosDTDataTable
+        ventas.FillDataResumenDiarioIngresos(Today, ingresos, usuario)
+        Assert.Equal(360.0, CDbl(ingresos.Select("Concepto = 'SERVICIOS ELECTRONICOS'")(0)("Importe")))
+        Dim reporte As New VentasDS.ReporteVentasServiciosElectronicosDTDataTable
+        ventas.TraeDatosReporteVentasServiciosElectronicos(1, Today, Today, 0, 0, reporte, 2)
+        Assert.Single(reporte.Select("folioPago = '" & folioPago & "'"))
+        reporte.Clear()
+        ventas.TraeDatosReporteVentasServiciosElectronicos(1, Today, Today, 0, 0, reporte, 1)
+        Assert.Empty(reporte.Select("folioPago = '" & folioPago & "'"))
+    End Sub
+
+    ''' <summary>
+    ''' La factura de una venta de contado, como la graba el registro de facturas (cabecera, renglón,
+    ''' comprobante y cliente de contado), marca la venta como facturada y sale en el listado; al
+    ''' cancelarla la venta queda libre para facturarse otra vez.
+    ''' </summary>
+    <Fact>
+    Public Sub FacturaMarcaLaVentaYCancelarlaLaSuelta()
+        Dim folioVenta As String = Vender("C", 2, {116})
+        Dim folioFactura As String = Folio("A")
+        Dim facturas As New Facturas(cn)
+        cn.BeginTran()
+        facturas.AddItemCab("", 0, Today, "", "", 0, 0, 0, 0, 0, "", Today, "")
+        facturas(Facturas.facturasCab.numeroFactura) = folioFactura
+        facturas(Facturas.facturasCab.RFC) = rfc
+        facturas(Facturas.facturasCab.codigoSucursal) = 1
+        facturas(Facturas.facturasCab.fechaHora) = Now
+        facturas(Facturas.facturasCab.tipoComprobante) = "C"
+        facturas(Facturas.facturasCab.subTotal) = 100
+        facturas(Facturas.facturasCab.descuento) = 0
+        facturas(Facturas.facturasCab.importeImpuesto) = 16
+        facturas(Facturas.facturasCab.importeRetencion) = 0
+        facturas(Facturas.facturasCab.estado) = "V"
+        facturas(Facturas.facturasCab.observaciones) = ""
+        facturas.prFacturasDetDT.AddFacturasDetDTRow(folioFactura, 1, producto, 1, codigo, 2, 50, 0, 0, 0, 16, 8, 0)
+        facturas.AddItemFacturaElectronica("", 0, "", Now, "", "", Now, "", "")
+        facturas.prFacturasElectronicas(Facturas.facturasEletronicas.numeroFactura) = folioFactura
+        facturas.prFacturasElectronicas(Facturas.facturasEletronicas.codigoSucursal) = 1
+        facturas.prFacturasElectronicas(Facturas.facturasEletronicas.codigoUsuario) = usuario
+        facturas.prFacturasElectronicas(Facturas.facturasEletronicas.fechaHora) = Now
+        facturas.prFacturasElectronicas(Facturas.facturasEletronicas.tipoComprobante) = "V"
+        facturas.prFacturasElectronicas(Facturas.facturasEletronicas.codigoBidimencional) = "<Comprobante version=""2.2"" folio=""1""/>"
+        facturas.AddItemClientesContado(rfc, "CLIENTE DE CONTADO " & clave, "REFORMA 5", "CENTRO", "68000", "OAXACA", "OAXACA", "OAXACA DE JUAREZ")
+        facturas.afectaVentasCab(folioVenta, "1")
+        facturas.afectaVentasDet(folioVenta, 0, folioFactura, "1")
+        Assert.True(facturas.Guardar(False))
+        cn.CommitTran()
+
+        Dim venta As New VentasDS
+        Call New Ventas(cn).FillData(folioVenta, 1, False, venta)
+        Assert.True(venta.VentasCabDT(0).facturado)
+        Dim listado As New FacturasDS.FacturasListadoDTDataTable
+        Assert.True(New Facturas(cn).fillDataListado(folioFactura, 1, Today.AddDays(-1), Today, listado))
+        Assert.Equal("CLIENTE DE CONTADO " & clave, listado(0).Item("nombreCliente").ToString)
+        Assert.True(New Facturas(cn).fillDataClientesFacturasContado(rfc))
+
+        Call New Facturas(cn).cancelarFactura(folioFactura, 1, Now, usuario)
+        Dim cancelada As New Facturas(cn)
+        Assert.True(cancelada.fillDataCab(folioFactura, 1))
+        Assert.Equal("C", cancelada(Facturas.facturasCab.estatus).ToString)
+        Dim liberada As New VentasDS
+        Call New Ventas(cn).FillData(folioVenta, 1, False, liberada)
+        Assert.False(liberada.VentasCabDT(0).facturado)
     End Sub
 
 End Class
