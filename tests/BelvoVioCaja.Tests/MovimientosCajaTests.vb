@@ -1,0 +1,85 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Torvavan.ConexionSQL
+
+''' <summary>
+''' Las pantallas de ingresos y retiros de caja contra el suplente de SQL Server (la base de db/): se
+''' escribe el importe y las observaciones, se oprime OK (F9) y el movimiento queda en
+''' venMovimientosCaja con el cajero que entró. Los mensajes de la pantalla se contestan solos.
+''' </summary>
+Public Class MovimientosCajaTests
+    Implements IDisposable
+
+    Private ReadOnly cn As New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
+    Private ReadOnly cnf As New ModuloCatalogos.ConfiguracionGeneral(cn)
+    Private ReadOnly observaciones As String = "PRUEBA PANTALLA " & (Now.Ticks Mod 1000000000).ToString
+    Private ReadOnly mensajes As New List(Of String)
+    Private WithEvents contestador As New Timer With {.Interval = 200}
+
+    Public Sub New()
+        cnf.FillData(1)
+        cnf.prUsuarioLogueado = New Torvavan.TI.CalleRo.UsuarioLogueado(cn, "torvavan")
+        Assert.True(cnf.prUsuarioLogueado.Loguear("Administrador", "<password_admin>", 1))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        contestador.Stop()
+        cn.ExecCmd("DELETE FROM venMovimientosCaja WHERE observaciones = '" & observaciones & "'").Close()
+        cn.Conection.Close()
+    End Sub
+
+    ''' <summary>Cierra los mensajes que la pantalla abre (cnfFrmMensajes) y anota su texto.</summary>
+    Private Sub contestador_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles contestador.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "cnfFrmMensajes" AndAlso f.Visible Then
+                mensajes.Add(String.Join(" ", Todos(f).Where(Function(c) Not TypeOf c Is ButtonBase).Select(Function(c) c.Text)))
+                f.DialogResult = DialogResult.OK
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Private Shared Function Todos(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(h) {h}.Concat(Todos(h)))
+    End Function
+
+    Private Shared Function Control(ByVal f As Form, ByVal nombre As String) As Control
+        Return CType(f.GetType().GetProperty(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f), Control)
+    End Function
+
+    ''' <summary>Escribe el movimiento en la pantalla y oprime OK; da el importe que quedó grabado.</summary>
+    Private Function Capturar(ByVal clase As String, ByVal importe As String) As Double
+        Dim tipo As Type = GetType(BelvoVio.cnfFrmBase).Assembly.GetType("BelvoVio." & clase)
+        Dim f As Form = CType(Activator.CreateInstance(tipo, cn, cnf), Form)
+        f.Show()
+        Application.DoEvents()
+        Dim txtImporte As Control = Control(f, "txtImporteAbonar")
+        txtImporte.GetType().GetProperty("Value").SetValue(txtImporte, importe)
+        Control(f, "txtObservaciones").Text = observaciones
+        contestador.Start()
+        Dim ok As Control = Control(f, "btnF9OK")
+        ok.GetType().GetMethod("PerformClick", Type.EmptyTypes).Invoke(ok, Nothing)
+        Application.DoEvents()
+        contestador.Stop()
+        f.Close()
+        Dim dt As New DataTable
+        Using rd = cn.ExecCmd("SELECT tipoMovimiento, importe, codigoUsuario FROM venMovimientosCaja WHERE observaciones = '" & observaciones & "'")
+            dt.Load(rd)
+        End Using
+        Assert.Equal(1, dt.Rows.Count)
+        Assert.Equal(cnf.prUsuarioLogueado.IDUsuarioCifrado, dt.Rows(0)("codigoUsuario").ToString)
+        Return CDbl(dt.Rows(0)("importe")) * If(dt.Rows(0)("tipoMovimiento").ToString = "I", 1, -1)
+    End Function
+
+    <Fact>
+    Public Sub IngresoDeCajaSeGrabaComoIngreso()
+        Assert.Equal(250.0, Capturar("cajFrmIngresosCaja", "250"))
+        Assert.Contains(mensajes, Function(m) m.Contains("satisfactoriamente") OrElse m.Contains("registrado"))
+    End Sub
+
+    <Fact>
+    Public Sub RetiroDeCajaSeGrabaComoEgreso()
+        Assert.Equal(-120.5, Capturar("cajFrmRetirosCaja", "120.50"))
+    End Sub
+
+End Class
