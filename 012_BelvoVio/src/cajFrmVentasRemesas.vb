@@ -81,10 +81,10 @@ Public Class cajFrmVentasRemesas
         PHEPrepagoIntegral.Log = "PHEPrepagoIntegral"
         ' When the log is full, the oldest entries are overwritten, so a full log does not stop
         ' new entries.
-        ' Mono's event logs (files or none) have no overflow policy and refuse to change it.
         Try
             PHEPrepagoIntegral.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
         Catch ex As NotSupportedException
+            'el registro de eventos de Mono no maneja la política de desbordamiento
         End Try
 
         lClsConfiguracionGeneral = cnf

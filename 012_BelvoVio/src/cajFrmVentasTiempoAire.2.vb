@@ -77,10 +77,10 @@ Partial Public Class cajFrmVentasTiempoAire : Inherits cnfFrmBase
         PHEDatalogic.Source = "PharmacySourceDatalogic"
         PHEDatalogic.Log = "PHEDatalogic"
         ' When the log is full, the oldest entries are overwritten instead of new writes failing.
-        ' Mono's event logs (files or none) have no overflow policy and refuse to change it.
         Try
             PHEDatalogic.ModifyOverflowPolicy(OverflowAction.OverwriteAsNeeded, 1)
         Catch ex As NotSupportedException
+            'el registro de eventos de Mono no maneja la política de desbordamiento
         End Try
 
         lClsConfiguracionGeneral = cnf
