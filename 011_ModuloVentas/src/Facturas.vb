@@ -1416,7 +1416,12 @@ Public Class Facturas
             qrCodeEncoder.QRCodeForegroundColor = System.Drawing.Color.Black
             Dim img As Drawing.Bitmap = qrCodeEncoder.Encode(codigoBidimensional, System.Text.Encoding.UTF8)
 
-            img.Save(filename, System.Drawing.Imaging.ImageFormat.Jpeg)
+            ' Written through a FileStream: Bitmap.Save(path) hands the path to GDI+ as is, and under
+            ' Mono a path with "\" (the screens build "folder\file.jpg") is a file of that name, not
+            ' the folder that MONO_IOMAP gives the managed file APIs.
+            Using archivo As New System.IO.FileStream(filename, System.IO.FileMode.Create, System.IO.FileAccess.Write)
+                img.Save(archivo, System.Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
 
             Return True
         Catch ex As Exception
