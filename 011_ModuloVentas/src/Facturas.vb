@@ -539,12 +539,7 @@ Public Class Facturas
 
             dtFacturasListado.Rows.Clear()
 
-            ' The rows are read into a table of their own and then added to the caller's: a grid
-            ' bound to it reacts to its first row (the invoice list loads that invoice's XML on
-            ' the same connection) only once the reader is closed.
-            Dim ldtLeidas As New FacturasDS.FacturasListadoDTDataTable
-            traeDatos("venFacturasCab", "upCFacturasCab", ldtLeidas, opcion, "folioFactura", folioFactura, "codigoSucursal", codigoSucursal, "fechaFactura", fechaInicial, "fechaCancelacion", fechaFinal)
-            dtFacturasListado.Merge(ldtLeidas)
+            traeDatos("venFacturasCab", "upCFacturasCab", dtFacturasListado, opcion, "folioFactura", folioFactura, "codigoSucursal", codigoSucursal, "fechaFactura", fechaInicial, "fechaCancelacion", fechaFinal)
 
             Return dtFacturasListado.Rows.Count > 0
         Catch ex As Exception
@@ -1416,10 +1411,7 @@ Public Class Facturas
             qrCodeEncoder.QRCodeForegroundColor = System.Drawing.Color.Black
             Dim img As Drawing.Bitmap = qrCodeEncoder.Encode(codigoBidimensional, System.Text.Encoding.UTF8)
 
-            ' Written through a FileStream: Bitmap.Save(path) hands the path to GDI+ as is, and under
-            ' Mono a path with "\" (the screens build "folder\file.jpg") is a file of that name, not
-            ' the folder that MONO_IOMAP gives the managed file APIs.
-            Using archivo As New System.IO.FileStream(filename, System.IO.FileMode.Create, System.IO.FileAccess.Write)
+            Using archivo As New IO.FileStream(filename, IO.FileMode.Create)
                 img.Save(archivo, System.Drawing.Imaging.ImageFormat.Jpeg)
             End Using
 
