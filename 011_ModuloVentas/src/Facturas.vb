@@ -539,7 +539,12 @@ Public Class Facturas
 
             dtFacturasListado.Rows.Clear()
 
-            traeDatos("venFacturasCab", "upCFacturasCab", dtFacturasListado, opcion, "folioFactura", folioFactura, "codigoSucursal", codigoSucursal, "fechaFactura", fechaInicial, "fechaCancelacion", fechaFinal)
+            ' The rows are read into a table of their own and then added to the caller's: a grid
+            ' bound to it reacts to its first row (the invoice list loads that invoice's XML on
+            ' the same connection) only once the reader is closed.
+            Dim ldtLeidas As New FacturasDS.FacturasListadoDTDataTable
+            traeDatos("venFacturasCab", "upCFacturasCab", ldtLeidas, opcion, "folioFactura", folioFactura, "codigoSucursal", codigoSucursal, "fechaFactura", fechaInicial, "fechaCancelacion", fechaFinal)
+            dtFacturasListado.Merge(ldtLeidas)
 
             Return dtFacturasListado.Rows.Count > 0
         Catch ex As Exception
