@@ -93,10 +93,11 @@ Partial Public Class Clientes
     End Enum
 
     ''' <summary>
-    ''' Cliente que se carga al iniciar la venta: el cliente general (código 1).
+    ''' Cliente que se carga al iniciar la venta: el público en general (código 0), el mismo en que
+    ''' la configuración general lee y guarda la lista de precios de la tienda.
     ''' </summary>
     Public Enum uOrdenamiento
-        Ninguno = 1
+        Ninguno = 0
     End Enum
 
     ''' <summary>
