@@ -230,7 +230,7 @@ BEGIN
             IFNULL(`@sinDevolucion`, 0), IFNULL(`@descomponerPastillero`, 0), IFNULL(`@paquete`, 0), IFNULL(`@tiempoAire`, 0),
             IFNULL(`@tipoPrecio`, 'C'), IFNULL(`@precioFinalVenta`, 0), IFNULL(`@precioPublicoVenta`, 0),
             IFNULL(`@precioFarmaciaCompra`, 0), IFNULL(`@ultimoCosto`, 0), IFNULL(`@recalcularOptimo`, 0), `@codigoUbicacion`,
-            NULLIF(`@codigoDepartamento`, 0), `@precioEspecialVenta`, `@seguimiento`, NULLIF(`@codigoMensaje`, ''), `@caducidad`);
+            NULLIF(`@codigoDepartamento`, 0), `@precioEspecialVenta`, `@seguimiento`, IFNULL(`@codigoMensaje`, ''), `@caducidad`);
     SET `@codigoProducto` = LAST_INSERT_ID();
 END //
 
@@ -257,7 +257,7 @@ BEGIN
                precioFarmaciaCompra = IFNULL(`@precioFarmaciaCompra`, 0), ultimoCosto = IFNULL(`@ultimoCosto`, 0),
                recalcularOptimo = IFNULL(`@recalcularOptimo`, 0), codigoUbicacion = `@codigoUbicacion`,
                codigoDepartamento = NULLIF(`@codigoDepartamento`, 0), precioEspecialVenta = `@precioEspecialVenta`,
-               seguimiento = `@seguimiento`, codigoMensaje = NULLIF(`@codigoMensaje`, ''), caducidad = `@caducidad`
+               seguimiento = `@seguimiento`, codigoMensaje = IFNULL(`@codigoMensaje`, ''), caducidad = `@caducidad`
          WHERE codigoProducto = `@codigoProducto`;
     END IF;
 END //

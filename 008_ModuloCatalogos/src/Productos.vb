@@ -1313,8 +1313,8 @@ Public Class Productos
         codigoMensaje
         caducidad
         ' Otros nombres con que las pantallas de caja piden las mismas columnas
-        codigo = codigoProducto : codigoInterno = codigoProducto : prIdProducto = codigoProducto
-        descripcion = descripcionProducto
+        codigo = codigoProducto : prIdProducto = codigoProducto
+        descripcion = descripcionProducto : codigoInterno = descripcionProducto
         tieneIva = gravaIVA : Grava_IVA = gravaIVA : precio = gravaIVA
         CostoSinIVA = tipoProducto : resurtible = tipoProducto : agrupadoPor = tipoProducto : prTipoUM = tipoProducto
         precioFinal = precioFinalVenta : precio1 = precioFinalVenta : precioVentaIVA = precioFinalVenta
