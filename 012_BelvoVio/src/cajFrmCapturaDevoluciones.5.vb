@@ -370,7 +370,7 @@ Partial Public Class cajFrmCapturaDevoluciones
 
                 lFrmInventariosLoteCaducidades = New invFrmCapturaLoteCaducidad(Me.lcnConexion, Me.lClsConfiguracionGeneral, codigoProducto, _
                                                                                 codigoRelacionado, cantidad, _
-                                                                                lclsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.codigoProducto).Trim, _
+                                                                                lclsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.descripcionProducto).Trim, _
                                                                                 lTipoMovimiento, ldtExistencias, lDSVentas.VentasCabDT(0).folioVenta, "")
 
                 lFrmInventariosLoteCaducidades.ShowInTaskbar = False

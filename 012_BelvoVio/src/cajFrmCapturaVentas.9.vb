@@ -65,7 +65,7 @@ Partial Public Class cajFrmCapturaVentas
                     filtroLoteCaducidad(j).Delete()
                 Next
                 ldtExistenciasLote.AcceptChanges()
-                frmLoteCaducidad = New invFrmCapturaLoteCaducidad(lcnConexion, lClsConfiguracionGeneral, codigoProducto, codigoRelacionado, cantidad, lclsProducto.prUnRegistro(Productos.campo.codigo).Trim, lTipoMovimiento, ldtLoteCaducidad, "", "")
+                frmLoteCaducidad = New invFrmCapturaLoteCaducidad(lcnConexion, lClsConfiguracionGeneral, codigoProducto, codigoRelacionado, cantidad, lclsProducto.prUnRegistro(Productos.campo.descripcion).Trim, lTipoMovimiento, ldtLoteCaducidad, "", "")
                 frmLoteCaducidad.ShowInTaskbar = False
                 ' Modal. The rows left in ldtLoteCaducidad when it closes are what is copied back.
                 frmLoteCaducidad.ShowDialog(Me.ParentForm)
