@@ -291,13 +291,14 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         Public ReadOnly Property Name() As String
 
-        'Un DataTable, o la tabla del mismo nombre (o la primera) de un DataSet.
+        'Un DataTable, o la tabla del mismo nombre (o la primera) de un DataSet: una copia de sus
+        'renglones en ese momento, que se imprime aunque la pantalla limpie la tabla después.
         Public Sub SetDataSource(ByVal val As Object)
             If TypeOf val Is DataSet Then
                 Dim ds As DataSet = CType(val, DataSet)
-                Datos = If(ds.Tables.Contains(Name), ds.Tables(Name), ds.Tables(0))
+                Datos = If(ds.Tables.Contains(Name), ds.Tables(Name), ds.Tables(0)).Copy()
             Else
-                Datos = CType(val, DataTable)
+                Datos = CType(val, DataTable).Copy()
             End If
         End Sub
     End Class
