@@ -254,7 +254,7 @@ Partial Public Class cajFrmCapturaVentas
                                 End If
                                 precioOferta = precioOferta + (precioOferta * (ventadet(0).porcentajeTasaIVA / 100))
                             ElseIf benef.PrecioFijo > 0 Then
-                                precioOferta = CDbl(benef.PrecioFijo + ventadet(0).porcentajeTasaIVA / 100)
+                                precioOferta = CDbl(benef.PrecioFijo + benef.PrecioFijo * ventadet(0).porcentajeTasaIVA / 100)
                             End If
 
                             ' The system price shown beside the offer is the sale price with IVA
