@@ -219,6 +219,16 @@ Public Class CatalogosBDTests
     End Sub
 
     ''' <summary>
+    ''' La venta empieza con el público en general de la semilla (cajFrmCapturaVentas), de contado.
+    ''' </summary>
+    <Fact>
+    Public Sub VentaEmpiezaConElPublicoEnGeneral()
+        Dim clientes As New Clientes(NuevaConexion())
+        Assert.True(clientes.FillData(Clientes.uOrdenamiento.Ninguno, 1))
+        Assert.Equal("C", clientes(Clientes.campo.tipoVenta))
+    End Sub
+
+    ''' <summary>
     ''' Precio uno para un cliente con ese tipo de precio; el precio dos desde la cantidad de la caja
     ''' (por volumen); a crédito, el descuento general del cliente cuando da menos; un producto sin
     ''' descuento se vende al precio público.
@@ -231,6 +241,11 @@ Public Class CatalogosBDTests
         Dim codigoProducto As Integer = CInt(producto(Productos.campo.codigoProducto))
         Dim codigoCliente As Integer = 0
         Try
+            ' Sin mensaje se guarda vacío, como lo manda la pantalla: la caja lo lee como texto
+            Dim leido As New Productos(NuevaConexion())
+            Assert.True(leido.fillData(codigo))
+            Assert.Equal("", CStr(leido(Productos.campo.codigoMensaje)))
+
             Dim clientes As New Clientes(NuevaConexion())
             clientes.addItem()
             clientes(Clientes.campo.nombreCliente) = nombre
