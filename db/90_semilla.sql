@@ -203,6 +203,11 @@ INSERT IGNORE INTO catFormasPagoDenominacionesCat (codigoFormaPago, codigoDenomi
     (1, 1, 1000), (1, 2, 500), (1, 3, 200), (1, 4, 100), (1, 5, 50), (1, 6, 20), (1, 7, 10), (1, 8, 5), (1, 9, 2),
     (1, 10, 1), (1, 11, 0.5), (6, 1, 100), (6, 2, 50), (6, 3, 20), (6, 4, 10), (6, 5, 5), (6, 6, 1);
 
+-- Tipos de proveedor: catFrmABCdeProveedores pide uno para guardar al proveedor y ninguna pantalla
+-- los da de alta (upCTiposProveedor solo los lee)
+INSERT IGNORE INTO catTiposProveedorCat (codigoTipoProveedor, descripcionTipoProveedor) VALUES
+    (1, 'Distribuidor'), (2, 'Laboratorio');
+
 -- Programa de beneficios que atiende la venta (cajFrmCapturaVentasProgramasBeneficios pide el 1);
 -- inactivo hasta que la configuración le pone sus datos de acceso
 INSERT IGNORE INTO cnfProgramasBeneficiosCnf (codigoProgramaBeneficios, descripcionProgramaBeneficios, estatus)
