@@ -75,7 +75,7 @@ Partial Class catFrmABCdeClientes
         End Try
     End Function
 
-    Private Sub catFrmABCdeClientes_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub catFrmABCdeClientes_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             ' Escape closes the payment capture panel. It is not in the Select below, so it
             ' triggers nothing else.

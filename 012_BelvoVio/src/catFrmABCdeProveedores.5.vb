@@ -5,7 +5,7 @@ Partial Public Class catFrmABCdeProveedores
 
 #Region "Deteccion de teclas para funciones FX"
 
-    Friend Sub proveedores_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Friend Sub proveedores_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
 
 
         Try
@@ -190,7 +190,7 @@ Partial Public Class catFrmABCdeProveedores
             ' record. Once set up, Buscar loads the selected supplier, and the panel opens only if
             ' it returns True.
             If lComponentesInicializados = False Then
-                mValorMaximo = claseCatalogos.prUnRegistro()
+                mValorMaximo = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
             Else
                 If Me.Buscar Then
                     mostrarPanelAbonos(True)
@@ -228,7 +228,7 @@ Partial Public Class catFrmABCdeProveedores
             Dim resp As DialogResult
             Dim lGuardado As Boolean
             If lComponentesInicializados = False Then
-                mValorMaximo = claseCatalogos.prUnRegistro
+                mValorMaximo = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
             Else
                 If Me.Buscar Then
                     mostrarPanelDetalleAbonos()
@@ -407,7 +407,7 @@ Partial Public Class catFrmABCdeProveedores
             Dim resp As DialogResult
             Dim lGuardado As Boolean
             If lComponentesInicializados = False Then
-                mValorMaximo = claseCatalogos.prUnRegistro
+                mValorMaximo = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
             Else
                 If Me.Buscar Then
                     mostrarPanelEstadoDeCuenta()
@@ -657,7 +657,7 @@ Partial Public Class catFrmABCdeProveedores
 
                     ' Read before saving because limpiar clears the form. This value reloads the
                     ' same supplier's statement afterwards.
-                    Dim lValorMaximo As Integer = claseCatalogos.prUnRegistro()
+                    Dim lValorMaximo As Integer = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
                     Dim resp As DialogResult
                     Dim lGuardado As Boolean
                     lGuardado = guardaAbonoProveedor(resp)
