@@ -194,15 +194,26 @@ Namespace C1.Win.C1List
             End Set
         End Property
 
+        ' Al escribir, el combo completa el texto con el primer elemento que empieza con lo escrito y
+        ' queda en él (el autocompletado de Mono se queda con las teclas siguientes)
         Public Property AutoCompletion As Boolean
-            Get
-                Return AutoCompleteMode <> AutoCompleteMode.None
-            End Get
-            Set(ByVal valor As Boolean)
-                AutoCompleteSource = AutoCompleteSource.ListItems
-                AutoCompleteMode = If(valor, AutoCompleteMode.SuggestAppend, AutoCompleteMode.None)
-            End Set
-        End Property
+
+        Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+            MyBase.OnKeyPress(e)
+            ' (el ComboBox de Mono deja sin selección el texto completado al recibir Enter)
+            If e.KeyChar = vbCr AndAlso SelectedIndex >= 0 Then e.Handled = True
+            If Not e.Handled AndAlso Not Char.IsControl(e.KeyChar) Then e.Handled = Escribe(e.KeyChar)
+        End Sub
+
+        Friend Function Escribe(ByVal tecla As Char) As Boolean
+            If Not AutoCompletion OrElse DropDownStyle = ComboBoxStyle.DropDownList Then Return False
+            Dim escrito As String = Text.Substring(0, Math.Min(SelectionStart, Text.Length)) & tecla
+            Dim i As Integer = FindString(escrito)
+            If i < 0 Then Return False
+            SelectedIndex = i
+            [Select](escrito.Length, Text.Length - escrito.Length)
+            Return True
+        End Function
 
         Public ReadOnly Property ListCount As Integer
             Get
@@ -231,6 +242,35 @@ Namespace C1.Win.C1List
         Protected Overrides Sub OnSelectedValueChanged(ByVal e As EventArgs)
             If DataSource IsNot Nothing AndAlso String.IsNullOrEmpty(ValueMember) Then Return
             MyBase.OnSelectedValueChanged(e)
+        End Sub
+
+        ' Vaciar el texto deja el combo sin selección, como en el control real
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal valor As String)
+                If String.IsNullOrEmpty(valor) AndAlso SelectedIndex >= 0 Then SelectedValue = Nothing
+                MyBase.Text = valor
+            End Set
+        End Property
+
+        ' El texto escrito o completado que es el de un elemento de la lista deja el combo en ese
+        ' elemento al confirmarlo (Enter) o al salir
+        Private Sub SeleccionaPorTexto()
+            If Text = "" OrElse (SelectedIndex >= 0 AndAlso GetItemText(SelectedItem) = Text) Then Return
+            Dim i As Integer = FindStringExact(Text)
+            If i >= 0 Then SelectedIndex = i
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+            If e.KeyCode = Keys.Enter Then SeleccionaPorTexto()
+            MyBase.OnKeyDown(e)
+        End Sub
+
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            SeleccionaPorTexto()
+            MyBase.OnLeave(e)
         End Sub
 
         ' Con LimitToList el texto escrito debe ser un elemento de la lista
