@@ -18,6 +18,13 @@ Namespace C1.Win.C1TrueDBGrid
         Private mUltFila As Integer = -1, mUltCol As Integer = -1
         Private mModificada, mEditando As Boolean
         Private mValorAnterior As Object, mTextoAnterior As String
+        ' Renglón de alta: el que la rejilla agregó a la fuente al empezar a escribir en la línea de alta
+        Private mAlta As Object, mAltaCambio As Boolean, mAdminAlta As CurrencyManager
+        Private mSinAviso, mAjustando, mTerminando, mFocoInterno, mEscrita As Boolean
+        Private mColActualizada, mColEditada As C1DataColumn
+        Private mCeldaTecla As DataGridViewCell
+        ' Columna cuyo control externo está abierto
+        Friend mEditorCol As C1DataColumn
         Private mFiltros As New List(Of TextBox)
         Private mFilterBar As Boolean
         Private mMarquee As MarqueeEnum = MarqueeEnum.DottedCellBorder
@@ -221,6 +228,7 @@ Namespace C1.Win.C1TrueDBGrid
         End Property
 
         Private Sub Enlazar(ByVal fuente As Object, ByVal miembro As String)
+            If mAlta IsNot Nothing Then CancelaAlta()
             mFuente = fuente
             mMiembro = miembro
             mMiembroPendiente = Nothing
@@ -305,17 +313,36 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
-        ' Renglón actual: la posición en la fuente de datos
+        ' Renglón actual: la posición en la fuente de datos; la línea de alta es el renglón que sigue al último
         Public Property Row As Integer
             Get
                 Dim cm = Administrador
-                Return If(cm Is Nothing, -1, cm.Position)
+                If cm Is Nothing Then Return -1
+                If CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = NewRowIndex Then Return cm.Count
+                Return cm.Position
             End Get
             Set(ByVal valor As Integer)
                 Dim cm = Administrador
-                If cm IsNot Nothing AndAlso valor >= 0 AndAlso valor < cm.Count Then cm.Position = valor
+                mFilaPedida = -1
+                If cm Is Nothing OrElse valor < 0 OrElse valor > cm.Count Then Return
+                Dim f As Integer = If(valor = cm.Count, NewRowIndex, valor)
+                Dim c = (From x As DataGridViewColumn In MyBase.Columns Where x.Visible Order By If(CurrentCell IsNot Nothing AndAlso x.Index = CurrentCell.ColumnIndex, -1, x.DisplayIndex)).FirstOrDefault
+                If f >= 0 AndAlso f < RowCount AndAlso c IsNot Nothing Then
+                    CurrentCell = Rows(f).Cells(c.Index)
+                ElseIf valor = cm.Count Then
+                    ' la línea de alta aún no existe (la rejilla no se muestra): se pone al mostrarse
+                    mFilaPedida = valor
+                End If
+                If valor < cm.Count AndAlso cm.Position <> valor Then cm.Position = valor
             End Set
         End Property
+
+        Private mFilaPedida As Integer = -1
+
+        Protected Overrides Sub OnVisibleChanged(ByVal e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If Visible AndAlso mFilaPedida >= 0 AndAlso CurrentCell Is Nothing Then Row = mFilaPedida
+        End Sub
 
         Public Property Col As Integer
             Get
@@ -356,23 +383,29 @@ Namespace C1.Win.C1TrueDBGrid
                 Return IsCurrentCellInEditMode
             End Get
             Set(ByVal valor As Boolean)
-                If valor Then BeginEdit(True) Else EndEdit()
+                If valor Then BeginEdit(True) Else TerminaEdicion()
             End Set
         End Property
 
+        ' La celda en edición y el renglón actual pasan a la fuente
         Public Sub UpdateData()
-            EndEdit()
-            Dim cm = Administrador
-            If cm IsNot Nothing Then cm.EndCurrentEdit()
+            TerminaEdicion()
+            If CurrentCell IsNot Nothing Then ActualizaRenglon(CurrentCell.RowIndex)
         End Sub
 
         Public Shadows Sub Update()
             UpdateData()
         End Sub
 
+        ' Borra el renglón actual; el de alta se descarta
         Public Sub Delete()
             Dim cm = Administrador
-            If cm IsNot Nothing AndAlso cm.Position >= 0 Then cm.RemoveAt(cm.Position)
+            If cm Is Nothing OrElse cm.Position < 0 OrElse Row >= cm.Count Then Return
+            If mAlta IsNot Nothing AndAlso cm.Current Is mAlta Then
+                CancelaAlta()
+            Else
+                cm.RemoveAt(cm.Position)
+            End If
         End Sub
 
         Public Sub MoveLast()
@@ -637,9 +670,22 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
-        ' La tecla que activó el filtro se escribe en él
+        ' La tecla que activó el filtro o el control externo de la columna se escribe en él
         Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)
+            If mEditorCol IsNot Nothing AndAlso Not e.Handled AndAlso Not Char.IsControl(e.KeyChar) Then
+                Dim cb = TryCast(mEditorCol.Editor, ComboBox)
+                If TypeOf mEditorCol.Editor Is TextBoxBase Then
+                    CType(mEditorCol.Editor, TextBoxBase).SelectedText = e.KeyChar
+                ElseIf TypeOf cb Is C1List.C1Combo AndAlso CType(cb, C1List.C1Combo).Escribe(e.KeyChar) Then
+                ElseIf cb IsNot Nothing AndAlso cb.DropDownStyle = ComboBoxStyle.DropDownList Then
+                    cb.SelectedIndex = cb.FindString(e.KeyChar)
+                ElseIf cb IsNot Nothing Then
+                    cb.SelectedText = e.KeyChar
+                End If
+                e.Handled = True
+                Return
+            End If
             Dim t = mFiltros.FirstOrDefault(Function(x) x.Focused)
             If e.Handled OrElse t Is Nothing OrElse Char.IsControl(e.KeyChar) Then Return
             t.SelectedText = e.KeyChar
@@ -680,46 +726,83 @@ Namespace C1.Win.C1TrueDBGrid
             RaiseEvent RowColChange(Me, args)
         End Sub
 
+        ' La edición de una celda, como en la rejilla real: BeforeColEdit (cancelable); en la línea de alta
+        ' la rejilla agrega primero el renglón nuevo a la fuente (una sola vez) y edita ése; el renglón
+        ' guarda los valores escritos como propuestos (IEditableObject) hasta que se deja.
         Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
             MyBase.OnCellBeginEdit(e)
+            mModificada = False
+            mEscrita = False
+            Dim col = Columna(e.ColumnIndex)
+            If mEditorCol IsNot Nothing Then
+                e.Cancel = True
+                Return
+            End If
+            If Not mSinAviso Then
+                Dim args As New BeforeColEditEventArgs(col)
+                RaiseEvent BeforeColEdit(Me, args)
+                e.Cancel = e.Cancel OrElse args.Cancel
+            End If
+            If e.Cancel Then Return
+            If e.RowIndex = NewRowIndex AndAlso Administrador IsNot Nothing Then
+                e.Cancel = True
+                If Not Alta() Then Return
+                mSinAviso = True
+                Try
+                    If col.Editor Is Nothing Then BeginEdit(True) Else MuestraEditor(col)
+                Finally
+                    mSinAviso = False
+                End Try
+                Return
+            End If
+            Dim item = TryCast(Rows(e.RowIndex).DataBoundItem, ComponentModel.IEditableObject)
+            If item IsNot Nothing Then item.BeginEdit()
             mValorAnterior = Rows(e.RowIndex).Cells(e.ColumnIndex).Value
             mTextoAnterior = Convert.ToString(Rows(e.RowIndex).Cells(e.ColumnIndex).FormattedValue)
             mEditando = True
-            Dim col = Columna(e.ColumnIndex)
-            Dim args As New BeforeColEditEventArgs(col)
-            RaiseEvent BeforeColEdit(Me, args)
-            e.Cancel = e.Cancel OrElse args.Cancel
-            If e.Cancel OrElse col.Editor Is Nothing Then Return
-            ' La columna se edita con su control externo, puesto sobre la celda
+            If col.Editor Is Nothing Then Return
             e.Cancel = True
+            MuestraEditor(col)
+        End Sub
+
+        ' La columna se edita con su control externo, puesto sobre la celda
+        Private Sub MuestraEditor(ByVal col As C1DataColumn)
             Dim ed = col.Editor
             If ed.Parent Is Nothing Then Parent.Controls.Add(ed)
-            Dim r = GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
+            Dim r = GetCellDisplayRectangle(col.Columna.Index, CurrentCell.RowIndex, False)
             ed.Bounds = New Rectangle(ed.Parent.PointToClient(PointToScreen(r.Location)), r.Size)
             ed.Text = col.Text
+            mEditorCol = col
             ed.Visible = True
             ed.BringToFront()
             ed.Focus()
         End Sub
 
         ' Pasa el texto del control externo a la celda, con los eventos de actualización
-        Friend Sub TerminaEditor(ByVal col As C1DataColumn)
+        Friend Sub TerminaEditor(ByVal col As C1DataColumn, Optional ByVal aceptar As Boolean = True)
             Dim ed = col.Editor
+            mEditorCol = Nothing
+            ' Mono pasaría el foco del control que se oculta al siguiente de la forma
+            If ed.ContainsFocus Then Focus()
             ed.Visible = False
+            If Not aceptar Then Return
             Dim nuevo As Object = If(TypeOf ed Is DateTimePicker, CType(ed, DateTimePicker).Value, ed.Text)
             Dim args As New BeforeColUpdateEventArgs(col, col.Value)
             RaiseEvent BeforeColUpdate(Me, args)
             If args.Cancel Then Return
             col.Value = nuevo
+            If mAlta IsNot Nothing Then mAltaCambio = True
             RaiseEvent AfterColUpdate(Me, New ColEventArgs(col))
         End Sub
 
+        ' BeforeColUpdate con el valor aún fuera del renglón (la DataGridView de Mono valida antes de
+        ' escribirlo); AfterColUpdate y AfterColEdit cuando la edición ya terminó (TerminaEdicion)
         Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
             MyBase.OnCellValidating(e)
-            ' Solo cuando la edición cambió el texto de la celda
+            ' Solo cuando en la celda se escribió algo
             If Not mEditando Then Return
             mEditando = False
-            If Convert.ToString(e.FormattedValue) = mTextoAnterior Then Return
+            If Not mEscrita AndAlso Convert.ToString(e.FormattedValue) = mTextoAnterior Then Return
             Dim args As New BeforeColUpdateEventArgs(Columna(e.ColumnIndex), mValorAnterior)
             RaiseEvent BeforeColUpdate(Me, args)
             e.Cancel = args.Cancel
@@ -727,24 +810,241 @@ Namespace C1.Win.C1TrueDBGrid
             mModificada = Not args.Cancel
         End Sub
 
-        Protected Overrides Sub OnCellValidated(ByVal e As DataGridViewCellEventArgs)
-            MyBase.OnCellValidated(e)
-            If Not mModificada Then Return
-            mModificada = False
-            RaiseEvent AfterColUpdate(Me, New ColEventArgs(Columna(e.ColumnIndex)))
-        End Sub
-
         Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
             MyBase.OnCellEndEdit(e)
-            RaiseEvent AfterColEdit(Me, New ColEventArgs(Columna(e.ColumnIndex)))
+            mColEditada = Columna(e.ColumnIndex)
+            If mModificada Then mColActualizada = mColEditada
+            mModificada = False
+            If Not mTerminando Then AvisaFinEdicion()
         End Sub
 
-        Protected Overrides Sub OnRowValidating(ByVal e As DataGridViewCellCancelEventArgs)
-            MyBase.OnRowValidating(e)
-            If Not IsCurrentRowDirty Then Return
+        Private Sub AvisaFinEdicion()
+            Dim actualizada = mColActualizada, editada = mColEditada
+            mColActualizada = Nothing
+            mColEditada = Nothing
+            If actualizada IsNot Nothing Then
+                If mAlta IsNot Nothing Then mAltaCambio = True
+                RaiseEvent AfterColUpdate(Me, New ColEventArgs(actualizada))
+            End If
+            If editada IsNot Nothing Then RaiseEvent AfterColEdit(Me, New ColEventArgs(editada))
+        End Sub
+
+        ' Termina la edición de la celda: el valor pasa al renglón y después se avisa, ya fuera de la
+        ' edición de la DataGridView, para que los manejadores puedan mover el cursor
+        Friend Function TerminaEdicion() As Boolean
+            If Not IsCurrentCellInEditMode Then Return True
+            FocoDeEdicion()
+            mTerminando = True
+            Dim ok As Boolean
+            Try
+                ok = EndEdit()
+            Catch ex As Exception
+                ' Si el valor no se pudo escribir, la DataGridView de Mono termina la edición de todo el renglón
+                Errores(ex)
+            Finally
+                mTerminando = False
+            End Try
+            If ok Then AvisaFinEdicion()
+            Return ok
+        End Function
+
+        ' La DataGridView de Mono quita el control de edición con el foco en él, y el foco pasa a otro
+        ' control de la forma antes de volver: la rejilla lo toma antes, sin avisar GotFocus (en la
+        ' rejilla real la edición no sale de ella)
+        Private Sub FocoDeEdicion()
+            If EditingControl Is Nothing OrElse Not EditingControl.ContainsFocus Then Return
+            mFocoInterno = True
+            Try
+                Focus()
+            Finally
+                mFocoInterno = False
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
+            If Not mFocoInterno Then MyBase.OnGotFocus(e)
+        End Sub
+
+        ' El renglón de alta se agrega a la fuente al empezar a escribir en la línea de alta (la
+        ' DataGridView de Mono lo agrega al llegar a la línea, y otra vez al moverse a él)
+        Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
+            If Administrador Is Nothing Then MyBase.OnUserAddedRow(e)
+        End Sub
+
+        Private Function Alta() As Boolean
+            Dim cm = Administrador
+            Dim c As Integer = Col
+            Try
+                cm.AddNew()
+            Catch ex As Exception
+                Return False
+            End Try
+            mAlta = cm.Current
+            mAltaCambio = False
+            mAdminAlta = cm
+            AddHandler cm.ListChanged, AddressOf AltaAjena
+            If CurrentCell Is Nothing OrElse CurrentCell.RowIndex <> cm.Position Then CurrentCell = Rows(cm.Position).Cells(c)
+            Return True
+        End Function
+
+        Private Sub QuitaAlta()
+            If mAdminAlta IsNot Nothing Then RemoveHandler mAdminAlta.ListChanged, AddressOf AltaAjena
+            mAlta = Nothing
+            mAdminAlta = Nothing
+        End Sub
+
+        ' Se descarta el renglón de alta; el cursor queda en el renglón dado o en la línea de alta
+        Private Sub CancelaAlta(Optional ByVal renglon As Integer = -1)
+            Dim item = TryCast(mAlta, ComponentModel.IEditableObject)
+            Dim c As Integer = Col
+            QuitaAlta()
+            mAjustando = True
+            Try
+                If item IsNot Nothing Then item.CancelEdit()
+                Resincroniza()
+            Finally
+                mAjustando = False
+            End Try
+            Dim f As Integer = If(renglon >= 0, renglon, NewRowIndex)
+            If f >= 0 AndAlso f < RowCount AndAlso c < ColumnCount AndAlso MyBase.Columns(c).Visible Then CurrentCell = Rows(f).Cells(c)
+        End Sub
+
+        ' Un renglón que el código agrega a la fuente mientras la rejilla tiene su renglón de alta sin
+        ' guardar toma su lugar: el de la rejilla se descarta y el cursor queda en el agregado
+        Private Sub AltaAjena(ByVal sender As Object, ByVal e As ComponentModel.ListChangedEventArgs)
+            If e.ListChangedType <> ComponentModel.ListChangedType.ItemAdded OrElse mAlta Is Nothing Then Return
+            Dim cm = mAdminAlta
+            If e.NewIndex >= 0 AndAlso e.NewIndex < cm.Count AndAlso cm.List(e.NewIndex) Is mAlta Then Return
+            CancelaAlta(e.NewIndex)
+        End Sub
+
+        ' Al dejar un renglón sus valores pasan a la fuente (BeforeUpdate, cancelable); un error pasa
+        ' al evento Error. Un renglón de alta que quedó vacío se descarta.
+        Friend Function ActualizaRenglon(ByVal fila As Integer) As Boolean
+            Dim cm = Administrador
+            If cm Is Nothing OrElse fila < 0 OrElse fila >= cm.Count Then Return True
+            Dim item = cm.List(fila)
+            Dim drv = TryCast(item, DataRowView)
+            If item Is mAlta AndAlso mAlta IsNot Nothing Then
+                If Not mAltaCambio OrElse (drv IsNot Nothing AndAlso drv.Row.ItemArray.All(Function(v) IsDBNull(v) OrElse Equals(v, ""))) Then
+                    CancelaAlta(fila)
+                    Return True
+                End If
+            ElseIf drv Is Nothing OrElse Not drv.Row.HasVersion(DataRowVersion.Proposed) Then
+                Return True
+            ElseIf drv.Row.HasVersion(DataRowVersion.Current) AndAlso Not drv.Row.Table.Columns.Cast(Of DataColumn).Any(Function(c) Not Equals(drv.Row(c, DataRowVersion.Proposed), drv.Row(c, DataRowVersion.Current))) Then
+                drv.EndEdit()
+                Return True
+            End If
             Dim args As New CancelEventArgs
             RaiseEvent BeforeUpdate(Me, args)
-            e.Cancel = e.Cancel OrElse args.Cancel
+            If args.Cancel Then Return False
+            If item Is mAlta Then QuitaAlta()
+            mAjustando = True
+            Try
+                CType(item, ComponentModel.IEditableObject).EndEdit()
+            Catch ex As Exception
+                CType(item, ComponentModel.IEditableObject).CancelEdit()
+                Errores(ex)
+            Finally
+                Resincroniza()
+                mAjustando = False
+            End Try
+            Return True
+        End Function
+
+        ' Al guardar o descartar el renglón de alta la vista avisa un renglón agregado más, que la
+        ' DataGridView de Mono también agrega: sus renglones se rehacen con los de la fuente
+        Private Sub Resincroniza()
+            Dim cm = Administrador
+            If cm IsNot Nothing AndAlso RowCount - If(NewRowIndex >= 0, 1, 0) <> cm.Count Then cm.Refresh()
+        End Sub
+
+        Private Sub Errores(ByVal ex As Exception)
+            Dim args As New ErrorEventArgs(ex)
+            RaiseEvent [Error](Me, args)
+            If Not args.Handled Then MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Sub
+
+        ' Antes de mover la celda actual termina su edición (los manejadores de sus eventos pueden
+        ' mover el cursor ellos mismos) y el renglón que se deja pasa sus valores a la fuente. A la
+        ' línea de alta se llega desde el último renglón: la DataGridView de Mono mueve ahí la
+        ' posición de la fuente y regresaría a él.
+        Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+            Dim actual = CurrentCell
+            If Not mAjustando AndAlso actual IsNot Nothing AndAlso (actual.ColumnIndex <> columnIndex OrElse actual.RowIndex <> rowIndex) Then
+                If actual.IsInEditMode Then
+                    If Not TerminaEdicion() Then Return False
+                    If CurrentCell IsNot actual Then Return False
+                End If
+                If rowIndex <> actual.RowIndex AndAlso Not ActualizaRenglon(actual.RowIndex) Then Return False
+            End If
+            Dim cm = Administrador
+            If rowIndex >= 0 AndAlso rowIndex = NewRowIndex AndAlso cm IsNot Nothing AndAlso cm.Count > 0 AndAlso cm.Position <> cm.Count - 1 Then cm.Position = cm.Count - 1
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End Function
+
+        ' Enter termina la edición y pasa a la celda que indica DirectionAfterEnter, salvo que los
+        ' eventos de la edición ya hayan movido el cursor; Tab y las flechas también terminan antes la
+        ' edición; Esc fuera de la edición descarta el renglón de alta
+        Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+            ' Una tecla que los manejadores de KeyDown atendieron o con la que movieron el cursor ya no la mueve la rejilla
+            If mCeldaTecla IsNot Nothing AndAlso (e.Handled OrElse CurrentCell IsNot mCeldaTecla) Then Return True
+            Dim actual = CurrentCell
+            Select Case e.KeyCode
+                Case Keys.Enter
+                    If Not TerminaEdicion() OrElse actual Is Nothing OrElse CurrentCell IsNot actual Then Return True
+                    If DirectionAfterEnter = DirectionAfterEnterEnum.MoveRight Then
+                        Dim siguiente = (From c As DataGridViewColumn In MyBase.Columns Where c.Visible AndAlso c.DisplayIndex > actual.OwningColumn.DisplayIndex Order By c.DisplayIndex).FirstOrDefault
+                        If siguiente IsNot Nothing Then CurrentCell = Rows(actual.RowIndex).Cells(siguiente.Index)
+                    End If
+                    Return True
+                Case Keys.Tab, Keys.Up, Keys.Down, Keys.Left, Keys.Right, Keys.Prior, Keys.Next
+                    If actual IsNot Nothing AndAlso actual.IsInEditMode Then
+                        If Not TerminaEdicion() OrElse CurrentCell IsNot actual Then Return True
+                    End If
+                Case Keys.Escape
+                    FocoDeEdicion()
+                    If Not IsCurrentCellInEditMode AndAlso mAlta IsNot Nothing AndAlso Row < Administrador.Count AndAlso Administrador.List(Row) Is mAlta Then
+                        CancelaAlta()
+                        Return True
+                    End If
+            End Select
+            Return MyBase.ProcessDataGridViewKey(e)
+        End Function
+
+        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+            mCeldaTecla = CurrentCell
+            Try
+                MyBase.OnKeyDown(e)
+            Finally
+                mCeldaTecla = Nothing
+            End Try
+        End Sub
+
+        ' Durante la edición las teclas llegan a la celda: Enter y Tab se atienden antes aquí
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+            If IsCurrentCellInEditMode AndAlso (keyData = Keys.Enter OrElse keyData = Keys.Tab OrElse keyData = (Keys.Tab Or Keys.Shift)) AndAlso ProcessDataGridViewKey(New KeyEventArgs(keyData)) Then Return True
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
+        ' Al salir de la rejilla la celda y el renglón pasan a la fuente, salvo al pasar al control
+        ' externo con que se edita la columna
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            If mEditorCol Is Nothing Then
+                TerminaEdicion()
+                If AllowUpdateOnBlur AndAlso CurrentCell IsNot Nothing Then ActualizaRenglon(CurrentCell.RowIndex)
+            End If
+            MyBase.OnLeave(e)
+        End Sub
+
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            Dim h = HitTest(e.X, e.Y)
+            If IsCurrentCellInEditMode AndAlso h.RowIndex >= 0 AndAlso h.ColumnIndex >= 0 AndAlso (h.RowIndex <> CurrentCell.RowIndex OrElse h.ColumnIndex <> CurrentCell.ColumnIndex) Then
+                Dim actual = CurrentCell
+                If Not TerminaEdicion() OrElse CurrentCell IsNot actual Then Return
+            End If
+            MyBase.OnMouseDown(e)
         End Sub
 
         Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
@@ -774,6 +1074,7 @@ Namespace C1.Win.C1TrueDBGrid
 
         Private Sub Editor_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
             OnKeyPress(e)
+            If Not e.Handled Then mEscrita = True
         End Sub
 
         Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)

@@ -215,20 +215,33 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
-        ' Control externo con el que se edita la columna
+        ' Control externo con el que se edita la columna: al dejarlo su valor pasa a la celda; Enter
+        ' regresa a la rejilla con el valor y Esc sin él
         Public Property Editor As Control
             Get
                 Return mEditor
             End Get
             Set(ByVal valor As Control)
-                If mEditor IsNot Nothing Then RemoveHandler mEditor.Leave, AddressOf Editor_Leave
+                If mEditor IsNot Nothing Then
+                    RemoveHandler mEditor.Leave, AddressOf Editor_Leave
+                    RemoveHandler mEditor.KeyDown, AddressOf Editor_KeyDown
+                End If
                 mEditor = valor
-                If valor IsNot Nothing Then AddHandler valor.Leave, AddressOf Editor_Leave
+                If valor IsNot Nothing Then
+                    AddHandler valor.Leave, AddressOf Editor_Leave
+                    AddHandler valor.KeyDown, AddressOf Editor_KeyDown
+                End If
             End Set
         End Property
 
         Private Sub Editor_Leave(ByVal sender As Object, ByVal e As EventArgs)
-            If mEditor.Visible AndAlso Rejilla.Row >= 0 Then Rejilla.TerminaEditor(Me)
+            If Rejilla.mEditorCol Is Me AndAlso Rejilla.Row >= 0 Then Rejilla.TerminaEditor(Me)
+        End Sub
+
+        Private Sub Editor_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+            If Rejilla.mEditorCol IsNot Me OrElse (e.KeyCode <> Keys.Enter AndAlso e.KeyCode <> Keys.Escape) Then Return
+            e.Handled = True
+            Rejilla.TerminaEditor(Me, e.KeyCode = Keys.Enter)
         End Sub
 
         Public Property Caption As String
