@@ -227,9 +227,18 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
+        ' Una DataView enlazada antes de recibir su tabla (el diseñador la enlaza y luego le da la
+        ' tabla) rehace las columnas cuando la recibe
+        Private WithEvents mVista As DataView
+
+        Private Sub mVista_ListChanged(ByVal sender As Object, ByVal e As ComponentModel.ListChangedEventArgs) Handles mVista.ListChanged
+            If mVista.Table IsNot Nothing AndAlso mVista.Table IsNot mTablaEsquema AndAlso mFuente Is mVista Then GenerarColumnas(mFuente, mMiembro)
+        End Sub
+
         Private Sub Enlazar(ByVal fuente As Object, ByVal miembro As String)
             If mAlta IsNot Nothing Then CancelaAlta()
             mFuente = fuente
+            mVista = TryCast(fuente, DataView)
             mMiembro = miembro
             mMiembroPendiente = Nothing
             mRuta = Nothing
