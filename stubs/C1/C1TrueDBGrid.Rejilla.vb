@@ -235,6 +235,17 @@ Namespace C1.Win.C1TrueDBGrid
             If mVista.Table IsNot Nothing AndAlso mVista.Table IsNot mTablaEsquema AndAlso mFuente Is mVista Then GenerarColumnas(mFuente, mMiembro)
         End Sub
 
+        ' Con otro campo la columna lee otra propiedad de la fuente (la DataGridView de Mono guarda
+        ' en la columna el índice de la propiedad que halló al enlazarse, en DataColumnIndex)
+        Friend Sub CambioCampo(ByVal col As DataGridViewColumn)
+            Dim cm = Administrador
+            Dim indice = GetType(DataGridViewColumn).GetProperty("DataColumnIndex", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If cm Is Nothing OrElse indice Is Nothing Then Return
+            Dim props = cm.GetItemProperties()
+            indice.SetValue(col, props.IndexOf(props.Find(col.DataPropertyName, True)), Nothing)
+            InvalidateColumn(col.Index)
+        End Sub
+
         Private Sub Enlazar(ByVal fuente As Object, ByVal miembro As String)
             If mAlta IsNot Nothing Then CancelaAlta()
             mFuente = fuente
@@ -298,7 +309,11 @@ Namespace C1.Win.C1TrueDBGrid
             Dim p = cm.GetItemProperties().Find(col.DataField, True)
             If valor Is Nothing OrElse (TypeOf valor Is String AndAlso valor = "" AndAlso p.PropertyType IsNot GetType(String)) Then valor = DBNull.Value
             If Not IsDBNull(valor) AndAlso p.PropertyType IsNot GetType(Object) Then valor = Convert.ChangeType(valor, p.PropertyType)
+            ' Un renglón que no estaba en edición queda con el valor escrito en la fuente
+            Dim drv = TryCast(cm.Current, DataRowView)
+            Dim enEdicion As Boolean = drv Is Nothing OrElse drv.IsNew OrElse drv.Row.HasVersion(DataRowVersion.Proposed)
             p.SetValue(cm.Current, valor)
+            If Not enEdicion Then drv.EndEdit()
             InvalidateRow(cm.Position)
         End Sub
 

@@ -259,6 +259,7 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
             Set(ByVal valor As String)
                 Columna.DataPropertyName = valor
+                If Rejilla IsNot Nothing Then Rejilla.CambioCampo(Columna)
             End Set
         End Property
 
