@@ -263,6 +263,18 @@ Namespace C1.Win.C1List
             If i >= 0 Then SelectedIndex = i
         End Sub
 
+        ' Como editor de una columna de la rejilla, Enter y Esc regresan a la rejilla antes de que la
+        ' forma los atienda (la rejilla real atiende esas teclas de su edición)
+        Friend ColumnaEditada As C1TrueDBGrid.C1DataColumn
+
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+            If ColumnaEditada IsNot Nothing AndAlso (keyData = Keys.Enter OrElse keyData = Keys.Escape) Then
+                If keyData = Keys.Enter Then SeleccionaPorTexto()
+                If ColumnaEditada.TerminaConTecla(keyData) Then Return True
+            End If
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             If e.KeyCode = Keys.Enter Then SeleccionaPorTexto()
             MyBase.OnKeyDown(e)

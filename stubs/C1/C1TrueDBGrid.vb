@@ -227,6 +227,7 @@ Namespace C1.Win.C1TrueDBGrid
                     RemoveHandler mEditor.KeyDown, AddressOf Editor_KeyDown
                 End If
                 mEditor = valor
+                If TypeOf valor Is C1List.C1Combo Then CType(valor, C1List.C1Combo).ColumnaEditada = Me
                 If valor IsNot Nothing Then
                     AddHandler valor.Leave, AddressOf Editor_Leave
                     AddHandler valor.KeyDown, AddressOf Editor_KeyDown
@@ -239,10 +240,14 @@ Namespace C1.Win.C1TrueDBGrid
         End Sub
 
         Private Sub Editor_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
-            If Rejilla.mEditorCol IsNot Me OrElse (e.KeyCode <> Keys.Enter AndAlso e.KeyCode <> Keys.Escape) Then Return
-            e.Handled = True
-            Rejilla.TerminaEditor(Me, e.KeyCode = Keys.Enter)
+            e.Handled = TerminaConTecla(e.KeyCode)
         End Sub
+
+        Friend Function TerminaConTecla(ByVal tecla As Keys) As Boolean
+            If Rejilla.mEditorCol IsNot Me OrElse (tecla <> Keys.Enter AndAlso tecla <> Keys.Escape) Then Return False
+            Rejilla.TerminaEditor(Me, tecla = Keys.Enter)
+            Return True
+        End Function
 
         Public Property Caption As String
             Get
