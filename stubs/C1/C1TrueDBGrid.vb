@@ -215,21 +215,39 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
-        ' Control externo con el que se edita la columna
+        ' Control externo con el que se edita la columna: al dejarlo su valor pasa a la celda; Enter
+        ' regresa a la rejilla con el valor y Esc sin él
         Public Property Editor As Control
             Get
                 Return mEditor
             End Get
             Set(ByVal valor As Control)
-                If mEditor IsNot Nothing Then RemoveHandler mEditor.Leave, AddressOf Editor_Leave
+                If mEditor IsNot Nothing Then
+                    RemoveHandler mEditor.Leave, AddressOf Editor_Leave
+                    RemoveHandler mEditor.KeyDown, AddressOf Editor_KeyDown
+                End If
                 mEditor = valor
-                If valor IsNot Nothing Then AddHandler valor.Leave, AddressOf Editor_Leave
+                If TypeOf valor Is C1List.C1Combo Then CType(valor, C1List.C1Combo).ColumnaEditada = Me
+                If valor IsNot Nothing Then
+                    AddHandler valor.Leave, AddressOf Editor_Leave
+                    AddHandler valor.KeyDown, AddressOf Editor_KeyDown
+                End If
             End Set
         End Property
 
         Private Sub Editor_Leave(ByVal sender As Object, ByVal e As EventArgs)
-            If mEditor.Visible AndAlso Rejilla.Row >= 0 Then Rejilla.TerminaEditor(Me)
+            If Rejilla.mEditorCol Is Me AndAlso Rejilla.Row >= 0 Then Rejilla.TerminaEditor(Me)
         End Sub
+
+        Private Sub Editor_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+            e.Handled = TerminaConTecla(e.KeyCode)
+        End Sub
+
+        Friend Function TerminaConTecla(ByVal tecla As Keys) As Boolean
+            If Rejilla.mEditorCol IsNot Me OrElse (tecla <> Keys.Enter AndAlso tecla <> Keys.Escape) Then Return False
+            Rejilla.TerminaEditor(Me, tecla = Keys.Enter)
+            Return True
+        End Function
 
         Public Property Caption As String
             Get
@@ -246,6 +264,7 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
             Set(ByVal valor As String)
                 Columna.DataPropertyName = valor
+                If Rejilla IsNot Nothing Then Rejilla.CambioCampo(Columna)
             End Set
         End Property
 
