@@ -11,10 +11,6 @@ Public Class CatalogosBDTests
 
     Private ReadOnly sufijo As String = (DateTime.Now.Ticks Mod 100000000).ToString("00000000")
 
-    Private Shared Function NuevaConexion() As Conexion
-        Return New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
-    End Function
-
     ''' <summary>
     ''' Sentencia directa para preparar y limpiar lo que los catálogos no borran (departamentos,
     ''' laboratorios, mensajes); los valores van como parámetros @p0, @p1...

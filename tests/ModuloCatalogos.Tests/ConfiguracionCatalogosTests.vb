@@ -9,10 +9,6 @@ Imports Torvavan.ConexionSQL
 <Collection("BaseDeDatos")>
 Public Class ConfiguracionCatalogosTests
 
-    Private Function NuevaConexion() As Conexion
-        Return New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
-    End Function
-
     <Fact>
     Public Sub ElGastoNuevoTomaSuMontoDelMes()
         Dim cn As Conexion = NuevaConexion()

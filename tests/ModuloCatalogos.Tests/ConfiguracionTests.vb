@@ -8,10 +8,6 @@ Imports Torvavan.ConexionSQL
 <Collection("BaseDeDatos")>
 Public Class ConfiguracionTests
 
-    Private Function NuevaConexion() As Conexion
-        Return New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
-    End Function
-
     <Fact>
     Public Sub LaConfiguracionGuardadaSeLeeAlVolverAAbrir()
         Dim cn As Conexion = NuevaConexion()

@@ -28,7 +28,7 @@ Public Class FoliosContadorTests
 
     <Fact>
     Public Sub CadaFoliadorAvanzaSuConsecutivoSinRepetirFolios()
-        Dim lFolios As New Folios(New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente"))
+        Dim lFolios As New Folios(NuevaConexion())
         Dim lFoliadores = [Enum].GetValues(GetType(ConfiguracionesEspeciales.Foliadores)).Cast(Of ConfiguracionesEspeciales.Foliadores)().Distinct().ToList()
         Dim lPrimeros As New Dictionary(Of ConfiguracionesEspeciales.Foliadores, String)
         Dim lDados As New HashSet(Of String)

@@ -10,10 +10,6 @@ Imports Torvavan.TI.CalleRo
 <Collection("BaseDeDatos")>
 Public Class MenuTests
 
-    Private Function NuevaConexion() As Conexion
-        Return New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
-    End Function
-
     Private Function Menus(ByVal cn As Conexion, ByVal IDUsuarioCifrado As String) As String()
         Dim dtMenu As New MenuDS.MenuDataTable
         Dim lMenu As New Torvavan.TI.CalleRo.Menu(cn)
