@@ -118,7 +118,7 @@ Namespace C1.Win.C1TrueDBGrid
         ' Campos de la fuente con su título y tipo: los de la tabla (también al final de una ruta de
         ' relaciones de un DataSet) o las propiedades de los elementos de la lista
         Private Function Campos(ByVal fuente As Object, ByVal miembro As String) As List(Of Tuple(Of String, String, Type))
-            Dim tabla As DataTable = If(TryCast(fuente, DataTable), If(TryCast(fuente, DataView) IsNot Nothing, CType(fuente, DataView).Table, Nothing))
+            Dim tabla As DataTable = TablaDe(fuente)
             Dim ds As DataSet = TryCast(fuente, DataSet)
             If ds IsNot Nothing Then
                 If miembro = "" Then Return Nothing
@@ -143,6 +143,11 @@ Namespace C1.Win.C1TrueDBGrid
             Return (From p As ComponentModel.PropertyDescriptor In ListBindingHelper.GetListItemProperties(fuente)
                     Where p.IsBrowsable AndAlso Not GetType(IList).IsAssignableFrom(p.PropertyType)
                     Select Tuple.Create(p.Name, p.DisplayName, p.PropertyType)).ToList
+        End Function
+
+        ' La tabla de una fuente que es una tabla o una vista de ella
+        Private Shared Function TablaDe(ByVal fuente As Object) As DataTable
+            Return If(TryCast(fuente, DataTable), If(TryCast(fuente, DataView) IsNot Nothing, CType(fuente, DataView).Table, Nothing))
         End Function
 
         Private mTablaEsquema As DataTable
@@ -254,7 +259,7 @@ Namespace C1.Win.C1TrueDBGrid
             mMiembroPendiente = Nothing
             mRuta = Nothing
             ' Un miembro con el nombre de la tabla enlazada es la tabla misma
-            Dim tabla As DataTable = If(TryCast(fuente, DataTable), If(TryCast(fuente, DataView) IsNot Nothing, CType(fuente, DataView).Table, Nothing))
+            Dim tabla As DataTable = TablaDe(fuente)
             If tabla IsNot Nothing AndAlso Not tabla.ChildRelations.Contains(miembro) Then miembro = ""
             GenerarColumnas(fuente, miembro)
             Dim ds As DataSet = TryCast(fuente, DataSet)
