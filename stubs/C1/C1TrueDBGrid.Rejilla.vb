@@ -242,12 +242,13 @@ Namespace C1.Win.C1TrueDBGrid
 
         ' Con otro campo la columna lee otra propiedad de la fuente (la DataGridView de Mono guarda
         ' en la columna el índice de la propiedad que halló al enlazarse, en DataColumnIndex)
+        Private Shared ReadOnly IndiceDeCampo As Reflection.PropertyInfo = GetType(DataGridViewColumn).GetProperty("DataColumnIndex", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
         Friend Sub CambioCampo(ByVal col As DataGridViewColumn)
             Dim cm = Administrador
-            Dim indice = GetType(DataGridViewColumn).GetProperty("DataColumnIndex", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            If cm Is Nothing OrElse indice Is Nothing Then Return
+            If cm Is Nothing OrElse IndiceDeCampo Is Nothing Then Return
             Dim props = cm.GetItemProperties()
-            indice.SetValue(col, props.IndexOf(props.Find(col.DataPropertyName, True)), Nothing)
+            IndiceDeCampo.SetValue(col, props.IndexOf(props.Find(col.DataPropertyName, True)), Nothing)
             InvalidateColumn(col.Index)
         End Sub
 
