@@ -82,10 +82,10 @@ Public Class ServicioActualizacionTests
         File.WriteAllLines(Path.Combine(carpeta, "Servicios.txt"), {
             "codigoServicioElectronico|SKU|descripcion|tipoServicioTAE|telefonica|proveedor|importe|tasaIVA|cobrarComision|importeComision|tasaIVAComision|longitudReferencia|caracteresPermitidosReferencia|status|proveedorServicio",
             "9002|PRUEBA002|Recarga de prueba 002|1|9|2|50|0.16|0|0|0|10|0123456789|A|0"})
-        Dim servidor As New ServicioActualizacion.Servidor("http://127.0.0.1:8095/", carpeta)
-        ' El cliente va al sustituto (Mono no lee los ajustes del archivo de configuración de la prueba)
+        Dim servidor As New ServicioActualizacion.Servidor("http://127.0.0.1:8195/", carpeta)
+        ' El cliente va a un sustituto propio, en otro puerto que el de servicios.sh (Mono no lee los ajustes del archivo de configuración de la prueba)
         Dim ajustes = CType(GetType(ServicioWindowsBelvoVio).Assembly.GetType("Actualizacion.My.MySettings").GetProperty("Default").GetValue(Nothing, Nothing), Configuration.ApplicationSettingsBase)
-        ajustes("Actualizacion_ActualizacionWS_wsActualizacion") = "http://127.0.0.1:8095/wsActualizacion.asmx"
+        ajustes("Actualizacion_ActualizacionWS_wsActualizacion") = "http://127.0.0.1:8195/wsActualizacion.asmx"
         Dim mensajes As DataTable = Consultar("SELECT mensajeBanner FROM cnfMensajesBanner")
         Dim envio As Object = cn.ExecScalar("SELECT fechaUltimoEnvio FROM conConfiguracionEnviosCnf WHERE tipoMovimiento = 'mensajesBanner'")
         Try

@@ -77,10 +77,10 @@ Public Class AsistenteActualizacionTest
         File.WriteAllText(Path.Combine(publicadas, "42", "Notas.txt"), "actualizacion 42")
         File.WriteAllText(Path.Combine(publicadas, "42", "Scripts", "envio.sql"), "INSERT INTO conConfiguracionEnviosCnf (tipoMovimiento, fechaUltimoEnvio, intervaloHoras) VALUES ('pruebaActualizacion42', '2020-01-01', 1)")
         Directory.CreateDirectory(instalacion)
-        Dim servidor As New ServicioActualizacion.Servidor("http://127.0.0.1:8095/", Path.Combine(carpeta, "servicio"))
-        ' El cliente va al sustituto (Mono no lee los ajustes del archivo de configuración de la prueba)
+        Dim servidor As New ServicioActualizacion.Servidor("http://127.0.0.1:8195/", Path.Combine(carpeta, "servicio"))
+        ' El cliente va a un sustituto propio, en otro puerto que el de servicios.sh (Mono no lee los ajustes del archivo de configuración de la prueba)
         Dim ajustes = CType(GetType(cnfFrmAsistenteActualizacion).Assembly.GetType("BelvoVioUpdater.My.MySettings").GetProperty("Default").GetValue(Nothing, Nothing), Configuration.ApplicationSettingsBase)
-        ajustes("BelvoVioUpdater_ActualizacionWS_wsActualizacion") = "http://127.0.0.1:8095/wsActualizacion.asmx"
+        ajustes("BelvoVioUpdater_ActualizacionWS_wsActualizacion") = "http://127.0.0.1:8195/wsActualizacion.asmx"
         Dim registro As Object() = Consultar("SELECT numeroLicencia, actualizarDatosCliente, IDActualizacion FROM cnfRegistroProducto")
         Try
             servidor.Iniciar()
