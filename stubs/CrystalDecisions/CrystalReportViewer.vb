@@ -116,7 +116,7 @@ Namespace CrystalDecisions.Windows.Forms
                 AddHandler documento.PrintPage, AddressOf ImprimirPagina
                 dlg.Document = documento
                 If dlg.ShowDialog() = DialogResult.OK Then
-                    mLineasImpresion = mReporte.Lineas()
+                    mLineasImpresion = Nothing
                     mLineaActual = 0
                     documento.Print()
                 End If
@@ -125,9 +125,17 @@ Namespace CrystalDecisions.Windows.Forms
 
         Private Sub ImprimirPagina(ByVal sender As Object, ByVal e As PrintPageEventArgs)
             Using letra As New Font(FontFamily.GenericMonospace, 8)
-                Dim y As Single = e.MarginBounds.Top
-                While mLineaActual < mLineasImpresion.Count AndAlso y + letra.GetHeight(e.Graphics) <= e.MarginBounds.Bottom
-                    e.Graphics.DrawString(mLineasImpresion(mLineaActual), letra, Brushes.Black, e.MarginBounds.Left, y)
+                'En puntos: Mono pone y mide el texto de la impresora en puntos aunque la unidad sea otra;
+                'los margenes vienen en centesimas de pulgada.
+                e.Graphics.PageUnit = GraphicsUnit.Point
+                Dim margen As New RectangleF(e.MarginBounds.X * 0.72F, e.MarginBounds.Y * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
+                'Las lineas, partidas al ancho de la hoja (los caracteres que caben entre sus margenes).
+                If mLineasImpresion Is Nothing Then
+                    mLineasImpresion = mReporte.Lineas(CInt(Math.Floor(margen.Width * 100 / e.Graphics.MeasureString(New String("0"c, 100), letra).Width)))
+                End If
+                Dim y As Single = margen.Top
+                While mLineaActual < mLineasImpresion.Count AndAlso y + letra.GetHeight(e.Graphics) <= margen.Bottom
+                    e.Graphics.DrawString(mLineasImpresion(mLineaActual), letra, Brushes.Black, margen.Left, y)
                     y += letra.GetHeight(e.Graphics)
                     mLineaActual += 1
                 End While

@@ -11,13 +11,16 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Private Sub New()
         End Sub
 
-        Public Shared Function Crear(ByVal Lineas As List(Of String), ByVal Horizontal As Boolean) As Byte()
+        Public Shared Function Crear(ByVal Reporte As ReportDocument, ByVal Horizontal As Boolean) As Byte()
             Const margen As Double = 36
+            Dim Lineas As List(Of String) = Reporte.Lineas()
             Dim ancho As Double = If(Horizontal, 792, 612)
             Dim alto As Double = If(Horizontal, 612, 792)
             Dim largo As Integer = Math.Max(1, If(Lineas.Count = 0, 1, Lineas.Max(Function(l) l.Length)))
-            'La letra se reduce (hasta 5 puntos) para que quepa la linea mas larga.
+            'La letra se reduce (hasta 5 puntos) para que quepa la linea mas larga; lo que aun no cabe
+            'sigue en lineas de continuacion.
             Dim tamano As Double = Math.Max(5, Math.Min(9, (ancho - 2 * margen) / (largo * 0.6)))
+            Lineas = Reporte.Lineas(CInt(Math.Floor((ancho - 2 * margen) / (tamano * 0.6))))
             Dim interlineado As Double = tamano * 1.2
             Dim porPagina As Integer = CInt(Math.Floor((alto - 2 * margen) / interlineado))
             Dim paginas As Integer = Math.Max(1, CInt(Math.Ceiling(Lineas.Count / porPagina)))

@@ -79,7 +79,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End If
 
             If mOpcionesExportar.ExportFormatType = ExportFormatType.PortableDocFormat Then
-                File.WriteAllBytes(opciones.DiskFileName, DocumentoPdf.Crear(Lineas(), mOpcionesImpresion.PaperOrientation = PaperOrientation.Landscape))
+                File.WriteAllBytes(opciones.DiskFileName, DocumentoPdf.Crear(Me, mOpcionesImpresion.PaperOrientation = PaperOrientation.Landscape))
             Else
                 File.WriteAllLines(opciones.DiskFileName, Lineas(), Encoding.UTF8)
             End If
@@ -88,9 +88,10 @@ Namespace CrystalDecisions.CrystalReports.Engine
         ''' <summary>
         ''' El texto del reporte: los objetos de texto no suprimidos, en el orden en que se asignaron,
         ''' y despues cada tabla con sus encabezados y sus renglones en columnas. Las columnas de
-        ''' imagen (bytes) no se escriben.
+        ''' imagen (bytes) no se escriben. Con Caracteres (los que caben a lo ancho de la hoja) ninguna
+        ''' linea pasa de ese ancho: las columnas que no caben siguen en lineas de continuacion.
         ''' </summary>
-        Friend Function Lineas() As List(Of String)
+        Friend Function Lineas(Optional ByVal Caracteres As Integer = 0) As List(Of String)
             Dim lista As New List(Of String)
 
             For Each objeto As ReportObject In mDefinicion.ReportObjects.Lista
@@ -113,14 +114,42 @@ Namespace CrystalDecisions.CrystalReports.Engine
                     anchos.Add(Math.Min(ancho, 40))
                 Next
 
+                'Las columnas de cada linea de un renglon: todas, o las que caben en Caracteres.
+                Dim tramos As New List(Of List(Of Integer))
+                Dim largo As Integer = 0
+                For i As Integer = 0 To anchos.Count - 1
+                    If tramos.Count = 0 OrElse (Caracteres > 0 AndAlso largo + 2 + anchos(i) > Caracteres) Then
+                        tramos.Add(New List(Of Integer))
+                        largo = If(tramos.Count = 1, 0, 2) + anchos(i)
+                    Else
+                        largo += 2 + anchos(i)
+                    End If
+                    tramos(tramos.Count - 1).Add(i)
+                Next
+                Dim agregar = Sub(textos As List(Of String))
+                                  For t As Integer = 0 To tramos.Count - 1
+                                      lista.Add(If(t = 0, "", "  ") & String.Join("  ", tramos(t).Select(Function(i) textos(i))))
+                                  Next
+                              End Sub
+
                 lista.Add("")
-                lista.Add(String.Join("  ", columnas.Select(Function(c, i) Ajustar(c.ColumnName, anchos(i)))))
-                lista.Add(String.Join("  ", anchos.Select(Function(a) New String("-"c, a))))
+                agregar(columnas.Select(Function(c, i) Ajustar(c.ColumnName, anchos(i))).ToList)
+                agregar(anchos.Select(Function(a) New String("-"c, a)).ToList)
                 For Each renglon As DataRow In tabla.Datos.Rows
                     If renglon.RowState = DataRowState.Deleted Then Continue For
-                    lista.Add(String.Join("  ", columnas.Select(Function(c, i) Ajustar(Valor(renglon(c)), anchos(i)))))
+                    agregar(columnas.Select(Function(c, i) Ajustar(Valor(renglon(c)), anchos(i))).ToList)
                 Next
             Next
+
+            'Un texto (o una sola columna) mas ancho que la hoja sigue en la linea siguiente.
+            Dim linea As Integer = 0
+            While Caracteres > 0 AndAlso linea < lista.Count
+                If lista(linea).TrimEnd.Length > Caracteres Then
+                    lista.Insert(linea + 1, lista(linea).Substring(Caracteres))
+                    lista(linea) = lista(linea).Substring(0, Caracteres)
+                End If
+                linea += 1
+            End While
 
             Return lista
         End Function
