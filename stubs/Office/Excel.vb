@@ -51,7 +51,7 @@ Namespace Microsoft.Office.Interop.Excel
 
         ''' <summary>
         ''' Abre un archivo de texto delimitado en un libro nuevo de una hoja (el libro activo).
-        ''' El archivo se lee en la codificacion ANSI de la cultura actual; FieldInfo es un arreglo
+        ''' El archivo se lee en UTF-8, como lo escribe FileOpen en Mono; FieldInfo es un arreglo
         ''' (n, 2) de numero de columna y XlColumnDataType: las columnas xlTextFormat quedan como texto,
         ''' en las demas los numeros se guardan como numeros.
         ''' </summary>
@@ -69,11 +69,7 @@ Namespace Microsoft.Office.Interop.Excel
             Dim lineas() As String
             Dim fila As Integer = 1
 
-            Try
-                codificacion = Encoding.GetEncoding(CultureInfo.CurrentCulture.TextInfo.ANSICodePage)
-            Catch ex As Exception
-                codificacion = Encoding.GetEncoding(28591)
-            End Try
+            codificacion = Encoding.UTF8
 
             If Tab IsNot Nothing AndAlso CBool(Tab) Then separadores.Add(ControlChars.Tab)
             If Semicolon IsNot Nothing AndAlso CBool(Semicolon) Then separadores.Add(";"c)
