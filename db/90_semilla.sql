@@ -213,17 +213,14 @@ INSERT IGNORE INTO catTiposProveedorCat (codigoTipoProveedor, descripcionTipoPro
 INSERT IGNORE INTO cnfProgramasBeneficiosCnf (codigoProgramaBeneficios, descripcionProgramaBeneficios, estatus)
 VALUES (1, 'Círculo de la Salud', 0);
 
--- Cliente 0, el público en general: la venta empieza con él (cajFrmCapturaVentas) y la configuración
--- guarda en su tipoPrecio la lista de precios de la tienda (cnfFrmConfiguracionGeneral). El 0 no se
--- puede dar a una columna AUTO_INCREMENT sin NO_AUTO_VALUE_ON_ZERO.
-SET @semillaModo = @@SESSION.sql_mode;
-SET SESSION sql_mode = CONCAT(@@SESSION.sql_mode, ',NO_AUTO_VALUE_ON_ZERO');
+-- Cliente 1, el público en general (el cliente de caja): la venta empieza con él (cajFrmCapturaVentas),
+-- el registro de facturas factura sus ventas a cualquier RFC y la configuración guarda en su tipoPrecio
+-- la lista de precios de la tienda (cnfFrmConfiguracionGeneral); el catálogo da a los demás del 2 en adelante.
 INSERT IGNORE INTO catClientesCat (codigoCliente, nombreCliente, aliasCliente, RFC, fechaAlta, estatus, tipoCliente, direccion,
                                    colonia, codigoPostal, ciudad, municipioDelegacion, estado, telefono, observaciones,
                                    mensaje, tipoPrecio, correoElectronico, codigoFormaPagoFacturaCredito)
-VALUES (0, 'Público en general', 'Público en general', 'XAXX010101000', NOW(), 'A', 'C', '', '', '', '', '', '', '', '',
+VALUES (1, 'Público en general', 'Público en general', 'XAXX010101000', NOW(), 'A', 'C', '', '', '', '', '', '', '', '',
         '', 0, '', 0);
-SET SESSION sql_mode = @semillaModo;
 
 -- -------------------------------------------------------------------------------------------
 -- Envíos del servicio de actualizaciones (002, ejecutaTodo): cada tipo con su último envío y su

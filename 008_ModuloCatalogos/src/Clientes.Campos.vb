@@ -93,11 +93,11 @@ Partial Public Class Clientes
     End Enum
 
     ''' <summary>
-    ''' Cliente que se carga al iniciar la venta: el público en general (código 0), el mismo en que
-    ''' la configuración general lee y guarda la lista de precios de la tienda.
+    ''' Cliente que se carga al iniciar la venta: el público en general (código 1), el cliente de caja
+    ''' con que factura el registro de facturas y en que la configuración lee y guarda la lista de precios.
     ''' </summary>
     Public Enum uOrdenamiento
-        Ninguno = 0
+        Ninguno = 1
     End Enum
 
     ''' <summary>

@@ -178,7 +178,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 txtRegimenFiscal.Tag = txtRegimenFiscal.Text
                 ' The return value of this lookup is not checked. The price list is read from
                 ' whatever record lclsClientes holds after the call.
-                lclsClientes.FillData(Clientes.campo.codigo, lClsConfiguracionGeneral.prCodigoSucursal)
+                lclsClientes.FillData(Clientes.uOrdenamiento.Ninguno, lClsConfiguracionGeneral.prCodigoSucursal)
 
                 ' Price lists 0, 1 and 2 map to the three radio buttons. Only the button that gets
                 ' checked receives a Tag. Any other value checks none of them and leaves every Tag

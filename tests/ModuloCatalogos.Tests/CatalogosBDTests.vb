@@ -159,6 +159,7 @@ Public Class CatalogosBDTests
             clientes.prInformacionCredito(Clientes.credito.limitarCredito) = True
             Assert.True(clientes.Guardar(True))
             codigoCliente = CInt(clientes(Clientes.campo.codigoCliente))
+            Assert.True(codigoCliente > Clientes.uOrdenamiento.Ninguno)
 
             Dim leido As New Clientes(NuevaConexion())
             Assert.True(leido.FillData(codigoCliente, 1))

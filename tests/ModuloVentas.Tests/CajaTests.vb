@@ -64,14 +64,24 @@ Public Class CajaTests
     End Function
 
     ''' <summary>
-    ''' Una venta como la graba la caja: cabecera, un producto a 58.00 con IVA (8.00 de IVA por pieza),
-    ''' sus formas de pago, y la salida de inventario de lo vendido.
+    ''' El cliente con que empieza la venta (cajFrmCapturaVentas): el público en general de la semilla.
+    ''' </summary>
+    Private Function Publico() As Integer
+        Dim clientes As New ModuloCatalogos.Clientes(cn)
+        Assert.True(clientes.FillData(ModuloCatalogos.Clientes.uOrdenamiento.Ninguno, 1))
+        Return CInt(clientes(ModuloCatalogos.Clientes.campo.codigoCliente))
+    End Function
+
+    ''' <summary>
+    ''' Una venta como la graba la caja: cabecera (la de contado, del público en general; la de crédito,
+    ''' del cliente de la prueba), un producto a 58.00 con IVA (8.00 de IVA por pieza), sus formas de pago,
+    ''' y la salida de inventario de lo vendido.
     ''' </summary>
     Private Function Vender(ByVal tipoVenta As String, ByVal cantidad As Integer, ByVal pagos As Double(), Optional ByVal cambio As Double = 0) As String
         Dim ventas As New Ventas(cn)
         Dim ds As New VentasDS
         ventas.prFolioVenta = Folio("V")
-        ventas.AddItemVentasCab(ds, 1, Now, Today, tipoVenta, cliente, 0, 0, usuario, usuario, 1, 50 * cantidad, 0, 8 * cantidad, 0, 0, cambio, 0, "P", False)
+        ventas.AddItemVentasCab(ds, 1, Now, Today, tipoVenta, If(tipoVenta = "C", Publico(), cliente), 0, 0, usuario, usuario, 1, 50 * cantidad, 0, 8 * cantidad, 0, 0, cambio, 0, "P", False)
         ds.VentasDetDT.AddVentasDetDTRow(ventas.prFolioVenta, 1, producto, 1, "PRUEBA", codigo, cantidad, 58, 0, 0, 0, 1, 16, 8, 20, False, False, "", 0,
                                          58 * cantidad, 1, 58, 0, 58, False, "", 50, 0, 0)
         ventas.prVentasDet = ds.VentasDetDT
@@ -268,7 +278,8 @@ Public Class CajaTests
     End Sub
 
     ''' <summary>
-    ''' La factura de una venta de contado, como la graba el registro de facturas (cabecera, renglón,
+    ''' La factura de una venta de contado (del cliente de caja, el único que el registro de facturas deja
+    ''' facturar a un RFC que no está en el catálogo), como la graba el registro de facturas (cabecera, renglón,
     ''' comprobante y cliente de contado), marca la venta como facturada y sale en el listado; al
     ''' cancelarla la venta queda libre para facturarse otra vez.
     ''' </summary>
@@ -307,6 +318,7 @@ Public Class CajaTests
         Dim venta As New VentasDS
         Call New Ventas(cn).FillData(folioVenta, 1, False, venta)
         Assert.True(venta.VentasCabDT(0).facturado)
+        Assert.Equal(CInt(Facturas.tipoCliente.caja), venta.VentasCabDT(0).codigoCliente)
         Dim listado As New FacturasDS.FacturasListadoDTDataTable
         Assert.True(New Facturas(cn).fillDataListado(folioFactura, 1, Today.AddDays(-1), Today, listado))
         Assert.Equal("CLIENTE DE CONTADO " & clave, listado(0).Item("nombreCliente").ToString)
