@@ -769,7 +769,7 @@ Partial Class mdiFrmMenu
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
+        Me.AutoSize = False
         Me.ClientSize = New System.Drawing.Size(847, 449)
         Me.Controls.Add(Me.pnlNoMasTickets)
         Me.Controls.Add(Me.pnlNMTDevoluciones)
