@@ -808,21 +808,24 @@ Namespace C1.Win.C1TrueDBGrid
             ed.Focus()
         End Sub
 
-        ' Pasa el texto del control externo a la celda, con los eventos de actualización
+        ' Pasa el texto del control externo a la celda, con los eventos de actualización, y termina la
+        ' edición con AfterColEdit, como la edición en la celda (también al descartarla)
         Friend Sub TerminaEditor(ByVal col As C1DataColumn, Optional ByVal aceptar As Boolean = True)
             Dim ed = col.Editor
             mEditorCol = Nothing
             ' Mono pasaría el foco del control que se oculta al siguiente de la forma
             If ed.ContainsFocus Then Focus()
             ed.Visible = False
-            If Not aceptar Then Return
-            Dim nuevo As Object = If(TypeOf ed Is DateTimePicker, CType(ed, DateTimePicker).Value, ed.Text)
-            Dim args As New BeforeColUpdateEventArgs(col, col.Value)
-            RaiseEvent BeforeColUpdate(Me, args)
-            If args.Cancel Then Return
-            col.Value = nuevo
-            If mAlta IsNot Nothing Then mAltaCambio = True
-            RaiseEvent AfterColUpdate(Me, New ColEventArgs(col))
+            If aceptar Then
+                Dim nuevo As Object = If(TypeOf ed Is DateTimePicker, CType(ed, DateTimePicker).Value, ed.Text)
+                Dim args As New BeforeColUpdateEventArgs(col, col.Value)
+                RaiseEvent BeforeColUpdate(Me, args)
+                If args.Cancel Then Return
+                col.Value = nuevo
+                If mAlta IsNot Nothing Then mAltaCambio = True
+                RaiseEvent AfterColUpdate(Me, New ColEventArgs(col))
+            End If
+            RaiseEvent AfterColEdit(Me, New ColEventArgs(col))
         End Sub
 
         ' BeforeColUpdate con el valor aún fuera del renglón (la DataGridView de Mono valida antes de

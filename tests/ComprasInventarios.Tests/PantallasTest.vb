@@ -1,0 +1,105 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Torvavan.ConexionSQL
+
+''' <summary>
+''' Pantallas de compras, inventarios y del catálogo de productos contra el suplente de SQL Server,
+''' bajo Xvfb: las rejillas se manejan como el
+''' usuario (celda, editor de la columna, Enter) y los mensajes de la pantalla se contestan con Sí
+''' (con No los de guardar la información o los cambios).
+''' </summary>
+Public Class PantallasTest
+    Implements IDisposable
+
+    Private ReadOnly cn As New Conexion(DatosPrueba.Servidor, "BDBelvoVioDesarrollo", "sa", "suplente")
+    Private ReadOnly cnf As New ModuloCatalogos.ConfiguracionGeneral(cn)
+    Private ReadOnly mensajes As New List(Of String)
+    Private WithEvents contestador As New Timer With {.Interval = 200}
+
+    Public Sub New()
+        cnf.FillData(1)
+        cnf.prUsuarioLogueado = New Torvavan.TI.CalleRo.UsuarioLogueado(cn, "torvavan")
+        Assert.True(cnf.prUsuarioLogueado.Loguear("Administrador", "<password_admin>", 1))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        contestador.Stop()
+        cn.Conection.Close()
+    End Sub
+
+    ''' <summary>Contesta Sí a los mensajes que la pantalla abre (cnfFrmMensajes) y anota su texto.</summary>
+    Private Sub contestador_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles contestador.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "cnfFrmMensajes" AndAlso f.Visible Then
+                Dim texto As String = String.Join(" ", Todos(f).Where(Function(c) Not TypeOf c Is ButtonBase).Select(Function(c) c.Text))
+                mensajes.Add(texto)
+                ' Al cerrar la pantalla no se guarda lo que quedó en ella
+                f.DialogResult = If(texto.Contains("Desea guardar l"), DialogResult.No, DialogResult.Yes)
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Private Shared Function Todos(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(h) {h}.Concat(Todos(h)))
+    End Function
+
+    Private Shared Function Control(ByVal f As Form, ByVal nombre As String) As Object
+        Return f.GetType().GetProperty(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)
+    End Function
+
+    Private Shared Sub Oprimir(ByVal f As Form, ByVal boton As String)
+        Dim b = Control(f, boton)
+        b.GetType().GetMethod("PerformClick", Type.EmptyTypes).Invoke(b, Nothing)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Con dos proveedores sin precio el producto llega sin proveedor; el de la prueba se elige en la
+    ''' columna Proveedor con su editor (cboProveedores) y Enter; al generar el pedido (F8, F9) queda
+    ''' grabado un pedido a ese proveedor con el producto.
+    ''' </summary>
+    <Fact>
+    Public Sub PedidoSugeridoSeGuardaConElProveedorElegidoEnLaRejilla()
+        Using datos As New DatosPrueba()
+            Dim otro As Integer = datos.Proveedor + 1
+            datos.Ejecutar("INSERT INTO catProveedoresCat (codigoProveedor, nombreProveedor, aliasProveedor, RFC, fechaAlta, estatus, tipoProveedor, " &
+                           "saldo, importeNotasCredito) VALUES (@p, 'AAAA PROVEEDOR DE PRUEBA', '', 'XAXX010101000', NOW(), 'A', 1, 0, 0)", "@p", otro)
+            Dim f As Form = New BelvoVio.comFrmPedidoSugerido(cn, cnf)
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                f.GetType().GetMethod("agregarProducto", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {datos.Codigo})
+                Dim grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid = Control(f, "grdDetallePedido")
+                Dim cbo As C1.Win.C1List.C1Combo = Control(f, "cboProveedores")
+                grd.Item(0, 4) = 3
+                grd.Focus()
+                grd.Col = 6
+                grd.EditActive = True
+                Application.DoEvents()
+                Assert.True(cbo.Visible)
+                Assert.Equal(0, CInt(grd.Item(0, 5)))
+                cbo.SelectedValue = datos.Proveedor
+                GetType(C1.Win.C1List.C1Combo).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cbo, {New KeyEventArgs(Keys.Enter)})
+                Application.DoEvents()
+                Assert.Equal(datos.Proveedor, CInt(grd.Item(0, 5)))
+
+                Oprimir(f, "btnGenerarPedido")
+                Oprimir(f, "btnProveedoresAceptar")
+                contestador.Stop()
+                Assert.DoesNotContain(mensajes, Function(m) m.Contains("No hay ningun proveedor"))
+                Assert.Equal(3D, CDec(datos.Ejecutar("SELECT D.cantidadPedidaConCargo FROM pedPedidosDet D JOIN pedPedidosCab C ON C.folioPedido = D.folioPedido " &
+                                                     "AND C.codigoSucursal = D.codigoSucursal WHERE C.codigoProveedor = @p AND D.codigoProducto = @c",
+                                                     "@p", datos.Proveedor, "@c", datos.Producto)))
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+                datos.Ejecutar("DELETE FROM pedPedidosCab WHERE codigoProveedor = @p", "@p", otro)
+                datos.Ejecutar("DELETE FROM catProveedoresCat WHERE codigoProveedor = @p", "@p", otro)
+            End Try
+        End Using
+    End Sub
+
+End Class
