@@ -745,9 +745,34 @@ Namespace C1.Win.C1TrueDBGrid
             RaiseEvent ColResize(Me, New ColResizeEventArgs(Columna(e.Column)))
         End Sub
 
-        ' Eventos de la rejilla a partir de los de la DataGridView
+        ' Eventos de la rejilla a partir de los de la DataGridView. Mientras se llena la tabla enlazada
+        ' (BeginLoadData … EndLoadData: el DataAdapter aún tiene abierto su lector) la rejilla real no
+        ' avisa RowColChange; se avisa después, ya terminado el llenado
         Protected Overrides Sub OnCurrentCellChanged(ByVal e As EventArgs)
             MyBase.OnCurrentCellChanged(e)
+            If TablaEnCarga() Then
+                If IsHandleCreated AndAlso Not mCambioPendiente Then
+                    mCambioPendiente = True
+                    BeginInvoke(New MethodInvoker(AddressOf AvisaCambioCelda))
+                End If
+                Return
+            End If
+            AvisaCambioCelda()
+        End Sub
+
+        Private mCambioPendiente As Boolean
+        Private Shared ReadOnly RestriccionesDe As Reflection.PropertyInfo = GetType(DataTable).GetProperty("EnforceConstraints", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+        ' Una tabla se llena con sus restricciones suspendidas hasta que termina (EndLoadData)
+        Private Function TablaEnCarga() As Boolean
+            Dim cm = Administrador
+            Dim tabla As DataTable = If(cm Is Nothing, Nothing, TablaDe(cm.List))
+            Return tabla IsNot Nothing AndAlso RestriccionesDe IsNot Nothing AndAlso Not CBool(RestriccionesDe.GetValue(tabla, Nothing))
+        End Function
+
+        Private Sub AvisaCambioCelda()
+            mCambioPendiente = False
+            If IsDisposed Then Return
             Dim f = Row, c = Col
             If f = mUltFila AndAlso c = mUltCol Then Return
             Dim args As New RowColChangeEventArgs(mUltFila)

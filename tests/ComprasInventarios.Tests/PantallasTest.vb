@@ -102,4 +102,46 @@ Public Class PantallasTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Buscar (F3) lista las bonificaciones del proveedor y muestra el detalle de la primera sin
+    ''' mensaje de error.
+    ''' </summary>
+    <Fact>
+    Public Sub BusquedaDeBonificacionesListaConSuDetalle()
+        Using datos As New DatosPrueba()
+            Dim folio As String = "B" & datos.Producto.ToString
+            datos.Ejecutar("INSERT INTO comBonificacionesNCCab (folioBonificacion, codigoSucursal, codigoProveedor, fechaBonificacion, " &
+                           "importeBonificacion, importeIVA, estatus) VALUES (@f, @s, @p, NOW(), 100, 16, 'V')",
+                           "@f", folio, "@s", DatosPrueba.Sucursal, "@p", datos.Proveedor)
+            datos.Ejecutar("INSERT INTO comBonificacionesNCDet (folioBonificacion, codigoSucursal, codigoProducto, renglon, codigoRelacionado, " &
+                           "cantidad, importeBonificacion) VALUES (@f, @s, @p, 1, @c, 2, 50)",
+                           "@f", folio, "@s", DatosPrueba.Sucursal, "@p", datos.Producto, "@c", datos.Codigo)
+            Dim menu As New Form
+            menu.Controls.Add(New Panel With {.Name = "rbtMenu"})
+            Dim f As Form = New BelvoVio.catFrmABCdeProveedoresBonificacionesBuscar(cn, cnf, datos.Proveedor, New ModuloCatalogos.ProveedoresDS.ListadoBonificacionesCabDTDataTable)
+            Try
+                contestador.Start()
+                f.Show(menu)
+                Application.DoEvents()
+                CType(Control(f, "dtpFechaIni"), DateTimePicker).Value = Today.AddDays(-1)
+                CType(Control(f, "dtpFechaFin"), DateTimePicker).Value = Today.AddDays(1)
+                Oprimir(f, "btnBuscar")
+                For i As Integer = 1 To 5
+                    Application.DoEvents()
+                Next
+                contestador.Stop()
+                Assert.Empty(mensajes)
+                Dim listado As DataTable = CType(Control(f, "grdListadoBonificaciones"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).DataSource
+                Dim detalle As DataTable = CType(Control(f, "grdDetalleBonificaciones"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).DataSource
+                Assert.Equal(folio, listado.Rows.Cast(Of DataRow).Single()("folio"))
+                Assert.Equal(datos.Codigo, detalle.Rows.Cast(Of DataRow).Single()("codigoRelacionado"))
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+                menu.Dispose()
+            End Try
+        End Using
+    End Sub
+
 End Class
