@@ -53,10 +53,11 @@ Namespace C1.Win.C1Input
             End Get
         End Property
 
-        ' Valor del control: el texto convertido al tipo de dato del control
+        ' Valor del control: el texto convertido al tipo de dato del control; vacío es DBNull (o "" si
+        ' el tipo es texto), el valor que las pantallas leen con .Value.ToString
         Public Property Value As Object
             Get
-                If Text.Trim = "" Then Return If(EmptyAsNull, DBNull.Value, If(DataType Is GetType(String), "", Nothing))
+                If Text.Trim = "" Then Return If(EmptyAsNull OrElse DataType IsNot GetType(String), DBNull.Value, "")
                 If DataType Is Nothing OrElse DataType Is GetType(String) Then Return Text
                 Try
                     If EsNumerico Then Return Convert.ChangeType(Decimal.Parse(Text, NumberStyles.Any), DataType)

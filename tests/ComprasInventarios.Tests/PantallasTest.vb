@@ -144,4 +144,28 @@ Public Class PantallasTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Toma selectiva por rango de precios con los precios vacíos: la pantalla pide el rango con su
+    ''' mensaje (91).
+    ''' </summary>
+    <Fact>
+    Public Sub TomaSelectivaSinRangoDePreciosLoPide()
+        Dim f As Form = New BelvoVio.invFrmTomaInventario(cn, cnf)
+        Try
+            f.Show()
+            Application.DoEvents()
+            contestador.Start()
+            Control(f, "rbInventarioSelectivo").Checked = True
+            Oprimir(f, "btnRangoPrecios")
+            Oprimir(f, "btnContinuar")
+            Application.DoEvents()
+            contestador.Stop()
+            Assert.Equal({"Proporcione el rango de precios"}, mensajes.Select(Function(m) m.Trim).ToArray)
+        Finally
+            contestador.Start()
+            f.Close()
+            contestador.Stop()
+        End Try
+    End Sub
+
 End Class
