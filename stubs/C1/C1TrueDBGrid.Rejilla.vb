@@ -1027,7 +1027,9 @@ Namespace C1.Win.C1TrueDBGrid
         ' Antes de mover la celda actual termina su edición (los manejadores de sus eventos pueden
         ' mover el cursor ellos mismos) y el renglón que se deja pasa sus valores a la fuente. A la
         ' línea de alta se llega desde el último renglón: la DataGridView de Mono mueve ahí la
-        ' posición de la fuente y regresaría a él.
+        ' posición de la fuente y regresaría a él. Mientras la lista se rehace (Reset, con la rejilla
+        ' aún sin sus renglones) la línea de alta no sigue a los renglones de la fuente y no se mueve:
+        ' la DataGridView fallaría y la tabla, al terminar su llenado, callaría el aviso a las demás.
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
             Dim actual = CurrentCell
             If Not mAjustando AndAlso actual IsNot Nothing AndAlso (actual.ColumnIndex <> columnIndex OrElse actual.RowIndex <> rowIndex) Then
@@ -1038,7 +1040,7 @@ Namespace C1.Win.C1TrueDBGrid
                 If rowIndex <> actual.RowIndex AndAlso Not ActualizaRenglon(actual.RowIndex) Then Return False
             End If
             Dim cm = Administrador
-            If rowIndex >= 0 AndAlso rowIndex = NewRowIndex AndAlso cm IsNot Nothing AndAlso cm.Count > 0 AndAlso cm.Position <> cm.Count - 1 Then cm.Position = cm.Count - 1
+            If rowIndex >= 0 AndAlso rowIndex = NewRowIndex AndAlso cm IsNot Nothing AndAlso NewRowIndex = cm.Count AndAlso cm.Count > 0 AndAlso cm.Position <> cm.Count - 1 Then cm.Position = cm.Count - 1
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End Function
 

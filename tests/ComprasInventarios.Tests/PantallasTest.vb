@@ -168,4 +168,43 @@ Public Class PantallasTest
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Importar un archivo de texto (separado por |) para integrar: la vista previa y, tras
+    ''' Continuar, la lista a importar muestran los dos productos, también en una segunda importación.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportacionDeProductosMuestraSusRenglones()
+        Using datos As New DatosPrueba()
+            Dim archivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "importar" & datos.Producto & ".txt")
+            Dim codigos As String() = {"97" & datos.Producto & "01", "97" & datos.Producto & "02"}
+            IO.File.WriteAllLines(archivo, codigos.Select(Function(c) c & "|PRODUCTO IMPORTADO " & c & "|SI|10|20|0|20|50|0|20|50|UNIDAD|NO|SI|PRUEBA COMPRAS|||NO"))
+            Dim f As Form = New BelvoVio.catFrmABCdeProductosImportarExportar(cn, cnf)
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                For vuelta As Integer = 1 To 2
+                    ' Sí a «¿Desea Integrar/Actualizar...?» (btnImpArchivo) es integrar
+                    f.GetType().GetField("lTipoIntegracion", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, 0)
+                    Assert.True(f.GetType().GetMethod("importarArchivoExcelTexto", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {archivo, False}))
+                    f.GetType().GetMethod("mostrarPanelCargaPrevia", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {0})
+                    Application.DoEvents()
+                    Assert.Equal(2, CType(Control(f, "grdCargaPrevia"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                    Oprimir(f, "btnCargaPreviaContinuar")
+                    Assert.Equal(2, CType(Control(f, "grdImportarProductos"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                    Oprimir(f, "btnImportarProductosRegresar")
+                    Oprimir(f, "btnCargaPreviaRegresar")
+                Next
+                contestador.Stop()
+                Assert.Empty(mensajes)
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+                IO.File.Delete(archivo)
+                datos.Ejecutar("DELETE FROM catProductosIntegracionTemp WHERE codigoRelacionado IN (@a, @b)", "@a", codigos(0), "@b", codigos(1))
+            End Try
+        End Using
+    End Sub
+
 End Class
