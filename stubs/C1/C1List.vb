@@ -244,6 +244,35 @@ Namespace C1.Win.C1List
             MyBase.OnSelectedValueChanged(e)
         End Sub
 
+        ' Una lista que se vuelve a llenar (estaba vacía) deja el combo sin selección, como el control
+        ' real: el CurrencyManager pasa al primer renglón y el ComboBox lo tomaría
+        Private mLista As CurrencyManager, mCuenta As Integer
+
+        Private Sub VigilaLista()
+            If mLista Is DataManager Then Return
+            If mLista IsNot Nothing Then RemoveHandler mLista.ListChanged, AddressOf Lista_ListChanged
+            mLista = DataManager
+            If mLista Is Nothing Then Return
+            mCuenta = mLista.Count
+            AddHandler mLista.ListChanged, AddressOf Lista_ListChanged
+        End Sub
+
+        Private Sub Lista_ListChanged(ByVal sender As Object, ByVal e As ComponentModel.ListChangedEventArgs)
+            Dim antes As Integer = mCuenta
+            mCuenta = mLista.Count
+            If antes = 0 AndAlso mCuenta > 0 AndAlso SelectedIndex >= 0 Then SelectedValue = Nothing
+        End Sub
+
+        Protected Overrides Sub OnBindingContextChanged(ByVal e As EventArgs)
+            MyBase.OnBindingContextChanged(e)
+            VigilaLista()
+        End Sub
+
+        Protected Overrides Sub OnDataSourceChanged(ByVal e As EventArgs)
+            MyBase.OnDataSourceChanged(e)
+            VigilaLista()
+        End Sub
+
         ' Vaciar el texto deja el combo sin selección, como en el control real
         Public Overrides Property Text As String
             Get

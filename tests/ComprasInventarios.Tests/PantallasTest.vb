@@ -207,4 +207,30 @@ Public Class PantallasTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' En el catálogo de productos, limpiar (lo que sigue a guardar) vuelve a llenar la lista de
+    ''' proveedores; el Nuevo que sigue no pregunta si se guardan cambios.
+    ''' </summary>
+    <Fact>
+    Public Sub ProductoLimpioNoPideGuardarCambios()
+        Using datos As New DatosPrueba()
+            Dim f As Form = New BelvoVio.catFrmABCdeProductos(cn, cnf)
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Oprimir(f, "btnNuevo")
+                mensajes.Clear()
+                f.GetType().GetMethod("limpiar").Invoke(f, Nothing)
+                Oprimir(f, "btnNuevo")
+                contestador.Stop()
+                Assert.DoesNotContain(mensajes, Function(m) m.Contains("guardar los cambios"))
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+            End Try
+        End Using
+    End Sub
+
 End Class
