@@ -745,9 +745,34 @@ Namespace C1.Win.C1TrueDBGrid
             RaiseEvent ColResize(Me, New ColResizeEventArgs(Columna(e.Column)))
         End Sub
 
-        ' Eventos de la rejilla a partir de los de la DataGridView
+        ' Eventos de la rejilla a partir de los de la DataGridView. Mientras se llena la tabla enlazada
+        ' (BeginLoadData … EndLoadData: el DataAdapter aún tiene abierto su lector) la rejilla real no
+        ' avisa RowColChange; se avisa después, ya terminado el llenado
         Protected Overrides Sub OnCurrentCellChanged(ByVal e As EventArgs)
             MyBase.OnCurrentCellChanged(e)
+            If TablaEnCarga() Then
+                If IsHandleCreated AndAlso Not mCambioPendiente Then
+                    mCambioPendiente = True
+                    BeginInvoke(New MethodInvoker(AddressOf AvisaCambioCelda))
+                End If
+                Return
+            End If
+            AvisaCambioCelda()
+        End Sub
+
+        Private mCambioPendiente As Boolean
+        Private Shared ReadOnly RestriccionesDe As Reflection.PropertyInfo = GetType(DataTable).GetProperty("EnforceConstraints", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+        ' Una tabla se llena con sus restricciones suspendidas hasta que termina (EndLoadData)
+        Private Function TablaEnCarga() As Boolean
+            Dim cm = Administrador
+            Dim tabla As DataTable = If(cm Is Nothing, Nothing, TablaDe(cm.List))
+            Return tabla IsNot Nothing AndAlso RestriccionesDe IsNot Nothing AndAlso Not CBool(RestriccionesDe.GetValue(tabla, Nothing))
+        End Function
+
+        Private Sub AvisaCambioCelda()
+            mCambioPendiente = False
+            If IsDisposed Then Return
             Dim f = Row, c = Col
             If f = mUltFila AndAlso c = mUltCol Then Return
             Dim args As New RowColChangeEventArgs(mUltFila)
@@ -808,21 +833,24 @@ Namespace C1.Win.C1TrueDBGrid
             ed.Focus()
         End Sub
 
-        ' Pasa el texto del control externo a la celda, con los eventos de actualización
+        ' Pasa el texto del control externo a la celda, con los eventos de actualización, y termina la
+        ' edición con AfterColEdit, como la edición en la celda (también al descartarla)
         Friend Sub TerminaEditor(ByVal col As C1DataColumn, Optional ByVal aceptar As Boolean = True)
             Dim ed = col.Editor
             mEditorCol = Nothing
             ' Mono pasaría el foco del control que se oculta al siguiente de la forma
             If ed.ContainsFocus Then Focus()
             ed.Visible = False
-            If Not aceptar Then Return
-            Dim nuevo As Object = If(TypeOf ed Is DateTimePicker, CType(ed, DateTimePicker).Value, ed.Text)
-            Dim args As New BeforeColUpdateEventArgs(col, col.Value)
-            RaiseEvent BeforeColUpdate(Me, args)
-            If args.Cancel Then Return
-            col.Value = nuevo
-            If mAlta IsNot Nothing Then mAltaCambio = True
-            RaiseEvent AfterColUpdate(Me, New ColEventArgs(col))
+            If aceptar Then
+                Dim nuevo As Object = If(TypeOf ed Is DateTimePicker, CType(ed, DateTimePicker).Value, ed.Text)
+                Dim args As New BeforeColUpdateEventArgs(col, col.Value)
+                RaiseEvent BeforeColUpdate(Me, args)
+                If args.Cancel Then Return
+                col.Value = nuevo
+                If mAlta IsNot Nothing Then mAltaCambio = True
+                RaiseEvent AfterColUpdate(Me, New ColEventArgs(col))
+            End If
+            RaiseEvent AfterColEdit(Me, New ColEventArgs(col))
         End Sub
 
         ' BeforeColUpdate con el valor aún fuera del renglón (la DataGridView de Mono valida antes de
@@ -999,7 +1027,9 @@ Namespace C1.Win.C1TrueDBGrid
         ' Antes de mover la celda actual termina su edición (los manejadores de sus eventos pueden
         ' mover el cursor ellos mismos) y el renglón que se deja pasa sus valores a la fuente. A la
         ' línea de alta se llega desde el último renglón: la DataGridView de Mono mueve ahí la
-        ' posición de la fuente y regresaría a él.
+        ' posición de la fuente y regresaría a él. Mientras la lista se rehace (Reset, con la rejilla
+        ' aún sin sus renglones) la línea de alta no sigue a los renglones de la fuente y no se mueve:
+        ' la DataGridView fallaría y la tabla, al terminar su llenado, callaría el aviso a las demás.
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
             Dim actual = CurrentCell
             If Not mAjustando AndAlso actual IsNot Nothing AndAlso (actual.ColumnIndex <> columnIndex OrElse actual.RowIndex <> rowIndex) Then
@@ -1010,7 +1040,7 @@ Namespace C1.Win.C1TrueDBGrid
                 If rowIndex <> actual.RowIndex AndAlso Not ActualizaRenglon(actual.RowIndex) Then Return False
             End If
             Dim cm = Administrador
-            If rowIndex >= 0 AndAlso rowIndex = NewRowIndex AndAlso cm IsNot Nothing AndAlso cm.Count > 0 AndAlso cm.Position <> cm.Count - 1 Then cm.Position = cm.Count - 1
+            If rowIndex >= 0 AndAlso rowIndex = NewRowIndex AndAlso cm IsNot Nothing AndAlso NewRowIndex = cm.Count AndAlso cm.Count > 0 AndAlso cm.Position <> cm.Count - 1 Then cm.Position = cm.Count - 1
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End Function
 
