@@ -392,7 +392,8 @@ END //
 
 -- ----------------------------------------------------------------------------- Servicios electrónicos
 -- Opcion 1: telefónicas con recargas activas del proveedor; 12: las de 3V Digital y ServyTAE (4 y 5);
--- 2: recargas o remesas activas del proveedor (de una telefónica, o de todas con telefónica 0);
+-- 2: recargas activas del proveedor (de una telefónica, o de todas con telefónica 0); 10: las remesas
+-- de Prepago Integral (proveedor 3, el de ProveedorPagoServicios, sin tiempo aire);
 -- 3, 7, 11: pago de servicios de Pagatodo (1), LDI (2) y Datalogic (4); 4: un servicio;
 -- 5 y 6: los servicios de Pagatodo y de LDI para activarlos en la configuración; 8: el catálogo
 -- completo (servicio de actualización); 9: las telefónicas del catálogo con servicios del proveedor y su
@@ -417,11 +418,12 @@ BEGIN
          WHERE s.status = 'A' AND s.telefonica > 0
            AND ((`@opcion` = 12 AND s.proveedor IN (4, 5)) OR (`@opcion` <> 12 AND s.proveedor = `@proveedor`))
          ORDER BY s.telefonica;
-    WHEN `@opcion` = 2 THEN
+    WHEN `@opcion` IN (2, 10) THEN
         SELECT codigoServicioElectronico, SKU, descripcion, telefonica, proveedor, importe, tasaIVA, cobrarComision,
                importeComision, tasaIVAComision, CAST(longitudReferencia AS CHAR) AS longitudReferencia
           FROM catServiciosElectronicosCat
-         WHERE status = 'A' AND proveedor = `@proveedor` AND (IFNULL(`@telefonica`, 0) = 0 OR telefonica = `@telefonica`)
+         WHERE status = 'A' AND (IFNULL(`@telefonica`, 0) = 0 OR telefonica = `@telefonica`)
+           AND IF(`@opcion` = 10, tipoServicioTAE = 0 AND proveedor = 3, proveedor = `@proveedor`)
          ORDER BY importe, codigoServicioElectronico;
     WHEN `@opcion` IN (3, 7, 11) THEN
         -- en los pagos de LDI (7) la pantalla lee en proveedor el servicio de LDI con que se cobra

@@ -559,7 +559,7 @@ Public Class cajFrmVentasRemesas
             lblEncabezadoForma.Text = "Remesas - PONI Pin"
             pnlSeleccionMonto.Visible = True
             pnlEmpresasRemesas.Visible = False
-            lClsServiciosElectronicos.FillDataDetalleRemesas(0, 0, proveedor, ServiciosDS.remesasDT, 2)
+            lClsServiciosElectronicos.FillDataDetalleRemesas(0, 0, proveedor, ServiciosDS.remesasDT, 10)
 
 
             ConfiguracComboMontoRemesas()
