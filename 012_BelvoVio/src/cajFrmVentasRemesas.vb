@@ -972,7 +972,8 @@ Public Class cajFrmVentasRemesas
 
                     ' The sender's phone, the provider folio, the beneficiary phone and the
                     ' success code are all stored in this one detail row under folio n.
-                    VentasDS.PagosServiciosDetDT.AddPagosServiciosDetDTRow(n, .codigoServicioElectronico, lClsConfiguracionGeneral.prCodigoSucursal, lClsConfiguracionGeneral.prCodigoCaja, CType(2, Short), lFecha, .SKU, lSenderMobile, referenciaBase, referenciaAbono, .importe, lIva, compañia, subServicio, codigoBarra, mensajePie, .importeComision, ImporComisionSI, manejaComision, imprimirCB, totalxOperacion, lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado)
+                    ' La comisión va sin IVA y su IVA aparte, como en tiempo aire y pago de servicios: el ticket y el corte suman las dos
+                    VentasDS.PagosServiciosDetDT.AddPagosServiciosDetDTRow(n, .codigoServicioElectronico, lClsConfiguracionGeneral.prCodigoSucursal, lClsConfiguracionGeneral.prCodigoCaja, CType(2, Short), lFecha, .SKU, lSenderMobile, referenciaBase, referenciaAbono, .importe, lIva, compañia, subServicio, codigoBarra, mensajePie, .importeComision - ImporComisionSI, ImporComisionSI, manejaComision, imprimirCB, totalxOperacion, lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado)
                 End With
 
                 VentasDS.IngresosCajaDT.Clear()
