@@ -783,7 +783,8 @@ Public Class Ventas
 
     ''' <summary>
     ''' Ticket del pago de servicios, recarga o remesa: el detalle del pago y los campos que dio
-    ''' el proveedor (segunda columna de dtCampos).
+    ''' el proveedor (la última columna de dtCampos: el dato de Datalogic o la leyenda de PagaTodo,
+    ''' 3V Digital y ServyTAE, que se parte al ancho del ticket).
     ''' </summary>
     Public Sub TicketServiciosElectronicos(ByVal folioPago As String, ByVal reimpresion As Boolean, ByVal abrirCajon As Boolean,
                                            ByVal clsConfiguracionGeneral As ModuloCatalogos.ConfiguracionGeneral, ByVal proveedor As Integer,
@@ -819,9 +820,9 @@ Public Class Ventas
                     End If
                 End With
             Next
-            If dtCampos IsNot Nothing AndAlso dtCampos.Columns.Count > 1 Then
+            If dtCampos IsNot Nothing AndAlso dtCampos.Columns.Count > 0 Then
                 For Each drCampo As DataRow In dtCampos.Rows
-                    clsTicket.AnadirElemento(ModuloCatalogos.Ticket.cambiarCaracteres(Left(drCampo(1).ToString, columnas)))
+                    clsTicket.AnadirElemento(ModuloCatalogos.Ticket.cambiarCaracteres(drCampo(dtCampos.Columns.Count - 1).ToString))
                 Next
             End If
             clsTicket.AnadirTotal(clsTicket.alinearTextoDerecha("TOTAL:  " & Right(Space(10) & total.ToString("###,###,##0.00"), 10), columnas))
