@@ -108,6 +108,8 @@ Partial Public Class cajFrmCapturaVentas
 
                             Exit Sub
                         End If
+                        'el escritor sólo prueba que la impresora esté lista; abierto, la siguiente venta ya no la abre
+                        swimpresora.Close()
 
                         ' There are two terminal paths. With CDP this block only reads the card,
                         ' and the charge itself happens later in pagoConTarjetaCDP. With LDI the
