@@ -16,10 +16,11 @@ consola="$paquetes/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 mkdir -p tests/resultados
 rm -f tests/resultados/*.xml
 error=0
+# Una clase de pruebas a la vez: dos pantallas a la vez hacen caer la biblioteca gráfica de Mono (libgdiplus).
 for dll in tests/*/bin/Release/net48/*.Tests.dll; do
   [ -f "$dll" ] || continue
   nombre=$(basename "$dll" .dll)
-  xvfb-run -a mono "$consola" "$dll" -noshadow -xml "tests/resultados/$nombre.xml" || error=1
+  xvfb-run -a mono "$consola" "$dll" -noshadow -parallel none -xml "tests/resultados/$nombre.xml" || error=1
 done
 
 bash servicios.sh detener
