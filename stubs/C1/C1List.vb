@@ -244,6 +244,13 @@ Namespace C1.Win.C1List
             MyBase.OnSelectedValueChanged(e)
         End Sub
 
+        ' Fijar el ValueMember avisa el valor del elemento ya elegido, como el control real (el ComboBox de Mono
+        ' no lo avisa: la remesa del primer monto de la lista se mandaba sin producto)
+        Protected Overrides Sub OnValueMemberChanged(ByVal e As EventArgs)
+            MyBase.OnValueMemberChanged(e)
+            If DataSource IsNot Nothing AndAlso SelectedIndex >= 0 Then OnSelectedValueChanged(EventArgs.Empty)
+        End Sub
+
         ' Una lista que se vuelve a llenar (estaba vacía) deja el combo sin selección, como el control
         ' real: el CurrencyManager pasa al primer renglón y el ComboBox lo tomaría
         Private mLista As CurrencyManager, mCuenta As Integer

@@ -137,14 +137,16 @@ Public Class ServiciosElectronicosPantallasTests
         Assert.DoesNotContain(clave + 3, codigos)
     End Sub
 
-    ''' <summary>Una remesa de 200 con comisión de 20 se cobra en 220 y su ticket suma 220.</summary>
+    ''' <summary>
+    ''' Una remesa del monto que la lista trae elegido (el primero: 100 con comisión de 15) se cobra en 115 y su
+    ''' ticket suma 115.
+    ''' </summary>
     <Fact>
     Public Sub RemesaGuardaLoQueCobraLaPantalla()
         Dim f As Form = Remesas()
-        Miembro(f, "cboMontoRemesas").SelectedValue = clave + 1
         Dim cobrado As Double = Cobrar(f)
-        Assert.Equal(220.0, cobrado)
-        Assert.Equal(cobrado, TotalGuardado(clave + 1))
+        Assert.Equal(115.0, cobrado)
+        Assert.Equal(cobrado, TotalGuardado(clave))
     End Sub
 
     ''' <summary>Una recarga Telcel de 100 por 3V Digital con comisión de 10 se cobra en 110 y su ticket suma 110.</summary>
