@@ -624,6 +624,9 @@ Public Class cnfFrmBase
         MyBase.New()
         Try
             Me.InitializeComponent()
+            ' Las pantallas miden 880 × 575 píxeles (cnfFrmBase_Load): no se escalan con la fuente,
+            ' que fuera de Windows es otra (Arial mide 8 × 14 y no 7 × 16) y las sacaría de ese marco
+            Me.AutoScaleMode = Windows.Forms.AutoScaleMode.None
 
             'paso de variables locales a generales
             lclsCripto = New DataCripto(LLAVECifrar)
@@ -653,6 +656,7 @@ Public Class cnfFrmBase
 
         Try
             Me.InitializeComponent()
+            Me.AutoScaleMode = Windows.Forms.AutoScaleMode.None
 
             'paso de variables locales a generales
             lCreaInstancia = New Instanciador
