@@ -56,7 +56,29 @@ Namespace C1.Win.C1TrueDBGrid
         Public Property AllowArrows As Boolean = True
         Public Property AllowUpdateOnBlur As Boolean = True
         Public Property DirectionAfterEnter As DirectionAfterEnterEnum = DirectionAfterEnterEnum.MoveRight
+        ' La real despliega la rejilla hija bajo el renglón del padre que tiene detalle: aquí la hija se
+        ' ve mientras el renglón actual del padre tiene renglones de detalle
+        Private mHija As C1TrueDBGrid, mEsHija As Boolean
+
         Public Property ChildGrid As C1TrueDBGrid
+            Get
+                Return mHija
+            End Get
+            Set(ByVal valor As C1TrueDBGrid)
+                mHija = valor
+                If valor IsNot Nothing Then valor.mEsHija = True : valor.Visible = valor.RowCount > 0
+            End Set
+        End Property
+
+        Protected Overrides Sub OnRowsAdded(ByVal e As DataGridViewRowsAddedEventArgs)
+            MyBase.OnRowsAdded(e)
+            If mEsHija Then Visible = True
+        End Sub
+
+        Protected Overrides Sub OnRowsRemoved(ByVal e As DataGridViewRowsRemovedEventArgs)
+            MyBase.OnRowsRemoved(e)
+            If mEsHija Then Visible = RowCount > 0
+        End Sub
         Public Property DataView As DataViewEnum
         Public Shadows Property MultiSelect As MultiSelectEnum
 
@@ -518,14 +540,24 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
+        ' La DataGridView de Mono no dibuja el texto de una celda en la que no cabe completo (4 píxeles
+        ' de margen y la línea divisoria): el renglón crece hasta que cabe su fuente, también al cambiarla
+        Private mAltoRenglon As Integer
+
         Public Property RowHeight As Integer
             Get
                 Return RowTemplate.Height
             End Get
             Set(ByVal valor As Integer)
-                RowTemplate.Height = valor
+                mAltoRenglon = valor
+                RowTemplate.Height = Math.Max(valor, Font.Height + 5)
             End Set
         End Property
+
+        Protected Overrides Sub OnFontChanged(ByVal e As EventArgs)
+            MyBase.OnFontChanged(e)
+            If mAltoRenglon > 0 Then RowTemplate.Height = Math.Max(mAltoRenglon, Font.Height + 5)
+        End Sub
 
         Public Property MarqueeStyle As MarqueeEnum
             Get
@@ -1109,6 +1141,7 @@ Namespace C1.Win.C1TrueDBGrid
 
         Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
             MyBase.OnDataBindingComplete(e)
+            If mEsHija Then Visible = RowCount > 0
             If mFilterBar Then UbicaFiltros()
         End Sub
     End Class
