@@ -7,6 +7,7 @@ Imports Torvavan.ConexionSQL
 ''' escribe el importe y las observaciones, se oprime OK (F9) y el movimiento queda en
 ''' venMovimientosCaja con el cajero que entró. Los mensajes de la pantalla se contestan solos.
 ''' </summary>
+<Collection("Pantallas de caja")>
 Public Class MovimientosCajaTests
     Implements IDisposable
 
