@@ -181,6 +181,13 @@ Namespace C1.Win.C1TrueDBGrid
         Private Sub GenerarColumnas(ByVal fuente As Object, ByVal miembro As String, Optional ByVal rehacer As Boolean = False)
             Dim lista = Campos(fuente, miembro)
             If lista Is Nothing Then Return
+            ' Una columna del diseño con un campo lógico es una casilla, como la que crea el enlace
+            Dim logicos = lista.Where(Function(x) x.Item3 Is GetType(Boolean)).Select(Function(x) x.Item1).ToList
+            For Each c In (From x As DataGridViewColumn In MyBase.Columns Where TypeOf x Is DataGridViewTextBoxColumn AndAlso Not mGeneradas.Contains(x) AndAlso logicos.Contains(x.DataPropertyName, StringComparer.OrdinalIgnoreCase)).ToList
+                Dim i As Integer = c.Index
+                MyBase.Columns.Remove(c)
+                MyBase.Columns.Insert(i, New DataGridViewCheckBoxColumn With {.Name = c.Name, .HeaderText = c.HeaderText, .DataPropertyName = c.DataPropertyName, .ValueType = GetType(Boolean)})
+            Next
             Dim disenadas = (From c As DataGridViewColumn In MyBase.Columns Where Not mGeneradas.Contains(c) Select c.DataPropertyName).ToList
             lista = lista.Where(Function(x) Not disenadas.Contains(x.Item1, StringComparer.OrdinalIgnoreCase)).ToList
             If Not rehacer AndAlso mGeneradas.Select(Function(c) c.DataPropertyName).SequenceEqual(lista.Select(Function(x) x.Item1), StringComparer.OrdinalIgnoreCase) Then Return
@@ -201,6 +208,8 @@ Namespace C1.Win.C1TrueDBGrid
                 col.HeaderText = campo.Item2
                 col.DataPropertyName = campo.Item1
                 col.ValueType = campo.Item3
+                ' Con diseño, los campos que no trae existen para el código pero no se ven
+                col.Visible = disenadas.Count = 0
                 MyBase.Columns.Add(col)
                 mGeneradas.Add(col)
             Next
