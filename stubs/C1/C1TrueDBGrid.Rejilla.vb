@@ -56,7 +56,29 @@ Namespace C1.Win.C1TrueDBGrid
         Public Property AllowArrows As Boolean = True
         Public Property AllowUpdateOnBlur As Boolean = True
         Public Property DirectionAfterEnter As DirectionAfterEnterEnum = DirectionAfterEnterEnum.MoveRight
+        ' La real despliega la rejilla hija bajo el renglón del padre que tiene detalle: aquí la hija se
+        ' ve mientras el renglón actual del padre tiene renglones de detalle
+        Private mHija As C1TrueDBGrid, mEsHija As Boolean
+
         Public Property ChildGrid As C1TrueDBGrid
+            Get
+                Return mHija
+            End Get
+            Set(ByVal valor As C1TrueDBGrid)
+                mHija = valor
+                If valor IsNot Nothing Then valor.mEsHija = True : valor.Visible = valor.RowCount > 0
+            End Set
+        End Property
+
+        Protected Overrides Sub OnRowsAdded(ByVal e As DataGridViewRowsAddedEventArgs)
+            MyBase.OnRowsAdded(e)
+            If mEsHija Then Visible = True
+        End Sub
+
+        Protected Overrides Sub OnRowsRemoved(ByVal e As DataGridViewRowsRemovedEventArgs)
+            MyBase.OnRowsRemoved(e)
+            If mEsHija Then Visible = RowCount > 0
+        End Sub
         Public Property DataView As DataViewEnum
         Public Shadows Property MultiSelect As MultiSelectEnum
 
@@ -159,6 +181,13 @@ Namespace C1.Win.C1TrueDBGrid
         Private Sub GenerarColumnas(ByVal fuente As Object, ByVal miembro As String, Optional ByVal rehacer As Boolean = False)
             Dim lista = Campos(fuente, miembro)
             If lista Is Nothing Then Return
+            ' Una columna del diseño con un campo lógico es una casilla, como la que crea el enlace
+            Dim logicos = lista.Where(Function(x) x.Item3 Is GetType(Boolean)).Select(Function(x) x.Item1).ToList
+            For Each c In (From x As DataGridViewColumn In MyBase.Columns Where TypeOf x Is DataGridViewTextBoxColumn AndAlso Not mGeneradas.Contains(x) AndAlso logicos.Contains(x.DataPropertyName, StringComparer.OrdinalIgnoreCase)).ToList
+                Dim i As Integer = c.Index
+                MyBase.Columns.Remove(c)
+                MyBase.Columns.Insert(i, New DataGridViewCheckBoxColumn With {.Name = c.Name, .HeaderText = c.HeaderText, .DataPropertyName = c.DataPropertyName, .ValueType = GetType(Boolean)})
+            Next
             Dim disenadas = (From c As DataGridViewColumn In MyBase.Columns Where Not mGeneradas.Contains(c) Select c.DataPropertyName).ToList
             lista = lista.Where(Function(x) Not disenadas.Contains(x.Item1, StringComparer.OrdinalIgnoreCase)).ToList
             If Not rehacer AndAlso mGeneradas.Select(Function(c) c.DataPropertyName).SequenceEqual(lista.Select(Function(x) x.Item1), StringComparer.OrdinalIgnoreCase) Then Return
@@ -179,6 +208,8 @@ Namespace C1.Win.C1TrueDBGrid
                 col.HeaderText = campo.Item2
                 col.DataPropertyName = campo.Item1
                 col.ValueType = campo.Item3
+                ' Con diseño, los campos que no trae existen para el código pero no se ven
+                col.Visible = disenadas.Count = 0
                 MyBase.Columns.Add(col)
                 mGeneradas.Add(col)
             Next
@@ -518,14 +549,24 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
+        ' La DataGridView de Mono no dibuja el texto de una celda en la que no cabe completo (4 píxeles
+        ' de margen y la línea divisoria): el renglón crece hasta que cabe su fuente, también al cambiarla
+        Private mAltoRenglon As Integer
+
         Public Property RowHeight As Integer
             Get
                 Return RowTemplate.Height
             End Get
             Set(ByVal valor As Integer)
-                RowTemplate.Height = valor
+                mAltoRenglon = valor
+                RowTemplate.Height = Math.Max(valor, Font.Height + 5)
             End Set
         End Property
+
+        Protected Overrides Sub OnFontChanged(ByVal e As EventArgs)
+            MyBase.OnFontChanged(e)
+            If mAltoRenglon > 0 Then RowTemplate.Height = Math.Max(mAltoRenglon, Font.Height + 5)
+        End Sub
 
         Public Property MarqueeStyle As MarqueeEnum
             Get
@@ -1139,6 +1180,7 @@ Namespace C1.Win.C1TrueDBGrid
 
         Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
             MyBase.OnDataBindingComplete(e)
+            If mEsHija Then Visible = RowCount > 0
             If mFilterBar Then UbicaFiltros()
         End Sub
     End Class
