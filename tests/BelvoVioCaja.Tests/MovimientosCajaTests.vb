@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Torvavan.ConexionSQL
 
@@ -31,22 +30,8 @@ Public Class MovimientosCajaTests
 
     ''' <summary>Cierra los mensajes que la pantalla abre (cnfFrmMensajes) y anota su texto.</summary>
     Private Sub contestador_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles contestador.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "cnfFrmMensajes" AndAlso f.Visible Then
-                mensajes.Add(String.Join(" ", Todos(f).Where(Function(c) Not TypeOf c Is ButtonBase).Select(Function(c) c.Text)))
-                f.DialogResult = DialogResult.OK
-                f.Close()
-            End If
-        Next
+        ContestarMensajes(mensajes)
     End Sub
-
-    Private Shared Function Todos(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(h) {h}.Concat(Todos(h)))
-    End Function
-
-    Private Shared Function Control(ByVal f As Form, ByVal nombre As String) As Control
-        Return CType(f.GetType().GetProperty(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f), Control)
-    End Function
 
     ''' <summary>Escribe el movimiento en la pantalla y oprime OK; da el importe que quedó grabado.</summary>
     Private Function Capturar(ByVal clase As String, ByVal importe As String) As Double
@@ -54,11 +39,11 @@ Public Class MovimientosCajaTests
         Dim f As Form = CType(Activator.CreateInstance(tipo, cn, cnf), Form)
         f.Show()
         Application.DoEvents()
-        Dim txtImporte As Control = Control(f, "txtImporteAbonar")
+        Dim txtImporte As Control = CType(Miembro(f, "txtImporteAbonar"), Control)
         txtImporte.GetType().GetProperty("Value").SetValue(txtImporte, importe)
-        Control(f, "txtObservaciones").Text = observaciones
+        CType(Miembro(f, "txtObservaciones"), Control).Text = observaciones
         contestador.Start()
-        Dim ok As Control = Control(f, "btnF9OK")
+        Dim ok As Control = CType(Miembro(f, "btnF9OK"), Control)
         ok.GetType().GetMethod("PerformClick", Type.EmptyTypes).Invoke(ok, Nothing)
         Application.DoEvents()
         contestador.Stop()

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Torvavan.ConexionSQL
 
@@ -53,22 +52,8 @@ Public Class ServiciosElectronicosPantallasTests
     End Sub
 
     Private Sub contestador_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles contestador.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "cnfFrmMensajes" AndAlso f.Visible Then
-                mensajes.Add(String.Join(" ", Todos(f).Where(Function(c) Not TypeOf c Is ButtonBase).Select(Function(c) c.Text)))
-                f.DialogResult = DialogResult.OK
-                f.Close()
-            End If
-        Next
+        ContestarMensajes(mensajes)
     End Sub
-
-    Private Shared Function Todos(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(h) {h}.Concat(Todos(h)))
-    End Function
-
-    Private Shared Function Miembro(ByVal f As Form, ByVal nombre As String) As Object
-        Return f.GetType().GetProperty(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)
-    End Function
 
     Private Shared Sub Oprimir(ByVal f As Form, ByVal boton As String)
         CType(Miembro(f, boton), Button).PerformClick()
