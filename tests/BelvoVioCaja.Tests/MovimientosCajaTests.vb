@@ -43,9 +43,7 @@ Public Class MovimientosCajaTests
         txtImporte.GetType().GetProperty("Value").SetValue(txtImporte, importe)
         CType(Miembro(f, "txtObservaciones"), Control).Text = observaciones
         contestador.Start()
-        Dim ok As Control = CType(Miembro(f, "btnF9OK"), Control)
-        ok.GetType().GetMethod("PerformClick", Type.EmptyTypes).Invoke(ok, Nothing)
-        Application.DoEvents()
+        Oprimir(f, "btnF9OK")
         contestador.Stop()
         f.Close()
         Dim dt As New DataTable

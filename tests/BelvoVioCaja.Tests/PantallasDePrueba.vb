@@ -1,15 +1,19 @@
 Imports System.Reflection
 Imports System.Windows.Forms
 
-''' <summary>Lo que comparten las pruebas de las pantallas de la caja.</summary>
+''' <summary>Lo que comparten las pruebas de pantallas: las de la caja y, enlazado, las de compras e inventarios.</summary>
 Module PantallasDePrueba
 
-    ''' <summary>Cierra los mensajes que la pantalla abre (cnfFrmMensajes) y anota su texto.</summary>
-    Sub ContestarMensajes(ByVal mensajes As List(Of String))
+    ''' <summary>
+    ''' Cierra los mensajes que la pantalla abre (cnfFrmMensajes) y anota su texto; la respuesta sale de su
+    ''' texto (OK si no se da).
+    ''' </summary>
+    Sub ContestarMensajes(ByVal mensajes As List(Of String), Optional ByVal respuesta As Func(Of String, DialogResult) = Nothing)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "cnfFrmMensajes" AndAlso f.Visible Then
-                mensajes.Add(String.Join(" ", Todos(f).Where(Function(c) Not TypeOf c Is ButtonBase).Select(Function(c) c.Text)))
-                f.DialogResult = DialogResult.OK
+                Dim texto As String = String.Join(" ", Todos(f).Where(Function(c) Not TypeOf c Is ButtonBase).Select(Function(c) c.Text))
+                mensajes.Add(texto)
+                f.DialogResult = If(respuesta Is Nothing, DialogResult.OK, respuesta(texto))
                 f.Close()
             End If
         Next
@@ -23,5 +27,12 @@ Module PantallasDePrueba
     Function Miembro(ByVal f As Form, ByVal nombre As String) As Object
         Return f.GetType().GetProperty(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)
     End Function
+
+    ''' <summary>Oprime un botón de la pantalla (de Windows Forms o de un sustituto) y deja que la pantalla lo atienda.</summary>
+    Sub Oprimir(ByVal f As Form, ByVal boton As String)
+        Dim b As Object = Miembro(f, boton)
+        b.GetType().GetMethod("PerformClick", Type.EmptyTypes).Invoke(b, Nothing)
+        Application.DoEvents()
+    End Sub
 
 End Module

@@ -55,11 +55,6 @@ Public Class ServiciosElectronicosPantallasTests
         ContestarMensajes(mensajes)
     End Sub
 
-    Private Shared Sub Oprimir(ByVal f As Form, ByVal boton As String)
-        CType(Miembro(f, boton), Button).PerformClick()
-        Application.DoEvents()
-    End Sub
-
     Private Function Abrir(ByVal clase As String) As Form
         Dim f As Form = CType(Activator.CreateInstance(GetType(BelvoVio.cnfFrmBase).Assembly.GetType("BelvoVio." & clase), cn, cnf), Form)
         f.Show()

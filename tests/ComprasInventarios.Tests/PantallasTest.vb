@@ -27,31 +27,10 @@ Public Class PantallasTest
         cn.Conection.Close()
     End Sub
 
-    ''' <summary>Contesta Sí a los mensajes que la pantalla abre (cnfFrmMensajes) y anota su texto.</summary>
+    ''' <summary>Contesta Sí a los mensajes que la pantalla abre y anota su texto.</summary>
     Private Sub contestador_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles contestador.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "cnfFrmMensajes" AndAlso f.Visible Then
-                Dim texto As String = String.Join(" ", Todos(f).Where(Function(c) Not TypeOf c Is ButtonBase).Select(Function(c) c.Text))
-                mensajes.Add(texto)
-                ' Al cerrar la pantalla no se guarda lo que quedó en ella
-                f.DialogResult = If(texto.Contains("Desea guardar l"), DialogResult.No, DialogResult.Yes)
-                f.Close()
-            End If
-        Next
-    End Sub
-
-    Private Shared Function Todos(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(h) {h}.Concat(Todos(h)))
-    End Function
-
-    Private Shared Function Control(ByVal f As Form, ByVal nombre As String) As Object
-        Return f.GetType().GetProperty(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)
-    End Function
-
-    Private Shared Sub Oprimir(ByVal f As Form, ByVal boton As String)
-        Dim b = Control(f, boton)
-        b.GetType().GetMethod("PerformClick", Type.EmptyTypes).Invoke(b, Nothing)
-        Application.DoEvents()
+        ' Al cerrar la pantalla no se guarda lo que quedó en ella
+        ContestarMensajes(mensajes, Function(texto) If(texto.Contains("Desea guardar l"), DialogResult.No, DialogResult.Yes))
     End Sub
 
     ''' <summary>
@@ -71,8 +50,8 @@ Public Class PantallasTest
                 Application.DoEvents()
                 contestador.Start()
                 f.GetType().GetMethod("agregarProducto", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {datos.Codigo})
-                Dim grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid = Control(f, "grdDetallePedido")
-                Dim cbo As C1.Win.C1List.C1Combo = Control(f, "cboProveedores")
+                Dim grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid = Miembro(f, "grdDetallePedido")
+                Dim cbo As C1.Win.C1List.C1Combo = Miembro(f, "cboProveedores")
                 grd.Item(0, 4) = 3
                 grd.Focus()
                 grd.Col = 6
@@ -123,16 +102,16 @@ Public Class PantallasTest
                 contestador.Start()
                 f.Show(menu)
                 Application.DoEvents()
-                CType(Control(f, "dtpFechaIni"), DateTimePicker).Value = Today.AddDays(-1)
-                CType(Control(f, "dtpFechaFin"), DateTimePicker).Value = Today.AddDays(1)
+                CType(Miembro(f, "dtpFechaIni"), DateTimePicker).Value = Today.AddDays(-1)
+                CType(Miembro(f, "dtpFechaFin"), DateTimePicker).Value = Today.AddDays(1)
                 Oprimir(f, "btnBuscar")
                 For i As Integer = 1 To 5
                     Application.DoEvents()
                 Next
                 contestador.Stop()
                 Assert.Empty(mensajes)
-                Dim listado As DataTable = CType(Control(f, "grdListadoBonificaciones"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).DataSource
-                Dim detalle As DataTable = CType(Control(f, "grdDetalleBonificaciones"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).DataSource
+                Dim listado As DataTable = CType(Miembro(f, "grdListadoBonificaciones"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).DataSource
+                Dim detalle As DataTable = CType(Miembro(f, "grdDetalleBonificaciones"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).DataSource
                 Assert.Equal(folio, listado.Rows.Cast(Of DataRow).Single()("folio"))
                 Assert.Equal(datos.Codigo, detalle.Rows.Cast(Of DataRow).Single()("codigoRelacionado"))
             Finally
@@ -155,7 +134,7 @@ Public Class PantallasTest
             f.Show()
             Application.DoEvents()
             contestador.Start()
-            Control(f, "rbInventarioSelectivo").Checked = True
+            Miembro(f, "rbInventarioSelectivo").Checked = True
             Oprimir(f, "btnRangoPrecios")
             Oprimir(f, "btnContinuar")
             Application.DoEvents()
@@ -189,9 +168,9 @@ Public Class PantallasTest
                     Assert.True(f.GetType().GetMethod("importarArchivoExcelTexto", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {archivo, False}))
                     f.GetType().GetMethod("mostrarPanelCargaPrevia", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {0})
                     Application.DoEvents()
-                    Assert.Equal(2, CType(Control(f, "grdCargaPrevia"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                    Assert.Equal(2, CType(Miembro(f, "grdCargaPrevia"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
                     Oprimir(f, "btnCargaPreviaContinuar")
-                    Assert.Equal(2, CType(Control(f, "grdImportarProductos"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                    Assert.Equal(2, CType(Miembro(f, "grdImportarProductos"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
                     Oprimir(f, "btnImportarProductosRegresar")
                     Oprimir(f, "btnCargaPreviaRegresar")
                 Next
