@@ -66,17 +66,21 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
             Set(ByVal valor As C1TrueDBGrid)
                 mHija = valor
-                If valor IsNot Nothing Then valor.mEsHija = True : valor.Visible = valor.RowCount > 0
+                If valor IsNot Nothing Then valor.mEsHija = True : valor.MuestraHija()
             End Set
         End Property
 
         Protected Overrides Sub OnRowsAdded(ByVal e As DataGridViewRowsAddedEventArgs)
             MyBase.OnRowsAdded(e)
-            If mEsHija Then Visible = True
+            MuestraHija()
         End Sub
 
         Protected Overrides Sub OnRowsRemoved(ByVal e As DataGridViewRowsRemovedEventArgs)
             MyBase.OnRowsRemoved(e)
+            MuestraHija()
+        End Sub
+
+        Private Sub MuestraHija()
             If mEsHija Then Visible = RowCount > 0
         End Sub
         Public Property DataView As DataViewEnum
@@ -559,13 +563,17 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
             Set(ByVal valor As Integer)
                 mAltoRenglon = valor
-                RowTemplate.Height = Math.Max(valor, Font.Height + 5)
+                AjustaAltoRenglon()
             End Set
         End Property
 
         Protected Overrides Sub OnFontChanged(ByVal e As EventArgs)
             MyBase.OnFontChanged(e)
-            If mAltoRenglon > 0 Then RowTemplate.Height = Math.Max(mAltoRenglon, Font.Height + 5)
+            If mAltoRenglon > 0 Then AjustaAltoRenglon()
+        End Sub
+
+        Private Sub AjustaAltoRenglon()
+            RowTemplate.Height = Math.Max(mAltoRenglon, Font.Height + 5)
         End Sub
 
         Public Property MarqueeStyle As MarqueeEnum
@@ -1180,7 +1188,7 @@ Namespace C1.Win.C1TrueDBGrid
 
         Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
             MyBase.OnDataBindingComplete(e)
-            If mEsHija Then Visible = RowCount > 0
+            MuestraHija()
             If mFilterBar Then UbicaFiltros()
         End Sub
     End Class

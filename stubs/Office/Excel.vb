@@ -60,7 +60,6 @@ Namespace Microsoft.Office.Interop.Excel
                             Optional ByVal ConsecutiveDelimiter As Object = Nothing, Optional ByVal Tab As Object = Nothing, Optional ByVal Semicolon As Object = Nothing,
                             Optional ByVal Comma As Object = Nothing, Optional ByVal Space As Object = Nothing, Optional ByVal Other As Object = Nothing,
                             Optional ByVal OtherChar As Object = Nothing, Optional ByVal FieldInfo As Object = Nothing)
-            Dim codificacion As Encoding
             Dim separadores As New List(Of Char)
             Dim comilla As Char = Nothing
             Dim columnasTexto As New List(Of Integer)
@@ -68,8 +67,6 @@ Namespace Microsoft.Office.Interop.Excel
             Dim hoja As Worksheet = libro.Hojas(0)
             Dim lineas() As String
             Dim fila As Integer = 1
-
-            codificacion = Encoding.UTF8
 
             If Tab IsNot Nothing AndAlso CBool(Tab) Then separadores.Add(ControlChars.Tab)
             If Semicolon IsNot Nothing AndAlso CBool(Semicolon) Then separadores.Add(";"c)
@@ -88,7 +85,7 @@ Namespace Microsoft.Office.Interop.Excel
                 Next
             End If
 
-            lineas = File.ReadAllLines(Filename, codificacion)
+            lineas = File.ReadAllLines(Filename, Encoding.UTF8)
             For l As Integer = If(StartRow Is Nothing, 1, CInt(StartRow)) - 1 To lineas.Length - 1
                 Dim columna As Integer = 1
                 For Each strCampo As String In Separar(lineas(l), separadores, comilla)
