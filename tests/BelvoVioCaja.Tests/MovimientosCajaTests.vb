@@ -11,16 +11,10 @@ Public Class MovimientosCajaTests
     Implements IDisposable
 
     Private ReadOnly cn As New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
-    Private ReadOnly cnf As New ModuloCatalogos.ConfiguracionGeneral(cn)
+    Private ReadOnly cnf As ModuloCatalogos.ConfiguracionGeneral = ConfiguracionConAcceso(cn)
     Private ReadOnly observaciones As String = "PRUEBA PANTALLA " & (Now.Ticks Mod 1000000000).ToString
     Private ReadOnly mensajes As New List(Of String)
     Private WithEvents contestador As New Timer With {.Interval = 200}
-
-    Public Sub New()
-        cnf.FillData(1)
-        cnf.prUsuarioLogueado = New Torvavan.TI.CalleRo.UsuarioLogueado(cn, "torvavan")
-        Assert.True(cnf.prUsuarioLogueado.Loguear("Administrador", "<password_admin>", 1))
-    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         contestador.Stop()

@@ -1,8 +1,18 @@
 Imports System.Reflection
 Imports System.Windows.Forms
+Imports Torvavan.ConexionSQL
 
 ''' <summary>Lo que comparten las pruebas de pantallas: las de la caja y, enlazado, las de compras e inventarios.</summary>
 Module PantallasDePrueba
+
+    ''' <summary>La configuración general 1 con el Administrador que entró, como la deja el acceso al programa.</summary>
+    Function ConfiguracionConAcceso(ByVal cn As Conexion) As ModuloCatalogos.ConfiguracionGeneral
+        Dim cnf As New ModuloCatalogos.ConfiguracionGeneral(cn)
+        cnf.FillData(1)
+        cnf.prUsuarioLogueado = New Torvavan.TI.CalleRo.UsuarioLogueado(cn, "torvavan")
+        Assert.True(cnf.prUsuarioLogueado.Loguear("Administrador", "<password_admin>", 1))
+        Return cnf
+    End Function
 
     ''' <summary>
     ''' Cierra los mensajes que la pantalla abre (cnfFrmMensajes) y anota su texto; la respuesta sale de su

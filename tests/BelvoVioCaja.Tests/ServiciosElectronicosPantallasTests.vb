@@ -13,7 +13,7 @@ Public Class ServiciosElectronicosPantallasTests
     Implements IDisposable
 
     Private ReadOnly cn As New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
-    Private ReadOnly cnf As New ModuloCatalogos.ConfiguracionGeneral(cn)
+    Private ReadOnly cnf As ModuloCatalogos.ConfiguracionGeneral = ConfiguracionConAcceso(cn)
     Private Shared siguiente As Integer = CInt(Now.Ticks \ TimeSpan.TicksPerSecond Mod 10000) * 50
     Private ReadOnly clave As Integer = 8000000 + Threading.Interlocked.Add(siguiente, 5)
     Private ReadOnly mensajes As New List(Of String)
@@ -22,9 +22,6 @@ Public Class ServiciosElectronicosPantallasTests
     Public Sub New()
         ' las pantallas leen los importes de sus etiquetas («$ 220.00») con la cultura del programa
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-MX")
-        cnf.FillData(1)
-        cnf.prUsuarioLogueado = New Torvavan.TI.CalleRo.UsuarioLogueado(cn, "torvavan")
-        Assert.True(cnf.prUsuarioLogueado.Loguear("Administrador", "<password_admin>", 1))
         cnf.prCodigoCaja = 1
         cnf.prImprimirTicketVenta = False
     End Sub

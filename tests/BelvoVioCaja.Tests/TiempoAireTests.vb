@@ -12,10 +12,7 @@ Public Class TiempoAireTests
     <Fact>
     Public Sub ElTotalDeLaRecargaSeVeDentroDeLaPantalla()
         Dim cn As New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
-        Dim cnf As New ModuloCatalogos.ConfiguracionGeneral(cn)
-        cnf.FillData(1)
-        cnf.prUsuarioLogueado = New Torvavan.TI.CalleRo.UsuarioLogueado(cn, "torvavan")
-        Assert.True(cnf.prUsuarioLogueado.Loguear("Administrador", "<password_admin>", 1))
+        Dim cnf As ModuloCatalogos.ConfiguracionGeneral = ConfiguracionConAcceso(cn)
         cnf.prVentaTAEPagatodo = True
         Dim f As New BelvoVio.cajFrmVentasTiempoAire(cn, cnf)
         Try
