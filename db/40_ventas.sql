@@ -1160,8 +1160,9 @@ END //
 
 -- Consultas de facturas. opcion 1: la cabecera por folio; 3: listado por fechas (fechaFactura a
 -- fechaCancelacion, en cualquier orden); 4: listado por folio; 5: las ventas de la factura; 6: las
--- cabeceras del dia; 7, 8 y 9: la factura global de las fechas por tasa de IVA (7 lo vendido sin
--- facturar, 8 lo devuelto de esas ventas, que se resta, 9 el redondeo, que se suma); 10: cabeceras de
+-- cabeceras del dia; 7, 8 y 9: la factura global de las fechas por tasa de IVA, de las ventas sin
+-- facturar del cliente de caja (el 1, las que revisa el registro de facturas con upCListadoVentas 3):
+-- 7 lo vendido, 8 lo devuelto de esas ventas, que se resta, 9 el redondeo, que se suma; 10: cabeceras de
 -- las fechas para un RFC
 CREATE OR REPLACE PROCEDURE upCFacturasCab(IN `@folioFactura` VARCHAR(20), IN `@codigoSucursal` INT, IN `@fechaFactura` DATETIME,
     IN `@RFC` VARCHAR(13), IN `@tipoFactura` VARCHAR(1), IN `@subTotal` DECIMAL(19,4), IN `@importeDescuento` DECIMAL(19,4),
@@ -1195,7 +1196,7 @@ BEGIN
                SUM(d.cantidad * ROUND(d.importeDescuento / (1 + d.porcentajeTasaIVA / 100), 4)) AS importeDescuento,
                SUM(d.cantidad * d.importeTasaIVA) AS importeIVA
           FROM venVentasCab c JOIN venVentasDet d ON d.folioVenta = c.folioVenta AND d.codigoSucursal = c.codigoSucursal
-         WHERE c.codigoSucursal = `@codigoSucursal` AND c.facturado = 0 AND c.fechaVentaSinHora BETWEEN vDel AND vAl
+         WHERE c.codigoSucursal = `@codigoSucursal` AND c.codigoCliente = 1 AND c.facturado = 0 AND c.fechaVentaSinHora BETWEEN vDel AND vAl
          GROUP BY d.porcentajeTasaIVA;
     ELSEIF `@opcion` = 8 THEN
         SELECT dd.porcentajeTasaIVA,
@@ -1204,13 +1205,13 @@ BEGIN
                SUM(dd.cantidad * dd.importeTasaIVA) AS importeIVA
           FROM venDevolucionesCab dc JOIN venDevolucionesDet dd ON dd.folioDevolucion = dc.folioDevolucion
           JOIN venVentasCab c ON c.folioVenta = dc.folioVenta AND c.codigoSucursal = dc.codigoSucursal
-         WHERE c.codigoSucursal = `@codigoSucursal` AND c.facturado = 0 AND c.fechaVentaSinHora BETWEEN vDel AND vAl
+         WHERE c.codigoSucursal = `@codigoSucursal` AND c.codigoCliente = 1 AND c.facturado = 0 AND c.fechaVentaSinHora BETWEEN vDel AND vAl
          GROUP BY dd.porcentajeTasaIVA;
     ELSEIF `@opcion` = 9 THEN
         SELECT CAST(0 AS DECIMAL(10,4)) AS porcentajeTasaIVA, SUM(c.importeRedondeo) AS subTotal,
                CAST(0 AS DECIMAL(19,4)) AS importeDescuento, CAST(0 AS DECIMAL(19,4)) AS importeIVA
           FROM venVentasCab c
-         WHERE c.codigoSucursal = `@codigoSucursal` AND c.facturado = 0 AND c.fechaVentaSinHora BETWEEN vDel AND vAl
+         WHERE c.codigoSucursal = `@codigoSucursal` AND c.codigoCliente = 1 AND c.facturado = 0 AND c.fechaVentaSinHora BETWEEN vDel AND vAl
            AND c.importeRedondeo <> 0
         HAVING COUNT(*) > 0;
     ELSE

@@ -18,6 +18,8 @@ Public Class CajaTests
     Private ReadOnly usuario As String = "P" & (clave Mod 10000).ToString("0000")
     Private ReadOnly rfc As String = "PRU" & (clave Mod 10000000).ToString("0000000") & "AB1"
     Private ReadOnly folios As New List(Of String)
+    ' El día de las ventas de la factura global: uno de la prueba, para que la global no tome las de otras
+    Private ReadOnly dia As Date = New Date(2001, 1, 1).AddDays(clave Mod 5000)
 
     Public Sub New()
         Ejecutar("INSERT INTO catProductosCat (codigoProducto, descripcionProducto, gravaIVA, tipoProducto, codigoDepartamento) VALUES (" & producto & ", 'PRUEBA CAJA " & clave & "', 1, 'U', 0)")
@@ -75,13 +77,13 @@ Public Class CajaTests
     ''' <summary>
     ''' Una venta como la graba la caja: cabecera (la de contado, del público en general; la de crédito,
     ''' del cliente de la prueba), un producto a 58.00 con IVA (8.00 de IVA por pieza), sus formas de pago,
-    ''' y la salida de inventario de lo vendido.
+    ''' y la salida de inventario de lo vendido; del día que se pida (hoy si no).
     ''' </summary>
-    Private Function Vender(ByVal tipoVenta As String, ByVal cantidad As Integer, ByVal pagos As Double(), Optional ByVal cambio As Double = 0) As String
+    Private Function Vender(ByVal tipoVenta As String, ByVal cantidad As Integer, ByVal pagos As Double(), Optional ByVal cambio As Double = 0, Optional ByVal fecha As Date = Nothing) As String
         Dim ventas As New Ventas(cn)
         Dim ds As New VentasDS
         ventas.prFolioVenta = Folio("V")
-        ventas.AddItemVentasCab(ds, 1, Now, Today, tipoVenta, If(tipoVenta = "C", Publico(), cliente), 0, 0, usuario, usuario, 1, 50 * cantidad, 0, 8 * cantidad, 0, 0, cambio, 0, "P", False)
+        ventas.AddItemVentasCab(ds, 1, If(fecha = Nothing, Now, fecha), If(fecha = Nothing, Today, fecha), tipoVenta, If(tipoVenta = "C", Publico(), cliente), 0, 0, usuario, usuario, 1, 50 * cantidad, 0, 8 * cantidad, 0, 0, cambio, 0, "P", False)
         ds.VentasDetDT.AddVentasDetDTRow(ventas.prFolioVenta, 1, producto, 1, "PRUEBA", codigo, cantidad, 58, 0, 0, 0, 1, 16, 8, 20, False, False, "", 0,
                                          58 * cantidad, 1, 58, 0, 58, False, "", 50, 0, 0)
         ventas.prVentasDet = ds.VentasDetDT
@@ -331,6 +333,22 @@ Public Class CajaTests
         Dim liberada As New VentasDS
         Call New Ventas(cn).FillData(folioVenta, 1, False, liberada)
         Assert.False(liberada.VentasCabDT(0).facturado)
+    End Sub
+
+    ''' <summary>
+    ''' La factura global del día (cajFrmRegistroFacturas, F7) lleva sólo las ventas sin facturar del cliente
+    ''' de caja, las que la pantalla revisa antes de hacerla: la venta a crédito de un cliente del catálogo no
+    ''' entra en su subtotal ni en su IVA.
+    ''' </summary>
+    <Fact>
+    Public Sub FacturaGlobalLlevaSoloLasVentasDelClienteDeCaja()
+        Vender("C", 2, {116}, , dia)
+        Vender("R", 3, {174}, , dia)
+        Dim tasas As New FacturasDS.FacturaGlobalDTDataTable
+        Assert.True(New Facturas(cn).fillDataFacturaGlobal(dia, 1, Facturas.uTipoFacturaGlobal.diaria, tasas))
+        Assert.Equal(1, tasas.Rows.Count)
+        Assert.Equal(100.0, CDbl(tasas(0).subTotal))
+        Assert.Equal(16.0, CDbl(tasas(0).importeIVA))
     End Sub
 
 End Class
