@@ -1126,6 +1126,7 @@ CREATE OR REPLACE PROCEDURE upIFacturasCab(IN `@folioFactura` VARCHAR(20), IN `@
     IN `@importeIVA` DECIMAL(19,4), IN `@ImporteCopago` DECIMAL(19,4), IN `@importeRedondeo` DECIMAL(19,4), IN `@estatus` VARCHAR(1),
     IN `@fechaCancelacion` DATETIME, IN `@observaciones` VARCHAR(100), IN `@opcion` TINYINT)
 BEGIN
+    DECLARE vDel, vAl DATE;
     IF EXISTS (SELECT 1 FROM venFacturasCab WHERE folioFactura = `@folioFactura` AND codigoSucursal = `@codigoSucursal`) THEN
         SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'La factura ya existe';
     END IF;
@@ -1134,6 +1135,22 @@ BEGIN
     VALUES (`@folioFactura`, `@codigoSucursal`, IFNULL(`@fechaFactura`, NOW()), `@RFC`, `@tipoFactura`, IFNULL(`@subTotal`, 0),
         IFNULL(`@importeDescuento`, 0), IFNULL(`@importeIVA`, 0), IFNULL(`@ImporteCopago`, 0), IFNULL(`@importeRedondeo`, 0),
         `@estatus`, `@fechaCancelacion`, IFNULL(`@observaciones`, ''));
+    -- La factura global (la del RFC del cliente de caja, el 1, que se guarda sin renglones ni ventas ligadas;
+    -- una factura de ventas ya ligo las suyas con afectaVentasDet) cubre las ventas sin facturar del cliente 1
+    -- de su dia, o de su mes con ImporteCopago 1 (las de upCFacturasCab 7 a 9): quedan facturadas con su
+    -- folio, y upMFacturacionCancelar las suelta al cancelarla
+    IF `@RFC` = (SELECT RFC FROM catClientesCat WHERE codigoCliente = 1)
+       AND NOT EXISTS (SELECT 1 FROM venVentasDet WHERE codigoSucursal = `@codigoSucursal` AND folioFactura = `@folioFactura`) THEN
+        SET vAl = DATE(IFNULL(`@fechaFactura`, NOW()));
+        SET vDel = IF(IFNULL(`@ImporteCopago`, 0) = 1, DATE_FORMAT(vAl, '%Y-%m-01'), vAl);
+        UPDATE venVentasDet d JOIN venVentasCab c ON c.folioVenta = d.folioVenta AND c.codigoSucursal = d.codigoSucursal
+           SET d.folioFactura = `@folioFactura`
+         WHERE c.codigoSucursal = `@codigoSucursal` AND c.codigoCliente = 1 AND c.facturado = 0
+           AND c.fechaVentaSinHora BETWEEN vDel AND vAl;
+        UPDATE venVentasCab c SET c.facturado = 1
+         WHERE c.codigoSucursal = `@codigoSucursal` AND c.codigoCliente = 1 AND c.facturado = 0
+           AND c.fechaVentaSinHora BETWEEN vDel AND vAl;
+    END IF;
 END //
 
 CREATE OR REPLACE PROCEDURE upMFacturasCab(IN `@folioFactura` VARCHAR(20), IN `@codigoSucursal` INT, IN `@fechaFactura` DATETIME,

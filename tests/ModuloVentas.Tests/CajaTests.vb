@@ -351,4 +351,50 @@ Public Class CajaTests
         Assert.Equal(16.0, CDbl(tasas(0).importeIVA))
     End Sub
 
+    ''' <summary>
+    ''' Guardada como la guarda el registro de facturas (GuardarFacturaGlobal: la cabecera al RFC del cliente 1,
+    ''' sin renglones, y su comprobante), la factura global deja facturadas las ventas que cubre (la pantalla ya
+    ''' no deja facturarlas a un RFC); al cancelarla quedan libres otra vez.
+    ''' </summary>
+    <Fact>
+    Public Sub FacturaGlobalFacturaSusVentasYCancelarlaLasSuelta()
+        Dim folioVenta As String = Vender("C", 2, {116}, , dia)
+        Dim clientes As New ModuloCatalogos.Clientes(cn)
+        Assert.True(clientes.FillData(1, 1))
+        Dim folioFactura As String = Folio("A")
+        Dim facturas As New Facturas(cn)
+        cn.BeginTran()
+        facturas.AddItemCab("", 0, Today, "", "", 0, 0, 0, 0, 0, "", Today, "")
+        facturas(Facturas.facturasCab.folioFactura) = folioFactura
+        facturas(Facturas.facturasCab.RFC) = clientes.prUnRegistro(ModuloCatalogos.Clientes.campo.rfc)
+        facturas(Facturas.facturasCab.codigoSucursal) = 1
+        facturas(Facturas.facturasCab.fechaFactura) = dia
+        facturas(Facturas.facturasCab.tipoFactura) = "C"
+        facturas(Facturas.facturasCab.subTotal) = 100
+        facturas(Facturas.facturasCab.importeDescuento) = 0
+        facturas(Facturas.facturasCab.importeIVA) = 16
+        facturas(Facturas.facturasCab.importeCopago) = 0
+        facturas(Facturas.facturasCab.estatus) = "V"
+        facturas(Facturas.facturasCab.importeRedondeo) = 0
+        facturas.AddItemFacturaElectronica("", 0, "", Now, "", "", Now, "", "")
+        facturas.prFacturasElectronicas(Facturas.facturasEletronicas.folioFacturacion) = folioFactura
+        facturas.prFacturasElectronicas(Facturas.facturasEletronicas.codigoSucursal) = 1
+        facturas.prFacturasElectronicas(Facturas.facturasEletronicas.usuario) = usuario
+        facturas.prFacturasElectronicas(Facturas.facturasEletronicas.fechaCertificacion) = dia
+        facturas.prFacturasElectronicas(Facturas.facturasEletronicas.tipoTrans) = "V"
+        facturas.prFacturasElectronicas(Facturas.facturasEletronicas.facturaElectronica) = "<Comprobante version=""2.2"" folio=""1""/>"
+        facturas(Facturas.facturasCab.observacion) = "COMPROBANTE GLOBAL DE OPERACIONES CON PÚBLICO EN GENERAL"
+        Assert.True(facturas.Guardar(False))
+        cn.CommitTran()
+
+        Dim venta As New VentasDS
+        Call New Ventas(cn).FillData(folioVenta, 1, False, venta)
+        Assert.True(venta.VentasCabDT(0).facturado)
+
+        Call New Facturas(cn).cancelarFactura(folioFactura, 1, Now, usuario)
+        Dim liberada As New VentasDS
+        Call New Ventas(cn).FillData(folioVenta, 1, False, liberada)
+        Assert.False(liberada.VentasCabDT(0).facturado)
+    End Sub
+
 End Class
