@@ -1126,6 +1126,7 @@ CREATE OR REPLACE PROCEDURE upIFacturasCab(IN `@folioFactura` VARCHAR(20), IN `@
     IN `@importeIVA` DECIMAL(19,4), IN `@ImporteCopago` DECIMAL(19,4), IN `@importeRedondeo` DECIMAL(19,4), IN `@estatus` VARCHAR(1),
     IN `@fechaCancelacion` DATETIME, IN `@observaciones` VARCHAR(100), IN `@opcion` TINYINT)
 BEGIN
+    DECLARE vDel, vAl DATE;
     IF EXISTS (SELECT 1 FROM venFacturasCab WHERE folioFactura = `@folioFactura` AND codigoSucursal = `@codigoSucursal`) THEN
         SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'La factura ya existe';
     END IF;
@@ -1134,6 +1135,22 @@ BEGIN
     VALUES (`@folioFactura`, `@codigoSucursal`, IFNULL(`@fechaFactura`, NOW()), `@RFC`, `@tipoFactura`, IFNULL(`@subTotal`, 0),
         IFNULL(`@importeDescuento`, 0), IFNULL(`@importeIVA`, 0), IFNULL(`@ImporteCopago`, 0), IFNULL(`@importeRedondeo`, 0),
         `@estatus`, `@fechaCancelacion`, IFNULL(`@observaciones`, ''));
+    -- La factura global (la del RFC del cliente de caja, el 1, que se guarda sin renglones ni ventas ligadas;
+    -- una factura de ventas ya ligo las suyas con afectaVentasDet) cubre las ventas sin facturar del cliente 1
+    -- de su dia, o de su mes con ImporteCopago 1 (las de upCFacturasCab 7 a 9): quedan facturadas con su
+    -- folio, y upMFacturacionCancelar las suelta al cancelarla
+    IF `@RFC` = (SELECT RFC FROM catClientesCat WHERE codigoCliente = 1)
+       AND NOT EXISTS (SELECT 1 FROM venVentasDet WHERE codigoSucursal = `@codigoSucursal` AND folioFactura = `@folioFactura`) THEN
+        SET vAl = DATE(IFNULL(`@fechaFactura`, NOW()));
+        SET vDel = IF(IFNULL(`@ImporteCopago`, 0) = 1, DATE_FORMAT(vAl, '%Y-%m-01'), vAl);
+        UPDATE venVentasDet d JOIN venVentasCab c ON c.folioVenta = d.folioVenta AND c.codigoSucursal = d.codigoSucursal
+           SET d.folioFactura = `@folioFactura`
+         WHERE c.codigoSucursal = `@codigoSucursal` AND c.codigoCliente = 1 AND c.facturado = 0
+           AND c.fechaVentaSinHora BETWEEN vDel AND vAl;
+        UPDATE venVentasCab c SET c.facturado = 1
+         WHERE c.codigoSucursal = `@codigoSucursal` AND c.codigoCliente = 1 AND c.facturado = 0
+           AND c.fechaVentaSinHora BETWEEN vDel AND vAl;
+    END IF;
 END //
 
 CREATE OR REPLACE PROCEDURE upMFacturasCab(IN `@folioFactura` VARCHAR(20), IN `@codigoSucursal` INT, IN `@fechaFactura` DATETIME,
@@ -1160,8 +1177,9 @@ END //
 
 -- Consultas de facturas. opcion 1: la cabecera por folio; 3: listado por fechas (fechaFactura a
 -- fechaCancelacion, en cualquier orden); 4: listado por folio; 5: las ventas de la factura; 6: las
--- cabeceras del dia; 7, 8 y 9: la factura global de las fechas por tasa de IVA (7 lo vendido sin
--- facturar, 8 lo devuelto de esas ventas, que se resta, 9 el redondeo, que se suma); 10: cabeceras de
+-- cabeceras del dia; 7, 8 y 9: la factura global de las fechas por tasa de IVA, de las ventas sin
+-- facturar del cliente de caja (el 1, las que revisa el registro de facturas con upCListadoVentas 3):
+-- 7 lo vendido, 8 lo devuelto de esas ventas, que se resta, 9 el redondeo, que se suma; 10: cabeceras de
 -- las fechas para un RFC
 CREATE OR REPLACE PROCEDURE upCFacturasCab(IN `@folioFactura` VARCHAR(20), IN `@codigoSucursal` INT, IN `@fechaFactura` DATETIME,
     IN `@RFC` VARCHAR(13), IN `@tipoFactura` VARCHAR(1), IN `@subTotal` DECIMAL(19,4), IN `@importeDescuento` DECIMAL(19,4),
@@ -1195,7 +1213,7 @@ BEGIN
                SUM(d.cantidad * ROUND(d.importeDescuento / (1 + d.porcentajeTasaIVA / 100), 4)) AS importeDescuento,
                SUM(d.cantidad * d.importeTasaIVA) AS importeIVA
           FROM venVentasCab c JOIN venVentasDet d ON d.folioVenta = c.folioVenta AND d.codigoSucursal = c.codigoSucursal
-         WHERE c.codigoSucursal = `@codigoSucursal` AND c.facturado = 0 AND c.fechaVentaSinHora BETWEEN vDel AND vAl
+         WHERE c.codigoSucursal = `@codigoSucursal` AND c.codigoCliente = 1 AND c.facturado = 0 AND c.fechaVentaSinHora BETWEEN vDel AND vAl
          GROUP BY d.porcentajeTasaIVA;
     ELSEIF `@opcion` = 8 THEN
         SELECT dd.porcentajeTasaIVA,
@@ -1204,13 +1222,13 @@ BEGIN
                SUM(dd.cantidad * dd.importeTasaIVA) AS importeIVA
           FROM venDevolucionesCab dc JOIN venDevolucionesDet dd ON dd.folioDevolucion = dc.folioDevolucion
           JOIN venVentasCab c ON c.folioVenta = dc.folioVenta AND c.codigoSucursal = dc.codigoSucursal
-         WHERE c.codigoSucursal = `@codigoSucursal` AND c.facturado = 0 AND c.fechaVentaSinHora BETWEEN vDel AND vAl
+         WHERE c.codigoSucursal = `@codigoSucursal` AND c.codigoCliente = 1 AND c.facturado = 0 AND c.fechaVentaSinHora BETWEEN vDel AND vAl
          GROUP BY dd.porcentajeTasaIVA;
     ELSEIF `@opcion` = 9 THEN
         SELECT CAST(0 AS DECIMAL(10,4)) AS porcentajeTasaIVA, SUM(c.importeRedondeo) AS subTotal,
                CAST(0 AS DECIMAL(19,4)) AS importeDescuento, CAST(0 AS DECIMAL(19,4)) AS importeIVA
           FROM venVentasCab c
-         WHERE c.codigoSucursal = `@codigoSucursal` AND c.facturado = 0 AND c.fechaVentaSinHora BETWEEN vDel AND vAl
+         WHERE c.codigoSucursal = `@codigoSucursal` AND c.codigoCliente = 1 AND c.facturado = 0 AND c.fechaVentaSinHora BETWEEN vDel AND vAl
            AND c.importeRedondeo <> 0
         HAVING COUNT(*) > 0;
     ELSE
