@@ -623,10 +623,13 @@ Public Class cnfFrmBase
         ' lCreaInstancia and the sales classes stay Nothing.
         MyBase.New()
         Try
-            Me.InitializeComponent()
             ' Las pantallas miden 880 × 575 píxeles (cnfFrmBase_Load): no se escalan con la fuente,
-            ' que fuera de Windows es otra (Arial mide 8 × 14 y no 7 × 16) y las sacaría de ese marco
+            ' que fuera de Windows es otra (Arial mide 8 × 14 y no 7 × 16) y las sacaría de ese marco;
+            ' la escala se apaga antes de que InitializeComponent la aplique al reanudar su diseño
+            Me.SuspendLayout()
+            Me.InitializeComponent()
             Me.AutoScaleMode = Windows.Forms.AutoScaleMode.None
+            Me.ResumeLayout(False)
 
             'paso de variables locales a generales
             lclsCripto = New DataCripto(LLAVECifrar)
@@ -655,8 +658,10 @@ Public Class cnfFrmBase
         MyBase.New()
 
         Try
+            Me.SuspendLayout()
             Me.InitializeComponent()
             Me.AutoScaleMode = Windows.Forms.AutoScaleMode.None
+            Me.ResumeLayout(False)
 
             'paso de variables locales a generales
             lCreaInstancia = New Instanciador

@@ -9,16 +9,39 @@ Imports BelvoVio
 ''' </summary>
 Public Class MenuPrincipalTest
 
-    <Fact>
-    Public Sub ElAreaMDIDelMenuTieneTamañoAlMostrarse()
+    Private Shared Function MenuSinConstructor() As mdiFrmMenu
         Dim menu As mdiFrmMenu = CType(FormatterServices.GetUninitializedObject(GetType(mdiFrmMenu)), mdiFrmMenu)
         GetType(Form).GetConstructor(Type.EmptyTypes).Invoke(menu, Nothing)
         GetType(mdiFrmMenu).GetMethod("InitializeComponent", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(menu, Nothing)
+        Return menu
+    End Function
+
+    <Fact>
+    Public Sub ElAreaMDIDelMenuTieneTamañoAlMostrarse()
+        Dim menu As mdiFrmMenu = MenuSinConstructor()
         Try
             menu.Show()
             Application.DoEvents()
             Dim area As MdiClient = menu.Controls.OfType(Of MdiClient)().Single()
             Assert.True(area.Width > 200 AndAlso area.Height > 200, "área MDI de " & area.Size.ToString)
+        Finally
+            menu.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' La barra de opciones generales, que el menú abre como hija, se pone debajo de las pantallas de 880 × 575
+    ''' (su Load toma el alto de cnfFrmBase), no encima de su parte de abajo.
+    ''' </summary>
+    <Fact>
+    Public Sub LaBarraDeOpcionesQuedaDebajoDeLasPantallas()
+        Dim menu As mdiFrmMenu = MenuSinConstructor()
+        Try
+            menu.Show()
+            Application.DoEvents()
+            Dim barra As Form = Nothing
+            Assert.True(New Instanciador().Instanciar(barra, "cnfFrmOpcionesGenerales", New Object() {Nothing, Nothing}, menu))
+            Assert.Equal(575, barra.Top)
         Finally
             menu.Dispose()
         End Try
