@@ -251,8 +251,9 @@ Namespace C1.Win.C1List
             If DataSource IsNot Nothing AndAlso SelectedIndex >= 0 Then OnSelectedValueChanged(EventArgs.Empty)
         End Sub
 
-        ' Una lista que se vuelve a llenar (estaba vacía) deja el combo sin selección, como el control
-        ' real: el CurrencyManager pasa al primer renglón y el ComboBox lo tomaría
+        ' Una lista que se vuelve a llenar (estaba vacía) deja el combo sin selección y sin texto, como el
+        ' control real: el CurrencyManager pasa al primer renglón y el ComboBox lo tomaría, o el de Mono,
+        ' al rehacer sus elementos, queda sin selección pero con el texto del primero
         Private mLista As CurrencyManager, mCuenta As Integer
 
         Private Sub VigilaLista()
@@ -267,7 +268,7 @@ Namespace C1.Win.C1List
         Private Sub Lista_ListChanged(ByVal sender As Object, ByVal e As ComponentModel.ListChangedEventArgs)
             Dim antes As Integer = mCuenta
             mCuenta = mLista.Count
-            If antes = 0 AndAlso mCuenta > 0 AndAlso SelectedIndex >= 0 Then SelectedValue = Nothing
+            If antes = 0 AndAlso mCuenta > 0 Then Text = ""
         End Sub
 
         Protected Overrides Sub OnBindingContextChanged(ByVal e As EventArgs)

@@ -182,11 +182,14 @@ Public Class PantallasTest
 
     ''' <summary>
     ''' En el catálogo de productos, limpiar (lo que sigue a guardar) vuelve a llenar la lista de
-    ''' proveedores; el Nuevo que sigue no pregunta si se guardan cambios.
+    ''' proveedores (aquí dos); el Nuevo que sigue no pregunta si se guardan cambios.
     ''' </summary>
     <Fact>
     Public Sub ProductoLimpioNoPideGuardarCambios()
         Using datos As New DatosPrueba()
+            Dim otro As Integer = datos.Proveedor + 1
+            datos.Ejecutar("INSERT INTO catProveedoresCat (codigoProveedor, nombreProveedor, aliasProveedor, RFC, fechaAlta, estatus, tipoProveedor, " &
+                           "saldo, importeNotasCredito) VALUES (@p, 'AAAA PROVEEDOR DE PRUEBA', '', 'XAXX010101000', NOW(), 'A', 1, 0, 0)", "@p", otro)
             Dim f As Form = New BelvoVio.catFrmABCdeProductos(cn, cnf)
             Try
                 f.Show()
@@ -202,6 +205,7 @@ Public Class PantallasTest
                 contestador.Start()
                 f.Close()
                 contestador.Stop()
+                datos.Ejecutar("DELETE FROM catProveedoresCat WHERE codigoProveedor = @p", "@p", otro)
             End Try
         End Using
     End Sub
