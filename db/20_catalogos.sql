@@ -499,8 +499,9 @@ BEGIN
     END IF;
 END //
 
--- Alta de los productos cargados que se pueden integrar, con su codigo y su mensaje. opcion 1:
--- todos; 2: los del catalogo compartido (si @codigosIntegrar trae codigos separados por coma, solo esos)
+-- Alta de los productos cargados que se pueden integrar, con su codigo, su mensaje y la ubicacion 0 del alta
+-- del catalogo (las pantallas la leen como valor). opcion 1: todos; 2: los del catalogo compartido (si
+-- @codigosIntegrar trae codigos separados por coma, solo esos)
 CREATE OR REPLACE PROCEDURE upICatalogoProductos(IN `@codigosIntegrar` VARCHAR(8000), IN `@opcion` SMALLINT)
 BEGIN
     DECLARE lFin BOOLEAN DEFAULT FALSE;
@@ -523,7 +524,7 @@ BEGIN
         IF lFin THEN LEAVE renglones; END IF;
         INSERT INTO catProductosCat (descripcionProducto, estatus, gravaIVA, tipoProducto, precioFinalVenta, precioPublicoVenta,
                                      precioFarmaciaCompra, ultimoCosto, codigoDepartamento, precioEspecialVenta, seguimiento,
-                                     codigoMensaje, caducidad)
+                                     codigoMensaje, caducidad, codigoUbicacion)
         SELECT lDescripcion, IF(UPPER(TRIM(IFNULL(T.activo, 'SI'))) IN ('NO', 'N', '0'), 'I', 'A'),
                UPPER(TRIM(IFNULL(T.aplicaIVA, ''))) IN ('SI', 'S', '1'),
                IF(LEFT(UPPER(TRIM(IFNULL(T.tipoProducto, ''))), 1) IN ('G', 'S'), LEFT(UPPER(TRIM(T.tipoProducto)), 1), 'U'),
@@ -533,7 +534,7 @@ BEGIN
                IFNULL(T.precioEspecialVenta, IFNULL(T.precioFinalVenta, T.precioPublicoVenta)),
                UPPER(TRIM(IFNULL(T.seguimiento, ''))) IN ('SI', 'S', '1'),
                (SELECT M.codigoMensaje FROM catProductosMensajesCat M WHERE M.codigoMensaje = TRIM(T.claveMensaje)),
-               UPPER(TRIM(IFNULL(T.caducidad, ''))) IN ('SI', 'S', '1')
+               UPPER(TRIM(IFNULL(T.caducidad, ''))) IN ('SI', 'S', '1'), 0
           FROM catProductosIntegracionTemp T WHERE TRIM(T.codigoRelacionado) = lCodigo LIMIT 1;
         INSERT INTO catProductosCodigosCat (codigoProducto, codigoRelacionado, renglon, unidad, codigoPedido)
         VALUES (LAST_INSERT_ID(), lCodigo, 1, 1, 1);

@@ -37,7 +37,7 @@ Public Class ComprasBDTest
     ''' <summary>
     ''' Una compra de 10 piezas a 50 del producto de prueba con su lote, como la arma comFrmCompras
     ''' </summary>
-    Private Function Comprar(ByVal datos As DatosPrueba, ByVal documento As String, Optional ByVal lote As String = "") As Compras
+    Friend Shared Function Comprar(ByVal datos As DatosPrueba, ByVal documento As String, Optional ByVal lote As String = "") As Compras
         Dim compra As New Compras(datos.NuevaConexion())
         compra.addItem()
         compra(Compras.campo.documento) = documento

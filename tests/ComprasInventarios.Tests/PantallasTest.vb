@@ -210,4 +210,64 @@ Public Class PantallasTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Un producto que entra al catálogo por la importación (integrar) se compra; en la devolución de
+    ''' compras, elegida la compra por su folio, su código agrega el renglón a devolver con una pieza.
+    ''' </summary>
+    <Fact>
+    Public Sub DevolucionDeCompraDeProductoImportadoAgregaSuRenglon()
+        Using datos As New DatosPrueba()
+            ' el producto de la prueba se vuelve a dar de alta por la importación y toma su código
+            datos.Ejecutar("DELETE FROM catProductosCodigosCat WHERE codigoProducto = @p", "@p", datos.Producto)
+            datos.Ejecutar("DELETE FROM catProductosCat WHERE codigoProducto = @p", "@p", datos.Producto)
+            datos.Ejecutar("INSERT INTO catProductosIntegracionTemp (codigoRelacionado, descripcionProducto, aplicaIVA, precioFarmaciaCompra, " &
+                           "precioPublicoVenta, precioFinalVenta, tipoProducto, seguimiento, activo, descripcionDepartamento, caducidad, estatus) " &
+                           "VALUES (@c, @d, 'NO', 50, 100, 100, 'UNIDAD', 'NO', 'SI', 'PRUEBA COMPRAS', 'NO', '')",
+                           "@c", datos.Codigo, "@d", "PRODUCTO IMPORTADO " & datos.Codigo)
+            Dim f As Form = Nothing
+            ' los avisos de error de la captura son MessageBox: se cierran y se anota su texto (el de Mono)
+            Dim cerrarAvisos As EventHandler = Sub(s, e)
+                                                   For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                                       mensajes.Add(CStr(m.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m)))
+                                                       m.Close()
+                                                   Next
+                                               End Sub
+            AddHandler contestador.Tick, cerrarAvisos
+            Try
+                Assert.True(New ModuloCatalogos.Productos(cn).integrarCatalogoProductos())
+                datos.Ejecutar("UPDATE catProductosCat SET codigoProducto = @p WHERE codigoProducto = (SELECT codigoProducto FROM catProductosCodigosCat " &
+                               "WHERE codigoRelacionado = @c)", "@p", datos.Producto, "@c", datos.Codigo)
+                datos.Ejecutar("UPDATE catProductosCodigosCat SET codigoProducto = @p WHERE codigoRelacionado = @c", "@p", datos.Producto, "@c", datos.Codigo)
+                Dim folio As String = CStr(ComprasBDTest.Comprar(datos, "DEV" & datos.Producto)(ModuloCompras.Compras.campo.folioCompra))
+
+                f = New BelvoVio.comFrmComprasDevoluciones(cn, cnf)
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Dim filtro As C1.Win.C1Input.C1TextBox = Miembro(f, "txtFiltro")
+                Dim producto As C1.Win.C1Input.C1TextBox = Miembro(f, "txtConsultaProducto")
+                Dim enter As MethodInfo = GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance)
+                ' Enter en el folio lista la compra y Enter en la lista abre su captura
+                filtro.Text = folio
+                enter.Invoke(filtro, {New PreviewKeyDownEventArgs(Keys.Enter)})
+                enter.Invoke(Miembro(f, "grdListadoCompras"), {New PreviewKeyDownEventArgs(Keys.Enter)})
+                producto.Text = datos.Codigo
+                enter.Invoke(producto, {New PreviewKeyDownEventArgs(Keys.Enter)})
+                contestador.Stop()
+
+                Assert.Empty(mensajes)
+                Dim devolucion As ModuloCompras.DevolucionesDS = Miembro(f, "DevolucionesDS")
+                Assert.Equal(1, devolucion.DevolucionDT.Rows.Count)
+                Assert.Equal(1D, devolucion.DevolucionDT(0).Cantidad)
+                Assert.Equal(1D, devolucion.comDevolucionesDet(0).cantidadDevuelta)
+            Finally
+                contestador.Start()
+                If f IsNot Nothing Then f.Close()
+                contestador.Stop()
+                RemoveHandler contestador.Tick, cerrarAvisos
+                datos.Ejecutar("DELETE FROM catProductosIntegracionTemp WHERE codigoRelacionado = @c", "@c", datos.Codigo)
+            End Try
+        End Using
+    End Sub
+
 End Class
