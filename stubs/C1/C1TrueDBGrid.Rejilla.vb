@@ -1147,9 +1147,11 @@ Namespace C1.Win.C1TrueDBGrid
             MyBase.OnLeave(e)
         End Sub
 
+        ' Un clic en la rejilla (otra celda, los encabezados o su área vacía) termina antes la edición:
+        ' la DataGridView de Mono la termina en su EndEdit con los avisos dentro, y si un manejador pasa
+        ' a la línea de alta, Mono la deja como un renglón sin datos y agrega otra
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
-            Dim h = HitTest(e.X, e.Y)
-            If IsCurrentCellInEditMode AndAlso h.RowIndex >= 0 AndAlso h.ColumnIndex >= 0 AndAlso (h.RowIndex <> CurrentCell.RowIndex OrElse h.ColumnIndex <> CurrentCell.ColumnIndex) Then
+            If IsCurrentCellInEditMode Then
                 Dim actual = CurrentCell
                 If Not TerminaEdicion() OrElse CurrentCell IsNot actual Then Return
             End If

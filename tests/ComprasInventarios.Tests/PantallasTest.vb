@@ -181,6 +181,59 @@ Public Class PantallasTest
     End Sub
 
     ''' <summary>
+    ''' Lotes de una entrada de 8 piezas, con clics en la rejilla: el primero (5) se deja con un clic
+    ''' en su área vacía en lugar de Enter; el segundo (3) se escribe en la línea que sigue y Aceptar
+    ''' deja los dos lotes.
+    ''' </summary>
+    <Fact>
+    Public Sub SegundoLoteSeCapturaTrasDejarElPrimeroConUnClic()
+        Using datos As New DatosPrueba(True)
+            Dim menu As New Form
+            menu.Controls.Add(New Panel With {.Name = "rbtMenu"})
+            Dim lotes As New ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTDataTable
+            Dim f As Form = New BelvoVio.invFrmCapturaLoteCaducidad(cn, cnf, datos.Producto, datos.Codigo, 8, "PRODUCTO DE PRUEBA",
+                                                                    BelvoVio.invFrmCapturaLoteCaducidad.uTipoMovimiento.entrada, lotes)
+            Dim grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid = Miembro(f, "grdDetalle")
+            Dim dtp As DateTimePicker = Miembro(f, "dtpFechaCaducidad")
+            Dim metodo = Sub(c As Control, nombre As String, args As EventArgs) c.GetType().GetMethod(nombre, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {args})
+            Dim clic = Sub(x As Integer, y As Integer) metodo(grd, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
+            Dim escribir = Sub(texto As String, enter As Boolean)
+                               grd.EditActive = True
+                               grd.EditingControl.Text = texto
+                               If enter Then metodo(grd, "ProcessDataGridViewKey", New KeyEventArgs(Keys.Enter))
+                           End Sub
+            ' Lote en la línea dada (clic en su celda), caducidad en dos años (Enter) y la cantidad
+            Dim lote = Sub(renglon As Integer, numero As String, cantidad As String, enter As Boolean)
+                           Dim celda = grd.GetCellDisplayRectangle(3, renglon, False)
+                           clic(celda.X + 5, celda.Y + 5)
+                           escribir(numero, True)
+                           dtp.Value = Today.AddYears(2)
+                           metodo(dtp, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                           grd.Col = 5
+                           escribir(cantidad, enter)
+                       End Sub
+            Try
+                contestador.Start()
+                f.Show(menu)
+                Application.DoEvents()
+                grd.Focus()
+                lote(0, "LX101", "5", False)
+                clic(10, grd.Height - 10)
+                lote(1, "LX102", "3", True)
+                Oprimir(f, "btnAceptar")
+                contestador.Stop()
+                Assert.Empty(mensajes)
+                Assert.Equal({"LX101 5", "LX102 3"}, lotes.Cast(Of ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTRow).Select(Function(r) r.numeroLote & " " & r.existenciaActual.ToString("0")).ToArray)
+            Finally
+                contestador.Start()
+                If Not f.IsDisposed Then Oprimir(f, "btnCancelar")
+                contestador.Stop()
+                menu.Dispose()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' En el catálogo de productos, limpiar (lo que sigue a guardar) vuelve a llenar la lista de
     ''' proveedores (aquí dos); el Nuevo que sigue no pregunta si se guardan cambios.
     ''' </summary>
