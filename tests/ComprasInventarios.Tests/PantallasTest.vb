@@ -27,6 +27,14 @@ Public Class PantallasTest
         ContestarMensajes(mensajes, Function(texto) If(texto.Contains("Desea guardar l"), DialogResult.No, DialogResult.Yes))
     End Sub
 
+    ''' <summary>Un segundo proveedor, que va primero en las listas por su nombre; la prueba lo borra.</summary>
+    Private Shared Function OtroProveedor(ByVal datos As DatosPrueba) As Integer
+        Dim otro As Integer = datos.Proveedor + 1
+        datos.Ejecutar("INSERT INTO catProveedoresCat (codigoProveedor, nombreProveedor, aliasProveedor, RFC, fechaAlta, estatus, tipoProveedor, " &
+                       "saldo, importeNotasCredito) VALUES (@p, 'AAAA PROVEEDOR DE PRUEBA', '', 'XAXX010101000', NOW(), 'A', 1, 0, 0)", "@p", otro)
+        Return otro
+    End Function
+
     ''' <summary>
     ''' Con dos proveedores sin precio el producto llega sin proveedor; el de la prueba se elige en la
     ''' columna Proveedor con su editor (cboProveedores) y Enter; al generar el pedido (F8, F9) queda
@@ -35,9 +43,7 @@ Public Class PantallasTest
     <Fact>
     Public Sub PedidoSugeridoSeGuardaConElProveedorElegidoEnLaRejilla()
         Using datos As New DatosPrueba()
-            Dim otro As Integer = datos.Proveedor + 1
-            datos.Ejecutar("INSERT INTO catProveedoresCat (codigoProveedor, nombreProveedor, aliasProveedor, RFC, fechaAlta, estatus, tipoProveedor, " &
-                           "saldo, importeNotasCredito) VALUES (@p, 'AAAA PROVEEDOR DE PRUEBA', '', 'XAXX010101000', NOW(), 'A', 1, 0, 0)", "@p", otro)
+            Dim otro As Integer = OtroProveedor(datos)
             Dim f As Form = New BelvoVio.comFrmPedidoSugerido(cn, cnf)
             Try
                 f.Show()
@@ -240,9 +246,7 @@ Public Class PantallasTest
     <Fact>
     Public Sub ProductoLimpioNoPideGuardarCambios()
         Using datos As New DatosPrueba()
-            Dim otro As Integer = datos.Proveedor + 1
-            datos.Ejecutar("INSERT INTO catProveedoresCat (codigoProveedor, nombreProveedor, aliasProveedor, RFC, fechaAlta, estatus, tipoProveedor, " &
-                           "saldo, importeNotasCredito) VALUES (@p, 'AAAA PROVEEDOR DE PRUEBA', '', 'XAXX010101000', NOW(), 'A', 1, 0, 0)", "@p", otro)
+            Dim otro As Integer = OtroProveedor(datos)
             Dim f As Form = New BelvoVio.catFrmABCdeProductos(cn, cnf)
             Try
                 f.Show()
