@@ -52,7 +52,12 @@ Public Class cnfFrmOpcionesGenerales
     Sub New(ByVal cn As Conexion, ByVal cnf As ConfiguracionGeneral)
 
         ' Llamada necesaria para el diseñador.
+        ' La barra mide 880 × 50 como las pantallas 880 × 575 (cnfFrmBase): la escala por la fuente se apaga
+        ' antes de que InitializeComponent la aplique al reanudar su diseño
+        Me.SuspendLayout()
         InitializeComponent()
+        Me.AutoScaleMode = Windows.Forms.AutoScaleMode.None
+        Me.ResumeLayout(False)
 
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().'
 

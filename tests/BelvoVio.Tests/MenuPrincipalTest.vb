@@ -31,19 +31,29 @@ Public Class MenuPrincipalTest
 
     ''' <summary>
     ''' La barra de opciones generales, que el menú abre como hija, se pone debajo de las pantallas de 880 × 575
-    ''' (su Load toma el alto de cnfFrmBase), no encima de su parte de abajo.
+    ''' (su Load toma el alto de cnfFrmBase), no encima de su parte de abajo, y mide como ellas lo de su diseño
+    ''' (880 × 50) con sus nueve botones dentro: el último, «Saldos por Pagar», abre su pantalla.
     ''' </summary>
     <Fact>
     Public Sub LaBarraDeOpcionesQuedaDebajoDeLasPantallas()
         Dim menu As mdiFrmMenu = MenuSinConstructor()
+        Dim cn As New Torvavan.ConexionSQL.Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
+        Dim cnf As New ModuloCatalogos.ConfiguracionGeneral(cn)
+        cnf.FillData(1)
         Try
             menu.Show()
             Application.DoEvents()
             Dim barra As Form = Nothing
-            Assert.True(New Instanciador().Instanciar(barra, "cnfFrmOpcionesGenerales", New Object() {Nothing, Nothing}, menu))
+            Assert.True(New Instanciador().Instanciar(barra, "cnfFrmOpcionesGenerales", New Object() {cn, cnf}, menu))
             Assert.Equal(575, barra.Top)
+            Assert.Equal(New Drawing.Size(880, 50), barra.Size)
+            Assert.All(barra.Controls.OfType(Of Button)(), Sub(b) Assert.True(barra.ClientRectangle.Contains(b.Bounds), b.Name & " en " & b.Bounds.ToString))
+            CType(barra, cnfFrmOpcionesGenerales).HabilitarInhabilitarOpciones(True)
+            CType(barra.Controls("btnConsultaSaldosProveedores"), Button).PerformClick()
+            Assert.Contains(menu.MdiChildren, Function(f) TypeOf f Is comFrmConsultaSaldosProveedores)
         Finally
             menu.Dispose()
+            cn.Conection.Close()
         End Try
     End Sub
 
