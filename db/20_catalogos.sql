@@ -533,7 +533,7 @@ BEGIN
                (SELECT D.codigoDepartamento FROM catDepartamentosCat D WHERE D.descripcionDepartamento = TRIM(T.descripcionDepartamento)),
                IFNULL(T.precioEspecialVenta, IFNULL(T.precioFinalVenta, T.precioPublicoVenta)),
                UPPER(TRIM(IFNULL(T.seguimiento, ''))) IN ('SI', 'S', '1'),
-               (SELECT M.codigoMensaje FROM catProductosMensajesCat M WHERE M.codigoMensaje = TRIM(T.claveMensaje)),
+               IFNULL((SELECT M.codigoMensaje FROM catProductosMensajesCat M WHERE M.codigoMensaje = TRIM(T.claveMensaje)), ''),
                UPPER(TRIM(IFNULL(T.caducidad, ''))) IN ('SI', 'S', '1'), 0
           FROM catProductosIntegracionTemp T WHERE TRIM(T.codigoRelacionado) = lCodigo LIMIT 1;
         INSERT INTO catProductosCodigosCat (codigoProducto, codigoRelacionado, renglon, unidad, codigoPedido)

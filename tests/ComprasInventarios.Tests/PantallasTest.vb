@@ -268,19 +268,33 @@ Public Class PantallasTest
     End Sub
 
     ''' <summary>
+    ''' El producto de la prueba se vuelve a dar de alta por la importación (integrar, como Aceptar en la
+    ''' pantalla de importación), sin clave de mensaje, y toma el número y el código del de la prueba.
+    ''' </summary>
+    Private Sub ImportarProducto(ByVal datos As DatosPrueba)
+        datos.Ejecutar("DELETE FROM catProductosCodigosCat WHERE codigoProducto = @p", "@p", datos.Producto)
+        datos.Ejecutar("DELETE FROM catProductosCat WHERE codigoProducto = @p", "@p", datos.Producto)
+        datos.Ejecutar("INSERT INTO catProductosIntegracionTemp (codigoRelacionado, descripcionProducto, aplicaIVA, precioFarmaciaCompra, " &
+                       "precioPublicoVenta, precioFinalVenta, tipoProducto, seguimiento, activo, descripcionDepartamento, caducidad, estatus) " &
+                       "VALUES (@c, @d, 'NO', 50, 100, 100, 'UNIDAD', 'NO', 'SI', 'PRUEBA COMPRAS', 'NO', '')",
+                       "@c", datos.Codigo, "@d", "PRODUCTO IMPORTADO " & datos.Codigo)
+        Try
+            Assert.True(New ModuloCatalogos.Productos(cn).integrarCatalogoProductos())
+        Finally
+            datos.Ejecutar("DELETE FROM catProductosIntegracionTemp WHERE codigoRelacionado = @c", "@c", datos.Codigo)
+        End Try
+        datos.Ejecutar("UPDATE catProductosCat SET codigoProducto = @p WHERE codigoProducto = (SELECT codigoProducto FROM catProductosCodigosCat " &
+                       "WHERE codigoRelacionado = @c)", "@p", datos.Producto, "@c", datos.Codigo)
+        datos.Ejecutar("UPDATE catProductosCodigosCat SET codigoProducto = @p WHERE codigoRelacionado = @c", "@p", datos.Producto, "@c", datos.Codigo)
+    End Sub
+
+    ''' <summary>
     ''' Un producto que entra al catálogo por la importación (integrar) se compra; en la devolución de
     ''' compras, elegida la compra por su folio, su código agrega el renglón a devolver con una pieza.
     ''' </summary>
     <Fact>
     Public Sub DevolucionDeCompraDeProductoImportadoAgregaSuRenglon()
         Using datos As New DatosPrueba()
-            ' el producto de la prueba se vuelve a dar de alta por la importación y toma su código
-            datos.Ejecutar("DELETE FROM catProductosCodigosCat WHERE codigoProducto = @p", "@p", datos.Producto)
-            datos.Ejecutar("DELETE FROM catProductosCat WHERE codigoProducto = @p", "@p", datos.Producto)
-            datos.Ejecutar("INSERT INTO catProductosIntegracionTemp (codigoRelacionado, descripcionProducto, aplicaIVA, precioFarmaciaCompra, " &
-                           "precioPublicoVenta, precioFinalVenta, tipoProducto, seguimiento, activo, descripcionDepartamento, caducidad, estatus) " &
-                           "VALUES (@c, @d, 'NO', 50, 100, 100, 'UNIDAD', 'NO', 'SI', 'PRUEBA COMPRAS', 'NO', '')",
-                           "@c", datos.Codigo, "@d", "PRODUCTO IMPORTADO " & datos.Codigo)
             Dim f As Form = Nothing
             ' los avisos de error de la captura son MessageBox: se cierran y se anota su texto (el de Mono)
             Dim cerrarAvisos As EventHandler = Sub(s, e)
@@ -291,10 +305,7 @@ Public Class PantallasTest
                                                End Sub
             AddHandler contestador.Tick, cerrarAvisos
             Try
-                Assert.True(New ModuloCatalogos.Productos(cn).integrarCatalogoProductos())
-                datos.Ejecutar("UPDATE catProductosCat SET codigoProducto = @p WHERE codigoProducto = (SELECT codigoProducto FROM catProductosCodigosCat " &
-                               "WHERE codigoRelacionado = @c)", "@p", datos.Producto, "@c", datos.Codigo)
-                datos.Ejecutar("UPDATE catProductosCodigosCat SET codigoProducto = @p WHERE codigoRelacionado = @c", "@p", datos.Producto, "@c", datos.Codigo)
+                ImportarProducto(datos)
                 Dim folio As String = CStr(ComprasBDTest.Comprar(datos, "DEV" & datos.Producto)(ModuloCompras.Compras.campo.folioCompra))
 
                 f = New BelvoVio.comFrmComprasDevoluciones(cn, cnf)
@@ -322,7 +333,41 @@ Public Class PantallasTest
                 If f IsNot Nothing Then f.Close()
                 contestador.Stop()
                 RemoveHandler contestador.Tick, cerrarAvisos
-                datos.Ejecutar("DELETE FROM catProductosIntegracionTemp WHERE codigoRelacionado = @c", "@c", datos.Codigo)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Un producto importado sin mensaje y con existencia por una compra: en la venta (cajFrmCapturaVentas,
+    ''' con la publicidad abierta como la deja el menú) su código y Enter agregan su renglón con una pieza.
+    ''' </summary>
+    <Fact>
+    Public Sub VentaDeProductoImportadoAgregaSuRenglon()
+        Using datos As New DatosPrueba()
+            ImportarProducto(datos)
+            ComprasBDTest.Comprar(datos, "VTA" & datos.Producto)
+            Dim publicidad As Form = New BelvoVio.cnfFrmPublicidad(cn)
+            publicidad.Show()
+            Dim f As Form = New BelvoVio.cajFrmCapturaVentas(cn, cnf)
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Dim entrada As C1.Win.C1Input.C1TextBox = Miembro(f, "txtEntradaDatos")
+                entrada.Text = datos.Codigo
+                GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(entrada, {New PreviewKeyDownEventArgs(Keys.Enter)})
+                contestador.Stop()
+
+                Assert.Empty(mensajes)
+                Dim venta As ModuloVentas.VentasDS = Miembro(f, "VentasDS1")
+                Assert.Equal(1, venta.VentasDetDT.Rows.Count)
+                Assert.Equal(datos.Producto, venta.VentasDetDT(0).codigoProducto)
+                Assert.Equal(1.0, CDbl(venta.VentasDetDT(0).cantidad))
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+                publicidad.Close()
             End Try
         End Using
     End Sub
