@@ -331,6 +331,14 @@ Namespace C1.Win.C1TrueDBGrid
             If (mMiembroPendiente IsNot Nothing OrElse mRuta IsNot Nothing) AndAlso Contexto() IsNot Nothing Then Enlazar(mFuente, mMiembro)
         End Sub
 
+        ' Al crear su ventana la DataGridView de Mono vuelve a enlazarse y deja la celda actual en el
+        ' renglón de la fuente (o sin ella, con la fuente vacía): el renglón pedido antes se conserva
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            Dim f As Integer = Row
+            MyBase.OnHandleCreated(e)
+            If f >= 0 AndAlso Row <> f Then Row = f
+        End Sub
+
         ' Valor de la celda: el texto en edición si es la celda actual, si no el de la fuente de datos
         Friend Function Valor(ByVal fila As Integer, ByVal col As C1DataColumn) As Object
             If IsCurrentCellInEditMode AndAlso CurrentCell.ColumnIndex = col.Columna.Index AndAlso fila = Row Then

@@ -240,6 +240,48 @@ Public Class PantallasTest
     End Sub
 
     ''' <summary>
+    ''' Primera captura de lotes de una línea de la compra (sin lotes aún): el diálogo abre con el
+    ''' cursor en la línea de alta y el lote escrito en seguida, sin clic, queda en ella.
+    ''' </summary>
+    <Fact>
+    Public Sub LoteSeEscribeAlAbrirElDialogoSinClic()
+        Using datos As New DatosPrueba(True)
+            Dim menu As New Form
+            menu.Controls.Add(New Panel With {.Name = "rbtMenu"})
+            Dim lotes As New ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTDataTable
+            Dim f As Form = New BelvoVio.invFrmCapturaLoteCaducidad(cn, cnf, datos.Producto, datos.Codigo, 1, "PRODUCTO DE PRUEBA",
+                                                                    BelvoVio.invFrmCapturaLoteCaducidad.uTipoMovimiento.entrada, lotes, "", "")
+            Dim grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid = Miembro(f, "grdDetalle")
+            ' Cada tecla (WM_KEYDOWN y WM_CHAR) llega a la ventana con el foco: la rejilla o su celda en edición
+            Dim teclear = Sub(texto As String)
+                              For Each c As Char In texto
+                                  For Each m As Integer In {&H100, &H102}
+                                      Dim destino As Control = If(grd.EditingControl, grd)
+                                      GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(destino,
+                                          {Message.Create(destino.Handle, m, New IntPtr(AscW(If(m = &H100, Char.ToUpper(c), c))), IntPtr.Zero)})
+                                  Next
+                              Next
+                          End Sub
+            Try
+                contestador.Start()
+                f.Show(menu)
+                Application.DoEvents()
+                teclear("lx101")
+                grd.GetType().GetMethod("ProcessDataGridViewKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grd, {New KeyEventArgs(Keys.Enter)})
+                Application.DoEvents()
+                contestador.Stop()
+                Assert.Empty(mensajes)
+                Assert.Equal({"LX101"}, lotes.Cast(Of ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTRow).Select(Function(r) r.numeroLote).ToArray)
+            Finally
+                contestador.Start()
+                If Not f.IsDisposed Then Oprimir(f, "btnCancelar")
+                contestador.Stop()
+                menu.Dispose()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' En el catálogo de productos, limpiar (lo que sigue a guardar) vuelve a llenar la lista de
     ''' proveedores (aquí dos); el Nuevo que sigue no pregunta si se guardan cambios.
     ''' </summary>
