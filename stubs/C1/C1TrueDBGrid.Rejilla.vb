@@ -925,15 +925,25 @@ Namespace C1.Win.C1TrueDBGrid
             If Not mTerminando Then AvisaFinEdicion()
         End Sub
 
+        ' Columna editada mientras se avisa el fin de la edición: si un manejador rehace la lista (el
+        ' AcceptChanges de la tabla, un Reset), la DataGridView de Mono quita la celda actual y la vuelve
+        ' a poner en la primera columna visible; la rejilla real deja el cursor en su columna
+        Private mColAviso As Integer = -1
+
         Private Sub AvisaFinEdicion()
             Dim actualizada = mColActualizada, editada = mColEditada
             mColActualizada = Nothing
             mColEditada = Nothing
-            If actualizada IsNot Nothing Then
-                If mAlta IsNot Nothing Then mAltaCambio = True
-                RaiseEvent AfterColUpdate(Me, New ColEventArgs(actualizada))
-            End If
-            If editada IsNot Nothing Then RaiseEvent AfterColEdit(Me, New ColEventArgs(editada))
+            mColAviso = Col
+            Try
+                If actualizada IsNot Nothing Then
+                    If mAlta IsNot Nothing Then mAltaCambio = True
+                    RaiseEvent AfterColUpdate(Me, New ColEventArgs(actualizada))
+                End If
+                If editada IsNot Nothing Then RaiseEvent AfterColEdit(Me, New ColEventArgs(editada))
+            Finally
+                mColAviso = -1
+            End Try
         End Sub
 
         ' Termina la edición de la celda: el valor pasa al renglón y después se avisa, ya fuera de la
@@ -1088,6 +1098,8 @@ Namespace C1.Win.C1TrueDBGrid
                 End If
                 If rowIndex <> actual.RowIndex AndAlso Not ActualizaRenglon(actual.RowIndex) Then Return False
             End If
+            ' Durante los avisos del fin de la edición, la celda que la lista rehecha vuelve a poner queda en la columna editada
+            If actual Is Nothing AndAlso rowIndex >= 0 AndAlso columnIndex >= 0 AndAlso mColAviso >= 0 AndAlso mColAviso < ColumnCount AndAlso MyBase.Columns(mColAviso).Visible Then columnIndex = mColAviso
             Dim cm = Administrador
             If rowIndex >= 0 AndAlso rowIndex = NewRowIndex AndAlso cm IsNot Nothing AndAlso NewRowIndex = cm.Count AndAlso cm.Count > 0 AndAlso cm.Position <> cm.Count - 1 Then cm.Position = cm.Count - 1
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
@@ -1149,11 +1161,13 @@ Namespace C1.Win.C1TrueDBGrid
 
         ' Un clic en la rejilla (otra celda, los encabezados o su área vacía) termina antes la edición:
         ' la DataGridView de Mono la termina en su EndEdit con los avisos dentro, y si un manejador pasa
-        ' a la línea de alta, Mono la deja como un renglón sin datos y agrega otra
+        ' a la línea de alta, Mono la deja como un renglón sin datos y agrega otra. El clic sigue a su
+        ' celda salvo que los avisos dejen el cursor en otra (por su dirección: la lista rehecha trae
+        ' otros renglones)
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
             If IsCurrentCellInEditMode Then
-                Dim actual = CurrentCell
-                If Not TerminaEdicion() OrElse CurrentCell IsNot actual Then Return
+                Dim actual = CurrentCellAddress
+                If Not TerminaEdicion() OrElse CurrentCellAddress <> actual Then Return
             End If
             MyBase.OnMouseDown(e)
         End Sub

@@ -240,6 +240,52 @@ Public Class PantallasTest
     End Sub
 
     ''' <summary>
+    ''' Una compra con los valores dejados con un clic en la celda que sigue: la cantidad (12) con un
+    ''' clic en el precio farmacia, el precio (17.80) con un clic en la cantidad; guardar (F12) deja
+    ''' la compra con los dos.
+    ''' </summary>
+    <Fact>
+    Public Sub CompraConValoresDejadosConUnClicSeGuardaConEllos()
+        Using datos As New DatosPrueba()
+            ' el precio especial, que el catálogo de productos guarda y la compra lee
+            datos.Ejecutar("UPDATE catProductosCat SET precioEspecialVenta = 90 WHERE codigoProducto = @p", "@p", datos.Producto)
+            Dim f As Form = New BelvoVio.comFrmCompras(cn, cnf)
+            Dim grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid = Miembro(f, "grdDetalleCompra")
+            Dim clic = Sub(columna As Integer)
+                           Dim celda = grd.GetCellDisplayRectangle(columna, 0, False)
+                           GetType(C1.Win.C1TrueDBGrid.C1TrueDBGrid).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grd, {New MouseEventArgs(MouseButtons.Left, 1, celda.X + 5, celda.Y + 5, 0)})
+                       End Sub
+            Dim escribir = Sub(texto As String)
+                               grd.EditActive = True
+                               grd.EditingControl.Text = texto
+                           End Sub
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                ' el proveedor como lo deja su búsqueda («?» en su caja)
+                f.GetType().GetField("lCodigoProveedor", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, datos.Proveedor)
+                CType(Miembro(f, "txtDocumento"), Control).Text = "FAC" & datos.Producto
+                f.GetType().GetMethod("agregarProducto", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {datos.Codigo})
+                grd.Focus()
+                clic(3)
+                escribir("12")
+                clic(6)
+                escribir("17.80")
+                clic(3)
+                Oprimir(f, "btnGuardar")
+                contestador.Stop()
+                Assert.Contains(mensajes, Function(m) m.Contains("Compra registrada"))
+                Assert.Equal("12.0000 17.8000", datos.Ejecutar("SELECT CONCAT(cantidadCompra, ' ', precioUnitario) FROM comComprasDet WHERE codigoProducto = @p",
+                                                               "@p", datos.Producto))
+            Finally
+                contestador.Stop()
+                f.Dispose()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' En el catálogo de productos, limpiar (lo que sigue a guardar) vuelve a llenar la lista de
     ''' proveedores (aquí dos); el Nuevo que sigue no pregunta si se guardan cambios.
     ''' </summary>
