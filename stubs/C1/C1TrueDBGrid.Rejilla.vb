@@ -1122,10 +1122,12 @@ Namespace C1.Win.C1TrueDBGrid
             Dim actual = CurrentCell
             Select Case e.KeyCode
                 Case Keys.Enter
-                    If Not TerminaEdicion() OrElse actual Is Nothing OrElse CurrentCell IsNot actual Then Return True
+                    ' por su dirección, como el clic: la lista rehecha en los avisos trae otras celdas
+                    Dim direccion = CurrentCellAddress
+                    If Not TerminaEdicion() OrElse actual Is Nothing OrElse CurrentCellAddress <> direccion Then Return True
                     If DirectionAfterEnter = DirectionAfterEnterEnum.MoveRight Then
-                        Dim siguiente = (From c As DataGridViewColumn In MyBase.Columns Where c.Visible AndAlso c.DisplayIndex > actual.OwningColumn.DisplayIndex Order By c.DisplayIndex).FirstOrDefault
-                        If siguiente IsNot Nothing Then CurrentCell = Rows(actual.RowIndex).Cells(siguiente.Index)
+                        Dim siguiente = (From c As DataGridViewColumn In MyBase.Columns Where c.Visible AndAlso c.DisplayIndex > MyBase.Columns(direccion.X).DisplayIndex Order By c.DisplayIndex).FirstOrDefault
+                        If siguiente IsNot Nothing Then CurrentCell = Rows(direccion.Y).Cells(siguiente.Index)
                     End If
                     Return True
                 Case Keys.Tab, Keys.Up, Keys.Down, Keys.Left, Keys.Right, Keys.Prior, Keys.Next

@@ -282,9 +282,9 @@ Public Class PantallasTest
     End Sub
 
     ''' <summary>
-    ''' Una compra con los valores dejados con un clic en la celda que sigue: la cantidad (12) con un
-    ''' clic en el precio farmacia, el precio (17.80) con un clic en la cantidad; guardar (F12) deja
-    ''' la compra con los dos.
+    ''' Una compra con los valores dejados con un clic en la celda que sigue o con Enter: la cantidad
+    ''' (12) con un clic en el precio farmacia, el precio (17.80) con Enter, que pasa a la columna
+    ''' siguiente; guardar (F12) deja la compra con los dos.
     ''' </summary>
     <Fact>
     Public Sub CompraConValoresDejadosConUnClicSeGuardaConEllos()
@@ -314,7 +314,8 @@ Public Class PantallasTest
                 escribir("12")
                 clic(6)
                 escribir("17.80")
-                clic(3)
+                grd.GetType().GetMethod("ProcessDataGridViewKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grd, {New KeyEventArgs(Keys.Enter)})
+                Assert.Equal({0, 7}, {grd.Row, grd.Col})
                 Oprimir(f, "btnGuardar")
                 contestador.Stop()
                 Assert.Contains(mensajes, Function(m) m.Contains("Compra registrada"))
