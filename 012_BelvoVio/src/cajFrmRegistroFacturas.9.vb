@@ -239,7 +239,7 @@ Partial Public Class cajFrmRegistroFacturas
             If cp.Receptor.rfc = "XAXX010101000" Then 'Facturas publico en general
 
                 ' Widths outside 40 to 60 keep the defaults. With 40 columns: unit at 8, price at
-                ' 26, amount at 32 (40 - 9 + 1). The 9-wide amount then ends exactly at column 40.
+                ' 24, amount at 32 (40 - 9 + 1). The 9-wide amount then ends exactly at column 40.
                 Select Case tmpTicket.prColumnasTicket
                     Case 56 To 60
                         lPosicionDescripcionVentaT = 38
@@ -254,7 +254,7 @@ Partial Public Class cajFrmRegistroFacturas
                         lPosicionPrecioVentaF = 27
                         lPosicionCantidadVentaT = 9
                     Case 40 To 45
-                        lPosicionPrecioVentaF = 26
+                        lPosicionPrecioVentaF = 24
                         lPosicionCantidadVentaT = 8
                 End Select
 
