@@ -193,50 +193,34 @@ Public Class PantallasTest
     ''' </summary>
     <Fact>
     Public Sub SegundoLoteSeCapturaTrasDejarElPrimeroConUnClic()
-        Using datos As New DatosPrueba(True)
-            Dim menu As New Form
-            menu.Controls.Add(New Panel With {.Name = "rbtMenu"})
-            Dim lotes As New ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTDataTable
-            Dim f As Form = New BelvoVio.invFrmCapturaLoteCaducidad(cn, cnf, datos.Producto, datos.Codigo, 8, "PRODUCTO DE PRUEBA",
-                                                                    BelvoVio.invFrmCapturaLoteCaducidad.uTipoMovimiento.entrada, lotes)
-            Dim grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid = Miembro(f, "grdDetalle")
-            Dim dtp As DateTimePicker = Miembro(f, "dtpFechaCaducidad")
-            Dim metodo = Sub(c As Control, nombre As String, args As EventArgs) c.GetType().GetMethod(nombre, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {args})
-            Dim clic = Sub(x As Integer, y As Integer) metodo(grd, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
-            Dim escribir = Sub(texto As String, enter As Boolean)
-                               grd.EditActive = True
-                               grd.EditingControl.Text = texto
-                               If enter Then metodo(grd, "ProcessDataGridViewKey", New KeyEventArgs(Keys.Enter))
-                           End Sub
-            ' Lote en la línea dada (clic en su celda), caducidad en dos años (Enter) y la cantidad
-            Dim lote = Sub(renglon As Integer, numero As String, cantidad As String, enter As Boolean)
-                           Dim celda = grd.GetCellDisplayRectangle(3, renglon, False)
-                           clic(celda.X + 5, celda.Y + 5)
-                           escribir(numero, True)
-                           dtp.Value = Today.AddYears(2)
-                           metodo(dtp, "OnKeyDown", New KeyEventArgs(Keys.Enter))
-                           grd.Col = 5
-                           escribir(cantidad, enter)
-                       End Sub
-            Try
-                contestador.Start()
-                f.Show(menu)
-                Application.DoEvents()
-                grd.Focus()
-                lote(0, "LX101", "5", False)
-                clic(10, grd.Height - 10)
-                lote(1, "LX102", "3", True)
-                Oprimir(f, "btnAceptar")
-                contestador.Stop()
-                Assert.Empty(mensajes)
-                Assert.Equal({"LX101 5", "LX102 3"}, lotes.Cast(Of ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTRow).Select(Function(r) r.numeroLote & " " & r.existenciaActual.ToString("0")).ToArray)
-            Finally
-                contestador.Start()
-                If Not f.IsDisposed Then Oprimir(f, "btnCancelar")
-                contestador.Stop()
-                menu.Dispose()
-            End Try
-        End Using
+        Dim lotes As New ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTDataTable
+        EnDialogoDeLotes(8, lotes, Sub(f, grd)
+                                       Dim dtp As DateTimePicker = Miembro(f, "dtpFechaCaducidad")
+                                       Dim metodo = Sub(c As Control, nombre As String, args As EventArgs) c.GetType().GetMethod(nombre, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {args})
+                                       Dim clic = Sub(x As Integer, y As Integer) metodo(grd, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
+                                       Dim escribir = Sub(texto As String, enter As Boolean)
+                                                          grd.EditActive = True
+                                                          grd.EditingControl.Text = texto
+                                                          If enter Then metodo(grd, "ProcessDataGridViewKey", New KeyEventArgs(Keys.Enter))
+                                                      End Sub
+                                       ' Lote en la línea dada (clic en su celda), caducidad en dos años (Enter) y la cantidad
+                                       Dim lote = Sub(renglon As Integer, numero As String, cantidad As String, enter As Boolean)
+                                                      Dim celda = grd.GetCellDisplayRectangle(3, renglon, False)
+                                                      clic(celda.X + 5, celda.Y + 5)
+                                                      escribir(numero, True)
+                                                      dtp.Value = Today.AddYears(2)
+                                                      metodo(dtp, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                                                      grd.Col = 5
+                                                      escribir(cantidad, enter)
+                                                  End Sub
+                                       grd.Focus()
+                                       lote(0, "LX101", "5", False)
+                                       clic(10, grd.Height - 10)
+                                       lote(1, "LX102", "3", True)
+                                       Oprimir(f, "btnAceptar")
+                                   End Sub)
+        Assert.Empty(mensajes)
+        Assert.Equal({"LX101 5", "LX102 3"}, lotes.Cast(Of ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTRow).Select(Function(r) r.numeroLote & " " & r.existenciaActual.ToString("0")).ToArray)
     End Sub
 
     ''' <summary>
@@ -245,33 +229,40 @@ Public Class PantallasTest
     ''' </summary>
     <Fact>
     Public Sub LoteSeEscribeAlAbrirElDialogoSinClic()
+        Dim lotes As New ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTDataTable
+        EnDialogoDeLotes(1, lotes, Sub(f, grd)
+                                       ' Cada tecla (WM_KEYDOWN y WM_CHAR) llega a la ventana con el foco: la rejilla o su celda en edición
+                                       For Each c As Char In "lx101"
+                                           For Each m As Integer In {&H100, &H102}
+                                               Dim destino As Control = If(grd.EditingControl, grd)
+                                               GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(destino,
+                                                   {Message.Create(destino.Handle, m, New IntPtr(AscW(If(m = &H100, Char.ToUpper(c), c))), IntPtr.Zero)})
+                                           Next
+                                       Next
+                                       grd.GetType().GetMethod("ProcessDataGridViewKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grd, {New KeyEventArgs(Keys.Enter)})
+                                       Application.DoEvents()
+                                       ' antes de cerrar el diálogo (Cancelar descarta lo capturado)
+                                       Assert.Empty(mensajes)
+                                       Assert.Equal({"LX101"}, lotes.Cast(Of ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTRow).Select(Function(r) r.numeroLote).ToArray)
+                                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' El diálogo de lotes de una línea de la compra (entrada, sin lotes aún, como lo abre la compra) con la
+    ''' cantidad dada, mostrado sobre una forma con ribbon como el menú; al final se cierra.
+    ''' </summary>
+    Private Sub EnDialogoDeLotes(ByVal cantidad As Integer, ByVal lotes As DataTable, ByVal prueba As Action(Of Form, C1.Win.C1TrueDBGrid.C1TrueDBGrid))
         Using datos As New DatosPrueba(True)
             Dim menu As New Form
             menu.Controls.Add(New Panel With {.Name = "rbtMenu"})
-            Dim lotes As New ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTDataTable
-            Dim f As Form = New BelvoVio.invFrmCapturaLoteCaducidad(cn, cnf, datos.Producto, datos.Codigo, 1, "PRODUCTO DE PRUEBA",
+            Dim f As Form = New BelvoVio.invFrmCapturaLoteCaducidad(cn, cnf, datos.Producto, datos.Codigo, cantidad, "PRODUCTO DE PRUEBA",
                                                                     BelvoVio.invFrmCapturaLoteCaducidad.uTipoMovimiento.entrada, lotes, "", "")
-            Dim grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid = Miembro(f, "grdDetalle")
-            ' Cada tecla (WM_KEYDOWN y WM_CHAR) llega a la ventana con el foco: la rejilla o su celda en edición
-            Dim teclear = Sub(texto As String)
-                              For Each c As Char In texto
-                                  For Each m As Integer In {&H100, &H102}
-                                      Dim destino As Control = If(grd.EditingControl, grd)
-                                      GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(destino,
-                                          {Message.Create(destino.Handle, m, New IntPtr(AscW(If(m = &H100, Char.ToUpper(c), c))), IntPtr.Zero)})
-                                  Next
-                              Next
-                          End Sub
             Try
                 contestador.Start()
                 f.Show(menu)
                 Application.DoEvents()
-                teclear("lx101")
-                grd.GetType().GetMethod("ProcessDataGridViewKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grd, {New KeyEventArgs(Keys.Enter)})
-                Application.DoEvents()
+                prueba(f, Miembro(f, "grdDetalle"))
                 contestador.Stop()
-                Assert.Empty(mensajes)
-                Assert.Equal({"LX101"}, lotes.Cast(Of ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTRow).Select(Function(r) r.numeroLote).ToArray)
             Finally
                 contestador.Start()
                 If Not f.IsDisposed Then Oprimir(f, "btnCancelar")
