@@ -17,11 +17,15 @@ mkdir -p tests/resultados
 rm -f tests/resultados/*.xml
 error=0
 # Una clase de pruebas a la vez: dos pantallas a la vez hacen caer la biblioteca gráfica de Mono (libgdiplus).
+# Todas bajo un mismo servidor X, arrancado una vez para la vuelta: un xvfb-run por ensamblado no espera a que
+# su Xvfb termine, y el siguiente podía quedarse sin pantalla.
+xvfb-run -a bash -c 'error=0
 for dll in tests/*/bin/Release/net48/*.Tests.dll; do
   [ -f "$dll" ] || continue
   nombre=$(basename "$dll" .dll)
-  xvfb-run -a mono "$consola" "$dll" -noshadow -parallel none -xml "tests/resultados/$nombre.xml" || error=1
+  mono "$1" "$dll" -noshadow -parallel none -xml "tests/resultados/$nombre.xml" || error=1
 done
+exit $error' _ "$consola" || error=1
 
 bash servicios.sh detener
 [ -z "${error_bd:-}" ] || error=1
