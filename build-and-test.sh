@@ -17,9 +17,10 @@ mkdir -p tests/resultados
 rm -f tests/resultados/*.xml
 error=0
 # Una clase de pruebas a la vez: dos pantallas a la vez hacen caer la biblioteca gráfica de Mono (libgdiplus).
-# Todas bajo un mismo servidor X, arrancado una vez para la vuelta: un xvfb-run por ensamblado no espera a que
-# su Xvfb termine, y el siguiente podía quedarse sin pantalla.
-xvfb-run -a bash -c 'error=0
+# Todas bajo un mismo servidor X, arrancado una vez para la vuelta (un xvfb-run por ensamblado no espera a que
+# su Xvfb termine, y el siguiente podía quedarse sin pantalla) y sin reiniciarse cuando su último cliente se va
+# (-noreset): un ensamblado que abre su pantalla mientras el servidor se reinicia no la abre.
+xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" bash -c 'error=0
 for dll in tests/*/bin/Release/net48/*.Tests.dll; do
   [ -f "$dll" ] || continue
   nombre=$(basename "$dll" .dll)
