@@ -18,6 +18,9 @@ Public Class Ticket
     Private lRenglonesImpresion As List(Of String)
     Private lRenglonActual As Integer
 
+    ' Los tamaños se dan en centésimas de pulgada y se dibujan en puntos (0.72 puntos cada una).
+    Private Const PUNTOS_POR_CENTESIMA As Single = 0.72F
+
     ' Code 39: cada caracter son 9 elementos (barra, espacio, ...), n angosto y w ancho.
     Private Const CARACTERES_CODIGO39 As String = "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ-. *"
     Private Const PATRONES_CODIGO39 As String = _
@@ -254,10 +257,12 @@ Public Class Ticket
         Dim fuente As New Font("Courier New", 8)
         Try
             Dim g As Graphics = e.Graphics
-            Dim x As Single = e.MarginBounds.Left
-            Dim y As Single = e.MarginBounds.Top
+            ' En puntos: Mono pone y mide el texto de la impresora en puntos aunque la unidad sea otra.
+            g.PageUnit = GraphicsUnit.Point
+            Dim x As Single = e.MarginBounds.Left * PUNTOS_POR_CENTESIMA
+            Dim y As Single = e.MarginBounds.Top * PUNTOS_POR_CENTESIMA
             Dim alto As Single = fuente.GetHeight(g)
-            Dim limite As Single = e.MarginBounds.Bottom
+            Dim limite As Single = e.MarginBounds.Bottom * PUNTOS_POR_CENTESIMA
 
             If lRenglonActual = 0 Then
                 Dim logo As Image = Nothing
@@ -267,8 +272,8 @@ Public Class Ticket
                     logo = Nothing
                 End Try
                 If logo IsNot Nothing Then
-                    g.DrawImage(logo, x, y, 150, CSng(150 * logo.Height / logo.Width))
-                    y += CSng(150 * logo.Height / logo.Width) + alto
+                    g.DrawImage(logo, x, y, 150 * PUNTOS_POR_CENTESIMA, CSng(150 * PUNTOS_POR_CENTESIMA * logo.Height / logo.Width))
+                    y += CSng(150 * PUNTOS_POR_CENTESIMA * logo.Height / logo.Width) + alto
                 End If
             End If
 
@@ -288,8 +293,8 @@ Public Class Ticket
                 y += alto * 2
             End If
             If lImagenCodigoBidimensional IsNot Nothing Then
-                g.DrawImage(lImagenCodigoBidimensional, x, y, 120, 120)
-                y += 120 + alto
+                g.DrawImage(lImagenCodigoBidimensional, x, y, 120 * PUNTOS_POR_CENTESIMA, 120 * PUNTOS_POR_CENTESIMA)
+                y += 120 * PUNTOS_POR_CENTESIMA + alto
             End If
             For Each renglon As String In lLineasPie
                 g.DrawString(renglon, fuente, Brushes.Black, x, y)
@@ -306,19 +311,19 @@ Public Class Ticket
     ''' posición debajo de ellas. Los caracteres que Code 39 no tiene se omiten.
     ''' </summary>
     Private Function dibujarCodigo39(ByVal g As Graphics, ByVal codigo As String, ByVal x As Single, ByVal y As Single) As Single
-        Const ALTO_BARRAS As Single = 40
+        Const ALTO_BARRAS As Single = 40 * PUNTOS_POR_CENTESIMA
         For Each caracter As Char In codigo
             Dim indice As Integer = CARACTERES_CODIGO39.IndexOf(caracter)
             If indice < 0 Then Continue For
             Dim patron As String = PATRONES_CODIGO39.Substring(indice * 9, 9)
             For elemento As Integer = 0 To 8
-                Dim ancho As Single = IIf(patron(elemento) = "w"c, 3, 1)
+                Dim ancho As Single = IIf(patron(elemento) = "w"c, 3, 1) * PUNTOS_POR_CENTESIMA
                 If elemento Mod 2 = 0 Then
                     g.FillRectangle(Brushes.Black, x, y, ancho, ALTO_BARRAS)
                 End If
                 x += ancho
             Next
-            x += 1
+            x += PUNTOS_POR_CENTESIMA
         Next
         Return y + ALTO_BARRAS
     End Function

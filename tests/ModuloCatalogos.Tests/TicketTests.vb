@@ -1,4 +1,8 @@
+Imports System.Drawing.Printing
+Imports System.Reflection
+Imports System.Runtime.InteropServices
 Imports System.Runtime.Serialization
+Imports System.Text.RegularExpressions
 Imports ModuloCatalogos
 
 Public Class TicketTests
@@ -53,6 +57,47 @@ Public Class TicketTests
         ticket.AnadirTotal("TOTAL")
         Dim ex As Exception = Assert.ThrowsAny(Of Exception)(Sub() ticket.ImprimirTicket())
         Assert.Equal("239", ex.GetBaseException.Message)
+    End Sub
+
+    ' La hoja PostScript en que imprime PrintDocument en Mono (PrintingServicesUnix), sin impresora
+    <DllImport("gdiplus")>
+    Private Shared Function GdipGetPostScriptGraphicsContext(<MarshalAs(UnmanagedType.LPStr)> ByVal archivo As String, ByVal ancho As Integer, ByVal alto As Integer, ByVal dpiX As Double, ByVal dpiY As Double, ByRef hoja As IntPtr) As Integer
+    End Function
+    <DllImport("gdiplus")>
+    Private Shared Function GdipGetPostScriptSavePage(ByVal hoja As IntPtr) As Integer
+    End Function
+
+    ''' <summary>
+    ''' Los renglones de un ticket de tres hojas A4 quedan todos, en orden, en la hoja PostScript de Mono, que
+    ''' recibe el manejador de página del ticket como la de la impresora (márgenes en centésimas de pulgada); lo que
+    ''' cae fuera de la hoja no llega al archivo. En la unidad por omisión la hoja dibujaba las centésimas como
+    ''' puntos: la hoja 1 iba hasta y = 1069 de sus 841 puntos y perdía sus últimos renglones.
+    ''' </summary>
+    <Fact>
+    Public Sub LosRenglonesDeUnTicketLargoQuedanEnLasHojas()
+        Dim ticket As Ticket = CrearTicket(40)
+        Dim renglones As List(Of String) = Enumerable.Range(1, 150).Select(Function(i) "RENGLON" & i.ToString("000")).ToList()
+        ' Los renglones que ImprimirTicket junta antes de imprimir (sin impresora instalada no llega a juntarlos)
+        GetType(Ticket).GetField("lRenglonesImpresion", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(ticket, renglones)
+        Dim archivo As String = IO.Path.GetTempFileName()
+        Try
+            Call New Drawing.Bitmap(1, 1).Dispose() ' inicia GDI+
+            Dim hoja As IntPtr
+            GdipGetPostScriptGraphicsContext(archivo, 595, 841, 300, 300, hoja)
+            Using g As Drawing.Graphics = Drawing.Graphics.FromHdc(hoja)
+                Dim e As PrintPageEventArgs
+                Do
+                    e = New PrintPageEventArgs(g, New Drawing.Rectangle(100, 100, 627, 969), New Drawing.Rectangle(0, 0, 827, 1169), Nothing)
+                    GetType(Ticket).GetMethod("imprimirPagina", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ticket, New Object() {Nothing, e})
+                    GdipGetPostScriptSavePage(hoja)
+                Loop While e.HasMorePages
+            End Using
+            ' El texto de cada renglón es un TJ con sus letras entre paréntesis
+            Dim impresos As List(Of String) = IO.File.ReadAllLines(archivo).Where(Function(l) l.EndsWith("TJ")).Select(Function(l) String.Concat(Regex.Matches(l, "\(([^)]*)\)").Cast(Of Match).Select(Function(m) m.Groups(1).Value))).ToList()
+            Assert.Equal(renglones, impresos)
+        Finally
+            IO.File.Delete(archivo)
+        End Try
     End Sub
 
     <Fact>
