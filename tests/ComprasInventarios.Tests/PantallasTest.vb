@@ -196,26 +196,21 @@ Public Class PantallasTest
         Dim lotes As New ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTDataTable
         EnDialogoDeLotes(8, lotes, Sub(f, grd)
                                        Dim dtp As DateTimePicker = Miembro(f, "dtpFechaCaducidad")
-                                       Dim metodo = Sub(c As Control, nombre As String, args As EventArgs) c.GetType().GetMethod(nombre, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {args})
-                                       Dim clic = Sub(x As Integer, y As Integer) metodo(grd, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
-                                       Dim escribir = Sub(texto As String, enter As Boolean)
-                                                          grd.EditActive = True
-                                                          grd.EditingControl.Text = texto
-                                                          If enter Then metodo(grd, "ProcessDataGridViewKey", New KeyEventArgs(Keys.Enter))
-                                                      End Sub
                                        ' Lote en la línea dada (clic en su celda), caducidad en dos años (Enter) y la cantidad
                                        Dim lote = Sub(renglon As Integer, numero As String, cantidad As String, enter As Boolean)
                                                       Dim celda = grd.GetCellDisplayRectangle(3, renglon, False)
-                                                      clic(celda.X + 5, celda.Y + 5)
-                                                      escribir(numero, True)
+                                                      Clic(grd, celda.X + 5, celda.Y + 5)
+                                                      Escribir(grd, numero)
+                                                      OprimirEnter(grd)
                                                       dtp.Value = Today.AddYears(2)
-                                                      metodo(dtp, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                                                      GetType(DateTimePicker).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dtp, {New KeyEventArgs(Keys.Enter)})
                                                       grd.Col = 5
-                                                      escribir(cantidad, enter)
+                                                      Escribir(grd, cantidad)
+                                                      If enter Then OprimirEnter(grd)
                                                   End Sub
                                        grd.Focus()
                                        lote(0, "LX101", "5", False)
-                                       clic(10, grd.Height - 10)
+                                       Clic(grd, 10, grd.Height - 10)
                                        lote(1, "LX102", "3", True)
                                        Oprimir(f, "btnAceptar")
                                    End Sub)
@@ -239,12 +234,26 @@ Public Class PantallasTest
                                                    {Message.Create(destino.Handle, m, New IntPtr(AscW(If(m = &H100, Char.ToUpper(c), c))), IntPtr.Zero)})
                                            Next
                                        Next
-                                       grd.GetType().GetMethod("ProcessDataGridViewKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grd, {New KeyEventArgs(Keys.Enter)})
+                                       OprimirEnter(grd)
                                        Application.DoEvents()
                                        ' antes de cerrar el diálogo (Cancelar descarta lo capturado)
                                        Assert.Empty(mensajes)
                                        Assert.Equal({"LX101"}, lotes.Cast(Of ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTRow).Select(Function(r) r.numeroLote).ToArray)
                                    End Sub)
+    End Sub
+
+    ''' <summary>Lo que el usuario hace en una rejilla: un clic en un punto, escribir en la celda actual y Enter.</summary>
+    Private Shared Sub Clic(ByVal grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid, ByVal x As Integer, ByVal y As Integer)
+        GetType(C1.Win.C1TrueDBGrid.C1TrueDBGrid).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grd, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+    End Sub
+
+    Private Shared Sub Escribir(ByVal grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid, ByVal texto As String)
+        grd.EditActive = True
+        grd.EditingControl.Text = texto
+    End Sub
+
+    Private Shared Sub OprimirEnter(ByVal grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+        GetType(C1.Win.C1TrueDBGrid.C1TrueDBGrid).GetMethod("ProcessDataGridViewKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grd, {New KeyEventArgs(Keys.Enter)})
     End Sub
 
     ''' <summary>
@@ -284,14 +293,10 @@ Public Class PantallasTest
             datos.Ejecutar("UPDATE catProductosCat SET precioEspecialVenta = 90 WHERE codigoProducto = @p", "@p", datos.Producto)
             Dim f As Form = New BelvoVio.comFrmCompras(cn, cnf)
             Dim grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid = Miembro(f, "grdDetalleCompra")
-            Dim clic = Sub(columna As Integer)
-                           Dim celda = grd.GetCellDisplayRectangle(columna, 0, False)
-                           GetType(C1.Win.C1TrueDBGrid.C1TrueDBGrid).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grd, {New MouseEventArgs(MouseButtons.Left, 1, celda.X + 5, celda.Y + 5, 0)})
-                       End Sub
-            Dim escribir = Sub(texto As String)
-                               grd.EditActive = True
-                               grd.EditingControl.Text = texto
-                           End Sub
+            Dim clicEnColumna = Sub(columna As Integer)
+                                    Dim celda = grd.GetCellDisplayRectangle(columna, 0, False)
+                                    Clic(grd, celda.X + 5, celda.Y + 5)
+                                End Sub
             Try
                 f.Show()
                 Application.DoEvents()
@@ -301,11 +306,11 @@ Public Class PantallasTest
                 CType(Miembro(f, "txtDocumento"), Control).Text = "FAC" & datos.Producto
                 f.GetType().GetMethod("agregarProducto", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {datos.Codigo})
                 grd.Focus()
-                clic(3)
-                escribir("12")
-                clic(6)
-                escribir("17.80")
-                grd.GetType().GetMethod("ProcessDataGridViewKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grd, {New KeyEventArgs(Keys.Enter)})
+                clicEnColumna(3)
+                Escribir(grd, "12")
+                clicEnColumna(6)
+                Escribir(grd, "17.80")
+                OprimirEnter(grd)
                 Assert.Equal({0, 7}, {grd.Row, grd.Col})
                 Oprimir(f, "btnGuardar")
                 contestador.Stop()
