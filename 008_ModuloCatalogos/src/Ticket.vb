@@ -17,9 +17,12 @@ Public Class Ticket
     Private lImagenCodigoBidimensional As Image
     Private lRenglonesImpresion As List(Of String)
     Private lRenglonActual As Integer
+    ' Lo que sigue a los renglones: 0 el código de barras, 1 el código bidimensional, 2 en adelante los renglones del pie.
+    Private lParteFinal As Integer
 
     ' Los tamaños se dan en centésimas de pulgada y se dibujan en puntos (0.72 puntos cada una).
     Private Const PUNTOS_POR_CENTESIMA As Single = 0.72F
+    Private Const ALTO_BARRAS As Single = 40 * PUNTOS_POR_CENTESIMA
 
     ' Code 39: cada caracter son 9 elementos (barra, espacio, ...), n angosto y w ancho.
     Private Const CARACTERES_CODIGO39 As String = "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ-. *"
@@ -244,6 +247,7 @@ Public Class Ticket
             lRenglonesImpresion.AddRange(lElementos)
             lRenglonesImpresion.AddRange(lTotales)
             lRenglonActual = 0
+            lParteFinal = 0
             AddHandler documento.PrintPage, AddressOf imprimirPagina
             documento.Print()
         Catch ex As Exception
@@ -287,19 +291,39 @@ Public Class Ticket
                 lRenglonActual += 1
             End While
 
-            If lCodigoBarras <> "" Then
-                y = dibujarCodigo39(g, "*" & lCodigoBarras & "*", x, y + alto)
-                g.DrawString(lCodigoBarras, fuente, Brushes.Black, x, y)
-                y += alto * 2
+            ' Las barras, el código bidimensional y el pie también pasan a la hoja siguiente si no caben.
+            If lParteFinal = 0 Then
+                If lCodigoBarras <> "" Then
+                    If y + alto + ALTO_BARRAS + alto > limite Then
+                        e.HasMorePages = True
+                        Return
+                    End If
+                    y = dibujarCodigo39(g, "*" & lCodigoBarras & "*", x, y + alto)
+                    g.DrawString(lCodigoBarras, fuente, Brushes.Black, x, y)
+                    y += alto * 2
+                End If
+                lParteFinal = 1
             End If
-            If lImagenCodigoBidimensional IsNot Nothing Then
-                g.DrawImage(lImagenCodigoBidimensional, x, y, 120 * PUNTOS_POR_CENTESIMA, 120 * PUNTOS_POR_CENTESIMA)
-                y += 120 * PUNTOS_POR_CENTESIMA + alto
+            If lParteFinal = 1 Then
+                If lImagenCodigoBidimensional IsNot Nothing Then
+                    If y + 120 * PUNTOS_POR_CENTESIMA > limite Then
+                        e.HasMorePages = True
+                        Return
+                    End If
+                    g.DrawImage(lImagenCodigoBidimensional, x, y, 120 * PUNTOS_POR_CENTESIMA, 120 * PUNTOS_POR_CENTESIMA)
+                    y += 120 * PUNTOS_POR_CENTESIMA + alto
+                End If
+                lParteFinal = 2
             End If
-            For Each renglon As String In lLineasPie
-                g.DrawString(renglon, fuente, Brushes.Black, x, y)
+            While lParteFinal - 2 < lLineasPie.Count
+                If y + alto > limite Then
+                    e.HasMorePages = True
+                    Return
+                End If
+                g.DrawString(lLineasPie(lParteFinal - 2), fuente, Brushes.Black, x, y)
                 y += alto
-            Next
+                lParteFinal += 1
+            End While
             e.HasMorePages = False
         Finally
             fuente.Dispose()
@@ -311,7 +335,6 @@ Public Class Ticket
     ''' posición debajo de ellas. Los caracteres que Code 39 no tiene se omiten.
     ''' </summary>
     Private Function dibujarCodigo39(ByVal g As Graphics, ByVal codigo As String, ByVal x As Single, ByVal y As Single) As Single
-        Const ALTO_BARRAS As Single = 40 * PUNTOS_POR_CENTESIMA
         For Each caracter As Char In codigo
             Dim indice As Integer = CARACTERES_CODIGO39.IndexOf(caracter)
             If indice < 0 Then Continue For

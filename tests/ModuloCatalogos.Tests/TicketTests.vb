@@ -68,15 +68,11 @@ Public Class TicketTests
     End Function
 
     ''' <summary>
-    ''' Los renglones de un ticket de tres hojas A4 quedan todos, en orden, en la hoja PostScript de Mono, que
-    ''' recibe el manejador de página del ticket como la de la impresora (márgenes en centésimas de pulgada); lo que
-    ''' cae fuera de la hoja no llega al archivo. En la unidad por omisión la hoja dibujaba las centésimas como
-    ''' puntos: la hoja 1 iba hasta y = 1069 de sus 841 puntos y perdía sus últimos renglones.
+    ''' Imprime los renglones dados con lo demás del ticket en la hoja PostScript de Mono, que recibe el manejador de
+    ''' página del ticket como la de la impresora (A4, márgenes en centésimas de pulgada), y regresa el texto de cada
+    ''' hoja; lo que cae fuera de la hoja no llega al archivo.
     ''' </summary>
-    <Fact>
-    Public Sub LosRenglonesDeUnTicketLargoQuedanEnLasHojas()
-        Dim ticket As Ticket = CrearTicket(40)
-        Dim renglones As List(Of String) = Enumerable.Range(1, 150).Select(Function(i) "RENGLON" & i.ToString("000")).ToList()
+    Private Shared Function ImprimirEnHojas(ByVal ticket As Ticket, ByVal renglones As List(Of String)) As List(Of List(Of String))
         ' Los renglones que ImprimirTicket junta antes de imprimir (sin impresora instalada no llega a juntarlos)
         GetType(Ticket).GetField("lRenglonesImpresion", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(ticket, renglones)
         Dim archivo As String = IO.Path.GetTempFileName()
@@ -92,12 +88,47 @@ Public Class TicketTests
                     GdipGetPostScriptSavePage(hoja)
                 Loop While e.HasMorePages
             End Using
-            ' El texto de cada renglón es un TJ con sus letras entre paréntesis
-            Dim impresos As List(Of String) = IO.File.ReadAllLines(archivo).Where(Function(l) l.EndsWith("TJ")).Select(Function(l) String.Concat(Regex.Matches(l, "\(([^)]*)\)").Cast(Of Match).Select(Function(m) m.Groups(1).Value))).ToList()
-            Assert.Equal(renglones, impresos)
+            ' Cada hoja empieza con %%Page:; el texto de cada renglón es un TJ con sus letras entre paréntesis
+            Dim hojas As New List(Of List(Of String))
+            For Each linea As String In IO.File.ReadAllLines(archivo)
+                If linea.StartsWith("%%Page:") Then hojas.Add(New List(Of String))
+                If linea.EndsWith("TJ") Then hojas.Last.Add(String.Concat(Regex.Matches(linea, "\(([^)]*)\)").Cast(Of Match).Select(Function(m) m.Groups(1).Value)))
+            Next
+            Return hojas
         Finally
             IO.File.Delete(archivo)
         End Try
+    End Function
+
+    Private Shared Function Renglones(ByVal cuantos As Integer) As List(Of String)
+        Return Enumerable.Range(1, cuantos).Select(Function(i) "RENGLON" & i.ToString("000")).ToList()
+    End Function
+
+    ''' <summary>
+    ''' Los renglones de un ticket de tres hojas quedan todos, en orden. En la unidad por omisión la hoja dibujaba las
+    ''' centésimas como puntos: la hoja 1 iba hasta y = 1069 de sus 841 puntos y perdía sus últimos renglones.
+    ''' </summary>
+    <Fact>
+    Public Sub LosRenglonesDeUnTicketLargoQuedanEnLasHojas()
+        Assert.Equal(Renglones(150), ImprimirEnHojas(CrearTicket(40), Renglones(150)).SelectMany(Function(h) h).ToList())
+    End Sub
+
+    ''' <summary>
+    ''' Con los renglones hasta el margen de abajo, el código de barras (con su texto) y el pie van en la hoja
+    ''' siguiente; antes se dibujaban debajo del margen y los últimos renglones del pie caían fuera de la hoja.
+    ''' </summary>
+    <Fact>
+    Public Sub LasBarrasYElPieQueNoCabenVanEnLaHojaSiguiente()
+        Dim porHoja As Integer = ImprimirEnHojas(CrearTicket(40), Renglones(150))(0).Count
+        Dim ticket As Ticket = CrearTicket(40)
+        ticket.AnadirCodigoBarras("V000000001")
+        For i As Integer = 1 To 4
+            ticket.AnadeLineaAlPie("PIE" & i)
+        Next
+        Dim hojas As List(Of List(Of String)) = ImprimirEnHojas(ticket, Renglones(porHoja))
+        Assert.Equal(2, hojas.Count)
+        Assert.Equal(Renglones(porHoja), hojas(0))
+        Assert.Equal({"V000000001", "PIE1", "PIE2", "PIE3", "PIE4"}, hojas(1))
     End Sub
 
     <Fact>
