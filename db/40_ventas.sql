@@ -546,7 +546,7 @@ BEGIN
            ROUND(d.importeDescuento / (1 + d.porcentajeTasaIVA / 100), 4) AS importeTotalDescuento
       FROM venVentasDet d LEFT JOIN catProductosCat p ON p.codigoProducto = d.codigoProducto
      WHERE d.folioVenta = `@folioVenta` AND (IFNULL(`@codigoSucursal`, 0) = 0 OR d.codigoSucursal = `@codigoSucursal`)
-     ORDER BY d.renglon;
+     ORDER BY d.renglon, d.codigoSucursal, d.codigoProducto;
 END //
 
 -- opcion 1: cambia el renglon; 2: liga los productos de la venta (codigoProducto 0: todos) a la factura
@@ -648,7 +648,7 @@ BEGIN
            d.porcentajeTasaIVA, d.importeTasaIVA, d.precioUnitario - d.importeDescuento AS precioConIVA
       FROM tmpListadoVentas t JOIN venVentasDet d ON d.folioVenta = t.folioVenta AND d.codigoSucursal = t.codigoSucursal
       LEFT JOIN catProductosCat p ON p.codigoProducto = d.codigoProducto
-     ORDER BY d.folioVenta, d.renglon;
+     ORDER BY d.folioVenta, d.renglon, d.codigoProducto;
     DROP TEMPORARY TABLE tmpListadoVentas;
 END //
 
@@ -1302,7 +1302,7 @@ CREATE OR REPLACE PROCEDURE upCFacturasDet(IN `@folioFactura` VARCHAR(20), IN `@
 BEGIN
     SELECT folioFactura, codigoSucursal, codigoProducto, renglon, codigoRelacionado, cantidad, precioUnitario, importeDescuento,
            porcentajeDescuento, codigoTasaIVA, porcentajeTasaIVA, importeTasaIVA, importeCopago
-      FROM venFacturasDet WHERE folioFactura = `@folioFactura` AND codigoSucursal = `@codigoSucursal` ORDER BY renglon;
+      FROM venFacturasDet WHERE folioFactura = `@folioFactura` AND codigoSucursal = `@codigoSucursal` ORDER BY renglon, codigoProducto;
 END //
 
 CREATE OR REPLACE PROCEDURE upIFacturaDet(IN `@folioFactura` VARCHAR(20), IN `@codigoSucursal` INT, IN `@codigoProducto` INT,
@@ -1319,7 +1319,7 @@ CREATE OR REPLACE PROCEDURE upCFacturaDet(IN `@folioFactura` VARCHAR(20), IN `@o
 BEGIN
     SELECT folioFactura, codigoSucursal, codigoProducto, renglon, codigoRelacionado, cantidad, precioUnitario, importeDescuento,
            porcentajeDescuento, codigoTasaIVA, porcentajeTasaIVA, importeTasaIVA, importeCopago
-      FROM venFacturasDet WHERE folioFactura = TRIM(`@folioFactura`) ORDER BY renglon;
+      FROM venFacturasDet WHERE folioFactura = TRIM(`@folioFactura`) ORDER BY renglon, codigoSucursal, codigoProducto;
 END //
 
 CREATE OR REPLACE PROCEDURE upIFacturasElectronicas(IN `@folioFactura` VARCHAR(20), IN `@codigoSucursal` INT, IN `@factura` LONGTEXT,
@@ -1384,7 +1384,7 @@ BEGIN
                d.importeTasaIVA, d.importeCopago
           FROM venVentasDet d LEFT JOIN catProductosCat p ON p.codigoProducto = d.codigoProducto
          WHERE FIND_IN_SET(d.folioVenta, vLista) > 0
-         ORDER BY d.folioVenta, d.renglon;
+         ORDER BY d.folioVenta, d.renglon, d.codigoSucursal, d.codigoProducto;
     END IF;
 END //
 
@@ -1586,7 +1586,7 @@ BEGIN
          WHERE c.codigoSucursal = `@codigoSucursal`
            AND ((`@Tipo` = 2 AND c.folioVenta = `@FolioVenta`) OR (`@Tipo` = 4 AND c.folioDevolucion = `@FolioDevol`))
            AND (IFNULL(`@CodProducto`, 0) = 0 OR d.codigoProducto = `@CodProducto`)
-         ORDER BY d.folioDevolucion, d.renglon;
+         ORDER BY d.folioDevolucion, d.renglon, d.codigoProducto;
     ELSEIF `@Tipo` = 5 THEN
         SELECT CASE WHEN IFNULL(SUM(dev.cantidad), 0) = 0 THEN 'ninguna'
                     WHEN SUM(dev.cantidad) >= (SELECT SUM(v.cantidad) FROM venVentasDet v
@@ -1601,7 +1601,7 @@ BEGIN
           FROM venDevolucionesDet d JOIN venDevolucionesCab c ON c.folioDevolucion = d.folioDevolucion
           LEFT JOIN catProductosCat p ON p.codigoProducto = d.codigoProducto
          WHERE d.folioDevolucion = `@FolioDevol` AND c.codigoSucursal = `@codigoSucursal`
-         ORDER BY d.renglon;
+         ORDER BY d.renglon, d.codigoProducto;
     END IF;
 END //
 

@@ -121,6 +121,34 @@ Public Class CajaTests
     End Sub
 
     ''' <summary>
+    ''' La caja graba todos los renglones de la venta con renglon 0; el ticket (FillData) y la pantalla de
+    ''' devoluciones (el listado por folio) los leen siempre en un mismo orden, el de sus productos. Antes salían
+    ''' en el que diera el ordenamiento del servidor (de 70: el 70, del 51 al 37, del 52 al 54, …).
+    ''' </summary>
+    <Fact>
+    Public Sub LosRenglonesDeUnaVentaLargaSeLeenEnUnMismoOrden()
+        Dim ventas As New Ventas(cn)
+        Dim ds As New VentasDS
+        ventas.prFolioVenta = Folio("V")
+        ventas.AddItemVentasCab(ds, 1, Now, Today, "C", Publico(), 0, 0, usuario, usuario, 1, 50 * 70, 0, 8 * 70, 0, 0, 0, 0, "P", False)
+        Dim productos As List(Of Integer) = Enumerable.Range(1, 70).Select(Function(i) producto * 100 + i).ToList()
+        For Each codigoProducto As Integer In productos
+            ds.VentasDetDT.AddVentasDetDTRow(ventas.prFolioVenta, 1, codigoProducto, 0, "PRUEBA", codigo, 1, 58, 0, 0, 0, 1, 16, 8, 20, False, False, "", 0,
+                                             58, 1, 58, 0, 58, False, "", 50, 0, 0)
+        Next
+        ventas.prVentasDet = ds.VentasDetDT
+        ds.IngresosCajaDT.AddIngresosCajaDTRow(ventas.prFolioVenta, 1, 1, 1, usuario, Today, Now, "", "", 58 * 70, 1)
+        ventas.prIngresosCaja = ds.IngresosCajaDT
+        Assert.True(ventas.Guardar(False, False, True, ds.VentasCabDT, ds.ContenidoDatosVentasDT, ds.ContenidoDatosPagoServiciosDT))
+
+        Dim leida As New VentasDS
+        ventas.FillData(ventas.prFolioVenta, 1, False, leida)
+        Assert.Equal(productos, leida.VentasDetDT.Cast(Of VentasDS.VentasDetDTRow).Select(Function(r) r.codigoProducto).ToList())
+        Dim listado As VentasListadoDS = ventas.FillData(Today, Today, 0, 1, ventas.prFolioVenta, 2)
+        Assert.Equal(productos, listado.ListadoVentasDet.Cast(Of VentasListadoDS.ListadoVentasDetRow).Select(Function(r) CInt(r.codigoProducto)).ToList())
+    End Sub
+
+    ''' <summary>
     ''' La venta a crédito sube el saldo del cliente por su importe neto (174 de 3 piezas); un pago lo
     ''' baja y se aplica a la venta; lo que un pago deja de más queda a favor del cliente.
     ''' </summary>
