@@ -80,19 +80,31 @@ Public Class CajaTests
     ''' y la salida de inventario de lo vendido; del día que se pida (hoy si no).
     ''' </summary>
     Private Function Vender(ByVal tipoVenta As String, ByVal cantidad As Integer, ByVal pagos As Double(), Optional ByVal cambio As Double = 0, Optional ByVal fecha As Date = Nothing) As String
+        Dim folioVenta As String = GrabarVenta(tipoVenta, {producto}, cantidad, pagos, cambio, fecha)
+        Assert.True(New Inventarios(cn).AfectarInventario(Folio("I"), producto, 1, Now, Inventarios.TipoMovimiento.SalidaPorVenta, folioVenta, codigo, 1, cantidad, 20, usuario))
+        Return folioVenta
+    End Function
+
+    ''' <summary>
+    ''' La venta sin la salida de inventario: un renglón de esa cantidad por cada producto, todos con el mismo
+    ''' renglon, como la caja.
+    ''' </summary>
+    Private Function GrabarVenta(ByVal tipoVenta As String, ByVal productos As IList(Of Integer), ByVal cantidad As Integer, ByVal pagos As Double(), ByVal cambio As Double, ByVal fecha As Date) As String
         Dim ventas As New Ventas(cn)
         Dim ds As New VentasDS
+        Dim piezas As Integer = cantidad * productos.Count
         ventas.prFolioVenta = Folio("V")
-        ventas.AddItemVentasCab(ds, 1, If(fecha = Nothing, Now, fecha), If(fecha = Nothing, Today, fecha), tipoVenta, If(tipoVenta = "C", Publico(), cliente), 0, 0, usuario, usuario, 1, 50 * cantidad, 0, 8 * cantidad, 0, 0, cambio, 0, "P", False)
-        ds.VentasDetDT.AddVentasDetDTRow(ventas.prFolioVenta, 1, producto, 1, "PRUEBA", codigo, cantidad, 58, 0, 0, 0, 1, 16, 8, 20, False, False, "", 0,
-                                         58 * cantidad, 1, 58, 0, 58, False, "", 50, 0, 0)
+        ventas.AddItemVentasCab(ds, 1, If(fecha = Nothing, Now, fecha), If(fecha = Nothing, Today, fecha), tipoVenta, If(tipoVenta = "C", Publico(), cliente), 0, 0, usuario, usuario, 1, 50 * piezas, 0, 8 * piezas, 0, 0, cambio, 0, "P", False)
+        For Each codigoProducto As Integer In productos
+            ds.VentasDetDT.AddVentasDetDTRow(ventas.prFolioVenta, 1, codigoProducto, 1, "PRUEBA", codigo, cantidad, 58, 0, 0, 0, 1, 16, 8, 20, False, False, "", 0,
+                                             58 * cantidad, 1, 58, 0, 58, False, "", 50, 0, 0)
+        Next
         ventas.prVentasDet = ds.VentasDetDT
         For i As Integer = 0 To pagos.Length - 1
             ds.IngresosCajaDT.AddIngresosCajaDTRow(ventas.prFolioVenta, CShort(i + 1), 1, 1, usuario, Today, Now, "", "", pagos(i), 1)
         Next
         ventas.prIngresosCaja = ds.IngresosCajaDT
         Assert.True(ventas.Guardar(False, False, True, ds.VentasCabDT, ds.ContenidoDatosVentasDT, ds.ContenidoDatosPagoServiciosDT))
-        Assert.True(New Inventarios(cn).AfectarInventario(Folio("I"), producto, 1, Now, Inventarios.TipoMovimiento.SalidaPorVenta, ventas.prFolioVenta, codigo, 1, cantidad, 20, usuario))
         Return ventas.prFolioVenta
     End Function
 
@@ -121,30 +133,20 @@ Public Class CajaTests
     End Sub
 
     ''' <summary>
-    ''' La caja graba todos los renglones de la venta con renglon 0; el ticket (FillData) y la pantalla de
+    ''' La caja graba todos los renglones de la venta con un mismo renglon; el ticket (FillData) y la pantalla de
     ''' devoluciones (el listado por folio) los leen siempre en un mismo orden, el de sus productos. Antes salían
     ''' en el que diera el ordenamiento del servidor (de 70: el 70, del 51 al 37, del 52 al 54, …).
     ''' </summary>
     <Fact>
     Public Sub LosRenglonesDeUnaVentaLargaSeLeenEnUnMismoOrden()
-        Dim ventas As New Ventas(cn)
-        Dim ds As New VentasDS
-        ventas.prFolioVenta = Folio("V")
-        ventas.AddItemVentasCab(ds, 1, Now, Today, "C", Publico(), 0, 0, usuario, usuario, 1, 50 * 70, 0, 8 * 70, 0, 0, 0, 0, "P", False)
         Dim productos As List(Of Integer) = Enumerable.Range(1, 70).Select(Function(i) producto * 100 + i).ToList()
-        For Each codigoProducto As Integer In productos
-            ds.VentasDetDT.AddVentasDetDTRow(ventas.prFolioVenta, 1, codigoProducto, 0, "PRUEBA", codigo, 1, 58, 0, 0, 0, 1, 16, 8, 20, False, False, "", 0,
-                                             58, 1, 58, 0, 58, False, "", 50, 0, 0)
-        Next
-        ventas.prVentasDet = ds.VentasDetDT
-        ds.IngresosCajaDT.AddIngresosCajaDTRow(ventas.prFolioVenta, 1, 1, 1, usuario, Today, Now, "", "", 58 * 70, 1)
-        ventas.prIngresosCaja = ds.IngresosCajaDT
-        Assert.True(ventas.Guardar(False, False, True, ds.VentasCabDT, ds.ContenidoDatosVentasDT, ds.ContenidoDatosPagoServiciosDT))
+        Dim folioVenta As String = GrabarVenta("C", productos, 1, {58 * 70}, 0, Nothing)
 
+        Dim ventas As New Ventas(cn)
         Dim leida As New VentasDS
-        ventas.FillData(ventas.prFolioVenta, 1, False, leida)
+        ventas.FillData(folioVenta, 1, False, leida)
         Assert.Equal(productos, leida.VentasDetDT.Cast(Of VentasDS.VentasDetDTRow).Select(Function(r) r.codigoProducto).ToList())
-        Dim listado As VentasListadoDS = ventas.FillData(Today, Today, 0, 1, ventas.prFolioVenta, 2)
+        Dim listado As VentasListadoDS = ventas.FillData(Today, Today, 0, 1, folioVenta, 2)
         Assert.Equal(productos, listado.ListadoVentasDet.Cast(Of VentasListadoDS.ListadoVentasDetRow).Select(Function(r) CInt(r.codigoProducto)).ToList())
     End Sub
 
