@@ -15,6 +15,11 @@ paquetes=$(dotnet nuget locals global-packages --list | sed 's/^global-packages:
 consola="$paquetes/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 mkdir -p tests/resultados
 rm -f tests/resultados/*.xml
+# Al cerrar un ensamblado, xunit agenda un Task.Delay(1) y descarga su dominio; si el hilo de los temporizadores de ese
+# dominio los está ordenando (con los que deja SqlClient) cuando la descarga lo aborta, Mono da el aborto como una
+# InvalidOperationException no controlada, la consola llama a Environment.Exit, que espera a la descarga, y la corrida
+# no termina. Con legacyUnhandledExceptionPolicy en la configuración de Mono, esa excepción sólo termina su hilo.
+sed 's#</configuration>#\t<legacyUnhandledExceptionPolicy enabled="1"/>\n</configuration>#' /etc/mono/config >tests/resultados/mono.config
 error=0
 # Una clase de pruebas a la vez: dos pantallas a la vez hacen caer la biblioteca gráfica de Mono (libgdiplus).
 # Todas bajo un mismo servidor X, arrancado una vez para la vuelta (un xvfb-run por ensamblado no espera a que
@@ -24,7 +29,7 @@ xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" bash -c 'error=0
 for dll in tests/*/bin/Release/net48/*.Tests.dll; do
   [ -f "$dll" ] || continue
   nombre=$(basename "$dll" .dll)
-  mono "$1" "$dll" -noshadow -parallel none -xml "tests/resultados/$nombre.xml" || error=1
+  mono --config tests/resultados/mono.config "$1" "$dll" -noshadow -parallel none -xml "tests/resultados/$nombre.xml" || error=1
 done
 exit $error' _ "$consola" || error=1
 
