@@ -51,6 +51,8 @@ namespace DllBatchDeReversos
                     " con timeout " + elTimeout + ":" +
                     e.Message,
                     2);
+                if (elClienteTCP != null)
+                    elClienteTCP.Close();
             }
             return conecto;
         }
@@ -220,7 +222,17 @@ namespace DllBatchDeReversos
             arregloDeBytes = new Byte[1024];
             try
             {
-                elClienteTCP.GetStream().Read(arregloDeBytes, 0, arregloDeBytes.Length);
+                NetworkStream flujo = elClienteTCP.GetStream();
+                int leidos = 0, esperados = 2, n;
+                while (leidos < esperados)
+                {
+                    n = flujo.Read(arregloDeBytes, leidos, esperados - leidos);
+                    if (n == 0)
+                        throw new System.IO.IOException("el servidor cerró la conexión");
+                    leidos += n;
+                    if (esperados == 2 && leidos == 2)
+                        esperados = 2 + arregloDeBytes[0] * 256 + arregloDeBytes[1];
+                }
                 sePudoRecuperarElMensaje = true;
             }
             catch (Exception e)
