@@ -43,10 +43,12 @@ namespace DllBatchDeReversos
 			try
 			{
 				XmlSerializer serializer = new XmlSerializer(typeof(Configuracion));
-				TextWriter textWriter = new StreamWriter(rutaDelArchivo);
-				serializer.Serialize(textWriter, this);
-				textWriter.Close();
-				textWriter = null; serializer = null;
+				using (TextWriter textWriter = new StreamWriter(rutaDelArchivo))
+				{
+					serializer.Serialize(textWriter, this);
+					textWriter.Close();
+				}
+				serializer = null;
 				resultado = true;
 			}
 			catch (Exception e) { Console.Out.WriteLine(e.Message); }
@@ -59,11 +61,14 @@ namespace DllBatchDeReversos
 			try
 			{
 				XmlSerializer serializer = new XmlSerializer(typeof(Configuracion));
-				TextReader textReader = new StreamReader(rutaDelArchivo);
-				Configuracion deserializedObject = (Configuracion)serializer.Deserialize(textReader);
-				textReader.Close();
+				Configuracion deserializedObject;
+				using (TextReader textReader = new StreamReader(rutaDelArchivo))
+				{
+					deserializedObject = (Configuracion)serializer.Deserialize(textReader);
+					textReader.Close();
+				}
 				listaDeAtributos = deserializedObject.listaDeAtributos;
-				textReader = null; serializer = null; deserializedObject = null;
+				serializer = null; deserializedObject = null;
 				resultado = true;
 			}
 			catch { }
