@@ -37,7 +37,11 @@
             ' Nothing if SOFTWARE cannot be opened.
             _key = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree)
             If Not _key Is Nothing Then
-                _key.DeleteSubKeyTree("Torvavan")
+                Try
+                    _key.DeleteSubKeyTree("Torvavan")
+                Finally
+                    _key.Close()
+                End Try
             End If
         Catch ex As Exception
             ' Errors are shown and swallowed rather than rethrown.
@@ -60,7 +64,11 @@
         Try
             MsgBox("La aplicación se instaló Satisfactoriamente", MsgBoxStyle.Information, lNombreAplicacion)
             lfrmAsistente = New cnfFrmAsistenteConfiguracion
-            lfrmAsistente.ShowDialog()
+            Try
+                lfrmAsistente.ShowDialog()
+            Finally
+                lfrmAsistente.Dispose()
+            End Try
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, lNombreAplicacion)
         End Try
