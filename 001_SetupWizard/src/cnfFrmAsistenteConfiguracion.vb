@@ -201,7 +201,9 @@ Public Class cnfFrmAsistenteConfiguracion
 
                 'Habilitar los login al usuario de SA de SQL
                 Script = "exec xp_instance_regwrite N'HKEY_LOCAL_MACHINE', N'Software\Microsoft\MSSQLServer\MSSQLServer', N'LoginMode', REG_DWORD, 2"
-                ejecutaScript(Script, conectar, mensaje)
+                If Not ejecutaScript(Script, conectar, mensaje) Then
+                    MessageBox.Show("No se pudo habilitar el inicio de sesión del usuario sa - " & mensaje, "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                End If
 
                 lProcedimientoInstalacion = New Process
 
