@@ -59,12 +59,13 @@ Imports System.ServiceProcess
         ByVal e As System.Configuration.Install.InstallEventArgs) Handles Me.AfterInstall
 
         Try
-            Dim service As New ServiceController
-            ' Must match the ServiceName set in New, or Start targets a different service.
-            service.ServiceName = "Servicio BelvoVio"
-            ' A start failure is caught here, so it only shows a warning and does not undo the
-            ' installation.
-            service.Start()
+            Using service As New ServiceController
+                ' Must match the ServiceName set in New, or Start targets a different service.
+                service.ServiceName = "Servicio BelvoVio"
+                ' A start failure is caught here, so it only shows a warning and does not undo the
+                ' installation.
+                service.Start()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "BelvoVio")
         End Try
