@@ -16,6 +16,7 @@ Public Class ServicioWindowsBelvoVio
     Dim Ejemplo As New System.Diagnostics.EventLogEntryType
     Dim numeroLicencia As String
     Dim Ejecucion As Boolean = False
+    Private ReadOnly bloqueoEjecucion As New Object
 
     Public Sub New()
 
@@ -53,9 +54,11 @@ Public Class ServicioWindowsBelvoVio
     Protected Overrides Sub OnStart(ByVal args() As String)
 
         PharmacyLog.WriteEntry("Se ha iniciado el servicio de windows BelvoVio")
+        If temporizador IsNot Nothing Then temporizador.Dispose()
         temporizador = New System.Timers.Timer(10000)
         temporizador.Start()
 
+        If temporizadorArchivos IsNot Nothing Then temporizadorArchivos.Dispose()
         temporizadorArchivos = New System.Timers.Timer(900000)
         temporizadorArchivos.Start()
 
@@ -215,6 +218,7 @@ Public Class ServicioWindowsBelvoVio
                                 ActualizarProductos(1)
                             Else
                                 PharmacyLog.WriteEntry("Catálogo de Productos. " & Resultado & " " & Date.Now)
+                                ciclo = False
                             End If
                         Else
                             ciclo = False
@@ -989,6 +993,7 @@ update:
                 If DtDeta.LayOutCambioPreciosDT.Rows.Count > 0 AndAlso DtDeta.LayOutCambioPreciosDT.Item(0).rutaArchivo <> "" Then
                     If DtDeta.LayOutCambioPreciosDT.Item(0).directorioFTP <> "" Then
                         If DtDeta.LayOutCambioPreciosDT.Item(0).usuarioFTP <> "" And DtDeta.LayOutCambioPreciosDT.Item(0).passwordFTP <> "" Then
+                            Dim descargaPrecios As Boolean = True
                             'aqui obtiene el archivo de precios del FTP
                             Try
                                 PharmacyLog.WriteEntry("Cambio de Precios. Buscando localmente")
@@ -1016,6 +1021,8 @@ update:
                                     Ftp.Method = System.Net.WebRequestMethods.Ftp.DownloadFile
                                     'Se hace el request al recurso FTP y se guarda en el archivo local
                                     Try
+                                        Resp = Nothing
+                                        Fileftp = Nothing
                                         Resp = CType(Ftp.GetResponse(), System.Net.FtpWebResponse)
                                         ftp_Res = Resp.GetResponseStream()
                                         Fileftp = New System.IO.FileStream(directorioLocalFTP, IO.FileMode.Create)
@@ -1032,7 +1039,10 @@ update:
                                         ftp_Res.Close()
                                         Resp.Close()
                                     Catch ex As Exception
-
+                                        Throw
+                                    Finally
+                                        If Fileftp IsNot Nothing Then Fileftp.Close()
+                                        If Resp IsNot Nothing Then Resp.Close()
                                     End Try
                                 Else
                                     Using client As New WebClient
@@ -1045,10 +1055,11 @@ update:
                                 PharmacyLog.WriteEntry("Descargó el Archivo de Precios del FTP")
                                 Threading.Thread.Sleep(10000)
                             Catch ex As Exception
-
+                                descargaPrecios = False
+                                PharmacyLog.WriteEntry("Error al descargar el archivo de precios del FTP. -> " & ex.ToString(), EventLogEntryType.Warning, 1)
                             End Try
 
-                            If DtDeta.LayOutCambioPreciosDT.Item(0).datos1 <> "" Then
+                            If descargaPrecios AndAlso DtDeta.LayOutCambioPreciosDT.Item(0).datos1 <> "" Then
 
                                 'variables de integración
                                 codigoProveedor = catalogoProveedores.prListadoDT.Item(index).codigoProveedor
@@ -1981,8 +1992,8 @@ update:
                                             'Si ya existe el archivo entonces lo borta
                                             My.Computer.FileSystem.DeleteFile(DtDeta.LayOutBonificacionNCDT.Item(0).rutaArchivo)
                                         Else
-                                            If Not My.Computer.FileSystem.DirectoryExists(DtDeta.LayOutBonificacionNCDT.Item(0).rutaArchivo) Then
-                                                My.Computer.FileSystem.CreateDirectory(DtDeta.LayOutBonificacionNCDT.Item(0).rutaArchivo)
+                                            If Not My.Computer.FileSystem.DirectoryExists(My.Computer.FileSystem.GetParentPath(DtDeta.LayOutBonificacionNCDT.Item(0).rutaArchivo)) Then
+                                                My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.GetParentPath(DtDeta.LayOutBonificacionNCDT.Item(0).rutaArchivo))
                                             End If
                                         End If
                                         fileName = My.Computer.FileSystem.GetName(directorioLocal)
@@ -1996,7 +2007,7 @@ update:
                                         Try
                                             Resp = CType(Ftp.GetResponse(), System.Net.FtpWebResponse)
                                             ftp_Res = Resp.GetResponseStream()
-                                            Fileftp = New System.IO.FileStream(fileName, IO.FileMode.Create)
+                                            Fileftp = New System.IO.FileStream(directorioLocal, IO.FileMode.Create)
                                             read = 0
 
                                             Do
@@ -2060,6 +2071,8 @@ update:
                                         If System.IO.File.Exists(directorioLocal) Then
                                             System.IO.File.Delete(directorioLocal)
                                         End If
+                                        'rutaArchivo es aquí el archivo, no una carpeta que revisar abajo
+                                        Continue For
                                     Else
 
                                         Dim nombreArchivo As String = ""
@@ -2154,8 +2167,8 @@ update:
                                             End If
                                         End If
                                     End If
-                                Catch
-
+                                Catch ex As Exception
+                                    Throw
                                 End Try
                             End If
                             Threading.Thread.Sleep(10000)
@@ -2301,7 +2314,7 @@ update:
     End Function
 #Region "Eventos temporizadores"
     Private Sub temporizador_Elapsed(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs) Handles temporizador.Elapsed
-        If Ejecucion Then Exit Sub
+        If Not Threading.Monitor.TryEnter(bloqueoEjecucion) Then Exit Sub
         Try
             Ejecucion = True
 
@@ -2314,11 +2327,12 @@ update:
         Finally
             temporizador.Enabled = True
             Ejecucion = False
+            Threading.Monitor.Exit(bloqueoEjecucion)
         End Try
     End Sub
 
     Private Sub temporizadorArchivos_Elapsed(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs) Handles temporizadorArchivos.Elapsed
-        If Ejecucion Then Exit Sub
+        If Not Threading.Monitor.TryEnter(bloqueoEjecucion) Then Exit Sub
         Try
             Ejecucion = True
 
@@ -2335,6 +2349,7 @@ update:
         Finally
             temporizadorArchivos.Enabled = True
             Ejecucion = False
+            Threading.Monitor.Exit(bloqueoEjecucion)
         End Try
     End Sub
 
