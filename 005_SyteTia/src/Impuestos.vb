@@ -61,7 +61,7 @@ Public Property totalImpuestosTrasladados() As Decimal Implements IImpuestos.tot
     Private especificarImpuestosRetenidos As Boolean
 
     <XmlIgnore()> _
-    Public Property TotalImpuestosRetenidosSpecified() As Boolean Implements IImpuestos.TotalImpuestosRetenidosSpecified
+    Public Property totalImpuestosRetenidosSpecified() As Boolean Implements IImpuestos.TotalImpuestosRetenidosSpecified
         Get
 
             Return especificarImpuestosRetenidos
