@@ -22,6 +22,7 @@ Public Class InfoAduanera
     <XmlAttribute()> _
     Public Property fecha() As String Implements IInfoAduanera.fecha
         Get
+            If String.IsNullOrEmpty(lInfAduaneraFecha) Then Return lInfAduaneraFecha
             Return Format(CDate(lInfAduaneraFecha), "yyyy-MM-dd").ToString
         End Get
         Set(ByVal value As String)
