@@ -92,7 +92,7 @@ Public Class ReporteMensual
             Next
             ' With no rows the buffer is empty and Remove throws, so an empty report surfaces as
             ' the wrapped exception.
-            sb.Remove(sb.Length - 1, 1)
+            sb.Remove(sb.Length - System.Environment.NewLine.Length, System.Environment.NewLine.Length)
             Return sb.ToString
         Catch ex As Exception
             Throw New Exception("error al crear el reporte Mensual", ex)
@@ -135,7 +135,7 @@ Public Class ReporteMensual
 
                 sb.AppendLine("|")
             Next
-            sb.Remove(sb.Length - 1, 1)
+            sb.Remove(sb.Length - System.Environment.NewLine.Length, System.Environment.NewLine.Length)
             Return sb.ToString
         Catch ex As Exception
             Throw New Exception("error al crear el reporte Mensual", ex)
