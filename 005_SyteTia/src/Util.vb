@@ -28,8 +28,9 @@ Public Class Util
     ''' Returns "" when nothing matches, and wraps any failure.
     ''' </summary>
     Public Function tomaCertificado(ByVal location As StoreLocation, ByVal thumbprint As String, Optional ByVal storename As StoreName = StoreName.My) As String
+        Dim store As X509Store = Nothing
         Try
-            Dim store As New X509Store(storename, location)
+            store = New X509Store(storename, location)
             store.Open(OpenFlags.ReadOnly)
             ' False lets expired or untrusted certificates match as well.
             Dim result As X509Certificate2Collection = store.Certificates.Find(X509FindType.FindByThumbprint, thumbprint, False)
@@ -38,6 +39,8 @@ Public Class Util
             Return Convert.ToBase64String(result(0).Export(X509ContentType.Cert))
         Catch ex As System.Exception
             Throw New System.Exception("ERROR AL LEER EL CERTIFICADO", ex)
+        Finally
+            If store IsNot Nothing Then store.Close()
         End Try
     End Function
     ''' <summary>
@@ -81,6 +84,8 @@ Public Class Util
         objprocess.StartInfo.Arguments = "pkcs12 -export -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1 -inkey " & key & ".pem -in " & cer & ".pem -out final.p12 -passout env:OPENSSL_PASS"
         objprocess.Start()
         objprocess.WaitForExit()
+        objprocess.Dispose()
+        File.Delete(key.Trim(ControlChars.Quote) & ".pem")
         ' The fixed name in the working directory is shared by every call.
         cert = New X509Certificate2("final.p12", sPass)
         ' The key must come back as an RSACryptoServiceProvider; any other key type makes this
@@ -214,8 +219,9 @@ Public Class Util
             e.QRCodeVersion = 0
             e.QRCodeBackgroundColor = System.Drawing.Color.White
             e.QRCodeForegroundColor = System.Drawing.Color.Black
-            Dim bmp As System.Drawing.Bitmap = e.Encode(cadena, System.Text.Encoding.UTF8)
-            bmp.Save(filename, System.Drawing.Imaging.ImageFormat.Jpeg)
+            Using bmp As System.Drawing.Bitmap = e.Encode(cadena, System.Text.Encoding.UTF8)
+                bmp.Save(filename, System.Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
             Return True
         Catch ex As System.Exception
             Throw New System.Exception("Error al generar el codigo bidimensional", ex)
@@ -235,8 +241,9 @@ Public Class Util
             e.QRCodeVersion = 0
             e.QRCodeBackgroundColor = System.Drawing.Color.White
             e.QRCodeForegroundColor = System.Drawing.Color.Black
-            Dim bmp As System.Drawing.Bitmap = e.Encode(cadena, System.Text.Encoding.UTF8)
-            bmp.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
+            Using bmp As System.Drawing.Bitmap = e.Encode(cadena, System.Text.Encoding.UTF8)
+                bmp.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
             Return True
         Catch ex As System.Exception
             Throw New System.Exception("Error al generar el codigo bidimensional", ex)
