@@ -14,7 +14,11 @@ Public Class EncriptadorDeArchivos
         ' Create a new DES Crypto object
         Dim desCrypto As DESCryptoServiceProvider = CType(DESCryptoServiceProvider.Create(), DESCryptoServiceProvider)
         ' Reutun the Key as a string
-        Return Encoding.ASCII.GetString(desCrypto.Key)
+        Dim clave() As Byte = desCrypto.Key
+        For i As Integer = 0 To clave.Length - 1
+            clave(i) = CByte(clave(i) And &H7F)
+        Next
+        Return Encoding.ASCII.GetString(clave)
 
     End Function 'GenerateKey
 
@@ -57,7 +61,10 @@ Public Class EncriptadorDeArchivos
 
         cStream.FlushFinalBlock()
 
-        Return Encoding.Unicode.GetString(FlujoDeDatos.ToArray())
+        'cada dos bytes del cifrado van tal cual a un caracter: Encoding.Unicode cambiaba los pares que no son texto valido
+        Dim Caracteres(CInt(FlujoDeDatos.Length \ 2) - 1) As Char
+        Buffer.BlockCopy(FlujoDeDatos.ToArray(), 0, Caracteres, 0, CInt(FlujoDeDatos.Length))
+        Return New String(Caracteres)
 
 
     End Function 'EncryptFile
@@ -79,7 +86,8 @@ Public Class EncriptadorDeArchivos
         Dim construir As String
 
         'Que van a traer los datos encriptados desde una cadena de caracteres
-        ByData = Encoding.Unicode.GetBytes(textoEncriptado)
+        ByData = New Byte(textoEncriptado.Length * 2 - 1) {}
+        Buffer.BlockCopy(textoEncriptado.ToCharArray(), 0, ByData, 0, ByData.Length)
         'Aqui obtenemos un caso de encriptado de Descifrado 
         Transformador = DES.CreateDecryptor()
 
