@@ -27,56 +27,59 @@ Public Class UtilCls
                                             ByVal cuerpo As String, ByVal adjuntos As List(Of String), ByVal mensajehtml As Boolean) As Boolean
 
         Try
-            Dim mail As New System.Net.Mail.MailMessage
+            Using mail As New System.Net.Mail.MailMessage
 
-            For Each dest As String In destinatarios
-                If CorreoValido(dest) = True Then
-                    mail.To.Add(dest)
-                End If
-            Next
+                For Each dest As String In destinatarios
+                    If CorreoValido(dest) = True Then
+                        mail.To.Add(dest)
+                    End If
+                Next
 
-            For Each cop As String In ccp
-                If CorreoValido(cop) = True Then
-                    mail.CC.Add(cop)
-                End If
-            Next
+                For Each cop As String In ccp
+                    If CorreoValido(cop) = True Then
+                        mail.CC.Add(cop)
+                    End If
+                Next
 
-            Dim index As Integer
-            For Each rutaarchivo As String In adjuntos
-                Dim f As New FileInfo(rutaarchivo)
-                mail.Attachments.Add(New System.Net.Mail.Attachment(f.FullName))
-                mail.Attachments(index).Name = f.Name
-                index += 1
-            Next
+                Dim index As Integer
+                For Each rutaarchivo As String In adjuntos
+                    Dim f As New FileInfo(rutaarchivo)
+                    mail.Attachments.Add(New System.Net.Mail.Attachment(f.FullName))
+                    mail.Attachments(index).Name = f.Name
+                    index += 1
+                Next
 
-            'cuenta de envio
-            mail.From = New System.Net.Mail.MailAddress(cuentacorreo)
+                'cuenta de envio
+                mail.From = New System.Net.Mail.MailAddress(cuentacorreo)
 
-            'asunto del mensaje
-            mail.Subject = asunto
-            mail.BodyEncoding = System.Text.Encoding.UTF8
+                'asunto del mensaje
+                mail.Subject = asunto
+                mail.BodyEncoding = System.Text.Encoding.UTF8
 
-            'añado codificación y versión html al mensaje
-            mail.IsBodyHtml = mensajehtml
+                'añado codificación y versión html al mensaje
+                mail.IsBodyHtml = mensajehtml
 
-            mail.Body = cuerpo
+                mail.Body = cuerpo
 
-            'añado vista alternativa html
-            mail.AlternateViews.Add(AlternateView.CreateAlternateViewFromString(cuerpo, Nothing, System.Net.Mime.MediaTypeNames.Text.Html))
+                'añado vista alternativa
+                mail.AlternateViews.Add(AlternateView.CreateAlternateViewFromString(cuerpo, Nothing, If(mensajehtml, System.Net.Mime.MediaTypeNames.Text.Html, System.Net.Mime.MediaTypeNames.Text.Plain)))
 
-            'creamos el cliente smtp y definimos sus características, puerto, encriptación, datos del servidor que hace la retransmisión
-            Dim smtp As New System.Net.Mail.SmtpClient
+                'creamos el cliente smtp y definimos sus características, puerto, encriptación, datos del servidor que hace la retransmisión
+                Dim smtp As New System.Net.Mail.SmtpClient
 
-            With smtp
-                .Credentials = New System.Net.NetworkCredential(cuentacorreo, pwd)
+                With smtp
+                    .UseDefaultCredentials = False
 
-                .Port = 25
-                .Host = "smtp.example"
-                .EnableSsl = False
+                    .Port = 25
+                    .Host = "smtp.example"
+                    .EnableSsl = False
 
-                .UseDefaultCredentials = True
-                .Send(mail)
-            End With
+                    .Credentials = New System.Net.NetworkCredential(cuentacorreo, pwd)
+                    .Send(mail)
+                End With
+            End Using
+
+            Return True
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
