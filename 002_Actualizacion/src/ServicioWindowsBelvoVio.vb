@@ -1122,6 +1122,7 @@ update:
                     If DtDeta.LayOutPreciosPedidosDT.Item(0).rutaArchivo <> "" Then
                         If DtDeta.LayOutPreciosPedidosDT.Item(0).directorioFTP <> "" Then
                             If DtDeta.LayOutPreciosPedidosDT.Item(0).usuarioFTP <> "" And DtDeta.LayOutPreciosPedidosDT.Item(0).passwordFTP <> "" Then
+                                Dim descargaPedidos As Boolean = True
                                 Try
                                     If My.Computer.FileSystem.GetFileInfo(DtDeta.LayOutPreciosPedidosDT.Item(0).rutaArchivo).Exists Then
                                         'Si ya existe el archivo entonces lo borta
@@ -1146,6 +1147,8 @@ update:
                                         Ftp.Method = System.Net.WebRequestMethods.Ftp.DownloadFile
                                         'Se hace el request al recurso FTP y se guarda en el archivo local
                                         Try
+                                            Resp = Nothing
+                                            Fileftp = Nothing
                                             Resp = CType(Ftp.GetResponse(), System.Net.FtpWebResponse)
                                             ftp_Res = Resp.GetResponseStream()
                                             Fileftp = New System.IO.FileStream(directorioLocalFTP, IO.FileMode.Create)
@@ -1162,7 +1165,10 @@ update:
                                             ftp_Res.Close()
                                             Resp.Close()
                                         Catch ex As Exception
-
+                                            Throw
+                                        Finally
+                                            If Fileftp IsNot Nothing Then Fileftp.Close()
+                                            If Resp IsNot Nothing Then Resp.Close()
                                         End Try
                                     Else
 
@@ -1174,10 +1180,11 @@ update:
                                     End If
                                     Threading.Thread.Sleep(10000)
                                 Catch ex As Exception
-
+                                    descargaPedidos = False
+                                    PharmacyLog.WriteEntry("Error al descargar el archivo de precios para pedidos del FTP. -> " & ex.ToString(), EventLogEntryType.Warning, 1)
                                 End Try
 
-                                If DtDeta.LayOutPreciosPedidosDT.Item(0).datos1 <> "" Then
+                                If descargaPedidos AndAlso DtDeta.LayOutPreciosPedidosDT.Item(0).datos1 <> "" Then
 
                                     'variables de integración
                                     codigoProveedor = catalogoProveedores.prListadoDT.Item(index).codigoProveedor
@@ -1268,6 +1275,7 @@ update:
                     If DtDeta.LayOutPreciosOfertasDT.Item(0).rutaArchivo <> "" Then
                         If DtDeta.LayOutPreciosOfertasDT.Item(0).directorioFTP <> "" Then
                             If DtDeta.LayOutPreciosOfertasDT.Item(0).usuarioFTP <> "" And DtDeta.LayOutPreciosOfertasDT.Item(0).passwordFTP <> "" Then
+                                Dim descargaOfertas As Boolean = True
                                 Try
                                     If My.Computer.FileSystem.GetFileInfo(DtDeta.LayOutPreciosOfertasDT.Item(0).rutaArchivo).Exists Then
                                         'Si ya existe el archivo entonces lo borta
@@ -1293,6 +1301,8 @@ update:
                                         Ftp.Method = System.Net.WebRequestMethods.Ftp.DownloadFile
                                         'Se hace el request al recurso FTP y se guarda en el archivo local
                                         Try
+                                            Resp = Nothing
+                                            Fileftp = Nothing
                                             Resp = CType(Ftp.GetResponse(), System.Net.FtpWebResponse)
                                             ftp_Res = Resp.GetResponseStream()
                                             Fileftp = New System.IO.FileStream(directorioLocalFTP, IO.FileMode.Create)
@@ -1309,7 +1319,10 @@ update:
                                             ftp_Res.Close()
                                             Resp.Close()
                                         Catch ex As Exception
-
+                                            Throw
+                                        Finally
+                                            If Fileftp IsNot Nothing Then Fileftp.Close()
+                                            If Resp IsNot Nothing Then Resp.Close()
                                         End Try
                                     Else
                                         Using client As New WebClient
@@ -1320,9 +1333,10 @@ update:
                                     End If
                                     Threading.Thread.Sleep(10000)
                                 Catch ex As Exception
-
+                                    descargaOfertas = False
+                                    PharmacyLog.WriteEntry("Error al descargar el archivo de ofertas del FTP. -> " & ex.ToString(), EventLogEntryType.Warning, 1)
                                 End Try
-                                If DtDeta.LayOutPreciosOfertasDT.Item(0).datos1 <> "" Then
+                                If descargaOfertas AndAlso DtDeta.LayOutPreciosOfertasDT.Item(0).datos1 <> "" Then
 
                                     'variables de integración
                                     codigoProveedor = catalogoProveedores.prListadoDT.Item(index).codigoProveedor
@@ -1472,6 +1486,7 @@ update:
                     If DtDeta.LayOutFacturasDT.Item(0).rutaArchivo <> "" Then
                         If DtDeta.LayOutFacturasDT.Item(0).directorioFTP <> "" Then
                             If DtDeta.LayOutFacturasDT.Item(0).usuarioFTP <> "" And DtDeta.LayOutFacturasDT.Item(0).passwordFTP <> "" Then
+                                Dim descargaFacturas As Boolean = True
                                 Try
                                     If My.Computer.FileSystem.GetFileInfo(DtDeta.LayOutFacturasDT.Item(0).rutaArchivo).Exists Then
                                         'Si ya existe el archivo entonces lo borta
@@ -1496,6 +1511,8 @@ update:
                                         Ftp.Method = System.Net.WebRequestMethods.Ftp.DownloadFile
                                         'Se hace el request al recurso FTP y se guarda en el archivo local
                                         Try
+                                            Resp = Nothing
+                                            Fileftp = Nothing
                                             Resp = CType(Ftp.GetResponse(), System.Net.FtpWebResponse)
                                             ftp_Res = Resp.GetResponseStream()
                                             Fileftp = New System.IO.FileStream(directorioLocalFTP, IO.FileMode.Create)
@@ -1512,7 +1529,10 @@ update:
                                             ftp_Res.Close()
                                             Resp.Close()
                                         Catch ex As Exception
-
+                                            Throw
+                                        Finally
+                                            If Fileftp IsNot Nothing Then Fileftp.Close()
+                                            If Resp IsNot Nothing Then Resp.Close()
                                         End Try
                                     Else
                                         Using client As New WebClient
@@ -1523,10 +1543,11 @@ update:
                                     End If
                                     Threading.Thread.Sleep(10000)
                                 Catch ex As Exception
-
+                                    descargaFacturas = False
+                                    PharmacyLog.WriteEntry("Error al descargar el archivo de facturas del FTP. -> " & ex.ToString(), EventLogEntryType.Warning, 1)
                                 End Try
 
-                                If DtDeta.LayOutFacturasDT.Item(0).datos1 <> "" Then
+                                If descargaFacturas AndAlso DtDeta.LayOutFacturasDT.Item(0).datos1 <> "" Then
 
                                     'variables de integración
                                     codigoProveedor = catalogoProveedores.prListadoDT.Item(index).codigoProveedor
@@ -2005,6 +2026,8 @@ update:
                                         Ftp.Method = System.Net.WebRequestMethods.Ftp.DownloadFile
                                         'Se hace el request al recurso FTP y se guarda en el archivo local
                                         Try
+                                            Resp = Nothing
+                                            Fileftp = Nothing
                                             Resp = CType(Ftp.GetResponse(), System.Net.FtpWebResponse)
                                             ftp_Res = Resp.GetResponseStream()
                                             Fileftp = New System.IO.FileStream(directorioLocal, IO.FileMode.Create)
@@ -2022,7 +2045,10 @@ update:
                                             Resp.Close()
 
                                         Catch ex As Exception
-
+                                            Throw
+                                        Finally
+                                            If Fileftp IsNot Nothing Then Fileftp.Close()
+                                            If Resp IsNot Nothing Then Resp.Close()
                                         End Try
 
                                         If DtDeta.LayOutBonificacionNCDT.Item(0).datos1 <> "" Then
