@@ -121,6 +121,8 @@ Public Class Util
         objprocess.StartInfo.Arguments = "pkcs12 -export -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1 -inkey " & key & ".pem -in " & cer & ".pem -out final.p12 -passout env:OPENSSL_PASS"
         objprocess.Start()
         objprocess.WaitForExit()
+        objprocess.Dispose()
+        File.Delete(key.Trim(ControlChars.Quote) & ".pem")
         cert = New X509Certificate2("final.p12", sPass)
         rsaProvider = CType(cert.PrivateKey, RSACryptoServiceProvider)
         sha1Provider = New SHA1CryptoServiceProvider()
@@ -156,6 +158,8 @@ Public Class Util
         objprocess.StartInfo.Arguments = "pkcs12 -export -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1 -inkey " + key + ".pem -in " + String.Format(cer + ".pem -out {0}final.p12 -passout env:OPENSSL_PASS", carpetaArchivos)
         objprocess.Start()
         objprocess.WaitForExit()
+        objprocess.Dispose()
+        File.Delete(key.Trim(ControlChars.Quote) & ".pem")
         Try
             cert = New X509Certificate2(carpetaArchivos + "final.p12", sPass)
         Catch ex As System.Exception
@@ -382,6 +386,8 @@ Public Class Util
         objprocess.StartInfo.Arguments = "pkcs12 -export -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1 -inkey " & rutaKey & ".pem -in " & rutaCertificado & ".pem -out cer_key.pfx -passout env:OPENSSL_PASS"
         objprocess.Start()
         objprocess.WaitForExit()
+        objprocess.Dispose()
+        File.Delete(rutaKey.Trim(ControlChars.Quote) & ".pem")
         Dim bits As Byte()
         Try
             bits = File.ReadAllBytes("cer_key.pfx")
