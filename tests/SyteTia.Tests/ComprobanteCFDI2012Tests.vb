@@ -60,7 +60,7 @@ Partial Public Class ComprobanteCFDI2012Tests
         Assert.Equal("||3.2|2013-05-07T14:03:09|ingreso|PAGO EN UNA SOLA EXHIBICION|200.0000|232.0000|EFECTIVO|MONTERREY, NUEVO LEON" &
                      "|AAA010101AAA|FARMACIA DEL CENTRO|JUAREZ|MONTERREY|NUEVO LEON|MEXICO|64000|MEXICO|REGIMEN GENERAL" &
                      "|XAXX010101000|PUBLICO EN GENERAL|MEXICO|2|PIEZA|7501|PARACETAMOL 500MG|100.0000|200.0000" &
-                     "|0.00|IVA|16.0000|32.00|32.00||", cadena)
+                     "|IVA|16.0000|32.00|32.00||", cadena)
 
         c.sello = util.sellodigitalSha1(Path.Combine(carpeta, "prueba.key"), Path.Combine(carpeta, "prueba.cer"), "clave123", cadena)
         Dim cert As New X509Certificate2(Convert.FromBase64String(c.certificado))
