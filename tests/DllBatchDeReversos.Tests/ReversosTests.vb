@@ -121,4 +121,42 @@ Public Class ReversosTests
         Assert.Contains(lineas, Function(l) l.Contains("error al recuperar la respuesta del servidor"))
         Assert.Contains(lineas, Function(l) l.Contains("error al conectar con 127.0.0.1:" & puertoMudo))
     End Sub
+
+    <Fact>
+    Public Sub RespuestaQueLlegaEnDosPartesSeLeeCompleta()
+        ' entre el cliente y el host, un relevo que entrega la respuesta en dos envíos: la longitud y luego el resto
+        Dim relevo As New TcpListener(IPAddress.Loopback, 0)
+        relevo.Start()
+        Dim hilo As New Threading.Thread(
+            Sub()
+                Try
+                    Using cliente = relevo.AcceptTcpClient(), haciaHost As New TcpClient("127.0.0.1", host.Puerto)
+                        Dim peticion(1023) As Byte
+                        Dim leidos = 0
+                        Do
+                            leidos += cliente.GetStream().Read(peticion, leidos, peticion.Length - leidos)
+                        Loop While leidos < 2 OrElse leidos < 2 + peticion(0) * 256 + peticion(1)
+                        haciaHost.GetStream().Write(peticion, 0, leidos)
+                        Dim respuestaHost As New MemoryStream()
+                        haciaHost.GetStream().CopyTo(respuestaHost)
+                        Dim trama = respuestaHost.ToArray()
+                        cliente.GetStream().Write(trama, 0, 2)
+                        Threading.Thread.Sleep(300)
+                        cliente.GetStream().Write(trama, 2, trama.Length - 2)
+                    End Using
+                Catch ex As IOException
+                    'un cliente que no espera el resto ya cerró antes del segundo envío
+                End Try
+            End Sub)
+        hilo.Start()
+        Dim respuesta As String = Nothing
+        Assert.True(Envia(llave, ID_CADENA, respuesta, CType(relevo.LocalEndpoint, IPEndPoint).Port))
+        hilo.Join()
+        relevo.Stop()
+
+        Dim mti As String = Nothing
+        Dim campos = Iso8583.Lee(respuesta, mti)
+        Assert.Equal("0410", mti)
+        Assert.Equal("123456", campos(11))
+    End Sub
 End Class
