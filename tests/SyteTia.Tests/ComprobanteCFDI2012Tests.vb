@@ -80,4 +80,18 @@ Partial Public Class ComprobanteCFDI2012Tests
         Assert.False(c.validarComprobante(errores))
         Assert.Contains("rfc", errores)
     End Sub
+
+    <Fact>
+    Public Sub SellarNoDejaLaLlavePrivadaDescifrada()
+        OpenSsl("req -x509 -newkey rsa:2048 -nodes -keyout sello.pem -out sello-cert.pem -days 30 -subj /CN=prueba")
+        OpenSsl("pkcs8 -topk8 -in sello.pem -outform DER -out sello.key -passout pass:clave123")
+        OpenSsl("x509 -in sello-cert.pem -outform DER -out sello.cer")
+        Dim llave As String = Path.Combine(carpeta, "sello.key")
+        Dim cer As String = Path.Combine(carpeta, "sello.cer")
+        Dim util As New Util()
+        Assert.NotEmpty(util.selloDigital(llave, cer, "clave123", "||3.2|cadena||"))
+        Assert.False(File.Exists(llave & ".pem"))
+        Assert.NotEmpty(util.sellodigitalSha1(llave, cer, "clave123", "||3.2|cadena||"))
+        Assert.False(File.Exists(llave & ".pem"))
+    End Sub
 End Class
