@@ -102,6 +102,7 @@ Public Class ArchivoCifrado
     Public Sub leerArchivo()
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
         Dim lbErrorAbrirArchivo As Boolean = False
+        Dim lbDescifrado As Boolean = False
         Dim file As System.IO.StreamReader = Nothing
         Try
             ' When the data file does not exist, the current values are kept unchanged.
@@ -115,6 +116,7 @@ Public Class ArchivoCifrado
                     ' below.
                     .DecryptFile()
                 End With
+                lbDescifrado = True
 
                 file = System.IO.File.OpenText(lstrArchivo_DTS)
                 'Lee los 5 datos de conexión
@@ -128,11 +130,13 @@ Public Class ArchivoCifrado
 
                 'Vuelve a encriptar el archivo
                 lmscSifrar.EncryptFile()
+                lbDescifrado = False
             End If
         Catch ex As Exception
             Throw New Exception("Error al tratar de consultar los datos.", ex)
         Finally
             If Not file Is Nothing Then file.Close()
+            If lbDescifrado Then lmscSifrar.EncryptFile()
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
         End Try
     End Sub
@@ -143,7 +147,8 @@ Public Class ArchivoCifrado
     ' o simplemente, en cualquier punto que la configuración sea modificada.
     '******************************************************************************
     Public Function Guardar() As Boolean
-        Dim lswrFichero As System.IO.StreamWriter
+        Dim lswrFichero As System.IO.StreamWriter = Nothing
+        Dim lbTextoPlano As Boolean = False
         Try
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
             'Encripta el archivo que contiene la descripción del servidor y la db físicamente.
@@ -153,6 +158,7 @@ Public Class ArchivoCifrado
             ' Overwrites any previous data file with plain text, which is encrypted
             ' immediately after.
             lswrFichero = System.IO.File.CreateText(lstrArchivo_DTS)
+            lbTextoPlano = True
 
             'Escribe los cinco datos de conexión
             lswrFichero.WriteLine(CType(lblnAutenticacionActual, String))
@@ -172,12 +178,17 @@ Public Class ArchivoCifrado
                 .SourceFileName = lstrArchivo_DTS
                 .EncryptFile()
             End With
+            lbTextoPlano = False
 
             ' Failures throw instead of returning False, so True is the only value returned.
             Return True
         Catch ex As Exception
             Throw New Exception("Error al intentar guardar la información.", ex)
         Finally
+            If lbTextoPlano Then
+                If Not lswrFichero Is Nothing Then lswrFichero.Close()
+                System.IO.File.Delete(lstrArchivo_DTS)
+            End If
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
         End Try
     End Function
