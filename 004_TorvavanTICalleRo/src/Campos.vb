@@ -97,6 +97,7 @@ Public Class Campos
         Dim ldrCampo As CamposDS.CampoRow, lIDCampoNew As Integer
         Try
             ldrCampo = ldtCampos.FindByIDCampo(IDCampo)
+            If ldrCampo Is Nothing Then ldrCampo = BuscarCampoPorIDOriginal(IDCampo)
             With lcnConexion
                 With .Command
                     .CommandText = "upICampo"
@@ -117,6 +118,15 @@ Public Class Campos
             Throw New Exception("Error al tratar de configurar el comando para afectar el catálogo de campos.", ex)
         End Try
     End Sub
+
+    Private Function BuscarCampoPorIDOriginal(ByVal IDCampo As Integer) As CamposDS.CampoRow
+        Dim ldrCampo As CamposDS.CampoRow
+        For Each ldrCampo In ldtCampos.Rows
+            If ldrCampo.RowState = DataRowState.Modified AndAlso _
+                CInt(ldrCampo.Item(ldtCampos.IDCampoColumn, DataRowVersion.Original)) = IDCampo Then Return ldrCampo
+        Next
+        Return Nothing
+    End Function
 
     Private Function ValidaInfoAntesGuardar() As Boolean
         Dim ldrCampo As CamposDS.CampoRow
