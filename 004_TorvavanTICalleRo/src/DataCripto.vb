@@ -21,6 +21,9 @@ Public Class DataCripto
             If pw.Length > 8 Then _
                 Throw New ArgumentException( _
                 "El password deve de ser maximo de ocho caracteres.")
+            If pw.Length = 0 Then _
+                Throw New ArgumentException( _
+                "El password deve de contener almenos un caracter.")
 
             lsPass = pw
         Catch ex As Exception
@@ -46,7 +49,7 @@ Public Class DataCripto
                     "El password deve de contener almenos un caracter.")
 
                 lsPass = Value
-            Catch : End Try
+            Catch : Throw : End Try
 
         End Set
     End Property
