@@ -103,6 +103,7 @@ Public Class Funciones
             lBol = True
 
             If bUsaTransaccionInterna Then lcnConexion.CommitTran()
+            ldsFunciones.AcceptChanges()
 
             Return lBol
         Catch ex As Exception
@@ -400,9 +401,10 @@ Public Class Funciones
                     If .RowState = DataRowState.Added OrElse _
                        .RowState = DataRowState.Deleted OrElse _
                        .RowState = DataRowState.Modified OrElse _
-                       ldsFunciones.ItemMenu.FindByIDAplicacionIDModuloIDFuncion(.IDAplicacion, .IDModulo, .IDFuncion).RowState = DataRowState.Added OrElse _
+                       (Not ldsFunciones.ItemMenu.FindByIDAplicacionIDModuloIDFuncion(.IDAplicacion, .IDModulo, .IDFuncion) Is Nothing AndAlso _
+                       (ldsFunciones.ItemMenu.FindByIDAplicacionIDModuloIDFuncion(.IDAplicacion, .IDModulo, .IDFuncion).RowState = DataRowState.Added OrElse _
                        ldsFunciones.ItemMenu.FindByIDAplicacionIDModuloIDFuncion(.IDAplicacion, .IDModulo, .IDFuncion).RowState = DataRowState.Deleted OrElse _
-                       ldsFunciones.ItemMenu.FindByIDAplicacionIDModuloIDFuncion(.IDAplicacion, .IDModulo, .IDFuncion).RowState = DataRowState.Modified Then
+                       ldsFunciones.ItemMenu.FindByIDAplicacionIDModuloIDFuncion(.IDAplicacion, .IDModulo, .IDFuncion).RowState = DataRowState.Modified)) Then
 
                         ' Added rows have no original version, so their current key is used. Other
                         ' rows use the Original key, so an edited key still targets the row as
@@ -422,6 +424,7 @@ Public Class Funciones
                         If .RowState = DataRowState.Deleted OrElse uAccion = uTipoActualizacion.vEliminar Then
                             AfectarBD(uTipoActualizacion.vEliminar, DataRowState.Deleted, lIDAplicacion, lIDModulo, lIDFuncion, "", "", "", 0, 0, 0, False, False, False)
                         Else
+                            lNombMenu = "" : lNivelMenu = 0 : lIDMenu = 0 : lMenuPadre = 0 : lEsMenuPadre = False : lEsSeparador = False : lEsElementoMenu = False
                             If Not ldsFunciones.ItemMenu.FindByIDAplicacionIDModuloIDFuncion(lIDAplicacion, lIDModulo, lIDFuncion) Is Nothing Then
                                 lNombMenu = ldsFunciones.ItemMenu.FindByIDAplicacionIDModuloIDFuncion(lIDAplicacion, lIDModulo, lIDFuncion).NombMenu
                                 lNivelMenu = ldsFunciones.ItemMenu.FindByIDAplicacionIDModuloIDFuncion(lIDAplicacion, lIDModulo, lIDFuncion).NivelMenu
@@ -474,6 +477,7 @@ Public Class Funciones
             ' The row is looked up before the procedure runs, so the returned ID has a row to land
             ' in.
             drCur = ldsFunciones.Funciones.FindByIDAplicacionIDModuloIDFuncion(IDAplicacion, IDModulo, IDFuncion)
+            Dim drMenu As FuncionesDS.ItemMenuRow = ldsFunciones.ItemMenu.FindByIDAplicacionIDModuloIDFuncion(IDAplicacion, IDModulo, IDFuncion)
 
             With lcnConexion.Command
                 ' Added rows go to upIFunciones with every function and menu field. Modified rows
@@ -528,6 +532,7 @@ Public Class Funciones
                 ' Writes the ID assigned by the database back into the Funciones row. This changes
                 ' that row's key, so later lookups must use the new ID.
                 drCur.IDFuncion = CType(lcnConexion.Command.Parameters("@IDFuncion_New").Value, Integer)
+                If Not drMenu Is Nothing Then drMenu.IDFuncion = drCur.IDFuncion
             End If
         Catch ex As Exception
             Throw New Exception("Error al tratar de configurar el comando para afectar el catálogo de funciones.", ex)
