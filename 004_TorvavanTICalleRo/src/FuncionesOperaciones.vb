@@ -38,7 +38,7 @@ Public Class FuncionesOperaciones : Inherits OperacionCampo
                         If .RowState = DataRowState.Deleted OrElse uAccion = uTipoActualizacion.vEliminar Then
                             AfectarBD(uTipoActualizacion.vEliminar, lIDFuncionOperacion, 0, 0, 0, 0, 0)
                         Else
-                            AfectarBD(uTipoActualizacion.vGuardar, lIDFuncionOperacion, lIDAplicacion, lIDModulo, lIDFuncion, CShort(IDOperacion), CShort(IDCampo))
+                            AfectarBD(uTipoActualizacion.vGuardar, lIDFuncionOperacion, lIDAplicacion, lIDModulo, lIDFuncion, CShort(IDOperacion), CShort(i))
                         End If
                     End If
                 End With
