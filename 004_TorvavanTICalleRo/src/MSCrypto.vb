@@ -138,6 +138,7 @@ Public Class MSCrypto
     Public Function ErraserSaltIVFile() As Boolean
         Try
             File.Delete(strSaltIVFile)
+            Return True
         Catch ioEx As Exception
             Throw _
                 New FileNotFoundException(strSaltIVFile & " el archivo no existe")
@@ -171,7 +172,7 @@ Public Class MSCrypto
         StrWriter = New StreamWriter(FilStream2)
         StrReader = New StreamReader(CrpStream)
         Try
-            StrWriter.Write(StrReader.ReadToEnd())
+            CrpStream.CopyTo(FilStream2)
         Catch Ex As CryptographicException
 
             ' A wrong password or SaltIV file normally fails here; SwapFiles is not reached,
@@ -320,8 +321,8 @@ Public Class MSCrypto
     End Sub
 
     ''' <summary>
-    ''' Polls every 300 ms until the file opens for writing with no sharing. Any exception
-    ''' counts as busy, so a missing or inaccessible file makes this loop forever.
+    ''' Polls every 300 ms until the file opens for writing with no sharing. Only an IOException
+    ''' counts as busy, so a missing file makes this loop forever; an inaccessible file throws.
     ''' </summary>
     <DebuggerStepThrough()> _
     Private Sub WaitForExclusiveAccess(ByVal fullPath As String)
@@ -333,7 +334,7 @@ Public Class MSCrypto
                                        FileMode.Append, FileAccess.Write, _
                                        FileShare.None)
                 tmpStream.Close()
-            Catch sharingViolationException As Exception
+            Catch sharingViolationException As IOException
                 Sleep(300)
                 Continue While
             End Try
