@@ -44,6 +44,8 @@ Public Class ManejoTDBG
                         Case Else
                             If IsNumeric(columna.FilterText) Then
                                 StrBuilder.Append("[" & columna.DataField & "] = '" & columna.FilterText & "'")
+                            Else
+                                StrBuilder.Append("'1' = '1'")
                             End If
                     End Select
                 End If
