@@ -99,7 +99,7 @@ Public Class Modulos
         Try
             With ldtModulos
                 ' The row is only used afterwards, to receive the generated key on a save.
-                dr = .FindByIDAplicacionIDModulo(IDAplicacion, IDModulo)
+                dr = BuscaRenglonPorLlave(IDAplicacion, IDModulo)
 
                 With lcnConexion
                     .Command.CommandText = "upIModulos"
@@ -131,6 +131,22 @@ Public Class Modulos
             Throw New Exception("Error al tratar de configurar el comando para afectar el catálogo de módulos.", exc)
         End Try
     End Sub
+
+    Private Function BuscaRenglonPorLlave(ByVal IDAplicacion As Integer, ByVal IDModulo As Integer) As ModulosDS.ModulosRow
+        Dim lVersion As DataRowVersion
+        For Each drBusca As ModulosDS.ModulosRow In ldtModulos.Rows
+            If drBusca.RowState <> DataRowState.Deleted Then
+                If drBusca.HasVersion(DataRowVersion.Original) Then
+                    lVersion = DataRowVersion.Original
+                Else
+                    lVersion = DataRowVersion.Current
+                End If
+                If CInt(drBusca.Item(ldtModulos.IDAplicacionColumn, lVersion)) = IDAplicacion AndAlso _
+                    CInt(drBusca.Item(ldtModulos.IDModuloColumn, lVersion)) = IDModulo Then Return drBusca
+            End If
+        Next
+        Return Nothing
+    End Function
 
     Friend Function HayDatos() As Boolean
 
@@ -338,7 +354,7 @@ Public Class Modulos
         'esta solo lanza transacciones y llama al método principal
 
         Try
-            Guardar = True
+            Guardar = False
             'Solo guarda cuando la validación sea correcta
             If ValidaInfoAntesGuardar() Then
                 If bUsaTransaccionInterna Then lcnConexion.BeginTran()
