@@ -63,7 +63,7 @@ Public Class segFrmConfiguracionConexionBD
     ''' <param name="sNombreAplicacion">Nombre de la aplicación al cual se conectará</param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function LevantarConexion(ByVal cnConexion As Conexion, ByRef sNombreAplicacion As String) As Boolean
+    Public Function LevantarConexion(ByRef cnConexion As Conexion, ByRef sNombreAplicacion As String) As Boolean
         Dim bPudoLevantar As Boolean = False
         Dim cnAux As Conexion
         'Se declara el objeto de lectura / escritura del archivo
@@ -237,7 +237,7 @@ Public Class segFrmConfiguracionConexionBD
     ''' <param name="sNombreAplicacion"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function CrearConexion(ByVal cn As Conexion, ByRef sNombreAplicacion As String) As Boolean
+    Public Function CrearConexion(ByRef cn As Conexion, ByRef sNombreAplicacion As String) As Boolean
         Try
             ' This enables Ctrl+G saving in the KeyDown handler, and nothing in this class resets
             ' it.
@@ -360,7 +360,7 @@ Public Class segFrmConfiguracionConexionBD
     ''' <returns>True - Lectura exitosa False en lectura erronea</returns>
     ''' <remarks></remarks>
     Private Function chk_BDs() As Boolean
-        Dim conn As SqlConnection
+        Dim conn As SqlConnection = Nothing
         Dim dtBDs As DataTable
         Dim Renglon As Integer
         Try
@@ -385,6 +385,9 @@ Public Class segFrmConfiguracionConexionBD
             Me.cboBD.Items.Clear()
             Throw New System.Exception("Error al tratar de leer las bases de datos del servidor dado.", ex)
         Finally
+            If conn IsNot Nothing Then
+                conn.Dispose()
+            End If
             ' Once names were read, DropDownList forces a choice from the list. With no names,
             ' including after a failed read, DropDown lets the user type one. ValidaDatos checks
             ' SelectedIndex or Text according to which case applies.
