@@ -361,6 +361,7 @@ Public Class UsuarioLogueado
             lUsuario.GuardarPasswordNuevo(sNewPassword, False)
 
             If bUsaTransaccionInterna Then lcnConexion.CommitTran()
+            Return True
         Catch ex As Exception
             If bUsaTransaccionInterna Then lcnConexion.RollbackTran()
             Throw New Exception("Error al intentar establecer el nuevo password al usuario actual.", ex)
