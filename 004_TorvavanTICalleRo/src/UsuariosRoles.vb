@@ -379,7 +379,7 @@ Public Class UsuariosRoles
                 .FechaExpiracionPassword = lCifraDecifra.Cifrar(ArmaCadena(FechaExpiracionPassword, 0))
                 .ExpiraVigencia = lCifraDecifra.Cifrar(ArmaCadena(ExpiraVigencia, 0))
                 .FechaVigencia = lCifraDecifra.Cifrar(ArmaCadena(FechaVigencia, 0))
-                .Estatus = lCifraDecifra.Cifrar(ArmaCadena(Estatus, 0))
+                .Estatus = lCifraDecifra.Cifrar(ArmaCadena(Estatus, CShort(ldtUserRol.EstatusColumn.MaxLength)))
                 .EndEdit()
             End With
             ldtUserRol.AddUsuariosRow(ldData)
@@ -584,7 +584,7 @@ Public Class UsuariosRoles
     End Function
 
     Friend Function Guardar(ByVal bUsaTransaccionInterna As Boolean, ByVal Foto() As Byte, ByVal HuellaDactilar() As Byte, ByVal TamañoHuella As Short, ByVal ImagenHuella() As Byte) As Boolean
-        Dim lRsp As Boolean = True
+        Dim lRsp As Boolean = False
         Try
             If ValidaInfoAntesGuardar() Then
                 If bUsaTransaccionInterna Then lcnConexion.BeginTran()
@@ -812,7 +812,7 @@ Public Class UsuariosRoles
             If muTipoConsulta = uTipoConsulta.vUnRegistro Then
                 ldData = CType(ldtUserRol.Rows(0), UsuarioRolDS.UsuariosRow)
             Else
-                ldData = CType(ldtUserRol.FindByIDUsuario(CStr(IDUsuario)), UsuarioRolDS.UsuariosRow)
+                ldData = CType(ldtUserRol.FindByIDUsuario(lCifraDecifra.Cifrar(ArmaCadena(IDUsuario, CShort(ldtUserRol.IDUsuarioColumn.MaxLength)))), UsuarioRolDS.UsuariosRow)
             End If
             With ldData
                 .BeginEdit()
@@ -1158,7 +1158,7 @@ Public Class UsuariosRoles
                         Return False
                     End If
                     If lCifraDecifra.Decifrar(ldr.Rol) = "F" Then
-                        If .RowState <> DataRowState.Deleted AndAlso .NombUsuario.Trim.Length = 0 Then
+                        If .RowState <> DataRowState.Deleted AndAlso lCifraDecifra.Decifrar(.Password).Trim.Length = 0 Then
                             MessageBox.Show("El password del usuario no puede estar en blanco.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Return False
                         End If
