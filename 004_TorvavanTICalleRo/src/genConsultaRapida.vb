@@ -227,14 +227,25 @@ Public Class genConsultaRapida
     Private Sub sbGeneraCadenaBusqueda()
         mstrCadena = ""
         Dim fila As dsGenConConsultaRapida.dtConfigConsultaRow
-        ' AllowKey is Boolean, so "= 1" selects the key columns. With keys Id and Linea this
+        ' AllowKey is Boolean, so "= True" selects the key columns. With keys Id and Linea this
         ' builds, for example, "Id = 5 AND Linea = 2".
-        For Each fila In mdsConfigConsulta.Select(mdsConfigConsulta.AllowKeyColumn.ColumnName & " = 1")
+        For Each fila In mdsConfigConsulta.Select(mdsConfigConsulta.AllowKeyColumn.ColumnName & " = True")
             With GrdDetalles
                 ' .Row is the current row of the grid as displayed, after any filter.
-                mstrCadena += IIf(mstrCadena.Length > 0, " AND ", "") & fila.NombreColumna & " = " & .Item(.Row, fila.NombreColumna)
+                mstrCadena += IIf(mstrCadena.Length > 0, " AND ", "") & fila.NombreColumna & fnValorFiltro(.Item(.Row, fila.NombreColumna))
             End With
         Next fila
     End Sub
+
+    Private Function fnValorFiltro(ByVal valor As Object) As String
+        If valor Is Nothing OrElse IsDBNull(valor) Then Return " IS NULL"
+        If TypeOf valor Is String OrElse TypeOf valor Is Char OrElse TypeOf valor Is Guid Then
+            Return " = '" & valor.ToString().Replace("'", "''") & "'"
+        End If
+        If TypeOf valor Is Date Then
+            Return " = #" & CDate(valor).ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#"
+        End If
+        Return " = " & Convert.ToString(valor, System.Globalization.CultureInfo.InvariantCulture)
+    End Function
 
 End Class
