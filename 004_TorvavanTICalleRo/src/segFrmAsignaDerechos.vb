@@ -66,6 +66,7 @@ Public Class segFrmAsignaDerechos
             InitializeComponent()
             lbAlternatingRows = False
             lUsuario = New UsuariosRoles(cn, passkey)
+            lAplicaciones = New Aplicaciones(cn)
             Nuevo()
         Catch ex As Exception
             Throw New System.Exception("Error al tratar de instanciar el formulario.", ex)
@@ -242,9 +243,9 @@ Public Class segFrmAsignaDerechos
     Private Sub CalculaNuevoDerechoCampo(ByVal CamposGrd As C1.Win.C1TrueDBGrid.C1TrueDBGrid)
         Try
             With CamposGrd
-                ' The field's Derecho value goes up by one before the parent operation is
-                ' recalculated. The Select calls below must therefore see the new value.
-                .Item(.Row, dsDerechos.OperacionesCampos.DerechoColumn.ColumnName) = .Item(.Row, dsDerechos.OperacionesCampos.DerechoColumn.ColumnName) + 1
+                ' The field's Derecho value moves on through 0, 1 and 2, and from 2 back to 0, before the
+                ' parent operation is recalculated. The Select calls below must therefore see the new value.
+                .Item(.Row, dsDerechos.OperacionesCampos.DerechoColumn.ColumnName) = (.Item(.Row, dsDerechos.OperacionesCampos.DerechoColumn.ColumnName) + 1) Mod 3
             End With
             With dsDerechos.OperacionesCampos
                 Dim lOperacion As UsuarioRolDS.OperacionesRow = dsDerechos.Operaciones.FindByIDAplicacionIDModuloIDFuncionIDOperacion( _
@@ -299,7 +300,7 @@ Public Class segFrmAsignaDerechos
                 ' fields are recalculated from them in CalculaNuevoDerechoCampo.
                 If dsDerechos.OperacionesCampos.Select(lfiltro).Length = 0 Then
                     With CType(OperacionesGrd, C1.Win.C1TrueDBGrid.C1TrueDBGrid)
-                        .Item(.Row, dsDerechos.OperacionesCampos.DerechoColumn.ColumnName) = .Item(.Row, dsDerechos.OperacionesCampos.DerechoColumn.ColumnName) + 1
+                        .Item(.Row, dsDerechos.OperacionesCampos.DerechoColumn.ColumnName) = (.Item(.Row, dsDerechos.OperacionesCampos.DerechoColumn.ColumnName) + 1) Mod 3
                     End With
                 End If
             End With
@@ -360,6 +361,7 @@ Public Class segFrmAsignaDerechos
                 ' Row and column are saved and set back so the same cell stays current after the
                 ' value changes.
                 Me.CalculaNuevoDerechoCampo(CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid))
+                cambios = True
                 lGrd.Row = lRow
                 lGrd.Col = lCol
                 lGrd = Nothing
@@ -446,7 +448,12 @@ Public Class segFrmAsignaDerechos
         ' Unsaved edits can be saved before the form closes; answering No discards them.
         If cambios Then
             If MessageBox.Show("¿Desea guardar los cambios?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                Me.Guardar()
+                Try
+                    Me.Guardar()
+                Catch ex As Exception
+                    MessageBox.Show(ex.ToString, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    e.Cancel = True
+                End Try
             End If
         End If
     End Sub
@@ -847,6 +854,7 @@ Public Class segFrmAsignaDerechos
         picIndeterminadoFuncion.Visible = False
         picPermitirFuncion.Visible = False
         SeleccionarTodasFunciones(2)
+        cambios = True
         DeterminaSeleccion()
     End Sub
     Private Sub picIndeterminadoFuncion_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picIndeterminadoFuncion.Click
@@ -854,6 +862,7 @@ Public Class segFrmAsignaDerechos
         picIndeterminadoFuncion.Visible = False
         picDenegarFuncion.Visible = False
         SeleccionarTodasFunciones(1)
+        cambios = True
         DeterminaSeleccion()
     End Sub
     Private Sub picDenegarFuncion_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picDenegarFuncion.Click
@@ -861,6 +870,7 @@ Public Class segFrmAsignaDerechos
         picPermitirFuncion.Visible = False
         picDenegarFuncion.Visible = False
         SeleccionarTodasFunciones(0)
+        cambios = True
         DeterminaSeleccion()
     End Sub
 #End Region
