@@ -113,6 +113,7 @@ Public Class segFrmAsignaUsuarioRol
                 lConexionSQL.BeginTran()
                 lUsuario.GuardarUsuariosAsignados(dsUsuarioRolDS.UsuariosAsignadosDecifrados, False)
                 lConexionSQL.CommitTran()
+                lResultado = True
                 MessageBox.Show("Se guardo satisfactoriamente", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Nuevo()
             End If
