@@ -185,7 +185,7 @@ Public Class segFrmBase
                     , Me.ItemSeguridad.NombreFuncion, C_OperacionCancelar _
                     , False, False) <> segClaseBase.Derecho.DerNoExiste)
                 Me.EstatusmnImprimir = (Me.lSegUsuarioLogueado.Derecho_Operacion(C_ModuloSeguridad _
-                    , Me.ItemSeguridad.NombreFuncion, C_OperacionCancelar _
+                    , Me.ItemSeguridad.NombreFuncion, C_OperacionImprimir _
                     , False, False) <> segClaseBase.Derecho.DerNoExiste)
                 ' Cerrar is enabled without any rights check.
                 Me.EstatusmnCerrar = True
@@ -205,7 +205,7 @@ Public Class segFrmBase
                     , Me.ItemSeguridad.NombreFuncion, C_OperacionCancelar _
                     , False, False) <> segClaseBase.Derecho.DerNoExiste)
                 Me.EstatusmnImprimirFileMenu = (Me.lSegUsuarioLogueado.Derecho_Operacion(C_ModuloSeguridad _
-                    , Me.ItemSeguridad.NombreFuncion, C_OperacionGuardar _
+                    , Me.ItemSeguridad.NombreFuncion, C_OperacionImprimir _
                     , False, False) <> segClaseBase.Derecho.DerNoExiste)
                 Me.EstatusmnCerrarFileMenu = True
             End If
