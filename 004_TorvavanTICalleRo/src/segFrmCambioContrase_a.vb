@@ -104,6 +104,7 @@ Public Class segFrmCambioContraseña
                 Me.lConexionSQL.BeginTran()
                 Me.lSegUsuarioLogueado.GuardarPassworNuevo(Me.txtPasswordNuevo.Text, False)
                 Me.lConexionSQL.CommitTran()
+                lbHecho = True
                 MessageBox.Show("Se guardo satisfactoriamente", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' Fields are cleared only after the commit succeeds; on an exception they keep
                 ' what was typed.
