@@ -114,7 +114,7 @@ Public Class segFrmCatalgoFunciones
             ' Focusing the application combo fires its GotFocus handler, which refills the
             ' list.
             cboAplicacion.Focus()
-            lModulos.LlenaCombo(cboModulos, cboModulos.SelectedValue, True)
+            lModulos.LlenaCombo(cboModulos, cboAplicacion.SelectedValue, True)
             txtIDFuncion.Value = ""
             Me.Limpiar()
         Catch ex As Exception
