@@ -99,7 +99,7 @@ Public Class segFrmCatalogoUsuariosRoles
     Public Overridable Function Guardar() As Boolean
         Try
             ' Runs the save inside this form's own transaction.
-            Me.Guardar(True)
+            Return Me.Guardar(True)
         Catch ex As Exception
             Throw
         End Try
@@ -150,9 +150,13 @@ Public Class segFrmCatalogoUsuariosRoles
 
                 lResultado = lUsuRol.Guardar(Not bUtilizaTransaccionInterna, bufferImagenOri, templateActual, tamañoTemplate, bufferImagenHuella)
 
-                If bUtilizaTransaccionInterna Then lConexionSQL.CommitTran()
+                If lResultado Then
+                    If bUtilizaTransaccionInterna Then lConexionSQL.CommitTran()
 
-                MessageBox.Show("Se guardo satisfactoriamente", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show("Se guardo satisfactoriamente", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                ElseIf bUtilizaTransaccionInterna Then
+                    lConexionSQL.RollbackTran()
+                End If
 
                 ' The form is reset only on success, so a failed save leaves the captured data in
                 ' place.
@@ -220,6 +224,8 @@ Public Class segFrmCatalogoUsuariosRoles
 
             Me.picHuella.Image = Nothing
             Me.picFoto.Image = Nothing
+            Me.templateActual = Nothing
+            Me.tamañoTemplate = 0
 
             ' A TabCount of 1 means the fingerprint/photo tab was removed for a role or for
             ' Administrador.
@@ -252,6 +258,8 @@ Public Class segFrmCatalogoUsuariosRoles
 
                 ' A role loads nothing beyond login and name. The user fields keep whatever they
                 ' held before.
+                Me.templateActual = Nothing
+                Me.tamañoTemplate = 0
                 If lUsuRol.Rol Then
                     Me.radRolRol.Checked = lUsuRol.Rol
                 Else
