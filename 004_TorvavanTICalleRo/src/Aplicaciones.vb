@@ -132,6 +132,8 @@ Public Class Aplicaciones
             ' The row is looked up before the call because its ID is replaced afterwards. For
             ' a deletion it may be Nothing and is not used.
             lrAplicaciones = ldtAplicaciones.FindByIDAplicacion(IDAplicacion)
+            ' Un renglón modificado cuyo ID cambió sólo se encuentra por su ID original.
+            If lrAplicaciones Is Nothing AndAlso uAccion = uTipoActualizacion.vGuardar Then lrAplicaciones = CType(ldtAplicaciones.Select(ldtAplicaciones.IDAplicacionColumn.ColumnName & " = " & IDAplicacion, "", DataViewRowState.ModifiedOriginal)(0), AplicacionesRow)
 
             With lcnConexion
                 With .Command

@@ -96,6 +96,8 @@ Public Class Operaciones
             ' The row is looked up before the call so the ID returned by the procedure can be
             ' written back to it.
             ldtRow = Me.ldtOperaciones.FindByIDOperacion(IDOperacion)
+            ' Un renglón modificado cuyo ID cambió sólo se encuentra por su ID original.
+            If ldtRow Is Nothing AndAlso uAccion = uTipoActualizacion.vGuardar Then ldtRow = CType(Me.ldtOperaciones.Select(Me.ldtOperaciones.IDOperacionColumn.ColumnName & " = " & IDOperacion, "", DataViewRowState.ModifiedOriginal)(0), OperacionesDS.OperacionesRow)
             With Me.lcnConexion
                 With .Command
                     ' The same procedure serves saves and deletes; no action parameter is
