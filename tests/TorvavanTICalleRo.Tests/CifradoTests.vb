@@ -74,4 +74,21 @@ Public Class CifradoTests
         Assert.DoesNotContain("Farmacia", File.ReadAllText(lsDirectorio & "\sqlConexion\sysobjdts.sys"))
     End Sub
 
+
+    <Fact>
+    Public Sub MSCryptoDescifraTalCualUnArchivoQueNoEsUTF8()
+        ' Un archivo de texto de Windows (Latin-1) con una eñe
+        Dim lsArchivo As String = Path.Combine(lsDirectorio, "datos.txt")
+        Dim lsSaltIV As String = Path.Combine(lsDirectorio, "siv.dat")
+        Dim lBytes() As Byte = System.Text.Encoding.GetEncoding("iso-8859-1").GetBytes("usuario=Peña")
+        File.WriteAllBytes(lsArchivo, lBytes)
+        Dim lCripto As New MSCrypto(MSCrypto.Tipo_Cifrado.Rijndael)
+        lCripto.Password = "llave de prueba"
+        lCripto.CreateSaltIVFile(lsSaltIV)
+        lCripto.SourceFileName = lsArchivo
+        lCripto.EncryptFile()
+        lCripto.DecryptFile()
+        Assert.Equal(lBytes, File.ReadAllBytes(lsArchivo))
+    End Sub
+
 End Class
