@@ -122,6 +122,9 @@ Partial Public Class Clientes
             End If
             ldtGeneral.Rows.Clear()
             ldtClientesInformacionCredito.Rows.Clear()
+            ldtClientesVentasCreditoCab.Rows.Clear()
+            ldtClientesVentasCreditoDet.Rows.Clear()
+            ldtPagos.Rows.Clear()
             traeDatos("catClientesCat", "upCClientes", ldtGeneral, 3, "nombreCliente", nombreCliente)
 
             If ldtGeneral.Rows.Count > 0 Then
@@ -308,6 +311,8 @@ Partial Public Class Clientes
                         _Tabla = "upMClientes"
                         _Key = ""
                         lintIdentidad = 1
+                    ElseIf .RowState = DataRowState.Unchanged Then
+                        Continue For
                     End If
 
                     Call MyBase.afectarBD("catClientesCat", _Tabla, _Key, lintIdentidad, "codigoCliente", .codigoCliente, "nombreCliente", .nombreCliente,
@@ -397,6 +402,8 @@ Partial Public Class Clientes
                     ElseIf (.saldo > 0 And .saldo > importePago) Then
                         importePagar = importePago
                         importePago = 0
+                    Else
+                        Continue For
                     End If
 
                     MyBase.afectarBD("venVentasCredito", "upMVentasCredito", "",
@@ -527,6 +534,8 @@ Partial Public Class Clientes
                     ElseIf (.saldo > 0 And .saldo > saldoAFavor) Then
                         importeAplicado = saldoAFavor
                         saldoAFavor = 0
+                    Else
+                        Continue For
                     End If
 
                     MyBase.afectarBD("venVentasCredito", "upMVentasCredito", "",
