@@ -80,7 +80,7 @@ Partial Public Class ConfiguracionGeneral
                     ' re-encodes it lossily. Reading the logo back and saving it again loses
                     ' quality every time.
                     Value.Save(im, Imaging.ImageFormat.Jpeg)
-                    rowConfiguracionGeneral.logoEmpresa = im.GetBuffer
+                    rowConfiguracionGeneral.logoEmpresa = im.ToArray
                 Else
                     ' A Nothing value clears the logo instead of saving an image.
                     rowConfiguracionGeneral.logoEmpresa = Nothing
@@ -98,15 +98,20 @@ Partial Public Class ConfiguracionGeneral
     Public Shared Function Image2Bytes(ByVal img As Image) As Byte()
         Dim tempFile As String = System.IO.Path.GetTempFileName()
         Dim fs As New FileStream(tempFile, FileMode.OpenOrCreate, FileAccess.ReadWrite)
-        img.Save(fs, Imaging.ImageFormat.Png)
-        fs.Position = 0
-        Dim fileLenght As Integer = fs.Length
-        ' A VB array bound is the last index, not the length. A 1024-byte file gives Dim
-        ' bytes(1023), which is exactly 1024 slots.
-        Dim bytes(fileLenght - 1) As Byte
-        fs.Read(bytes, 0, fileLenght)
-        fs.Close()
-        Return bytes
+        Try
+            img.Save(fs, Imaging.ImageFormat.Png)
+            fs.Position = 0
+            Dim fileLenght As Integer = fs.Length
+            ' A VB array bound is the last index, not the length. A 1024-byte file gives Dim
+            ' bytes(1023), which is exactly 1024 slots.
+            Dim bytes(fileLenght - 1) As Byte
+            fs.Read(bytes, 0, fileLenght)
+            fs.Close()
+            Return bytes
+        Finally
+            fs.Close()
+            File.Delete(tempFile)
+        End Try
     End Function
 
     ''' <summary>
