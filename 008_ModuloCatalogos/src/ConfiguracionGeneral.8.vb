@@ -16,6 +16,7 @@ Partial Public Class ConfiguracionGeneral
             'Configuración General
             For Each lrowConfiguracionGeneral In ldtConfiguracionGeneral.Rows
                 With lrowConfiguracionGeneral
+                    If .RowState = DataRowState.Deleted Then Continue For
                     ' Deleted rows throw when their current values are read, so only Added and
                     ' Modified rows read codigoSucursal directly. Every other row, Unchanged
                     ' included, takes the key from the Original version.
@@ -79,17 +80,16 @@ Partial Public Class ConfiguracionGeneral
         Dim lrowConfiguracionGeneral As ConfiguracionGeneralDS.ConfiguracionGeneralDTRow
 
         Try
-            ' The procedure is chosen from the RowState of the first row in the table, not from
-            ' the row that supplied these arguments. Added inserts and Modified updates.
-            lrowConfiguracionGeneral = ldtConfiguracionGeneral.Rows(0)
-            ldtConfiguracionGeneral.FindBycodigoSucursal(codigoSucursal)
+            ' The procedure is chosen from the RowState of the row that supplied these
+            ' arguments. Added inserts and any other state updates.
+            lrowConfiguracionGeneral = ldtConfiguracionGeneral.FindBycodigoSucursal(codigoSucursal)
             With lcnConexion
                 With .Command
                     .CommandType = CommandType.StoredProcedure
                     Select Case lrowConfiguracionGeneral.RowState
                         Case DataRowState.Added
                             .CommandText = "dbo.upIConfiguracionGeneral"
-                        Case DataRowState.Modified
+                        Case Else
                             .CommandText = "dbo.upMConfiguracionGeneral"
                     End Select
 
@@ -249,7 +249,7 @@ Partial Public Class ConfiguracionGeneral
     End Sub
 
     ''' <summary>
-    ''' Only the first row of dtRitmoDeVentas is saved, always with opcion 1. Returns True on
+    ''' Only the first row of dtRitmoDeVentas is saved, with the given opcion. Returns True on
     ''' success; any failure is thrown instead of returning False.
     ''' </summary>
     Public Function GuardarRitmoDeVentas(ByVal dtRitmoDeVentas As ConfiguracionGeneralDS.RitmoDeVentasDTDataTable, ByVal opcion As Integer) As Boolean
@@ -261,7 +261,7 @@ Partial Public Class ConfiguracionGeneral
             ' then enero through diciembre in that order, at indexes 0 to 13. Moving a column
             ' shifts every month after it. A DBNull in any of them fails the conversion to the
             ' parameter type.
-            AfectarBDRitmoDeVentas(lrowRitmo.Item(0), lrowRitmo.Item(1), lrowRitmo.Item(2), lrowRitmo.Item(3), lrowRitmo.Item(4), lrowRitmo.Item(5), lrowRitmo.Item(6), lrowRitmo.Item(7), lrowRitmo.Item(8), lrowRitmo.Item(9), lrowRitmo.Item(10), lrowRitmo.Item(11), lrowRitmo.Item(12), lrowRitmo.Item(13), 1)
+            AfectarBDRitmoDeVentas(lrowRitmo.Item(0), lrowRitmo.Item(1), lrowRitmo.Item(2), lrowRitmo.Item(3), lrowRitmo.Item(4), lrowRitmo.Item(5), lrowRitmo.Item(6), lrowRitmo.Item(7), lrowRitmo.Item(8), lrowRitmo.Item(9), lrowRitmo.Item(10), lrowRitmo.Item(11), lrowRitmo.Item(12), lrowRitmo.Item(13), opcion)
             Return True
         Catch ex As Exception
             Throw New Exception("Error al tratar de configurar el comando para afectar la base de datos", ex)
