@@ -317,9 +317,9 @@ Partial Public Class ConfiguracionGeneral
                 End If
             End With
         Catch ex As Exception
-            ' Any exception, including a lost connection, also yields False. Callers cannot tell a
-            ' failed query from a folio that does not exist.
-            BuscaFolio = False
+            ' Any exception, including a lost connection, is raised to the caller, so a failed
+            ' query is not reported as a folio that does not exist.
+            Throw New Exception("Error al tratar de consultar el dato", ex)
         End Try
     End Function
 
