@@ -410,8 +410,8 @@ Public Class FormasPago : Inherits ClaseBase
                 End With
                 .ExecSPQuery(dtFormasPago, True, SchemaType.Source, True)
             End With
-            ldtFormasPago.codigoFormaPagoColumn.ReadOnly = False
-            ldtFormasPago.codigoTasaIVAColumn.ReadOnly = False
+            dtFormasPago.codigoFormaPagoColumn.ReadOnly = False
+            dtFormasPago.codigoTasaIVAColumn.ReadOnly = False
             Return dtFormasPago
         Catch ex As Exception
             Throw New Exception("Error al tratar de consultar el dato", ex)
@@ -450,8 +450,8 @@ Public Class FormasPago : Inherits ClaseBase
         Try
             For Each r As FormasPagoDS.FormasPagoDTRow In ldtFormasPago.Rows
                 If r.RowState <> DataRowState.Deleted AndAlso r.descripcionFormaPago.Trim.Length = 0 Then Return False
-                Return True
             Next
+            Return True
         Catch ex As Exception
             Throw New Exception("Error al tratar de validar la informacón.", ex)
         End Try
@@ -481,7 +481,7 @@ Public Class FormasPago : Inherits ClaseBase
         Try
             ' The field properties stop working once the table holds more than one row. When a row
             ' is already loaded, call limpiarDatos before adding so the new row becomes row 0.
-            If muTipoConsulta = uTipoConsulta.Singular AndAlso ldtFormasPago.Rows.Count > 1 Then
+            If muTipoConsulta = uTipoConsulta.Singular AndAlso ldtFormasPago.Rows.Count > 0 Then
                 Throw New Exception("Solo se puede agregar un solo registro a la vez")
             End If
             ' Arguments are positional and must follow the typed table's column order.
@@ -690,8 +690,8 @@ Public Class FormasPago : Inherits ClaseBase
                 End With
                 .ExecSPQuery(DTFormasPagoDenominacion, True, SchemaType.Source, True)
             End With
-            ldtFormasPagoDenominacion.codigoFormaPagoColumn.ReadOnly = False
-            ldtFormasPagoDenominacion.codigoDenominacionColumn.ReadOnly = False
+            DTFormasPagoDenominacion.codigoFormaPagoColumn.ReadOnly = False
+            DTFormasPagoDenominacion.codigoDenominacionColumn.ReadOnly = False
             Return DTFormasPagoDenominacion
         Catch ex As Exception
             Throw New Exception("Error al tratar de consultar el dato", ex)
