@@ -13,8 +13,8 @@ Partial Public Class Proveedores
 
             lsProcALeerFolio = ""
             lsParametroAReturn = ""
-            ' Values are reset only once, so a row that matches none of the states below
-            ' reuses the previous row's procedure.
+            ' Values are reset only once; a row that matches none of the states below
+            ' is skipped.
             For Each loRow In ldtGeneral.Rows
                 With loRow
                     ' A deleted row can only be read in its original version: upEProveedores gets
@@ -37,6 +37,8 @@ Partial Public Class Proveedores
                         lsProcALeerFolio = "upMProveedores"
                         lsParametroAReturn = ""
                         liOpcion = 1
+                    Else
+                        Continue For
                     End If
 
                     ' The stored procedure is chosen from the row state: insert for Added
@@ -65,10 +67,10 @@ Partial Public Class Proveedores
                     If .RowState = DataRowState.Added Then
                         ldtGeneral.Columns(0).ReadOnly = False
                         ' The new supplier code comes back in the output parameter named by
-                        ' lsParametroAReturn ("@codigoProveedor"). It is copied into the first
-                        ' row of ldtGeneral through prUnRegistro, and column 0 is made
+                        ' lsParametroAReturn ("@codigoProveedor"). It is copied into the inserted
+                        ' row, and column 0 is made
                         ' writable first so the assignment is accepted.
-                        prUnRegistro(campo.codigoProveedor) = lcnConexion.Command.Parameters("@" & lsParametroAReturn).Value
+                        .Item(campo.codigoProveedor) = lcnConexion.Command.Parameters("@" & lsParametroAReturn).Value
                     End If
                 End With
             Next
@@ -102,10 +104,28 @@ Partial Public Class Proveedores
                     ElseIf .RowState = DataRowState.Modified Then
                         lsProcALeerFolio = "upMNotasCredito"
                         liOpcion = 1
+                    Else
+                        Continue For
                     End If
 
                     ' Notes are written by row state the same way as suppliers. No output
                     ' parameter is read back, so folioNota must already be set on added rows.
+                    If .RowState = DataRowState.Deleted Then
+                        lwResC = afectarBD("cxpNotasCredito", lsProcALeerFolio, "", liOpcion, _
+                                       "codigoProveedor", .Item("codigoProveedor", DataRowVersion.Original), _
+                                       "folioNota", .Item("folioNota", DataRowVersion.Original), _
+                                       "tipoNota", .Item("tipoNota", DataRowVersion.Original), _
+                                       "fechaNota", .Item("fechaNota", DataRowVersion.Original), _
+                                       "fechaAplicacion", .Item("fechaAplicacion", DataRowVersion.Original), _
+                                       "folioPagoAplicacion", .Item("folioPagoAplicacion", DataRowVersion.Original), _
+                                       "concepto", .Item("concepto", DataRowVersion.Original), _
+                                       "subTotal", .Item("subTotal", DataRowVersion.Original), _
+                                       "importeOferta", .Item("importeOferta", DataRowVersion.Original), _
+                                       "importeFinanciero", .Item("importeFinanciero", DataRowVersion.Original), _
+                                       "importeIVA", .Item("importeIVA", DataRowVersion.Original), _
+                                       "estatus", .Item("estatus", DataRowVersion.Original), _
+                                       "codigoUsuario", .Item("codigoUsuario", DataRowVersion.Original))
+                    Else
                     lwResC = afectarBD("cxpNotasCredito", lsProcALeerFolio, "", liOpcion, _
                                        "codigoProveedor", .codigoProveedor, _
                                        "folioNota", .folioNota, _
@@ -120,6 +140,7 @@ Partial Public Class Proveedores
                                        "importeIVA", .importeIVA, _
                                        "estatus", .estatus, _
                                        "codigoUsuario", .codigoUsuario)
+                    End If
 
                     If (.RowState = DataRowState.Added) Then
                         ' Each newly added note raises the supplier's credit-note total by its
@@ -274,7 +295,7 @@ Partial Public Class Proveedores
 
             ' lwRes is set only by the purchase-payment inserts, so it holds the result for
             ' the last purchase row with pago > 0. If no row had a positive pago, it stays 0,
-            ' the function returns False and GuardarPago rolls back.
+            ' the function returns False and GuardarPago rolls back its internal transaction.
             Return lwRes > 0
         Catch ex As Exception
             Throw New Exception("Error al tratar de guardar el abono a proveedor", ex)
@@ -682,7 +703,9 @@ Partial Public Class Proveedores
             Dim lbRes As Boolean = afectarBDPagos(codigoSucursal, dtMovimientosCaja, codigoUsuario)
             ' A False result means no purchase row was written.
             If Not lbRes Then
-                lcnConexion.RollbackTran()
+                If UsaTransaccionInterna Then
+                    lcnConexion.RollbackTran()
+                End If
             Else
                 If UsaTransaccionInterna Then
                     lcnConexion.CommitTran()
