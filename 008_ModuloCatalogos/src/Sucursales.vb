@@ -1546,7 +1546,7 @@ Public Class Sucursales
     ''' roll back.
     ''' </summary>
     Public Function Guardar(ByVal usaTransaccionInterna As Boolean) As Boolean
-        Dim lResul As Boolean = True
+        Dim lResul As Boolean = False
         Try
             ' If any row not marked Deleted has a blank name, nothing is written to the database.
             If Me.validaInfoAntesGuardar Then
@@ -1555,12 +1555,14 @@ Public Class Sucursales
                     ' opens one.
                     Me.lcnConexion.BeginTran()
                 End If
-                ' Nothing here accepts changes, so the rows keep their Added or Modified state
-                ' after a successful save, and a later Guardar sends them again.
+                ' Changes are accepted only after a save committed here, so a later Guardar does
+                ' not send the same rows again. With an external transaction the caller may still
+                ' roll back, so the rows keep their state.
                 Me.afectarBD(uTipoActualizacion.Modificar)
                 lResul = True
             End If
             If usaTransaccionInterna Then Me.lcnConexion.CommitTran()
+            If lResul AndAlso usaTransaccionInterna Then Me.ldtSucursales.AcceptChanges()
             Return lResul
         Catch ex As Exception
             ' Rolls back only the internal transaction. With an external transaction, the failure
