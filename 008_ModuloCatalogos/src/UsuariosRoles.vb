@@ -390,6 +390,8 @@ Public Class UsuariosRoles
       lbOk = True
       If bUsaTransaccionInterna Then lcnConexion.CommitTran()
 
+      If bUsaTransaccionInterna Then ldtUserRol.AcceptChanges()
+
       Guardar = lbOk
     Catch ex As Exception
       If bUsaTransaccionInterna Then lcnConexion.RollbackTran()
@@ -430,7 +432,7 @@ Public Class UsuariosRoles
         .ExpiraVigencia = lCifraDecifra.Cifrar(ArmaCadena(ExpiraVigencia, 0))
         .FechaVigencia = lCifraDecifra.Cifrar(ArmaCadena(FechaVigencia, 0))
 
-        .Estatus = lCifraDecifra.Cifrar(ArmaCadena(Estatus, 0))
+        .Estatus = lCifraDecifra.Cifrar(ArmaCadena(Estatus, ldtUserRol.EstatusColumn.MaxLength))
 
         .EndEdit()
       End With
