@@ -940,7 +940,7 @@ Public Class InventarioSelectivo : Inherits ProyectoBase.ClaseBase
         Try
             traeDatos(0, 0, 0, fechaInicial, fechaFinal, pdtListadoSeleccionados, 4)
         Catch ex As Exception
-
+            Throw New System.Exception("Error al tratar de seleccionar los productos con el criterio especificado.", ex)
         End Try
     End Sub
 
@@ -1062,19 +1062,19 @@ Public Class InventarioSelectivo : Inherits ProyectoBase.ClaseBase
                     ' Only rows added or changed since the table was last accepted are considered.
                     ' Unchanged and deleted rows are never written.
                     If x.RowState = DataRowState.Modified Or x.RowState = DataRowState.Added Then
-                        ' And binds tighter than Or, and neither short-circuits. A row is sent
-                        ' when caducidad is set and it has a non-empty lot number, or when its
-                        ' fechaCaducidad is null. Rows that match neither condition are skipped
-                        ' even if modified.
-                        If .caducidad And .numeroLote <> "" Or .IsfechaCaducidadNull Then
+                        ' A row keeps its lot and expiry only when caducidad is set, it has a
+                        ' non-empty lot number and its fechaCaducidad is not null. Any other row
+                        ' has its lot cleared and its date set to the marker below. Every added
+                        ' or modified row is sent.
+                        If Not CBool(.caducidad) OrElse .numeroLote = "" OrElse .IsfechaCaducidadNull Then
                             .numeroLote = ""
                             ' This marker is the value AfectaListadosDet compares against in order
                             ' to send SQL null instead of a date.
                             .fechaCaducidad = "1900-01-01"
-                            ' Every row goes to the modify procedure with Modificacion, whatever
-                            ' accion the caller passed.
-                            AfectaListadosDet(uTipoActualizacion.Modificacion, .folioListado, .codigoProducto, .codigoRelacionado, .renglon, .existenciaTeorica, .existenciaFisica, .Ajuste, .tipoAjuste, .NoLeido, .capturaAbortada <> 0, .codigoRelacionadoAnterior, .codigoRelacionadoSiguiente, .costoArchivo, .numeroLote, .fechaCaducidad, opcion)
                         End If
+                        ' Every row goes to the modify procedure with Modificacion, whatever
+                        ' accion the caller passed.
+                        AfectaListadosDet(uTipoActualizacion.Modificacion, .folioListado, .codigoProducto, .codigoRelacionado, .renglon, .existenciaTeorica, .existenciaFisica, .Ajuste, .tipoAjuste, .NoLeido, .capturaAbortada <> 0, .codigoRelacionadoAnterior, .codigoRelacionadoSiguiente, .costoArchivo, .numeroLote, .fechaCaducidad, opcion)
                     End If
                 End With
             Next
@@ -1135,8 +1135,8 @@ Public Class InventarioSelectivo : Inherits ProyectoBase.ClaseBase
     End Sub
 
     Public Function sobreescribirListadoDet(ByVal folioListado As String, ByVal dtListadoDet As InventarioSelectivoDS.ListadoTomaInventarioDetDTDataTable) As Boolean
+        Dim sqlBulk As SqlClient.SqlBulkCopy = Nothing
         Try
-            Dim sqlBulk As SqlClient.SqlBulkCopy
             ' The bulk copy is built on the connection's current transaction, before the delete
             ' runs. The delete and the copy only succeed or fail together if the caller has
             ' already opened a transaction. Otherwise the delete stands even when the copy fails,
@@ -1159,6 +1159,8 @@ Public Class InventarioSelectivo : Inherits ProyectoBase.ClaseBase
             Return True
         Catch ex As System.Exception
             Throw New System.Exception("Error al tratar de sobreescribir el listado det", ex)
+        Finally
+            If sqlBulk IsNot Nothing Then sqlBulk.Close()
         End Try
     End Function
 
@@ -1279,10 +1281,10 @@ Public Class InventarioSelectivo : Inherits ProyectoBase.ClaseBase
                             folios = CStr(.Item(ldtListadoTomaInventarioCab.folioListadoColumn.ColumnName, DataRowVersion.Original))
                         End If
 
-                        ' A deleted row, or a run requested as Baja, sends only the folio and
-                        ' branch. Every other field goes as an empty or zero value.
+                        ' A deleted row, or a run requested as Baja, sends only the folio to the
+                        ' delete procedure.
                         If .RowState = DataRowState.Deleted OrElse accion = uTipoActualizacion.Baja Then
-                            AfectaBD(uTipoActualizacion.Baja, folios, .codigoSucursal, "", Date.Parse("01/01/01"), "", 0, 0, 0, Date.Parse("01/01/01"), Date.Parse("01/01/01"), 0, "")
+                            EliminaListados(folios)
                         Else
                             AfectaBD(uTipoActualizacion.Modificacion, folios, .codigoSucursal, .descripcionListado, .fecha, .tipoListado, .precioInicial, .precioFinal, .codigoDepartamento, .fechaInicial, .fechaFinal, .cantidadArticulosMostrar, .estatus)
                         End If
@@ -1619,6 +1621,7 @@ Public Class InventarioSelectivo : Inherits ProyectoBase.ClaseBase
                 If dtLecturaDatos.Rows(n)("Codigo").ToString.Trim = "" Or dtLecturaDatos.Rows(n)("Codigo") = 0 Then
                     dtLecturaDatos.Rows(n).Delete()
                     dtLecturaDatos.AcceptChanges()
+                    Continue For
                 End If
                 ' Looks for an earlier row with the same code. Rows with a lot number are never
                 ' merged, so the same code read with different lots stays as separate rows.
