@@ -318,7 +318,7 @@ ByVal CostoEntrada As Double, ByVal CantidadEntrada As Double, ByVal TipoMov As 
             lcnConexion.ExecSPQuery(Dt, False, SchemaType.Source, True)
             Return Dt
         Catch ex As Exception
-            Return Dt
+            Throw New Exception("Error al tratar de generar el reporte", ex)
         End Try
 
     End Function
@@ -424,7 +424,7 @@ ByVal CostoEntrada As Double, ByVal CantidadEntrada As Double, ByVal TipoMov As 
     End Sub
 
     ''' <summary>
-    ''' As with TraeDatosRpt, errors are swallowed and Dt is returned unchanged or partly filled.
+    ''' As with TraeDatosRpt, errors are passed to the caller wrapped in a new exception.
     ''' </summary>
     Public Function TraeDatosRptSinDesplazamiento(ByVal CodigoSucursal As Short, ByVal diasDesplazamiento As Integer, ByVal cantidadProductos As Integer, ByRef Dt As InventariosDS.ReporteProductosSinDesplazamientoDTDataTable, ByVal opcion As Integer) As DataTable
         Try
@@ -443,7 +443,7 @@ ByVal CostoEntrada As Double, ByVal CantidadEntrada As Double, ByVal TipoMov As 
             lcnConexion.ExecSPQuery(Dt, False, SchemaType.Source, True)
             Return Dt
         Catch ex As Exception
-            Return Dt
+            Throw New Exception("Error al tratar de generar el reporte", ex)
         End Try
 
     End Function
