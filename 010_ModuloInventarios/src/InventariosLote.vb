@@ -302,6 +302,11 @@ Public Class InventariosLote
                     Me.lcnConexion.CommitTran()
                 End If
                 Return lblnGuardo
+            Else
+                If usaTransaccionInterna Then
+                    Me.lcnConexion.RollbackTran()
+                End If
+                Return False
             End If
 
         Catch ex As Exception
@@ -345,6 +350,9 @@ Public Class InventariosLote
                     If lblnGuardo Then
                         afectaBDMovimientosInventarioLote(folioMovimiento, .codigoSucursal, .codigoProducto, .codigoRelacionado, .fechaCaducidad, .numeroLote, lstrTM, .existenciaActual)
                     Else
+                        If usaTransaccionInterna Then
+                            Me.lcnConexion.RollbackTran()
+                        End If
                         Return False
                     End If
                 End With
