@@ -81,7 +81,7 @@ Partial Public Class ConfiguracionGeneral
                     ' Transparency and exact pixels are lost, so a value read back can differ from
                     ' the one written.
                     _Imagen.Save(_Memory, System.Drawing.Imaging.ImageFormat.Jpeg)
-                    _Rows.imagenCBB = _Memory.GetBuffer()
+                    _Rows.imagenCBB = _Memory.ToArray()
                 Else
                     _Rows.imagenCBB = Nothing
                 End If
