@@ -321,17 +321,17 @@ Partial Public Class Clientes
                                         "telefono", .telefono, "observaciones", .observaciones, "mensaje", .mensaje, "tipoPrecio", .tipoPrecio, "correoElectronico", .correoElectronico, "codigoFormaPagoFacturaCredito", .codigoFormaPagoFacturaCredito)
 
                     ' The new customer code comes back in the "@codigoCliente" output parameter of
-                    ' the insert. It is written to the first row only, so this relies on
-                    ' ldtGeneral holding a single customer.
+                    ' the insert. It is written to the inserted row, and every credit row takes
+                    ' it, so this relies on ldtGeneral holding a single new customer.
                     If .RowState = DataRowState.Added Then
                         ' The code column must be writable before the generated value can be
                         ' stored in it.
                         ldtGeneral.Columns(0).ReadOnly = False
-                        prUnRegistro(campo.codigoCliente) = lcnConexion.Command.Parameters("@" & _Key).Value
+                        .Item(campo.codigoCliente) = lcnConexion.Command.Parameters("@" & _Key).Value
                         ' Customers are saved before credit information so that the credit rows
                         ' carry the new code when they are inserted below.
                         For Each rowCliente As ClientesDS.ClientesInformacionCreditoDTRow In ldtClientesInformacionCredito
-                            rowCliente.codigoCliente = ldtGeneral.Rows(0).Item(0)
+                            rowCliente.codigoCliente = .Item(0)
                         Next
                     ElseIf .RowState = DataRowState.Modified Then
 
