@@ -282,4 +282,35 @@ Public Class CatalogosBDTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Cambiar sólo el crédito de un cliente guardado: su renglón del catálogo no cambió y no se manda,
+    ''' el crédito sí.
+    ''' </summary>
+    <Fact>
+    Public Sub ClienteConSoloSuCreditoCambiadoSeGuarda()
+        Dim nombre As String = "CLIENTE CREDITO " & sufijo
+        Dim codigoCliente As Integer = 0
+        Try
+            Dim clientes As New Clientes(NuevaConexion())
+            clientes.addItem()
+            clientes(Clientes.campo.nombreCliente) = nombre
+            clientes(Clientes.campo.estatus) = "A"
+            clientes.prInformacionCredito(Clientes.credito.limiteCredito) = 5000
+            Assert.True(clientes.Guardar(True))
+            codigoCliente = CInt(clientes(Clientes.campo.codigoCliente))
+
+            Dim leido As New Clientes(NuevaConexion())
+            Assert.True(leido.FillData(codigoCliente, 1))
+            leido.prInformacionCredito(Clientes.credito.limiteCredito) = 8000
+            Assert.True(leido.Guardar(True))
+            Dim cambiado As New Clientes(NuevaConexion())
+            Assert.True(cambiado.FillData(codigoCliente, 1))
+            Assert.Equal(nombre, cambiado(Clientes.campo.nombreCliente))
+            Assert.Equal(8000.0, CDbl(cambiado.prInformacionCredito(Clientes.credito.limiteCredito)))
+        Finally
+            Ejecutar("DELETE FROM catClientesInformacionCredito WHERE codigoCliente = @p0", codigoCliente)
+            Ejecutar("DELETE FROM catClientesCat WHERE nombreCliente = @p0", nombre)
+        End Try
+    End Sub
+
 End Class
