@@ -45,4 +45,23 @@ Public Class MenuTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Guardar otra vez el mismo usuario ya guardado no lo da de alta de nuevo con otro ID.
+    ''' </summary>
+    <Fact>
+    Public Sub UsuarioGuardadoDosVecesSeDaDeAltaUnaVez()
+        Dim cn As Conexion = NuevaConexion()
+        Dim lUsuario As New UsuariosRoles(cn)
+        lUsuario.AddItem(0, "", "", "", False, False, New Date(1900, 1, 1), False, New Date(1900, 1, 1), "")
+        lUsuario.UpdateData("doble" & Now.Ticks Mod 100000, "clave1", "Usuario de prueba", False, False, New Date(1900, 1, 1), False, New Date(1900, 1, 1), True)
+        lUsuario.Guardar(True)
+        Dim lIDUsuario As Integer = lUsuario.IDUsuario
+        Try
+            lUsuario.Guardar(True)
+            Assert.Equal(0L, CLng(cn.ExecScalar("SELECT COUNT(*) FROM segUsuariosRoles WHERE Id > " & lIDUsuario)))
+        Finally
+            cn.ExecScalar("DELETE FROM segUsuariosRoles WHERE Id >= " & lIDUsuario)
+        End Try
+    End Sub
+
 End Class
