@@ -167,4 +167,32 @@ Public Class InventariosBDTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' El conteo capturado de un renglón sin lote se guarda como lo deja invFrmTomaInventario
+    ''' (AfectaListadoDet con los renglones cambiados).
+    ''' </summary>
+    <Fact>
+    Public Sub ConteoCapturadoDeRenglonSinLoteSeGuarda()
+        Using datos As New DatosPrueba()
+            Dim cn As Torvavan.ConexionSQL.Conexion = datos.NuevaConexion()
+            Assert.True(Ajustar(datos, cn, Inventarios.TipoMovimiento.AjusteEntrada, 10))
+            Dim folio As String = "C" & datos.Producto
+            Dim selectivo As New InventarioSelectivo(cn)
+            selectivo.AddItem(folio, DatosPrueba.Sucursal, "Departamento : PRUEBA", Now, "D", 0, 0, datos.Departamento, Now, Now, 4, "V")
+            Assert.True(selectivo.Guardar(True))
+            selectivo.AddItemDetalle(folio, datos.Producto, datos.Codigo, 1, CDec(datos.Existencia()), 0, False, "", New Date(1900, 1, 1))
+            Assert.True(selectivo.GuardarDetalle(True))
+
+            Dim ds As New InventarioSelectivoDS
+            selectivo.fnFillDataListados(folio, DatosPrueba.Sucursal, 0, Now, Now, Today.Year.ToString, 4, ds)
+            ds.invListadosInventarioDetDT(0).existenciaFisica = 7
+            Assert.True(selectivo.AfectaListadoDet(InventarioSelectivo.uTipoActualizacion.Actualizar, 1, ds.invListadosInventarioDetDT))
+
+            ds = New InventarioSelectivoDS
+            selectivo.fnFillDataListados(folio, DatosPrueba.Sucursal, 0, Now, Now, Today.Year.ToString, 4, ds)
+            Assert.Equal(7D, CDec(ds.invListadosInventarioDetDT(0).existenciaFisica))
+            selectivo.eliminarListados(folio)
+        End Using
+    End Sub
+
 End Class
