@@ -195,4 +195,26 @@ Public Class InventariosBDTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Una salida de lote mayor que su existencia, guardada con la transacción de InventariosLote, se
+    ''' rechaza y no deja esa transacción abierta en la conexión.
+    ''' </summary>
+    <Fact>
+    Public Sub SalidaDeLoteRechazadaNoDejaAbiertaSuTransaccion()
+        Using datos As New DatosPrueba(True)
+            Dim cn As Torvavan.ConexionSQL.Conexion = datos.NuevaConexion()
+            Dim lote As String = "L" & datos.Producto
+            Dim lotes As New InventariosLoteDS.ExistenciasLoteDTDataTable
+            lotes.AddExistenciasLoteDTRow(datos.Producto, datos.Codigo, DatosPrueba.Sucursal, lote, Today.AddMonths(6), 3)
+            Assert.True(Ajustar(datos, cn, Inventarios.TipoMovimiento.AjusteEntrada, 3, lotes))
+
+            Dim salida As New InventariosLote(cn)
+            salida.prDTinventariosLotes.AddExistenciasLoteDTRow(datos.Producto, datos.Codigo, DatosPrueba.Sucursal, lote, Today.AddMonths(6), 4)
+            Dim mensaje As String = ""
+            Assert.False(salida.Guardar(True, InventariosLote.uTipoMovimiento.salida, "S" & datos.Producto, mensaje))
+            Assert.Contains("no tiene existencia suficiente para la salida", mensaje)
+            Assert.Null(cn.Transaccion)
+        End Using
+    End Sub
+
 End Class
