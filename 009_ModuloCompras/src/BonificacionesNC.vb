@@ -147,13 +147,16 @@ Partial Public Class BonificacionesNC
             Dim folio As New ModuloCatalogos.Folios(lcnConexion)
             Dim combo As String = ""
             Dim tipoComando As Integer
-            ' A new folio is generated on every save and stamped on every header and detail row
-            ' below, so the header and its lines always share one key.
+            ' A new folio is generated on every save and stamped on new headers; an existing header
+            ' keeps its folio, which is stamped on the detail rows below, so they share one key.
             Dim folioBonificacion As String = folio.GeneraFolio(ModuloCatalogos.ConfiguracionesEspeciales.Foliadores.FolioBonificacionNotaCredito)
             For Each registro As BonificacionesNCDS.BonificacionesNCCabDTRow In ldtGeneral.Rows
                 With registro
-                    .folioBonificacion = folioBonificacion
-                    .codigoUsuario = codigoUsuario
+                    If .RowState <> DataRowState.Added AndAlso .RowState <> DataRowState.Deleted Then folioBonificacion = .folioBonificacion
+                    If .RowState <> DataRowState.Deleted Then
+                        .folioBonificacion = folioBonificacion
+                        .codigoUsuario = codigoUsuario
+                    End If
                     ' Stored procedure choice: tipoComando is 0 for insert and 1 for delete or
                     ' modify.
                     If .RowState = DataRowState.Added Then
@@ -163,18 +166,26 @@ Partial Public Class BonificacionesNC
                     ElseIf .RowState = DataRowState.Modified Then
                         combo = "upMBonificacionesNCCab" : tipoComando = 1
                     End If
+                    If .RowState = DataRowState.Deleted Then
+                        MyBase.afectarBD("comBonificacionesNCCab", combo, "", tipoComando, _
+                        "folioBonificacion", valorOriginal(registro, "folioBonificacion"), "codigoSucursal", valorOriginal(registro, "codigoSucursal"), "codigoProveedor", valorOriginal(registro, "codigoProveedor"), _
+                        "fechaBonificacion", valorOriginal(registro, "fechaBonificacion"), "folioCompra", valorOriginal(registro, "folioCompra"), "documento", valorOriginal(registro, "documento"), _
+                        "importeBonificacion", valorOriginal(registro, "importeBonificacion"), "estatus", valorOriginal(registro, "estatus"), "folioNota", valorOriginal(registro, "folioNota"), _
+                        "importeIVA", valorOriginal(registro, "importeIVA"), "codigoUsuario", valorOriginal(registro, "codigoUsuario"))
+                    Else
                     MyBase.afectarBD("comBonificacionesNCCab", combo, "", tipoComando, _
                     "folioBonificacion", .folioBonificacion, "codigoSucursal", .codigoSucursal, "codigoProveedor", .codigoProveedor, _
                     "fechaBonificacion", .fechaBonificacion, "folioCompra", .folioCompra, "documento", .documento, _
                     "importeBonificacion", .importeBonificacion, "estatus", .estatus, "folioNota", .folioNota, _
                     "importeIVA", .importeIVA, "codigoUsuario", .codigoUsuario)
+                    End If
                 End With
             Next
 
-            ' Detail rows are saved after the headers, all under the folio generated above.
+            ' Detail rows are saved after the headers, all under the header's folio set above.
             For Each registro As BonificacionesNCDS.BonificacionesNCDetDTRow In ldtBonificacionesNCDet
                 With registro
-                    .folioBonificacion = folioBonificacion
+                    If .RowState <> DataRowState.Deleted Then .folioBonificacion = folioBonificacion
                     If .RowState = DataRowState.Added Then
                         combo = "upIBonificacionesNCDet" : tipoComando = 0
                     ElseIf .RowState = DataRowState.Deleted Then
@@ -182,11 +193,19 @@ Partial Public Class BonificacionesNC
                     ElseIf .RowState = DataRowState.Modified Then
                         combo = "upMBonificacionesNCDet" : tipoComando = 1
                     End If
+                    If .RowState = DataRowState.Deleted Then
+                        MyBase.afectarBD("comBonificacionesNCDet", combo, "", tipoComando, _
+                        "folioBonificacion", valorOriginal(registro, "folioBonificacion"), "codigoSucursal", valorOriginal(registro, "codigoSucursal"), "codigoProducto", valorOriginal(registro, "codigoProducto"), _
+                        "renglon", valorOriginal(registro, "renglon"), "codigoRelacionado", valorOriginal(registro, "codigoRelacionado"), "cantidad", valorOriginal(registro, "cantidad"), _
+                        "importeBonificacion", valorOriginal(registro, "importeBonificacion"), "porcentajeBonificacion", valorOriginal(registro, "porcentajeBonificacion"), _
+                        "porcentajeTasaIVA", valorOriginal(registro, "porcentajeTasaIVA"), "importeTasaIVA", valorOriginal(registro, "importeTasaIVA"))
+                    Else
                     MyBase.afectarBD("comBonificacionesNCDet", combo, "", tipoComando, _
                     "folioBonificacion", .folioBonificacion, "codigoSucursal", .codigoSucursal, "codigoProducto", .codigoProducto, _
                     "renglon", .renglon, "codigoRelacionado", .codigoRelacionado, "cantidad", .cantidad, _
                     "importeBonificacion", .importeBonificacion, "porcentajeBonificacion", .porcentajeBonificacion, _
                     "porcentajeTasaIVA", .porcentajeTasaIVA, "importeTasaIVA", .importeTasaIVA)
+                    End If
                 End With
             Next
             ' Any failure throws instead, so this function and Guardar only ever return True.
@@ -194,6 +213,10 @@ Partial Public Class BonificacionesNC
         Catch ex As Exception
             Throw New Exception("Error al tratar de Afectar la DB de BonificacionesNCCab y det", ex)
         End Try
+    End Function
+
+    Private Function valorOriginal(ByVal registro As DataRow, ByVal campo As String) As Object
+        Return registro(campo, DataRowVersion.Original)
     End Function
 #End Region
 #End Region
