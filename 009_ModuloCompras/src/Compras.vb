@@ -284,8 +284,9 @@ Partial Public Class Compras
             Dim strRFCProveedor As String = ldtGeneral.Rows(0).Item("RFCProveedor")
             Dim lstrFolioCompras, lstrFolioMovLote As String
             Dim strFoliosPedidos As String = ""
-            ' Both folios are drawn once per save. Every header and detail row gets the same
-            ' purchase folio. All stock movements and the lot save share the movement folio.
+            ' Both folios are drawn once per save. Every header and detail row written gets the
+            ' same purchase folio; deleted rows are removed under their own. All stock movements
+            ' and the lot save share the movement folio.
             lstrFolioCompras = lclsFolios.GeneraFolio(21)
             lstrFolioMovLote = lclsFolios.GeneraFolio(1)
             ' Headers must be processed before details. This loop sets intcodigoProveedor, which
@@ -294,13 +295,19 @@ Partial Public Class Compras
             ' row's supplier and order folio carry over.
             For Each myrowCab As ComprasDS.ComprasCabDTRow In ldtGeneral.Rows
                 With CType(myrowCab, ComprasDS.ComprasCabDTRow)
-                    .folioCompra = lstrFolioCompras
+                    If .RowState <> DataRowState.Deleted Then .folioCompra = lstrFolioCompras
                     If .RowState = DataRowState.Added Then
                         lstrClase = "upIComprasCab"
                         lintIndice = 0
                     ElseIf .RowState = DataRowState.Deleted Then
                         lstrClase = "upEComprasCab"
                         lintIndice = 1
+                        afectarBD("comComprasCab", lstrClase, "", lintIndice, "folioCompra", .Item("folioCompra", DataRowVersion.Original), "codigoSucursal", .Item("codigoSucursal", DataRowVersion.Original),
+                                 "codigoProveedor", .Item("codigoProveedor", DataRowVersion.Original), "documento", .Item("documento", DataRowVersion.Original), "fechaCompra", .Item("fechaCompra", DataRowVersion.Original),
+                                 "fechaDocumento", .Item("fechaDocumento", DataRowVersion.Original), "folioPedido", .Item("folioPedido", DataRowVersion.Original), "folioRecepcion", .Item("folioRecepcion", DataRowVersion.Original),
+                                 "subTotal", .Item("subTotal", DataRowVersion.Original), "importeOferta", .Item("importeOferta", DataRowVersion.Original), "importeFinanciero", .Item("importeFinanciero", DataRowVersion.Original),
+                                 "importeIVA", .Item("importeIVA", DataRowVersion.Original), "estatus", .Item("estatus", DataRowVersion.Original), "tipoCompra", .Item("tipoCompra", DataRowVersion.Original), "folioFactura", .Item("folioFactura", DataRowVersion.Original))
+                        Continue For
                     ElseIf .RowState = DataRowState.Modified Then
                         lstrClase = "upMComprasCab"
                         lintIndice = 1
@@ -332,15 +339,23 @@ Partial Public Class Compras
                     ElseIf .RowState = DataRowState.Deleted Then
                         lstrClase = "upEComprasDet"
                         lintIndice = 1
+                        afectarBD("comComprasDet", lstrClase, "", lintIndice, "folioCompra", .Item("folioCompra", DataRowVersion.Original), "codigoSucursal", .Item("codigoSucursal", DataRowVersion.Original), "codigoProducto", .Item("codigoProducto", DataRowVersion.Original),
+                                  "renglon", .Item("renglon", DataRowVersion.Original), "codigoRelacionado", .Item("codigoRelacionado", DataRowVersion.Original), "cantidadCompra", .Item("cantidadCompra", DataRowVersion.Original), "cantidadDevuelta", .Item("cantidadDevuelta", DataRowVersion.Original),
+                                  "cantidadPedida", .Item("cantidadPedida", DataRowVersion.Original), "cantidadSurtida", .Item("cantidadSurtida", DataRowVersion.Original), "precioUnitario", .Item("precioUnitario", DataRowVersion.Original), "porcentajeOferta", .Item("porcentajeOferta", DataRowVersion.Original),
+                                  "importeOferta", .Item("importeOferta", DataRowVersion.Original), "porcentajeFinanciero", .Item("porcentajeFinanciero", DataRowVersion.Original), "importeFinanciero", .Item("importeFinanciero", DataRowVersion.Original), "codigoTasaIVA", .Item("codigoTasaIVA", DataRowVersion.Original),
+                                  "porcentajeTasaIVA", .Item("porcentajeTasaIVA", DataRowVersion.Original), "importeTasaIVA", .Item("importeTasaIVA", DataRowVersion.Original))
+                        Continue For
                     ElseIf .RowState = DataRowState.Modified Then
                         lstrClase = "upMComprasDet"
                         lintIndice = 1
                     End If
-                    afectarBD("comComprasDet", lstrClase, "", lintIndice, "folioCompra", lstrFolioCompras, "codigoSucursal", .codigoSucursal, "codigoProducto", .codigoProducto,
-                              "renglon", .renglon, "codigoRelacionado", .codigoRelacionado, "cantidadCompra", .cantidadCompra, "cantidadDevuelta", .cantidadDevuelta,
-                              "cantidadPedida", .cantidadPedida, "cantidadSurtida", .cantidadSurtida, "precioUnitario", .precioUnitario, "porcentajeOferta", .porcentajeOferta,
-                              "importeOferta", .importeOferta, "porcentajeFinanciero", .porcentajeFinanciero, "importeFinanciero", .importeFinanciero, "codigoTasaIVA", .codigoTasaIVA,
-                              "porcentajeTasaIVA", .porcentajeTasaIVA, "importeTasaIVA", .importeTasaIVA)
+                    If .RowState <> DataRowState.Unchanged Then
+                        afectarBD("comComprasDet", lstrClase, "", lintIndice, "folioCompra", lstrFolioCompras, "codigoSucursal", .codigoSucursal, "codigoProducto", .codigoProducto,
+                                  "renglon", .renglon, "codigoRelacionado", .codigoRelacionado, "cantidadCompra", .cantidadCompra, "cantidadDevuelta", .cantidadDevuelta,
+                                  "cantidadPedida", .cantidadPedida, "cantidadSurtida", .cantidadSurtida, "precioUnitario", .precioUnitario, "porcentajeOferta", .porcentajeOferta,
+                                  "importeOferta", .importeOferta, "porcentajeFinanciero", .porcentajeFinanciero, "importeFinanciero", .importeFinanciero, "codigoTasaIVA", .codigoTasaIVA,
+                                  "porcentajeTasaIVA", .porcentajeTasaIVA, "importeTasaIVA", .importeTasaIVA)
+                    End If
 
                     dtBonificacionNC = New ComprasDS.ProductosProveedoresBonificacionNCDTDataTable
                     dblimporteBonificacionDET = 0
@@ -365,8 +380,10 @@ Partial Public Class Compras
                     ' - 5 - 2.55 = 82.45. When no rebate applies, dblimporteBonificacionDET was
                     ' reset to 0 above.
                     dblprECIO = (.precioUnitario - .importeOferta - .importeFinanciero) - dblimporteBonificacionDET
-                    lclsInventarios.AfectarInventario(lstrFolioMovLote, .codigoProducto, .codigoSucursal, DtFechaCompra, Inventarios.TipoMovimiento.Compra, lstrFolioCompras, .codigoRelacionado,
-                                                      .renglon, .cantidadCompra, dblprECIO, codigoUsuario)
+                    If .RowState = DataRowState.Added Then
+                        lclsInventarios.AfectarInventario(lstrFolioMovLote, .codigoProducto, .codigoSucursal, DtFechaCompra, Inventarios.TipoMovimiento.Compra, lstrFolioCompras, .codigoRelacionado,
+                                                          .renglon, .cantidadCompra, dblprECIO, codigoUsuario)
+                    End If
 
 
                     ldtLabs = New ModuloCatalogos.LaboratoriosDS.LaboratoriosGridDTDataTable
