@@ -12,28 +12,34 @@ Partial Public Class Pedidos
         Try
             Dim cadenaProcesoNav, cadenaProcesoNet As String
             Dim numeroProceso As Integer
+            Dim versionFila As DataRowVersion
 
             cadenaProcesoNav = ""
 
             For Each fila As PedidosDS.PedidosCabDTRow In ldtGeneral.Rows
                 With fila
                     ' Inserts go with process 0, deletes and edits with 1. A row in any other
-                    ' state reuses the procedure and process of the previous row.
+                    ' state is skipped. Deleted rows are read from their original values.
                     If fila.RowState = DataRowState.Added Then
                         cadenaProcesoNav = "upIPedidosCab"
                         numeroProceso = 0
+                        versionFila = DataRowVersion.Current
                     ElseIf fila.RowState = DataRowState.Deleted Then
                         cadenaProcesoNav = "upEPedidosCab"
                         numeroProceso = 1
+                        versionFila = DataRowVersion.Original
                     ElseIf fila.RowState = DataRowState.Modified Then
                         cadenaProcesoNav = "upMPedidosCab"
                         numeroProceso = 1
+                        versionFila = DataRowVersion.Current
+                    Else
+                        Continue For
                     End If
 
                     afectarBD("pedPedidosCab", cadenaProcesoNav, _
-                              "", numeroProceso, "folioPedido", .folioPedido, _
-                              "codigoSucursal", .codigoSucursal, "codigoProveedor", .codigoProveedor, "fechaPedido", .fechaPedido, _
-                              "fechaSurtido", .fechaSurtido, "estatus", .estatus, "tipoPedido", .tipoPedido)
+                              "", numeroProceso, "folioPedido", .Item("folioPedido", versionFila), _
+                              "codigoSucursal", .Item("codigoSucursal", versionFila), "codigoProveedor", .Item("codigoProveedor", versionFila), "fechaPedido", .Item("fechaPedido", versionFila), _
+                              "fechaSurtido", .Item("fechaSurtido", versionFila), "estatus", .Item("estatus", versionFila), "tipoPedido", .Item("tipoPedido", versionFila))
                 End With
             Next fila
 
@@ -42,32 +48,37 @@ Partial Public Class Pedidos
                     If fila.RowState = DataRowState.Added Then
                         cadenaProcesoNav = "upIPedidosDet"
                         numeroProceso = 0
+                        versionFila = DataRowVersion.Current
                     ElseIf fila.RowState = DataRowState.Deleted Then
                         cadenaProcesoNav = "upEPedidosDet"
                         numeroProceso = 1
+                        versionFila = DataRowVersion.Original
                     ElseIf fila.RowState = DataRowState.Modified Then
                         cadenaProcesoNav = "upMPedidosDet"
                         numeroProceso = 1
+                        versionFila = DataRowVersion.Current
+                    Else
+                        Continue For
                     End If
 
                     afectarBD("pedPedidosDet", cadenaProcesoNav, _
-                              "", numeroProceso, "folioPedido", .folioPedido, "codigoSucursal", .codigoSucursal, _
-                               "codigoProducto", .codigoProducto, "codigoRelacionado", .codigoRelacionado, _
-                              "cantidadPedidaConCargo", .cantidadPedidaConCargo, "cantidadPedidaSinCargo", .cantidadPedidaSinCargo, _
-                              "cantidadSurtida", .cantidadSurtida, "precioUnitario", .precioUnitario, "importeOferta", .importeOferta, _
-                              "porcentajeOferta", .porcentajeOferta, "importeFinanciero", .importeFinanciero, _
-                              "porcentajeFinanciero", .porcentajeFinanciero, "codigoTasaIVA", .codigoTasaIVA, _
-                              "importeIVA", .importeIVA, "tasaIVA", .tasaIVA, "estatus", .estatus, _
-                              "porcentajeBonificacion", .porcentajeBonificacion)
+                              "", numeroProceso, "folioPedido", .Item("folioPedido", versionFila), "codigoSucursal", .Item("codigoSucursal", versionFila), _
+                               "codigoProducto", .Item("codigoProducto", versionFila), "codigoRelacionado", .Item("codigoRelacionado", versionFila), _
+                              "cantidadPedidaConCargo", .Item("cantidadPedidaConCargo", versionFila), "cantidadPedidaSinCargo", .Item("cantidadPedidaSinCargo", versionFila), _
+                              "cantidadSurtida", .Item("cantidadSurtida", versionFila), "precioUnitario", .Item("precioUnitario", versionFila), "importeOferta", .Item("importeOferta", versionFila), _
+                              "porcentajeOferta", .Item("porcentajeOferta", versionFila), "importeFinanciero", .Item("importeFinanciero", versionFila), _
+                              "porcentajeFinanciero", .Item("porcentajeFinanciero", versionFila), "codigoTasaIVA", .Item("codigoTasaIVA", versionFila), _
+                              "importeIVA", .Item("importeIVA", versionFila), "tasaIVA", .Item("tasaIVA", versionFila), "estatus", .Item("estatus", versionFila), _
+                              "porcentajeBonificacion", .Item("porcentajeBonificacion", versionFila))
 
                     ' Runs for every detail row in the loop, whether added, modified or deleted.
                     ' Only the charged quantity counts as ordered. Free quantity and the sale and
                     ' purchase columns go in as zero, dated with the client's current date.
                     afectarBD("conResumenDiarioMovimientos", _
                             "upConcetrardoInformacion", "", 3, "numeroLicencia", "", _
-                                "fecha", Now.Date, "codigoRelacionado", .codigoRelacionado, _
+                                "fecha", Now.Date, "codigoRelacionado", .Item("codigoRelacionado", versionFila), _
                                 "descripcionProducto", "", "cantidadVendida", 0, "cantidadDevueltaVenta", 0, _
-                                "cantidadPedida", .cantidadPedidaConCargo, "cantidadCompra", 0, "cantidadDevueltaCompra", 0)
+                                "cantidadPedida", .Item("cantidadPedidaConCargo", versionFila), "cantidadCompra", 0, "cantidadDevueltaCompra", 0)
                 End With
             Next
 
