@@ -157,6 +157,7 @@ Public Class Cotizaciones
             If usaTransaccionInterna Then lcnConexion.CommitTran()
             Return resultado
         Catch ex As Exception
+            If usaTransaccionInterna Then lcnConexion.RollbackTran()
             Throw New Exception("Error al tratar de guardar la Configuracion", ex)
         End Try
     End Function
@@ -322,6 +323,7 @@ Public Class Cotizaciones
             If usaTransaccionInterna Then lcnConexion.CommitTran()
             Return resultado
         Catch ex As Exception
+            If usaTransaccionInterna Then lcnConexion.RollbackTran()
             Throw New Exception("Error al tratar de guardar la Configuracion", ex)
         End Try
     End Function
@@ -510,11 +512,11 @@ Public Class Cotizaciones
             ' columns and a 10-character name give 9 + 10 + 14 spaces + "CONTADO", exactly 40
             ' characters.
             If clsTicket.prColumnasTicket > 55 And clsTicket.prColumnasTicket < 61 Then
-                cadenaParaImprimir = "CLIENTE: " & nombreCliente.ToUpper & Space(clsTicket.prColumnasTicket - 30 - nombreCliente.Length) & tipoVenta
+                cadenaParaImprimir = "CLIENTE: " & nombreCliente.ToUpper & Space(Math.Max(0, clsTicket.prColumnasTicket - 30 - nombreCliente.Length)) & tipoVenta
             ElseIf clsTicket.prColumnasTicket > 50 And clsTicket.prColumnasTicket < 56 Then
-                cadenaParaImprimir = "CLIENTE: " & nombreCliente.ToUpper & Space(clsTicket.prColumnasTicket - 25 - nombreCliente.Length) & tipoVenta
+                cadenaParaImprimir = "CLIENTE: " & nombreCliente.ToUpper & Space(Math.Max(0, clsTicket.prColumnasTicket - 25 - nombreCliente.Length)) & tipoVenta
             ElseIf clsTicket.prColumnasTicket > 47 And clsTicket.prColumnasTicket < 51 Then
-                cadenaParaImprimir = "CLIENTE: " & nombreCliente.ToUpper & Space(clsTicket.prColumnasTicket - 22 - nombreCliente.Length) & tipoVenta
+                cadenaParaImprimir = "CLIENTE: " & nombreCliente.ToUpper & Space(Math.Max(0, clsTicket.prColumnasTicket - 22 - nombreCliente.Length)) & tipoVenta
             Else
                 cadenaParaImprimir = "CLIENTE: " & nombreCliente.ToUpper & Space(clsTicket.prColumnasTicket - 16 - nombreCliente.Length) & tipoVenta
             End If
