@@ -322,7 +322,7 @@ Public Class Devoluciones
             Dim varFolio As String = AfectaBD(folioDevolucion, CInt(CodigoSuc), tipoDevo, folioVenta, codCliente, codigoCaja, codUsuarioCajero, codUsuarioAutorizacion, subTotal, impteDescuento, impteIva, impteRedondeo, impteCopago)
 
             'ACTUALIZA EL SALDO Y SALDO A FAVOR DEL CLIENTE
-            If tipoDevo = "R" Then
+            If tipoDevo = "R" AndAlso varFolio <> "" Then
                 ' Net amount of the return, excluding rounding and co-payment: subTotal 100,
                 ' discount 20, VAT 16 gives 96. Both the credit sale and the client's balances are
                 ' adjusted by this figure.
@@ -429,9 +429,8 @@ Public Class Devoluciones
         Else
             vHayDatos = False
         End If
-        ' The result depends only on venDevolucionesDet, because this assignment replaces the
-        ' header check in both branches.
-        If DevolucionesDS.venDevolucionesDet.Rows.Count > 0 Then
+        ' The result is True when either venDevolucionesCab or venDevolucionesDet has rows.
+        If vHayDatos OrElse DevolucionesDS.venDevolucionesDet.Rows.Count > 0 Then
             vHayDatos = True
         Else
             vHayDatos = False
@@ -495,7 +494,7 @@ Public Class Devoluciones
 
     Public Function fillDataDevolucionesEgresos(ByVal folioDevolucion As String, ByVal dtEgresos As DevolucionesDS.DevolucionesEgresosDTDataTable) As Boolean
         Try
-            dtEgresos = New DevolucionesDS.DevolucionesEgresosDTDataTable
+            If dtEgresos Is Nothing Then dtEgresos = New DevolucionesDS.DevolucionesEgresosDTDataTable
 
             traeDatos("venDevolucionesEgresos", "upCDevolucionesEgresos", dtEgresos, 1, "folioDevolucion", folioDevolucion)
 
