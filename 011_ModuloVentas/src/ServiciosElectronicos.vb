@@ -333,6 +333,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
 
 
             oStream = New StreamWriter(rutaArchivo)
+            Try
 
             ' "H" followed by 12 digits: year, month, day, hour, minute and second, two each.
             linea = "H" & anio & mes & dia & hora & minutos & segundos
@@ -356,7 +357,9 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
             oStream.WriteLine(linea)
 
             oStream.Flush()
+            Finally
             oStream.Close()
+            End Try
 
             Return True
         Catch ex As Exception
@@ -411,6 +414,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
             dia = fecha.Day.ToString.PadLeft(2, "0")
 
             oStream = New StreamWriter(rutaArchivo)
+            Try
 
             ' The header date is yyyyMMdd with the full year.
             linea = "HDR|" & anio & mes & dia
@@ -431,7 +435,9 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
             oStream.WriteLine(linea)
 
             oStream.Flush()
+            Finally
             oStream.Close()
+            End Try
 
             Return True
         Catch ex As Exception
@@ -471,7 +477,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
 
                 ' noAuto is padded to 16 and monto to 6 with zeros. The other fields are written
                 ' as the query returns them.
-                linea = "REG" & rwConciliacion.folioVenta.ToString.PadLeft(15, "") & rwConciliacion.fecha & rwConciliacion.hora & rwConciliacion.noAuto.ToString.PadLeft(16, "0") & rwConciliacion.telefono & rwConciliacion.carrier & rwConciliacion.monto.ToString.PadLeft(6, "0")
+                linea = "REG" & rwConciliacion.folioVenta.ToString.PadLeft(15, "0") & rwConciliacion.fecha & rwConciliacion.hora & rwConciliacion.noAuto.ToString.PadLeft(16, "0") & rwConciliacion.telefono & rwConciliacion.carrier & rwConciliacion.monto.ToString.PadLeft(6, "0")
                 oStream.WriteLine(linea)
             Next
 
@@ -675,7 +681,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
             Dim byteFound As Integer = 0
             NS.Read(bufferIn, 0, socket.ReceiveBufferSize)
 
-            For i As Integer = 0 To bufferIn.Length - 1
+            For i As Integer = 6 To bufferIn.Length - 1
                 ' 125 is the ASCII code of "}", the end marker written by endMessage.
                 If bufferIn(i).ToString = "125" Then
                     byteFound = i
@@ -684,9 +690,9 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
             Next
 
             ' Decoding starts at 6 to skip the length and version header that sendMessage also
-            ' writes. With no "}" in the buffer, byteFound stays 0, the count is -1 and GetChars
+            ' writes. With no "}" in the buffer, byteFound stays 0, the count is negative and GetChars
             ' throws.
-            Dim arrChars() As Char = System.Text.Encoding.ASCII.GetChars(bufferIn, 6, byteFound - 1)
+            Dim arrChars() As Char = System.Text.Encoding.ASCII.GetChars(bufferIn, 6, byteFound - 5)
 
             For Indice As Integer = 0 To arrChars.Length - 1
                 letra = letra & arrChars(Indice)
@@ -806,6 +812,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
             codigoError = 0
             ' The socket is opened before the message is built.
             Dim socket As Net.Sockets.TcpClient = openSocket(host, port, codigoError)
+            Try
             msg_Req_Handle = ""
             addField(msg_Req_Handle, LDI_FieldsID.EmpresaFieldId, empresa)
             addField(msg_Req_Handle, LDI_FieldsID.OriginatorFieldId, tienda)
@@ -915,7 +922,9 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
             msg_Req_Handle = ""
             msg_Resp_Handle = ""
             recvMessage(socket, msg_Resp_Handle)
+            Finally
             socket.Close()
+            End Try
 
         Catch ex As Exception
             Throw New Exception("Error al tratar de solicitar los datos de LDI", ex)
@@ -1064,15 +1073,17 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
                     lCodigoRespuesta = .rCodigoRespuesta
                     lMensajeObligatorio = .rDescMsgObligatorio
                     If Trim(.rSaldoDisponibleAgente) <> "" Then
-                        lSaldo = CDbl(.rSaldoDisponibleAgente)
+                        Try
+                            lSaldo = CDbl(.rSaldoDisponibleAgente)
+                        Catch exSaldo As InvalidCastException
+                        End Try
                     End If
                     lMensajePromocion = .rDescMsgPromocion
                 End If
             End With
             Return True
         Catch ex As Exception
-            ' Every exception is reported as a connection problem, including a failed conversion
-            ' of the balance after the request was sent.
+            ' Every exception is reported as a connection problem.
             lMensajePagatodo = "Problemas al establecer conexión con Pagatodo"
             Return False
         End Try
@@ -1313,6 +1324,9 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
                             ' ends the loop and is taken as the sale result.
                             If respuestaDigital.mensaje.Equals("Procesando") Then
                                 reintentar = True
+                                If DateTime.Now.Subtract(fechaInicio).TotalSeconds > 180 Then
+                                    Throw New TimeoutException(respuestaDigital.mensaje)
+                                End If
                             Else
                                 reintentar = False
                             End If
@@ -1323,10 +1337,10 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
                             reintentar = True
                             fechaFin = DateTime.Now
                             diferencia = fechaFin.Subtract(fechaInicio)
-                            ' Whole hours are not counted here. Example: 3 minutes 5 seconds gives
-                            ' 185, past the 180-second limit. The limit is checked only when the
-                            ' status check itself throws.
-                            tiempoEspera = diferencia.Seconds + diferencia.Minutes * 60
+                            ' Whole hours are counted too. Example: 3 minutes 5 seconds gives
+                            ' 185, past the 180-second limit. The limit is checked here, which a
+                            ' status check still answering "Procesando" past it also reaches.
+                            tiempoEspera = CInt(Math.Floor(diferencia.TotalSeconds))
                             If tiempoEspera > 180 Then
                                 respuestaDigital.mensaje = "Error En Conexión"
                                 respuestaDigital.error = True
@@ -1438,8 +1452,9 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
     End Function
 
     ''' <summary>
-    ''' Balance query with a single attempt and no polling. If the call throws, the outputs come
-    ''' from the empty Respuesta created above and the date falls back to the local clock.
+    ''' Balance query with a single attempt and no polling. If the call throws, 3V Digital reports
+    ''' a connection error, ServyTAE outputs come from the empty Respuesta created above, and the
+    ''' date falls back to the local clock.
     ''' </summary>
     Public Function consultarSaldoServyTAE(ByVal esDigital3V As Boolean, ByVal usuarioST As String, ByVal contrasenaST As String, ByRef mensajeRespuesta As String, ByRef errorRespuesta As Boolean, ByVal urlST As String, ByRef folioVentaRespuesta As String, ByRef folioTelcelRespuesta As String, ByRef fechaRespuesta As Date) As Boolean
         Dim contrasena As String
@@ -1487,6 +1502,8 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
                     reintentar = False
                 Catch ex As Exception
                     reintentar = True
+                    respuestaDigital.mensaje = "Error En Conexión"
+                    respuestaDigital.error = True
                     servicioDigital.Timeout = 10000
                     registroEventos.WriteEntry("Error: Error Time Out " & ex.Message)
                     registroEventos.WriteEntry(CStr(DateTime.Now))
@@ -1889,6 +1906,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
             'LLENO EL SERVICIO
             lTipoServicio = servicio
             lOperacionDatalogic = operacion
+            iAuto = 0
             ' Stored as text because the same field backs prTransaccion.
             lTransaccion = CInt(Transaccion)
             lUsuario = lClsConfiguracionGeneral.prUsuarioDatalogic
@@ -1972,6 +1990,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         Try
             cServ = New WSDatalogic.PxUniversal
             myCrypter = New PXSecurity.Datalogic.Classes.PXCryptography
+            cCampResponde = Nothing
 
             cCamp(0) = New WSDatalogic.cCampo
             cCamp(0).sCampo = "IDGRUPO"
@@ -2026,9 +2045,9 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
             ' request from the instance fields.
             HiloReversoDatalogic = New Threading.Thread(AddressOf fnProcesarReversoDatalogic)
             If reverso Then
-                ' iAuto holds the authorization of the last completed sale. When it is 0, slot 11
-                ' is left as the earlier request built it, so the reversal then carries that MONTO
-                ' entry.
+                ' iAuto holds the authorization of the request being reversed, or 0 when it did
+                ' not complete. When it is 0, slot 11 is left as the earlier request built it, so
+                ' the reversal then carries that MONTO entry.
                 If iAuto <> Nothing Then
                     ' cCamp already has indexes 0 to 11, so this ReDim keeps its size and only
                     ' ensures slot 11 exists.
@@ -2203,9 +2222,9 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
                 End If
             End If
 
-            If respuesta Then
+            If Not respuestaReverso Then
+                respuesta = False
                 If lReverso And lContadorReverso <= 3 Then
-                    respuesta = False
                     lContadorReverso += 1
                     ' fnProcesarReversoDatalogic passes this field itself by reference, so in that
                     ' case this line and the ByRef parameter change the same variable.
@@ -2242,8 +2261,11 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         Try
             ' Copied to the field because the thread entry point takes no arguments.
             Me.intentarDeNuevo = intentarDeNuevo
-            ' The thread object was created by the processing call that just failed.
-            HiloReversoDatalogic.Start()
+            ' The thread object was created by the processing call that just failed, which may
+            ' already have started it.
+            If (HiloReversoDatalogic.ThreadState And Threading.ThreadState.Unstarted) <> 0 Then
+                HiloReversoDatalogic.Start()
+            End If
 
         Catch ex As Exception
             Throw New Exception("Error al procesar la recarga. ", ex)
