@@ -279,12 +279,13 @@ Public Class TicketVentaContado
         ' fields throws.
         If r.RowState <> DataRowState.Deleted AndAlso (r.renglon = 0 And r.columna = 0) Then
           Return False
-        Else
-          Return True
         End If
       Next
 
+      Return pdtEncabezado.Rows.Count > 0
+
     Catch ex As Exception
+      Throw New Exception("Error al tratar de validar los datos", ex)
     End Try
 
   End Function
