@@ -518,7 +518,7 @@ Public Class Cotizaciones
             ElseIf clsTicket.prColumnasTicket > 47 And clsTicket.prColumnasTicket < 51 Then
                 cadenaParaImprimir = "CLIENTE: " & nombreCliente.ToUpper & Space(Math.Max(0, clsTicket.prColumnasTicket - 22 - nombreCliente.Length)) & tipoVenta
             Else
-                cadenaParaImprimir = "CLIENTE: " & nombreCliente.ToUpper & Space(clsTicket.prColumnasTicket - 16 - nombreCliente.Length) & tipoVenta
+                cadenaParaImprimir = "CLIENTE: " & nombreCliente.ToUpper & Space(Math.Max(0, clsTicket.prColumnasTicket - 16 - nombreCliente.Length)) & tipoVenta
             End If
 
             clsTicket.AnadirLineaCabeza(Ticket.cambiarCaracteres(cadenaParaImprimir))
