@@ -469,6 +469,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
             segundos = fecha.Second.ToString.PadLeft(2, "0")
 
             oStream = New StreamWriter(rutaArchivo)
+            Try
 
             linea = "HDR" & anio & mes & dia
             oStream.WriteLine(linea)
@@ -482,7 +483,9 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
             Next
 
             oStream.Flush()
+            Finally
             oStream.Close()
+            End Try
 
             Return True
         Catch ex As Exception
