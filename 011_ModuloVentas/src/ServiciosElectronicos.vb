@@ -1186,7 +1186,10 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
                     lCodigoRespuesta = .rCodigoRespuesta
                     lMensajeObligatorio = .rDescMsgObligatorio
                     If Trim(.rSaldoDisponible) <> "" Then
-                        lSaldo = CDbl(.rSaldoDisponible)
+                        Try
+                            lSaldo = CDbl(.rSaldoDisponible)
+                        Catch exSaldo As InvalidCastException
+                        End Try
                     End If
                     lMensajePromocion = .rDescMsgPromocion
                 End If
