@@ -1400,6 +1400,9 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
                             respuestaServyTAE = servicioServyTAE.ValidaEstatus(usuario, contrasena, compania, telefono, referencia)
                             If respuestaServyTAE.mensaje.Equals("Procesando") Then
                                 reintentar = True
+                                If DateTime.Now.Subtract(fechaInicio).TotalSeconds > 180 Then
+                                    Throw New TimeoutException(respuestaServyTAE.mensaje)
+                                End If
                             Else
                                 reintentar = False
                             End If
@@ -1410,7 +1413,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
                             reintentar = True
                             fechaFin = DateTime.Now
                             diferencia = fechaFin.Subtract(fechaInicio)
-                            tiempoEspera = diferencia.Seconds + diferencia.Minutes * 60
+                            tiempoEspera = CInt(Math.Floor(diferencia.TotalSeconds))
                             If tiempoEspera > 180 Then
                                 respuestaServyTAE.mensaje = "Error En Conexión"
                                 respuestaServyTAE.error = True
