@@ -1461,9 +1461,8 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
     End Function
 
     ''' <summary>
-    ''' Balance query with a single attempt and no polling. If the call throws, 3V Digital reports
-    ''' a connection error, ServyTAE outputs come from the empty Respuesta created above, and the
-    ''' date falls back to the local clock.
+    ''' Balance query with a single attempt and no polling. If the call throws, the outputs report
+    ''' a connection error and the date falls back to the local clock.
     ''' </summary>
     Public Function consultarSaldoServyTAE(ByVal esDigital3V As Boolean, ByVal usuarioST As String, ByVal contrasenaST As String, ByRef mensajeRespuesta As String, ByRef errorRespuesta As Boolean, ByVal urlST As String, ByRef folioVentaRespuesta As String, ByRef folioTelcelRespuesta As String, ByRef fechaRespuesta As Date) As Boolean
         Dim contrasena As String
@@ -1543,6 +1542,8 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
                     reintentar = False
                 Catch ex As Exception
                     reintentar = False
+                    respuestaServyTAE.mensaje = "Error En Conexión"
+                    respuestaServyTAE.error = True
                     servicioServyTAE.Timeout = 10000
                     registroEventos.WriteEntry("Error: Error Time Out " & ex.Message)
                     registroEventos.WriteEntry(CStr(DateTime.Now))
