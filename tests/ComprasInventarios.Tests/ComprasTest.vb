@@ -180,4 +180,16 @@ Public Class ComprasBDTest
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CompraGuardadaOtraVezNoVuelveASubirLaExistencia()
+        Using datos As New DatosPrueba()
+            Comprar(datos, "OTR" & datos.Producto)
+            ' la compra se vuelve a cargar y se guarda sin cambiar sus renglones
+            Dim encontrada As New Compras(datos.NuevaConexion())
+            Assert.True(encontrada.FillData("OTR" & datos.Producto, DatosPrueba.Sucursal, datos.Proveedor))
+            Assert.True(encontrada.Guardar(True, "ADMIN", New InventariosLoteDS.ExistenciasLoteDTDataTable))
+            Assert.Equal(10D, datos.Existencia())
+        End Using
+    End Sub
+
 End Class
