@@ -427,4 +427,26 @@ Public Class CajaTests
         Assert.False(liberada.VentasCabDT(0).facturado)
     End Sub
 
+    <Fact>
+    Public Sub CotizacionRepetidaSeDeshaceYLaSiguienteSeGuarda()
+        Dim cotizaciones As New Cotizaciones(cn)
+        Dim ds As New CotizacionesDS
+        Dim folioCotizacion As String = Folio("Z")
+        ds.venCotizaconesCab.AddvenCotizaconesCabRow(folioCotizacion, 1, Now, Now.AddHours(48), "C", cliente, 0, 0, usuario, usuario, 1, 100, 0, 16, 0, 0, "P", "V", "", "", New Date(1900, 1, 1))
+        ds.venCotizacionesDet.AddvenCotizacionesDetRow(folioCotizacion, 1, producto, 1, "", codigo, 2, 58, 0, 0, 0, 1, 16, 8, 20)
+        Assert.True(cotizaciones.Guardar(True, ds.venCotizaconesCab, ds.venCotizacionesDet))
+        ' la misma cotización otra vez: el procedimiento la rechaza
+        Assert.ThrowsAny(Of Exception)(Function() cotizaciones.Guardar(True, ds.venCotizaconesCab, ds.venCotizacionesDet))
+
+        ' la siguiente cotización en la misma conexión se guarda
+        Dim siguiente As New CotizacionesDS
+        Dim folioSiguiente As String = Folio("Z")
+        siguiente.venCotizaconesCab.AddvenCotizaconesCabRow(folioSiguiente, 1, Now, Now.AddHours(48), "C", cliente, 0, 0, usuario, usuario, 1, 100, 0, 16, 0, 0, "P", "V", "", "", New Date(1900, 1, 1))
+        siguiente.venCotizacionesDet.AddvenCotizacionesDetRow(folioSiguiente, 1, producto, 1, "", codigo, 1, 58, 0, 0, 0, 1, 16, 8, 20)
+        Assert.True(cotizaciones.Guardar(True, siguiente.venCotizaconesCab, siguiente.venCotizacionesDet))
+        Dim leida As New CotizacionesDS
+        cotizaciones.FillData(folioSiguiente, 1, False, leida)
+        Assert.Equal(1.0, leida.venCotizacionesDet(0).cantidad)
+    End Sub
+
 End Class
