@@ -186,4 +186,19 @@ Public Class ServiciosElectronicosTests
         Return CType(New Xml.Serialization.XmlSerializer(GetType(RESPUESTA)).Deserialize(New IO.StringReader(respuesta)), RESPUESTA)
     End Function
 
+    ''' <summary>
+    ''' El último campo de la respuesta de LDI (el ticket, que LDI devuelve detrás del comprobante del cobro con
+    ''' tarjeta) llega completo y sin caracteres de relleno detrás.
+    ''' </summary>
+    <Fact>
+    Public Sub ElUltimoCampoDeLaRespuestaDeLDILlegaSinRelleno()
+        Dim servicios As New ServiciosElectronicos(cn, Configuracion())
+        Dim peticion As String = "", respuesta As String = ""
+        servicios.LDI_SolicitarAutorizacion("127.0.0.1", 3700, "FARMACIA", "1", "1", LDI_trxType.LDI_SVA_TRX, LDI_Telefonicas_TrxSubType.LDI_SVA_TRX, 80,
+                                            "V000000125", "10002", peticion, respuesta, "", "Referencia Emisor", "", "", "", "1", 40, False)
+        Assert.Equal("0", servicios.LDI_ObtieneRespuesta(respuesta, LDI_FieldsID.PROD_User5))
+        Assert.EndsWith("FIRMA ____________________", servicios.LDI_ObtieneRespuesta(respuesta, LDI_FieldsID.ReceiptData))
+        Assert.Equal("125", servicios.LDI_ObtieneRespuesta(respuesta, LDI_FieldsID.TicketFieldId))
+    End Sub
+
 End Class
