@@ -192,4 +192,18 @@ Public Class ComprasBDTest
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RenglonQuitadoDeUnaCompraGuardadaSeBorra()
+        Using datos As New DatosPrueba()
+            Comprar(datos, "QUI" & datos.Producto)
+            Dim encontrada As New Compras(datos.NuevaConexion())
+            Assert.True(encontrada.FillData("QUI" & datos.Producto, DatosPrueba.Sucursal, datos.Proveedor))
+            encontrada.prCOmprasDetDT(0).Delete()
+            Assert.True(encontrada.Guardar(True, "ADMIN", New InventariosLoteDS.ExistenciasLoteDTDataTable))
+            Dim leida As New Compras(datos.NuevaConexion())
+            Assert.True(leida.FillData("QUI" & datos.Producto, DatosPrueba.Sucursal, datos.Proveedor))
+            Assert.Equal(0, leida.prCOmprasDetDT.Rows.Count)
+        End Using
+    End Sub
+
 End Class
