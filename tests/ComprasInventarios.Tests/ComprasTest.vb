@@ -206,4 +206,33 @@ Public Class ComprasBDTest
         End Using
     End Sub
 
+    <Fact>
+    Public Sub BonificacionModificadaSeGuardaConSuMismoFolio()
+        Using datos As New DatosPrueba()
+            Dim bonificacion As New BonificacionesNC(datos.NuevaConexion())
+            bonificacion.addItem()
+            bonificacion(BonificacionesNC.campo.codigoSucursal) = DatosPrueba.Sucursal
+            bonificacion(BonificacionesNC.campo.codigoProveedor) = datos.Proveedor
+            bonificacion(BonificacionesNC.campo.folioCompra) = "C" & datos.Producto
+            bonificacion(BonificacionesNC.campo.documento) = "BON" & datos.Producto
+            bonificacion(BonificacionesNC.campo.importeBonificacion) = 10
+            bonificacion(BonificacionesNC.campo.estatus) = "V"
+            bonificacion(BonificacionesNC.campo.importeIVA) = 1.6
+            bonificacion.prBonificacionesNCDet.AddBonificacionesNCDetDTRow("", DatosPrueba.Sucursal, datos.Producto, 1, datos.Codigo, 2, 5, 10, 16, 0.8)
+            Assert.True(bonificacion.Guardar(True, "ADMIN"))
+            Dim folio As String = CStr(bonificacion(BonificacionesNC.campo.folio))
+
+            ' la nota se vuelve a cargar, se cambia su importe y se guarda
+            Dim cargada As New BonificacionesNC(datos.NuevaConexion())
+            Assert.True(cargada.fillData(folio, DatosPrueba.Sucursal))
+            cargada(BonificacionesNC.campo.importeBonificacion) = 20
+            Assert.True(cargada.Guardar(True, "ADMIN"))
+            Assert.Equal(folio, CStr(cargada(BonificacionesNC.campo.folio)))
+            Dim leida As New BonificacionesNC(datos.NuevaConexion())
+            Assert.True(leida.fillData(folio, DatosPrueba.Sucursal))
+            Assert.Equal(20D, CDec(leida(BonificacionesNC.campo.importeBonificacion)))
+            Assert.Equal(1, leida.prBonificacionesNCDet.Rows.Count)
+        End Using
+    End Sub
+
 End Class
