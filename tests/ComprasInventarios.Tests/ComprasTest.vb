@@ -235,4 +235,25 @@ Public Class ComprasBDTest
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PedidoGuardadoConUnRenglonCambiadoSoloActualizaEseRenglon()
+        Using datos As New DatosPrueba()
+            Dim folio As String = "Q" & datos.Producto
+            Dim pedidos As New Pedidos(datos.NuevaConexion())
+            pedidos.prPedidosCabDT.AddPedidosCabDTRow(folio, DatosPrueba.Sucursal, datos.Proveedor, Today, New Date(2009, 1, 1), "V", "A")
+            pedidos.prPedidosDetDT.AddPedidosDetDTRow(folio, DatosPrueba.Sucursal, datos.Producto, datos.Codigo, 4, 0, 0, 50, 0, 0, 0, 0, 0, 0, 0, "V", 0)
+            Assert.True(pedidos.Guardar(True))
+
+            ' el pedido se vuelve a cargar y sólo se cambia la cantidad de su renglón
+            Dim cargado As New Pedidos(datos.NuevaConexion())
+            Assert.True(cargado.fillData(folio, DatosPrueba.Sucursal))
+            cargado.prPedidosDetDT(0).cantidadPedidaConCargo = 6
+            Assert.True(cargado.Guardar(True))
+            Dim ticket As New PedidosDS.PedidoDataTable
+            Assert.True(cargado.fillDataPedido(folio, DatosPrueba.Sucursal, ticket))
+            Assert.Equal(1, ticket.Rows.Count)
+            Assert.Equal(6.0, ticket(0).cantidadPedida)
+        End Using
+    End Sub
+
 End Class
