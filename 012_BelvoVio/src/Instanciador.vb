@@ -74,7 +74,9 @@ Public Class Instanciador
             End If
             Return True
         Catch ex As Exception
-            If Not Forma.IsDisposed Then
+            ' A form that could not be created leaves Forma as Nothing; False is returned without
+            ' a message, as before, for callers such as cnfFrmOpcionesGenerales_Activated.
+            If Forma IsNot Nothing AndAlso Not Forma.IsDisposed Then
                 MessageBox.Show(ex.ToString())
             End If
             Return False
@@ -102,6 +104,7 @@ Public Class Instanciador
                     Forma.Show()
                 Else
                     Forma.ShowDialog()
+                    Forma.Dispose()
                 End If
                 If Not MDIPadre Is Nothing Then
                     Forma.Icon = MDIPadre.Icon
