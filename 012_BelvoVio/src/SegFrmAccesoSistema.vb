@@ -128,12 +128,12 @@ Public Class segFrmAccesoSistema
 
 
     Private Sub btnF9OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnF9OK.Click
-        ' Any exception from IngresarSistema, including the wrapped one it throws, is discarded
-        ' here, so the user sees no error.
+        ' Any exception from IngresarSistema, including the wrapped one it throws, is shown to
+        ' the user here.
         Try
             Call IngresarSistema()
         Catch ex As Exception
-
+            MessageBox.Show(ex.ToString, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -391,7 +391,9 @@ Public Class segFrmAccesoSistema
                 Next
                 ' These two buttons are enabled after the rights loop, so no rights row can leave
                 ' them disabled.
-                CType(frm, cnfFrmOpcionesGenerales).btnRemesas.Enabled = True
+                If TypeOf frm Is cnfFrmOpcionesGenerales Then
+                    CType(frm, cnfFrmOpcionesGenerales).btnRemesas.Enabled = True
+                End If
                 mdiFrmMenu.btnFacturacion.Enabled = True
                 ' This runs after the rights loop and replaces whatever the Inventarios function 1
                 ' row set. Only administrators get individual inventory.
