@@ -14,6 +14,7 @@ Public Class segFrmCambioCajero
             InitializeComponent()
             lclsUsuarios = New ModuloCatalogos.UsuariosRoles(cnx)
         Catch ex As Exception
+            cnfFrmBase.mostrarMensaje(ex)
         End Try
     End Sub
 
