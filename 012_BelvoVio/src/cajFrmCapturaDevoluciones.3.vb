@@ -95,6 +95,7 @@ Partial Public Class cajFrmCapturaDevoluciones
         ' workstation clock and dates the refunds and the service ticket.
         lFechaSistema = lClsConfiguracionGeneral.FechaActual(ProyectoBase.ClaseBase.uTipoFecha.FechaHora)
         lFechaActual = Date.Now
+        Dim lConfirmado As Boolean = False
         Try
 
             lcnConexion.BeginTran()
@@ -137,7 +138,7 @@ Partial Public Class cajFrmCapturaDevoluciones
                         ldr.importeIVA += ldrd.importeTasaIVA * ldrd.cantidadDevuelta
 
                         If ldrd.cantidadDevuelta > 0 Then
-                            lTotalPago += (ldr.subTotal - ldr.importeDescuento) + ldr.importeIVA
+                            lTotalPago += ldrd.precioUnitario * ldrd.cantidadDevuelta
                         End If
                     End With
                 Next
@@ -281,9 +282,9 @@ Partial Public Class cajFrmCapturaDevoluciones
             ' 2.
             Dim PARM2(lRow) As NoMasTickets.TicketPayment
 
-            ' With no payment rows, the whole return total goes to the service as one payment with
-            ' MethodId 2.
-            If ldtFormasDePago.Rows.Count = 0 Then
+            ' With no payment rows of positive amount, the whole return total goes to the service
+            ' as one payment with MethodId 2.
+            If ldtFormasDePago.Select("importeCantidad > 0").Length = 0 Then
 
                 lCambio = lCambio
 
@@ -323,7 +324,7 @@ Partial Public Class cajFrmCapturaDevoluciones
                                 Exit Function
                             Else
                                 ' Refund method codes map to the service MethodId as 1 to 0, 2 to
-                                ' 1, and 3, 5 and 6 to 2.
+                                ' 1, and 3, 4, 5 and 6 to 2.
                                 If ldr2.codigoFormaPago = 1 Then 'Efectivo
                                     lAbuelosPago += ldr2.importeCantidad
                                     lEsEfectivo = True
@@ -393,6 +394,15 @@ Partial Public Class cajFrmCapturaDevoluciones
                                     PARM2(lRowPago).MethodIdSpecified = True
                                 ElseIf ldr2.codigoFormaPago = 4 Then
                                     lEsCheque = True
+                                    PARM2(lRowPago) = New NoMasTickets.TicketPayment
+                                    PARM2(lRowPago).MethodId = 2
+                                    PARM2(lRowPago).PaymentId = Bono
+                                    PARM2(lRowPago).AmountPaid = CDec(ldr2.importeCantidad)
+                                    PARM2(lRowPago).AmountPaidSpecified = True
+                                    PARM2(lRowPago).creditCardType = ""
+                                    PARM2(lRowPago).creditCardName = ""
+                                    PARM2(lRowPago).creditCardLastNumbers = ldr2.numeroDocumento
+                                    PARM2(lRowPago).MethodIdSpecified = True
                                 End If
                                 ' lRowPago advances only for positive rows, matching the way PARM2
                                 ' was sized.
@@ -427,6 +437,7 @@ Partial Public Class cajFrmCapturaDevoluciones
             ' from the service call and from printing the ticket are caught locally and only show
             ' a message or change lImprimirTicket.
             lcnConexion.CommitTran()
+            lConfirmado = True
 
             mostrarMensaje(mensajes.cjMensajeSuccessGuardar)
             If lClsConfiguracionGeneral.prHabilitarNoMasTickets Then
@@ -572,7 +583,7 @@ Partial Public Class cajFrmCapturaDevoluciones
                             txtFiltro.Text = String.Empty
                             lAbortaChange = False
                             txtFiltro.Focus()
-                            Exit Function
+                            Return True
                         End If
                     End If
                 End If
@@ -609,9 +620,14 @@ Partial Public Class cajFrmCapturaDevoluciones
             txtFiltro.Text = String.Empty
             lAbortaChange = False
             txtFiltro.Focus()
+            Return True
         Catch ex As Exception
-            ' Any exception rolls the transaction back and is rethrown with the original as the
-            ' inner exception.
+            ' An exception before the commit rolls the transaction back and is rethrown with the
+            ' original as the inner exception. After the commit the message is only shown.
+            If lConfirmado Then
+                mostrarMensaje(ex.GetBaseException().Message, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                Return True
+            End If
             lcnConexion.RollbackTran()
             Throw New Exception("Error al guardar la devolución.", ex)
         End Try
