@@ -370,9 +370,9 @@ Partial Public Class cajFrmCapturaDevoluciones
 
                         With lDevvenDevolucionesCabRow
                             '############################################################################Quitar descuento 
-                            .subTotal -= lDevolucionDT.Precio * lCantidadProducto
-                            .importeDescuento -= lDevolucionDT.Descuento * lCantidadProducto
-                            .importeIVA -= CDbl(lDevvenDevolucionesDetRow.importeTasaIVA) * lCantidadProducto
+                            .subTotal -= lDevolucionDT.Precio * CDbl(lDevolucionDT.Cantidad)
+                            .importeDescuento -= lDevolucionDT.Descuento * CDbl(lDevolucionDT.Cantidad)
+                            .importeIVA -= CDbl(lDevvenDevolucionesDetRow.importeTasaIVA) * CDbl(lDevolucionDT.Cantidad)
                             ' Zeroing cantidadDevuelta keeps the sold line but marks none of it as
                             ' returned.
                             lDevvenDevolucionesDetRow.cantidadDevuelta = 0
@@ -460,9 +460,9 @@ Partial Public Class cajFrmCapturaDevoluciones
                         End If
                     Else
                         ' With "N*code" the typed quantity replaces the row quantity in
-                        ' agregaCantidad instead of adding to it, so it is checked against the
-                        ' sold quantity alone.
-                        If lCantidadProducto > lCantidadVenta Then
+                        ' agregaCantidad instead of adding to it, so it is checked together with
+                        ' quantities already returned against the sold quantity.
+                        If lCantidadDevuelta + lCantidadProducto > lCantidadVenta Then
                             mostrarMensaje(56) 'msgInformacion
                             txtConsultaProducto.Focus()
                             Return
@@ -477,6 +477,8 @@ Partial Public Class cajFrmCapturaDevoluciones
                     ' Average cost of the first stock row for this branch and the current year.
                     If ldtExistencias.Rows.Count > 0 Then
                         lCostoPromedio = CType(ldtExistencias.Rows(0)("costoPromedio"), Double)
+                    Else
+                        lCostoPromedio = 0
                     End If
 
 
@@ -589,9 +591,10 @@ Partial Public Class cajFrmCapturaDevoluciones
                 dr.Cantidad = cant
             End If
 
-            ' Line amount is net price plus tax, times quantity. Example: price 100, discount 10,
-            ' tax 14.40, quantity 2 gives (100 - 10 + 14.40) * 2 = 208.80.
-            dr.Importe = (dr.Precio - dr.Descuento + lIva) * dr.Cantidad
+            ' Line amount is Precio times quantity. Precio is the sold unit price, already net of
+            ' discount and with tax: price 100, discount 10 and tax 14.40 give Precio 104.40, and
+            ' quantity 2 gives 208.80.
+            dr.Importe = dr.Precio * dr.Cantidad
 
             If fila.Length > 0 Then
                 ' The stored return line mirrors the grid quantity, together with the average cost
@@ -630,8 +633,8 @@ Partial Public Class cajFrmCapturaDevoluciones
                 End If
 
                 lcantidad = lcantidad + CDbl(dr.Cantidad)
-                ' The on-screen total is quantity times list price, without the discount and tax
-                ' that go into each line's Importe. Example: 2 units at 100 show $ 200.00.
+                ' The on-screen total is quantity times Precio, which already holds the sold
+                ' price net of discount and with tax. Example: 2 units at 104.40 show $ 208.80.
                 ltotal = ltotal + CDec(dr.Cantidad) * (CDbl(dr.Precio))
             Next
 
