@@ -163,24 +163,24 @@ Partial Public Class cajFrmCapturaDevoluciones
                         picTC.Visible = False
                         picTD.Visible = False
                         picCredito.Visible = False
-                        ldtFormasDePago.Item(0).importe = CInt(lblImporteTotalVenta.Text.Substring(2))
-                        ldtFormasDePago.Item(0).importeCantidad = CInt(lblImporteTotalVenta.Text.Substring(2))
+                        ldtFormasDePago.Item(0).importe = CDbl(lblImporteTotalVenta.Text)
+                        ldtFormasDePago.Item(0).importeCantidad = CDbl(lblImporteTotalVenta.Text)
                         grdFormasPago.Splits(0).DisplayColumns(16).Locked = True
                     Case 2
                         grdFormasPago.Height = 115
                         picTC.Visible = True
                         picTD.Visible = False
                         picCredito.Visible = False
-                        ldtFormasDePago.Item(0).importe = CInt(lblImporteTotalVenta.Text.Substring(2))
-                        ldtFormasDePago.Item(0).importeCantidad = CInt(lblImporteTotalVenta.Text.Substring(2))
+                        ldtFormasDePago.Item(0).importe = CDbl(lblImporteTotalVenta.Text)
+                        ldtFormasDePago.Item(0).importeCantidad = CDbl(lblImporteTotalVenta.Text)
                         grdFormasPago.Splits(0).DisplayColumns(16).Locked = False
                     Case 3
                         grdFormasPago.Height = 156
                         picTC.Visible = True
                         picTD.Visible = True
                         picCredito.Visible = False
-                        ldtFormasDePago.Item(0).importe = CInt(lblImporteTotalVenta.Text.Substring(2))
-                        ldtFormasDePago.Item(0).importeCantidad = CInt(lblImporteTotalVenta.Text.Substring(2))
+                        ldtFormasDePago.Item(0).importe = CDbl(lblImporteTotalVenta.Text)
+                        ldtFormasDePago.Item(0).importeCantidad = CDbl(lblImporteTotalVenta.Text)
                         grdFormasPago.Splits(0).DisplayColumns(16).Locked = False
                 End Select
 
@@ -203,7 +203,7 @@ Partial Public Class cajFrmCapturaDevoluciones
             Dim lTotalPago, lTotal, lCambio As Double
 
             lTotalPago = 0
-            lTotal = CInt(lblImporteTotalVenta.Text.Substring(1))
+            lTotal = CDbl(lblImporteTotalVenta.Text)
             lCambio = 0
 
             For lcont As Integer = 0 To ldtFormasDePago.Rows.Count - 1
@@ -242,7 +242,7 @@ Partial Public Class cajFrmCapturaDevoluciones
             End If
 
             'valida que el importe del pago sea el correcto
-            If CInt(IIf(IsNumeric(lblCambio.Text), lblCambio.Text, "0")) <> 0 Then
+            If CDbl(IIf(IsNumeric(lblCambio.Text), lblCambio.Text, "0")) <> 0 Then
                 mostrarMensaje(236)
                 grdFormasPago.Focus()
                 Return False
@@ -262,7 +262,7 @@ Partial Public Class cajFrmCapturaDevoluciones
             Dim lrowEfectivo() As ModuloVentas.VentasDS.IngresosCajaDTRow
             Dim ldtFormasIngresos As New ModuloVentas.VentasDS.IngresosCajaDTDataTable
             Dim ldtFormasDevEgresos As New ModuloVentas.DevolucionesDS.DevolucionesEgresosDTDataTable
-            Dim lDiferencia As Double
+            Dim lDiferencia, lImporteIngresos As Double
 
             lCLVentas.fillDataIngresosFormaDePago(lDSVentas.VentasCabDT.Item(0).folioVenta, ldtFormasIngresos)
             lCLDevoluciones.fillDataDevolucionesEgresosDeVenta(lDSVentas.VentasCabDT.Item(0).folioVenta, ldtFormasDevEgresos)
@@ -275,11 +275,12 @@ Partial Public Class cajFrmCapturaDevoluciones
                         lrowEfectivo = ldtFormasIngresos.Select("codigoFormaPago=" & .codigoFormaPago)
                         If lrowEfectivo.Length > 0 Then
                             lDiferencia = IIf(ldtFormasDevEgresos.Compute("SUM (importePago)", "codigoFormaPago=" & .codigoFormaPago) Is System.DBNull.Value, 0, ldtFormasDevEgresos.Compute("SUM (importePago)", "codigoFormaPago=" & .codigoFormaPago))
-                            ' The cap for a method is its first income row minus everything
+                            lImporteIngresos = ldtFormasIngresos.Compute("SUM (importePago)", "codigoFormaPago=" & .codigoFormaPago)
+                            ' The cap for a method is the sum of its income rows minus everything
                             ' already refunded through it; for example 400 paid by card with 150
                             ' refunded allows at most 250.
-                            If .importeCantidad > lrowEfectivo(0).importePago - lDiferencia Then
-                                Me.mostrarMensaje("El importe de la forma de pago '" & .descripcionFormaPago & "' no puede ser mayor de " & Microsoft.VisualBasic.Strings.Format(lrowEfectivo(0).importePago - lDiferencia, "##,###,##0.00"), cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                            If .importeCantidad > lImporteIngresos - lDiferencia Then
+                                Me.mostrarMensaje("El importe de la forma de pago '" & .descripcionFormaPago & "' no puede ser mayor de " & Microsoft.VisualBasic.Strings.Format(lImporteIngresos - lDiferencia, "##,###,##0.00"), cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                                 Me.grdFormasPago.Col = 16
                                 ' On failure the grid is left editing the amount cell of the
                                 ' offending row.
