@@ -182,7 +182,7 @@ Partial Public Class cajFrmCapturaDevoluciones
             End If
 
             If Not lSuprimeProducto Then
-                lstrTextoantesCambio = txtConsulta.Text
+                lstrTextoantesCambio = txtConsultaProducto.Text
                 lClsBase.ValidaTeclasFuncionProductos(e.KeyCode, Me.txtConsultaProducto, txtConsultaProducto.SelectionStart)
                 If txtConsultaProducto.Text <> lstrTextoantesCambio Then
                     ' Only F4 marks btnF4. The mark is cleared in TextChanged once the text has no
@@ -342,11 +342,11 @@ Partial Public Class cajFrmCapturaDevoluciones
                             Dim Rows2() As VentasListadoDS.ListadoVentasDetRow = Me.VentasListadoDS1.ListadoVentasDet.Select("folioVenta= '" & lstrfolio & "'")
                             If Rows2.Length > 0 Then
                                 For li As Integer = 0 To Rows2.Length - 1 Step 1
-                                    Me.DevolucionesDS1.venDevolucionesDet.AddvenDevolucionesDetRow("", lClsConfiguracionGeneral.prCodigoSucursal, Rows2(li).codigoProducto, "0", Rows2(li).codigoRelacionado, Rows2(li).descripcionProducto, Rows2(li).cantidad - Rows2(li).devuelto, 0, Rows2(li).PrecioUnitario, Rows2(li).PrecioUnitario - Rows2(li).importeDescuento + Rows2(li).importeTasaIVA, Rows2(li).porcentajeDescuento, Rows2(li).importeDescuento, Rows2(li).codigoTasaIVA, Rows2(li).porcentajeTasaIVA, Rows2(li).importeTasaIVA, 0)
+                                    Me.DevolucionesDS1.venDevolucionesDet.AddvenDevolucionesDetRow("", lClsConfiguracionGeneral.prCodigoSucursal, Rows2(li).codigoProducto, li + 1, Rows2(li).codigoRelacionado, Rows2(li).descripcionProducto, Rows2(li).cantidad - Rows2(li).devuelto, 0, Rows2(li).PrecioUnitario, Rows2(li).PrecioUnitario - Rows2(li).importeDescuento + Rows2(li).importeTasaIVA, Rows2(li).porcentajeDescuento, Rows2(li).importeDescuento, Rows2(li).codigoTasaIVA, Rows2(li).porcentajeTasaIVA, Rows2(li).importeTasaIVA, 0)
                                 Next
                             End If
                         End If
-                        llenarDatos(lstrfolio, lClsConfiguracionGeneral.prCodigoSucursal)
+                        If Not llenarDatos(lstrfolio, lClsConfiguracionGeneral.prCodigoSucursal) Then Exit Sub
                         Dim Rows() As VentasListadoDS.ListadoVentasCabRow = Me.VentasListadoDS1.ListadoVentasCab.Select("folioVenta= '" & lstrfolio & "'")
                         lblCliente.Text = Rows(0).nombreCliente
                         lblFolio.Text = Rows(0).folioVenta
