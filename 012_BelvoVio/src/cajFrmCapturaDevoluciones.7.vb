@@ -176,6 +176,8 @@ Partial Public Class cajFrmCapturaDevoluciones
                     If VentasListadoDS1.ListadoVentasCab.Rows.Count > 0 Then
                         DevolucionesDS1.venDevolucionesDet.Clear()
                         ldtExistenciasLote.Clear()
+                        DevolucionesDS1.venDevolucionesCab.Clear()
+                        DevolucionesDS1.DevolucionDT.Clear()
 
                         'cargar el grdTransaccionesVentas parte
                         lFilasVenta = VentasListadoDS1.ListadoVentasDet.Select("folioVenta= '" & lfolioVenta & "'")
