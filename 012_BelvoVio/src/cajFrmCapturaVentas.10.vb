@@ -122,7 +122,7 @@ Partial Public Class cajFrmCapturaVentas
                 ' The grid gets focus only to move to row 0, then focus returns so typing
                 ' continues in the entry with the caret at the end.
                 grdConsulta.Visible = True
-                Me.ActiveControl.Name = grdConsulta.Name
+                Me.ActiveControl = grdConsulta
                 grdConsulta.Focus()
                 grdConsulta.Row = 0
                 txtEntradaDatos.Focus()
