@@ -175,7 +175,7 @@ Partial Public Class cajFrmCapturaVentas
             GuardarCotizacion()
 
         Catch ex As Exception
-            Throw New Exception(ex.ToString)
+            mostrarMensaje(ex)
         End Try
     End Sub
 
