@@ -80,7 +80,7 @@ Partial Public Class cajFrmCapturaVentas
                             lTipoPrecioVenta = tipoPrecio.EspecialVenta
 
                         Case Else
-                            obtenerPrecioVentaConIVA = lclsProductos.prUnRegistro(Productos.campo.costoActual)
+                            obtenerPrecioVentaConIVA = lclsProductos.prUnRegistro(Productos.campo.precioVentaIVA)
                             lTipoPrecioVenta = tipoPrecio.MaximoPublico
 
                     End Select
