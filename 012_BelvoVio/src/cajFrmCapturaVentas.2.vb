@@ -150,7 +150,7 @@ Partial Public Class cajFrmCapturaVentas
 
     ''' <summary>
     ''' Switches the sale to the given customer and applies cash or credit terms and that customer's
-    ''' price list. Exceptions are not rethrown, so a caller continues after a failure here.
+    ''' price list. Exceptions are rethrown wrapped, so a caller stops after a failure here.
     ''' </summary>
     Public Sub CambiarClienteCotizacion(ByVal CcodigoCliente As Integer)
         Try
@@ -196,6 +196,10 @@ Partial Public Class cajFrmCapturaVentas
                             MostrarVenta()
                             txtEntradaDatos.Value = ""
                             txtEntradaDatos.Focus()
+                            ' The sale was cleared back to the default customer, so it stays
+                            ' with that customer instead of the refused one.
+                            btnCambiarCliente.Appearance.ForeColor = SystemColors.ControlText
+                            Exit Sub
 
 
                         End If
@@ -234,7 +238,8 @@ Partial Public Class cajFrmCapturaVentas
             txtEntradaDatos.Focus()
 
         Catch ex As Exception
-
+            btnCambiarCliente.Appearance.ForeColor = SystemColors.ControlText
+            Throw New Exception("Error al tratar de cambiar el cliente", ex)
         End Try
     End Sub
 
