@@ -190,9 +190,15 @@ Partial Public Class cajFrmCapturaVentas
                 ' Net discount per unit. For example, 116 and 104.40 at 16% give 100 − 90 = 10.
                 lImporteDescuento = lPrecioMaximoPublico - lprecioDescuentoXmonto
             Else
-                ' Without a client, lPrecioMaximoPublico and lImporteDescuento keep the values
-                ' left by the previous product, and lPorcentajeDescuentoPrecio stays 0.
+                ' Without a client there is no client discount: lPrecioMaximoPublico is this
+                ' product's precio1, net of the branch VAT rate like above, lImporteDescuento is 0
+                ' and lPorcentajeDescuentoPrecio stays 0.
                 lPrecio = CDbl(lclsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.precio1))
+                lPrecioMaximoPublico = lPrecio
+                If lGeneral Then
+                    lPrecioMaximoPublico = lPrecioMaximoPublico / (1 + (lClsConfiguracionGeneral.prTasaIVASucursal / 100))
+                End If
+                lImporteDescuento = 0
             End If
 
 
@@ -295,7 +301,7 @@ Partial Public Class cajFrmCapturaVentas
                         Call ActualizaProducto(dRow, dRow.cantidad, .prPorcentajeDescuento, lrIVA, lrPrecio, lEliminarFila)
                     Else
                         Dim drw As VentasDS.VentasDetDTRow = VentasDS1.VentasDetDT.NewRow
-                        Call AgregaProducto(codigoRelacionado, lclsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.codigoInterno), lCodigoProd, drw, cantidadArticulos, lPrecio, porcentajeDescuento, lPorcentajeTasaIVA, lpresentacionproducto, lcostoPromedio, lclsProductos.prUnRegistro(lCtiempoAire), lUnidad, lPrecio, lrIVA, lrPrecio, lEliminarFila, lclsProductos.prUnRegistro(lCimporteDescuentoconIVA), lPrecioMaximoPublico, lPorcentajeDescuentoPrecio, lImporteDescuento)
+                        Call AgregaProducto(codigoRelacionado, lclsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.codigoInterno), lCodigoProd, drw, cantidadArticulos, lPrecio, porcentajeDescuento, IIf(lGeneral, lPorcentajeTasaIVA, 0), lpresentacionproducto, lcostoPromedio, lclsProductos.prUnRegistro(lCtiempoAire), lUnidad, lPrecio, lrIVA, lrPrecio, lEliminarFila, lclsProductos.prUnRegistro(lCimporteDescuentoconIVA), lPrecioMaximoPublico, lPorcentajeDescuentoPrecio, lImporteDescuento)
                         If lcodBarras.Trim.Length > 0 Then
                             ProductosDS1.MensajesGridDT.Clear()
                             lclsProductos.fillDataMensajes(lcodBarras, ProductosDS1.MensajesGridDT, 1)
@@ -309,10 +315,10 @@ Partial Public Class cajFrmCapturaVentas
                         If dRow.NIPNatural Then
                             Return RespuestaValidaproducto.ProductoNoAgregadoEsGratisCS  'no hace nada
                         End If
-                        Call ActualizaProducto(porcentajeDescuento, lPrecio, lrIVA, lrPrecio, dRow, lEliminarFila)
+                        Call ActualizaProducto(porcentajeDescuento, precioVenta, lrIVA, lrPrecio, dRow, lEliminarFila)
                     Else
                         Dim drw As VentasDS.VentasDetDTRow = VentasDS1.VentasDetDT.NewRow
-                        Call AgregaProducto(codigoRelacionado, lclsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.codigoInterno), lCodigoProd, drw, cantidadArticulos, lPrecio, porcentajeDescuento, lPorcentajeTasaIVA, lpresentacionproducto, lcostoPromedio, lclsProductos.prUnRegistro(lCtiempoAire), lUnidad, lPrecio, lrIVA, lrPrecio, lEliminarFila, lclsProductos.prUnRegistro(lCimporteDescuentoconIVA), lPrecioMaximoPublico, lPorcentajeDescuentoPrecio, lImporteDescuento)
+                        Call AgregaProducto(codigoRelacionado, lclsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.codigoInterno), lCodigoProd, drw, cantidadArticulos, precioVenta, porcentajeDescuento, IIf(lGeneral, lPorcentajeTasaIVA, 0), lpresentacionproducto, lcostoPromedio, lclsProductos.prUnRegistro(lCtiempoAire), lUnidad, precioVenta, lrIVA, lrPrecio, lEliminarFila, lclsProductos.prUnRegistro(lCimporteDescuentoconIVA), lPrecioMaximoPublico, lPorcentajeDescuentoPrecio, lImporteDescuento)
                         If lcodBarras.Trim.Length > 0 Then
                             ProductosDS1.MensajesGridDT.Clear()
                             lclsProductos.fillDataMensajes(lcodBarras, ProductosDS1.MensajesGridDT, 1)
