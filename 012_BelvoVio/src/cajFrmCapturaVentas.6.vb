@@ -95,8 +95,8 @@ Partial Public Class cajFrmCapturaVentas
             lRedondeo = Math.Round(lClsBase.Redondear(Math.Round(lSubTotal, 2), lClsConfiguracionGeneral.prRedondeo), 2)
 
             lblImporteTotalVenta.Text = Format(Math.Round(lSubTotal, 2) + lRedondeo, "$ ###,###,##0.00")
-            ' The savings label adds the same rounding adjustment to the summed discount.
-            lblAhorro.Text = Format(Math.Round(lDescuento, 2) + lRedondeo, "$ ###,###,##0.00")
+            ' The savings label shows the summed discount only.
+            lblAhorro.Text = Format(Math.Round(lDescuento, 2), "$ ###,###,##0.00")
 
         Catch ex As Exception
             Throw New System.Exception("Error al tratar de calcular los totales.", ex)
