@@ -9,6 +9,10 @@ Partial Public Class cajFrmCapturaVentas
     ''' and prints the receipt.
     ''' </summary>
     Private Sub GuardarVenta()
+        ' This stays Nothing unless a code 5 row was checked in the first loop. It is passed
+        ' as is to pagoConTarjetaCDP.
+        Dim swimpresora As System.IO.StreamWriter = Nothing
+        Dim lVentaConfirmada As Boolean = False
         Try
             Dim lExitoGuardarUsuarioEnCostumerService As Boolean = False
             Dim lCadenaResultadoCostumerService As String = ""
@@ -21,9 +25,6 @@ Partial Public Class cajFrmCapturaVentas
             Dim lRespuestaLDI As String = ""
             Dim lMontoMSI As String = ""
             Dim lNumeroRefLDI As String = ""
-            ' This stays Nothing unless a code 5 row was checked in the first loop. It is passed
-            ' as is to pagoConTarjetaCDP.
-            Dim swimpresora As System.IO.StreamWriter = Nothing
             Dim lNombreImpresora As String = ""
             Dim lEfectivoVentaContado As Double = 0
             Dim lTotalVentaConTarjeta As Double = 0
@@ -591,6 +592,7 @@ Partial Public Class cajFrmCapturaVentas
             ' RollbackTran. Everything below runs after commit, so the sale stays saved even if
             ' those steps fail.
             lcnConexion.CommitTran()
+            lVentaConfirmada = True
 
 
             If ldtVentasSeguimiento.Rows.Count > 0 Then
@@ -736,12 +738,16 @@ Partial Public Class cajFrmCapturaVentas
                     Dim lMontoNMT As Double = lEfectivoVentaContado
                     Dim lTipoDevolucionNMT As String = ""
                     Dim lNombreTitularNMT As String = lNombresTitularTarjeta
-                    Dim lNumeroReferencia As Integer = IIf(lNumeroAutorizacion.Trim.Length = 0, 0, lNumeroAutorizacion)
+                    Dim lNumeroReferencia As Integer = 0
+                    Integer.TryParse(lNumeroAutorizacion.Trim, lNumeroReferencia)
                     Dim lCorreoElectronicoCliente As String = txtNMTCorreoCliente.Text
-                    ' IIf evaluates both branches, so CInt runs on every value, including "0". The
-                    ' field must hold a whole number, or this line throws after the sale is
-                    ' already committed.
-                    Dim lCodigoPostalInteger As Integer? = IIf(txtNMTCodigoPostal.Text = "0", Nothing, CInt(txtNMTCodigoPostal.Text))
+                    ' A value of "0", an empty field or a value that is not a whole number leaves
+                    ' the postal code as Nothing.
+                    Dim lCodigoPostalInteger As Integer? = Nothing
+                    Dim lCodigoPostalValor As Integer
+                    If txtNMTCodigoPostal.Text <> "0" AndAlso Integer.TryParse(txtNMTCodigoPostal.Text, lCodigoPostalValor) Then
+                        lCodigoPostalInteger = lCodigoPostalValor
+                    End If
 
                     lNMT = New NoMasTickets.POService
                     ' The endpoint is fixed in code. Configuration supplies only the credentials
@@ -865,9 +871,17 @@ Partial Public Class cajFrmCapturaVentas
             lAbortaGuardarVta = False
             pnlPagoConTarjeta.Visible = False
             limpiarPnlPagoTarjeta()
+            If lVentaConfirmada Then
+                Me.UseWaitCursor = False
+                Throw New Exception("La venta se guardó, pero ocurrió un error al terminar el proceso.", ex)
+            End If
             lcnConexion.RollbackTran()
             Me.UseWaitCursor = False
             Throw New Exception("Error al tratar de guardar la venta.", ex)
+        Finally
+            If swimpresora IsNot Nothing Then
+                swimpresora.Close()
+            End If
         End Try
 
     End Sub
