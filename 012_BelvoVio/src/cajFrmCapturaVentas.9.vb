@@ -91,7 +91,7 @@ Partial Public Class cajFrmCapturaVentas
         Try
             Dim filtroLoteCaducidad() As InventariosLoteDS.ExistenciasLoteDTRow
             Dim lExistenciaActual As Double
-            Dim lContLoteCaducidad As Integer
+            Dim lContLoteCaducidad As Double
             Dim lclsInventarioLote As New InventariosLote(lcnConexion)
             Dim i, j, k As Integer
             Dim lfilVentaDet() As VentasDS.VentasDetDTRow
@@ -113,10 +113,10 @@ Partial Public Class cajFrmCapturaVentas
                         End If
                     Else 'Validar que los lotes asignados a la venta no sean más que las cantidades a vender
                         lContLoteCaducidad = 0
-                        ' Adds up every captured lot of the product, whatever its
-                        ' codigoRelacionado, and compares the total with this line's quantity.
+                        ' Adds up the captured lots of this line's codigoRelacionado and
+                        ' compares the total with this line's quantity.
                         For k = 0 To ldtExistenciasLote.Rows.Count - 1
-                            If ldtExistenciasLote(k).codigoProducto = .codigoProducto Then
+                            If ldtExistenciasLote(k).codigoRelacionado.Trim = .codigoRelacionado.Trim Then
                                 lContLoteCaducidad += ldtExistenciasLote(k).existenciaActual
                             End If
                         Next
@@ -534,8 +534,8 @@ Partial Public Class cajFrmCapturaVentas
 
                     If btnCotizacion.Enabled = True Then btnCotizacion_Click(sender, e)
                 ' F9 depends on context: prescription search, follow-up OK, cashier OK,
-                ' pending-sale observations, or the pending-sale list. Unlike btnF9_Click, this
-                ' path does not ask about the benefits program.
+                ' pending-sale observations, or the pending-sale list. Like btnF9_Click, this
+                ' path asks about the benefits program first.
                 Case Keys.F9
                     If pnlRecetaElectronica.Visible Then
                         If btnF9BuscarReceta.Enabled = True Then btnF9BuscarReceta_Click(btnF9BuscarReceta, New EventArgs)
@@ -553,6 +553,13 @@ Partial Public Class cajFrmCapturaVentas
 
                         txtObservaciones.Focus()
                         If VentasDS1.VentasDetDT.Rows.Count > 0 Then
+                            If lAplicaBeneficios Then
+                                Dim ldiRes As DialogResult
+                                ldiRes = mostrarMensaje("La venta pendiente se genera sin las promociones del programa de beneficios, desea generarla?", cnfFrmMensajes.tipoBotones.YesNo, cnfFrmMensajes.tipoIcono.tipoPregunta)
+                                If ldiRes = Windows.Forms.DialogResult.No Then
+                                    Exit Sub
+                                End If
+                            End If
                             pnlObservaciones.Visible = True
                             txtObservaciones.Focus()
                             Exit Sub
