@@ -82,6 +82,16 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
                                 lCodigoSucursalProgramaBeneficios = .Item(6)
                             End With
                         End If
+                    Else
+                        lClsConfiguracionGeneral.fillDataProgramasBeneficios(lTipoProgramaActivado, lDatosWsCDLS)
+                        If lDatosWsCDLS.Rows.Count > 0 Then
+                            Try
+                                wsCDLS.Url = lDatosWsCDLS.Rows(0).Item(7)
+                            Catch ex As Exception
+                                mostrarMensaje("Formato de URL incorrecto. Revise su configuración", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoError)
+                                Exit Sub
+                            End Try
+                        End If
                     End If
 
                     ltarjeta = wsCDLS.GetInfoCard(lSesionCirculoDeLaSalud, Me.txtNumeroTarjeta.Text.Trim())
@@ -149,7 +159,7 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
         Try
             BloqueaPanelTarjeta(False)
         Catch ex As Exception
-            mostrarMensaje(CInt(ex.ToString))
+            mostrarMensaje(ex)
         End Try
     End Sub
 
