@@ -327,7 +327,7 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
             End If
 
         Catch ex As Exception
-            Throw New Exception("Error al tratar de activar los paneles")
+            Throw New Exception("Error al tratar de activar los paneles", ex)
 
         End Try
 
