@@ -173,7 +173,7 @@ Public Class cajFrmConsultaSaldoClientes
             End If
 
         Catch ex As Exception
-
+            mostrarMensaje(ex)
         End Try
     End Sub
 
@@ -211,7 +211,7 @@ Public Class cajFrmConsultaSaldoClientes
         Try
             imprimir()
         Catch ex As Exception
-            Throw New Exception("Error al tratar de imprimir", ex)
+            mostrarMensaje(ex)
         End Try
     End Sub
 
