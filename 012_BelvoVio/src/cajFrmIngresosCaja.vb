@@ -69,6 +69,8 @@ Public Class cajFrmIngresosCaja
                         End Try
                     End If
                 End If
+            Else
+                Throw New Exception("No se pudo guardar el movimiento de caja")
             End If
 
             Me.Nuevo()
