@@ -764,13 +764,13 @@ Public Class cajFrmPagoServicios
                 iCajero = CInt(lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuario)
                 sURL = lClsConfiguracionGeneral.prUrlDatalogic
 
-                ' The Datalogic net commission uses the branch rate, but the IVA part on the next
-                ' line divides by a fixed 1.16. The two add back up to DLComision only when
-                ' prTasaIVASucursal is 16. With DLComision 11.60 and a rate of 16, that gives
+                ' The Datalogic net commission and its IVA part on the next
+                ' line both use the branch rate, so the two add back up to DLComision
+                ' for any prTasaIVASucursal. With DLComision 11.60 and a rate of 16, that gives
                 ' 10.00 and 1.60.
                 limporteComision = CType(DLComision / (1 + (lClsConfiguracionGeneral.prTasaIVASucursal / 100)), Double)
                 '  "Al ImporteComision le contaba el IVA completamente y necesito quitarle el IVA de $20   200912"
-                ltasaIVAComision = CType(DLComision - (DLComision / 1.16), Double)
+                ltasaIVAComision = CType(DLComision - (DLComision / (1 + (lClsConfiguracionGeneral.prTasaIVASucursal / 100))), Double)
                 ' The digit typed in the DV box and the bill amount are written into the consulted
                 ' response fields before the payment request is sent.
                 actualizarRespuestaInfo()
