@@ -131,7 +131,7 @@ Public Class cajFrmResumenDiario
 
     ''' <summary>
     ''' Rebuilds the tables on each call and rebinds the grids after all five fills. The amount
-    ''' labels are written last, so a failure before that leaves them showing earlier values.
+    ''' labels are written last, so a failure before that resets them to zero and shows the error.
     ''' </summary>
     Private Sub Consultar()
         Try
@@ -168,12 +168,12 @@ Public Class cajFrmResumenDiario
             FormatoGridResumenVentas()
             FormatoGridIngresos()
             FormatoGridEgresos()
-            ' importeCaja is still 0 when read on the right, so this is rounded income minus
-            ' rounded expense. Each sum is rounded to a whole amount with Math.Round's to-even
-            ' rule before subtracting: income 1250.50 becomes 1250, expense 300.75 becomes 301,
-            ' and the label shows 949.00. With no income or expense rows Compute returns DBNull,
-            ' the rounding throws, and the three labels keep their previous text.
-            importeCaja = Math.Round(lDTIngresos.Compute("Sum(Importe)", "")) - Math.Round(lDTEgresos.Compute("Sum(Importe)", "")) - importeCaja
+            ' importeCaja is still 0 when read on the right, so this is income minus expense,
+            ' cents included. With no income or expense rows Compute returns DBNull, which
+            ' counts as 0.
+            Dim sumIngresos As Object = lDTIngresos.Compute("Sum(Importe)", "")
+            Dim sumEgresos As Object = lDTEgresos.Compute("Sum(Importe)", "")
+            importeCaja = If(IsDBNull(sumIngresos), 0.0, CDbl(sumIngresos)) - If(IsDBNull(sumEgresos), 0.0, CDbl(sumEgresos)) - importeCaja
 
             ' Only the first row's importePago is used; no rows gives 0.
             If pagoConTar.Rows.Count > 0 Then
@@ -193,7 +193,10 @@ Public Class cajFrmResumenDiario
 
             DTFecha.Focus()
         Catch ex As Exception
-
+            lblDineroCaja.Text = "0.00"
+            txtPagosConTarjeta.Text = "0.00"
+            lblCheque.Text = "0.00"
+            mostrarMensaje(ex)
         End Try
     End Sub
 
@@ -374,6 +377,8 @@ Public Class cajFrmResumenDiario
                          ByVal filtro As String, _
                          ByVal fecha As Date, _
                          ByVal datosGenerales As String) As Boolean
+        Dim rpt As rptResumenDiarioCaja = Nothing
+        Dim VisorReportes As cnfFrmVisorReportes = Nothing
         Try
 
             Dim lDTIngresosReporte As New ModuloVentas.ResumenDiarioDS.IngresosReporteDTDataTable
@@ -382,11 +387,11 @@ Public Class cajFrmResumenDiario
             Dim lFiltroUsuarios As String
             lRetorno = False
 
-            Dim rpt As New rptResumenDiarioCaja
+            rpt = New rptResumenDiarioCaja
             lFiltroUsuarios = ""
             ' The viewer is created before the row check, so it exists even when False is
             ' returned.
-            Dim VisorReportes As cnfFrmVisorReportes = New cnfFrmVisorReportes(lcnConexion, rpt, objFormMDI, "Resumen Diario de Caja")
+            VisorReportes = New cnfFrmVisorReportes(lcnConexion, rpt, objFormMDI, "Resumen Diario de Caja")
 
             If cboUsuarios.SelectedValue Is Nothing Then
                 lFiltroUsuarios = ""
@@ -425,12 +430,16 @@ Public Class cajFrmResumenDiario
                     lRetorno = True
                 Else
 
+                    VisorReportes.Dispose()
+                    rpt.Dispose()
                     Return False
 
                 End If
                 Return lRetorno
             End With
         Catch ex As Exception
+            If VisorReportes IsNot Nothing Then VisorReportes.Dispose()
+            If rpt IsNot Nothing Then rpt.Dispose()
             Throw New Exception("Error al tratar de generar el reporte", ex)
         End Try
     End Function
