@@ -58,6 +58,8 @@ Public Class cajFrmRetirosCaja
                         End Try
                     End If
                 End If
+            Else
+                Throw New Exception("No se pudo guardar el movimiento de caja")
             End If
 
             ' After saving, the form is cleared and the amount field focused for the next entry.
