@@ -457,4 +457,39 @@ Public Class PantallasTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' En la venta, un precio escrito antes del código con su marca (80$código y Enter; F7 en la pantalla) es el
+    ''' precio que se cobra en el renglón nuevo, no el del catálogo (100).
+    ''' </summary>
+    <Fact>
+    Public Sub VentaConPrecioEscritoCobraEsePrecio()
+        Using datos As New DatosPrueba()
+            ImportarProducto(datos)
+            ComprasBDTest.Comprar(datos, "VTP" & datos.Producto)
+            Dim publicidad As Form = New BelvoVio.cnfFrmPublicidad(cn)
+            publicidad.Show()
+            Dim f As Form = New BelvoVio.cajFrmCapturaVentas(cn, cnf)
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Dim entrada As C1.Win.C1Input.C1TextBox = Miembro(f, "txtEntradaDatos")
+                entrada.Text = "80$" & datos.Codigo
+                GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(entrada, {New PreviewKeyDownEventArgs(Keys.Enter)})
+                contestador.Stop()
+
+                Assert.Empty(mensajes)
+                Dim venta As ModuloVentas.VentasDS = Miembro(f, "VentasDS1")
+                Assert.Equal(1, venta.VentasDetDT.Rows.Count)
+                Assert.Equal(80.0, CDbl(venta.VentasDetDT(0).precioUnitario))
+                Assert.Equal(80.0, CDbl(venta.VentasDetDT(0).precioUnitarioConIva))
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+                publicidad.Close()
+            End Try
+        End Using
+    End Sub
+
 End Class
