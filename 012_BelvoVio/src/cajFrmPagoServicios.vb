@@ -1741,7 +1741,7 @@ Public Class cajFrmPagoServicios
                 e.Handled = True
             End If
         Catch ex As Exception
-            mostrarMensaje(CInt(ex.ToString))
+            mostrarMensaje(ex)
         End Try
 
     End Sub
