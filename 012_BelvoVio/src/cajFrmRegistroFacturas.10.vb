@@ -38,9 +38,9 @@ Partial Public Class cajFrmRegistroFacturas
     Private Sub document_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles document.PrintPage
         Dim line As String = "In document_PrintPage method."
 
-        Dim printFont As Font = New Font("Arial", 35, FontStyle.Regular)
-
-        e.Graphics.DrawString(line, printFont, System.Drawing.Brushes.Black, 0, 0)
+        Using printFont As Font = New Font("Arial", 35, FontStyle.Regular)
+            e.Graphics.DrawString(line, printFont, System.Drawing.Brushes.Black, 0, 0)
+        End Using
     End Sub
 
 #End Region
@@ -48,6 +48,7 @@ Partial Public Class cajFrmRegistroFacturas
 #Region "DECLARACION DE FUNCIONES LOCALES"
     Public Function Guardar(Optional ByRef respuesta As DialogResult = DialogResult.None) As Boolean
         Dim lRetorno As Boolean
+        Dim lblnTransaccionConfirmada As Boolean = False
 
         Try
             Dim lstrNumeroFactura As String = ""
@@ -291,6 +292,7 @@ Partial Public Class cajFrmRegistroFacturas
                                 ' Printing happens only after the commit, so the invoice is stored
                                 ' before any ticket or report is produced.
                                 lcnConexion.CommitTran()
+                                lblnTransaccionConfirmada = True
 
                                 '----tipo de boleta 1 generara la impresion de tickets
                                 If lClsConfiguracionGeneral.prFEimpresionEnTicket Then
@@ -315,6 +317,9 @@ Partial Public Class cajFrmRegistroFacturas
                                 mostrarMensaje("Factura guardada correctamente con el Folio: '" & lstrNumeroFactura & "'", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoInfomacion)
 
                                 Nuevo(True)
+                            Else
+                                lcnConexion.RollbackTran()
+                                mostrarMensaje("No se pudo guardar la factura.", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoInfomacion)
                             End If
 
                             lRetorno = lblnResultadoGuardar
@@ -337,8 +342,11 @@ Partial Public Class cajFrmRegistroFacturas
                     lRetorno = False
             End Select
         Catch ex As Exception
-            ' Everything from BeginTran onward is undone, and the error is rethrown with the
-            ' original as its inner exception.
+            ' Unless the invoice was already committed, everything from BeginTran onward is
+            ' undone, and the error is rethrown with the original as its inner exception.
+            If lblnTransaccionConfirmada Then
+                Throw New Exception("La factura se guardó, pero ocurrió un error después de guardarla.", ex)
+            End If
             lcnConexion.RollbackTran()
             Throw New Exception("Error al tratar de guardar los datos de la factura.", ex)
         End Try
