@@ -317,6 +317,7 @@ Partial Public Class cajFrmRegistroFacturas
                 mostrarMensaje(27)
             Else
                 With grdListadoFacturas
+                    ldtFacturasDetalle.Rows.Clear()
                     ' Only the row under the grid cursor is loaded, and only when its folio is not
                     ' empty.
                     If .Item(.Row, 0) IsNot Nothing Then
@@ -586,12 +587,12 @@ Partial Public Class cajFrmRegistroFacturas
                     AvanzarControlEnter = False
                     Me.ldtFacturasListado.Rows.Clear()
                     txtFiltroFactura.Value = ""
+                    grdVentasFacturacion.Focus()
                 Else
                     AvanzarControlEnter = False
                     txtFiltroFactura.Focus()
                     txtFiltroFactura.SelectAll()
                 End If
-                grdVentasFacturacion.Focus()
             End If
         End If
     End Sub
