@@ -221,9 +221,9 @@ Partial Public Class cajFrmRegistroFacturas
                     Exit Sub
                 End If
 
-                ' The range starts on the 1st of the picked month. The end is the picked date plus
-                ' one month minus one day.
-                ldtsVentas = lclsVentas.FillData(New Date(dtpFacturaGlobal.Value.Year, dtpFacturaGlobal.Value.Month, 1), dtpFacturaGlobal.Value.Date.AddMonths(1).AddDays(-1), lCodigoCliente, lClsConfiguracionGeneral.prCodigoSucursal, "", 3)
+                ' The range starts on the 1st of the picked month. The end is the last day of the
+                ' picked month.
+                ldtsVentas = lclsVentas.FillData(New Date(dtpFacturaGlobal.Value.Year, dtpFacturaGlobal.Value.Month, 1), New Date(dtpFacturaGlobal.Value.Year, dtpFacturaGlobal.Value.Month, 1).AddMonths(1).AddDays(-1), lCodigoCliente, lClsConfiguracionGeneral.prCodigoSucursal, "", 3)
 
                 If ldtsVentas.ListadoVentasCab.Rows.Count = 0 Then
                     mostrarMensaje(257)
