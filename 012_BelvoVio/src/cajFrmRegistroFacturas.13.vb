@@ -456,14 +456,20 @@ Partial Public Class cajFrmRegistroFacturas
                 If lintResultado Then
                     lcnConexion.CommitTran()
 
-                    If lClsConfiguracionGeneral.prFEimpresionEnTicket = True Then
-                        ticketFactura(ComprobanteXML, False)
-                    Else
-                        reporteFactura(ComprobanteXML)
-                    End If
+                    Try
+                        If lClsConfiguracionGeneral.prFEimpresionEnTicket = True Then
+                            ticketFactura(ComprobanteXML, False)
+                        Else
+                            reporteFactura(ComprobanteXML)
+                        End If
+                    Catch exImpresion As Exception
+                        mostrarMensaje(exImpresion)
+                    End Try
                     mostrarMensaje("Factura Global guardada correctamente con el Folio: '" & lFolioFacturacion & "'", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoInfomacion)
 
                     Nuevo(True)
+                Else
+                    lcnConexion.RollbackTran()
                 End If
 
                 Return lintResultado
