@@ -96,18 +96,21 @@ Partial Public Class cajFrmRegistroFacturas
                     ' rather than the machine clock. DateDiff with DateInterval.Day counts
                     ' calendar-day boundaries, so an expiry on the 20th seen on the 10th gives 10.
                     ' DateTime.Parse reads the returned text with the current culture's date
-                    ' format.
-                    Dim diasExpira As Integer = DateDiff(DateInterval.Day, laFechaActual, DateTime.Parse(lclsUtilidades.obtenerFechaExpiracionCertificado(ldtConfiguracionFacturaElectronica.Item(0).rutaCertificado)))
+                    ' format. Only "T" with a certificate path is checked here; "P" is checked
+                    ' after its own required fields below, and "C" uses no certificate.
+                    If .tipoFacturacion = "T" AndAlso .rutaCertificado <> "" Then
+                        Dim diasExpira As Integer = DateDiff(DateInterval.Day, laFechaActual, DateTime.Parse(lclsUtilidades.obtenerFechaExpiracionCertificado(ldtConfiguracionFacturaElectronica.Item(0).rutaCertificado)))
 
-                    ' Zero or negative means the certificate expires today or has already expired,
-                    ' so the form closes. From 1 to 29 days it only warns, and from 30 days on it
-                    ' says nothing.
-                    If diasExpira <= 0 Then
-                        Me.mostrarMensaje(261)
-                        Me.Close()
-                        Exit Sub
-                    ElseIf diasExpira < 30 Then
-                        Me.mostrarMensaje("Solo quedan ( " & diasExpira.ToString & " ) días para que expire el certificado emitido por Hacienda", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                        ' Zero or negative means the certificate expires today or has already expired,
+                        ' so the form closes. From 1 to 29 days it only warns, and from 30 days on it
+                        ' says nothing.
+                        If diasExpira <= 0 Then
+                            Me.mostrarMensaje(261)
+                            Me.Close()
+                            Exit Sub
+                        ElseIf diasExpira < 30 Then
+                            Me.mostrarMensaje("Solo quedan ( " & diasExpira.ToString & " ) días para que expire el certificado emitido por Hacienda", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                        End If
                     End If
 
                     ' For "T", a blank certificate password, certificate path, key path or output
