@@ -334,7 +334,7 @@ Partial Public Class cajFrmRegistroFacturas
                 ' leaves the sales grid as it was.
                 If lclsFacturacion.prFacturasElectronicas(facturasEletronicas.Estado) = "V" Then
 
-                    If lclsFacturacion.fillDataVentasFacturas(foliofactura, lClsConfiguracionGeneral.prCodigoSucursal, ldtDatosVentasFac) Then
+                    If lclsFacturacion.fillDataVentasFacturas(foliofactura, codigoSucursal, ldtDatosVentasFac) Then
                         For Each ldrDatosVentasFac In ldtDatosVentasFac
                             With ldrDatosVentasFac
                                 ' Rows are appended, never replaced. The sales table must be
