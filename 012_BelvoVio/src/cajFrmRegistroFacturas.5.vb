@@ -43,6 +43,11 @@ Partial Public Class cajFrmRegistroFacturas
                     For i = 0 To ldr2a.Length - 1 Step 1
                         ldr2a(i).Delete()
                     Next
+
+                    ' With no sales left on the invoice, the credit/cash mode starts over.
+                    If Me.ldtVentasFacturacion.Select().Length = 0 Then
+                        hayVentaCredito = False
+                    End If
                 Else
                     mostrarMensaje(226)
                     btnSupr.ForeColor = SystemColors.ControlText
