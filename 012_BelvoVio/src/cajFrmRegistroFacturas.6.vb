@@ -243,6 +243,8 @@ Partial Public Class cajFrmRegistroFacturas
                     conceptos(i).importe = fila.precioUnitario * fila.cantidad
                     conceptos(i).valorUnitario = fila.precioUnitario
                     conceptos(i).unidad = unidad
+                Else
+                    Throw New Exception("No se encontró el producto " & fila.codigoProducto.ToString.Trim)
                 End If
             Next
 
