@@ -11,8 +11,9 @@ Partial Public Class cajFrmRegistroFacturas
 
     'Genera y abre el pdf del comprobante
     Private Function reporteFactura(ByVal cp As Object) As Boolean
+        Dim lrptFactura As venRptFacturaElectronica = Nothing
         Try
-            Dim lrptFactura As New venRptFacturaElectronica
+            lrptFactura = New venRptFacturaElectronica
             Dim lclsTicket As New ModuloCatalogos.Ticket(lClsConfiguracionGeneral)
             Dim ldtFacturasDetDT() As ModuloVentas.FacturasDS.FacturasDetDTRow
             Dim ldtFacturasDetalleDT As New ModuloVentas.FacturasDS.FacturasDetalleDTDataTable
@@ -360,12 +361,17 @@ Partial Public Class cajFrmRegistroFacturas
             Catch eEmail As IO.IOException
                 mostrarMensaje("Se ha producido un error cargando los archivos a PDF. Error: " & eEmail.Message, cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
             End Try
+            lrptFactura.Dispose()
             lrptFactura = Nothing
 
             Return True
         Catch ex As Exception
             ' The original exception is kept as InnerException so the caller can see the cause.
             Throw New System.Exception("Error al tratar de generar el reporte.", ex)
+        Finally
+            If lrptFactura IsNot Nothing Then
+                lrptFactura.Dispose()
+            End If
         End Try
     End Function
 
