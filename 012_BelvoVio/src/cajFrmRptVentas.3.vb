@@ -242,7 +242,7 @@ Partial Public Class cajFrmRptVentas
     ''' <summary>
     ''' An unknown key leaves lSeccionSeleccionada as it was, so the click still resets every filter
     ''' and shows the previous section again. Exceptions from Limpiar and MuestraBotonSeleccionado
-    ''' end here with no message.
+    ''' end here and are shown to the user.
     ''' </summary>
     Private Sub barraBotones_ItemClick(ByVal sender As Object, ByVal e As Janus.Windows.ButtonBar.ItemEventArgs) Handles barraBotones.ItemClick
 
@@ -284,7 +284,7 @@ Partial Public Class cajFrmRptVentas
             MuestraBotonSeleccionado(lSeccionSeleccionada)
 
         Catch ex As Exception
-
+            mostrarMensaje(ex)
         End Try
 
     End Sub
