@@ -383,18 +383,19 @@ Partial Public Class cajFrmRptVentas
                     Dim vMes As Integer = cboVUMes.SelectedIndex + 1
                     Dim vAnoAsString As String = txtAnoConfiguracionGastos.Text
                     Dim vAnoAsInteger As String = ""
+
+                    ' The year text and a month selection are both required here.
+                    If txtAnoConfiguracionGastos.Text.Trim.Length() = 0 Or cboVUMes.SelectedIndex < 0 Then
+                        txtAnoConfiguracionGastos.Focus()
+                        mostrarMensaje("Seleccione un periodo, si no hay debe registrarlos en la configuración del sistema", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                        Exit Sub
+                    End If
+
                     ' {0:0000} has no effect on a String argument, so the year goes in exactly as
                     ' typed. The month is an Integer, so it is zero padded: month index 2 gives 3,
                     ' which gives "-03". The string "01" is inserted as is. The resulting text is
                     ' then converted to a Date.
                     Dim vFechaInicialPeriodo As Date = String.Format("{0:0000}-{1:00}-{2:00}", vAnoAsString, vMes, "01")
-
-                    ' Only the year text is required here. The month combo is not checked.
-                    If txtAnoConfiguracionGastos.Text.Trim.Length() = 0 Then
-                        txtAnoConfiguracionGastos.Focus()
-                        mostrarMensaje("Seleccione un periodo, si no hay debe registrarlos en la configuración del sistema", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-                        Exit Sub
-                    End If
 
                     vLineaFecha = "Del mes de " & cboVUMes.Text & "  Del año: " & txtAnoConfiguracionGastos.Text
                     Me.UseWaitCursor = True
@@ -591,17 +592,17 @@ Partial Public Class cajFrmRptVentas
 
                 Dim vFechaConsulta As Date = lClsBase.FechaActual(lcnConexion, uTipoFecha.FechaHora)
 
-                ' Only the year text is required. The month is not checked before its index is
+                ' The year text and a month selection are both required before the month index is
                 ' used.
-                If cboRVAnio.Text.Trim.Length() = 0 Then
+                If cboRVAnio.Text.Trim.Length() = 0 Or cboRVMes.SelectedIndex < 0 Then
                     cboRVAnio.Focus()
                     mostrarMensaje("Seleccione un periodo, si no hay debe registrarlos en la configuración del sistema", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                     Exit Sub
                 End If
 
                 ' The year text and the month index plus one are converted here. For example,
-                ' month index 1 (February) in a leap year gives 29. Non-numeric year text, or
-                ' month 0 when no month is selected, throws here and is caught by the Catch.
+                ' month index 1 (February) in a leap year gives 29. Non-numeric year text throws
+                ' here and is caught by the Catch.
                 Dim vUltimoDiaMes As Integer = Date.DaysInMonth(cboRVAnio.Text, cboRVMes.SelectedIndex + 1)
                 Dim vMes As Integer = cboRVMes.SelectedIndex + 1
                 Dim vAnoAsInteger As Integer = cboRVAnio.Text
