@@ -551,6 +551,8 @@ Partial Public Class cajFrmRptVentas
                                                                fechaIni.Date, fechaIni.Date, ldtInventario, 5)
                         If ldtInventario.Rows.Count > 0 Then
                             existenciaInicial = CDbl(ldtInventario.Rows(0).Item("Existencia"))
+                        Else
+                            existenciaInicial = 0
                         End If
 
                         ' Movements run from fechaIni to fechaFin for this product only, starting
@@ -709,7 +711,7 @@ Partial Public Class cajFrmRptVentas
             End If
 
         Catch ex As Exception
-
+            Throw New Exception("Error al tratar de generar el reporte de ventas.", ex)
         End Try
     End Function
 
