@@ -236,11 +236,12 @@ Partial Public Class cajFrmRptVentas
                     Try
                         ' This overwrites any existing file at that path, and WriteLine adds a
                         ' trailing line break after the content.
-                        Dim lSW As New StreamWriter(.FileName)
+                        Using lSW As New StreamWriter(.FileName)
 
-                        lSW.WriteLine(lContReporte)
-                        lSW.Flush()
-                        lSW.Close()
+                            lSW.WriteLine(lContReporte)
+                            lSW.Flush()
+                            lSW.Close()
+                        End Using
                         mostrarMensaje("Archivo de reporte guardado correctamente", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoInfomacion)
 
 
