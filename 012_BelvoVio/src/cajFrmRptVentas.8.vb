@@ -79,6 +79,8 @@ Partial Public Class cajFrmRptVentas
             lClsVentas.TraeDatosReporteConciliacionCirculoSalud(lClsConfiguracionGeneral.prCodigoSucursal, fechaInicial, fechaFinal, dt, agrupador1, agrupador2, codigoproducto, 1)
 
             If dt.Rows.Count = 0 Then
+                frm.Dispose()
+                rptrVP.Dispose()
                 Return False
             Else
                 With frm
