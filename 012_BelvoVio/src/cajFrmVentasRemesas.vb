@@ -593,7 +593,8 @@ Public Class cajFrmVentasRemesas
 
 
         Catch ex As Exception
-
+            mostrarMensaje(ex)
+            Return False
         End Try
     End Function
     Private Function SeleccionarMonto() As Boolean
@@ -713,12 +714,14 @@ Public Class cajFrmVentasRemesas
 
             Return True
         Catch ex As Exception
+            mostrarMensaje(ex)
+            Return False
         End Try
     End Function
     ''' <summary>
     ''' The status query uses the sender's phone and the SKU of the amount currently selected, as
     ''' the on-screen hint asks. Any exception, including a reply that does not deserialize, is
-    ''' swallowed.
+    ''' shown to the cashier.
     ''' </summary>
     Private Function ConsultarTransaccionPoni() As Boolean
         Try
@@ -755,10 +758,11 @@ Public Class cajFrmVentasRemesas
                 mostrarMensaje("La transacción fué exitosa", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoInfomacion)
             Else
                 mostrarMensaje("No se realizó la transacción. Mensaje del proveedor: " & resultadoXML.Confirmacion & "- " & resultadoXML.Descripcion, cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoError)
-                lcnConexion.RollbackTran()
                 Return False
             End If
         Catch ex As Exception
+            mostrarMensaje(ex)
+            Return False
         End Try
 
     End Function
@@ -966,6 +970,7 @@ Public Class cajFrmVentasRemesas
                     ' The amount includes tax, so the tax is taken out of it. With importe 116 and
                     ' a branch rate of 16, 116 - 116 / 1.16 = 16.
                     lIva = .importe - (.importe / (1 + (lClsConfiguracionGeneral.prTasaIVASucursal / 100)))
+                    montoVenta = .importe
                     ' The commission tax is split the same way. A commission of 11.60 at 16 gives
                     ' 1.60.
                     Dim ImporComisionSI As Double = .importeComision - (.importeComision / (1 + (lClsConfiguracionGeneral.prTasaIVASucursal / 100)))
