@@ -135,6 +135,7 @@ Partial Public Class cajFrmVentasTiempoAire : Inherits cnfFrmBase
         Else
             mostrarMensaje("Ningún proveedor de venta de TAE ha sido seleccionado. Revise su configuración.", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
             Me.Dispose()
+            Exit Sub
         End If
 
         ' Listing type 12 is requested only for the combined 3V Digital and ServyTAE case. Every
