@@ -3,7 +3,7 @@ Partial Public Class cajFrmVentasTiempoAire
 
     ''' <summary>
     ''' Moves to the amount step for the carrier in TelefonicaSeleccionada (1 to 10). Always returns
-    ''' False, and any exception is swallowed.
+    ''' False, and any exception is shown to the user.
     ''' </summary>
     Private Function SeleccionarTelefonica() As Boolean
 
@@ -126,6 +126,7 @@ Partial Public Class cajFrmVentasTiempoAire
             grdMontos.Focus()
 
         Catch ex As Exception
+            mostrarMensaje(ex)
 
         End Try
 
@@ -190,6 +191,7 @@ Partial Public Class cajFrmVentasTiempoAire
             Return True
 
         Catch ex As Exception
+            mostrarMensaje(ex)
 
         End Try
 
@@ -266,6 +268,7 @@ Partial Public Class cajFrmVentasTiempoAire
             Return True
 
         Catch ex As Exception
+            mostrarMensaje(ex)
 
         End Try
 
