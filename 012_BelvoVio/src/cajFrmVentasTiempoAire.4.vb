@@ -19,9 +19,11 @@ Partial Public Class cajFrmVentasTiempoAire
     ''' configured provider, then writes the detail rows, the cash income and the daily summary,
     ''' commits, and prints the ticket. Returns False if the payment is short, no provider is
     ''' enabled, or the provider rejects the sale. Every False return after BeginTran rolls back
-    ''' first. Unexpected errors roll back and are rethrown wrapped.
+    ''' first. Unexpected errors before the commit roll back and are rethrown wrapped.
     ''' </summary>
     Private Function ProcesarPago() As Boolean
+
+        Dim lVentaConfirmada As Boolean = False
 
         Try
 
@@ -266,11 +268,11 @@ Partial Public Class cajFrmVentasTiempoAire
                 iCajero = CInt(lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuario) 'Código de Usuario
                 sURL = lClsConfiguracionGeneral.prUrlDatalogic
 
-                iTransaccion = CInt(CInt(lReferenciaTC.Substring(1, lReferencia.Length - 1)))
+                iTransaccion = CInt(CInt(lReferenciaTC.Substring(1, lReferenciaTC.Length - 1)))
 
                 '//realizar recarga a la tableta electronica
                 If Not lClsServiciosElectronicos.fnDataLogic_ObtieneRespuesta(iCajero, lSKUTiempo, lNumeroTelefono, lImporteVenta, CDate(Format(Now, "dd/MM/yyyy")), iTransaccion, ModuloVentas.ServiciosElectronicos.TipoServicio.TiempoAire, ModuloVentas.ServiciosElectronicos.OperacionDatalogic.VentaTAE, lReferenciaOperacion, lReferenciaDatalogic, lCodigoError, lDescripcionError, cCamposDatalogic, False) Then
-                    lReferenciaTC = "S" & CInt(lReferenciaTC.Substring(1, lReferencia.Length - 1)) + 1
+                    lReferenciaTC = "S" & CInt(lReferenciaTC.Substring(1, lReferenciaTC.Length - 1)) + 1
                     mostrarMensaje("No se pudo realizar la recarga. Intente mas tarde. Código de error: " & lCodigoError & " " & lDescripcionError, cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoError)
                     lcnConexion.RollbackTran()
                     lClsFolios.ActualizaConsecutivo(Foliadores.foliosTelefonoFacturar, CInt(iTransaccion), 2)
@@ -390,6 +392,7 @@ Partial Public Class cajFrmVentasTiempoAire
             ' The commit happens before printing. A printing failure after this point cannot undo
             ' the sale; it only shows a message.
             lcnConexion.CommitTran()
+            lVentaConfirmada = True
 
             If lClsConfiguracionGeneral.HayDatos Then
 
@@ -560,8 +563,13 @@ Partial Public Class cajFrmVentasTiempoAire
             Return True
 
         Catch ex As Exception
-            ' Any unexpected error rolls back and re-enables the button. It is then rethrown with
-            ' the original as InnerException.
+            ' Any unexpected error before the commit rolls back and re-enables the button. It is
+            ' then rethrown with the original as InnerException. After the commit the sale stands,
+            ' so the error is only shown.
+            If lVentaConfirmada Then
+                mostrarMensaje(ex.GetBaseException.Message, cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                Return True
+            End If
             lcnConexion.RollbackTran()
             btnContinuar.Enabled = True
 
