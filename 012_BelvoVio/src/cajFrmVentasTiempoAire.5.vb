@@ -47,7 +47,8 @@ Partial Public Class cajFrmVentasTiempoAire
 #Region "DataLogic"
     ''' <summary>
     ''' Sends a reversal of the current sale to the Datalogic service. It returns True when the call
-    ''' completes and False when credentials are missing or the call throws. Failures while building
+    ''' completes with a response and False when credentials are missing, the response is empty or
+    ''' the call throws. Failures while building
     ''' the fields are rethrown, wrapped.
     ''' </summary>
     Private Function ReversoDatalogic() As Boolean
@@ -137,6 +138,7 @@ Partial Public Class cajFrmVentasTiempoAire
                 lRet = oTiempoAire.Reversa(lCampo)
                 If lRet.Length = 0 Then
                     ' No se recibió respuesta
+                    Return False
                 End If
             Catch ex As Exception
                 ' A service error is shown to the cashier and reported as False instead of being
