@@ -214,11 +214,10 @@ Partial Public Class catFrmABCdeClientes
                     rdbPrecioPublico.Tag = rdbPrecioPublico.Checked
                     txtCorreoElectronico.Value = .prUnRegistro(campo.correoElectronico)
                     txtCorreoElectronico.Tag = txtCorreoElectronico.Text
-                    cboMetodoPagoFactura.SelectedItem.DataValue = .prUnRegistro(campo.codigoMetodoPagoFactura)
-                    cboMetodoPagoFactura.Tag = cboMetodoPagoFactura.SelectedItem.DataValue
+                    cboMetodoPagoFactura.Tag = .prUnRegistro(campo.codigoMetodoPagoFactura)
                     ' SelectedIndex positions 0 to 10 must follow the combo's item order. A value
                     ' not listed here leaves the current selection unchanged.
-                    Select Case cboMetodoPagoFactura.SelectedItem.DataValue
+                    Select Case cboMetodoPagoFactura.Tag
                         Case enuFormasdePago.Efectivo
                             cboMetodoPagoFactura.SelectedIndex = 0
                         Case enuFormasdePago.Que
@@ -265,9 +264,11 @@ Partial Public Class catFrmABCdeClientes
                     ' reads column 0 (the ticket) of that grid's current row. For example, a
                     ' current ticket "1045" limits the line grid to rows where folioVenta =
                     ' '1045'.
-                    Me.claseCatalogos.prVentasCreditoDetDT.DefaultView.RowFilter = "folioVenta ='" + Me.grdEstadoCuenta(Me.grdEstadoCuenta.Row, 0).ToString() + "'"
+                    If Me.claseCatalogos.prVentasCreditoCabDT.Rows.Count > 0 Then
+                        Me.claseCatalogos.prVentasCreditoDetDT.DefaultView.RowFilter = "folioVenta ='" + Me.grdEstadoCuenta(Me.grdEstadoCuenta.Row, 0).ToString() + "'"
+                    End If
 
-                    If .prInformacionCredito(credito.saldo) And .prInformacionCredito(credito.saldoAfavor) > 0 Then
+                    If .prInformacionCredito(credito.saldo) > 0 AndAlso .prInformacionCredito(credito.saldoAfavor) > 0 Then
                         Me.btnAplicarSaldoAFavor.Enabled = True
 
                     Else
