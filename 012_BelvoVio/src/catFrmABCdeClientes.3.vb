@@ -326,9 +326,8 @@ Partial Public Class catFrmABCdeClientes
 
     Public Function fnReporte(ByVal objFormMdi As System.Windows.Forms.Form, ByVal Texto As String, ByVal FechaActual As String, ByVal nombreCliente As String, ByVal opcion As Byte) As Boolean
         Try
-            Dim objForm As New cnfFrmVisorReportes(lcnConexion, New catRptClientes(), objFormMdi, "Listado de Clientes")
-
             If (CType(lclsClientesListado.prListadoDT, DataTable).Rows.Count > 0) Then
+                Dim objForm As New cnfFrmVisorReportes(lcnConexion, New catRptClientes(), objFormMdi, "Listado de Clientes")
                 With objForm
                     objForm("ClientesListadoDT") = lclsClientesListado.prListadoDT
                     .prShowGroupTreeButton = False
@@ -383,14 +382,14 @@ Partial Public Class catFrmABCdeClientes
 
     Public Function fnReporteAbonos(ByVal objFormMdi As System.Windows.Forms.Form, ByVal Texto As String, ByVal FechaActual As String, ByVal nombreCliente As String, ByVal opcion As Byte) As Boolean
         Try
-            Dim objForm As New cnfFrmVisorReportes(lcnConexion, New catRptClientesAbonos(), objFormMdi, "Resumen de Abonos")
-
             ' With no payments this shows its own notice and still returns True, so Imprimir does
             ' not add message 7 as well.
             If (CType(CType(Me.claseCatalogos, Clientes).prPagosDT, DataTable).Rows.Count <= 0) Then
                 mostrarMensaje("No hay abonos registrados para el cliente", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)
                 Return True
             End If
+
+            Dim objForm As New cnfFrmVisorReportes(lcnConexion, New catRptClientesAbonos(), objFormMdi, "Resumen de Abonos")
 
             With objForm
                 objForm("PagosDT") = CType(Me.claseCatalogos, Clientes).prPagosDT
@@ -513,8 +512,7 @@ Partial Public Class catFrmABCdeClientes
                    (lblnEnBlanco = False And lngRes = System.Windows.Forms.DialogResult.None) Then
                     limpiarControles(Me.Controls)
                     limpiar()
-                    traeDatos(codigoCliente)
-                    Return True
+                    Return traeDatos(codigoCliente)
                 Else
                     Return False
                 End If
