@@ -289,14 +289,14 @@ Partial Public Class catFrmABCdeProductos
             ' For each row, the target retail price is the new price plus VAT when gravaIVA is 1,
             ' otherwise the new price as is. Example: precioNuevo 100 at a branch rate of 16 gives
             ' countPrecio 16 and SumaPrecio 116. A product already selling at 116 is left out, and
-            ' only rows whose price differs reach the grid.
+            ' only rows whose price differs to the cent reach the grid.
             For Each row As ModuloCatalogos.ProductosDS.CambioPreciosDTRow In ProductosDS1.CambioPreciosDT
                 With row
                     If row.gravaIVA = 1 Then
                         countPrecio = row.precioNuevo * (lClsConfiguracionGeneral.prTasaIVASucursal / 100)
                         SumaPrecio = row.precioNuevo + countPrecio
 
-                        If row.precioPublicoVenta <> SumaPrecio Then
+                        If Round(row.precioPublicoVenta, 2) <> Round(SumaPrecio, 2) Then
                             ' Rows enter the grid unticked, and the last column holds the
                             ' VAT-inclusive price, not precioNuevo.
                             ProductosDS1.CambioPreciosGridDT.AddCambioPreciosGridDTRow(False, .departamento, .codigoProducto, .codigoRelacionado, .descripcionProducto, .precioPublicoVenta, SumaPrecio)
