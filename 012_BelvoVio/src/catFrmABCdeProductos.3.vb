@@ -332,7 +332,7 @@ Partial Public Class catFrmABCdeProductos
                         End If
 
                         ldtProductosProveedoresCodigos.Clear()
-
+                        .FillDataProveedoresCodigos(.prUnRegistro(Productos.campo.codigoProducto), ldtProveedoresCodigos)
                         Dim lproveedor As String
                         For i As Integer = 0 To ldtProveedoresCodigos.Rows.Count - 1
 
