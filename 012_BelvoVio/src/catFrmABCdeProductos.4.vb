@@ -199,6 +199,10 @@ Partial Public Class catFrmABCdeProductos
                 Dim lRow As ProductosDS.ProductosCodigosDTRow
                 lRow = ldtProductosCodigos.Item(i)
 
+                If lRow.RowState = DataRowState.Deleted Then
+                    Return True
+                End If
+
                 If lRow.codigoRelacionado <> ldtProductosCodigosTemp.Item(i).codigoRelacionado Then
                     Return True
                 End If
@@ -392,9 +396,10 @@ Partial Public Class catFrmABCdeProductos
     Private Function ValidaDepartamentos() As Boolean
         Try
             Dim I As Integer = 0
-            ' Rows are counted on the DataTable, but values are read from grid cells by the same
-            ' index. Column 1 and column 2 must both be non-blank.
-            For I = 0 To DepartamentosDS1.DepartamentoGridDT.Rows.Count - 1
+            ' Rows are counted on the table's default view, which leaves out deleted rows as the
+            ' grid does, and values are read from grid cells by the same index. Column 1 and
+            ' column 2 must both be non-blank.
+            For I = 0 To DepartamentosDS1.DepartamentoGridDT.DefaultView.Count - 1
 
                 If IsDBNull(grdDepartamentos(I, 1)) = True Then
                     mostrarMensaje(84)
@@ -420,7 +425,7 @@ Partial Public Class catFrmABCdeProductos
     Private Function ValidaMensajes() As Boolean
         Try
             Dim I As Integer = 0
-            For I = 0 To ProductosDS1.MensajesGridDT.Rows.Count - 1
+            For I = 0 To ProductosDS1.MensajesGridDT.DefaultView.Count - 1
 
                 If IsDBNull(grdMensajes(I, 1)) = True Then
                     mostrarMensaje(183)
