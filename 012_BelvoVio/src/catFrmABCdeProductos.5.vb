@@ -58,6 +58,7 @@ Partial Public Class catFrmABCdeProductos
                     ' The error is not rethrown. The branch ends at Exit Function and returns
                     ' False, leaving the panel open.
                     lcnConexion.RollbackTran()
+                    mostrarMensaje(ex)
                 Finally
                 End Try
                 Exit Function
@@ -96,6 +97,7 @@ Partial Public Class catFrmABCdeProductos
                     End If
                 Catch ex As Exception
                     lcnConexion.RollbackTran()
+                    mostrarMensaje(ex)
                 Finally
                 End Try
                 Exit Function
@@ -137,6 +139,7 @@ Partial Public Class catFrmABCdeProductos
 
                 Catch ex As Exception
                     lcnConexion.RollbackTran()
+                    mostrarMensaje(ex)
                 Finally
                 End Try
                 Exit Function
@@ -180,6 +183,7 @@ Partial Public Class catFrmABCdeProductos
 
                 Catch ex As Exception
                     lcnConexion.RollbackTran()
+                    mostrarMensaje(ex)
                 Finally
                 End Try
                 Exit Function
@@ -280,8 +284,8 @@ Partial Public Class catFrmABCdeProductos
                                 End With
                             Next
 
-                            ' The commit below runs whatever this returns. Only the success
-                            ' message and the form reset depend on the result.
+                            ' The commit below runs only when this returns True. The success
+                            ' message and the form reset also depend on the result.
                             blnResultado = .Guardar(False)
 
                             ' Opening stock is recorded only when the quantity is above zero and
@@ -303,7 +307,11 @@ Partial Public Class catFrmABCdeProductos
                             End If
                         End With
 
-                        lcnConexion.CommitTran()
+                        If blnResultado = True Then
+                            lcnConexion.CommitTran()
+                        Else
+                            lcnConexion.RollbackTran()
+                        End If
 
                         If blnResultado = True Then
 
@@ -330,7 +338,7 @@ Partial Public Class catFrmABCdeProductos
             Return blnResultado
         Catch ex As Exception
             ' Any failure on the product path is rolled back and rethrown, so callers of Guardar
-            ' must handle the exception. The sub-panel branches swallow theirs.
+            ' must handle the exception. The sub-panel branches show theirs and return False.
             lcnConexion.RollbackTran()
             Throw New Exception("Error al tratar de guardar los datos", ex)
         End Try
