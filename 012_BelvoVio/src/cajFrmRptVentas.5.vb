@@ -97,6 +97,8 @@ Partial Public Class cajFrmRptVentas
 
 
             If lDatosReporte.Rows.Count = 0 Then
+                lReporte.Dispose()
+                lrptVentas.Dispose()
                 Return False
             Else
                 ' The full user listing is loaded on every call, and only when there is data to
@@ -168,6 +170,8 @@ Partial Public Class cajFrmRptVentas
             ' An empty result returns before the viewer is configured. The report and viewer
             ' objects were created above even so.
             If tableReportes.Rows.Count = 0 Then
+                lReporte.Dispose()
+                lrptVentasDetalle.Dispose()
                 Return False
             Else
                 With lReporte
@@ -237,6 +241,8 @@ Partial Public Class cajFrmRptVentas
                                                    codigousuario, caducidad, 1, ventasNetas)
 
             If tableReportes.Rows.Count = 0 Then
+                lReporte.Dispose()
+                lrptVentasVista.Dispose()
                 Return False
             Else
 
@@ -342,6 +348,8 @@ Partial Public Class cajFrmRptVentas
                                                codigousuario, caducidad, tableReportes)
 
             If tableReportes.Rows.Count = 0 Then
+                lReporte.Dispose()
+                lrptDevoluciones.Dispose()
                 Return False
             Else
 
@@ -418,6 +426,8 @@ Partial Public Class cajFrmRptVentas
                                                    fechaInicial, fechaFinal, tableReportes, opcion)
             ' An empty result returns before anything is bound or shown.
             If tableReportes.Rows.Count = 0 Then
+                lReporte.Dispose()
+                lrptSeguimiento.Dispose()
                 Return False
             Else
                 With lReporte
@@ -467,6 +477,8 @@ Partial Public Class cajFrmRptVentas
             lClsVentas.TraeDatosReporteSeguimiento(lClsConfiguracionGeneral.prCodigoSucursal, _
                                                    fechaInicial, fechaFinal, tableReportes, opcion)
             If tableReportes.Rows.Count = 0 Then
+                lReporte.Dispose()
+                lrptSeguimiento.Dispose()
                 Return False
             Else
                 With lReporte
@@ -526,6 +538,8 @@ Partial Public Class cajFrmRptVentas
 
             ' An empty result returns before any inventory lookups are made.
             If tableReportes.Rows.Count = 0 Then
+                lReporte.Dispose()
+                lrptSeguimiento.Dispose()
                 Return False
             Else
 
@@ -632,6 +646,8 @@ Partial Public Class cajFrmRptVentas
                                                       Opcion)
 
             If lDatosReporte.Rows.Count = 0 Then
+                lReporte.Dispose()
+                lrptListadoFacturas.Dispose()
                 Return False
             Else
                 lClsUsuarios = New ModuloCatalogos.UsuariosRoles(lcnConexion)
@@ -689,6 +705,8 @@ Partial Public Class cajFrmRptVentas
                                                       Opcion)
 
             If lDatosReporte.Rows.Count = 0 Then
+                lReporte.Dispose()
+                rptReporte.Dispose()
                 Return False
             Else
                 lClsUsuarios = New ModuloCatalogos.UsuariosRoles(lcnConexion)
@@ -744,6 +762,8 @@ Partial Public Class cajFrmRptVentas
                                                       Opcion)
 
             If tableReportes.Rows.Count = 0 Then
+                lReporte.Dispose()
+                lrptProductosMasVendidos.Dispose()
                 Return False
             Else
 
