@@ -444,7 +444,7 @@ Partial Public Class catFrmABCdeProductos
     Private Function ValidaLaboratorios() As Boolean
         Try
             Dim I As Integer = 0
-            For I = 0 To LaboratoriosDS1.LaboratoriosGridDT.Rows.Count - 1
+            For I = 0 To LaboratoriosDS1.LaboratoriosGridDT.DefaultView.Count - 1
 
                 If IsDBNull(grdLaboratorios(I, 1)) = True Then
                     mostrarMensaje(84)
