@@ -149,4 +149,20 @@ Public Class ServiciosElectronicosPantallasTests
         Assert.Equal(cobrado, TotalGuardado(clave + 4))
     End Sub
 
+    ''' <summary>
+    ''' Una remesa de 100 con comisión de 15 suma su importe (100, como la recarga) al resumen diario de servicios
+    ''' electrónicos. El resumen anotaba 0: la variable que lleva el monto no se asignaba.
+    ''' </summary>
+    <Fact>
+    Public Sub RemesaSumaSuImporteAlResumenDiario()
+        Cobrar(Remesas())
+        Dim dt As New DataTable
+        Using rd = cn.ExecCmd("SELECT cantidadVendida, montoPagoServicios FROM conResumenDiarioServiciosElectronicos WHERE codigoServicioElectronico = " & clave)
+            dt.Load(rd)
+        End Using
+        Assert.True(dt.Rows.Count = 1, String.Join(" / ", mensajes))
+        Assert.Equal(1, CInt(dt.Rows(0)("cantidadVendida")))
+        Assert.Equal(100.0, CDbl(dt.Rows(0)("montoPagoServicios")))
+    End Sub
+
 End Class
