@@ -132,4 +132,25 @@ Public Class RegistroFacturasTests
         Assert.False(panelGlobal)
     End Sub
 
+    ''' <summary>
+    ''' Con comprobante CBB, que no se sella, la configuración no trae certificado: la pantalla abre sin avisos. La
+    ''' vigencia del certificado se leía de la ruta en blanco antes de ver el tipo y la pantalla no abría («Error al
+    ''' inicializar la forma»).
+    ''' </summary>
+    <Fact>
+    Public Sub FacturaCBBSinCertificadoAbreLaPantalla()
+        cnf.prFETipoFacturacion = "C"
+        FacturaElectronica("", clave, clave + 100, "2011" & clave, original.Rows(0)("imagenCBB"))
+        Dim f As Form = CType(Activator.CreateInstance(GetType(BelvoVio.cnfFrmBase).Assembly.GetType("BelvoVio.cajFrmRegistroFacturas"), cn, cnf), Form)
+        contestador.Start()
+        f.Show()
+        Application.DoEvents()
+        Dim visible As Boolean = f.Visible
+        f.Close()
+        contestador.Stop()
+
+        Assert.True(visible)
+        Assert.Empty(mensajes)
+    End Sub
+
 End Class
