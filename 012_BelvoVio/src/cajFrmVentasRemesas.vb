@@ -812,6 +812,7 @@ Public Class cajFrmVentasRemesas
 
             Dim fechaActual As Date
             Dim preaprobado As Boolean
+            Dim lPagoConfirmado As Boolean = False
             Try
 
                 '*******************************************************************************************************
@@ -1000,6 +1001,7 @@ Public Class cajFrmVentasRemesas
                 ' The commit comes before the message and the ticket, so a printing failure cannot
                 ' undo the recorded payment.
                 lcnConexion.CommitTran()
+                lPagoConfirmado = True
 
                 mostrarMensaje(mensaje, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoInfomacion)
 
@@ -1054,6 +1056,11 @@ Public Class cajFrmVentasRemesas
 
 
             Catch ex As Exception
+                ' After the commit the payment stands, so the error is only shown.
+                If lPagoConfirmado Then
+                    mostrarMensaje(ex.GetBaseException.Message, cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                    Return True
+                End If
                 ' Only the database work on lcnConexion is rolled back. Nothing here reverses a
                 ' request the provider has already accepted.
                 lcnConexion.RollbackTran()
