@@ -180,4 +180,80 @@ Public Class ComprasBDTest
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CompraGuardadaOtraVezNoVuelveASubirLaExistencia()
+        Using datos As New DatosPrueba()
+            Comprar(datos, "OTR" & datos.Producto)
+            ' la compra se vuelve a cargar y se guarda sin cambiar sus renglones
+            Dim encontrada As New Compras(datos.NuevaConexion())
+            Assert.True(encontrada.FillData("OTR" & datos.Producto, DatosPrueba.Sucursal, datos.Proveedor))
+            Assert.True(encontrada.Guardar(True, "ADMIN", New InventariosLoteDS.ExistenciasLoteDTDataTable))
+            Assert.Equal(10D, datos.Existencia())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RenglonQuitadoDeUnaCompraGuardadaSeBorra()
+        Using datos As New DatosPrueba()
+            Comprar(datos, "QUI" & datos.Producto)
+            Dim encontrada As New Compras(datos.NuevaConexion())
+            Assert.True(encontrada.FillData("QUI" & datos.Producto, DatosPrueba.Sucursal, datos.Proveedor))
+            encontrada.prCOmprasDetDT(0).Delete()
+            Assert.True(encontrada.Guardar(True, "ADMIN", New InventariosLoteDS.ExistenciasLoteDTDataTable))
+            Dim leida As New Compras(datos.NuevaConexion())
+            Assert.True(leida.FillData("QUI" & datos.Producto, DatosPrueba.Sucursal, datos.Proveedor))
+            Assert.Equal(0, leida.prCOmprasDetDT.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BonificacionModificadaSeGuardaConSuMismoFolio()
+        Using datos As New DatosPrueba()
+            Dim bonificacion As New BonificacionesNC(datos.NuevaConexion())
+            bonificacion.addItem()
+            bonificacion(BonificacionesNC.campo.codigoSucursal) = DatosPrueba.Sucursal
+            bonificacion(BonificacionesNC.campo.codigoProveedor) = datos.Proveedor
+            bonificacion(BonificacionesNC.campo.folioCompra) = "C" & datos.Producto
+            bonificacion(BonificacionesNC.campo.documento) = "BON" & datos.Producto
+            bonificacion(BonificacionesNC.campo.importeBonificacion) = 10
+            bonificacion(BonificacionesNC.campo.estatus) = "V"
+            bonificacion(BonificacionesNC.campo.importeIVA) = 1.6
+            bonificacion.prBonificacionesNCDet.AddBonificacionesNCDetDTRow("", DatosPrueba.Sucursal, datos.Producto, 1, datos.Codigo, 2, 5, 10, 16, 0.8)
+            Assert.True(bonificacion.Guardar(True, "ADMIN"))
+            Dim folio As String = CStr(bonificacion(BonificacionesNC.campo.folio))
+
+            ' la nota se vuelve a cargar, se cambia su importe y se guarda
+            Dim cargada As New BonificacionesNC(datos.NuevaConexion())
+            Assert.True(cargada.fillData(folio, DatosPrueba.Sucursal))
+            cargada(BonificacionesNC.campo.importeBonificacion) = 20
+            Assert.True(cargada.Guardar(True, "ADMIN"))
+            Assert.Equal(folio, CStr(cargada(BonificacionesNC.campo.folio)))
+            Dim leida As New BonificacionesNC(datos.NuevaConexion())
+            Assert.True(leida.fillData(folio, DatosPrueba.Sucursal))
+            Assert.Equal(20D, CDec(leida(BonificacionesNC.campo.importeBonificacion)))
+            Assert.Equal(1, leida.prBonificacionesNCDet.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PedidoGuardadoConUnRenglonCambiadoSoloActualizaEseRenglon()
+        Using datos As New DatosPrueba()
+            Dim folio As String = "Q" & datos.Producto
+            Dim pedidos As New Pedidos(datos.NuevaConexion())
+            pedidos.prPedidosCabDT.AddPedidosCabDTRow(folio, DatosPrueba.Sucursal, datos.Proveedor, Today, New Date(2009, 1, 1), "V", "A")
+            pedidos.prPedidosDetDT.AddPedidosDetDTRow(folio, DatosPrueba.Sucursal, datos.Producto, datos.Codigo, 4, 0, 0, 50, 0, 0, 0, 0, 0, 0, 0, "V", 0)
+            Assert.True(pedidos.Guardar(True))
+
+            ' el pedido se vuelve a cargar y sólo se cambia la cantidad de su renglón
+            Dim cargado As New Pedidos(datos.NuevaConexion())
+            Assert.True(cargado.fillData(folio, DatosPrueba.Sucursal))
+            cargado.prPedidosDetDT(0).cantidadPedidaConCargo = 6
+            Assert.True(cargado.Guardar(True))
+            Dim ticket As New PedidosDS.PedidoDataTable
+            Assert.True(cargado.fillDataPedido(folio, DatosPrueba.Sucursal, ticket))
+            Assert.Equal(1, ticket.Rows.Count)
+            Assert.Equal(6.0, ticket(0).cantidadPedida)
+        End Using
+    End Sub
+
 End Class
