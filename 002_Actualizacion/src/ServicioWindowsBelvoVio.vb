@@ -1038,8 +1038,6 @@ update:
                                         Fileftp.Close()
                                         ftp_Res.Close()
                                         Resp.Close()
-                                    Catch ex As Exception
-                                        Throw
                                     Finally
                                         If Fileftp IsNot Nothing Then Fileftp.Close()
                                         If Resp IsNot Nothing Then Resp.Close()
@@ -1164,8 +1162,6 @@ update:
                                             Fileftp.Close()
                                             ftp_Res.Close()
                                             Resp.Close()
-                                        Catch ex As Exception
-                                            Throw
                                         Finally
                                             If Fileftp IsNot Nothing Then Fileftp.Close()
                                             If Resp IsNot Nothing Then Resp.Close()
@@ -1318,8 +1314,6 @@ update:
                                             Fileftp.Close()
                                             ftp_Res.Close()
                                             Resp.Close()
-                                        Catch ex As Exception
-                                            Throw
                                         Finally
                                             If Fileftp IsNot Nothing Then Fileftp.Close()
                                             If Resp IsNot Nothing Then Resp.Close()
@@ -1528,8 +1522,6 @@ update:
                                             Fileftp.Close()
                                             ftp_Res.Close()
                                             Resp.Close()
-                                        Catch ex As Exception
-                                            Throw
                                         Finally
                                             If Fileftp IsNot Nothing Then Fileftp.Close()
                                             If Resp IsNot Nothing Then Resp.Close()
@@ -2044,8 +2036,6 @@ update:
                                             ftp_Res.Close()
                                             Resp.Close()
 
-                                        Catch ex As Exception
-                                            Throw
                                         Finally
                                             If Fileftp IsNot Nothing Then Fileftp.Close()
                                             If Resp IsNot Nothing Then Resp.Close()
