@@ -50,20 +50,20 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
             Select Case lTipoProgramaActivado
                 Case 1  'Circulo de la salud
                     'Obtiene sesión para consultar utilidades del sistema de puntos
-                    If lSesionCirculoDeLaSalud = "" Then
-                        lClsConfiguracionGeneral.fillDataProgramasBeneficios(lTipoProgramaActivado, lDatosWsCDLS)
-                        If lDatosWsCDLS.Rows.Count > 0 Then
-                            With lDatosWsCDLS.Rows(0)
-                                ' Any failure while assigning the configured address is reported
-                                ' as a configuration error, and validation stops before any call
-                                ' to the service.
-                                Try
-                                    wsCDLS.Url = .Item(7)
-                                Catch ex As Exception
-                                    mostrarMensaje("Formato de URL incorrecto. Revise su configuración", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoError)
-                                    Exit Sub
-                                End Try
+                    lClsConfiguracionGeneral.fillDataProgramasBeneficios(lTipoProgramaActivado, lDatosWsCDLS)
+                    If lDatosWsCDLS.Rows.Count > 0 Then
+                        With lDatosWsCDLS.Rows(0)
+                            ' Any failure while assigning the configured address is reported
+                            ' as a configuration error, and validation stops before any call
+                            ' to the service.
+                            Try
+                                wsCDLS.Url = .Item(7)
+                            Catch ex As Exception
+                                mostrarMensaje("Formato de URL incorrecto. Revise su configuración", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoError)
+                                Exit Sub
+                            End Try
 
+                            If lSesionCirculoDeLaSalud = "" Then
                                 ' Columns 3 to 6 of the configuration row are passed positionally.
                                 ' GetPromocionesEspeciales reads the same positions as user,
                                 ' password and chain code, so the column order must stay in step
@@ -80,18 +80,8 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
                                 'SE ASIGNAN VARIABLES GLOBALES PARA UTILIZAR LA FUNCIONALIDAD DEL SISTEMA DE PUNTOS
                                 lCodigoCadenaProgramaBeneficios = .Item(5)
                                 lCodigoSucursalProgramaBeneficios = .Item(6)
-                            End With
-                        End If
-                    Else
-                        lClsConfiguracionGeneral.fillDataProgramasBeneficios(lTipoProgramaActivado, lDatosWsCDLS)
-                        If lDatosWsCDLS.Rows.Count > 0 Then
-                            Try
-                                wsCDLS.Url = lDatosWsCDLS.Rows(0).Item(7)
-                            Catch ex As Exception
-                                mostrarMensaje("Formato de URL incorrecto. Revise su configuración", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoError)
-                                Exit Sub
-                            End Try
-                        End If
+                            End If
+                        End With
                     End If
 
                     ltarjeta = wsCDLS.GetInfoCard(lSesionCirculoDeLaSalud, Me.txtNumeroTarjeta.Text.Trim())
