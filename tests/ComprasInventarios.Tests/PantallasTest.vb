@@ -423,37 +423,19 @@ Public Class PantallasTest
     End Sub
 
     ''' <summary>
-    ''' Un producto importado sin mensaje y con existencia por una compra: en la venta (cajFrmCapturaVentas,
-    ''' con la publicidad abierta como la deja el menú) su código y Enter agregan su renglón con una pieza.
+    ''' Un producto importado sin mensaje y con existencia por una compra: en la venta su código y Enter agregan su
+    ''' renglón con una pieza.
     ''' </summary>
     <Fact>
     Public Sub VentaDeProductoImportadoAgregaSuRenglon()
         Using datos As New DatosPrueba()
             ImportarProducto(datos)
             ComprasBDTest.Comprar(datos, "VTA" & datos.Producto)
-            Dim publicidad As Form = New BelvoVio.cnfFrmPublicidad(cn)
-            publicidad.Show()
-            Dim f As Form = New BelvoVio.cajFrmCapturaVentas(cn, cnf)
-            Try
-                f.Show()
-                Application.DoEvents()
-                contestador.Start()
-                Dim entrada As C1.Win.C1Input.C1TextBox = Miembro(f, "txtEntradaDatos")
-                entrada.Text = datos.Codigo
-                GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(entrada, {New PreviewKeyDownEventArgs(Keys.Enter)})
-                contestador.Stop()
-
-                Assert.Empty(mensajes)
-                Dim venta As ModuloVentas.VentasDS = Miembro(f, "VentasDS1")
-                Assert.Equal(1, venta.VentasDetDT.Rows.Count)
-                Assert.Equal(datos.Producto, venta.VentasDetDT(0).codigoProducto)
-                Assert.Equal(1.0, CDbl(venta.VentasDetDT(0).cantidad))
-            Finally
-                contestador.Start()
-                f.Close()
-                contestador.Stop()
-                publicidad.Close()
-            End Try
+            TeclearEnLaVenta(datos.Codigo, Sub(venta)
+                                               Assert.Equal(1, venta.VentasDetDT.Rows.Count)
+                                               Assert.Equal(datos.Producto, venta.VentasDetDT(0).codigoProducto)
+                                               Assert.Equal(1.0, CDbl(venta.VentasDetDT(0).cantidad))
+                                           End Sub)
         End Using
     End Sub
 
@@ -466,30 +448,39 @@ Public Class PantallasTest
         Using datos As New DatosPrueba()
             ImportarProducto(datos)
             ComprasBDTest.Comprar(datos, "VTP" & datos.Producto)
-            Dim publicidad As Form = New BelvoVio.cnfFrmPublicidad(cn)
-            publicidad.Show()
-            Dim f As Form = New BelvoVio.cajFrmCapturaVentas(cn, cnf)
-            Try
-                f.Show()
-                Application.DoEvents()
-                contestador.Start()
-                Dim entrada As C1.Win.C1Input.C1TextBox = Miembro(f, "txtEntradaDatos")
-                entrada.Text = "80$" & datos.Codigo
-                GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(entrada, {New PreviewKeyDownEventArgs(Keys.Enter)})
-                contestador.Stop()
-
-                Assert.Empty(mensajes)
-                Dim venta As ModuloVentas.VentasDS = Miembro(f, "VentasDS1")
-                Assert.Equal(1, venta.VentasDetDT.Rows.Count)
-                Assert.Equal(80.0, CDbl(venta.VentasDetDT(0).precioUnitario))
-                Assert.Equal(80.0, CDbl(venta.VentasDetDT(0).precioUnitarioConIva))
-            Finally
-                contestador.Start()
-                f.Close()
-                contestador.Stop()
-                publicidad.Close()
-            End Try
+            TeclearEnLaVenta("80$" & datos.Codigo, Sub(venta)
+                                                       Assert.Equal(1, venta.VentasDetDT.Rows.Count)
+                                                       Assert.Equal(80.0, CDbl(venta.VentasDetDT(0).precioUnitario))
+                                                       Assert.Equal(80.0, CDbl(venta.VentasDetDT(0).precioUnitarioConIva))
+                                                   End Sub)
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Abre la venta (cajFrmCapturaVentas, con la publicidad abierta como la deja el menú), teclea el texto y Enter en
+    ''' su captura, revisa que no haya mensajes y pasa la venta a revisar antes de cerrar la pantalla.
+    ''' </summary>
+    Private Sub TeclearEnLaVenta(ByVal texto As String, ByVal revisar As Action(Of ModuloVentas.VentasDS))
+        Dim publicidad As Form = New BelvoVio.cnfFrmPublicidad(cn)
+        publicidad.Show()
+        Dim f As Form = New BelvoVio.cajFrmCapturaVentas(cn, cnf)
+        Try
+            f.Show()
+            Application.DoEvents()
+            contestador.Start()
+            Dim entrada As C1.Win.C1Input.C1TextBox = Miembro(f, "txtEntradaDatos")
+            entrada.Text = texto
+            GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(entrada, {New PreviewKeyDownEventArgs(Keys.Enter)})
+            contestador.Stop()
+
+            Assert.Empty(mensajes)
+            revisar(Miembro(f, "VentasDS1"))
+        Finally
+            contestador.Start()
+            f.Close()
+            contestador.Stop()
+            publicidad.Close()
+        End Try
     End Sub
 
 End Class
