@@ -56,6 +56,10 @@ Partial Public Class catFrmABCdeProductos
                 mostrarMensaje(179)
                 txtPrecioUno.Value = txtPrecioMaximoPublico.Value
                 txtDescuento1.Value = 0
+                dPrecio = txtPrecioUno.Value / (1 + (IIf(chkGravaIVA.Checked, lClsConfiguracionGeneral.prTasaIVASucursal, 0) / 100))
+                lAbortaChange = True
+                txtMargenPrecioUno.Value = lclsProductos.Margen(txtCosto.Value, dPrecio)
+                lAbortaChange = False
                 txtPrecioUno.Focus()
             Else
 
@@ -89,6 +93,10 @@ Partial Public Class catFrmABCdeProductos
                 mostrarMensaje(180)
                 Me.txtPrecioDos.Value = txtPrecioMaximoPublico.Value
                 Me.txtDescuento2.Value = 0
+                dPrecio = txtPrecioDos.Value / (1 + (IIf(chkGravaIVA.Checked, lClsConfiguracionGeneral.prTasaIVASucursal, 0) / 100))
+                lAbortaChange = True
+                txtMargenPrecioDos.Value = lclsProductos.Margen(txtCosto.Value, dPrecio)
+                lAbortaChange = False
                 Me.txtPrecioDos.Focus()
             Else
                 dPrecio = txtPrecioDos.Value / (1 + (IIf(chkGravaIVA.Checked, lClsConfiguracionGeneral.prTasaIVASucursal, 0) / 100))
@@ -254,7 +262,7 @@ Partial Public Class catFrmABCdeProductos
                     End If
 
                 Case Keys.F10
-                    If btnLaboratorios.Visible Then
+                    If btnLaboratorios.Visible AndAlso btnLaboratorios.Enabled Then
                         btnLaboratorios_Click(btnLaboratorios, New System.EventArgs())
                     End If
                 Case Keys.Escape
@@ -431,7 +439,7 @@ Partial Public Class catFrmABCdeProductos
             Select Case lColumna
                 Case 1
                     If Me.grdDepartamentos.Item(Me.grdDepartamentos.Row, 1).ToString.Trim.Length > 0 Then
-                        Me.grdDepartamentos.Item(Me.grdDepartamentos.Row, 1).ToString.ToUpper()
+                        Me.grdDepartamentos.Item(Me.grdDepartamentos.Row, 1) = Me.grdDepartamentos.Item(Me.grdDepartamentos.Row, 1).ToString.ToUpper()
                     End If
 
                     ' The old value is kept so that AfterColUpdate can restore it on a blank or
@@ -463,7 +471,7 @@ Partial Public Class catFrmABCdeProductos
                 End If
                 If grdDepartamentos.Item(grdDepartamentos.Row, 3) = 0 Then
                     Me.grdDepartamentos.EditActive = False
-                    Me.DepartamentosDS1.DepartamentoGridDT(Me.grdDepartamentos.Row).Delete()
+                    Me.grdDepartamentos.Delete()
                     Me.grdDepartamentos.Refresh()
                     Exit Sub
                 End If
