@@ -832,7 +832,7 @@ Partial Public Class catFrmABCdeProductos
             Select Case grdLaboratorios.Col
                 Case 1
                     If CType(grdLaboratorios.Item(grdLaboratorios.Row, 1), Object).ToString.Trim.Length > 0 Then
-                        CType(grdLaboratorios.Item(grdLaboratorios.Row, 1), Object).ToString.ToUpper()
+                        grdLaboratorios.Item(grdLaboratorios.Row, 1) = CType(grdLaboratorios.Item(grdLaboratorios.Row, 1), Object).ToString.ToUpper()
                     End If
                     ' BeforeColUpdate runs before AfterColUpdate for the same edit, so this keeps
                     ' the text as it was before the edit. AfterColUpdate puts it back when the new
