@@ -511,6 +511,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
             pnlCargaPrevia.Visible = True
             pnlExportarCatalogo.Visible = False
             pnlImportarProductos.Visible = False
+            pnlImportarCatalogoBase.Visible = False
             Select Case tipo
                 Case UtipoIntegracion.actualizacion
                     lblEncabezadoForma.Text = "Catálogo de Productos - Previo Actualizar"
