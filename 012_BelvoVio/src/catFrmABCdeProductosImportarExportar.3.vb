@@ -210,8 +210,9 @@ Partial Public Class catFrmABCdeProductosImportarExportar
     Private Function TextToExcel(ByVal pFileName As String, ByVal ruta As String, ByVal dtProductos As DataTable) As Boolean
 
 
+        Dim xlApp As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
-            Dim xlApp As New Microsoft.Office.Interop.Excel.Application
+            xlApp = New Microsoft.Office.Interop.Excel.Application
             ' FieldInfo marks column 1 as text so Excel keeps codes exactly as written, such as
             ' leading zeros. All other columns use the general format.
             Dim ImportOpts(0, 1) As Integer
@@ -274,6 +275,15 @@ Partial Public Class catFrmABCdeProductosImportarExportar
             Return True
 
         Catch ex As Exception
+            If xlApp IsNot Nothing Then
+                Try
+                    xlApp.DisplayAlerts = False
+                    xlApp.Quit()
+                Catch
+                End Try
+                xlApp = Nothing
+                GC.Collect()
+            End If
             Throw New Exception("Error al tratar de exportar el archivo de texto a excel con Interop", ex)
         End Try
     End Function
@@ -521,6 +531,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
                                     response.Close()
                                 End Using
                             Catch ex As Exception
+                                Throw
                             End Try
 
                         Else

@@ -26,6 +26,9 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
+        'Sin Excel no hay avisos que mostrar; se guarda lo que se pide.
+        Public Property DisplayAlerts() As Boolean = True
+
         'No hay proceso de Excel que terminar.
         Public Sub Quit()
         End Sub
