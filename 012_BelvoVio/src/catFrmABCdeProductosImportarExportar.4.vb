@@ -20,13 +20,13 @@ Partial Public Class catFrmABCdeProductosImportarExportar
     ''' titles and the data starts in row 2. Any error is rethrown wrapped with a fixed message.
     ''' </summary>
     Private Function exportarExcelPorPartes(ByVal dt As DataTable, ByVal ruta As String) As Boolean
+        Dim Exc As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim dc As System.Data.DataColumn 'define una columna
             Dim dr As System.Data.DataRow 'define una fila
             Dim fila As Integer
             Dim columna As Integer
             Dim nombreCol As String
-            Dim Exc As Microsoft.Office.Interop.Excel.Application
             Dim hoja As Object
             Dim libros_trabajo As Object
             Dim rangos As Microsoft.Office.Interop.Excel.Range
@@ -141,6 +141,15 @@ Partial Public Class catFrmABCdeProductosImportarExportar
             System.GC.Collect()
             Return True
         Catch ex As Exception
+            If Exc IsNot Nothing Then
+                Try
+                    Exc.DisplayAlerts = False
+                    Exc.Quit()
+                Catch
+                End Try
+                Exc = Nothing
+                System.GC.Collect()
+            End If
             Throw New Exception("Error al tratar de exportar a excel por partes", ex)
         End Try
     End Function
