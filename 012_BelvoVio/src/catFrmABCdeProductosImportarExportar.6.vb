@@ -170,7 +170,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
                     lclsProductos.borrarIntegracionProductos()
 
                     lConection = lcnConexion.Conection()
-                    Dim sbc As New SqlBulkCopy(lConection)
+                    Using sbc As New SqlBulkCopy(lConection)
                     ' Rows are sent 100 per batch, so 250 rows go as 100, 100 and 50.
                     sbc.BatchSize = 100
                     ' No column mappings are set, so columns map by position.
@@ -182,6 +182,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
                         lConection.Open()
                     End If
                     sbc.WriteToServer(ldtProductosIntegracionTemporal)
+                    End Using
 
                     ' Si la carga a la tabla temporal se realiza con exito, se inicia la integración de productos
                     If (lclsProductos.integrarCatalogoProductosBase("")) Then
@@ -273,7 +274,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
                 mostrarMensaje(240)
             End If
         Catch ex As Exception
-
+            mostrarMensaje(ex)
         End Try
     End Sub
 
