@@ -331,7 +331,11 @@ Partial Public Class catFrmABCdeProveedores
                     ' Shows only the detail lines of the purchase selected in grdEstadoCuenta,
                     ' using its column 0 as the folio. It must run after configuraGrid, which
                     ' rebinds that grid just before.
-                    .prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra ='" & grdEstadoCuenta(grdEstadoCuenta.Row, 0).ToString & "'"
+                    If .prComprasCreditoCabDT.DefaultView.Count > 0 Then
+                        .prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra ='" & grdEstadoCuenta(grdEstadoCuenta.Row, 0).ToString.Replace("'", "''") & "'"
+                    Else
+                        .prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra =''"
+                    End If
                 End With
                 traeDatos = True
             Else
@@ -469,9 +473,9 @@ Partial Public Class catFrmABCdeProveedores
                 d3 = CDbl(TxtTotal.Text)
             End If
 
-            ' Subtotal plus IVA must equal the total exactly. Example: 100.00 + 16.00 = 116.00
+            ' Subtotal plus IVA must equal the total to the cent. Example: 100.00 + 16.00 = 116.00
             ' passes, but a total of 116.01 is flagged.
-            If (d1 + d2) <> d3 Then
+            If Math.Round(d1 + d2, 2) <> Math.Round(d3, 2) Then
                 ErrorProvider1.SetError(TxtTotal, "Los importes de Subtotal, IVA y Total no coinciden, favor de verificar")
                 lblnError = True
             End If
