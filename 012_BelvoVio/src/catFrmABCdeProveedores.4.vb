@@ -196,7 +196,8 @@ Partial Public Class catFrmABCdeProveedores
                 ' Leaving the registration panel discards any payment amount typed so far.
                 txtImporteAbonar.Value = 0
                 txtImporteAbonar.Tag = 0
-                pnlCapturaAbonos.Visible = False
+                pnlRegNotasCredito.Visible = False
+                pnlEstadoCuenta.Visible = True
                 pnlEstadoCuenta.Enabled = True
                 lblEncabezadoForma.Text = Me.Text + " - Estado de Cuenta"
             End If
@@ -462,7 +463,7 @@ Partial Public Class catFrmABCdeProveedores
                 End If
             End If
         Catch ex As Exception
-
+            Throw New Exception("Error al tratar de mostrar el estado de cuenta", ex)
         End Try
     End Sub
     ''' <summary>
