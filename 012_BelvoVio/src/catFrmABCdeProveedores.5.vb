@@ -43,7 +43,7 @@ Partial Public Class catFrmABCdeProveedores
                     If btnBuscar.Enabled Then btnBuscar_Click_1(btnBuscar, New System.EventArgs)
 
                 Case Keys.F4
-                    btnModificar_Click_1(btnModificar, New System.EventArgs)
+                    If btnModificar.Enabled Then btnModificar_Click_1(btnModificar, New System.EventArgs)
 
                 Case Keys.F5
                     If btnImprimir.Enabled Then btnImprimir_Click(btnImprimir, New System.EventArgs)
