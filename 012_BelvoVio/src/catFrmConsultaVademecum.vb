@@ -1103,7 +1103,7 @@ Public Class catFrmConsultaVademecum
             ' grdMarcas lists brands in every mode except marca, where it is hidden, and
             ' contraindicacionesPorMarca, where it lists contraindications. Only here do its rows
             ' identify a product.
-            If Me.grdMarcas.Splits(0).Rows.Count > 1 _
+            If Me.grdMarcas.Splits(0).Rows.Count > 0 _
                 And (Me.cboTipoConsulta.SelectedIndex + 1 <> ModuloCatalogos.TipoConsultaVademecum.marca _
                      And Me.cboTipoConsulta.SelectedIndex + 1 <> ModuloCatalogos.TipoConsultaVademecum.contraindicacionesPorMarca) Then
 
@@ -1127,7 +1127,7 @@ Public Class catFrmConsultaVademecum
             If e.KeyCode = Keys.Enter Then
                 ' Same conditions as grdMarcas_DoubleClick, except that grdMain's row count is not
                 ' checked here.
-                If Me.grdMarcas.Splits(0).Rows.Count > 1 _
+                If Me.grdMarcas.Splits(0).Rows.Count > 0 _
                     And (Me.cboTipoConsulta.SelectedIndex + 1 <> ModuloCatalogos.TipoConsultaVademecum.marca _
                          And Me.cboTipoConsulta.SelectedIndex + 1 <> ModuloCatalogos.TipoConsultaVademecum.contraindicacionesPorMarca) Then
                     If Me.grdMarcas.Item(Me.grdMarcas.Row, "prDescripcion").ToString() <> "" Then
