@@ -203,8 +203,8 @@ Public Class catFrmCotizaciones
                 .Splits(0).DisplayColumns(ColumnaGridListadoCotizacion.importe).DataColumn.NumberFormat = "#,###,##0.00"
                 .Columns(ColumnaGridListadoCotizacion.importe).NumberFormat = "#,###,##0.00"
 
-                .Splits(0).DisplayColumns(ColumnaGridListadoCotizacion.fechaCotizacion).DataColumn.NumberFormat = "dd/MMM/yyyy hh:mm"
-                .Splits(0).DisplayColumns(ColumnaGridListadoCotizacion.fechavigencia).DataColumn.NumberFormat = "dd/MMM/yyyy hh:mm"
+                .Splits(0).DisplayColumns(ColumnaGridListadoCotizacion.fechaCotizacion).DataColumn.NumberFormat = "dd/MMM/yyyy HH:mm"
+                .Splits(0).DisplayColumns(ColumnaGridListadoCotizacion.fechavigencia).DataColumn.NumberFormat = "dd/MMM/yyyy HH:mm"
 
                 .Splits(0).DisplayColumns(ColumnaGridListadoCotizacion.importe).Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
 
@@ -771,7 +771,7 @@ Public Class catFrmCotizaciones
             lDSCotizaciones.Clear()
             lcodigoCliente = 0
             lnombreCliente = ""
-            txtConsulta.Value = ""
+            txtFiltro.Value = ""
             rbSemana.Checked = True
         Catch ex As Exception
             Throw New Exception("Error al tratar de limpiar el formulario", ex)
