@@ -455,7 +455,7 @@ Public Class cnfFrmBaseCatalogos
                     ElseIf TypeOf ctl Is Infragistics.Win.UltraWinEditors.UltraCheckEditor Then
                         If CType(ctl, Infragistics.Win.UltraWinEditors.UltraCheckEditor).Checked <> CType(ctl, Infragistics.Win.UltraWinEditors.UltraCheckEditor).Tag Then Return True
                     ElseIf TypeOf ctl Is Infragistics.Win.UltraWinEditors.UltraComboEditor Then
-                        If CType(ctl, Infragistics.Win.UltraWinEditors.UltraComboEditor).SelectedItem.DataValue <> CType(ctl, Infragistics.Win.UltraWinEditors.UltraComboEditor).Tag Then Return True
+                        If If(CType(ctl, Infragistics.Win.UltraWinEditors.UltraComboEditor).SelectedItem Is Nothing, Nothing, CType(ctl, Infragistics.Win.UltraWinEditors.UltraComboEditor).SelectedItem.DataValue) <> CType(ctl, Infragistics.Win.UltraWinEditors.UltraComboEditor).Tag Then Return True
                     ElseIf TypeOf ctl Is C1.Win.C1Input.C1TextBox Then
                         If CType(ctl, C1.Win.C1Input.C1TextBox).Text <> CType(ctl, C1.Win.C1Input.C1TextBox).Tag Then Return True
                     ElseIf TypeOf ctl Is C1.Win.C1List.C1Combo Then
