@@ -343,7 +343,7 @@ Public Class cnfFrmConexionBD
     ''' and leaves the list empty; other errors are wrapped and rethrown.
     ''' </summary>
     Private Function obtenerBasesDatos() As Boolean
-        Dim lSqlConexion As SqlConnection
+        Dim lSqlConexion As SqlConnection = Nothing
         Dim lDTSDatosBD As DataTable
         Dim lDVDatosBD As DataView
         Dim lrdvDatosBD As DataRowView
@@ -387,6 +387,7 @@ Public Class cnfFrmConexionBD
             Else
                 cboBaseDatos.DropDownStyle = ComboBoxStyle.DropDown
             End If
+            If lSqlConexion IsNot Nothing Then lSqlConexion.Dispose()
 
         End Try
     End Function
@@ -457,34 +458,47 @@ Public Class cnfFrmConexionBD
 
             Dim regKey As RegistryKey
             regKey = Registry.LocalMachine.OpenSubKey(lLlaveRegistro, True)
+            cerrarLlave(regKey)
 
             ' Se crea el Path de acceso a la llave de registro.
-            Registry.LocalMachine.CreateSubKey _
-            (lLlaveRegistro & "\Torvavan", RegistryKeyPermissionCheck.ReadWriteSubTree)
+            cerrarLlave(Registry.LocalMachine.CreateSubKey _
+            (lLlaveRegistro & "\Torvavan", RegistryKeyPermissionCheck.ReadWriteSubTree))
             regKey = Registry.LocalMachine.OpenSubKey(lLlaveRegistro & "\Torvavan", True)
+            cerrarLlave(regKey)
 
-            Registry.LocalMachine.CreateSubKey _
-                        (lLlaveRegistro & "\Torvavan\BelvoVio\", RegistryKeyPermissionCheck.Default)
+            cerrarLlave(Registry.LocalMachine.CreateSubKey _
+                        (lLlaveRegistro & "\Torvavan\BelvoVio\", RegistryKeyPermissionCheck.Default))
             regKey = Registry.LocalMachine.OpenSubKey _
             (lLlaveRegistro & "\Torvavan\BelvoVio\", True)
+            cerrarLlave(regKey)
 
-            Registry.LocalMachine.CreateSubKey _
-                        (lLlaveRegistro & "\Torvavan\BelvoVio\ConexionSQL", RegistryKeyPermissionCheck.Default)
+            cerrarLlave(Registry.LocalMachine.CreateSubKey _
+                        (lLlaveRegistro & "\Torvavan\BelvoVio\ConexionSQL", RegistryKeyPermissionCheck.Default))
             lKeyRegistro = Registry.LocalMachine.OpenSubKey _
             (lLlaveRegistro & "\Torvavan\BelvoVio\ConexionSQL", True)
 
 
-            lKeyRegistro.SetValue("servidorSQL", lServidorSQL)
-            lKeyRegistro.SetValue("baseDatos", lBaseDatos)
-            lKeyRegistro.SetValue("autenticacionWindows", lAutenticacionWindows)
-            lKeyRegistro.SetValue("usuarioSQL", lUsuarioSQL)
-            lKeyRegistro.SetValue("contraseñaSQL", lContraseñaSQL)
+            Try
+                lKeyRegistro.SetValue("servidorSQL", lServidorSQL)
+                lKeyRegistro.SetValue("baseDatos", lBaseDatos)
+                lKeyRegistro.SetValue("autenticacionWindows", lAutenticacionWindows)
+                lKeyRegistro.SetValue("usuarioSQL", lUsuarioSQL)
+                lKeyRegistro.SetValue("contraseñaSQL", lContraseñaSQL)
+            Finally
+                cerrarLlave(lKeyRegistro)
+            End Try
 
             Return True
         Catch ex As Exception
             Return False
         End Try
     End Function
+
+    Private Sub cerrarLlave(ByVal llave As RegistryKey)
+        If llave IsNot Nothing Then
+            llave.Close()
+        End If
+    End Sub
 
     ''' <summary>
     ''' True only when the InstalledInstances list contains an entry equal to SQLEXPRESS.
@@ -667,7 +681,7 @@ Public Class cnfFrmConexionBD
                                         'AQUI GUARDAR LOS DATOS DE CONEXION SI EL USUARIO LO DESEA
                                         If mostrarMensaje("No se pudo establecer conexión al Servidor y Base de Datos. " & vbNewLine & " ¿Desea guardar la información de todas formas?", _
                                                           cnfFrmMensajes.tipoBotones.YesNo, cnfFrmMensajes.tipoIcono.tipoPregunta) = Windows.Forms.DialogResult.Yes Then
-                                            If guardarConexionSQL(cboServidor.Text, cboBaseDatos.Text, prAutenticacionWindows, prNombreUsarioSQL, prPasswordSQL) = True Then
+                                            If guardarConexionSQL(lNombreServidorSQLLocal, "BDBelvoVio", prAutenticacionWindows, prNombreUsarioSQL, prPasswordSQL) = True Then
                                                 Me.DialogResult = Windows.Forms.DialogResult.No
                                                 lCerrarVentana = True
                                                 Me.Close()
@@ -746,7 +760,7 @@ Public Class cnfFrmConexionBD
                                 'AQUI GUARDAR LOS DATOS DE CONEXION SI EL USUARIO LO DESEA
                                 If mostrarMensaje("No se pudo establecer conexión al Servidor y Base de Datos. " & vbNewLine & " ¿Desea guardar la información de todas formas?", _
                                                   cnfFrmMensajes.tipoBotones.YesNo, cnfFrmMensajes.tipoIcono.tipoPregunta) = Windows.Forms.DialogResult.Yes Then
-                                    If guardarConexionSQL(cboServidor.Text, cboBaseDatos.Text, prAutenticacionWindows, prNombreUsarioSQL, prPasswordSQL) = True Then
+                                    If guardarConexionSQL(lNombreServidorSQLLocal, "BDBelvoVio", prAutenticacionWindows, prNombreUsarioSQL, prPasswordSQL) = True Then
                                         Me.DialogResult = Windows.Forms.DialogResult.No
                                         lCerrarVentana = True
                                         Me.Close()
