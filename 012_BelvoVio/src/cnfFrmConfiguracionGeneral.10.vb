@@ -5,6 +5,8 @@ Imports Microsoft.Win32
 Partial Public Class cnfFrmConfiguracionGeneral
     Inherits BelvoVio.cnfFrmBase
 
+    Private lSaliendoAplicacion As Boolean = False
+
 #Region "Private Subs Sucursal"
 
     Private Sub CargaSucursal()
@@ -483,13 +485,14 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         ' The flag is set before Application.Exit so the closing that Exit raises
                         ' does not ask again.
                         lExisteConfiguracion = True
+                        lSaliendoAplicacion = True
                         Application.Exit()
                     Case Windows.Forms.DialogResult.Cancel
                         e.Cancel = True
                 End Select
             End If
 
-            If lExisteConfiguracion = True Then
+            If lExisteConfiguracion = True And Not lSaliendoAplicacion Then
                 ' Closing is blocked only when the combo is blank and the stored code is also 0.
                 ' The company country is checked before the issuing country, and only one message
                 ' is shown per attempt.
