@@ -215,7 +215,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                                     End If
                                     lValor = lValor & .Text.Substring(lIndice, 1)
                                 Next
-                                lValor = lValor + grdConsultaRapida(grdConsultaRapida.Row, GridConsultaRapidaColumnaBusqueda)
+                                lValor = CType(grdConsultaRapida(grdConsultaRapida.Row, GridConsultaRapidaColumnaBusqueda), String)
                             End If
                             AvanzarControlEnter = False
                             If Not lValor = "" Then
