@@ -221,10 +221,15 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     Return True
                 End If
             End With
+        Catch ex As FormatException
+            Me.TabLayouts.SelectedIndex = 3
+            Me.grdFacturas.Focus()
+            mostrarMensaje(184)
+            Return False
         Catch ex As Exception
-            ' Any failure while reading or comparing is rethrown as this single exception. That
+            ' Any other failure while reading or comparing is rethrown as this single exception. That
             ' includes Integer.Parse overflowing on values beyond the Integer range.
-            Throw New Exception("Error al validar la pestaña de Facturas Electricas")
+            Throw New Exception("Error al validar la pestaña de Facturas Electricas", ex)
         End Try
     End Function
 #End Region ' Ventas
