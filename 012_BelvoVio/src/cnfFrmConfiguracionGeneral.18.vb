@@ -101,9 +101,10 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         Return False
                     ElseIf Int32.Parse(lValida1) <= Int32.Parse(lValida2) And Int32.Parse(lValida3) <= Int32.Parse(lValida4) And Int32.Parse(lValida5) <= Int32.Parse(lValida6) And Int32.Parse(lValida7) <= Int32.Parse(lValida8) And Int32.Parse(lValida9) <= Int32.Parse(lValida10) And Int32.Parse(lValida11) <= Int32.Parse(lValida12) And Int32.Parse(lValida13) <= Int32.Parse(lValida14) Then
                         ' The overlap test runs only after every row has lower <= upper. Its
-                        ' containment check assumes ordered bounds. Here rows 0 through 4 are
+                        ' containment check assumes ordered bounds. Here rows 0 through 6 are
                         ' compared.
-                        If fnValidaRango(4, 5) Then
+                        If fnValidaRango(6, 5) Then
+                            mostrarMensaje("Los rangos de posiciones de los renglones no deben encimarse", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                             Me.TabLayouts.SelectedIndex() = 4
                             Me.grdCatalogo.Focus()
                             Return False
