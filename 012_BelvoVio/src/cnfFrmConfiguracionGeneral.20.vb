@@ -140,7 +140,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                             lBoleanoCambiosPrecio = True
                             Return True
                         Else
-                            lBoleanoPreciosPedido = False
+                            lBoleanoCambiosPrecio = False
                             Return False
                         End If
                     End If
@@ -203,7 +203,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                             lValida2 = IIf(IsNumeric(lGrid.Item(4, 3)) = True, lGrid.Item(4, 3), 0)
                             fnSepararCadena(ldsConfigCopia.LayOutPreciosPedidosDT.Rows.Item(0).Item(14))
                             If (lValida1 <> lValorCoordenada1) Or (lValida2 <> lValorcoordenada2) Then
-                                lBoleanoOfertasPedido = True
+                                lBoleanoPreciosPedido = True
                                 Return True
                             End If
                             lBoleanoPreciosPedido = False
@@ -597,9 +597,11 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         lValida8 = IIf(IsNumeric(lGrid.Item(3, 3)) = True, lGrid.Item(3, 3), 0)
                         lValida9 = IIf(IsNumeric(lGrid.Item(4, 2)) = True, lGrid.Item(4, 2), 0)
                         lValida10 = IIf(IsNumeric(lGrid.Item(4, 3)) = True, lGrid.Item(4, 3), 0)
-                        lValida11 = IIf(IsNumeric(lGrid.Item(6, 2)) = True, lGrid.Item(6, 2), 0)
-                        lValida12 = IIf(IsNumeric(lGrid.Item(6, 3)) = True, lGrid.Item(6, 3), 0)
-                        If Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Or Integer.Parse(lValida7) <> 0 Or Integer.Parse(lValida8) <> 0 Or Integer.Parse(lValida9) <> 0 Or Integer.Parse(lValida10) <> 0 Or Integer.Parse(lValida11) <> 0 Or Integer.Parse(lValida12) <> 0 Then
+                        lValida11 = IIf(IsNumeric(lGrid.Item(5, 2)) = True, lGrid.Item(5, 2), 0)
+                        lValida12 = IIf(IsNumeric(lGrid.Item(5, 3)) = True, lGrid.Item(5, 3), 0)
+                        lValida13 = IIf(IsNumeric(lGrid.Item(6, 2)) = True, lGrid.Item(6, 2), 0)
+                        lValida14 = IIf(IsNumeric(lGrid.Item(6, 3)) = True, lGrid.Item(6, 3), 0)
+                        If Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Or Integer.Parse(lValida7) <> 0 Or Integer.Parse(lValida8) <> 0 Or Integer.Parse(lValida9) <> 0 Or Integer.Parse(lValida10) <> 0 Or Integer.Parse(lValida11) <> 0 Or Integer.Parse(lValida12) <> 0 Or Integer.Parse(lValida13) <> 0 Or Integer.Parse(lValida14) <> 0 Then
                             lBoleanoCatalogo = True
                             Return True
                         Else
