@@ -505,7 +505,9 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         Try
                             ' Image.FromFile keeps the file open for as long as the image is in
                             ' use.
+                            Dim imagenAnterior As Image = picLogoEmpresa.Image
                             picLogoEmpresa.Image = Image.FromFile(txtRutaLogoEmpresa.Text)
+                            If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
                             btnQuitarImagen.Enabled = True
                         Catch ex As Exception
                             mostrarMensaje(237)
@@ -538,7 +540,9 @@ Partial Public Class cnfFrmConfiguracionGeneral
     Private Sub btnQuitarImagen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuitarImagen.Click
         Try
             ' Only the picture is cleared; txtRutaLogoEmpresa keeps its path.
+            Dim imagenAnterior As Image = picLogoEmpresa.Image
             picLogoEmpresa.Image = Nothing
+            If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
             btnQuitarImagen.Enabled = False
 
         Catch ex As Exception
@@ -699,7 +703,9 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     If archivo.FileName.Length <= 500 Then
 
                         Try
+                            Dim imagenAnterior As Image = picCodigoBarrasBidimensional.Image
                             picCodigoBarrasBidimensional.Image = Image.FromFile(archivo.FileName)
+                            If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
                             ' Stretched so the whole code fits the picture box whatever the image
                             ' size.
                             picCodigoBarrasBidimensional.SizeMode = PictureBoxSizeMode.StretchImage
