@@ -54,7 +54,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     Else
                         'Aqui viene enmedio del codigo
                         For i = 0 To lText.Text.Trim.Length - 1
-                            If Not IsNumeric(lText.Text.Substring(i, 1)) Then
+                            If Not IsNumeric(lText.Text.Substring(i, 1)) AndAlso lText.Text.Substring(i, 1) <> "?" Then
                                 liCodigo = ""
                                 Exit Sub
                             ElseIf lText.Text.Substring(i, 1) = "?" Then
@@ -62,7 +62,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                             End If
                             liCodigo = liCodigo & lText.Text.Substring(i, 1)
                         Next
-                        liCodigo = liCodigo + grdConsultaRapida.Item(grdConsultaRapida.Row, Me.GridConsultaRapidaColumnaBusqueda)
+                        liCodigo = grdConsultaRapida.Item(grdConsultaRapida.Row, Me.GridConsultaRapidaColumnaBusqueda)
                     End If
                     Me.AvanzarControlEnter = False
                     If liCodigo <> "" Then
