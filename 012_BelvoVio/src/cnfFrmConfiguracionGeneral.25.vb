@@ -370,6 +370,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 mostrarMensaje("Opcion valida solo en el servidor", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)
                 Return
             End If
+            keysoft.Close()
 
             Dim dialogo As DialogResult
 
@@ -383,7 +384,11 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 End If
                 ' DeleteSubKey throws if ConexionSQL does not exist or still has subkeys. The
                 ' catch then shows the error and the restart does not happen.
-                key.DeleteSubKey("ConexionSQL")
+                Try
+                    key.DeleteSubKey("ConexionSQL")
+                Finally
+                    key.Close()
+                End Try
                 mostrarMensaje("Se ha eliminado la conexión a la base de datos, se va a reiniciar el sistema para que seleccione una base de datos", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)
                 Threading.Thread.Sleep(2000)
                 ' Restart closes this instance and starts a new one, which has to ask for a
@@ -511,7 +516,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
     Private Sub btnCatalagoGastos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCatalagoGastos.Click
         Try
 
-            ldtConfiguracionGastos.Clear()
+            ldtCatalagoGastos.Clear()
             ConfiguracionGeneralDS.catalagoGastosDT.Clear()
 
             configuraGridCatalagoGastos()
@@ -635,7 +640,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 Case 1
 
                     If (grdCatalagoGastos(grdCatalagoGastos.Row, 1)).ToString.Trim.Length > 0 Then
-                        Call grdCatalagoGastos(grdCatalagoGastos.Row, 1).ToString.ToUpper()
+                        grdCatalagoGastos(grdCatalagoGastos.Row, 1) = grdCatalagoGastos(grdCatalagoGastos.Row, 1).ToString.ToUpper()
                     End If
                     lCatalagoGastoAnterior = (e.OldValue).ToString
 
