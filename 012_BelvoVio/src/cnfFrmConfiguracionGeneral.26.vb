@@ -27,6 +27,8 @@ Partial Public Class cnfFrmConfiguracionGeneral
     Inherits cnfFrmBase
 #Region "Declaraciones"
 
+    Private lGastoFilaMovida As Boolean
+
 
     Private Enum Factura
         CodigoProveedor
@@ -377,6 +379,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                             ' A valid amount moves the cursor down one row. On the last visible
                             ' row it goes to Aceptar instead, so typing the amounts is
                             ' Enter-driven.
+                            lGastoFilaMovida = True
                             If grdConfiguracionGastos.Row <> grdConfiguracionGastos.VisibleRows - 1 Then
                                 grdConfiguracionGastos.Focus()
                                 grdConfiguracionGastos.Row = grdConfiguracionGastos.Row + 1
@@ -450,7 +453,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
     ''' </summary>
     Private Sub grdConfiguracionGastos_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdConfiguracionGastos.KeyDown
         Try
-            If e.KeyCode = Keys.Enter Then
+            If e.KeyCode = Keys.Enter AndAlso Not lGastoFilaMovida Then
 
                 Select Case grdConfiguracionGastos.Col
                     Case 5
@@ -497,6 +500,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
                 ' Commit the open edit here, before KeyDown changes the row, so the typed amount
                 ' is not lost in the move.
+                lGastoFilaMovida = False
                 If grdConfiguracionGastos.EditActive Then
                     grdConfiguracionGastos.UpdateData()
                 End If
