@@ -30,6 +30,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     End If
                 Catch ex As Exception
                     lcnConexion.RollbackTran()
+                    Return False
                 End Try
             ElseIf pnlCatalagoGastos.Visible = True Then
                 Try
@@ -55,6 +56,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
                 Catch ex As Exception
                     lcnConexion.RollbackTran()
+                    Return False
                 End Try
             End If
             If pnlConfiguracionGastos.Visible = True Then
@@ -80,6 +82,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
                 Catch ex As Exception
                     lcnConexion.RollbackTran()
+                    Return False
                 End Try
             End If
 
@@ -406,7 +409,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                                     lClsConfiguracionGeneral.prFEañoAprobacion = Val(txtAñoAprobacion.Text)
                                     lClsConfiguracionGeneral.prFEWebServiceProveedor = txtWebServiceDiverza.Text
                                     lClsConfiguracionGeneral.prFERutaCertificadoProveedor = txtCertificadoDiverza.Text
-                                    lClsConfiguracionGeneral.prFEWebServiceCancelacionProveedor = txtWebServiceCancelacionDiverza.Tag
+                                    lClsConfiguracionGeneral.prFEWebServiceCancelacionProveedor = txtWebServiceCancelacionDiverza.Text
                                     '******************************************************************************
                                     lClsConfiguracionGeneral.prFEURLTimbradoPAX = txtPAXRutaTimbre.Text
                                     lClsConfiguracionGeneral.prFEUsuarioTimbradoPAX = txtPAXUsuarioTimbrado.Text
@@ -507,9 +510,11 @@ Partial Public Class cnfFrmConfiguracionGeneral
                                             resBol2 = True
                                         Else
                                             lcnConexion.RollbackTran()
+                                            Return False
                                         End If
 
                                     Else
+                                        lcnConexion.RollbackTran()
                                         Return False
                                     End If
                                 End If
