@@ -590,7 +590,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 pnlRespaldos.Visible = False
                 pnlTickets.Visible = False
                 pnlVentas.Visible = True
-                TabControl1.SelectedIndex = 3
+                TabControl1.SelectedIndex = 2
                 Return False
             End If
             If chkPTPagoElectronico.Checked = True And (chkPagoEmpresasLDI.Checked = True Or chkDatalogicPS.Checked = True) Then
@@ -604,7 +604,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 pnlRespaldos.Visible = False
                 pnlTickets.Visible = False
                 pnlVentas.Visible = True
-                TabControl1.SelectedIndex = 2
+                TabControl1.SelectedIndex = 3
                 Return False
             End If
             If chkDatalogicPS.Checked = True And (chkPagoEmpresasLDI.Checked = True Or chkPTPagoElectronico.Checked = True) Then
