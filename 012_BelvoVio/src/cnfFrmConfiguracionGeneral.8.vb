@@ -20,8 +20,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
     ''' <summary>
     ''' Null input throws on Trim and comes back wrapped as "Error al validar el RFC", not as False.
-    ''' Length is checked on the trimmed text, while the character checks index the string as
-    ''' passed.
+    ''' Length and the character checks both use the trimmed text.
     ''' </summary>
     Private Function validaRFC(ByVal RFC As String) As Boolean
         Try
@@ -30,6 +29,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
             ' Length alone picks the layout. For 12, e.g. "ABC010203XY1" is 3 letters, 6 digits
             ' and 3 letters or digits. For 13, e.g. "ABCD010203XY1", it is 4 letters, 6 digits and
             ' 3 letters or digits.
+            RFC = RFC.Trim
             If RFC.Trim.Length = 13 Or RFC.Trim.Length = 12 Then 'para validar la sintaxis de un RFC hay reglas, los RFC regularmente traen 13 caracteres
                 If RFC.Trim.Length = 12 Then 'Verifica si es RFC de Personas Morales o Razones Sociales 
                     'Si es de una Razon social, los tres primeros valores son letras, los 6 siguientes son numeros y los 3 ultimos son numeros o letras.
@@ -109,7 +109,8 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         Else
                             For lintCont2 As Integer = 0 To lstrIPs.Length - 1
                                 ' For example, "10..0.1" has 4 parts, but the second one is empty.
-                                If lstrIPs(lintCont2).Length = 0 Then
+                                Dim lintValor As Integer
+                                If lstrIPs(lintCont2).Length = 0 OrElse Not Integer.TryParse(lstrIPs(lintCont2), lintValor) OrElse lintValor < 0 Then
                                     mostrarMensaje("Escriba una dirección IP válida para la telefónica: '" & .telefonica & "'", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                                     Return False
                                 End If
