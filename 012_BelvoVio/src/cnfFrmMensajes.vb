@@ -329,11 +329,17 @@ Public Class cnfFrmMensajes
                 ' centred OK button. The icon and banner are not set on this path, so they stay as
                 ' the designer or an earlier call on this instance left them.
                 lblMensaje.Text = "No se encontró el código de mensaje proporcionado"
+                btnCancelar.Visible = False
+                btnSi.Visible = False
+                btnNo.Visible = False
+                btnIgnorar.Visible = False
+                btnReintentar.Visible = False
                 Dim left As Integer = (Width / 2) - (btnOk.Width / 2)
                 Dim top As Integer = (lTopBotones)
                 btnOk.Visible = True
                 btnOk.Location = New Drawing.Point(left, top)
                 btnOk.Focus()
+                Me.ActiveControl = btnOk
                 ShowDialog()
             End If
             ' This is the value set by a button handler or the KeyDown handler, read after the
@@ -476,7 +482,7 @@ Public Class cnfFrmMensajes
                     left = (Width / 2) + (Width / 5) - (btnNo.Width / 2)
                     top = (lTopBotones)
                     btnNo.Location = New Drawing.Point(left, top)
-                    Me.ActiveControl = btnCancelar
+                    Me.ActiveControl = btnNo
                     ShowDialog()
                 Case tipoBotones.YesNoCancel
                     btnSi.Visible = True
