@@ -82,10 +82,12 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnConsultaMovtos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConsultaMovtos.Click
         Try
             ' Cleared first, so Instanciar receives Nothing here rather than a form from an
-            ' earlier click. Any exception is discarded, so a screen that fails to open shows no
-            ' message.
+            ' earlier click. Instanciar throws nothing: a screen that fails to open makes it
+            ' return False, and the message below says so.
             lformaGeneral = Nothing
-            lCreaInstancia.Instanciar(lformaGeneral, "invFrmConsultaMovimientos", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent)
+            If Not lCreaInstancia.Instanciar(lformaGeneral, "invFrmConsultaMovimientos", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
+                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+            End If
         Catch ex As Exception
         End Try
     End Sub
@@ -93,7 +95,9 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnConsultaSaldosClientes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConsultaSaldosClientes.Click
         Try
             lformaGeneral = Nothing
-            lCreaInstancia.Instanciar(lformaGeneral, "cajFrmConsultaSaldoClientes", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent)
+            If Not lCreaInstancia.Instanciar(lformaGeneral, "cajFrmConsultaSaldoClientes", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
+                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+            End If
         Catch ex As Exception
         End Try
     End Sub
@@ -101,7 +105,9 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnConsultaSaldosProveedores_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConsultaSaldosProveedores.Click
         Try
             lformaGeneral = Nothing
-            lCreaInstancia.Instanciar(lformaGeneral, "comFrmConsultaSaldosProveedores", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent)
+            If Not lCreaInstancia.Instanciar(lformaGeneral, "comFrmConsultaSaldosProveedores", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
+                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+            End If
         Catch ex As Exception
         End Try
     End Sub
@@ -109,7 +115,9 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnVentaPendiente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemesas.Click
         Try
             lformaGeneral = Nothing
-            lCreaInstancia.Instanciar(frmCapturaVentas, "cajFrmVentasRemesas", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent)
+            If Not lCreaInstancia.Instanciar(frmCapturaVentas, "cajFrmVentasRemesas", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
+                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+            End If
         Catch ex As Exception
         End Try
     End Sub
@@ -117,7 +125,9 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnIngresosCaja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIngresosCaja.Click
         Try
             lformaGeneral = Nothing
-            lCreaInstancia.Instanciar(lformaGeneral, "cajFrmIngresosCaja", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent)
+            If Not lCreaInstancia.Instanciar(lformaGeneral, "cajFrmIngresosCaja", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
+                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+            End If
         Catch ex As Exception
         End Try
     End Sub
@@ -125,7 +135,9 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnRetirosCaja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetirosCaja.Click
         Try
             lformaGeneral = Nothing
-            lCreaInstancia.Instanciar(lformaGeneral, "cajFrmRetirosCaja", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent)
+            If Not lCreaInstancia.Instanciar(lformaGeneral, "cajFrmRetirosCaja", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
+                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+            End If
         Catch ex As Exception
         End Try
     End Sub
@@ -133,7 +145,9 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnTiempoAire_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTiempoAire.Click
         Try
             lformaGeneral = Nothing
-            lCreaInstancia.Instanciar(lformaGeneral, "cajFrmVentasTiempoAire", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent)
+            If Not lCreaInstancia.Instanciar(lformaGeneral, "cajFrmVentasTiempoAire", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
+                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+            End If
         Catch ex As Exception
         End Try
     End Sub
@@ -141,7 +155,9 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnPagoServiciosElectronicos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPagoServiciosElectronicos.Click
         Try
             lformaGeneral = Nothing
-            lCreaInstancia.Instanciar(lformaGeneral, "cajFrmPagoServicios", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent)
+            If Not lCreaInstancia.Instanciar(lformaGeneral, "cajFrmPagoServicios", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
+                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+            End If
         Catch ex As Exception
         End Try
     End Sub
@@ -171,7 +187,9 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnVademecum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVademecum.Click
         Try
             lformaGeneral = Nothing
-            lCreaInstancia.Instanciar(lformaGeneral, "catFrmConsultaVademecum", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent)
+            If Not lCreaInstancia.Instanciar(lformaGeneral, "catFrmConsultaVademecum", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
+                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+            End If
         Catch ex As Exception
         End Try
     End Sub
