@@ -201,8 +201,14 @@ Public Class cnfFrmPublicidad
             Dim lblnOcultaImagen As Boolean
             Dim arrpatron() As String
             Dim lImagen As Image
+            Dim lIntentos As Integer = 0
             Do
                 If ldtNombreImagenes.Rows.Count = 0 Then
+                    Exit Sub
+                End If
+                lIntentos = lIntentos + 1
+                If lIntentos > ldtNombreImagenes.Rows.Count Then
+                    picPublicidad.Image = My.Resources.ImagenPublicidadDefault2
                     Exit Sub
                 End If
                 'Condiciones para vuelve a traer las imagenes
@@ -252,6 +258,9 @@ Public Class cnfFrmPublicidad
                             End If
 
                             ContadorRecorrido = ContadorRecorrido + 1
+                        Else
+                            ContadorRecorrido = ContadorRecorrido + 1
+                            lblnOcultaImagen = True
                         End If
                     Else
                         ContadorRecorrido = ContadorRecorrido + 1
@@ -294,7 +303,9 @@ Public Class cnfFrmPublicidad
 
         'save the Image to a temporary file
         Dim tempFile As String = Path.GetTempFileName
-        Dim fs As New FileStream(tempFile, FileMode.OpenOrCreate, FileAccess.ReadWrite)
+        Dim fs As FileStream = Nothing
+        Try
+        fs = New FileStream(tempFile, FileMode.OpenOrCreate, FileAccess.ReadWrite)
         img.Save(fs, System.Drawing.Imaging.ImageFormat.Png)
 
         'load the entire file into a buffer
@@ -306,6 +317,10 @@ Public Class cnfFrmPublicidad
 
         'Return the file as an array of bytes
         Return Buffer
+        Finally
+            If fs IsNot Nothing Then fs.Close()
+            File.Delete(tempFile)
+        End Try
 
     End Function
     Public Shared Function Bytes2Image(ByVal bytes As Byte()) As Image
