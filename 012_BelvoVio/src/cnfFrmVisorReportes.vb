@@ -434,9 +434,10 @@ Public Class cnfFrmVisorReportes
                     'En el caso en que no exista tal objeto el título se tomará de la propiedad msCaptionFormReporte
                     Try
                         ' The title comes from the report's txtEncabezado object when it exists.
-                        ' Otherwise Me.Text keeps whatever it had before.
+                        ' Otherwise Me.Text takes the caption held in msCaptionFormReporte.
                         Me.Text = CType(mrptReporte.ReportDefinition.ReportObjects.Item("txtEncabezado"), CrystalDecisions.CrystalReports.Engine.TextObject).Text
                     Catch exEx As Exception
+                        Me.Text = msCaptionFormReporte
 
                     End Try
 
