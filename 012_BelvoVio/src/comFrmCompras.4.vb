@@ -377,6 +377,7 @@ Partial Public Class comFrmCompras
                 For lintRows = 0 To ldtExistenciasMovimiento.Rows.Count - 1
                     ldtExistenciasLote.ImportRow(ldtExistenciasMovimiento(lintRows))
                 Next
+                lfrmCapturaLoteCaducidad.Dispose()
 
                 Me.ldtExistenciasLote.AcceptChanges()
             Else
