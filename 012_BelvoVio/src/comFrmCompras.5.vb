@@ -53,7 +53,6 @@ Partial Public Class comFrmCompras
                     If sender.Text.Substring(0, 1) = "?" Then
                         grdConsultaRapida.Focus()
                         lsCadena = grdConsultaRapida(grdConsultaRapida.Row, GridConsultaRapidaColumnaBusqueda)
-                        lClsBase.ObtieneValores(lsCadena, 0)
                     Else
                         For i As Integer = 0 To sender.Text.Trim.Length - 1
                             If (Not (sender.Text.Substring(i, 1) = "?")) Then
@@ -133,7 +132,6 @@ Partial Public Class comFrmCompras
                         txtNombreProveedor.Enabled = True
                         txtNombreProveedor.Focus()
                     End If
-                    txtConsulta.Focus()
                 Case Else
                     lControl = txtConsulta
                     agregarProducto(ConsultaRapidaValorRegresado.ToString)
@@ -327,8 +325,8 @@ Partial Public Class comFrmCompras
                             Exit Sub
                         Else
                             lsCaracter = "."
-                            For i As Integer = 0 To grdDetalleCompra.Columns(3).Value.ToString.Length - 1
-                                If grdDetalleCompra.Columns(3).Value.ToString.Substring(i, 1) = "." Then
+                            For i As Integer = 0 To grdDetalleCompra.Columns(grdDetalleCompra.Col).Value.ToString.Length - 1
+                                If grdDetalleCompra.Columns(grdDetalleCompra.Col).Value.ToString.Substring(i, 1) = "." Then
                                     e.Handled = True
                                 End If
                             Next
