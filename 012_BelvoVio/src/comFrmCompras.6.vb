@@ -134,6 +134,7 @@ Partial Public Class comFrmCompras
         Try
             If pnlActualizarPrecioEspecial.Visible = True Then
                 e.Handled = True
+                Exit Sub
             End If
             Dim lclsProveedor As New ModuloCatalogos.Proveedores(lcnConexion, ProyectoBase.ClaseBase.uTipoConsulta.Listado)
             Dim ldtListado As New ModuloCatalogos.ProveedoresDS.ProveedoresListadoDTDataTable
@@ -359,8 +360,7 @@ Partial Public Class comFrmCompras
     ''' <summary>
     ''' Each edit recomputes its partner column and the margin: 5 and 6 feed column 10, and 7 and 8
     ''' feed column 11. After 5, 6 and 7, focus moves to the next column, so the user tabs through
-    ''' percent, price, percent, price. Any exception here is swallowed, so a failed recalculation
-    ''' leaves the other cells as they were.
+    ''' percent, price, percent, price. Any exception here is reported with mostrarMensaje.
     ''' </summary>
     Private Sub grdProductosPrecios_AfterColUpdate(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.ColEventArgs) Handles grdProductosPrecios.AfterColUpdate
         Try
@@ -401,6 +401,7 @@ Partial Public Class comFrmCompras
             End Select
             lgrd = Nothing
         Catch ex As Exception
+            mostrarMensaje(ex)
         End Try
     End Sub
 
