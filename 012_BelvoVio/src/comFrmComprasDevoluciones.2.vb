@@ -204,6 +204,7 @@ Partial Public Class comFrmComprasDevoluciones
 
                     ' Commit only after header, details, stock and lot stock have all succeeded.
                     lcnConexion.CommitTran()
+                    Guardar = True
                     mostrarMensaje(MENSAJE.DevolucionGuardadaConContraVale)
 
                     limpiar()
@@ -452,7 +453,7 @@ Partial Public Class comFrmComprasDevoluciones
             Dim posicionChar As Integer
             Dim vlresult As String = String.Empty
             posicionChar = InStr(txtConsultaProducto.Text.Trim, "*")
-            vlresult = txtConsultaProducto.Text.Substring(posicionChar)
+            vlresult = txtConsultaProducto.Text.Trim.Substring(posicionChar)
             If vlresult.Substring(0, 1) = "?" Then
                 posicionChar = InStr(vlresult.Trim, "?")
                 vlresult = vlresult.Substring(posicionChar)
@@ -576,7 +577,7 @@ Partial Public Class comFrmComprasDevoluciones
                 End If
 
                 Dim vlImporteIVA As Double
-                vlImporteIVA = ((subtotal - totalImporteOferta - totalImporteFinanciero - lImporteBonificacionPorCadaProducto) * (lRow.porcentajeTasaIVA / 100))
+                vlImporteIVA = ((subtotal - totalImporteOferta - totalImporteFinanciero - lImporteBonificacionPorCadaProducto) * (If(lRow IsNot Nothing, lRow.porcentajeTasaIVA, 0) / 100))
                 totalImporteTasaIVA = totalImporteTasaIVA + (lRowDev.Cantidad * vlTotalImporteTasaIVA)
 
                 ' Without a bonus, a line of 2 at 50.00 with discount 5.00 and tax 7.20 adds 2 ×
