@@ -190,7 +190,7 @@ Partial Public Class comFrmComprasDevoluciones
             intOpMul = InStr(txtConsultaProducto.Text.Trim, "*")
 
             If intOpMul > 0 Then
-                intCantMul = CDbl(Mid(txtConsultaProducto.Text, 1, intOpMul - 1))
+                intCantMul = CDbl(Mid(txtConsultaProducto.Text.Trim, 1, intOpMul - 1))
                 If intCantMul = 0 Then
                     intCantMul = 1
                 End If
@@ -200,7 +200,7 @@ Partial Public Class comFrmComprasDevoluciones
 
             Dim dt As ComprasDS.ComprasDetDTRow() = ComprasDs1.ComprasDetDT.Select("codigoRelacionado = '" & codigoRelacionado & "'")
 
-            ' Delete mode removes the whole return line, subtracts intCantMul units from the
+            ' Delete mode removes the whole return line, subtracts the line's quantity from the
             ' header totals, and drops every lot row captured for the code. It then leaves delete
             ' mode.
             If lSuprimeProducto = True Then
@@ -213,10 +213,10 @@ Partial Public Class comFrmComprasDevoluciones
                     If dtDev.Length > 0 Then
                         Dim row2 As DevolucionesDS.comDevolucionesDetRow = dtDev(0)
                         With DevolucionesDS.comDevolucionesCab(0)
-                            .subTotal = .subTotal - ((dr.Precio) * intCantMul)
-                            .importeOferta = .importeOferta - (dr.Descuento * intCantMul)
-                            .importeFinanciero = .importeFinanciero - (dr.Financiero * intCantMul)
-                            .importeIVA = .importeIVA - (row2.importeTasaIVA * intCantMul)
+                            .subTotal = .subTotal - ((dr.Precio) * CDbl(dr.Cantidad))
+                            .importeOferta = .importeOferta - (dr.Descuento * CDbl(dr.Cantidad))
+                            .importeFinanciero = .importeFinanciero - (dr.Financiero * CDbl(dr.Cantidad))
+                            .importeIVA = .importeIVA - (CDbl(dt(0).importeTasaIVA) * CDbl(dr.Cantidad))
                             row2.cantidadDevuelta = 0
                         End With
                     End If
@@ -292,6 +292,7 @@ Partial Public Class comFrmComprasDevoluciones
                 End If
 
                 Dim dr() As DevolucionesDS.DevolucionDTRow = DevolucionesDS.DevolucionDT.Select("CodRelacionado= '" & codigoRelacionado & "'")
+                Dim dblCantAgregada As Double = intCantMul
 
                 ' A new line is created first and then given its quantity through agregaCantidad,
                 ' which also opens lot capture.
@@ -306,6 +307,7 @@ Partial Public Class comFrmComprasDevoluciones
                     ' On an existing line, "N*code" sets the quantity to N and a plain scan adds
                     ' one.
                     If intOpMul > 0 Then
+                        dblCantAgregada = intCantMul - CDbl(dr(0).Cantidad)
                         agregaCantidad(dr(0), intCantMul)
                     Else
                         agregaCantidad(dr(0), 0)
@@ -319,12 +321,12 @@ Partial Public Class comFrmComprasDevoluciones
                 Dim rowDevDet As DevolucionesDS.DevolucionDTRow = CType(DevolucionesDS.DevolucionDT.Select("CodRelacionado = '" & codigoRelacionado & "'")(0), DevolucionesDS.DevolucionDTRow)
                 With rowDev
 
-                    ' Every header amount is scaled by intCantMul * iUnidad. If iUnidad is 0,
-                    ' nothing is added.
-                    .subTotal = .subTotal + ((rowDevDet.Precio) * (intCantMul * iUnidad))
-                    .importeOferta = .importeOferta + (rowDevDet.Descuento * (intCantMul * iUnidad))
-                    .importeFinanciero = .importeFinanciero + (rowDevDet.Financiero * (intCantMul * iUnidad))
-                    .importeIVA = .importeIVA + (CDbl(rowCom.importeTasaIVA) * (intCantMul * iUnidad))
+                    ' Every header amount is scaled by the units added to the line * iUnidad. If
+                    ' iUnidad is 0, nothing is added.
+                    .subTotal = .subTotal + ((rowDevDet.Precio) * (dblCantAgregada * iUnidad))
+                    .importeOferta = .importeOferta + (rowDevDet.Descuento * (dblCantAgregada * iUnidad))
+                    .importeFinanciero = .importeFinanciero + (rowDevDet.Financiero * (dblCantAgregada * iUnidad))
+                    .importeIVA = .importeIVA + (CDbl(rowCom.importeTasaIVA) * (dblCantAgregada * iUnidad))
                 End With
 
             Else
@@ -415,6 +417,7 @@ Partial Public Class comFrmComprasDevoluciones
                 For k As Integer = 0 To dtExistenciasLote.Rows.Count - 1
                     ldtExistenciasLote.ImportRow(dtExistenciasLote(k))
                 Next
+                frmEnt.Dispose()
 
                 ldtExistenciasLote.AcceptChanges()
             Else
