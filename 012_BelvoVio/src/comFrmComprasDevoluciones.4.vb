@@ -269,7 +269,7 @@ Partial Public Class comFrmComprasDevoluciones
             End If
 
         Catch ex As Exception
-
+            mostrarMensaje(ex)
         End Try
 
     End Sub
@@ -365,6 +365,7 @@ Partial Public Class comFrmComprasDevoluciones
             Else
                 mostrarMensaje(163)
                 txtFiltro.Focus()
+                Exit Sub
             End If
 
             traeDatosCompra()
@@ -475,7 +476,7 @@ Partial Public Class comFrmComprasDevoluciones
                 ' Other function keys are passed to ValidaTeclasFuncionProductos only outside
                 ' delete mode. F4 turns its button red when the key changed the text.
                 If lSuprimeProducto = False Then
-                    Dim textoAnterior As String = txtConsulta.Text
+                    Dim textoAnterior As String = txtConsultaProducto.Text
                     lClsBase.ValidaTeclasFuncionProductos(e.KeyCode, txtConsultaProducto, txtConsultaProducto.SelectionStart)
                     If txtConsultaProducto.Text <> textoAnterior Then
                         If e.KeyCode = Keys.F4 Then
