@@ -481,7 +481,7 @@ Partial Public Class comFrmComprasDevoluciones
                     Me.txtFiltro.Focus()
                     Exit Sub
                 End If
-                traeDatosCompra() 'ingresa los datos de la compra
+                If ComprasDS.ListadoComprasCab.Rows.Count > 0 Then traeDatosCompra() 'ingresa los datos de la compra
 
             End If
 
