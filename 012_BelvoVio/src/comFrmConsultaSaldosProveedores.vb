@@ -116,14 +116,17 @@ Public Class comFrmConsultaSaldosProveedores
     Private Sub cajFrmConsultaSaldoProveedores_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' The label is set to zero before the query, so the designer text "$ 5,000.00" never
-            ' stays on screen if anything below fails, since the Catch is empty.
+            ' stays on screen if anything below fails.
             lblImporteTotal.Text = Format(Math.Round(0D), "$ ##,###,##0.00")
             Dim pRespuesta As Proveedores.RespuestaTraerDatos
             lDtSaldoProveedores = lClsProveedores.ConsultaProveedores(0, 0, Proveedores.TraeDatosPagos.lTraePagos, pRespuesta)
             ' The total adds saldoNeto, so credit notes are already subtracted. It is rounded to 4
             ' places and then shown with 2, for example 1234.56789 becomes 1234.5679 and shows as
             ' "$ 1,234.57".
-            lblImporteTotal.Text = Format(Math.Round(lDtSaldoProveedores.Compute("Sum(saldoNeto)", ""), 4), "$ ##,###,##0.00")
+            Dim lSumaSaldoNeto As Object = lDtSaldoProveedores.Compute("Sum(saldoNeto)", "")
+            If Not IsDBNull(lSumaSaldoNeto) Then
+                lblImporteTotal.Text = Format(Math.Round(lSumaSaldoNeto, 4), "$ ##,###,##0.00")
+            End If
             Me.FormatoGridConsulta()
             ' The report prints from its own typed copy of these rows, filled only here at load.
             ' With no rows it stays empty, and printing then shows message 7 instead of a report.
@@ -142,6 +145,7 @@ Public Class comFrmConsultaSaldosProveedores
                 Next
             End If
         Catch ex As Exception
+            mostrarMensaje(ex)
         End Try
     End Sub
 
@@ -197,12 +201,12 @@ Public Class comFrmConsultaSaldosProveedores
         Try
 
             Dim blnEsValido As Boolean = False
-            Dim Rpt As New rptConsultaSaldoProveedores
-            Dim frm As New cnfFrmVisorReportes(Me.lcnConexion, Rpt, objFormMDI, "Consulta Saldo de Proveedores")
 
             ' The viewer is set up and shown only when there is data, so an empty list never opens
             ' a blank report.
             If Me.ldtReporteConsulta.Rows.Count > 0 Then
+                Dim Rpt As New rptConsultaSaldoProveedores
+                Dim frm As New cnfFrmVisorReportes(Me.lcnConexion, Rpt, objFormMDI, "Consulta Saldo de Proveedores")
                 With frm
                     .prReportTextCaption("txtEncabezado") = "Consulta Saldo de Proveedores"
                     .prReportTextCaption("txtAplicacion") = datosGenerales
