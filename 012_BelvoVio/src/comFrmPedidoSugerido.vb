@@ -538,6 +538,7 @@ Public Class comFrmPedidoSugerido
             Else
                 pnlSeleccionarProveedores.Visible = False
                 lPanelProveedores = False
+                CerrarPantallaEsc = True
             End If
         Catch ex As Exception
             Throw New Exception("Error al tratar de mostrar el grid de proveedores a seleccionar", ex)
@@ -557,6 +558,7 @@ Public Class comFrmPedidoSugerido
     ''' Respuesta holds the answer to the confirmation.
     ''' </summary>
     Public Function Guardar(Optional ByRef Respuesta As DialogResult = Nothing) As Boolean
+        Dim ldtRespaldoGrid As PedidosDS.PrePedidosGridDTDataTable = Nothing
         Try
             Dim lclsFolio As New Folios(lcnConexion)
             Dim ldtProveedoresGuardar As New Data.DataTable
@@ -591,6 +593,7 @@ Public Class comFrmPedidoSugerido
                         ' From here until CommitTran, the draft procedure and every order header
                         ' and detail run in one transaction. A failed save for any supplier rolls
                         ' all of them back and raises an error.
+                        ldtRespaldoGrid = DirectCast(ldtPrePedidosGrid.Copy, PedidosDS.PrePedidosGridDTDataTable)
                         lcnConexion.BeginTran()
 
                         lclsPedidos.afectarBD("pedPrepedidos", "upEPrepedidos", "", 1, New Object() {})
@@ -662,6 +665,7 @@ Public Class comFrmPedidoSugerido
                         ' undo the orders. Both are wrapped so that their errors are not raised to
                         ' the caller.
                         lcnConexion.CommitTran()
+                        ldtRespaldoGrid = Nothing
 
 
                         mostrarMensaje(33)
@@ -692,12 +696,16 @@ Public Class comFrmPedidoSugerido
 
                         'Función que sube el archivo del pedido a generar 28-ene-2010
                         Try
-                            ' An exception from one supplier ends this loop, so later suppliers
-                            ' get no file. Errors that subirArchivosPedido handles itself only
-                            ' show a message, and the loop goes on.
+                            ' An exception from one supplier shows a message, and the loop goes
+                            ' on with the next one. Errors that subirArchivosPedido handles itself
+                            ' only show a message, and the loop goes on.
                             For i As Integer = 0 To ldtProveedoresGuardar.Rows.Count - 1
                                 With ldtProveedoresGuardar.Rows(i)
-                                    subirArchivosPedido(.Item("codigoProveedor"), .Item("nombreProveedor"), .Item("folioPedido"))
+                                    Try
+                                        subirArchivosPedido(.Item("codigoProveedor"), .Item("nombreProveedor"), .Item("folioPedido"))
+                                    Catch exArchivo As Exception
+                                        mostrarMensaje(exArchivo)
+                                    End Try
                                 End With
                             Next
                         Catch ex As Exception
@@ -745,6 +753,10 @@ Public Class comFrmPedidoSugerido
             Return False
         Catch ex As Exception
             lcnConexion.RollbackTran()
+            If ldtRespaldoGrid IsNot Nothing Then
+                ldtPrePedidosGrid.Clear()
+                ldtPrePedidosGrid.Merge(ldtRespaldoGrid)
+            End If
             Throw New Exception("Error al tratar de guardar", ex)
         End Try
 
@@ -934,8 +946,9 @@ Public Class comFrmPedidoSugerido
 
                     archivo = datosEnviar.OpenRead()
 
+                    Dim corrienteFTP As Stream = Nothing
                     Try
-                        Dim corrienteFTP As Stream = peticion.GetRequestStream
+                        corrienteFTP = peticion.GetRequestStream
                         bytesTransferidos = archivo.Read(bytesToWriteBuffers, 0, cantidadBytes)
                         ' Read returns 0 at end of file.
                         While bytesTransferidos <> 0
@@ -946,6 +959,8 @@ Public Class comFrmPedidoSugerido
                         corrienteFTP.Close()
                         archivo.Close()
                     Catch ex As Exception
+                        archivo.Close()
+                        If corrienteFTP IsNot Nothing Then corrienteFTP.Close()
                         mostrarMensaje("Error al tratar de subir el archivo '" + .rutaArchivo + archivoCrear + "' a la ruta '" + .directorioFTP + archivoCrear + "'. " + ex.Message, cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                         Exit Sub
                     End Try
