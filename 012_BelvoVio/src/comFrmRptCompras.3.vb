@@ -171,7 +171,7 @@ Partial Public Class comFrmRptCompras
 
             MuestraBotonSeleccionado(lSeccionSeleccionada)
         Catch ex As Exception
-
+            mostrarMensaje(ex)
         End Try
     End Sub
 
