@@ -344,9 +344,13 @@ Partial Public Class comFrmRptCompras
                                 End If
 
                             Case 7 'estado
-                                ' SelectedValue is assigned directly here, with no "T" fallback
-                                ' for an empty selection.
-                                FiltroFinalizadoTemporal = cboFiltro.SelectedValue
+                                ' With no selection this slot falls back to "T", the same
+                                ' value used when no filter is set.
+                                If cboFiltro.SelectedIndex >= 0 Then
+                                    FiltroFinalizadoTemporal = cboFiltro.SelectedValue
+                                Else
+                                    FiltroFinalizadoTemporal = "T"
+                                End If
 
                             Case 8 'Rango de Cantidad
                                 If cboFiltro.Text = "Si" Then
@@ -372,6 +376,11 @@ Partial Public Class comFrmRptCompras
                         Me.dtpDevolFechaInicial.Focus()
                     End If
                 Else
+                    If Me.dtpDevolFechaInicial.Value > Me.dtpDevolFechaFinal.Value Then
+                        mostrarMensaje(115)
+                        Me.dtpDevolFechaInicial.Focus()
+                        Exit Sub
+                    End If
                     If Me.optConcentradoCompras.Checked = True Then
                         If Me.reporteDevolucionesCompra(Me.ParentForm, lClsBase.FechaActual(lcnConexion, 2), cadenaCabecera, Titulo, CadenaPeriodo, Me.dtpDevolFechaInicial.Value, Me.dtpDevolFechaFinal.Value, lClsConfiguracionGeneral.prCodigoSucursal, 0, "", 0, 0, 0, 0, 2, 0, 2, "T", "T", 2, Me.optDetalladoDev.Checked) = False Then
                             mostrarMensaje(7)
@@ -534,7 +543,11 @@ Partial Public Class comFrmRptCompras
                                 End If
 
                             Case 7 'estado
-                                FiltroFinalizadoTemporal = cboFiltro.SelectedValue
+                                If cboFiltro.SelectedIndex >= 0 Then
+                                    FiltroFinalizadoTemporal = cboFiltro.SelectedValue
+                                Else
+                                    FiltroFinalizadoTemporal = "T"
+                                End If
 
                             Case 8 'Rango de Cantidad
                                 If cboFiltro.Text = "Si" Then
