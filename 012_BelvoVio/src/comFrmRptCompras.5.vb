@@ -288,9 +288,8 @@ Partial Public Class comFrmRptCompras
             Dim i, x As Integer
             For i = 0 To reporteBonificacionesDT.Rows.Count - 1
                 For x = 0 To lUsuarios.prListadoDT.Rows.Count - 1
-                    ' This layout reads the main user code from column 4 and the extra codes from
-                    ' 15 to 17. The other bonus report fills the same table type but reads columns
-                    ' 5 and 16 to 18. The indices must follow the report each method serves.
+                    ' Both bonus reports fill the same table type, whose main user code is column 4
+                    ' and whose extra codes are columns 15 to 17.
                     If reporteBonificacionesDT.Rows(i).Item(4) = lUsuarios.prListadoDT.Rows(x).Item(5) Then
                         reporteBonificacionesDT.Rows(i).Item(4) = lUsuarios.prListadoDT.Rows(x).Item(2).ToString
                         If reporteBonificacionesDT.Rows(i).Item(15).ToString.Trim = lUsuarios.prListadoDT.Rows(x).Item(5).ToString.Trim Then
@@ -485,16 +484,16 @@ Partial Public Class comFrmRptCompras
             Dim i, x As Integer
             For i = 0 To reporteBonificacionesDT.Rows.Count - 1
                 For x = 0 To lUsuarios.prListadoDT.Rows.Count - 1
-                    ' This report uses column 5 and columns 16 to 18, although it fills the same
-                    ' table type as the on-screen bonus report.
-                    If reporteBonificacionesDT.Rows(i).Item(5) = lUsuarios.prListadoDT.Rows(x).Item(5) Then
-                        reporteBonificacionesDT.Rows(i).Item(5) = lUsuarios.prListadoDT.Rows(x).Item(2).ToString
-                        If reporteBonificacionesDT.Rows(i).Item(16).ToString.Trim = lUsuarios.prListadoDT.Rows(x).Item(5).ToString.Trim Then
+                    ' Both bonus reports fill the same table type, whose main user code is column 4
+                    ' and whose extra codes are columns 15 to 17.
+                    If reporteBonificacionesDT.Rows(i).Item(4) = lUsuarios.prListadoDT.Rows(x).Item(5) Then
+                        reporteBonificacionesDT.Rows(i).Item(4) = lUsuarios.prListadoDT.Rows(x).Item(2).ToString
+                        If reporteBonificacionesDT.Rows(i).Item(15).ToString.Trim = lUsuarios.prListadoDT.Rows(x).Item(5).ToString.Trim Then
+                            reporteBonificacionesDT.Rows(i).Item(15) = lUsuarios.prListadoDT.Rows(x).Item(2).ToString
+                        ElseIf reporteBonificacionesDT.Rows(i).Item(16).ToString.Trim = lUsuarios.prListadoDT.Rows(x).Item(5).ToString.Trim Then
                             reporteBonificacionesDT.Rows(i).Item(16) = lUsuarios.prListadoDT.Rows(x).Item(2).ToString
                         ElseIf reporteBonificacionesDT.Rows(i).Item(17).ToString.Trim = lUsuarios.prListadoDT.Rows(x).Item(5).ToString.Trim Then
                             reporteBonificacionesDT.Rows(i).Item(17) = lUsuarios.prListadoDT.Rows(x).Item(2).ToString
-                        ElseIf reporteBonificacionesDT.Rows(i).Item(18).ToString.Trim = lUsuarios.prListadoDT.Rows(x).Item(5).ToString.Trim Then
-                            reporteBonificacionesDT.Rows(i).Item(18) = lUsuarios.prListadoDT.Rows(x).Item(2).ToString
                         End If
                     End If
                 Next
