@@ -257,7 +257,7 @@ Partial Public Class comFrmRptCompras
         Try
             ' Filter 3 has no later filter to open, so it only checks for clashes and then loads
             ' its values.
-            If cboFiltro3.SelectedIndex = cboFiltro1.SelectedIndex Or cboFiltro3.SelectedIndex = cboFiltro2.SelectedIndex Then
+            If cboFiltro3.SelectedIndex > -1 AndAlso (cboFiltro3.SelectedIndex = cboFiltro1.SelectedIndex Or cboFiltro3.SelectedIndex = cboFiltro2.SelectedIndex) Then
                 mostrarMensaje("No puede seleccionar el mismo filtro", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                 cboFiltroDato3.DataSource = Nothing
                 cboFiltroDato3.Text = Nothing
