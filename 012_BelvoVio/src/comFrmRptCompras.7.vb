@@ -14,7 +14,8 @@ Partial Public Class comFrmRptCompras
     Private Sub cboFiltro2Dev_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cboFiltro2Dev.Validating
         Try
             If cboFiltro2Dev.Text <> "" Then
-                ' The third level is shown and enabled as soon as the second level has any text.
+                ' The third level is shown and enabled as soon as the second level has any text,
+                ' and disabled again if the second level repeats another filter.
                 Label12.Visible = True ' label del filtro de 3 niveles 
                 cboFiltro3Dev.Visible = True
                 cboFiltro3Dev.Enabled = True
@@ -31,6 +32,10 @@ Partial Public Class comFrmRptCompras
                     ' Dropping the selection makes the user choose a different filter before
                     ' moving on.
                     cboFiltro2Dev.SelectedIndex = -1
+                    cboFiltro3Dev.Text = Nothing
+                    cboFiltroDato3Dev.Text = Nothing
+                    cboFiltro3Dev.Enabled = False
+                    cboFiltroDato3Dev.Enabled = False
                     Exit Sub
                 Else
                     llenarfiltrodatos(cboFiltro2Dev.SelectedIndex, cboFiltroDato2Dev)
