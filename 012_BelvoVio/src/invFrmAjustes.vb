@@ -386,6 +386,7 @@ Public Class invFrmAjustes
         Dim Fecha As String
         Dim numeroSerie As String
         Dim numeroPoliza As String
+        Dim transaccionAbierta As Boolean = False
 
         Try
             strRecepcion = ""
@@ -452,13 +453,16 @@ Public Class invFrmAjustes
                 ' Everything from here to the commit is one transaction. On failure the rollback
                 ' is done before the exception is raised.
                 lcnConexion.BeginTran()
+                transaccionAbierta = True
 
                 If Not lClsInventarios.GuardaMovimientosDeInventario(lClsConfiguracionGeneral.prCodigoSucursal, tipoMovimiento, lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado, txtObservaciones.Text, dtMovimientosDet, Me.ldtExistenciasLote, TipoEntradaSalida) Then
                     lcnConexion.RollbackTran()
+                    transaccionAbierta = False
                     Throw New Exception("Error al tratar de guardar las existencias del producto")
                 End If
 
                 lcnConexion.CommitTran()
+                transaccionAbierta = False
 
                 mostrarMensaje(cnfFrmMensajes.titulosMensaje.MovimientoGuardadoOK)
                 ' Grid, lots and notes are cleared only after a successful commit.
@@ -468,6 +472,9 @@ Public Class invFrmAjustes
                 Me.txtConsulta.Focus()
             End If
         Catch ex As Exception
+            If transaccionAbierta Then
+                lcnConexion.RollbackTran()
+            End If
             Throw New Exception("", ex)
         End Try
     End Function
@@ -1027,7 +1034,7 @@ Public Class invFrmAjustes
         Try
             Me.Guardar()
         Catch ex As Exception
-
+            mostrarMensaje(ex)
         End Try
     End Sub
 
