@@ -29,7 +29,7 @@ Public Class invFrmCapturaLoteCaducidad
     Private lcnConexion As Torvavan.ConexionSQL.Conexion
 
     Private ldtLotes As ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTDataTable
-    Private ldtLotesCombo As ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTDataTable
+    Private ldtLotesCombo As New ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTDataTable
     Private lCodigoProducto As Integer
     Private lCodigoRelacionado As String
     Private lDescripcionProducto As String
