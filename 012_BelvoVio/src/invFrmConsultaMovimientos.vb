@@ -320,7 +320,7 @@ Public Class invFrmConsultaMovimientos
             Dim lDatosConsulta As DataTable = lClsInventarios.ConsultaMovimientos(lClsConfiguracionGeneral.prCodigoSucursal, lCodigoProducto, Now.Date, Now.Date, 0, ModuloInventarios.Inventarios.TraeDatosInventario.PorCodigoProducto, Nothing)
             If lDatosConsulta.Rows.Count > 0 Then
                 lblProducto.Text = lDatosConsulta.Rows(0)("descripcionProducto")
-                Consultar = False
+                Consultar = True
             Else
                 lAbortaChange = True
                 txtConsulta.Text = ""
@@ -398,8 +398,8 @@ Public Class invFrmConsultaMovimientos
             Else
                 Existencia = lExistencia
             End If
+            ldtReporteIndividual.Clear()
             If lDtMovimientos.Rows.Count > 0 Then
-                ldtReporteIndividual.Clear()
                 ' The report table copies the movement rows one for one, leaving out the folio
                 ' column.
                 For Each dr In lDtMovimientos.Rows
@@ -451,6 +451,7 @@ Public Class invFrmConsultaMovimientos
                 Return False
             End If
         Catch ex As Exception
+            Throw New Exception("Error al tratar de buscar el producto", ex)
         End Try
     End Function
 
@@ -537,7 +538,7 @@ Public Class invFrmConsultaMovimientos
             ' first "*". When there is no "*", ini is 0 and the whole text is kept. Example:
             ' "3*?7501" gives "?7501", and the next step gives "7501".
             Dim ini As Integer = InStr(txtConsulta.Text.Trim, "*")
-            cad = txtConsulta.Text.Substring(ini)
+            cad = txtConsulta.Text.Trim.Substring(ini)
             If (cad.Substring(0, 1) = "?") Then
                 ini = InStr(cad.Trim, "?")
                 cad = cad.Substring(ini)
@@ -769,7 +770,7 @@ Public Class invFrmConsultaMovimientos
                     If lRow.Length > 0 Then
                         Dim lNumeroLote As String
                         Dim lFechaCaducidad As Date
-                        Dim lExistenciaInicial As Long
+                        Dim lExistenciaInicial As Double
                         For i As Integer = 0 To lRow.Length - 1
                             lNumeroLote = lRow(i).numeroLote
                             lFechaCaducidad = lRow(i).fechaCaducidad
