@@ -239,8 +239,9 @@ Public Class invFrmInventarioIndividual
 
             Return True
         Catch ex As Exception
-            ' Any exception during validation returns False without a message, so the save does
-            ' nothing.
+            ' Any exception during validation is shown to the user and returns False, so the save
+            ' does nothing.
+            mostrarMensaje(ex)
             Return False
 
         End Try
@@ -262,6 +263,7 @@ Public Class invFrmInventarioIndividual
                 Me.txtConsulta.Value = lDtDatos.Rows(0).Item("codigoRelacionado")
                 Me.txtConsulta.Text = lDtDatos.Rows(0).Item("codigoRelacionado")
                 lblProducto.Text = CStr(lDtDatos.Rows(0).Item("descripcionProducto"))
+                If CStr(lDtDatos.Rows(0).Item("tipoProducto")) = "G" Then Me.EsGranel = True
                 ' "U" products use the unit format; any other type gets the bulk format, and
                 ' txtConteo adopts the same format.
                 If lDtDatos.Rows(0).Item("tipoProducto") = "U" Then
@@ -306,8 +308,8 @@ Public Class invFrmInventarioIndividual
             lClsProductos.fillData(codigoBarras)
             If lClsProductos.hayDatos() Then
                 Me.lCodigoProducto = lClsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.codigo)
-                ' EsGranel is only raised here and only reset by Limpiar. txtConteo_KeyPress uses
-                ' it to allow a decimal point.
+                ' EsGranel is only raised here and in Consultar(Integer), and only reset by
+                ' Limpiar. txtConteo_KeyPress uses it to allow a decimal point.
                 If lClsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.tipoProducto) = "G" Then Me.EsGranel = True
             Else
                 ' An unknown code returns False without clearing txtConsulta or the labels of the
@@ -676,7 +678,7 @@ Public Class invFrmInventarioIndividual
 
                     .limpiarDatos()
                     .prDTinventariosLotes = ldtLotesFaltantes.Copy
-                    lResultado = .Guardar(False, 1, lFolioEntrada, "")
+                    lResultado = .Guardar(False, 1, lFolioEntrada, mensajeErrorLote)
                     If lResultado = False Then
                         If mensajeErrorLote.Length > 0 Then
                             Me.mostrarMensaje(mensajeErrorLote)
@@ -799,7 +801,7 @@ Public Class invFrmInventarioIndividual
             Dim iPos As Integer = InStr(txtConsulta.Text.Trim.ToString(), "*")
             sCod = txtConsulta.Text.Substring(iPos).ToString()
 
-            If sCod.Substring(0, 1) = "?" Then
+            If sCod.StartsWith("?") Then
                 iPos = InStr(sCod.Trim, "?")
                 sCod = sCod.Substring(iPos).ToString()
             End If
@@ -868,6 +870,7 @@ Public Class invFrmInventarioIndividual
 
             Nuevo()
         Catch ex As Exception
+            mostrarMensaje(ex)
         End Try
     End Sub
 
