@@ -271,6 +271,7 @@ Public Class invFrmRptInventarios
             ' The cursor is restored before rethrowing, so a failed report does not leave the wait
             ' cursor showing.
             System.Windows.Forms.Cursor.Current = Cursors.Default
+            Cursor = Cursors.Default
             Throw New Exception("Error al tratar de imprimir", ex)
         End Try
     End Sub
@@ -787,7 +788,7 @@ Public Class invFrmRptInventarios
 
     ''' <summary>
     ''' Every switch goes through Nuevo, so inputs in all sections are cleared. An unknown key keeps
-    ''' the previous section. Errors are discarded.
+    ''' the previous section. Errors are shown to the user.
     ''' </summary>
     Private Sub barraBotones_ItemClick(ByVal sender As System.Object, ByVal e As Janus.Windows.ButtonBar.ItemEventArgs) Handles barraBotones.ItemClick
         Try
@@ -816,7 +817,7 @@ Public Class invFrmRptInventarios
             Nuevo()
             MuestraBotonSeleccionado(lSeccionSeleccionada)
         Catch ex As Exception
-
+            Me.mostrarMensaje(ex)
         End Try
     End Sub
     ''' <summary>
