@@ -348,7 +348,7 @@ Partial Public Class invFrmTomaInventario
 
                 ' A non-empty lFolio moves the position to that folio's header. When lTotal is
                 ' set, the match itself is used and lTotal is cleared. Otherwise the header before
-                ' the match is used, unless the counter is still 0.
+                ' the match is used, unless the counter is still 0 or the match is the first header.
                 If lFolio.ToString.Trim.Length > 0 Then
                     For lIndice = 0 To InventarioSelectivoDS1.invListadosInventarioCabDT.Rows.Count - 1
 
@@ -357,7 +357,7 @@ Partial Public Class invFrmTomaInventario
                                 lNumeroListado = lIndice
                                 lTotal = False
                             Else
-                                If lNumeroListado = 0 Then
+                                If lNumeroListado = 0 OrElse lIndice = 0 Then
                                     lNumeroListado = lIndice
                                 Else
                                     lNumeroListado = lIndice - 1
@@ -471,7 +471,7 @@ Partial Public Class invFrmTomaInventario
                             lNumeroListado = lIndice
                             lTotal = False
                         Else
-                            If lNumeroListado = 0 Then
+                            If lNumeroListado = 0 OrElse lIndice = 0 Then
                                 lNumeroListado = lIndice
                             Else
                                 lNumeroListado = lIndice - 1
