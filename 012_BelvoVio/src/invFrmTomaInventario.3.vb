@@ -208,6 +208,7 @@ Partial Public Class invFrmTomaInventario
     ''' save result, or False on No and Cancel.
     ''' </summary>
     Public Function Guardar(Optional ByRef respuesta As System.Windows.Forms.DialogResult = System.Windows.Forms.DialogResult.None) As Boolean
+        Dim lTransaccionAbierta As Boolean = False
         Try
             Dim lRetorno As Boolean = False
             Dim lMensaje As System.Windows.Forms.DialogResult
@@ -220,6 +221,7 @@ Partial Public Class invFrmTomaInventario
                     ' Header and detail share this transaction. It is committed once, after the
                     ' detail is written.
                     lcnConexion.BeginTran()
+                    lTransaccionAbierta = True
                     ' Adds a blank header item when there is none, before the header properties
                     ' are set.
                     If Not lclsInventarioSelectivo.hayDatos Then
@@ -290,11 +292,17 @@ Partial Public Class invFrmTomaInventario
                     ' The header is saved before the detail, and the detail lines use the folio
                     ' just generated.
                     lRetorno = lclsInventarioSelectivo.Guardar(False)
+                    If Not lRetorno Then
+                        lTransaccionAbierta = False
+                        lcnConexion.RollbackTran()
+                        Return False
+                    End If
 
                     If Not lTotal Then
 
                         If Not generarDetalleLista() Then
                             mostrarMensaje(167)
+                            lTransaccionAbierta = False
                             lcnConexion.RollbackTran()
                             Return False
                         Else
@@ -305,6 +313,7 @@ Partial Public Class invFrmTomaInventario
                     ' The commit and message 94 happen before printing, so a ticket failure does
                     ' not undo the saved list.
                     lcnConexion.CommitTran()
+                    lTransaccionAbierta = False
                     mostrarMensaje(94)
 
                     If lRetorno Then
@@ -354,6 +363,9 @@ Partial Public Class invFrmTomaInventario
             End Select
             Return lRetorno
         Catch ex As Exception
+            If lTransaccionAbierta Then
+                lcnConexion.RollbackTran()
+            End If
             Throw New Exception("Error al tratar de guardar el listado", ex)
         End Try
     End Function
