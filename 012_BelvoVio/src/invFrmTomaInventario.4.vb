@@ -30,7 +30,7 @@ Partial Public Class invFrmTomaInventario
                         ' The folio is read before the header is cleared.
                         ldtListadoCab.Clear()
                         ldrListado = InventarioSelectivoDS1.invListadosInventarioDetDT.Select("folioListado ='" & lFolioListado & "'")
-                        If ldrListado.Length = 0 Then
+                        If ldrListado.Length > 0 Then
                             For Each linStr In ldrListado
                                 With linStr
                                     For lNoReglon As Integer = 0 To ldtListadoDet.Rows.Count - 1
@@ -156,6 +156,7 @@ Partial Public Class invFrmTomaInventario
                             ' Reset for each row; a type of 0 means no movement is posted for it.
                             ldblCantidadMovimiento = 0
                             lTpMovimiento = 0
+                            lblnActualizoExistenciaLote = False
                             ' A caducidad of 0 means the row is adjusted directly from its own
                             ' Ajuste and tipoAjuste. Any tipoAjuste other than "Entrada" or
                             ' "Salida" leaves the type at 0, so no movement is posted.
