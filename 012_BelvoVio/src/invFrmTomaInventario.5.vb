@@ -40,14 +40,16 @@ Partial Public Class invFrmTomaInventario
                                     If Not .AfectarInventario(lclsinventario.prfolioMovimiento, fila.codigoProducto, lClsConfiguracionGeneral.prCodigoSucursal, lfechaMovimiento, Inventarios.TipoMovimiento.Entrada, ldtListadoCab(0).folioListado, fila.codigoRelacionado, lsecuencia, fila.Ajuste, fila.costoPromedio, lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado) Then
                                         lcnConexion.RollbackTran()
                                         Me.UseWaitCursor = False
-                                        lsecuencia = lsecuencia + 1
+                                        Exit Sub
                                     End If
+                                    lsecuencia = lsecuencia + 1
                                     ' The product cost changes only when the file gave a cost
                                     ' above zero.
                                     If fila.costoArchivo > 0 Then
                                         If Not .AfectarCosto(fila.codigoProducto, fila.costoArchivo) Then
                                             lcnConexion.RollbackTran()
                                             Me.UseWaitCursor = False
+                                            Exit Sub
                                         End If
                                     End If
 
@@ -55,12 +57,14 @@ Partial Public Class invFrmTomaInventario
                                     If Not .AfectarInventario(lclsinventario.prfolioMovimiento, fila.codigoProducto, lClsConfiguracionGeneral.prCodigoSucursal, lfechaMovimiento, Inventarios.TipoMovimiento.Salida, ldtListadoCab(0).folioListado, fila.codigoRelacionado, lsecuencia, fila.Ajuste, fila.costoPromedio, lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado) Then
                                         lcnConexion.RollbackTran()
                                         Me.UseWaitCursor = False
-                                        lsecuencia = lsecuencia + 1
+                                        Exit Sub
                                     End If
+                                    lsecuencia = lsecuencia + 1
                                     If fila.costoArchivo > 0 Then
                                         If Not .AfectarCosto(fila.codigoProducto, fila.costoArchivo) Then
                                             lcnConexion.RollbackTran()
                                             Me.UseWaitCursor = False
+                                            Exit Sub
                                         End If
                                     End If
                                 End If
@@ -118,7 +122,7 @@ Partial Public Class invFrmTomaInventario
             ElseIf lBotonSeleccionado = Me.btnRangoPrecios.Name Then
                 lmetodoUsado = "P"
             End If
-            lclsInventarioSelectivo.fnReporteListadoGenerado(Me.ParentForm, lClsBase.FechaActual(lcnConexion, ClaseBase.uTipoFecha.Corta), "BelvoVio", lmetodoUsado, "", "", "Módulo de Inventarios", lFolio, Me.cboDepartamento.SelectedText)
+            lclsInventarioSelectivo.fnReporteListadoGenerado(Me.ParentForm, lClsBase.FechaActual(lcnConexion, ClaseBase.uTipoFecha.Corta), "BelvoVio", lmetodoUsado, "", "", "Módulo de Inventarios", lFolio, Me.cboDepartamento.Text)
 
         Catch lex As Exception
             Throw New Exception("Error al tratar de generar el reporte.", lex)
@@ -421,7 +425,7 @@ Partial Public Class invFrmTomaInventario
                                         If lrows.Length > 0 Then
                                             lExisteError = False
                                             For z As Integer = 0 To lrows.Length - 1
-                                                If Not Date.Parse(lrows(z).fechaCaducidad) = Date.Parse(.fechaCaducidad) Then
+                                                If IsDate(lrows(z).fechaCaducidad) AndAlso Not Date.Parse(lrows(z).fechaCaducidad) = Date.Parse(.fechaCaducidad) Then
                                                     .tipoIncidencia = 1
                                                     .descripcionProducto &= " - Lote con diferente Fecha Caducidad en el archivo"
                                                     lExisteError = True
