@@ -486,8 +486,9 @@ Partial Public Class invFrmTomaInventario
     Private Sub contarElementos()
         Try
 
-            Dim prod As ModuloInventarios.InventarioSelectivoDS.invListadosInventarioDetDTRow = InventarioSelectivoDS1.invListadosInventarioDetDT.Rows(grdMovimientos.Row)
+            Dim prod As ModuloInventarios.InventarioSelectivoDS.invListadosInventarioDetDTRow
 
+            totalProductos = 0
             For Each prod In ldtListadoDet.Rows
                 ' Lines with capturaAbortada = -1 have their physical count set to 0 on the row
                 ' itself, not just left out of the sum.
@@ -496,8 +497,8 @@ Partial Public Class invFrmTomaInventario
                 End If
                 totalProductos = totalProductos + prod.existenciaFisica
             Next
-            totalProductos = 0
         Catch ex As Exception
+            Throw New Exception("Error al contar los elementos.", ex)
         End Try
 
     End Sub
@@ -572,7 +573,7 @@ Partial Public Class invFrmTomaInventario
             Return lblnCompras
 
         Catch ex As Exception
-            Throw New Exception("Error al tratar de generar el reporte")
+            Throw New Exception("Error al tratar de generar el reporte", ex)
         End Try
 
 
