@@ -151,8 +151,8 @@ Partial Public Class invFrmTomaInventario
 
                 ' 27 is the Escape key code.
                 If e.KeyCode = 27 Then
-                    Me.Dispose()
                     Me.Close()
+                    Me.Dispose()
                 End If
                 ' F5 cycles count types: total, then selective, then pending if it is enabled
                 ' (otherwise back to total), then total.
@@ -266,11 +266,11 @@ Partial Public Class invFrmTomaInventario
     Private Sub invFrmTomaInventario_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
-            ' Load errors are swallowed, so the form opens even if Nuevo fails.
+            ' Load errors are shown, and the form still opens even if Nuevo fails.
             Nuevo()
 
         Catch ex As Exception
-
+            mostrarMensaje(ex)
         End Try
 
     End Sub
@@ -341,7 +341,7 @@ Partial Public Class invFrmTomaInventario
             llenaCombo()
             cboDepartamento.Focus()
         Catch ex As Exception
-
+            mostrarMensaje(ex)
         End Try
     End Sub
 
@@ -495,9 +495,8 @@ Partial Public Class invFrmTomaInventario
 
             Movimientos()
         Catch ex As Exception
-            ' Rethrown with context; when called from KeyDown, the outer handler shows the
-            ' message.
-            Throw New Exception("Error al tratar de cambiar de Listado", ex)
+            ' Shown here with context, whether called from a click or from KeyDown.
+            mostrarMensaje(New Exception("Error al tratar de cambiar de Listado", ex))
         End Try
     End Sub
 
