@@ -20,10 +20,10 @@ Partial Public Class invFrmTomaInventario
                     ' Ajuste holds the size of the adjustment and tipoAjuste its direction. For
                     ' example, theoretical 10 and physical 7 gives 3 "Salida"; theoretical 5 and
                     ' physical 8 gives 3 "Entrada"; theoretical -4 and physical 10 gives 14
-                    ' "Entrada"; theoretical 0 and physical 6 gives 6 "Entrada". This indexes the
-                    ' table by the grid's row number, so it assumes the grid shows ldtListadoDet
-                    ' rows in the table's own order.
-                    With ldtListadoDet(grdMovimientos.Row)
+                    ' "Entrada"; theoretical 0 and physical 6 gives 6 "Entrada". The grid's row
+                    ' number is resolved through the table's default view, so filtering and
+                    ' sorting still reach the row shown in the grid.
+                    With ldtListadoDet(ldtListadoDet.Rows.IndexOf(ldtListadoDet.DefaultView(grdMovimientos.Row).Row))
                         If .existenciaTeorica < 0 Then
                             .Ajuste = (.existenciaTeorica * -1) + .existenciaFisica
                             .tipoAjuste = "Entrada"
@@ -168,7 +168,7 @@ Partial Public Class invFrmTomaInventario
                             If .Item(.Row, 3) Is DBNull.Value Then
                                 e.Cancel = True
                             ElseIf .Item(.Row, 3).ToString.Length > 0 Then
-                                If grdMovimientos.Item(grdMovimientos.Row, lCagregado) = 0 Then
+                                If .Item(.Row, lCagregado) IsNot DBNull.Value AndAlso .Item(.Row, lCagregado) = 0 Then
                                     If .Item(.Row, lCcaducidad) = 1 Then
                                         If .Item(.Row, 8) > 0 Then
                                             e.Cancel = True
@@ -323,8 +323,8 @@ Partial Public Class invFrmTomaInventario
 
             Me.Cursor = Cursors.Default
         Catch ex As Exception
-            Cursor.Current = Cursors.Default
-            Throw New System.Exception("Error al tratar de imprimir las incidencias", ex)
+            Me.Cursor = Cursors.Default
+            mostrarMensaje(New System.Exception("Error al tratar de imprimir las incidencias", ex))
         End Try
     End Sub
 
