@@ -135,7 +135,7 @@ Partial Public Class mdiFrmMenu
             Dim lgrp As RibbonGroup
             Dim lsizeFontTem As Double
             ' Key tips start at "A" (&H41); the control box gets "A", the first tab "B", and so
-            ' on. The value is a Byte, so more than 190 further items overflow it and throw.
+            ' on. After &HFF they start again at "A" instead of overflowing the Byte.
             Dim lLetter As Byte = &H41
             Dim lcont As Integer = 1, lContPerfiles As Integer
 
@@ -197,7 +197,7 @@ Partial Public Class mdiFrmMenu
                 lDTSMenu.Columns.Add("ItemMenu", GetType(Object))
 
                 rbtMenu.ControlBoxMenu.KeyTip = Chr(lLetter)
-                lLetter += 1
+                lLetter = CByte(If(lLetter = &HFF, &H41, lLetter + 1))
 
                 ' This removes submenus that have no children. Top-level modules have MenuPadre 0
                 ' and are excluded.
@@ -240,7 +240,7 @@ Partial Public Class mdiFrmMenu
                             ' first module.
                             rbtMenu.Tabs(lcont).Groups.Add(lgrp)
                             rbtMenu.Tabs(lcont).KeyTip = Chr(lLetter)
-                            lLetter += 1
+                            lLetter = CByte(If(lLetter = &HFF, &H41, lLetter + 1))
                             lcont += 1
                             ' Every item of this module is added to this single group.
                             lRwMenu.Item("ItemMenu") = ntab.Groups(0)
@@ -248,7 +248,7 @@ Partial Public Class mdiFrmMenu
                             lDropDown = New Janus.Windows.Ribbon.DropDownCommand(lRwMenu.NombMenu, lRwMenu.NombMenu & Space(5))
                             lDropDown.SizeStyle = Janus.Windows.Ribbon.CommandSizeStyle.Small
                             lDropDown.KeyTip = Chr(lLetter)
-                            lLetter += 1
+                            lLetter = CByte(If(lLetter = &HFF, &H41, lLetter + 1))
                             lRwsMenus = lDTSMenu.Select("IDMenu=" & lRwMenu.MenuPadre.ToString)
                             ' The tag is a list of Key=Value pairs separated by "|" and ending in
                             ' "|", for example "NombreForma=X|IDAplicacion=3|...|". A value that
@@ -263,7 +263,7 @@ Partial Public Class mdiFrmMenu
                             lboton = New Janus.Windows.Ribbon.ButtonCommand(lRwMenu.NombMenu, lRwMenu.NombMenu & Space(5))
                             lboton.SizeStyle = Janus.Windows.Ribbon.CommandSizeStyle.Small
                             lboton.KeyTip = Chr(lLetter)
-                            lLetter += 1
+                            lLetter = CByte(If(lLetter = &HFF, &H41, lLetter + 1))
 
                             lRwsMenus = lDTSMenu.Select("IDMenu=" & lRwMenu.MenuPadre.ToString)
                             lboton.Tag = "NombreForma=" & lRwMenu.NombForma & "|IDAplicacion=" & lRwMenu.IDAplicacion & "|NombreAplicacion=" & lRwMenu.NombreAplicacion & "|IDModulo=" & lRwMenu.IDModulo & "|NombreModulo=" & lRwMenu.NombModulo & "|IDFuncion=" & lRwMenu.IDFuncion & "|NombreFuncion=" & lRwMenu.NombFuncion & "|"
