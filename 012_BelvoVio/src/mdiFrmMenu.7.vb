@@ -29,7 +29,7 @@ Partial Public Class mdiFrmMenu
                     'Luego buscamos el ticket correspondiente
                     'Ahora generamos el ticket de recibo
                     'Antes de generarlo, validamos que el folion de pedido/venta exista y sea válido
-                    If BuscaTicket(txtTicket.Text) Then
+                    If BuscaTicket(txtTicket.Text.Trim) Then
                         'Cuando termine de imprimir el ticket, limpiamos el txtTicket
                         txtTicket.Value = ""
                         pnlReimprimirTicket.Visible = False
@@ -289,8 +289,9 @@ Partial Public Class mdiFrmMenu
             ' running.
             If lActualizarSistema Then
                 ' The timer is switched off while verificaActualizaciones runs, so a slow check
-                ' does not overlap the next Elapsed. If the check throws, the line that re-enables
-                ' it is skipped and checking stops.
+                ' does not overlap the next Elapsed. If the check throws, the Catch re-enables it
+                ' as after a normal check; verificaActualizaciones clears lActualizarSistema on
+                ' every exit, so later ticks do nothing in either case.
                 temporizadorDescargas.Enabled = False
 
                 'Revisamos si hay actualizaciones
@@ -299,6 +300,7 @@ Partial Public Class mdiFrmMenu
             End If
         Catch ex As Exception
             lfrmBase.mostrarMensaje(ex)
+            temporizadorDescargas.Enabled = True
         Finally
         End Try
     End Sub
