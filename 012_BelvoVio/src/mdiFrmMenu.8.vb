@@ -206,10 +206,9 @@ Partial Public Class mdiFrmMenu
                     automaticLogout = CInt(IIf(numeroRef.Trim.Length = 0, 0, numeroRef))
                     CorreoCliente = txtNMTCorreoCliente.Text
 
-                    ' IIf evaluates both branches, so CInt runs on the postal code even when it is
-                    ' "0". An empty or non-numeric box throws here, before the service is called.
-                    ' The outer handler then rethrows, and no ticket is sent or printed.
-                    postcode = IIf(txtNMTCodigoPostal.Text = "0", Nothing, CInt(txtNMTCodigoPostal.Text))
+                    ' A postal code of "0", empty or non-numeric leaves postcode as Nothing.
+                    Dim cpNumero As Integer
+                    postcode = If(txtNMTCodigoPostal.Text <> "0" AndAlso Integer.TryParse(txtNMTCodigoPostal.Text, cpNumero), cpNumero, CType(Nothing, Integer?))
 
                     lNMT = New NoMasTickets.POService
                     lNMT.Url = My.MySettings.Default.BelvoVio_NoMasTickets_TicketOnlineService
@@ -247,8 +246,8 @@ Partial Public Class mdiFrmMenu
                     ' Every failure path below shows a message, prints the paper ticket and then
                     ' calls cerrarNMT. A result code not listed here does neither.
                     Try
-                        ' The sale call passes 0 as the payment method argument, not
-                        ' paymentMethod. The return call passes paymentMethod.
+                        ' The payment methods go in TicketPayment (MethodId of each payment); the 0
+                        ' after codigoCajero is the discount, not sent because discountSpecified is False.
                         lResultadoWsNMT = lNMT.InsertTicketOnline(folioTicket, CIF, storeCodeVersion, ticketDate, True, CorreoCliente, True, True, Products, userName, key, formatTicketVersion, additionalText, session, tsSerieVersion, IdCajero, codigoCajero, 0, False, TicketPayment, Nothing, Nothing, Nothing)
 
                         ' lResultadoWsNMT is declared As Object, so ResultCode is resolved
