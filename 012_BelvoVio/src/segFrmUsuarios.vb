@@ -355,7 +355,9 @@ Public Class segFrmUsuarios
                                 .UpdateData(txtUsuario.Text, txtContraseña.Text, txtNombre.Text, False, False, New DateTime(1900, 1, 1), False, New DateTime(1900, 1, 1), Me.chkActivo.Checked)
 
                                 lExito = .Guardar(False)
-                                .GuardarUsuariosAsignados(dtUsuariosAsignadosAControlar, False)
+                                If lExito Then
+                                    .GuardarUsuariosAsignados(dtUsuariosAsignadosAControlar, False)
+                                End If
                                 lcnConexion.CommitTran()
                                 If lExito Then
                                     If lComponentesInicializados = True Then
