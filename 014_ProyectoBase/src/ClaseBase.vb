@@ -104,7 +104,7 @@ Public Class ClaseBase
                                     '---------------------Que hacer cuando se espera un nvarchar o varchar y no se envia ningun dato-----------------
                                     .Add("@" & dtTabla(i).nombreCampo, tipoDato, dtTabla(i).longitudDato).Value = ""
                                 End If
-                            Case SqlDbType.DateTime, SqlDbType.SmallDateTime, SqlDbType.Date
+                            Case SqlDbType.DateTime, SqlDbType.SmallDateTime, SqlDbType.Date, SqlDbType.DateTime2
                                 'si hay dato
                                 If Not IsNothing(datos) Then
                                     .Add("@" & dtTabla(i).nombreCampo, tipoDato).Value = datos
@@ -210,7 +210,7 @@ Public Class ClaseBase
                         'usando para ello la fecha de "minima" sql
                         Select Case tipoDato
                             ' Unlike traeDatos, Text, NText and Image columns fall to Case
-                            ' Else here, so a missing value for them is sent as 0.
+                            ' Else here; a missing value is sent as 0, or as DBNull for Image.
                             Case SqlDbType.Char, SqlDbType.NChar, SqlDbType.NVarChar, SqlDbType.VarChar
                                 'tipos de datos de entrada que aceptan longitudes
                                 If Not IsNothing(dato) Then
@@ -219,7 +219,7 @@ Public Class ClaseBase
                                     '------------------------------Que hacer cuando se espera un nvarchar o varchar y no se envia ningun dato
                                     .Add("@" & dtTabla(i).nombreCampo, tipoDato, dtTabla(i).longitudDato).Value = ""
                                 End If
-                            Case SqlDbType.DateTime, SqlDbType.SmallDateTime, SqlDbType.Date
+                            Case SqlDbType.DateTime, SqlDbType.SmallDateTime, SqlDbType.Date, SqlDbType.DateTime2
                                 'si hay dato
                                 If Not IsNothing(dato) Then
                                     .Add("@" & dtTabla(i).nombreCampo, tipoDato).Value = dato
@@ -234,7 +234,7 @@ Public Class ClaseBase
                                     .Add("@" & dtTabla(i).nombreCampo, tipoDato).Value = dato
                                 Else
                                     '-------------------------------Que hacer cuando se espera cualquier dato, se envia, se envia numerico 
-                                    .Add("@" & dtTabla(i).nombreCampo, tipoDato).Value = 0
+                                    .Add("@" & dtTabla(i).nombreCampo, tipoDato).Value = IIf(tipoDato = SqlDbType.Image, DBNull.Value, 0)
                                 End If
                         End Select
                     Next
@@ -352,7 +352,7 @@ Public Class ClaseBase
                 Case "decimal"
                     seleccionaTipoDato = SqlDbType.Decimal
                 Case "numeric"
-                    seleccionaTipoDato = SqlDbType.BigInt
+                    seleccionaTipoDato = SqlDbType.Decimal
                 Case "smallmoney"
                     seleccionaTipoDato = SqlDbType.SmallMoney
                 Case "bigint"
@@ -371,10 +371,16 @@ Public Class ClaseBase
                     seleccionaTipoDato = SqlDbType.NVarChar
                 Case "nchar"
                     seleccionaTipoDato = SqlDbType.NChar
-                Case "Xml"
+                Case "Xml", "xml"
                     seleccionaTipoDato = SqlDbType.Xml
                 Case "sysname"
-                    seleccionaTipoDato = SqlDbType.BigInt
+                    seleccionaTipoDato = SqlDbType.NVarChar
+                Case "date"
+                    seleccionaTipoDato = SqlDbType.Date
+                Case "time"
+                    seleccionaTipoDato = SqlDbType.Time
+                Case "datetime2"
+                    seleccionaTipoDato = SqlDbType.DateTime2
                 Case Else
                     seleccionaTipoDato = SqlDbType.BigInt
             End Select
@@ -545,7 +551,7 @@ Public Class ClaseBase
 
             If Decimales > 0 Then
                 EnteroDec = CLng(Valor * 100) \ 100
-                EnteroDecAux = CLng(Valor * 100 Mod 100)
+                EnteroDecAux = CLng(Valor * 100) Mod 100
                 UnidadesDec = EnteroDecAux \ (Decimales * 100)
                 DecRedondeo = EnteroDecAux Mod (Decimales * 100)
 
@@ -709,7 +715,7 @@ Public Class ClaseBase
             Dim i As Integer
 
             'Buscar si solo tiene un punto decimal
-            For i = 0 To Cadena.Trim.Length - 1
+            For i = 0 To Cadena.Length - 1
                 If Cadena.Substring(i, 1) = "." Then
                     contPuntos = contPuntos + 1
                 End If
