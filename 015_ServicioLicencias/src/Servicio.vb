@@ -95,6 +95,8 @@ registryKeyAplicacionServidor, False)
             Dim usuarioSQL As String = regConexionSQL.GetValue("usuarioSQL")
             Dim contraeña As String = regConexionSQL.GetValue("contraseñaSQL")
             Dim baseDeDatos As String = regConexionSQL.GetValue("baseDatos")
+            regConexionSQL.Close()
+            regBelvoVio.Close()
             Dim conexionsql As String = ""
             Dim esLicenciaVirtual As Boolean
             If autenticacionIntegrada = True Then
@@ -240,7 +242,7 @@ registryKeyAplicacionServidor, False)
     ''' <remarks></remarks>
     Private Sub nuevaConexion(ByVal endpoint As System.Net.IPEndPoint) Handles servidor.NuevaConexion
         Try
-            IO.File.WriteAllText(String.Concat(Environment.GetEnvironmentVariable("windir"), "\System32\bitacoraServicio.txt"), String.Format("Usuario Conectado con la ip: {0}", endpoint.ToString))
+            IO.File.AppendAllText(String.Concat(Environment.GetEnvironmentVariable("windir"), "\System32\bitacoraServicio.txt"), String.Format("Usuario Conectado con la ip: {0}", endpoint.ToString) & Environment.NewLine)
 
         Catch ex As Exception
             IO.File.WriteAllText(String.Concat(Environment.GetEnvironmentVariable("windir"), "\System32\bitacoraServicio.txt"), String.Format("Error:{0} ;Mensaje: {1}", ex.Message, ex.GetType.ToString))
@@ -269,9 +271,9 @@ registryKeyAplicacionServidor, False)
 
                     If ex.ErrorCode = 10040 Then
                         strmensaje += "[truncado]"
-                    Else
-                        MsgBox("Error '" & ex.ErrorCode.ToString & "' " _
-                            & ex.Message, MsgBoxStyle.Critical, "Error al recibir datos")
+                    ElseIf Not Saliendo Then
+                        IO.File.AppendAllText(String.Concat(Environment.GetEnvironmentVariable("windir"), "\System32\bitacoraServicio.txt"), "Error '" & ex.ErrorCode.ToString & "' " _
+                            & ex.Message & Environment.NewLine)
                     End If
                 End Try
 
@@ -285,8 +287,10 @@ registryKeyAplicacionServidor, False)
                 End If
             End While
         Catch ex As Exception
-            If Saliendo Then
-                Throw New Exception(ex.ToString)
+            If Not Saliendo Then
+                IO.File.AppendAllText(String.Concat(Environment.GetEnvironmentVariable("windir"), "\System32\bitacoraServicio.txt"), String.Format("Error:{0} ;Mensaje: {1}", ex.Message, ex.GetType.ToString) & Environment.NewLine)
+                lThread = New Threading.Thread(AddressOf RecibirDatos)
+                lThread.Start()
             End If
 
         End Try
