@@ -93,9 +93,7 @@ Public Class FrmSeleccionarServidorLicenciamiento
 
             Dim msre As String = ""
             For i As Int16 = 0 To bitsMse.Length - 1
-                If (bitsMse(i) = 0) Then
-                    bitsMse(i) = 255
-                End If
+                bitsMse(i) = limag(i) Or (Not limags(i))
                 msre += (bitsMse(i).ToString + IIf(i = bitsMse.Length - 1, "", "."))
             Next
 
@@ -129,16 +127,24 @@ Public Class FrmSeleccionarServidorLicenciamiento
                     strrecibe = System.Text.Encoding.ASCII.GetString(bytes, 0, numbytes)
                     ' Each datagram is added as received, so a server answering twice appears
                     ' twice.
-                    cboServidores.Items.Add(strrecibe)
-                    cboServidores.Enabled = True
+                    cboServidores.BeginInvoke(New Action(Of String)(AddressOf agregarServidor), strrecibe)
                 End If
             Loop
         Catch ex As Exception
             'only raise error when is receiving
             If lHiloEnEscucha Then
-                Throw New Exception("Error en el socket ", ex)
+                Me.BeginInvoke(New Action(Of String)(AddressOf mostrarErrorSocket), ex.Message)
             End If
         End Try
+    End Sub
+
+    Private Sub agregarServidor(ByVal servidor As String)
+        cboServidores.Items.Add(servidor)
+        cboServidores.Enabled = True
+    End Sub
+
+    Private Sub mostrarErrorSocket(ByVal mensaje As String)
+        MessageBox.Show("Error en el socket " & mensaje)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
