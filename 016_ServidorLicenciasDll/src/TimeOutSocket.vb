@@ -5,12 +5,11 @@ Friend Class TimeOutSocket
 
     Private Shared currenthost As String
 
-    Private Shared obj As New objCompartido
-
 
     Public Shared Function Connect(ByVal host As String, ByVal port As Integer, ByVal timeoutMSec As Integer) As TcpClient
 
         ' Create TimeoutObject.
+        Dim obj As New objCompartido()
         obj.TimeoutObject.Reset()
 
         ' Reset Exception 
@@ -19,7 +18,7 @@ Friend Class TimeOutSocket
         Dim tcpclient As New TcpClient()
 
         ' Asynchronously connect to a remote host.
-        tcpclient.BeginConnect(host, port, AddressOf CallBackMethod, tcpclient)
+        tcpclient.BeginConnect(host, port, AddressOf CallBackMethod, Tuple.Create(tcpclient, obj))
 
         ' CallBackMethod will be called when the asynchronous socket connection returns.
         ' Wait until timeoutMSec, unless TimeoutObject is signaled.
@@ -27,6 +26,7 @@ Friend Class TimeOutSocket
             If obj.IsConnectionSuccessful Then
                 Return tcpclient
             Else
+                tcpclient.Close()
                 Throw obj.socketexception
             End If
         Else
@@ -40,11 +40,14 @@ Friend Class TimeOutSocket
 
     Private Shared Sub CallBackMethod(ByVal asyncresult As IAsyncResult)
 
+        Dim state As Tuple(Of TcpClient, objCompartido) = CType(asyncresult.AsyncState, Tuple(Of TcpClient, objCompartido))
+        Dim obj As objCompartido = state.Item2
+
         SyncLock obj
 
             Try
                 obj.IsConnectionSuccessful = False
-                Dim tcpclientLocal As TcpClient = CType(asyncresult.AsyncState, TcpClient)
+                Dim tcpclientLocal As TcpClient = state.Item1
 
                 If (Not tcpclientLocal.Client Is Nothing And asyncresult.IsCompleted) Then
                     tcpclientLocal.EndConnect(asyncresult)
