@@ -18,7 +18,7 @@ Public Class UtileriaCls
       ByVal Domain As IntPtr, _
       ByVal ResumeHandle As IntPtr) As Integer
     Declare Unicode Function NetApiBufferFree Lib "netapi32.dll" ( _
-      ByRef buffer As IntPtr) As Long
+      ByVal buffer As IntPtr) As Long
     ''' <summary>
     ''' Field order and types must match the native SERVER_INFO_100 layout; the name is read from a
     ''' wide-string pointer.
@@ -172,7 +172,7 @@ Public Class UtileriaCls
                     For i = 0 To st - 1
                         ' Entries lie back to back, strSize bytes apart; entry 2 starts at bufptr
                         ' + 2 * strSize.
-                        SI = New IntPtr(CType(bufptr, Integer) + (i * strSize))
+                        SI = New IntPtr(bufptr.ToInt64 + (i * strSize))
                         tLDI = CType(Marshal.PtrToStructure(SI, GetType(_SERVER_INFO_100)), _SERVER_INFO_100)
                         ' Both Nothing and empty names compare equal to "" here and are skipped.
                         If Not tLDI.sv100_name = "" Then
@@ -207,10 +207,11 @@ Public Class UtileriaCls
             ' this throws and the function returns Nothing.
             nAvanceTotal = 100 / listaDispositivosEnRed.Count
             For Each _ip As String In listaDispositivosEnRed
-
+                Dim socketTCP As System.Net.Sockets.TcpClient = Nothing
+                Dim pingCls As Ping = Nothing
                 Try
-                    Dim socketTCP As New System.Net.Sockets.TcpClient
-                    Dim pingCls As Ping = New Ping
+                    socketTCP = New System.Net.Sockets.TcpClient
+                    pingCls = New Ping
                     Dim reply As PingReply
                     Dim reply2 As PingReply
                     Dim reply3 As PingReply
@@ -232,6 +233,9 @@ Public Class UtileriaCls
                     ' Late-bound: any object with a text property works, such as a Label.
                     If mostrarAvanceEnLabel IsNot Nothing Then mostrarAvanceEnLabel.text = nAvance.ToString("F") & "%"
                     Continue For
+                Finally
+                    If socketTCP IsNot Nothing Then socketTCP.Close()
+                    If pingCls IsNot Nothing Then pingCls.Dispose()
                 End Try
                 nAvance += nAvanceTotal
                 If mostrarAvanceEnLabel IsNot Nothing Then mostrarAvanceEnLabel.text = nAvance.ToString("F") & "%"
