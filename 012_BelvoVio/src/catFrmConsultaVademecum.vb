@@ -1148,7 +1148,7 @@ Public Class catFrmConsultaVademecum
         Try
             ' grdOtraInformacion is shown and filled only in interacciones and principioActivo,
             ' holding the brands where the ingredient comes combined with others.
-            If Me.grdOtraInformacion.Splits(0).Rows.Count > 1 _
+            If Me.grdOtraInformacion.Splits(0).Rows.Count > 0 _
                 And (Me.cboTipoConsulta.SelectedIndex + 1 = ModuloCatalogos.TipoConsultaVademecum.interacciones Or Me.cboTipoConsulta.SelectedIndex + 1 = ModuloCatalogos.TipoConsultaVademecum.principioActivo) Then
                 If Me.grdOtraInformacion.Item(Me.grdOtraInformacion.Row, "prDescripcion").ToString() <> "" Then
                     Call LoadingInformationProduct(Me.grdOtraInformacion.Item(Me.grdOtraInformacion.Row, "prDescripcion").ToString().Trim, Me.grdOtraInformacion.Item(Me.grdOtraInformacion.Row, "prPresentacion").ToString().Trim)
@@ -1164,7 +1164,7 @@ Public Class catFrmConsultaVademecum
             If e.KeyCode = Keys.Enter Then
                 ' Keyboard counterpart of grdOtraInformacion_DoubleClick, with the same
                 ' conditions.
-                If Me.grdOtraInformacion.Splits(0).Rows.Count > 1 _
+                If Me.grdOtraInformacion.Splits(0).Rows.Count > 0 _
                     And (Me.cboTipoConsulta.SelectedIndex + 1 = ModuloCatalogos.TipoConsultaVademecum.interacciones Or Me.cboTipoConsulta.SelectedIndex + 1 = ModuloCatalogos.TipoConsultaVademecum.principioActivo) Then
                     If Me.grdOtraInformacion.Item(Me.grdOtraInformacion.Row, "prDescripcion").ToString() <> "" Then
                         Call LoadingInformationProduct(Me.grdOtraInformacion.Item(Me.grdOtraInformacion.Row, "prDescripcion").ToString().Trim, Me.grdOtraInformacion.Item(Me.grdOtraInformacion.Row, "prPresentacion").ToString().Trim)
