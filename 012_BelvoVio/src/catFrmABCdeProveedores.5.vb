@@ -392,7 +392,7 @@ Partial Public Class catFrmABCdeProveedores
             ' For example, folio 1050 gives folioCompra ='1050'.
             If grdEstadoCuenta.Row <> e.LastRow Then
 
-                CType(claseCatalogos, Proveedores).prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra ='" & grdEstadoCuenta.Item(grdEstadoCuenta.Row, 0).ToString & "'"
+                CType(claseCatalogos, Proveedores).prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra ='" & grdEstadoCuenta.Item(grdEstadoCuenta.Row, 0).ToString.Replace("'", "''") & "'"
             End If
 
         Catch ex As Exception
