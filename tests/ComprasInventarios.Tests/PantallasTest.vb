@@ -124,6 +124,42 @@ Public Class PantallasTest
     End Sub
 
     ''' <summary>
+    ''' Una nota de crédito del proveedor con centavos (subtotal 100.10, IVA 16.02, total 116.12: la suma en
+    ''' binario no da justo el total) se registra con Aceptar y Sí, sin el mensaje de datos incompletos.
+    ''' </summary>
+    <Fact>
+    Public Sub NotaDeCreditoConCentavosSeRegistra()
+        Using datos As New DatosPrueba()
+            Dim f As BelvoVio.catFrmABCdeProveedores = New BelvoVio.catFrmABCdeProveedores(cn, cnf)
+            ' Sí también a «¿Desea guardar la información?» de la nota
+            Dim contestaSi As New Timer With {.Interval = 200}
+            AddHandler contestaSi.Tick, Sub() ContestarMensajes(mensajes, Function(texto) DialogResult.Yes)
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestaSi.Start()
+                ' Como lo abre la consulta de saldos de proveedores
+                f.MostrarEstadoCuenta(datos.Proveedor)
+                Oprimir(f, "btnRegNotasCredito")
+                CType(Miembro(f, "txtFolioNota"), Control).Text = "NC" & datos.Producto
+                CType(Miembro(f, "txtSubTotal"), Control).Text = "100.10"
+                CType(Miembro(f, "txtIVA"), Control).Text = "16.02"
+                CType(Miembro(f, "TxtTotal"), Control).Text = "116.12"
+                Oprimir(f, "btnRegNCOK")
+                contestaSi.Stop()
+                Assert.DoesNotContain(mensajes, Function(m) m.Contains("llenar todos los datos"))
+                Assert.Equal(1, CInt(datos.Ejecutar("SELECT COUNT(*) FROM cxpNotasCredito WHERE codigoProveedor = @p AND folioNota = @f",
+                                                    "@p", datos.Proveedor, "@f", "NC" & datos.Producto)))
+            Finally
+                contestaSi.Stop()
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Toma selectiva por rango de precios con los precios vacíos: la pantalla pide el rango con su
     ''' mensaje (91).
     ''' </summary>
