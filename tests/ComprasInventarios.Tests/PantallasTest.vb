@@ -160,6 +160,43 @@ Public Class PantallasTest
     End Sub
 
     ''' <summary>
+    ''' Consulta de medicamentos por principio activo: IBUPROFENO tiene una sola marca sola (IBUNAL) y una sola
+    ''' combinada (DOLOFLEX); el doble clic en cada una abre su ficha en el menú.
+    ''' </summary>
+    <Fact>
+    Public Sub FichaDeLaUnicaMarcaAbreConDobleClic()
+        Dim menu As New Form With {.IsMdiContainer = True}
+        Dim f As Form = New BelvoVio.catFrmConsultaVademecum(cn, cnf)
+        Try
+            contestador.Start()
+            menu.Show()
+            f.MdiParent = menu
+            f.Show()
+            Application.DoEvents()
+            CType(Miembro(f, "cboTipoConsulta"), ComboBox).SelectedIndex = ModuloCatalogos.TipoConsultaVademecum.principioActivo - 1
+            CType(Miembro(f, "txtEditor"), Control).Text = "IBUPROFENO"
+            Oprimir(f, "btnBuscar")
+            For Each rejilla As String In {"grdMarcas", "grdOtraInformacion"}
+                Dim grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid = Miembro(f, rejilla)
+                Assert.Equal(1, grd.Splits(0).Rows.Count)
+                grd.GetType().GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grd, {EventArgs.Empty})
+                Application.DoEvents()
+                Dim ficha As Form = menu.MdiChildren.FirstOrDefault(Function(h) h.Name = "catFrmConsultaVademecumProducto")
+                Assert.True(ficha IsNot Nothing, "El doble clic en " & rejilla & " no abrió la ficha")
+                ficha.Close()
+            Next
+            contestador.Stop()
+            Assert.Empty(mensajes)
+        Finally
+            contestador.Start()
+            f.Close()
+            menu.Close()
+            contestador.Stop()
+            menu.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Toma selectiva por rango de precios con los precios vacíos: la pantalla pide el rango con su
     ''' mensaje (91).
     ''' </summary>
