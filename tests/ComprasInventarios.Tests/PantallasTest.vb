@@ -426,6 +426,43 @@ Public Class PantallasTest
     End Sub
 
     ''' <summary>
+    ''' En el alta de un producto sin IVA (costo 60, precio máximo 100), un precio uno de 120 se ajusta al
+    ''' máximo con su mensaje y su margen pasa al del precio ajustado: 40, no el 33.33 del precio 90 de antes.
+    ''' </summary>
+    <Fact>
+    Public Sub PrecioMayorAlMaximoQuedaConElMargenDelMaximo()
+        Using datos As New DatosPrueba()
+            Dim f As Form = New BelvoVio.catFrmABCdeProductos(cn, cnf)
+            ' Escribe en la caja y la deja (su Validating)
+            Dim escribir = Sub(caja As String, texto As String)
+                               Dim c As Control = CType(Miembro(f, caja), Control)
+                               c.Text = texto
+                               GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New System.ComponentModel.CancelEventArgs})
+                               Application.DoEvents()
+                           End Sub
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Oprimir(f, "btnNuevo")
+                Miembro(f, "chkGravaIVA").Checked = False
+                escribir("txtCosto", "60")
+                escribir("txtPrecioMaximoPublico", "100")
+                escribir("txtPrecioUno", "90")
+                escribir("txtPrecioUno", "120")
+                contestador.Stop()
+                Assert.Contains(mensajes, Function(m) m.Contains("no puede ser mayor al precio máximo"))
+                Assert.Equal(100.0, CDbl(Miembro(f, "txtPrecioUno").Value))
+                Assert.Equal(40.0, Math.Round(CDbl(Miembro(f, "txtMargenPrecioUno").Value), 2))
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' El producto de la prueba se vuelve a dar de alta por la importación (integrar, como Aceptar en la
     ''' pantalla de importación), sin clave de mensaje, y toma el número y el código del de la prueba.
     ''' </summary>
