@@ -471,6 +471,7 @@ Partial Public Class catFrmABCdeClientes
                 End If
             End If
         Catch ex As Exception
+            Throw New Exception("Error al tratar de mostrar el estado de cuenta", ex)
         End Try
     End Sub
 
