@@ -206,8 +206,8 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         If Not fnValidaRango(9, 4) Then
                             Return True
                         End If
-                        ' On a True result the tab is reopened and False is returned, but no
-                        ' message is shown from here.
+                        ' On a True result the tab is reopened and False is returned.
+                        mostrarMensaje("Los rangos de posiciones de los renglones no deben encimarse", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                         Me.TabLayouts.SelectedIndex = 3
                         .Focus()
                         Return False
