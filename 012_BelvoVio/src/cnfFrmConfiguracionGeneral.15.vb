@@ -66,8 +66,8 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     End If
 
                     ' Or does not short-circuit, so Integer.Parse runs on all six values. A cell
-                    ' such as "1.5" passes IsNumeric but makes Integer.Parse throw, and that
-                    ' surfaces as the tab exception below.
+                    ' such as "1.5" passes IsNumeric but makes Integer.Parse throw, and the
+                    ' Catch below shows message 184 on this tab.
                     If ((lValida1 = "" Or Integer.Parse(lValida1) = 0) Or (lValida2 = "" Or Integer.Parse(lValida2) = 0) Or _
                         (lValida3 = "" Or Integer.Parse(lValida3) = 0) Or (lValida4 = "" Or Integer.Parse(lValida4) = 0) Or _
                         (lValida5 = "" Or Integer.Parse(lValida5) = 0) Or (lValida6 = "" Or Integer.Parse(lValida6) = 0)) Then
@@ -129,6 +129,11 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 End If
             End With
             Return True
+        Catch ex As FormatException
+            TabLayouts.SelectedIndex = 0
+            grdCambioPrecios.Focus()
+            mostrarMensaje(184)
+            Return False
         Catch ex As Exception
             Throw New Exception("Error al validar la pestaña de layout Cambios Precios")
         End Try
@@ -241,6 +246,11 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 End If
             End With
             Return True
+        Catch ex As FormatException
+            TabLayouts.SelectedIndex = 1
+            grdPreciosPedido.Focus()
+            mostrarMensaje(184)
+            Return False
         Catch ex As Exception
             Throw New Exception("Error al validar la pestaña de layout PreciosPedido")
         End Try

@@ -171,8 +171,13 @@ Partial Public Class cnfFrmConfiguracionGeneral
             ' Reached only when every row has lower <= upper and fnValidaRango returned False.
             Return True
 
+        Catch ex As FormatException
+            TabLayouts.SelectedIndex = 2
+            grdOfertasPedido.Focus()
+            mostrarMensaje(184)
+            Return False
         Catch ex As Exception
-            ' The original exception is not passed on, so parse and grid errors all surface with
+            ' The original exception is not passed on, so other grid errors all surface with
             ' this one message.
             Throw New Exception("Error al validar la pestaña de Ofertas Pedido")
 

@@ -35,7 +35,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     ElseIf lValida1 = "" Or Int32.Parse(lValida1) = 0 Or lValida2 = "" Or Int32.Parse(lValida2) = 0 Or lValida3 = "" Or Int32.Parse(lValida3) = 0 Or lValida4 = "" Or Int32.Parse(lValida4) = 0 Or lValida5 = "" Or Int32.Parse(lValida5) = 0 Or lValida6 = "" Or Int32.Parse(lValida6) = 0 Or lValida7 = "" Or Int32.Parse(lValida7) = 0 Or lValida8 = "" Or Int32.Parse(lValida8) = 0 Or lValida9 = "" Or Int32.Parse(lValida9) = 0 Or lValida10 = "" Or Int32.Parse(lValida10) = 0 Or lValida11 = "" Or Int32.Parse(lValida11) = 0 Or lValida12 = "" Or Int32.Parse(lValida12) = 0 Or lValida13 = "" Or Int32.Parse(lValida13) = 0 Or lValida14 = "" Or Int32.Parse(lValida14) = 0 Then
                         ' Some bound is missing or zero. Zero counts as missing, so the smallest
                         ' usable lower bound is 1. A value such as 2.5 passes IsNumeric, but
-                        ' Int32.Parse throws on it and it comes back as the wrapped exception. The
+                        ' Int32.Parse throws on it and the Catch shows message 184 instead. The
                         ' tab is selected before the grid is focused so the grid is visible.
                         Me.TabLayouts.SelectedIndex() = 4
                         Me.grdCatalogo.Focus()
@@ -121,6 +121,11 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 End If
             End With
             Return True
+        Catch ex As FormatException
+            TabLayouts.SelectedIndex = 4
+            grdCatalogo.Focus()
+            mostrarMensaje(184)
+            Return False
         Catch ex As Exception
             Throw New Exception("Error al validar la pestaña de layout PreciosPedido")
         End Try
@@ -199,6 +204,11 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 End If
             End With
             Return True
+        Catch ex As FormatException
+            TabLayouts.SelectedIndex = 5
+            grdNotasCreditoRecip.Focus()
+            mostrarMensaje(184)
+            Return False
         Catch ex As Exception
             Throw New Exception("Error al validar la pestaña de layout Bonificación de Notas de Crédito", ex)
         End Try
