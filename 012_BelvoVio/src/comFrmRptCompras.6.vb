@@ -234,6 +234,10 @@ Partial Public Class comFrmRptCompras
                     cboFiltroDato2.DataSource = Nothing
                     cboFiltroDato2.Items.Clear()
                     cboFiltro2.SelectedIndex = -1
+                    cboFiltro3.Text = Nothing
+                    cboFiltroDato3.Text = Nothing
+                    cboFiltro3.Enabled = False
+                    cboFiltroDato3.Enabled = False
                     Exit Sub
                 End If
                 'Llenar Dato Filtro
@@ -558,6 +562,10 @@ Partial Public Class comFrmRptCompras
                     cboFiltroDato2Compras.DataSource = Nothing
                     cboFiltroDato2Compras.Items.Clear()
                     cboFiltro2Compras.SelectedIndex = -1
+                    cboFiltro3Compras.Text = Nothing
+                    cboFiltroDato3Compras.Text = Nothing
+                    cboFiltro3Compras.Enabled = False
+                    cboFiltroDato3Compras.Enabled = False
                     Exit Sub
                 End If
                 'Llenar Dato Filtro
@@ -580,7 +588,7 @@ Partial Public Class comFrmRptCompras
     ''' </summary>
     Private Sub cboFiltro3Compras_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cboFiltro3Compras.Validating
         Try
-            If cboFiltro3Compras.SelectedIndex = cboFiltro1Compras.SelectedIndex Or cboFiltro3Compras.SelectedIndex = cboFiltro2Compras.SelectedIndex Then
+            If cboFiltro3Compras.SelectedIndex > -1 AndAlso (cboFiltro3Compras.SelectedIndex = cboFiltro1Compras.SelectedIndex Or cboFiltro3Compras.SelectedIndex = cboFiltro2Compras.SelectedIndex) Then
                 mostrarMensaje("No puede seleccionar el mismo filtro", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                 cboFiltroDato3Compras.DataSource = Nothing
                 cboFiltroDato3Compras.Text = Nothing

@@ -57,7 +57,7 @@ Partial Public Class comFrmRptCompras
 
     Private Sub cboFiltro3Dev_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cboFiltro3Dev.Validating
         Try
-            If cboFiltro3Dev.SelectedIndex = cboFiltro1Dev.SelectedIndex Or cboFiltro3Dev.SelectedIndex = cboFiltro2Dev.SelectedIndex Then
+            If cboFiltro3Dev.SelectedIndex > -1 AndAlso (cboFiltro3Dev.SelectedIndex = cboFiltro1Dev.SelectedIndex Or cboFiltro3Dev.SelectedIndex = cboFiltro2Dev.SelectedIndex) Then
                 mostrarMensaje("No puede seleccionar el mismo filtro", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                 cboFiltroDato3Dev.DataSource = Nothing
                 cboFiltroDato3Dev.Text = Nothing
