@@ -533,6 +533,42 @@ Public Class PantallasTest
     End Sub
 
     ''' <summary>
+    ''' En la devolución de compras, una cantidad escrita antes del código con espacios al principio (« 2*código» y
+    ''' Enter) agrega el renglón con esa cantidad.
+    ''' </summary>
+    <Fact>
+    Public Sub DevolucionDeCompraConCantidadYEspaciosAlPrincipioAgregaEsaCantidad()
+        Using datos As New DatosPrueba()
+            Dim f As Form = Nothing
+            Try
+                ImportarProducto(datos)
+                Dim folio As String = CStr(ComprasBDTest.Comprar(datos, "DVE" & datos.Producto)(ModuloCompras.Compras.campo.folioCompra))
+                f = New BelvoVio.comFrmComprasDevoluciones(cn, cnf)
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Dim filtro As C1.Win.C1Input.C1TextBox = Miembro(f, "txtFiltro")
+                Dim producto As C1.Win.C1Input.C1TextBox = Miembro(f, "txtConsultaProducto")
+                Dim enter As MethodInfo = GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance)
+                filtro.Text = folio
+                enter.Invoke(filtro, {New PreviewKeyDownEventArgs(Keys.Enter)})
+                enter.Invoke(Miembro(f, "grdListadoCompras"), {New PreviewKeyDownEventArgs(Keys.Enter)})
+                producto.Text = " 2*" & datos.Codigo
+                enter.Invoke(producto, {New PreviewKeyDownEventArgs(Keys.Enter)})
+                contestador.Stop()
+
+                Assert.Empty(mensajes)
+                Dim devolucion As ModuloCompras.DevolucionesDS = Miembro(f, "DevolucionesDS")
+                Assert.Equal(2D, devolucion.DevolucionDT.Rows.Cast(Of ModuloCompras.DevolucionesDS.DevolucionDTRow).Single().Cantidad)
+            Finally
+                contestador.Start()
+                If f IsNot Nothing Then f.Close()
+                contestador.Stop()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Un producto importado sin mensaje y con existencia por una compra: en la venta su código y Enter agregan su
     ''' renglón con una pieza.
     ''' </summary>
