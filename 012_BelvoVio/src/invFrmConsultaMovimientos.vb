@@ -539,7 +539,7 @@ Public Class invFrmConsultaMovimientos
             ' "3*?7501" gives "?7501", and the next step gives "7501".
             Dim ini As Integer = InStr(txtConsulta.Text.Trim, "*")
             cad = txtConsulta.Text.Trim.Substring(ini)
-            If (cad.Substring(0, 1) = "?") Then
+            If (cad.StartsWith("?")) Then
                 ini = InStr(cad.Trim, "?")
                 cad = cad.Substring(ini)
             End If
