@@ -799,7 +799,7 @@ Public Class invFrmInventarioIndividual
             ' follows the first "*", or the whole text when there is none. For example, "3*7501"
             ' gives "7501". A leading "?" is dropped the same way.
             Dim iPos As Integer = InStr(txtConsulta.Text.Trim.ToString(), "*")
-            sCod = txtConsulta.Text.Substring(iPos).ToString()
+            sCod = txtConsulta.Text.Trim.Substring(iPos).ToString()
 
             If sCod.StartsWith("?") Then
                 iPos = InStr(sCod.Trim, "?")
