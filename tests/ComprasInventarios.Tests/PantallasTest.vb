@@ -221,6 +221,109 @@ Public Class PantallasTest
     End Sub
 
     ''' <summary>
+    ''' Toma total: el archivo de conteo (código,7) de un producto con existencia 10 se integra al
+    ''' listado sin mensaje y el renglón queda con su ajuste (3, salida).
+    ''' </summary>
+    <Fact>
+    Public Sub TomaTotalIntegraElConteoConSuAjuste()
+        Using datos As New DatosPrueba()
+            ComprasBDTest.Comprar(datos, "TOT" & datos.Producto)
+            Dim archivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "conteo" & datos.Producto & ".txt")
+            IO.File.WriteAllLines(archivo, {datos.Codigo & ",7"})
+            Dim f As Form = New BelvoVio.invFrmTomaInventario(cn, cnf)
+            Dim folio As String = ""
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Miembro(f, "rbInventarioTotal").Checked = True
+                Oprimir(f, "btnContinuar")
+                folio = CStr(f.GetType().GetField("lFolio", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                mensajes.Clear()
+                ' lo que hace F5 (Integrar) con el archivo elegido
+                f.GetType().GetMethod("integrarConteo", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {archivo})
+                Application.DoEvents()
+                contestador.Stop()
+                Assert.Empty(mensajes)
+                Dim renglon As ModuloInventarios.InventarioSelectivoDS.invListadosInventarioDetDTRow =
+                    CType(f.GetType().GetField("ldtListadoDet", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), DataTable).Select("codigoProducto = " & datos.Producto).Single()
+                Assert.Equal(7D, CDec(renglon.existenciaFisica))
+                Assert.Equal("3 Salida", renglon.Ajuste & " " & renglon.tipoAjuste)
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+                IO.File.Delete(archivo)
+                datos.Ejecutar("DELETE FROM invListadoTomaInventarioCab WHERE folioListado = @f", "@f", folio)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Inventario individual de un producto a granel buscado por su código (Enter): el conteo acepta
+    ''' el punto decimal.
+    ''' </summary>
+    <Fact>
+    Public Sub ConteoIndividualDeProductoAGranelAceptaDecimales()
+        Using datos As New DatosPrueba()
+            datos.Ejecutar("UPDATE catProductosCat SET tipoProducto = 'G' WHERE codigoProducto = @p", "@p", datos.Producto)
+            ComprasBDTest.Comprar(datos, "GRA" & datos.Producto)
+            Dim f As Form = New BelvoVio.invFrmInventarioIndividual(cn, cnf)
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Dim consulta As Control = Miembro(f, "txtConsulta")
+                consulta.Text = datos.Codigo
+                GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(consulta, {New PreviewKeyDownEventArgs(Keys.Enter)})
+                Dim punto As New KeyPressEventArgs("."c)
+                GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Miembro(f, "txtConteo"), {punto})
+                contestador.Stop()
+                Assert.Empty(mensajes)
+                Assert.Equal("PRODUCTO DE PRUEBA", CType(Miembro(f, "lblProducto"), Control).Text.Trim)
+                Assert.False(punto.Handled)
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Consulta de movimientos: tras consultar hoy (una compra), un periodo sin movimientos deja vacía la
+    ''' tabla que se imprime.
+    ''' </summary>
+    <Fact>
+    Public Sub ConsultaSinMovimientosNoImprimeLosDeLaAnterior()
+        Using datos As New DatosPrueba()
+            ComprasBDTest.Comprar(datos, "KAR" & datos.Producto)
+            Dim f As Form = New BelvoVio.invFrmConsultaMovimientos(cn, cnf)
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Dim consulta As Control = Miembro(f, "txtConsulta")
+                consulta.Text = datos.Codigo
+                GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(consulta, {New PreviewKeyDownEventArgs(Keys.Enter)})
+                Oprimir(f, "btnConsultar")
+                Dim reporte As DataTable = f.GetType().GetField("ldtReporteIndividual", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                Assert.Equal(1, reporte.Rows.Count)
+                CType(Miembro(f, "dtFechaInicial"), DateTimePicker).Value = Today.AddDays(-2)
+                CType(Miembro(f, "dtFechaFinal"), DateTimePicker).Value = Today.AddDays(-1)
+                Oprimir(f, "btnConsultar")
+                contestador.Stop()
+                Assert.Equal({"No existe información para generar la consulta"}, mensajes.Select(Function(m) m.Trim).ToArray)
+                Assert.Equal(0, reporte.Rows.Count)
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Importar un archivo de texto (separado por |) para integrar: la vista previa y, tras
     ''' Continuar, la lista a importar muestran los dos productos, también en una segunda importación.
     ''' </summary>
