@@ -30,6 +30,56 @@ Public Class MenuPrincipalTest
     End Sub
 
     ''' <summary>
+    ''' La publicidad, que el menú abre al entrar, con sólo una imagen ya vencida termina de abrirse con la imagen por
+    ''' omisión en lugar de volver a recorrer las imágenes sin fin.
+    ''' </summary>
+    <Fact>
+    Public Sub LaPublicidadSinImagenesVigentesTerminaDeAbrirse()
+        Dim cn As New Torvavan.ConexionSQL.Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
+        Dim png As New IO.MemoryStream
+        Using imagen As New Drawing.Bitmap(4, 4)
+            imagen.Save(png, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim mostrada As Drawing.Image = Nothing
+        Dim errorAlAbrir As Exception = Nothing
+        Dim hilo As New Threading.Thread(Sub()
+                                             Try
+                                                 Using publicidad As New cnfFrmPublicidad(New Torvavan.ConexionSQL.Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente"))
+                                                     mostrada = CType(publicidad.Controls.Find("picPublicidad", True)(0), PictureBox).Image
+                                                 End Using
+                                             Catch ex As Exception
+                                                 errorAlAbrir = ex
+                                             End Try
+                                         End Sub)
+        With cn.Command
+            .CommandText = "dbo.upICnfFotosPublicidad"
+            .CommandType = CommandType.StoredProcedure
+            .Parameters.Clear()
+            .Parameters.Add("@nombreFoto", SqlDbType.VarChar, 50).Value = "PRUEBA|5|20200101"
+            .Parameters.Add("@foto", SqlDbType.Image).Value = png.ToArray()
+        End With
+        cn.ExecSPNonQuery()
+        Try
+            hilo.SetApartmentState(Threading.ApartmentState.STA)
+            hilo.IsBackground = True
+            hilo.Start()
+            Assert.True(hilo.Join(30000), "la publicidad sigue abriéndose después de 30 s")
+            Assert.Null(errorAlAbrir)
+            Assert.NotNull(mostrada)
+        Finally
+            With cn.Command
+                .CommandText = "dbo.upECnfFotosPublicidad"
+                .CommandType = CommandType.StoredProcedure
+                .Parameters.Clear()
+                .Parameters.Add("@nombreFoto", SqlDbType.VarChar, 50).Value = "PRUEBA|5|20200101"
+                .Parameters.Add("@opcion", SqlDbType.TinyInt).Value = 2
+            End With
+            cn.ExecSPNonQuery()
+            cn.Conection.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' La barra de opciones generales, que el menú abre como hija, se pone debajo de las pantallas de 880 × 575
     ''' (su Load toma el alto de cnfFrmBase), no encima de su parte de abajo, y mide como ellas lo de su diseño
     ''' (880 × 50) con sus nueve botones dentro: el último, «Saldos por Pagar», abre su pantalla.
