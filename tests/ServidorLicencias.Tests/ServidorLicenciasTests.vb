@@ -19,6 +19,8 @@ Public Class ServidorLicenciasTests
         Dim lsWindir As String = Path.Combine(Path.GetTempPath(), "lic" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(lsWindir, "System32"))
         Environment.SetEnvironmentVariable("windir", lsWindir)
+        ' lo que la bitácora ya tenía antes de esta conexión se conserva
+        File.WriteAllText(Path.Combine(lsWindir, "System32", "bitacoraServicio.txt"), "Entrada anterior" & Environment.NewLine)
 
         Dim lEscucha As New TcpListener(IPAddress.Loopback, 0)
         lEscucha.Start()
@@ -60,6 +62,7 @@ Public Class ServidorLicenciasTests
             Assert.True(lRespuesta.WaitOne(5000))
             Assert.Equal("Server=127.0.0.1;initial catalog=pruebas", lsCadena)
             Assert.Contains("Usuario Conectado con la ip: 127.0.0.1", File.ReadAllText(Path.Combine(lsWindir, "System32", "bitacoraServicio.txt")))
+            Assert.StartsWith("Entrada anterior", File.ReadAllText(Path.Combine(lsWindir, "System32", "bitacoraServicio.txt")))
 
             lOtro.Conectar()
             Assert.True(lDenegado.WaitOne(5000))
