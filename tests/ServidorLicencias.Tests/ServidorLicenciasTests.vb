@@ -2,6 +2,7 @@ Imports System.Net.Sockets
 Imports System.Reflection
 Imports ServidorLicenciasDll
 Imports solmeLia
+Imports System.Windows.Forms
 
 ''' <summary>
 ''' Servidor de licencias (016 y el servicio 015) y las reglas de licencia que el arranque del
@@ -72,6 +73,42 @@ Public Class ServidorLicenciasTests
             lOtro.Cerrar()
             lCliente.Cerrar()
             Directory.Delete(lsWindir, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' El diálogo de servidores de licenciamiento (016) pregunta en la subred de la ip elegida y lista el
+    ''' equipo que contesta la búsqueda del servicio (015); la respuesta llega por el hilo que escucha.
+    ''' </summary>
+    <Fact>
+    Public Sub BuscarServidoresListaElEquipoQueContesta()
+        Dim lServicio As New ServicioLicencias.Servicio
+        Dim lSocket As Socket = CType(GetType(ServicioLicencias.Servicio).GetField("socketudp", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(lServicio), Socket)
+        lSocket.Bind(New IPEndPoint(IPAddress.Any, 0))
+        lSocket.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.Broadcast, True)
+        Dim lRecibir As MethodInfo = GetType(ServicioLicencias.Servicio).GetMethod("RecibirDatos", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim lHilo As New Thread(Sub() lRecibir.Invoke(lServicio, Nothing)) With {.IsBackground = True}
+        lHilo.Start()
+
+        Dim lDialogo As New FrmSeleccionarServidorLicenciamiento(CType(lSocket.LocalEndPoint, IPEndPoint).Port)
+        Try
+            lDialogo.Show()
+            Application.DoEvents()
+            Dim lServidores As ComboBox = CType(lDialogo.Controls("cboServidores"), ComboBox)
+            CType(lDialogo.Controls("cboIps"), ComboBox).SelectedIndex = 0
+            CType(lDialogo.Controls("Button1"), Button).PerformClick()
+            Dim lLimite As Date = Now.AddSeconds(5)
+            While lServidores.Items.Count = 0 AndAlso Now < lLimite
+                Application.DoEvents()
+                Thread.Sleep(50)
+            End While
+            Assert.Equal(1, lServidores.Items.Count)
+            Assert.Equal(Environment.MachineName, lServidores.Items(0))
+            Assert.True(lServidores.Enabled)
+        Finally
+            lDialogo.Close()
+            GetType(ServicioLicencias.Servicio).GetField("Saliendo", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(lServicio, True)
+            lSocket.Close()
         End Try
     End Sub
 
