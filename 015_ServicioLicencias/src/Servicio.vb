@@ -245,7 +245,7 @@ registryKeyAplicacionServidor, False)
             IO.File.AppendAllText(String.Concat(Environment.GetEnvironmentVariable("windir"), "\System32\bitacoraServicio.txt"), String.Format("Usuario Conectado con la ip: {0}", endpoint.ToString) & Environment.NewLine)
 
         Catch ex As Exception
-            IO.File.WriteAllText(String.Concat(Environment.GetEnvironmentVariable("windir"), "\System32\bitacoraServicio.txt"), String.Format("Error:{0} ;Mensaje: {1}", ex.Message, ex.GetType.ToString))
+            IO.File.AppendAllText(String.Concat(Environment.GetEnvironmentVariable("windir"), "\System32\bitacoraServicio.txt"), String.Format("Error:{0} ;Mensaje: {1}", ex.Message, ex.GetType.ToString) & Environment.NewLine)
         End Try
 
     End Sub
