@@ -297,11 +297,11 @@ Partial Public Class cajFrmCapturaDevoluciones
             ' Substring(lintPosic) returns the text after the star, or the whole text when there
             ' is no star. Example: "2*7501" gives "7501".
             lintPosic = InStr(txtConsultaProducto.Text.Trim(), "*")
-            lcodigoProducto = txtConsultaProducto.Text.Substring(lintPosic)
+            lcodigoProducto = txtConsultaProducto.Text.Trim().Substring(lintPosic)
 
-            ' A leading "?" is stripped as well. Empty input throws on Substring(0, 1) and
-            ' surfaces as "Error al obtener código del producto".
-            If lcodigoProducto.Substring(0, 1) = "?" Then
+            ' A leading "?" is stripped as well. Empty input is left empty, so the lookup does
+            ' not find it.
+            If lcodigoProducto.StartsWith("?") Then
                 lintPosic = InStr(lcodigoProducto.Trim(), "?")
                 lcodigoProducto = lcodigoProducto.Substring(lintPosic)
             End If
@@ -337,7 +337,7 @@ Partial Public Class cajFrmCapturaDevoluciones
                 ' Text before the "*" is the quantity, so "3*7501" gives 3. A non-numeric prefix
                 ' makes CDbl throw, which surfaces as "Error al buscar el producto". Zero becomes
                 ' 1, so the quantity passed to agregaCantidad is never 0.
-                lCantidadProducto = CDbl(Mid(txtConsultaProducto.Text, 1, lintPosic - 1))
+                lCantidadProducto = CDbl(Mid(txtConsultaProducto.Text.Trim(), 1, lintPosic - 1))
 
                 If lCantidadProducto = 0 Then
                     lCantidadProducto = 1
