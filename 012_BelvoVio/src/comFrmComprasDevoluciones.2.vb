@@ -445,8 +445,8 @@ Partial Public Class comFrmComprasDevoluciones
 
     ''' <summary>
     ''' Takes the code after the first "*", so a quantity can be typed in front. Example: "3*7501"
-    ''' gives "7501". Without "*", InStr gives 0 and the whole text is used. An empty result makes
-    ''' Substring(0, 1) throw.
+    ''' gives "7501". Without "*", InStr gives 0 and the whole text is used. An empty result is
+    ''' not found, and "" is returned.
     ''' </summary>
     Private Function obtenerCodProducto() As String
         Try
@@ -454,7 +454,7 @@ Partial Public Class comFrmComprasDevoluciones
             Dim vlresult As String = String.Empty
             posicionChar = InStr(txtConsultaProducto.Text.Trim, "*")
             vlresult = txtConsultaProducto.Text.Trim.Substring(posicionChar)
-            If vlresult.Substring(0, 1) = "?" Then
+            If vlresult.StartsWith("?") Then
                 posicionChar = InStr(vlresult.Trim, "?")
                 vlresult = vlresult.Substring(posicionChar)
             End If
