@@ -396,6 +396,7 @@ Partial Public Class cajFrmRegistroFacturas
         Try
             Dim ok As Boolean = True
             Dim c As Integer
+            RFC = RFC.Trim
             If ((RFC.Trim.Length = 13) Or (RFC.Trim.Length = 12)) Then
                 If RFC.Trim.Length = 12 Then
                     ' Every position is checked even after one fails; ok only ever changes from

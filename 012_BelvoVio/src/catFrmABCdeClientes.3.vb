@@ -121,6 +121,7 @@ Partial Public Class catFrmABCdeClientes
             ' An RFC is 12 or 13 characters. At 12 the layout is 3 letters, 6 digits and 3 letters
             ' or digits, as in "ABC850101XY1". At 13 it is 4 letters, 6 digits and 3 letters or
             ' digits, as in "ABCD850101XY1". Any other trimmed length fails.
+            RFC = RFC.Trim
             If RFC.Trim.Length = 13 Or RFC.Trim.Length = 12 Then
                 If RFC.Trim.Length = 12 Then
                     For i = 0 To 2

@@ -363,6 +363,7 @@ Partial Public Class catFrmABCdeProveedores
             ' Any other length, including empty, fails. With 12 characters the shape is 3 letters,
             ' 6 digits and 3 letters or digits; with 13 it is 4 letters, 6 digits and 3 letters or
             ' digits.
+            RFC = RFC.Trim
             If RFC.Trim.Length = 13 Or RFC.Trim.Length = 12 Then
                 Dim cont As Integer
 
