@@ -196,7 +196,8 @@ Partial Public Class catFrmABCdeProveedores
                 ' Leaving the registration panel discards any payment amount typed so far.
                 txtImporteAbonar.Value = 0
                 txtImporteAbonar.Tag = 0
-                pnlCapturaAbonos.Visible = False
+                pnlRegNotasCredito.Visible = False
+                pnlEstadoCuenta.Visible = True
                 pnlEstadoCuenta.Enabled = True
                 lblEncabezadoForma.Text = Me.Text + " - Estado de Cuenta"
             End If
@@ -362,6 +363,7 @@ Partial Public Class catFrmABCdeProveedores
             ' Any other length, including empty, fails. With 12 characters the shape is 3 letters,
             ' 6 digits and 3 letters or digits; with 13 it is 4 letters, 6 digits and 3 letters or
             ' digits.
+            RFC = RFC.Trim
             If RFC.Trim.Length = 13 Or RFC.Trim.Length = 12 Then
                 Dim cont As Integer
 
@@ -462,7 +464,7 @@ Partial Public Class catFrmABCdeProveedores
                 End If
             End If
         Catch ex As Exception
-
+            Throw New Exception("Error al tratar de mostrar el estado de cuenta", ex)
         End Try
     End Sub
     ''' <summary>

@@ -43,7 +43,7 @@ Partial Public Class catFrmABCdeProveedores
                     If btnBuscar.Enabled Then btnBuscar_Click_1(btnBuscar, New System.EventArgs)
 
                 Case Keys.F4
-                    btnModificar_Click_1(btnModificar, New System.EventArgs)
+                    If btnModificar.Enabled Then btnModificar_Click_1(btnModificar, New System.EventArgs)
 
                 Case Keys.F5
                     If btnImprimir.Enabled Then btnImprimir_Click(btnImprimir, New System.EventArgs)
@@ -392,7 +392,7 @@ Partial Public Class catFrmABCdeProveedores
             ' For example, folio 1050 gives folioCompra ='1050'.
             If grdEstadoCuenta.Row <> e.LastRow Then
 
-                CType(claseCatalogos, Proveedores).prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra ='" & grdEstadoCuenta.Item(grdEstadoCuenta.Row, 0).ToString & "'"
+                CType(claseCatalogos, Proveedores).prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra ='" & grdEstadoCuenta.Item(grdEstadoCuenta.Row, 0).ToString.Replace("'", "''") & "'"
             End If
 
         Catch ex As Exception

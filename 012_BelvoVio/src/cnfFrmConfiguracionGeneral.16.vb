@@ -150,6 +150,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         ' A True result from fnValidaRango is treated as a failure. This runs only
                         ' when every row has lower <= upper.
                         If fnValidaRango(7, 3) = True Then
+                            mostrarMensaje("Los rangos de posiciones de los renglones no deben encimarse", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                             TabLayouts.SelectedIndex = 2
                             .Focus()
                             Return False
@@ -170,8 +171,13 @@ Partial Public Class cnfFrmConfiguracionGeneral
             ' Reached only when every row has lower <= upper and fnValidaRango returned False.
             Return True
 
+        Catch ex As FormatException
+            TabLayouts.SelectedIndex = 2
+            grdOfertasPedido.Focus()
+            mostrarMensaje(184)
+            Return False
         Catch ex As Exception
-            ' The original exception is not passed on, so parse and grid errors all surface with
+            ' The original exception is not passed on, so other grid errors all surface with
             ' this one message.
             Throw New Exception("Error al validar la pestaña de Ofertas Pedido")
 

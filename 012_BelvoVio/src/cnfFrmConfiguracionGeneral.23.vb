@@ -54,7 +54,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     Else
                         'Aqui viene enmedio del codigo
                         For i = 0 To lText.Text.Trim.Length - 1
-                            If Not IsNumeric(lText.Text.Substring(i, 1)) Then
+                            If Not IsNumeric(lText.Text.Substring(i, 1)) AndAlso lText.Text.Substring(i, 1) <> "?" Then
                                 liCodigo = ""
                                 Exit Sub
                             ElseIf lText.Text.Substring(i, 1) = "?" Then
@@ -62,7 +62,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                             End If
                             liCodigo = liCodigo & lText.Text.Substring(i, 1)
                         Next
-                        liCodigo = liCodigo + grdConsultaRapida.Item(grdConsultaRapida.Row, Me.GridConsultaRapidaColumnaBusqueda)
+                        liCodigo = grdConsultaRapida.Item(grdConsultaRapida.Row, Me.GridConsultaRapidaColumnaBusqueda)
                     End If
                     Me.AvanzarControlEnter = False
                     If liCodigo <> "" Then
@@ -109,7 +109,9 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
     Private Sub btnQuitarCBB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuitarCBB.Click
         Try
+            Dim imagenAnterior As Image = Me.picCodigoBarrasBidimensional.Image
             Me.picCodigoBarrasBidimensional.Image = Nothing
+            If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
             Me.btnQuitarCBB.Enabled = False
         Catch ex As Exception
             Me.mostrarMensaje(ex)

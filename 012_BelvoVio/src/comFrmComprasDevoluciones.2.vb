@@ -204,6 +204,7 @@ Partial Public Class comFrmComprasDevoluciones
 
                     ' Commit only after header, details, stock and lot stock have all succeeded.
                     lcnConexion.CommitTran()
+                    Guardar = True
                     mostrarMensaje(MENSAJE.DevolucionGuardadaConContraVale)
 
                     limpiar()
@@ -444,16 +445,16 @@ Partial Public Class comFrmComprasDevoluciones
 
     ''' <summary>
     ''' Takes the code after the first "*", so a quantity can be typed in front. Example: "3*7501"
-    ''' gives "7501". Without "*", InStr gives 0 and the whole text is used. An empty result makes
-    ''' Substring(0, 1) throw.
+    ''' gives "7501". Without "*", InStr gives 0 and the whole text is used. An empty result is
+    ''' not found, and "" is returned.
     ''' </summary>
     Private Function obtenerCodProducto() As String
         Try
             Dim posicionChar As Integer
             Dim vlresult As String = String.Empty
             posicionChar = InStr(txtConsultaProducto.Text.Trim, "*")
-            vlresult = txtConsultaProducto.Text.Substring(posicionChar)
-            If vlresult.Substring(0, 1) = "?" Then
+            vlresult = txtConsultaProducto.Text.Trim.Substring(posicionChar)
+            If vlresult.StartsWith("?") Then
                 posicionChar = InStr(vlresult.Trim, "?")
                 vlresult = vlresult.Substring(posicionChar)
             End If
@@ -576,7 +577,7 @@ Partial Public Class comFrmComprasDevoluciones
                 End If
 
                 Dim vlImporteIVA As Double
-                vlImporteIVA = ((subtotal - totalImporteOferta - totalImporteFinanciero - lImporteBonificacionPorCadaProducto) * (lRow.porcentajeTasaIVA / 100))
+                vlImporteIVA = ((subtotal - totalImporteOferta - totalImporteFinanciero - lImporteBonificacionPorCadaProducto) * (If(lRow IsNot Nothing, lRow.porcentajeTasaIVA, 0) / 100))
                 totalImporteTasaIVA = totalImporteTasaIVA + (lRowDev.Cantidad * vlTotalImporteTasaIVA)
 
                 ' Without a bonus, a line of 2 at 50.00 with discount 5.00 and tax 7.20 adds 2 ×

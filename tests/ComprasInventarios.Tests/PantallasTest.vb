@@ -124,6 +124,79 @@ Public Class PantallasTest
     End Sub
 
     ''' <summary>
+    ''' Una nota de crédito del proveedor con centavos (subtotal 100.10, IVA 16.02, total 116.12: la suma en
+    ''' binario no da justo el total) se registra con Aceptar y Sí, sin el mensaje de datos incompletos.
+    ''' </summary>
+    <Fact>
+    Public Sub NotaDeCreditoConCentavosSeRegistra()
+        Using datos As New DatosPrueba()
+            Dim f As BelvoVio.catFrmABCdeProveedores = New BelvoVio.catFrmABCdeProveedores(cn, cnf)
+            ' Sí también a «¿Desea guardar la información?» de la nota
+            Dim contestaSi As New Timer With {.Interval = 200}
+            AddHandler contestaSi.Tick, Sub() ContestarMensajes(mensajes, Function(texto) DialogResult.Yes)
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestaSi.Start()
+                ' Como lo abre la consulta de saldos de proveedores
+                f.MostrarEstadoCuenta(datos.Proveedor)
+                Oprimir(f, "btnRegNotasCredito")
+                CType(Miembro(f, "txtFolioNota"), Control).Text = "NC" & datos.Producto
+                CType(Miembro(f, "txtSubTotal"), Control).Text = "100.10"
+                CType(Miembro(f, "txtIVA"), Control).Text = "16.02"
+                CType(Miembro(f, "TxtTotal"), Control).Text = "116.12"
+                Oprimir(f, "btnRegNCOK")
+                contestaSi.Stop()
+                Assert.DoesNotContain(mensajes, Function(m) m.Contains("llenar todos los datos"))
+                Assert.Equal(1, CInt(datos.Ejecutar("SELECT COUNT(*) FROM cxpNotasCredito WHERE codigoProveedor = @p AND folioNota = @f",
+                                                    "@p", datos.Proveedor, "@f", "NC" & datos.Producto)))
+            Finally
+                contestaSi.Stop()
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Consulta de medicamentos por principio activo: IBUPROFENO tiene una sola marca sola (IBUNAL) y una sola
+    ''' combinada (DOLOFLEX); el doble clic en cada una abre su ficha en el menú.
+    ''' </summary>
+    <Fact>
+    Public Sub FichaDeLaUnicaMarcaAbreConDobleClic()
+        Dim menu As New Form With {.IsMdiContainer = True}
+        Dim f As Form = New BelvoVio.catFrmConsultaVademecum(cn, cnf)
+        Try
+            contestador.Start()
+            menu.Show()
+            f.MdiParent = menu
+            f.Show()
+            Application.DoEvents()
+            CType(Miembro(f, "cboTipoConsulta"), ComboBox).SelectedIndex = ModuloCatalogos.TipoConsultaVademecum.principioActivo - 1
+            CType(Miembro(f, "txtEditor"), Control).Text = "IBUPROFENO"
+            Oprimir(f, "btnBuscar")
+            For Each rejilla As String In {"grdMarcas", "grdOtraInformacion"}
+                Dim grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid = Miembro(f, rejilla)
+                Assert.Equal(1, grd.Splits(0).Rows.Count)
+                grd.GetType().GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grd, {EventArgs.Empty})
+                Application.DoEvents()
+                Dim ficha As Form = menu.MdiChildren.FirstOrDefault(Function(h) h.Name = "catFrmConsultaVademecumProducto")
+                Assert.True(ficha IsNot Nothing, "El doble clic en " & rejilla & " no abrió la ficha")
+                ficha.Close()
+            Next
+            contestador.Stop()
+            Assert.Empty(mensajes)
+        Finally
+            contestador.Start()
+            f.Close()
+            menu.Close()
+            contestador.Stop()
+            menu.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Toma selectiva por rango de precios con los precios vacíos: la pantalla pide el rango con su
     ''' mensaje (91).
     ''' </summary>
@@ -145,6 +218,109 @@ Public Class PantallasTest
             f.Close()
             contestador.Stop()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Toma total: el archivo de conteo (código,7) de un producto con existencia 10 se integra al
+    ''' listado sin mensaje y el renglón queda con su ajuste (3, salida).
+    ''' </summary>
+    <Fact>
+    Public Sub TomaTotalIntegraElConteoConSuAjuste()
+        Using datos As New DatosPrueba()
+            ComprasBDTest.Comprar(datos, "TOT" & datos.Producto)
+            Dim archivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "conteo" & datos.Producto & ".txt")
+            IO.File.WriteAllLines(archivo, {datos.Codigo & ",7"})
+            Dim f As Form = New BelvoVio.invFrmTomaInventario(cn, cnf)
+            Dim folio As String = ""
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Miembro(f, "rbInventarioTotal").Checked = True
+                Oprimir(f, "btnContinuar")
+                folio = CStr(f.GetType().GetField("lFolio", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                mensajes.Clear()
+                ' lo que hace F5 (Integrar) con el archivo elegido
+                f.GetType().GetMethod("integrarConteo", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {archivo})
+                Application.DoEvents()
+                contestador.Stop()
+                Assert.Empty(mensajes)
+                Dim renglon As ModuloInventarios.InventarioSelectivoDS.invListadosInventarioDetDTRow =
+                    CType(f.GetType().GetField("ldtListadoDet", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), DataTable).Select("codigoProducto = " & datos.Producto).Single()
+                Assert.Equal(7D, CDec(renglon.existenciaFisica))
+                Assert.Equal("3 Salida", renglon.Ajuste & " " & renglon.tipoAjuste)
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+                IO.File.Delete(archivo)
+                datos.Ejecutar("DELETE FROM invListadoTomaInventarioCab WHERE folioListado = @f", "@f", folio)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Inventario individual de un producto a granel buscado por su código (Enter): el conteo acepta
+    ''' el punto decimal.
+    ''' </summary>
+    <Fact>
+    Public Sub ConteoIndividualDeProductoAGranelAceptaDecimales()
+        Using datos As New DatosPrueba()
+            datos.Ejecutar("UPDATE catProductosCat SET tipoProducto = 'G' WHERE codigoProducto = @p", "@p", datos.Producto)
+            ComprasBDTest.Comprar(datos, "GRA" & datos.Producto)
+            Dim f As Form = New BelvoVio.invFrmInventarioIndividual(cn, cnf)
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Dim consulta As Control = Miembro(f, "txtConsulta")
+                consulta.Text = datos.Codigo
+                GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(consulta, {New PreviewKeyDownEventArgs(Keys.Enter)})
+                Dim punto As New KeyPressEventArgs("."c)
+                GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Miembro(f, "txtConteo"), {punto})
+                contestador.Stop()
+                Assert.Empty(mensajes)
+                Assert.Equal("PRODUCTO DE PRUEBA", CType(Miembro(f, "lblProducto"), Control).Text.Trim)
+                Assert.False(punto.Handled)
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Consulta de movimientos: tras consultar hoy (una compra), un periodo sin movimientos deja vacía la
+    ''' tabla que se imprime.
+    ''' </summary>
+    <Fact>
+    Public Sub ConsultaSinMovimientosNoImprimeLosDeLaAnterior()
+        Using datos As New DatosPrueba()
+            ComprasBDTest.Comprar(datos, "KAR" & datos.Producto)
+            Dim f As Form = New BelvoVio.invFrmConsultaMovimientos(cn, cnf)
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Dim consulta As Control = Miembro(f, "txtConsulta")
+                consulta.Text = datos.Codigo
+                GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(consulta, {New PreviewKeyDownEventArgs(Keys.Enter)})
+                Oprimir(f, "btnConsultar")
+                Dim reporte As DataTable = f.GetType().GetField("ldtReporteIndividual", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                Assert.Equal(1, reporte.Rows.Count)
+                CType(Miembro(f, "dtFechaInicial"), DateTimePicker).Value = Today.AddDays(-2)
+                CType(Miembro(f, "dtFechaFinal"), DateTimePicker).Value = Today.AddDays(-1)
+                Oprimir(f, "btnConsultar")
+                contestador.Stop()
+                Assert.Equal({"No existe información para generar la consulta"}, mensajes.Select(Function(m) m.Trim).ToArray)
+                Assert.Equal(0, reporte.Rows.Count)
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+            End Try
+        End Using
     End Sub
 
     ''' <summary>
@@ -353,6 +529,43 @@ Public Class PantallasTest
     End Sub
 
     ''' <summary>
+    ''' En el alta de un producto sin IVA (costo 60, precio máximo 100), un precio uno de 120 se ajusta al
+    ''' máximo con su mensaje y su margen pasa al del precio ajustado: 40, no el 33.33 del precio 90 de antes.
+    ''' </summary>
+    <Fact>
+    Public Sub PrecioMayorAlMaximoQuedaConElMargenDelMaximo()
+        Using datos As New DatosPrueba()
+            Dim f As Form = New BelvoVio.catFrmABCdeProductos(cn, cnf)
+            ' Escribe en la caja y la deja (su Validating)
+            Dim escribir = Sub(caja As String, texto As String)
+                               Dim c As Control = CType(Miembro(f, caja), Control)
+                               c.Text = texto
+                               GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New System.ComponentModel.CancelEventArgs})
+                               Application.DoEvents()
+                           End Sub
+            Try
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Oprimir(f, "btnNuevo")
+                Miembro(f, "chkGravaIVA").Checked = False
+                escribir("txtCosto", "60")
+                escribir("txtPrecioMaximoPublico", "100")
+                escribir("txtPrecioUno", "90")
+                escribir("txtPrecioUno", "120")
+                contestador.Stop()
+                Assert.Contains(mensajes, Function(m) m.Contains("no puede ser mayor al precio máximo"))
+                Assert.Equal(100.0, CDbl(Miembro(f, "txtPrecioUno").Value))
+                Assert.Equal(40.0, Math.Round(CDbl(Miembro(f, "txtMargenPrecioUno").Value), 2))
+            Finally
+                contestador.Start()
+                f.Close()
+                contestador.Stop()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' El producto de la prueba se vuelve a dar de alta por la importación (integrar, como Aceptar en la
     ''' pantalla de importación), sin clave de mensaje, y toma el número y el código del de la prueba.
     ''' </summary>
@@ -418,6 +631,42 @@ Public Class PantallasTest
                 If f IsNot Nothing Then f.Close()
                 contestador.Stop()
                 RemoveHandler contestador.Tick, cerrarAvisos
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' En la devolución de compras, una cantidad escrita antes del código con espacios al principio (« 2*código» y
+    ''' Enter) agrega el renglón con esa cantidad.
+    ''' </summary>
+    <Fact>
+    Public Sub DevolucionDeCompraConCantidadYEspaciosAlPrincipioAgregaEsaCantidad()
+        Using datos As New DatosPrueba()
+            Dim f As Form = Nothing
+            Try
+                ImportarProducto(datos)
+                Dim folio As String = CStr(ComprasBDTest.Comprar(datos, "DVE" & datos.Producto)(ModuloCompras.Compras.campo.folioCompra))
+                f = New BelvoVio.comFrmComprasDevoluciones(cn, cnf)
+                f.Show()
+                Application.DoEvents()
+                contestador.Start()
+                Dim filtro As C1.Win.C1Input.C1TextBox = Miembro(f, "txtFiltro")
+                Dim producto As C1.Win.C1Input.C1TextBox = Miembro(f, "txtConsultaProducto")
+                Dim enter As MethodInfo = GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance)
+                filtro.Text = folio
+                enter.Invoke(filtro, {New PreviewKeyDownEventArgs(Keys.Enter)})
+                enter.Invoke(Miembro(f, "grdListadoCompras"), {New PreviewKeyDownEventArgs(Keys.Enter)})
+                producto.Text = " 2*" & datos.Codigo
+                enter.Invoke(producto, {New PreviewKeyDownEventArgs(Keys.Enter)})
+                contestador.Stop()
+
+                Assert.Empty(mensajes)
+                Dim devolucion As ModuloCompras.DevolucionesDS = Miembro(f, "DevolucionesDS")
+                Assert.Equal(2D, devolucion.DevolucionDT.Rows.Cast(Of ModuloCompras.DevolucionesDS.DevolucionDTRow).Single().Cantidad)
+            Finally
+                contestador.Start()
+                If f IsNot Nothing Then f.Close()
+                contestador.Stop()
             End Try
         End Using
     End Sub
