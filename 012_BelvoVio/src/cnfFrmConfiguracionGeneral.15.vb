@@ -116,7 +116,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         ' When fnValidaRango returns False the grid is accepted. Otherwise the
                         ' layout tab is focused and False is returned.
                         If Not (fnValidaRango(2, 1)) Then Return True
-                        mostrarMensaje("Los rangos de posiciones de los renglones no deben encimarse", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                        mostrarMensaje(lcMensajeRangosEncimados, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                         TabLayouts.SelectedIndex = 0
                         grdCambioPrecios.Focus()
                         Return False
@@ -232,7 +232,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         ' When fnValidaRango returns False the grid is accepted. Otherwise the
                         ' order-price tab is focused and False is returned.
                         If Not (fnValidaRango(3, 2)) Then Return True
-                        mostrarMensaje("Los rangos de posiciones de los renglones no deben encimarse", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                        mostrarMensaje(lcMensajeRangosEncimados, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                         TabLayouts.SelectedIndex = 1
                         grdPreciosPedido.Focus()
                         Return False

@@ -150,7 +150,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         ' A True result from fnValidaRango is treated as a failure. This runs only
                         ' when every row has lower <= upper.
                         If fnValidaRango(7, 3) = True Then
-                            mostrarMensaje("Los rangos de posiciones de los renglones no deben encimarse", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                            mostrarMensaje(lcMensajeRangosEncimados, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                             TabLayouts.SelectedIndex = 2
                             .Focus()
                             Return False

@@ -207,7 +207,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                             Return True
                         End If
                         ' On a True result the tab is reopened and False is returned.
-                        mostrarMensaje("Los rangos de posiciones de los renglones no deben encimarse", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                        mostrarMensaje(lcMensajeRangosEncimados, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                         Me.TabLayouts.SelectedIndex = 3
                         .Focus()
                         Return False

@@ -104,7 +104,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         ' containment check assumes ordered bounds. Here rows 0 through 6 are
                         ' compared.
                         If fnValidaRango(6, 5) Then
-                            mostrarMensaje("Los rangos de posiciones de los renglones no deben encimarse", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                            mostrarMensaje(lcMensajeRangosEncimados, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                             Me.TabLayouts.SelectedIndex() = 4
                             Me.grdCatalogo.Focus()
                             Return False
@@ -190,7 +190,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         ' Compares rows 0 to 3. With op 6, fnValidaRango also moves the grid's
                         ' current row to the first overlapping row it finds.
                         If fnValidaRango(3, 6) = True Then
-                            mostrarMensaje("Los rangos de posiciones de los renglones no deben encimarse", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+                            mostrarMensaje(lcMensajeRangosEncimados, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                             Me.TabLayouts.SelectedIndex() = 5
                             Me.grdNotasCreditoRecip.Focus()
                             Return False

@@ -74,6 +74,8 @@ Partial Public Class cnfFrmConfiguracionGeneral
     ''' </summary>
     Const lcColumna As Byte = 2
     Const lcLongitud As Byte = 3
+    'Aviso de las pestañas de layout cuando los rangos de dos renglones se enciman
+    Const lcMensajeRangosEncimados As String = "Los rangos de posiciones de los renglones no deben encimarse"
 
     'Variables para validacion de coordenadas
     Dim lResultadoLayout As Integer
