@@ -505,9 +505,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         Try
                             ' Image.FromFile keeps the file open for as long as the image is in
                             ' use.
-                            Dim imagenAnterior As Image = picLogoEmpresa.Image
-                            picLogoEmpresa.Image = Image.FromFile(txtRutaLogoEmpresa.Text)
-                            If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
+                            cambiarImagen(picLogoEmpresa, Image.FromFile(txtRutaLogoEmpresa.Text))
                             btnQuitarImagen.Enabled = True
                         Catch ex As Exception
                             mostrarMensaje(237)
@@ -537,12 +535,19 @@ Partial Public Class cnfFrmConfiguracionGeneral
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Pone la imagen en el cuadro y libera la que tenía, con su archivo si vino de Image.FromFile.
+    ''' </summary>
+    Private Sub cambiarImagen(ByVal cuadro As PictureBox, ByVal imagen As Image)
+        Dim imagenAnterior As Image = cuadro.Image
+        cuadro.Image = imagen
+        If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
+    End Sub
+
     Private Sub btnQuitarImagen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuitarImagen.Click
         Try
             ' Only the picture is cleared; txtRutaLogoEmpresa keeps its path.
-            Dim imagenAnterior As Image = picLogoEmpresa.Image
-            picLogoEmpresa.Image = Nothing
-            If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
+            cambiarImagen(picLogoEmpresa, Nothing)
             btnQuitarImagen.Enabled = False
 
         Catch ex As Exception
@@ -703,9 +708,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     If archivo.FileName.Length <= 500 Then
 
                         Try
-                            Dim imagenAnterior As Image = picCodigoBarrasBidimensional.Image
-                            picCodigoBarrasBidimensional.Image = Image.FromFile(archivo.FileName)
-                            If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
+                            cambiarImagen(picCodigoBarrasBidimensional, Image.FromFile(archivo.FileName))
                             ' Stretched so the whole code fits the picture box whatever the image
                             ' size.
                             picCodigoBarrasBidimensional.SizeMode = PictureBoxSizeMode.StretchImage

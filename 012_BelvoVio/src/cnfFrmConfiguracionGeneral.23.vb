@@ -109,9 +109,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
     Private Sub btnQuitarCBB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuitarCBB.Click
         Try
-            Dim imagenAnterior As Image = Me.picCodigoBarrasBidimensional.Image
-            Me.picCodigoBarrasBidimensional.Image = Nothing
-            If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
+            cambiarImagen(Me.picCodigoBarrasBidimensional, Nothing)
             Me.btnQuitarCBB.Enabled = False
         Catch ex As Exception
             Me.mostrarMensaje(ex)
