@@ -190,7 +190,6 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
     Private Sub txtNombreProveedor_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles txtNombreProveedor.PreviewKeyDown
         Dim lValor As String
-        Dim lIndice As Integer
 
         Try
             lValor = ""
@@ -209,12 +208,6 @@ Partial Public Class cnfFrmConfiguracionGeneral
                                 grdConsultaRapida.Focus()
                                 lValor = CType(grdConsultaRapida(grdConsultaRapida.Row, GridConsultaRapidaColumnaBusqueda), String)
                             Else
-                                For lIndice = 0 To .Text.Trim.Length - 1
-                                    If .Text.Substring(lIndice, 1) = "?" Then
-                                        Exit For
-                                    End If
-                                    lValor = lValor & .Text.Substring(lIndice, 1)
-                                Next
                                 lValor = CType(grdConsultaRapida(grdConsultaRapida.Row, GridConsultaRapidaColumnaBusqueda), String)
                             End If
                             AvanzarControlEnter = False

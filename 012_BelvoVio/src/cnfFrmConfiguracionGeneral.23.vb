@@ -60,7 +60,6 @@ Partial Public Class cnfFrmConfiguracionGeneral
                             ElseIf lText.Text.Substring(i, 1) = "?" Then
                                 Exit For
                             End If
-                            liCodigo = liCodigo & lText.Text.Substring(i, 1)
                         Next
                         liCodigo = grdConsultaRapida.Item(grdConsultaRapida.Row, Me.GridConsultaRapidaColumnaBusqueda)
                     End If
