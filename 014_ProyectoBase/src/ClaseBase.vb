@@ -172,7 +172,6 @@ Public Class ClaseBase
     Public Function afectarBD(ByVal nombreTabla As String, ByVal nombreStoredProcedure As String, ByVal parametroRetorno As String, ByVal opcion As Integer, ParamArray datos() As Object) As Integer
         'creo el datatable que recibe los datos de la tabla
         Dim dtTabla As New configuracionSPDT.camposTablaDTDataTable
-        Dim retorno As Integer
         'creo variable que almacena temporalmente el tipo de datos
         Dim tipoDato As SqlDbType
         'varible que almacena temporalmente los datos
@@ -254,8 +253,7 @@ Public Class ClaseBase
                     'ejecute el Stored Procedure
                 End With
             End With
-            retorno = lcnConexion.ExecSPNonQuery
-            Return retorno
+            Return lcnConexion.ExecSPNonQuery
         Catch ex As Exception
             Throw New Exception("Error al tratar de guardar la información", ex)
         End Try
@@ -751,13 +749,11 @@ Public Class ClaseBase
     Public Function FechaActual(ByVal cn As Conexion, Optional ByVal TipoFecha As uTipoFecha = uTipoFecha.vFechaHora) As Date
         Try
             Dim prDtDatos As DataTable
-            Dim prCn As Conexion
             Dim prFechaActual As Date
 
             prDtDatos = New DataTable
 
-            prCn = cn
-            With prCn
+            With cn
                 With .Command
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "dbo.upCFechaActual"
