@@ -229,8 +229,6 @@ Public Class Conexion
     ''' <returns>true, si la conexion se pudo establecer</returns>
     ''' <remarks>Modificado 14/04/09</remarks>
     Public Function ConexionAbrir(ByVal conectionString As String) As Boolean
-        Dim wfResultado As Boolean = False
-
         ' Each call replaces cnBase with a new connection object. Commands and a transaction bound
         ' to the earlier object are not moved to it.
         cnBase = New SqlClient.SqlConnection
@@ -238,9 +236,8 @@ Public Class Conexion
         cnBase.ConnectionString = conectionString
         ' Open throws on failure, so this method only ever returns True.
         cnBase.Open()
-        wfResultado = True
 
-        Return wfResultado
+        Return True
     End Function
 
     ''' <summary>
@@ -309,15 +306,13 @@ Public Class Conexion
         ' Runs whatever the caller put in cmCmd (CommandText and parameters) as a stored
         ' procedure.
         Try
-            Dim intResultado As Integer = -1
             open()
             If Not IsNothing(trnTransaccion) Then cmCmd.Transaction = trnTransaccion
             cmCmd.Connection = cnBase
             cmCmd.CommandType = CommandType.StoredProcedure
             ' The count covers rows touched by INSERT, UPDATE and DELETE statements only. It is -1
             ' when there are none, or when the procedure runs with SET NOCOUNT ON.
-            intResultado = cmCmd.ExecuteNonQuery()
-            Return intResultado
+            Return cmCmd.ExecuteNonQuery()
         Catch ex As SqlException
             Throw ex
         Catch ex As Exception
@@ -337,7 +332,6 @@ Public Class Conexion
     ''' <returns>Integer</returns>
     ''' <remarks>Modificado 15/04/09</remarks>
     Public Function ExecSPNonQuery(ByVal sp As String, ByVal parametros As SqlParameter()) As Integer
-        Dim intResultado As Integer = -1
         Try
             open()
             ' A new command is built per call, so parameters from an earlier call are not kept.
@@ -357,8 +351,7 @@ Public Class Conexion
                 cmCmd.Parameters.Add(parametro)
             Next
 
-            intResultado = cmCmd.ExecuteNonQuery
-            Return intResultado
+            Return cmCmd.ExecuteNonQuery
         Catch ex As SqlException
             Throw ex
         Catch ex As Exception
@@ -376,7 +369,6 @@ Public Class Conexion
     ''' <returns>Integer</returns>
     ''' <remarks>Modificado 15/04/09</remarks>
     Public Function ExecSPNonQuery(ByVal cm As SqlCommand) As Integer
-        Dim intResultado As Integer = -1
         Try
             open()
             cm.Connection = cnBase
@@ -384,8 +376,7 @@ Public Class Conexion
             cm.CommandType = CommandType.StoredProcedure
             ' Kept in cmCmd so Parametro can read output and return values after the call.
             cmCmd = cm
-            intResultado = cmCmd.ExecuteNonQuery
-            Return intResultado
+            Return cmCmd.ExecuteNonQuery
         Catch ex As SqlException
             Throw ex
         Catch ex As Exception
@@ -403,7 +394,6 @@ Public Class Conexion
     ''' <returns>Integer</returns>
     ''' <remarks>Modificado 21/09/2009</remarks>
     Public Function ExecSPNonQuery(ByVal cm As SqlCommand, ByVal parametros As SqlParameter()) As Integer
-        Dim intResultado As Integer = -1
         Try
             open()
             cm.Connection = cnBase
@@ -411,8 +401,7 @@ Public Class Conexion
             cm.CommandText = strSQL
             cm.CommandType = CommandType.StoredProcedure
             Me.prmparametros = parametros
-            intResultado = cm.ExecuteNonQuery
-            Return intResultado
+            Return cm.ExecuteNonQuery
         Catch sqlEx As SqlException
             Throw sqlEx
         Catch ex As Exception
