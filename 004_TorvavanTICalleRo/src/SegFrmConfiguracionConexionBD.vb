@@ -189,7 +189,7 @@ Public Class segFrmConfiguracionConexionBD
                 .UsuarioActual = Me.txtUsuario.Text.Trim
                 .PasswordActual = Me.txtPassword.Text.Trim
                 .ServidorActual = Me.cboServidor.Text.Trim
-                .BDActual = CStr(Me.cboBD.Text.Trim)
+                .BDActual = Me.cboBD.Text.Trim
                 .Guardar()
             End With
 
@@ -458,7 +458,7 @@ Public Class segFrmConfiguracionConexionBD
                 End If
 
             Catch ex As Exception
-                If Windows.Forms.DialogResult.No = MessageBox.Show("No se pudo establecer una conexión con el sevidor " + CStr(Me.cboServidor.Text.Trim) + " y/o la base de datos " + CStr(Me.cboBD.Text) + vbCrLf + "Desea de igual forma grabar la información?", Application.ProductName(), MessageBoxButtons.YesNo, MessageBoxIcon.Warning) Then
+                If Windows.Forms.DialogResult.No = MessageBox.Show("No se pudo establecer una conexión con el sevidor " + Me.cboServidor.Text.Trim + " y/o la base de datos " + Me.cboBD.Text + vbCrLf + "Desea de igual forma grabar la información?", Application.ProductName(), MessageBoxButtons.YesNo, MessageBoxIcon.Warning) Then
                     Return False
                 Else
                     Me.mblnConfigNoConecta = True
