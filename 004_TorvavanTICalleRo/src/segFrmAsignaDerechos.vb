@@ -137,17 +137,14 @@ Public Class segFrmAsignaDerechos
     ''' and is raised again with the cause inside.
     ''' </summary>
     Public Function Guardar() As Boolean
-        Dim lResultado As Boolean
         Try
-            lResultado = False
             lConexionSQL.BeginTran()
             lUsuario.GuardarDerechosUsuario(dsDerechos.Operaciones, dsDerechos.OperacionesCampos, False)
             lConexionSQL.CommitTran()
             MessageBox.Show("Se guardo satisfactoriamente", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' After the commit the screen is cleared, which also resets the pending-changes flag.
             Me.Nuevo()
-            lResultado = True
-            Return lResultado
+            Return True
         Catch ex As Exception
             lConexionSQL.RollbackTran()
             Throw New System.Exception("Error al intentar guardar.", ex)
