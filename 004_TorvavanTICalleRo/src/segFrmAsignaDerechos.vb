@@ -256,20 +256,20 @@ Public Class segFrmAsignaDerechos
                 Dim lFiltroModulo As String = .IDModuloColumn.ColumnName & " = " & CamposGrd.Item(CamposGrd.Row, .IDModuloColumn.ColumnName)
                 Dim lFiltroFuncion As String = .IDFuncionColumn.ColumnName & " = " & CamposGrd.Item(CamposGrd.Row, .IDFuncionColumn.ColumnName)
                 Dim lFiltroOperacion As String = .IDOperacionColumn.ColumnName & " = " & CamposGrd.Item(CamposGrd.Row, .IDOperacionColumn.ColumnName)
-                Dim lFiltroDerechoD As String = lFiltroModulo & " AND " & lFiltroFuncion & " AND " & lFiltroOperacion & " AND " & .DerechoColumn.ColumnName & " = " & 0
-                Dim lFiltroDerechoP As String = lFiltroModulo & " AND " & lFiltroFuncion & " AND " & lFiltroOperacion & " AND " & .DerechoColumn.ColumnName & " = " & 1
-                Dim lFiltroDerechoI As String = lFiltroModulo & " AND " & lFiltroFuncion & " AND " & lFiltroOperacion & " AND " & .DerechoColumn.ColumnName & " = " & 2
+                Dim lFiltroDerechoIndet As String = lFiltroModulo & " AND " & lFiltroFuncion & " AND " & lFiltroOperacion & " AND " & .DerechoColumn.ColumnName & " = " & 0
+                Dim lFiltroDerechoPermi As String = lFiltroModulo & " AND " & lFiltroFuncion & " AND " & lFiltroOperacion & " AND " & .DerechoColumn.ColumnName & " = " & 1
+                Dim lFiltroDerechoDeneg As String = lFiltroModulo & " AND " & lFiltroFuncion & " AND " & lFiltroOperacion & " AND " & .DerechoColumn.ColumnName & " = " & 2
 
                 ' The operation takes its value from its fields: no field at 1 or 2 gives 0, any
                 ' field at 1 gives 1, otherwise some field is at 2 and it gives 2. For example,
                 ' fields {0,2,2} give 2, {2,1} give 1 and {0,0} give 0.
-                If .Select(lFiltroDerechoP).Length = 0 AndAlso .Select(lFiltroDerechoI).Length = 0 Then
+                If .Select(lFiltroDerechoPermi).Length = 0 AndAlso .Select(lFiltroDerechoDeneg).Length = 0 Then
                     lOperacion.Derecho = 0
                 Else
-                    If .Select(lFiltroDerechoP).Length > 0 Then
+                    If .Select(lFiltroDerechoPermi).Length > 0 Then
                         lOperacion.Derecho = 1
                     Else
-                        If .Select(lFiltroDerechoP).Length = 0 AndAlso .Select(lFiltroDerechoI).Length > 0 Then
+                        If .Select(lFiltroDerechoPermi).Length = 0 AndAlso .Select(lFiltroDerechoDeneg).Length > 0 Then
                             lOperacion.Derecho = 2
                         End If
                     End If
