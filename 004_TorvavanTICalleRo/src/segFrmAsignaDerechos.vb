@@ -264,13 +264,13 @@ Public Class segFrmAsignaDerechos
                 ' field at 1 gives 1, otherwise some field is at 2 and it gives 2. For example,
                 ' fields {0,2,2} give 2, {2,1} give 1 and {0,0} give 0.
                 If .Select(lFiltroDerechoPermi).Length = 0 AndAlso .Select(lFiltroDerechoDeneg).Length = 0 Then
-                    lOperacion.Derecho = 0
+                    lOperacion.Derecho = segClaseBase.Derecho.DerIndet
                 Else
                     If .Select(lFiltroDerechoPermi).Length > 0 Then
-                        lOperacion.Derecho = 1
+                        lOperacion.Derecho = segClaseBase.Derecho.DerPermi
                     Else
                         If .Select(lFiltroDerechoPermi).Length = 0 AndAlso .Select(lFiltroDerechoDeneg).Length > 0 Then
-                            lOperacion.Derecho = 2
+                            lOperacion.Derecho = segClaseBase.Derecho.DerDeneg
                         End If
                     End If
                 End If
@@ -536,10 +536,10 @@ Public Class segFrmAsignaDerechos
                     ContPermitido = 0
                     ContDenagado = 0
                     For Each Regs As UsuarioRolDS.OperacionesRow In lOperaciones
-                        If Regs.Derecho = 0 Then
-                        ElseIf Regs.Derecho = 1 Then
+                        If Regs.Derecho = segClaseBase.Derecho.DerIndet Then
+                        ElseIf Regs.Derecho = segClaseBase.Derecho.DerPermi Then
                             ContPermitido = ContPermitido + 1
-                        ElseIf Regs.Derecho = 2 Then
+                        ElseIf Regs.Derecho = segClaseBase.Derecho.DerDeneg Then
                             ContDenagado = ContDenagado + 1
                         End If
                     Next
@@ -548,18 +548,18 @@ Public Class segFrmAsignaDerechos
                     ' and counts toward neither total, so the module icon then shows
                     ' indeterminate.
                     If ContPermitido = lOperaciones.Length Then
-                        Funcion.Derecho = 1
+                        Funcion.Derecho = segClaseBase.Derecho.DerPermi
                         ' AcceptChanges leaves the row Unchanged, so these computed values do not
                         ' show up as pending edits in the dataset.
                         Funcion.AcceptChanges()
                         TotalP = TotalP + 1
                     Else
                         If ContDenagado = lOperaciones.Length Then
-                            Funcion.Derecho = 2
+                            Funcion.Derecho = segClaseBase.Derecho.DerDeneg
                             Funcion.AcceptChanges()
                             TotalD = TotalD + 1
                         Else
-                            Funcion.Derecho = 0
+                            Funcion.Derecho = segClaseBase.Derecho.DerIndet
                             Funcion.AcceptChanges()
                         End If
                     End If
@@ -604,14 +604,14 @@ Public Class segFrmAsignaDerechos
 
                 ' A single operation at 0 is enough to show the indeterminate icon, so the loop
                 ' stops there.
-                If Operaciones.Derecho = 0 Then
+                If Operaciones.Derecho = segClaseBase.Derecho.DerIndet Then
                     picIndeterminado.Visible = True
                     picPermitir.Visible = False
                     picDenegar.Visible = False
                     Exit Sub
-                ElseIf Operaciones.Derecho = 1 Then
+                ElseIf Operaciones.Derecho = segClaseBase.Derecho.DerPermi Then
                     ContPermitido += 1
-                ElseIf Operaciones.Derecho = 2 Then
+                ElseIf Operaciones.Derecho = segClaseBase.Derecho.DerDeneg Then
                     ContDenagado += 1
                 End If
             Next
@@ -645,12 +645,12 @@ Public Class segFrmAsignaDerechos
                         lValor = Convert.ToInt32(grdFunciones.Item(grdFunciones.Row, 1))
                         ' Each click or key press moves the value through the cycle 0, 1, 2 and
                         ' back to 0.
-                        If lValor = 0 Then  '  0 -> Sin Derecho, 1 -> Permitir, 2 -> Denegar
-                            lValor = 1
-                        ElseIf lValor = 1 Then
-                            lValor = 2
-                        ElseIf lValor = 2 Then
-                            lValor = 0
+                        If lValor = segClaseBase.Derecho.DerIndet Then  '  0 -> Sin Derecho, 1 -> Permitir, 2 -> Denegar
+                            lValor = segClaseBase.Derecho.DerPermi
+                        ElseIf lValor = segClaseBase.Derecho.DerPermi Then
+                            lValor = segClaseBase.Derecho.DerDeneg
+                        ElseIf lValor = segClaseBase.Derecho.DerDeneg Then
+                            lValor = segClaseBase.Derecho.DerIndet
                         End If
                         grdFunciones.Item(grdFunciones.Row, 1) = lValor
                         Me.Todos(lValor)
@@ -674,12 +674,12 @@ Public Class segFrmAsignaDerechos
                 If .Col = 0 Then
                     lIDFuncion = Convert.ToInt32(grdFunciones.Item(grdFunciones.Row, 2))
                     lValor = Convert.ToInt32(grdFunciones.Item(grdFunciones.Row, 1))
-                    If lValor = 0 Then  '  0 -> Sin Derecho, 1 -> Permitir, 2 -> Denegar
-                        lValor = 1
-                    ElseIf lValor = 1 Then
-                        lValor = 2
-                    ElseIf lValor = 2 Then
-                        lValor = 0
+                    If lValor = segClaseBase.Derecho.DerIndet Then  '  0 -> Sin Derecho, 1 -> Permitir, 2 -> Denegar
+                        lValor = segClaseBase.Derecho.DerPermi
+                    ElseIf lValor = segClaseBase.Derecho.DerPermi Then
+                        lValor = segClaseBase.Derecho.DerDeneg
+                    ElseIf lValor = segClaseBase.Derecho.DerDeneg Then
+                        lValor = segClaseBase.Derecho.DerIndet
                     End If
                     grdFunciones.Item(grdFunciones.Row, 1) = lValor
                     Me.Todos(lValor)
@@ -710,7 +710,7 @@ Public Class segFrmAsignaDerechos
         picPermitir.Visible = True
         picIndeterminado.Visible = False
         picDenegar.Visible = False
-        Me.Todos(1)
+        Me.Todos(segClaseBase.Derecho.DerPermi)
         DeterminaFuncionesSeleccionadas()
         TodasFunciones()
     End Sub
@@ -719,7 +719,7 @@ Public Class segFrmAsignaDerechos
         picDenegar.Visible = True
         picIndeterminado.Visible = False
         picPermitir.Visible = False
-        Me.Todos(2)
+        Me.Todos(segClaseBase.Derecho.DerDeneg)
         DeterminaFuncionesSeleccionadas()
         TodasFunciones()
     End Sub
@@ -728,7 +728,7 @@ Public Class segFrmAsignaDerechos
         picIndeterminado.Visible = True
         picPermitir.Visible = False
         picDenegar.Visible = False
-        Me.Todos(0)
+        Me.Todos(segClaseBase.Derecho.DerIndet)
         DeterminaFuncionesSeleccionadas()
         TodasFunciones()
     End Sub
@@ -750,14 +750,14 @@ Public Class segFrmAsignaDerechos
 
                 ' This runs after DeterminaFuncionesSeleccionadas in every caller, so the module
                 ' icon ends up as this method sets it.
-                If Funcions.Derecho = 0 Then
+                If Funcions.Derecho = segClaseBase.Derecho.DerIndet Then
                     picIndeterminadoFuncion.Visible = True
                     picPermitirFuncion.Visible = False
                     picDenegarFuncion.Visible = False
                     Exit Sub
-                ElseIf Funcions.Derecho = 1 Then
+                ElseIf Funcions.Derecho = segClaseBase.Derecho.DerPermi Then
                     ContPermitido += 1
-                ElseIf Funcions.Derecho = 2 Then
+                ElseIf Funcions.Derecho = segClaseBase.Derecho.DerDeneg Then
                     TotalDenegado += 1
                 End If
             Next
@@ -804,17 +804,17 @@ Public Class segFrmAsignaDerechos
                 Funcions.Derecho = CType(Valor, Short)
                 Funcions.AcceptChanges()
             Next
-            If Valor = 0 Then
+            If Valor = segClaseBase.Derecho.DerIndet Then
                 picIndeterminadoFuncion.Visible = True
                 picPermitirFuncion.Visible = False
                 picDenegarFuncion.Visible = False
             Else
-                If Valor = 1 Then
+                If Valor = segClaseBase.Derecho.DerPermi Then
                     picPermitirFuncion.Visible = True
                     picIndeterminadoFuncion.Visible = False
                     picDenegarFuncion.Visible = False
                 Else
-                    If Valor = 2 Then
+                    If Valor = segClaseBase.Derecho.DerDeneg Then
                         picDenegarFuncion.Visible = True
                         picIndeterminadoFuncion.Visible = False
                         picPermitirFuncion.Visible = False
@@ -850,7 +850,7 @@ Public Class segFrmAsignaDerechos
         picDenegarFuncion.Visible = True
         picIndeterminadoFuncion.Visible = False
         picPermitirFuncion.Visible = False
-        SeleccionarTodasFunciones(2)
+        SeleccionarTodasFunciones(segClaseBase.Derecho.DerDeneg)
         cambios = True
         DeterminaSeleccion()
     End Sub
@@ -858,7 +858,7 @@ Public Class segFrmAsignaDerechos
         picPermitirFuncion.Visible = True
         picIndeterminadoFuncion.Visible = False
         picDenegarFuncion.Visible = False
-        SeleccionarTodasFunciones(1)
+        SeleccionarTodasFunciones(segClaseBase.Derecho.DerPermi)
         cambios = True
         DeterminaSeleccion()
     End Sub
@@ -866,7 +866,7 @@ Public Class segFrmAsignaDerechos
         picIndeterminadoFuncion.Visible = True
         picPermitirFuncion.Visible = False
         picDenegarFuncion.Visible = False
-        SeleccionarTodasFunciones(0)
+        SeleccionarTodasFunciones(segClaseBase.Derecho.DerIndet)
         cambios = True
         DeterminaSeleccion()
     End Sub
