@@ -32,11 +32,9 @@ Public Class segFrmAccesoSistema
             lMaxIntentos = nMaxNumeroIntentos
             lPass = Pass
         Catch ex As Exception
-            Dim Mensaje As String
-            Mensaje = "Error al instanciar la forma de acceso al sistema."
             ' Any setup failure is rethrown with a fixed message, and the original error is kept
             ' as the inner exception.
-            Throw New Exception(Mensaje, ex)
+            Throw New Exception("Error al instanciar la forma de acceso al sistema.", ex)
         End Try
 
     End Sub
