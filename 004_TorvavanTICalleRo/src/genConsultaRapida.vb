@@ -93,11 +93,11 @@ Public Class genConsultaRapida
     End Property
 
     Friend Sub sbConfigurarColumna(ByVal sNombreColumna As String, ByVal sCaptionGrid As String, ByVal bAgregarAGrid As Boolean, ByVal bVisible As Boolean)
-        ' With no alignment given, 0 and 1 are passed as the horizontal and vertical alignments.
-        sbConfigurarColumna(sNombreColumna, sCaptionGrid, bAgregarAGrid, bVisible, 0, 1)
+        ' With no alignment given, General and Center are passed as the horizontal and vertical alignments.
+        sbConfigurarColumna(sNombreColumna, sCaptionGrid, bAgregarAGrid, bVisible, C1.Win.C1TrueDBGrid.AlignHorzEnum.General, C1.Win.C1TrueDBGrid.AlignVertEnum.Center)
     End Sub
     Friend Sub sbConfigurarColumna(ByVal sNombreColumna As String, ByVal sCaptionGrid As String, ByVal bAgregarAGrid As Boolean, ByVal bVisible As Boolean, ByVal AlinHorizontal As C1.Win.C1TrueDBGrid.AlignHorzEnum)
-        sbConfigurarColumna(sNombreColumna, sCaptionGrid, bAgregarAGrid, bVisible, AlinHorizontal, 1)
+        sbConfigurarColumna(sNombreColumna, sCaptionGrid, bAgregarAGrid, bVisible, AlinHorizontal, C1.Win.C1TrueDBGrid.AlignVertEnum.Center)
     End Sub
     Friend Sub sbConfigurarColumna(ByVal sNombreColumna As String, ByVal sCaptionGrid As String, ByVal bAgregarAGrid As Boolean, ByVal bVisible As Boolean, ByVal AlinHorizontal As C1.Win.C1TrueDBGrid.AlignHorzEnum, ByVal AlinVertical As C1.Win.C1TrueDBGrid.AlignVertEnum)
         Try
