@@ -235,10 +235,10 @@ Public Class cnfFrmAsistenteConfiguracion
 
     Private Sub btnVerificarServidorSQL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim cnn As SqlConnection
-        Dim compuConection As String = ""
+        Dim nombreEquipo As String = ""
         Try
-            compuConection = My.Computer.Name
-            cnn = New SqlConnection("Data Source = " & compuConection & "\SQLEXPRESS; Initial Catalog = master; Integrated Security = True")
+            nombreEquipo = My.Computer.Name
+            cnn = New SqlConnection("Data Source = " & nombreEquipo & "\SQLEXPRESS; Initial Catalog = master; Integrated Security = True")
             cnn.Open()
             cnn.Close()
 
