@@ -59,7 +59,7 @@ Public Class ServicioWindowsBelvoVio
         temporizador.Start()
 
         If temporizadorArchivos IsNot Nothing Then temporizadorArchivos.Dispose()
-        temporizadorArchivos = New System.Timers.Timer(900000)
+        temporizadorArchivos = New System.Timers.Timer(intervaloArchivos)
         temporizadorArchivos.Start()
 
     End Sub
