@@ -93,8 +93,7 @@ Public Class Menu : Inherits segClaseBase
             Dim StrDato() As String
 
             If StrDatos.Length > 0 Then
-                Dim strTMP As String = StrDatos(Dato)
-                StrDato = Split(strTMP, "=")
+                StrDato = Split(StrDatos(Dato), "=")
                 If StrDato.Length > 1 Then Return StrDato(1) Else Return ""
             Else
                 Return ""
