@@ -41,11 +41,11 @@ Public Class Funciones
         End Try
     End Sub
 
-    Friend Function ConsultaRapida(ByVal IDAplicaciona As Integer, ByVal IDModuloa As Integer, ByVal AplicaColor As Boolean, ByVal Color As System.Drawing.Color) As Integer
+    Friend Function ConsultaRapida(ByVal IDAplicacion As Integer, ByVal IDModulo As Integer, ByVal AplicaColor As Boolean, ByVal Color As System.Drawing.Color) As Integer
         Try
             ' IDFuncion goes as 0 because the quick lookup lists every function of the application
             ' and module.
-            Dim ldsConsulta As FuncionesDS = CType(TraeDatos(IDAplicaciona, IDModuloa, 0, New FuncionesDS, uNoConsulta.vConsRapid), FuncionesDS)
+            Dim ldsConsulta As FuncionesDS = CType(TraeDatos(IDAplicacion, IDModulo, 0, New FuncionesDS, uNoConsulta.vConsRapid), FuncionesDS)
             Dim lobjGen As New genConsultaRapida(ldsConsulta.FuncionesItem, "Consulta del catálogo de funciones.", False, True)
 
             If AplicaColor Then lobjGen.prBackColorAlternateRow = Color
