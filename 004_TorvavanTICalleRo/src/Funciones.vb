@@ -24,7 +24,7 @@ Public Class Funciones
         End Try
     End Sub
 
-    Friend Sub AddItem(ByVal IDAplicacion As Integer, ByVal IDModulo As Integer, ByVal IDFuncion As Integer, ByVal NombFuncion As String, ByVal NombFoma As String, _
+    Friend Sub AddItem(ByVal IDAplicacion As Integer, ByVal IDModulo As Integer, ByVal IDFuncion As Integer, ByVal NombFuncion As String, ByVal NombForma As String, _
                        ByVal NombMenu As String, ByVal Ordenamiento As Integer, ByVal EsElementoMenu As Boolean, ByVal NivelMenu As Byte, ByVal IDMenu As Integer, _
                        ByVal MenuPadre As Integer, ByVal EsMenuPadre As Boolean, ByVal EsSeparador As Boolean)
         Try
@@ -32,7 +32,7 @@ Public Class Funciones
             ' LimpiarDatos is called.
             If muTipoConsulta = uTipoConsulta.vUnRegistro AndAlso ldsFunciones.Funciones.Rows.Count > 0 Then Throw New Exception("Solo se puede agregar un solo registro a la vez.")
 
-            ldsFunciones.Funciones.AddFuncionesRow(IDAplicacion, IDModulo, IDFuncion, 0, NombFuncion, NombFoma)
+            ldsFunciones.Funciones.AddFuncionesRow(IDAplicacion, IDModulo, IDFuncion, 0, NombFuncion, NombForma)
             ' The menu row carries the same three IDs as the function row, so
             ' FindByIDAplicacionIDModuloIDFuncion can pair them when saving.
             ldsFunciones.ItemMenu.AddItemMenuRow(IDAplicacion, IDModulo, IDFuncion, NombMenu, Ordenamiento, NivelMenu, IDMenu, MenuPadre, EsMenuPadre, EsSeparador, EsElementoMenu)
