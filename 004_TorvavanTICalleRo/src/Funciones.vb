@@ -24,7 +24,7 @@ Public Class Funciones
         End Try
     End Sub
 
-    Friend Sub AddItem(ByVal IDAplicacion As Integer, ByVal IDModulo As Integer, ByVal IDFuncion As Integer, ByVal NombFuncion As String, ByVal NombFoma As String, _
+    Friend Sub AddItem(ByVal IDAplicacion As Integer, ByVal IDModulo As Integer, ByVal IDFuncion As Integer, ByVal NombFuncion As String, ByVal NombForma As String, _
                        ByVal NombMenu As String, ByVal Ordenamiento As Integer, ByVal EsElementoMenu As Boolean, ByVal NivelMenu As Byte, ByVal IDMenu As Integer, _
                        ByVal MenuPadre As Integer, ByVal EsMenuPadre As Boolean, ByVal EsSeparador As Boolean)
         Try
@@ -32,7 +32,7 @@ Public Class Funciones
             ' LimpiarDatos is called.
             If muTipoConsulta = uTipoConsulta.vUnRegistro AndAlso ldsFunciones.Funciones.Rows.Count > 0 Then Throw New Exception("Solo se puede agregar un solo registro a la vez.")
 
-            ldsFunciones.Funciones.AddFuncionesRow(IDAplicacion, IDModulo, IDFuncion, 0, NombFuncion, NombFoma)
+            ldsFunciones.Funciones.AddFuncionesRow(IDAplicacion, IDModulo, IDFuncion, 0, NombFuncion, NombForma)
             ' The menu row carries the same three IDs as the function row, so
             ' FindByIDAplicacionIDModuloIDFuncion can pair them when saving.
             ldsFunciones.ItemMenu.AddItemMenuRow(IDAplicacion, IDModulo, IDFuncion, NombMenu, Ordenamiento, NivelMenu, IDMenu, MenuPadre, EsMenuPadre, EsSeparador, EsElementoMenu)
@@ -41,11 +41,11 @@ Public Class Funciones
         End Try
     End Sub
 
-    Friend Function ConsultaRapida(ByVal IDAplicaciona As Integer, ByVal IDModuloa As Integer, ByVal AplicaColor As Boolean, ByVal Color As System.Drawing.Color) As Integer
+    Friend Function ConsultaRapida(ByVal IDAplicacion As Integer, ByVal IDModulo As Integer, ByVal AplicaColor As Boolean, ByVal Color As System.Drawing.Color) As Integer
         Try
             ' IDFuncion goes as 0 because the quick lookup lists every function of the application
             ' and module.
-            Dim ldsConsulta As FuncionesDS = CType(TraeDatos(IDAplicaciona, IDModuloa, 0, New FuncionesDS, uNoConsulta.vConsRapid), FuncionesDS)
+            Dim ldsConsulta As FuncionesDS = CType(TraeDatos(IDAplicacion, IDModulo, 0, New FuncionesDS, uNoConsulta.vConsRapid), FuncionesDS)
             Dim lobjGen As New genConsultaRapida(ldsConsulta.FuncionesItem, "Consulta del catálogo de funciones.", False, True)
 
             If AplicaColor Then lobjGen.prBackColorAlternateRow = Color
