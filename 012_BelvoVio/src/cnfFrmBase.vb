@@ -559,7 +559,7 @@ Public Class cnfFrmBase
             Dim excepcionBase As Exception = exepcion.GetBaseException
             Dim lExisteExcepcion As Boolean
             If excepcionBase.Message = "239" Then
-                Return (Me.mostrarMensaje(239))
+                Return (Me.mostrarMensaje(MENSAJE.impresoraNoDisponible))
             End If
 
             If lClsConfiguraciones.FillDataRegistroProducto(dtRegistros) Then

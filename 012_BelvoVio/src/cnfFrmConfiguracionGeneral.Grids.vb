@@ -76,7 +76,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     lResultado = lClsConfiguracionGeneral.GuardarConfiguracionTelefonicas(3, ldtTelefonicasLDI)
                     If lResultado Then
                         lcnConexion.CommitTran()
-                        mostrarMensaje(4)
+                        mostrarMensaje(mensajes.msgInserccion)
                         pnlTelefonicasLDI.Visible = False
                     Else
                         ' A False result rolls back and leaves the panel open with the edits still

@@ -17,7 +17,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     If cambiosServicios() = True Then
                         lcnConexion.BeginTran()
                         lClsConfiguracionGeneral.AfectaBD(ConfiguracionGeneralDS.serviciosDT)
-                        mostrarMensaje(4)
+                        mostrarMensaje(mensajes.msgInserccion)
                         lcnConexion.CommitTran()
                         Proveedor = 0
                         pnlServiciosElectronicos.Visible = False
@@ -45,7 +45,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         lcnConexion.BeginTran()
                         lClsConfiguracionGeneral.AfectaBDCatalagoGastos(ldtCatalagoGastos)
                         lcnConexion.CommitTran()
-                        mostrarMensaje(4)
+                        mostrarMensaje(mensajes.msgInserccion)
                         pnlCatalagoGastos.Visible = False
                         ' The catalog table is cleared only after a successful commit.
                         ldtCatalagoGastos.Clear()
@@ -70,7 +70,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         lcnConexion.BeginTran()
                         lClsConfiguracionGeneral.AfectaBDConfiguracionGastos(ConfiguracionGeneralDS.configuracionGastosDT)
                         lcnConexion.CommitTran()
-                        mostrarMensaje(4)
+                        mostrarMensaje(mensajes.msgInserccion)
                         pnlConfiguracionGastos.Visible = False
                         ' The expense configuration table is cleared only after its commit
                         ' succeeds.
@@ -108,7 +108,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     ' Passing Existe as True skips the confirmation prompt and proceeds as if the
                     ' user answered Yes.
                     If Existe = False Then
-                        resp = mostrarMensaje(36)
+                        resp = mostrarMensaje(mensajes.msgGuardarInsert)
                     Else
                         resp = Windows.Forms.DialogResult.Yes
                     End If

@@ -115,7 +115,7 @@ Public Class segFrmCambioContraseña
             'Verificar si hubo cambios
             If cambios() Then
                 'Desplegar mensaje de cambios
-                Select Case mostrarMensaje(36)
+                Select Case mostrarMensaje(mensajes.msgGuardarInsert)
                     Case Windows.Forms.DialogResult.Yes
                         Respuesta = Windows.Forms.DialogResult.Yes
                         If validaDatos() Then

@@ -336,9 +336,9 @@ Public Class segFrmUsuarios
             If cambios() Then
                 Dim valor As Integer
                 If lComponentesInicializados = True Then
-                    valor = 36
+                    valor = mensajes.msgGuardarInsert
                 Else
-                    valor = 37
+                    valor = mensajes.msgGuardar
                 End If
                 Select Case mostrarMensaje(valor)
                     Case DialogResult.Yes
@@ -361,9 +361,9 @@ Public Class segFrmUsuarios
                                 lcnConexion.CommitTran()
                                 If lExito Then
                                     If lComponentesInicializados = True Then
-                                        mostrarMensaje(4)
+                                        mostrarMensaje(mensajes.msgInserccion)
                                     Else
-                                        mostrarMensaje(5)
+                                        mostrarMensaje(mensajes.msgGuardadoCorrecto)
                                     End If
                                     Nuevo(True)
                                 End If
