@@ -112,7 +112,7 @@ Public Class cnfFrmOpcionesGenerales
         End Try
     End Sub
 
-    Private Sub btnVentaPendiente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemesas.Click
+    Private Sub btnRemesas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemesas.Click
         Try
             lformaGeneral = Nothing
             If Not lCreaInstancia.Instanciar(frmCapturaVentas, "cajFrmVentasRemesas", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
