@@ -154,7 +154,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
             If e.KeyChar = "?" Then
                 GridConsultaRapidaColumnaBusqueda = "codigoProveedor"
                 GridConsultaRapidaColumnaFiltro = "nombreProveedor"
-                EntradaDatosConsultaRapida = CType(sender, Object).Name
+                EntradaDatosConsultaRapida = sender.Name
 
                 If lclsProveedor.FillDataListado() Then
                     ' The list is cleared before importing so repeated "?" presses do not stack
@@ -162,7 +162,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     ' was.
                     ldtProveedoresListado.Clear()
                     For lIndice = 0 To lclsProveedor.prListadoDT.Rows.Count - 1
-                        ldtProveedoresListado.ImportRow(CType(lclsProveedor.prListadoDT(lIndice), System.Data.DataRow))
+                        ldtProveedoresListado.ImportRow(lclsProveedor.prListadoDT(lIndice))
                     Next
                 End If
                 GridConsultaRapidaDT = ldtProveedoresListado
@@ -179,8 +179,8 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
                 ' Focus goes back to the box with the caret at the end of the text, so typing
                 ' continues the filter while the grid stays open.
-                CType(sender, Object).Focus()
-                CType(sender, Object).SelectionStart = CType(sender, Object).Text.Trim.Length
+                sender.Focus()
+                sender.SelectionStart = sender.Text.Trim.Length
             End If
         Catch ex As Exception
 

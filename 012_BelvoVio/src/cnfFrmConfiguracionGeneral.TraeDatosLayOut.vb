@@ -61,7 +61,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     ' The loop count comes from the grid table in ConfiguracionGeneralDS, while
                     ' the values come from lDSConfiguracion. The grid must have at least that many
                     ' rows for .Item(row, column) to reach them.
-                    For lFilas = 0 To CType(ConfiguracionGeneralDS.CambioPreciosGridDT, DataTable).Rows.Count - 1
+                    For lFilas = 0 To ConfiguracionGeneralDS.CambioPreciosGridDT.Rows.Count - 1
                         ' Column 0 gets the supplier code before the Select, so every grid row
                         ' gets it, including rows past the last datos field that are skipped
                         ' below.
@@ -107,7 +107,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
                 With grdPreciosPedido
                     ' Any grid rows past the fifth get only the supplier code in column 0.
-                    For lFilas1 = 0 To CType(ConfiguracionGeneralDS.PreciosPedidosGridDT, DataTable).Rows.Count - 1
+                    For lFilas1 = 0 To ConfiguracionGeneralDS.PreciosPedidosGridDT.Rows.Count - 1
                         .Item(lFilas1, 0) = lDSConfiguracion.LayOutPreciosPedidosDT.Item(0).codigoProveedor
 
                         Select Case lFilas1
@@ -149,7 +149,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
                 With grdOfertasPedido
                     ' Offers map datos1 to datos9 onto grid rows 0 to 8.
-                    For lFilas2 = 0 To CType(ConfiguracionGeneralDS.PreciosOfertasGridDT, DataTable).Rows.Count - 1
+                    For lFilas2 = 0 To ConfiguracionGeneralDS.PreciosOfertasGridDT.Rows.Count - 1
                         .Item(lFilas2, 0) = lDSConfiguracion.LayOutPreciosOfertasDT.Item(0).codigoProveedor
 
                         Select Case lFilas2
@@ -197,7 +197,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 With grdFacturas
                     ' If the invoices grid table has fewer than 11 rows, the later datos fields
                     ' are never shown.
-                    For lFilas3 = 0 To CType(ConfiguracionGeneralDS.FacturasGridDT, DataTable).Rows.Count - 1
+                    For lFilas3 = 0 To ConfiguracionGeneralDS.FacturasGridDT.Rows.Count - 1
                         .Item(lFilas3, 0) = lDSConfiguracion.LayOutFacturasDT.Item(0).codigoProveedor
 
                         Select Case lFilas3
@@ -247,7 +247,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 txtRutaCatalogo.Tag = txtRutaCatalogo.Value
 
                 With grdCatalogo
-                    For lFilas4 = 0 To CType(ConfiguracionGeneralDS.CatalogoGridDT, DataTable).Rows.Count - 1
+                    For lFilas4 = 0 To ConfiguracionGeneralDS.CatalogoGridDT.Rows.Count - 1
                         .Item(lFilas4, 0) = lDSConfiguracion.LayOutCatalogoDT.Item(0).codigoProveedor
 
                         Select Case lFilas4
@@ -294,7 +294,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
                 With grdNotasCreditoRecip
                     ' Rows past the fourth in the bonus grid get only the supplier code.
-                    For lFilas5 = 0 To CType(ConfiguracionGeneralDS.BonificacionNCGridDT, DataTable).Rows.Count - 1
+                    For lFilas5 = 0 To ConfiguracionGeneralDS.BonificacionNCGridDT.Rows.Count - 1
                         .Item(lFilas5, 0) = lDSConfiguracion.LayOutBonificacionNCDT.Item(0).codigoProveedor
 
                         Select Case lFilas5

@@ -311,7 +311,7 @@ Public Class cnfFrmPublicidad
         'load the entire file into a buffer
         fs.Position = 0
         Dim imageLength As Integer = CInt(fs.Length)
-        Dim Buffer(CInt(imageLength) - 1) As Byte
+        Dim Buffer(imageLength - 1) As Byte
         fs.Read(Buffer, 0, imageLength)
         fs.Close()
 

@@ -67,7 +67,7 @@ Public Class cnfFrmVisorReportes
             'la fecha actual dada por la BdD. Un reporte modelo sera el que en la secció de encabezado
             'presente la fecha actual de negocios, pasando esta propiedad creada a los objetos
             'que definen el reporte
-            mdFechaReporte = CType(mConfiguracionSistema, ProyectoBase.ClaseBase).FechaActual(cn, ProyectoBase.ClaseBase.uTipoFecha.vFechaHora)
+            mdFechaReporte = mConfiguracionSistema.FechaActual(cn, ProyectoBase.ClaseBase.uTipoFecha.vFechaHora)
 
 
             'Valor por default de las siguientes propiedades
