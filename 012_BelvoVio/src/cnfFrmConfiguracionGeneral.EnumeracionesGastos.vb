@@ -174,8 +174,8 @@ Partial Public Class cnfFrmConfiguracionGeneral
     End Enum
 
     ''' <summary>
-    ''' The order must match the grid's column order. monto is 5, which is the literal Case 5 in the
-    ''' grid handlers; if a column is inserted before it, those cases must change too.
+    ''' The order must match the grid's column order; the grid handlers find the amount column by
+    ''' monto (5).
     ''' </summary>
     Private Enum colConfiguracionGastos
         codigoSucursal
@@ -359,7 +359,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
             With grdConfiguracionGastos
                 Select Case e.ColIndex
-                    Case 5
+                    Case colConfiguracionGastos.monto
 
                         Dim Cantidad As String
                         Cantidad = ""
@@ -411,7 +411,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
             Dim lsCodigoIngrediente As String
             lInte = grdConfiguracionGastos.Col
             Select Case lInte
-                Case 5
+                Case colConfiguracionGastos.monto
 
                     lsCodigoIngrediente = ""
                     If grdConfiguracionGastos(grdConfiguracionGastos.Row, colConfiguracionGastos.monto).ToString.Trim.Length > 0 Then
@@ -456,7 +456,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
             If e.KeyCode = Keys.Enter AndAlso Not lGastoFilaMovida Then
 
                 Select Case grdConfiguracionGastos.Col
-                    Case 5
+                    Case colConfiguracionGastos.monto
                         If grdConfiguracionGastos.Row <> grdConfiguracionGastos.VisibleRows - 1 Then
                             grdConfiguracionGastos.Row = grdConfiguracionGastos.Row + 1
                             grdConfiguracionGastos.Focus()

@@ -409,13 +409,13 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 ' the year is empty or the fill returns nothing.
                 ConfiguracionGeneralDS.configuracionGastosDT.Clear()
 
-                .Columns(5).NumberFormat = "##,##0.00"
+                .Columns(colConfiguracionGastos.monto).NumberFormat = "##,##0.00"
 
-                .Splits(0).DisplayColumns(5).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
+                .Splits(0).DisplayColumns(colConfiguracionGastos.monto).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
 
 
-                .Splits(0).DisplayColumns(5).AllowSizing = False
-                .Splits(0).DisplayColumns(4).AllowSizing = False
+                .Splits(0).DisplayColumns(colConfiguracionGastos.monto).AllowSizing = False
+                .Splits(0).DisplayColumns(colConfiguracionGastos.descripcionGasto).AllowSizing = False
                 ' With no year nothing is loaded and focus returns to the year box.
                 If txtAnoConfiguracionGastos.Text.Trim <> "" Then
 
@@ -433,7 +433,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     txtAnoConfiguracionGastos.Focus()
                     txtAnoConfiguracionGastos.SelectAll()
                 End If
-                .Splits(0).DisplayColumns(5).Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
+                .Splits(0).DisplayColumns(colConfiguracionGastos.monto).Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
                 .MarqueeStyle = C1.Win.C1TrueDBGrid.MarqueeEnum.DottedCellBorder
             End With
         Catch ex As Exception
