@@ -397,8 +397,8 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
     Private Sub grdConfiguracionGastos_BeforeColEdit(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.BeforeColEditEventArgs) Handles grdConfiguracionGastos.BeforeColEdit
         Try
-            Dim lInte As Integer
-            lInte = grdConfiguracionGastos.Col
+            Dim colIndex As Integer
+            colIndex = grdConfiguracionGastos.Col
 
         Catch ex As Exception
             Me.mostrarMensaje(ex)
@@ -407,15 +407,15 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
     Private Sub grdConfiguracionGastos_BeforeColUpdate(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.BeforeColUpdateEventArgs) Handles grdConfiguracionGastos.BeforeColUpdate
         Try
-            Dim lInte As Integer
-            Dim lsCodigoIngrediente As String
-            lInte = grdConfiguracionGastos.Col
-            Select Case lInte
+            Dim colIndex As Integer
+            Dim lsMonto As String
+            colIndex = grdConfiguracionGastos.Col
+            Select Case colIndex
                 Case colConfiguracionGastos.monto
 
-                    lsCodigoIngrediente = ""
+                    lsMonto = ""
                     If grdConfiguracionGastos(grdConfiguracionGastos.Row, colConfiguracionGastos.monto).ToString.Trim.Length > 0 Then
-                        lsCodigoIngrediente = grdConfiguracionGastos(grdConfiguracionGastos.Row, colConfiguracionGastos.monto).ToString.ToUpper
+                        lsMonto = grdConfiguracionGastos(grdConfiguracionGastos.Row, colConfiguracionGastos.monto).ToString.ToUpper
                     End If
                     ' Saved for the restore in AfterColUpdate; this must run before that event
                     ' fires.

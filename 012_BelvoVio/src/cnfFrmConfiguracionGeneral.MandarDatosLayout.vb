@@ -13,7 +13,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
     Private Sub MandarDatosLayout()
         ' Reused by every section for the position text of the current grid row. It is always
         ' assigned before it is read, so no value carries over between rows or sections.
-        Dim strSubArbol As String
+        Dim strRango As String
         Try
             'formar estructura de arbol para layout de proveedores
             If lDSConfiguracion.LayOutProveedoresDT.Rows.Count > 0 Then
@@ -74,14 +74,14 @@ Partial Public Class cnfFrmConfiguracionGeneral
                                 ' PadLeft never truncates, so a value such as 1234 is stored as
                                 ' "1234" and the text grows past seven characters. Every other
                                 ' case and every add call below builds the same form.
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutCambioPreciosDT(0).datos1 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutCambioPreciosDT(0).datos1 = strRango
                             Case 1
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutCambioPreciosDT(0).datos2 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutCambioPreciosDT(0).datos2 = strRango
                             Case 2
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutCambioPreciosDT(0).datos3 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutCambioPreciosDT(0).datos3 = strRango
                         End Select
                     Next
 
@@ -129,20 +129,20 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         preciospedido(0).codigoProveedor = lCodigoProveedor
                         Select Case i
                             Case 0
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosPedidosDT(0).datos1 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosPedidosDT(0).datos1 = strRango
                             Case 1
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosPedidosDT(0).datos2 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosPedidosDT(0).datos2 = strRango
                             Case 2
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosPedidosDT(0).datos3 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosPedidosDT(0).datos3 = strRango
                             Case 3
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosPedidosDT(0).datos4 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosPedidosDT(0).datos4 = strRango
                             Case 4
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosPedidosDT(0).datos5 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosPedidosDT(0).datos5 = strRango
                         End Select
                     Next
 
@@ -177,16 +177,16 @@ Partial Public Class cnfFrmConfiguracionGeneral
             'guardar la informacion
             If lDSConfiguracion.LayOutPreciosOfertasDT.Rows.Count > 0 Then
                 ' The offer row also stores the validity days, which no other section carries.
-                Dim preciosndíasVigencia() As ModuloCatalogos.ConfiguracionGeneralDS.LayOutPreciosOfertasDTRow = CType(lDSConfiguracion.LayOutPreciosOfertasDT.Select("codigoProveedor =" & lCodigoProveedor), ModuloCatalogos.ConfiguracionGeneralDS.LayOutPreciosOfertasDTRow())
-                preciosndíasVigencia(0).rutaArchivo = txtRutaOfertasPedido.Text
-                preciosndíasVigencia(0).directorioFTP = txtRutaFTPOfertasPedido.Text
-                preciosndíasVigencia(0).usuarioFTP = txtUsuarioFTPOfertasPedido.Text
-                preciosndíasVigencia(0).passwordFTP = txtCotraseñaFTPOfertasPedido.Text
+                Dim ofertasPedido() As ModuloCatalogos.ConfiguracionGeneralDS.LayOutPreciosOfertasDTRow = CType(lDSConfiguracion.LayOutPreciosOfertasDT.Select("codigoProveedor =" & lCodigoProveedor), ModuloCatalogos.ConfiguracionGeneralDS.LayOutPreciosOfertasDTRow())
+                ofertasPedido(0).rutaArchivo = txtRutaOfertasPedido.Text
+                ofertasPedido(0).directorioFTP = txtRutaFTPOfertasPedido.Text
+                ofertasPedido(0).usuarioFTP = txtUsuarioFTPOfertasPedido.Text
+                ofertasPedido(0).passwordFTP = txtCotraseñaFTPOfertasPedido.Text
                 ' Val reads only the leading number and gives 0 for text that does not start with
                 ' one, so "15 dias" gives 15 and "abc" gives 0. CInt then rounds half to even, so
                 ' 7.5 becomes 8 and 2.5 becomes 2. A result beyond the Int32 range raises
                 ' OverflowException, which is rewrapped at 443.
-                preciosndíasVigencia(0).diasVigenciaOfertas = CInt(Val(txtDiasVigenciaOfertas.Value.ToString))
+                ofertasPedido(0).diasVigenciaOfertas = CInt(Val(txtDiasVigenciaOfertas.Value.ToString))
 
                 With Me.grdOfertasPedido
                     ' Rows 0 to 8 go to datos1 to datos9 by index, and any further row is ignored.
@@ -197,38 +197,38 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         .Item(i, 0) = lDSConfiguracion.LayOutPreciosOfertasDT.Item(0).codigoProveedor
                         Select Case i
                             Case 0
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos1 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos1 = strRango
                             Case 1
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos2 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos2 = strRango
                             Case 2
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos3 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos3 = strRango
                             Case 3
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos4 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos4 = strRango
                             Case 4
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos5 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos5 = strRango
                             Case 5
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos6 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos6 = strRango
                             Case 6
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos7 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos7 = strRango
                             Case 7
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos8 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos8 = strRango
                             Case 8
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos9 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutPreciosOfertasDT(0).datos9 = strRango
                         End Select
                     Next
 
                 End With
 
-                preciosndíasVigencia(0).AcceptChanges()
+                ofertasPedido(0).AcceptChanges()
                 lDSConfiguracion.LayOutPreciosOfertasDT.AcceptChanges()
 
             ElseIf ConfiguracionGeneralDS.PreciosOfertasGridDT.Rows.Item(0).Item(2).ToString().Trim().Length > 0 Then
@@ -281,38 +281,38 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         .Item(i, 0) = lDSConfiguracion.LayOutFacturasDT.Item(0).codigoProveedor
                         Select Case i
                             Case 0
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutFacturasDT(0).datos1 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutFacturasDT(0).datos1 = strRango
                             Case 1
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutFacturasDT(0).datos2 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutFacturasDT(0).datos2 = strRango
                             Case 2
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutFacturasDT(0).datos3 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutFacturasDT(0).datos3 = strRango
                             Case 3
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutFacturasDT(0).datos4 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutFacturasDT(0).datos4 = strRango
                             Case 4
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutFacturasDT(0).datos5 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutFacturasDT(0).datos5 = strRango
                             Case 5
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutFacturasDT(0).datos6 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutFacturasDT(0).datos6 = strRango
                             Case 6
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutFacturasDT(0).datos7 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutFacturasDT(0).datos7 = strRango
                             Case 7
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutFacturasDT(0).datos8 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutFacturasDT(0).datos8 = strRango
                             Case 8
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutFacturasDT(0).datos9 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutFacturasDT(0).datos9 = strRango
                             Case 9
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutFacturasDT(0).datos10 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutFacturasDT(0).datos10 = strRango
                             Case 10
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutFacturasDT(0).datos11 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutFacturasDT(0).datos11 = strRango
                         End Select
                     Next
                 End With
@@ -371,26 +371,26 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         catalogo(0).codigoProveedor = lCodigoProveedor
                         Select Case i
                             Case 0
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutCatalogoDT(0).datos1 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutCatalogoDT(0).datos1 = strRango
                             Case 1
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutCatalogoDT(0).datos2 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutCatalogoDT(0).datos2 = strRango
                             Case 2
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutCatalogoDT(0).datos3 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutCatalogoDT(0).datos3 = strRango
                             Case 3
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutCatalogoDT(0).datos4 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutCatalogoDT(0).datos4 = strRango
                             Case 4
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutCatalogoDT(0).datos5 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutCatalogoDT(0).datos5 = strRango
                             Case 5
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutCatalogoDT(0).datos6 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutCatalogoDT(0).datos6 = strRango
                             Case 6
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutCatalogoDT(0).datos7 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutCatalogoDT(0).datos7 = strRango
                         End Select
                     Next
                 End With
@@ -440,17 +440,17 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         notascreditoRec(0).codigoProveedor = lCodigoProveedor
                         Select Case i
                             Case 0
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutBonificacionNCDT(0).datos1 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutBonificacionNCDT(0).datos1 = strRango
                             Case 1
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutBonificacionNCDT(0).datos2 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutBonificacionNCDT(0).datos2 = strRango
                             Case 2
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutBonificacionNCDT(0).datos3 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutBonificacionNCDT(0).datos3 = strRango
                             Case 3
-                                strSubArbol = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
-                                lDSConfiguracion.LayOutBonificacionNCDT(0).datos4 = strSubArbol
+                                strRango = .Item(i, 2).ToString().PadLeft(3, "0") & "," & .Item(i, 3).ToString().PadLeft(3, "0")
+                                lDSConfiguracion.LayOutBonificacionNCDT(0).datos4 = strRango
                         End Select
                     Next
                 End With
