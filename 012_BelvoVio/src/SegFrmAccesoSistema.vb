@@ -160,7 +160,7 @@ Public Class segFrmAccesoSistema
             ElseIf Me.txtContrasena.Value.Trim.Length = 0 Then
                 Me.mostrarMensaje(mensajes.CAMPOS_VACIOS)
                 Exit Function
-            ElseIf Me.lClsConfiguracionGeneral.prUsuarioLogueado.Loguear(Me.txtUsuario.Value.Trim, Me.txtContrasena.Value.Trim, 1) = True Then
+            ElseIf Me.lClsConfiguracionGeneral.prUsuarioLogueado.Loguear(Me.txtUsuario.Value.Trim, Me.txtContrasena.Value.Trim, pcIDAplicacion) = True Then
                 Me.lClsConfiguracionGeneral.prUsuarioLogueado.UsuarioLogueado = True
                 lValidaAcceso = True
                 ' Set the access flag before disposing so that the FormClosing handler does not
@@ -203,7 +203,7 @@ Public Class segFrmAccesoSistema
                     Next
                 End If
 
-                dsAccesos = Me.lClsConfiguracionGeneral.prUsuarioLogueado.Derechos(True, 1)
+                dsAccesos = Me.lClsConfiguracionGeneral.prUsuarioLogueado.Derechos(True, pcIDAplicacion)
 
                 ' The loop stops on the form named cnfFrmOpcionesGenerales. The casts of frm
                 ' further down assume frm is that form.
