@@ -259,7 +259,7 @@ Public Class segFrmUsuarios
             If lComponentesInicializados = True Then
                 Dim var As String
                 Dim cod As Integer
-                var = grdListadoUsuarios.Item(grdListadoUsuarios.Row, 0).ToString
+                var = grdListadoUsuarios.Item(grdListadoUsuarios.Row, col.IDUsuario).ToString
                 cod = Val(var)
                 Return traeDatos(cod)
             Else
@@ -545,7 +545,7 @@ Public Class segFrmUsuarios
             With grdListadoUsuarios
                 Select Case e.KeyCode
                     Case Keys.Enter
-                        If .Item(.Row, 0).ToString.Trim = "" Then
+                        If .Item(.Row, col.IDUsuario).ToString.Trim = "" Then
                             Exit Sub
                         End If
                         If Buscar() Then
