@@ -213,7 +213,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
     End Sub
 
 
-    Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWebServiceCancelacionDiverza.TextChanged
+    Private Sub txtWebServiceCancelacionDiverza_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWebServiceCancelacionDiverza.TextChanged
 
     End Sub
 

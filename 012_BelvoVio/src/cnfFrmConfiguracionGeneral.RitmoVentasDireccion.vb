@@ -138,7 +138,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
     ''' just moves focus. If the invoice address mirrors this one, the copy is rerun so it follows
     ''' the new country.
     ''' </summary>
-    Private Sub cboPais_Validating1(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cboPais.Validating
+    Private Sub cboPais_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cboPais.Validating
         Try
             If cboPais.SelectedValue = codigoPais Then
                 cboEstado.Focus()
