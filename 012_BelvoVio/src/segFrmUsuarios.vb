@@ -259,7 +259,7 @@ Public Class segFrmUsuarios
             If lComponentesInicializados = True Then
                 Dim var As String
                 Dim cod As Integer
-                var = grdListadoUsuarios.Item(grdListadoUsuarios.Row, 0).ToString
+                var = grdListadoUsuarios.Item(grdListadoUsuarios.Row, col.IDUsuario).ToString
                 cod = Val(var)
                 Return traeDatos(cod)
             Else
@@ -336,9 +336,9 @@ Public Class segFrmUsuarios
             If cambios() Then
                 Dim valor As Integer
                 If lComponentesInicializados = True Then
-                    valor = 36
+                    valor = mensajes.msgGuardarInsert
                 Else
-                    valor = 37
+                    valor = mensajes.msgGuardar
                 End If
                 Select Case mostrarMensaje(valor)
                     Case DialogResult.Yes
@@ -361,9 +361,9 @@ Public Class segFrmUsuarios
                                 lcnConexion.CommitTran()
                                 If lExito Then
                                     If lComponentesInicializados = True Then
-                                        mostrarMensaje(4)
+                                        mostrarMensaje(mensajes.msgInserccion)
                                     Else
-                                        mostrarMensaje(5)
+                                        mostrarMensaje(mensajes.msgGuardadoCorrecto)
                                     End If
                                     Nuevo(True)
                                 End If
@@ -545,7 +545,7 @@ Public Class segFrmUsuarios
             With grdListadoUsuarios
                 Select Case e.KeyCode
                     Case Keys.Enter
-                        If .Item(.Row, 0).ToString.Trim = "" Then
+                        If .Item(.Row, col.IDUsuario).ToString.Trim = "" Then
                             Exit Sub
                         End If
                         If Buscar() Then

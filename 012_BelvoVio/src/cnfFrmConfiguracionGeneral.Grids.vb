@@ -76,7 +76,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     lResultado = lClsConfiguracionGeneral.GuardarConfiguracionTelefonicas(3, ldtTelefonicasLDI)
                     If lResultado Then
                         lcnConexion.CommitTran()
-                        mostrarMensaje(4)
+                        mostrarMensaje(mensajes.msgInserccion)
                         pnlTelefonicasLDI.Visible = False
                     Else
                         ' A False result rolls back and leaves the panel open with the edits still
@@ -154,7 +154,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
             If e.KeyChar = "?" Then
                 GridConsultaRapidaColumnaBusqueda = "codigoProveedor"
                 GridConsultaRapidaColumnaFiltro = "nombreProveedor"
-                EntradaDatosConsultaRapida = CType(sender, Object).Name
+                EntradaDatosConsultaRapida = sender.Name
 
                 If lclsProveedor.FillDataListado() Then
                     ' The list is cleared before importing so repeated "?" presses do not stack
@@ -162,7 +162,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     ' was.
                     ldtProveedoresListado.Clear()
                     For lIndice = 0 To lclsProveedor.prListadoDT.Rows.Count - 1
-                        ldtProveedoresListado.ImportRow(CType(lclsProveedor.prListadoDT(lIndice), System.Data.DataRow))
+                        ldtProveedoresListado.ImportRow(lclsProveedor.prListadoDT(lIndice))
                     Next
                 End If
                 GridConsultaRapidaDT = ldtProveedoresListado
@@ -179,8 +179,8 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
                 ' Focus goes back to the box with the caret at the end of the text, so typing
                 ' continues the filter while the grid stays open.
-                CType(sender, Object).Focus()
-                CType(sender, Object).SelectionStart = CType(sender, Object).Text.Trim.Length
+                sender.Focus()
+                sender.SelectionStart = sender.Text.Trim.Length
             End If
         Catch ex As Exception
 
@@ -409,13 +409,13 @@ Partial Public Class cnfFrmConfiguracionGeneral
                 ' the year is empty or the fill returns nothing.
                 ConfiguracionGeneralDS.configuracionGastosDT.Clear()
 
-                .Columns(5).NumberFormat = "##,##0.00"
+                .Columns(colConfiguracionGastos.monto).NumberFormat = "##,##0.00"
 
-                .Splits(0).DisplayColumns(5).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
+                .Splits(0).DisplayColumns(colConfiguracionGastos.monto).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
 
 
-                .Splits(0).DisplayColumns(5).AllowSizing = False
-                .Splits(0).DisplayColumns(4).AllowSizing = False
+                .Splits(0).DisplayColumns(colConfiguracionGastos.monto).AllowSizing = False
+                .Splits(0).DisplayColumns(colConfiguracionGastos.descripcionGasto).AllowSizing = False
                 ' With no year nothing is loaded and focus returns to the year box.
                 If txtAnoConfiguracionGastos.Text.Trim <> "" Then
 
@@ -433,7 +433,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     txtAnoConfiguracionGastos.Focus()
                     txtAnoConfiguracionGastos.SelectAll()
                 End If
-                .Splits(0).DisplayColumns(5).Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
+                .Splits(0).DisplayColumns(colConfiguracionGastos.monto).Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
                 .MarqueeStyle = C1.Win.C1TrueDBGrid.MarqueeEnum.DottedCellBorder
             End With
         Catch ex As Exception

@@ -174,8 +174,8 @@ Partial Public Class cnfFrmConfiguracionGeneral
     End Enum
 
     ''' <summary>
-    ''' The order must match the grid's column order. monto is 5, which is the literal Case 5 in the
-    ''' grid handlers; if a column is inserted before it, those cases must change too.
+    ''' The order must match the grid's column order; the grid handlers find the amount column by
+    ''' monto (5).
     ''' </summary>
     Private Enum colConfiguracionGastos
         codigoSucursal
@@ -359,7 +359,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
             With grdConfiguracionGastos
                 Select Case e.ColIndex
-                    Case 5
+                    Case colConfiguracionGastos.monto
 
                         Dim Cantidad As String
                         Cantidad = ""
@@ -397,8 +397,8 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
     Private Sub grdConfiguracionGastos_BeforeColEdit(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.BeforeColEditEventArgs) Handles grdConfiguracionGastos.BeforeColEdit
         Try
-            Dim lInte As Integer
-            lInte = grdConfiguracionGastos.Col
+            Dim colIndex As Integer
+            colIndex = grdConfiguracionGastos.Col
 
         Catch ex As Exception
             Me.mostrarMensaje(ex)
@@ -407,15 +407,15 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
     Private Sub grdConfiguracionGastos_BeforeColUpdate(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.BeforeColUpdateEventArgs) Handles grdConfiguracionGastos.BeforeColUpdate
         Try
-            Dim lInte As Integer
-            Dim lsCodigoIngrediente As String
-            lInte = grdConfiguracionGastos.Col
-            Select Case lInte
-                Case 5
+            Dim colIndex As Integer
+            Dim lsMonto As String
+            colIndex = grdConfiguracionGastos.Col
+            Select Case colIndex
+                Case colConfiguracionGastos.monto
 
-                    lsCodigoIngrediente = ""
+                    lsMonto = ""
                     If grdConfiguracionGastos(grdConfiguracionGastos.Row, colConfiguracionGastos.monto).ToString.Trim.Length > 0 Then
-                        lsCodigoIngrediente = grdConfiguracionGastos(grdConfiguracionGastos.Row, colConfiguracionGastos.monto).ToString.ToUpper
+                        lsMonto = grdConfiguracionGastos(grdConfiguracionGastos.Row, colConfiguracionGastos.monto).ToString.ToUpper
                     End If
                     ' Saved for the restore in AfterColUpdate; this must run before that event
                     ' fires.
@@ -456,7 +456,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
             If e.KeyCode = Keys.Enter AndAlso Not lGastoFilaMovida Then
 
                 Select Case grdConfiguracionGastos.Col
-                    Case 5
+                    Case colConfiguracionGastos.monto
                         If grdConfiguracionGastos.Row <> grdConfiguracionGastos.VisibleRows - 1 Then
                             grdConfiguracionGastos.Row = grdConfiguracionGastos.Row + 1
                             grdConfiguracionGastos.Focus()
