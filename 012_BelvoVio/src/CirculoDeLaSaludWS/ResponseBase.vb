@@ -3,7 +3,7 @@ Option Explicit On
 
 Namespace CirculoDeLaSaludWS
 
-    '''<remarks>Base de las respuestas de Reference.3.vb: la bandera de error y su mensaje, como en las demás respuestas del servicio.</remarks>
+    '''<remarks>Base de las respuestas de Reference.RespuestasEventos.vb: la bandera de error y su mensaje, como en las demás respuestas del servicio.</remarks>
     <System.SerializableAttribute(), _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="BelvoVio")> _
     Public Class ResponseBase
