@@ -297,7 +297,7 @@ Partial Public Class cajFrmVentasTiempoAire
                     iUsuario = lClsConfiguracionGeneral.prUsuario3VDigital
                     iPass = lClsConfiguracionGeneral.prPassword3VDigital
                     lURL_WS = lClsConfiguracionGeneral.prURL3VDigital
-                    iCompania = 1
+                    iCompania = Companias3VDigital.Telcel
                 Else
                     ProveedorVentaTAE = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.ServyTAE 'se cambia porque todas las demás telefonías se usaŕán con el proveedor ServyTAE
                     eesTrxprod = False
@@ -311,21 +311,21 @@ Partial Public Class cajFrmVentasTiempoAire
                     ' held.
                     Select Case lTelefonica
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Movistar
-                            iCompania = 1
+                            iCompania = CompaniasServyTAE.Movistar
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Iusacell
-                            iCompania = 3
+                            iCompania = CompaniasServyTAE.Iusacell
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Unefon
-                            iCompania = 2
+                            iCompania = CompaniasServyTAE.Unefon
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Nextel
-                            iCompania = 4
+                            iCompania = CompaniasServyTAE.Nextel
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Virgin
-                            iCompania = 5
+                            iCompania = CompaniasServyTAE.Virgin
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Maztiempo
-                            iCompania = 8
+                            iCompania = CompaniasServyTAE.MazTiempo
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Tuenti
-                            iCompania = 7
+                            iCompania = CompaniasServyTAE.Tuenti
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Cierto
-                            iCompania = 6
+                            iCompania = CompaniasServyTAE.Cierto
                     End Select
                 End If
                 iImporte = lImporteVenta
