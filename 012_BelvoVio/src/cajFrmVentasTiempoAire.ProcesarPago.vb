@@ -285,7 +285,7 @@ Partial Public Class cajFrmVentasTiempoAire
 
             ElseIf ProveedorVentaTAE = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.V3Digital Or ProveedorVentaTAE = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.ServyTAE Then
 
-                Dim eesTrxprod As Boolean = False
+                Dim esDigital3V As Boolean = False
                 Dim lURL_WS As String
 
                 ' Telcel always goes to V3Digital and every other carrier to ServyTAE, whichever
@@ -293,14 +293,14 @@ Partial Public Class cajFrmVentasTiempoAire
                 ' section later picks the matching legend.
                 If lTelefonica = ModuloVentas.ServiciosElectronicos.Telefonica.Telcel Then
                     ProveedorVentaTAE = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.V3Digital
-                    eesTrxprod = True
+                    esDigital3V = True
                     iUsuario = lClsConfiguracionGeneral.prUsuario3VDigital
                     iPass = lClsConfiguracionGeneral.prPassword3VDigital
                     lURL_WS = lClsConfiguracionGeneral.prURL3VDigital
                     iCompania = Companias3VDigital.Telcel
                 Else
                     ProveedorVentaTAE = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.ServyTAE 'se cambia porque todas las demás telefonías se usaŕán con el proveedor ServyTAE
-                    eesTrxprod = False
+                    esDigital3V = False
 
                     'Proveedor servy tae
                     iUsuario = lClsConfiguracionGeneral.prUsuarioServyTAE
@@ -336,7 +336,7 @@ Partial Public Class cajFrmVentasTiempoAire
                 Dim iNumeroTransaccion As String = ""
                 Dim iReferencia As String = ""
                 Dim iFechaEmision As Date = Date.Now
-                lClsServiciosElectronicos.SolicitudServyTAE(eesTrxprod, iUsuario, iPass, iCompania, iImporte, iNumeroTelefono, iReferenciaUnica, lURL_WS, iAutorizacion, iEsrespuestaError, iNumeroTransaccion, iReferencia, iFechaEmision)
+                lClsServiciosElectronicos.SolicitudServyTAE(esDigital3V, iUsuario, iPass, iCompania, iImporte, iNumeroTelefono, iReferenciaUnica, lURL_WS, iAutorizacion, iEsrespuestaError, iNumeroTransaccion, iReferencia, iFechaEmision)
 
                 ' On success the provider returns a transaction number and a reference. On error,
                 ' iAutorizacion holds the rejection text.
