@@ -224,15 +224,15 @@ Partial Public Class cajFrmCapturaVentas
                                     If lTipoPrecioVenta = 0 Then
                                         precioOferta = CDbl(ventadet(0).precioMaximoPublico) - CDbl(ventadet(0).precioMaximoPublico) * (benef.PorcentajeDescuento / 100)
                                     Else
-                                        Dim precioSinSesuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
-                                        precioOferta = precioSinSesuentoFinal - precioSinSesuentoFinal * (benef.PorcentajeDescuento / 100)
+                                        Dim precioSinDescuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
+                                        precioOferta = precioSinDescuentoFinal - precioSinDescuentoFinal * (benef.PorcentajeDescuento / 100)
                                     End If
                                 Else
                                     If lTipoPrecioVenta = 0 Then
                                         precioOferta = CDbl(ventadet(0).precioMaximoPublico) - CDbl(ventadet(0).precioMaximoPublico) * (benef.PorcentajeDescuento / 100)
                                     Else
-                                        Dim precioSinSesuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
-                                        precioOferta = precioSinSesuentoFinal - precioSinSesuentoFinal * (benef.PorcentajeDescuento / 100)
+                                        Dim precioSinDescuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
+                                        precioOferta = precioSinDescuentoFinal - precioSinDescuentoFinal * (benef.PorcentajeDescuento / 100)
                                     End If
                                 End If
                                 precioOferta = precioOferta + (precioOferta * (ventadet(0).porcentajeTasaIVA / 100))
@@ -241,15 +241,15 @@ Partial Public Class cajFrmCapturaVentas
                                     If lTipoPrecioVenta = 0 Then
                                         precioOferta = CDbl(ventadet(0).precioMaximoPublico - benef.MontoDescuento)
                                     Else
-                                        Dim precioSinSesuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
-                                        precioOferta = precioSinSesuentoFinal - CDbl(benef.MontoDescuento)
+                                        Dim precioSinDescuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
+                                        precioOferta = precioSinDescuentoFinal - CDbl(benef.MontoDescuento)
                                     End If
                                 Else
                                     If lTipoPrecioVenta = 0 Then
                                         precioOferta = CDbl(ventadet(0).precioMaximoPublico - benef.MontoDescuento)
                                     Else
-                                        Dim precioSinSesuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
-                                        precioOferta = precioSinSesuentoFinal - CDbl(benef.MontoDescuento)
+                                        Dim precioSinDescuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
+                                        precioOferta = precioSinDescuentoFinal - CDbl(benef.MontoDescuento)
                                     End If
                                 End If
                                 precioOferta = precioOferta + (precioOferta * (ventadet(0).porcentajeTasaIVA / 100))
