@@ -353,9 +353,7 @@ Partial Public Class cajFrmCapturaVentas
     Private Function ProductoCapturado(ByVal codigoRelacionado As String) As ModuloVentas.VentasDS.VentasDetDTRow()
         Try
             With VentasDS1.VentasDetDT
-                Dim lRenglon() As ModuloVentas.VentasDS.VentasDetDTRow
-                lRenglon = .Select("codigoRelacionado = '" & codigoRelacionado & "'")
-                Return lRenglon
+                Return .Select("codigoRelacionado = '" & codigoRelacionado & "'")
             End With
 
         Catch ex As Exception
