@@ -157,17 +157,17 @@ Partial Public Class cajFrmCapturaVentas
 
             Dim CambiandoCliente As Boolean = False
             Dim lcliente As String
-            Dim ccodcliente As Integer
-            Dim lCopago As Double = 0
-            Dim lPorcCopago As Double = 0
-            Dim ltipoCambio As String = ""
+            Dim lCodigoClienteAnterior As Integer
+            Dim lImporteCopagoAnterior As Double = 0
+            Dim lPorcentajeCopagoAnterior As Double = 0
+            Dim lTipoPrecioAnterior As String = ""
 
 
             CambiandoCliente = False
-            ccodcliente = lCodigoCliente
-            lCopago = lImporteCopago
-            lPorcCopago = lPorcentajeCopago
-            ltipoCambio = lTipoPrecio
+            lCodigoClienteAnterior = lCodigoCliente
+            lImporteCopagoAnterior = lImporteCopago
+            lPorcentajeCopagoAnterior = lPorcentajeCopago
+            lTipoPrecioAnterior = lTipoPrecio
             ' The button stays red while the switch is in progress and returns to the normal color
             ' at the end.
             btnCambiarCliente.Appearance.ForeColor = Color.IndianRed
@@ -205,10 +205,10 @@ Partial Public Class cajFrmCapturaVentas
                         End If
                         lTipoPrecio = lclsClientes.prUnRegistro(lclsClientes.campo.tipoPrecio)
                         If CambiandoCliente Then
-                            lCodigoCliente = ccodcliente
-                            lImporteCopago = lCopago
-                            lPorcentajeCopago = lPorcCopago
-                            lTipoPrecio = ltipoCambio
+                            lCodigoCliente = lCodigoClienteAnterior
+                            lImporteCopago = lImporteCopagoAnterior
+                            lPorcentajeCopago = lPorcentajeCopagoAnterior
+                            lTipoPrecio = lTipoPrecioAnterior
                             lclsClientes = New ModuloCatalogos.Clientes(lcnConexion)
                             lclsClientes.FillData(lCodigoCliente, lClsConfiguracionGeneral.prCodigoSucursal)
                             btnCambiarCliente.Appearance.ForeColor = SystemColors.ControlText
