@@ -21,17 +21,17 @@ Partial Public Class cajFrmCapturaVentas
 
             With grdFormasPago
                 lImporteCaptura = ""
-                lImporteCaptura = .Columns(16).Text
+                lImporteCaptura = .Columns(lcolImporte).Text
                 ' The flag is raised only around this programmatic write and dropped right after,
                 ' so a write-back is told apart from a cashier edit.
                 lAbortaAfterColEdit = True
-                .Item(.Row, 16) = .Columns(16).Text
+                .Item(.Row, lcolImporte) = .Columns(lcolImporte).Text
                 lAbortaAfterColEdit = False
                 ' This runs before the column check, so a zero or non-numeric capture leaves the
                 ' event early for every column.
                 If CDbl(IIf(IsNumeric(lImporteCaptura), lImporteCaptura, "0")) = 0 Then Exit Sub
-                If e.ColIndex <> 16 Then Exit Sub
-                lFilas = CType(FormasPagoDS1.FormasPagoCapturaDT.Select("codigoFormaPago = " & .Item(.Row, 0)), FormasPagoDS.FormasPagoCapturaDTRow())
+                If e.ColIndex <> lcolImporte Then Exit Sub
+                lFilas = CType(FormasPagoDS1.FormasPagoCapturaDT.Select("codigoFormaPago = " & .Item(.Row, lcolCodigoFormaPago)), FormasPagoDS.FormasPagoCapturaDTRow())
                 If lFilas.Length > 0 Then
                     ' For any lTipoVenta other than "C" or "R", lImporte stays 0, so any positive
                     ' amount in a method that restricts change triggers the prompt.
@@ -59,9 +59,9 @@ Partial Public Class cajFrmCapturaVentas
                         If dResp = Windows.Forms.DialogResult.No Then
                             .Columns(.Col).Text = ""
                             lAbortaAfterColEdit = True
-                            .Item(.Row, 16) = .Columns(16).Text
-                            .Item(.Row, 18) = ""
-                            .Item(.Row, 19) = ""
+                            .Item(.Row, lcolImporte) = .Columns(lcolImporte).Text
+                            .Item(.Row, lcolNumeroAutorizacion) = ""
+                            .Item(.Row, lcolNumeroDocumento) = ""
                             lAbortaAfterColEdit = False
                             lCantidadAnterior = ""
                             lImporteCaptura = ""
@@ -114,30 +114,30 @@ Partial Public Class cajFrmCapturaVentas
                 Clipboard.Clear()
                 ' The row whose key in column 0 is "4" is the change row. Its amount cell is
                 ' locked, and the handler leaves before any shortcut or numeric filtering happens.
-                If .Item(.Row, 0) = "4" Then 'CAMBIO
-                    .Splits(0).DisplayColumns(16).Locked = True
+                If .Item(.Row, lcolCodigoFormaPago) = "4" Then 'CAMBIO
+                    .Splits(0).DisplayColumns(lcolImporte).Locked = True
                     Exit Sub
                 Else
-                    .Splits(0).DisplayColumns(16).Locked = False
+                    .Splits(0).DisplayColumns(lcolImporte).Locked = False
                 End If
 
                 ' Backspace and Enter only remember the current text. They skip the numeric
                 ' filter.
                 If e.KeyChar = ChrW(Keys.Back) Or e.KeyChar = ChrW(Keys.Enter) Then
-                    If .Columns(16).Text <> "" Then
-                        lImporteCaptura = .Columns(16).Text
+                    If .Columns(lcolImporte).Text <> "" Then
+                        lImporteCaptura = .Columns(lcolImporte).Text
                     End If
                     Exit Sub
                 Else
                     ' A leading "." on an empty cell is prefixed with 0, so ".5" is entered as
                     ' "0.5".
-                    If e.KeyChar = "." And .Columns(16).Text = "" And .EditActive Then
-                        .Columns(16).Text = "0"
-                        .SelectionStart = .Columns(16).Text.Trim.Length
-                    ElseIf e.KeyChar = "." And .Columns(16).Text = "" And Not .EditActive And .Col = 16 Then
+                    If e.KeyChar = "." And .Columns(lcolImporte).Text = "" And .EditActive Then
+                        .Columns(lcolImporte).Text = "0"
+                        .SelectionStart = .Columns(lcolImporte).Text.Trim.Length
+                    ElseIf e.KeyChar = "." And .Columns(lcolImporte).Text = "" And Not .EditActive And .Col = lcolImporte Then
                         .EditActive = True
-                        .Columns(16).Text = "0" & "."
-                        .SelectionStart = .Columns(16).Text.Trim.Length
+                        .Columns(lcolImporte).Text = "0" & "."
+                        .SelectionStart = .Columns(lcolImporte).Text.Trim.Length
                         Exit Sub
                     End If
                 End If
@@ -150,14 +150,14 @@ Partial Public Class cajFrmCapturaVentas
                         If e.KeyChar = "c" Or e.KeyChar = "C" Then
                             lAbortaAfterColEdit = True
                             .Row = 1
-                            .Col = 16
+                            .Col = lcolImporte
                             .EditActive = True
                             lImporteCaptura = 0
                             Exit Sub
                         ElseIf e.KeyChar = "d" Or e.KeyChar = "D" Then
                             lAbortaAfterColEdit = True
                             .Row = 2
-                            .Col = 16
+                            .Col = lcolImporte
                             .EditActive = True
                             lImporteCaptura = 0
                             Exit Sub
@@ -166,14 +166,14 @@ Partial Public Class cajFrmCapturaVentas
                         If e.KeyChar = "e" Or e.KeyChar = "E" Then
                             lAbortaAfterColEdit = True
                             .Row = 0
-                            .Col = 16
+                            .Col = lcolImporte
                             .EditActive = True
                             lImporteCaptura = 0
                             Exit Sub
                         ElseIf e.KeyChar = "d" Or e.KeyChar = "D" Then
                             lAbortaAfterColEdit = True
                             .Row = 2
-                            .Col = 16
+                            .Col = lcolImporte
                             .EditActive = True
                             lImporteCaptura = 0
                             Exit Sub
@@ -182,14 +182,14 @@ Partial Public Class cajFrmCapturaVentas
                         If e.KeyChar = "e" Or e.KeyChar = "E" Then
                             lAbortaAfterColEdit = True
                             .Row = 0
-                            .Col = 16
+                            .Col = lcolImporte
                             .EditActive = True
                             lImporteCaptura = 0
                             Exit Sub
                         ElseIf e.KeyChar = "c" Or e.KeyChar = "C" Then
                             lAbortaAfterColEdit = True
                             .Row = 1
-                            .Col = 16
+                            .Col = lcolImporte
                             .EditActive = True
                             lImporteCaptura = 0
                             Exit Sub
@@ -199,12 +199,12 @@ Partial Public Class cajFrmCapturaVentas
                 ' The first key typed on a filled cell that is not being edited clears it and
                 ' saves the old value in lCantidadAnterior, so typing replaces the amount rather
                 ' than appending to it.
-                If Not .EditActive And .Columns(16).CellText(.Row) <> "" Then
-                    lCantidadAnterior = .Item(.Row, 16)
-                    .Item(.Row, 16) = ""
+                If Not .EditActive And .Columns(lcolImporte).CellText(.Row) <> "" Then
+                    lCantidadAnterior = .Item(.Row, lcolImporte)
+                    .Item(.Row, lcolImporte) = ""
                 End If
                 lClsBase.CampoNumerico(e.KeyChar, ".")
-                e.KeyChar = lClsBase.Cantidad(.Columns(16).Text, AscW(e.KeyChar), 9, 2, .SelectionStart)
+                e.KeyChar = lClsBase.Cantidad(.Columns(lcolImporte).Text, AscW(e.KeyChar), 9, 2, .SelectionStart)
             End With
         Catch ex As Exception
             mostrarMensaje(ex)
@@ -219,18 +219,18 @@ Partial Public Class cajFrmCapturaVentas
                     With grdFormasPago
                         ' PreviewKeyDown runs before KeyPress, so the lock for the change row is
                         ' applied here too before editing is opened.
-                        If .Col = 16 And Not .EditActive Then
-                            If .Item(.Row, 0) = "4" Then 'CAMBIO
-                                .Splits(0).DisplayColumns(16).Locked = True
+                        If .Col = lcolImporte And Not .EditActive Then
+                            If .Item(.Row, lcolCodigoFormaPago) = "4" Then 'CAMBIO
+                                .Splits(0).DisplayColumns(lcolImporte).Locked = True
                             Else
-                                .Splits(0).DisplayColumns(16).Locked = False
+                                .Splits(0).DisplayColumns(lcolImporte).Locked = False
                             End If
-                            If .Item(.Row, 16).ToString.Trim <> "" Then
+                            If .Item(.Row, lcolImporte).ToString.Trim <> "" Then
                                 lAbortaAfterColEdit = True
                                 ' An existing value is normalised to two decimals before editing.
                                 ' For example, "12.5" becomes "12.50" and a non-numeric value
                                 ' becomes "0.00".
-                                .Item(.Row, 16) = Format(CDbl(IIf(IsNumeric(.Item(.Row, 16)), .Item(.Row, 16), "0")), "########0.00")
+                                .Item(.Row, lcolImporte) = Format(CDbl(IIf(IsNumeric(.Item(.Row, lcolImporte)), .Item(.Row, lcolImporte), "0")), "########0.00")
                                 lAbortaAfterColEdit = False
                             End If
                             .EditActive = True

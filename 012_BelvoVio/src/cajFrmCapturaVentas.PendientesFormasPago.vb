@@ -303,14 +303,14 @@ Partial Public Class cajFrmCapturaVentas
             Clipboard.Clear()
             If lAbortaAfterColEdit Then Exit Sub
             With grdFormasPago
-                If .Col = 16 Then 'IMPORTE
+                If .Col = lcolImporte Then 'IMPORTE
                     lAbortaAfterColEdit = True
                     ' Escape restores the previous amount, but only when it was a non-zero number.
                     If lPresionaEscape Then
                         If Not CDbl(IIf(IsNumeric(lCantidadAnterior), lCantidadAnterior, "0")) = 0 And Not lCantidadAnterior.Trim = "" Then
-                            .Item(.Row, 16) = lCantidadAnterior
+                            .Item(.Row, lcolImporte) = lCantidadAnterior
                             lCantidadAnterior = ""
-                            .Columns(16).Text = ""
+                            .Columns(lcolImporte).Text = ""
                         End If
                         lPresionaEscape = False
                     End If
@@ -320,38 +320,38 @@ Partial Public Class cajFrmCapturaVentas
                     ' typed text, and is blank when nothing was captured.
                     If rbCredito.Checked Then
                         lAbortaAfterColEdit = True
-                        .Item(.Row, 16) = lblImporteTotalVenta.Text
+                        .Item(.Row, lcolImporte) = lblImporteTotalVenta.Text
                         lAbortaAfterColEdit = False
                     Else
                         If lImporteCaptura <> "" Then
                             lAbortaAfterColEdit = True
-                            .Item(.Row, 16) = lImporteCaptura
+                            .Item(.Row, lcolImporte) = lImporteCaptura
                             lAbortaAfterColEdit = False
                         Else
                             lAbortaAfterColEdit = True
-                            .Item(.Row, 16) = ""
+                            .Item(.Row, lcolImporte) = ""
                             lAbortaAfterColEdit = False
                         End If
                     End If
                     ' A non-zero amount gets thousands separators, e.g. 1234.5 becomes "1,234.50".
                     ' A zero or non-numeric amount blanks the amount and columns 18 and 19.
-                    If CDbl(IIf(IsNumeric(.Item(.Row, 16)), .Item(.Row, 16), "0")) <> 0 Then
-                        .Item(.Row, 16) = Format(CDbl(.Item(.Row, 16)), "###,###,##0.00")
+                    If CDbl(IIf(IsNumeric(.Item(.Row, lcolImporte)), .Item(.Row, lcolImporte), "0")) <> 0 Then
+                        .Item(.Row, lcolImporte) = Format(CDbl(.Item(.Row, lcolImporte)), "###,###,##0.00")
                     Else
-                        .Item(.Row, 16) = ""
-                        .Item(.Row, 18) = ""
-                        .Item(.Row, 19) = ""
+                        .Item(.Row, lcolImporte) = ""
+                        .Item(.Row, lcolNumeroAutorizacion) = ""
+                        .Item(.Row, lcolNumeroDocumento) = ""
                     End If
                     lAbortaAfterColEdit = False
                     ' The remaining balance drops by the amount just entered, e.g. 500 minus 200
                     ' leaves 300, written unformatted. A balance at or below zero shows "$ 0.00".
                     If CDbl(IIf(IsNumeric(lblTotalPago.Text), lblTotalPago.Text, "0")) > 0 Then
-                        lblTotalPago.Text = CDbl(IIf(IsNumeric(lblTotalPago.Text), lblTotalPago.Text, "0")) - CDbl(IIf(IsNumeric(.Item(.Row, 16)), .Item(.Row, 16), "0"))
+                        lblTotalPago.Text = CDbl(IIf(IsNumeric(lblTotalPago.Text), lblTotalPago.Text, "0")) - CDbl(IIf(IsNumeric(.Item(.Row, lcolImporte)), .Item(.Row, lcolImporte), "0"))
                     Else
                         lblTotalPago.Text = "$ 0.00"
                     End If
                     ' The numeric copy is 0 when the amount is blank.
-                    .Item(.Row, 17) = CDbl(IIf(IsNumeric(.Item(.Row, 16)), .Item(.Row, 16), "0"))
+                    .Item(.Row, lcolImporteCantidad) = CDbl(IIf(IsNumeric(.Item(.Row, lcolImporte)), .Item(.Row, lcolImporte), "0"))
                     CalculaPagos()
                     ' Assigning 0 to this String stores "0", not "", so a later amount edit with
                     ' no new capture writes "0", which the zero check then turns into a blank
@@ -375,24 +375,24 @@ Partial Public Class cajFrmCapturaVentas
         Try
             With grdFormasPago
                 Clipboard.Clear()
-                If .Col = 16 Then
+                If .Col = lcolImporte Then
                     'IMPORTE
-                    If .Item(.Row, 0) = "4" Then
-                        .Splits(0).DisplayColumns(16).Locked = True
+                    If .Item(.Row, lcolCodigoFormaPago) = "4" Then
+                        .Splits(0).DisplayColumns(lcolImporte).Locked = True
                         e.Cancel = True
                     Else
-                        .Splits(0).DisplayColumns(16).Locked = False
+                        .Splits(0).DisplayColumns(lcolImporte).Locked = False
                     End If
 
                     lAbortaAfterColEdit = True
-                    If CDbl(IIf(IsNumeric(.Item(.Row, 16)), .Item(.Row, 16), "0")) <> 0 Then
+                    If CDbl(IIf(IsNumeric(.Item(.Row, lcolImporte)), .Item(.Row, lcolImporte), "0")) <> 0 Then
                         ' Thousands separators are removed for editing, e.g. "1,234.50" becomes
                         ' "1234.50". A zero amount is shown blank.
-                        .Item(.Row, 16) = Format(CDbl(.Item(.Row, 16)), "########0.00")
+                        .Item(.Row, lcolImporte) = Format(CDbl(.Item(.Row, lcolImporte)), "########0.00")
                     Else
-                        .Item(.Row, 16) = ""
+                        .Item(.Row, lcolImporte) = ""
                     End If
-                    .Item(.Row, 17) = CDbl(IIf(IsNumeric(.Item(.Row, 16)), .Item(.Row, 16), "0"))
+                    .Item(.Row, lcolImporteCantidad) = CDbl(IIf(IsNumeric(.Item(.Row, lcolImporte)), .Item(.Row, lcolImporte), "0"))
 
                     lAbortaAfterColEdit = False
                 End If

@@ -438,7 +438,7 @@ Partial Public Class cajFrmCapturaVentas
                 '-----------------------------------
             End If
 
-            grdFormasPago.Col = 16
+            grdFormasPago.Col = lcolImporte
         Catch ex As Exception
             Throw New System.Exception("Error al tratar de poner los totales.", ex)
         End Try

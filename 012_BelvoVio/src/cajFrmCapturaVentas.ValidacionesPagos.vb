@@ -368,10 +368,10 @@ Partial Public Class cajFrmCapturaVentas
                         End If
                         If .Item(lIndice, "teclaRapida") <> "" Then
                             .Row = lIndice
-                            .Col = 16
+                            .Col = lcolImporte
                             ' When column 0 holds "4", column 16 is locked instead of opened for
                             ' editing.
-                            If .Item(.Row, 0) = "4" Then
+                            If .Item(.Row, lcolCodigoFormaPago) = "4" Then
                                 .Splits(0).DisplayColumns(.Col).Locked = True
                             Else
                                 .Splits(0).DisplayColumns(.Col).Locked = False
