@@ -134,7 +134,7 @@ Partial Public Class cajFrmCapturaVentas
             ' everything from the first "?" on is cut. Example: "3*?asp" becomes "3*".
             If e.KeyChar = ChrW(27) Then
                 grdConsulta.Visible = False
-                If CInt(txtEntradaDatos.Text.Trim.Length) > 0 Then
+                If txtEntradaDatos.Text.Trim.Length > 0 Then
                     If txtEntradaDatos.Text.Substring(0, 1) = "?" Then
                         txtEntradaDatos.Text = ""
                     Else
@@ -170,7 +170,7 @@ Partial Public Class cajFrmCapturaVentas
             If lSuprimeProducto Then Exit Sub
 
             If Not IsNumeric(e.KeyChar) Then
-                If CInt(txtEntradaDatos.Text.Trim.Length) > 0 Then
+                If txtEntradaDatos.Text.Trim.Length > 0 Then
                     If e.KeyChar = "?" Then
                         ' A second "?" is always rejected, so the text holds at most one search
                         ' marker. The first one is accepted whether or not a "*" comes before it.
@@ -432,7 +432,7 @@ Partial Public Class cajFrmCapturaVentas
             ' result, so the two must stay in step.
             If e.KeyCode = Keys.Escape Then
                 grdConsulta.Visible = False
-                If CInt(txtEntradaDatos.Text.Trim.Length) > 0 Then
+                If txtEntradaDatos.Text.Trim.Length > 0 Then
                     If txtEntradaDatos.Text.Substring(0, 1) = "?" Then
                         txtEntradaDatos.Text = ""
                     Else
@@ -464,7 +464,7 @@ Partial Public Class cajFrmCapturaVentas
             ' Filtering runs only while the search grid is open.
             If grdConsulta.Visible Then
 
-                If CInt(txtEntradaDatos.Text.Trim.Length) > 0 Then
+                If txtEntradaDatos.Text.Trim.Length > 0 Then
                     ' KeyPress allows a single "?", so this builds one filter from the text after
                     ' it. Example: "2*?asp" sets RowFilter to "[field] LIKE '*asp*'", which
                     ' matches "asp" anywhere in column 2.
