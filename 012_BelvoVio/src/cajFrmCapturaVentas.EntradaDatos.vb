@@ -132,7 +132,7 @@ Partial Public Class cajFrmCapturaVentas
 
             ' Escape closes the search. Text that is only a search is cleared; otherwise
             ' everything from the first "?" on is cut. Example: "3*?asp" becomes "3*".
-            If e.KeyChar = ChrW(27) Then
+            If e.KeyChar = ChrW(Keys.Escape) Then
                 grdConsulta.Visible = False
                 If txtEntradaDatos.Text.Trim.Length > 0 Then
                     If txtEntradaDatos.Text.Substring(0, 1) = "?" Then
@@ -148,7 +148,7 @@ Partial Public Class cajFrmCapturaVentas
                     End If
                 End If
             End If
-            If e.KeyChar = ChrW(8) Then
+            If e.KeyChar = ChrW(Keys.Back) Then
                 ' Backspacing over a trailing "$", "*" or "%" resets the capture state through
                 ' InicializaObjetos. Backspace itself is never blocked.
                 If Microsoft.VisualBasic.Right(txtEntradaDatos.Text, 1) = "$" Or Microsoft.VisualBasic.Right(txtEntradaDatos.Text, 1) = "*" Or Microsoft.VisualBasic.Right(txtEntradaDatos.Text, 1) = "%" Then
