@@ -54,7 +54,7 @@ Public Class cajFrmIngresosCaja
                     'Imprime el ticket de venta al momento de guardar la venta
                     'Veo si existe la impresora
                     If Not Me.lClsConfiguracionGeneral.existeImpresora Then
-                        Me.mostrarMensaje(239)
+                        Me.mostrarMensaje(Mensaje.impresoraNoDisponible)
                     Else
                         Try
                             lclsVentas.TicketIngresoRetiroCaja(llngNumeroFolio, Me.lClsConfiguracionGeneral.prUsuarioLogueado.NombUsuario, Me.txtImporteAbonar.Value, False, True, Me.lClsConfiguracionGeneral)
@@ -62,7 +62,7 @@ Public Class cajFrmIngresosCaja
                             ' Message 239 is the one shown when the printer is missing, so an
                             ' exception carrying "239" gets the same message as the check above.
                             If ex.GetBaseException().Message = "239" Then
-                                Me.mostrarMensaje(239)
+                                Me.mostrarMensaje(Mensaje.impresoraNoDisponible)
                             Else
                                 Me.mostrarMensaje(ex.GetBaseException().Message, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                             End If
@@ -108,12 +108,12 @@ Public Class cajFrmIngresosCaja
             ' Whitespace-only input counts as empty here. The same checks are repeated for F9 in
             ' KeyDown, so change both together.
             If txtImporteAbonar.Text.Trim.Length = 0 Then
-                Me.mostrarMensaje(72)
+                Me.mostrarMensaje(Mensaje.ingresoFaltaInformacion)
                 Me.txtImporteAbonar.Focus()
                 Exit Sub
             End If
             If Me.txtObservaciones.Text.Trim.Length = 0 Then
-                Me.mostrarMensaje(74)
+                Me.mostrarMensaje(Mensaje.faltaRazonMovimiento)
                 Me.txtObservaciones.Focus()
                 Exit Sub
             End If
@@ -135,12 +135,12 @@ Public Class cajFrmIngresosCaja
             Select Case e.KeyCode
                 Case Keys.F9
                     If txtImporteAbonar.Text.Trim.Length = 0 Then
-                        Me.mostrarMensaje(72)
+                        Me.mostrarMensaje(Mensaje.ingresoFaltaInformacion)
                         Me.txtImporteAbonar.Focus()
                         Exit Sub
                     End If
                     If Me.txtObservaciones.Text.Trim.Length = 0 Then
-                        Me.mostrarMensaje(74)
+                        Me.mostrarMensaje(Mensaje.faltaRazonMovimiento)
                         Me.txtObservaciones.Focus()
                         Exit Sub
                     End If
