@@ -842,7 +842,7 @@ Partial Public Class cajFrmCapturaVentas
                 ElseIf lClsConfiguracionGeneral.prRutaImpresora.Trim <> "" Then
 
                     If lClsConfiguracionGeneral.existeImpresora = False Then
-                        mostrarMensaje(239)
+                        mostrarMensaje(Mensaje.impresoraNoDisponible)
                     Else
                         Try
                             If lclsVentas.TicketVenta(lclsVentas.prFolioVenta, lClsConfiguracionGeneral.prCodigoCaja, False, lClsConfiguracionGeneral, False, False, "", "", "", 0) = 1 Then
@@ -851,7 +851,7 @@ Partial Public Class cajFrmCapturaVentas
                             ' An exception message of "239" shows the same message as a missing
                             ' printer.
                             If ex.GetBaseException.Message = "239" Then
-                                mostrarMensaje(239)
+                                mostrarMensaje(Mensaje.impresoraNoDisponible)
                             Else
                                 mostrarMensaje(ex.GetBaseException.Message, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                             End If

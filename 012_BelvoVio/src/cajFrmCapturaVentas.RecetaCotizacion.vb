@@ -406,14 +406,14 @@ Partial Public Class cajFrmCapturaVentas
 
             If lClsConfiguracionGeneral.prImprimirTicketVenta = True AndAlso lClsConfiguracionGeneral.prRutaImpresora.Trim <> "" Then
                 If Not lClsConfiguracionGeneral.existeImpresora Then
-                    mostrarMensaje(239)
+                    mostrarMensaje(Mensaje.impresoraNoDisponible)
                 Else
                     Try
                         lclsCotizaciones.TicketCotizacion(lIDCotizacion, lClsConfiguracionGeneral.prCodigoCaja, False, lClsConfiguracionGeneral, lGeneraVenta, False, "", "", "", 0)
 
                     Catch ex As Exception
                         If ex.GetBaseException.Message = "239" Then
-                            mostrarMensaje(239)
+                            mostrarMensaje(Mensaje.impresoraNoDisponible)
                         Else
                             mostrarMensaje(ex.GetBaseException.Message, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                         End If

@@ -891,7 +891,7 @@ Public Class cajFrmPagoServicios
                         If lClsConfiguracionGeneral.prRutaImpresora.Trim <> "" Then
 
                             If lClsConfiguracionGeneral.existeImpresora = False Then
-                                mostrarMensaje(239)
+                                mostrarMensaje(Mensaje.impresoraNoDisponible)
                             Else
                                 Try
                                     Dim tabla As New DataTable
@@ -943,7 +943,7 @@ Public Class cajFrmPagoServicios
                                     ' The printing layer signals a missing printer by using the
                                     ' message code "239" as the exception text.
                                     If (ex.GetBaseException.Message = "239") Then
-                                        mostrarMensaje(239)
+                                        mostrarMensaje(Mensaje.impresoraNoDisponible)
                                     Else
                                         mostrarMensaje(ex.GetBaseException.Message, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                                     End If

@@ -901,7 +901,7 @@ Public Class cajFrmResumenDiario
                 ' A base exception whose message is exactly "239" is shown as message 239; any
                 ' other is shown with its text.
                 If (ex.GetBaseException.Message.ToString = "239") Then
-                    mostrarMensaje(239)
+                    mostrarMensaje(Mensaje.impresoraNoDisponible)
                 Else
                     mostrarMensaje("Problemas al tratar de imprimir el ticket de resumen diario. " & ex.GetBaseException.Message, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                 End If
