@@ -162,7 +162,7 @@ Partial Public Class cajFrmCapturaVentas
                                     ' are still loaded under that previous customer, and the
                                     ' labels keep showing it.
                                     If Not lclsClientes.hayDatos Then
-                                        mostrarMensaje(50)
+                                        mostrarMensaje(msgClienteEliminado)
                                         lCodigoCliente = codigocliente
                                         lclsClientes = New ModuloCatalogos.Clientes(lcnConexion)
                                         lclsClientes.FillData(lCodigoCliente, lClsConfiguracionGeneral.prCodigoSucursal)
@@ -178,7 +178,7 @@ Partial Public Class cajFrmCapturaVentas
                                             ' the lines already on screen were cleared before this
                                             ' point and are not restored.
                                             If CType(lclsClientes.prInformacionCredito(ModuloCatalogos.Clientes.credito.clienteBloqueado), Boolean) Then
-                                                mostrarMensaje(49)
+                                                mostrarMensaje(msgClienteNoLegibleTicketVentasPendientes)
                                                 lCodigoCliente = codigocliente
                                                 lImporteCopago = importeCopago
                                                 lPorcentajeCopago = porcentajeCopago
@@ -306,7 +306,7 @@ Partial Public Class cajFrmCapturaVentas
                             lclsClientes.FillData(CType(CodigoClientePendiente, Integer), lClsConfiguracionGeneral.prCodigoSucursal)
 
                             If Not lclsClientes.hayDatos Then
-                                mostrarMensaje(50)
+                                mostrarMensaje(msgClienteEliminado)
                                 lCodigoCliente = codigocliente
                                 lclsClientes = New ModuloCatalogos.Clientes(lcnConexion)
                                 lclsClientes.FillData(lCodigoCliente, lClsConfiguracionGeneral.prCodigoSucursal)
@@ -314,7 +314,7 @@ Partial Public Class cajFrmCapturaVentas
                                 lCodigoCliente = lclsClientes.prUnRegistro(ModuloCatalogos.Clientes.campo.idCliente)
                                 If lclsClientes.prUnRegistro(ModuloCatalogos.Clientes.campo.TipoCliente) = "R" Then
                                     If CType(lclsClientes.prInformacionCredito(ModuloCatalogos.Clientes.credito.clienteBloqueado), Boolean) Then
-                                        mostrarMensaje(49)
+                                        mostrarMensaje(msgClienteNoLegibleTicketVentasPendientes)
                                         lCodigoCliente = codigocliente
                                         lImporteCopago = importeCopago
                                         lPorcentajeCopago = porcentajeCopago
