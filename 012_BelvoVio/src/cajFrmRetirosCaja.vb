@@ -115,7 +115,7 @@ Public Class cajFrmRetirosCaja
         End Try
     End Sub
 
-    Private Sub cajFrmIngresosCaja_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub cajFrmRetirosCaja_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Try
             If e.KeyCode = Keys.Escape Then Me.Close()
 
@@ -141,7 +141,7 @@ Public Class cajFrmRetirosCaja
         End Try
     End Sub
 
-    Private Sub cajFrmIngresosCaja_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub cajFrmRetirosCaja_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
             txtImporteAbonar.Focus()
         Catch ex As Exception
