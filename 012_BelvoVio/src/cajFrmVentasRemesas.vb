@@ -467,7 +467,7 @@ Public Class cajFrmVentasRemesas
             mostrarMensaje(ex)
         End Try
     End Sub
-    Private Sub cajFrmVentasTiempoAire_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub cajFrmVentasRemesas_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
         Catch ex As Exception
 
@@ -478,7 +478,7 @@ Public Class cajFrmVentasRemesas
     ''' F12 processes the payment only on the payment step and only while the button is enabled.
     ''' This is the same guard btnContinuar_Click uses.
     ''' </summary>
-    Private Sub cajFrmVentasTiempoAire_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub cajFrmVentasRemesas_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             If e.KeyCode = Windows.Forms.Keys.Escape Then
                 TeclaESC()
@@ -497,7 +497,7 @@ Public Class cajFrmVentasRemesas
         End Try
     End Sub
 
-    Private Sub cajFrmVentasTiempoAire_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub cajFrmVentasRemesas_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
             btnPONIPin.Focus()
         Catch ex As Exception
