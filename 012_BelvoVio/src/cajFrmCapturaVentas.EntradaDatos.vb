@@ -59,7 +59,7 @@ Partial Public Class cajFrmCapturaVentas
         End Try
     End Sub
 
-    Private Sub venFrmCapturaVentas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub cajFrmCapturaVentas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             txtEntradaDatos.Focus()
         Catch ex As Exception

@@ -388,7 +388,7 @@ Partial Public Class cajFrmCapturaVentas
     End Sub
 
 
-    Private Sub venFrmCapturaVentas_KeyDown(ByVal sender As Object, ByVal e As Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub cajFrmCapturaVentas_KeyDown(ByVal sender As Object, ByVal e As Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             If e.KeyCode = Keys.Escape Then
                 CerrarPantallaEsc = False
