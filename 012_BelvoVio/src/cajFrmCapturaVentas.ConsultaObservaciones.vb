@@ -88,7 +88,7 @@ Partial Public Class cajFrmCapturaVentas
                         Case RespuestaValidaproducto.CantidadDeProductosMuyGrande
                             txtEntradaDatos.Value = ""
                         Case RespuestaValidaproducto.ProductoNoEsGranel
-                            mostrarMensaje(187)
+                            mostrarMensaje(RespuestaValidaproducto.ProductoNoEsGranel)
                             txtEntradaDatos.Value = ""
                         Case RespuestaValidaproducto.ProductoNoAgregadoEsGratisCS
                             mostrarMensaje("El producto ya se encuentra en la pantalla de ventas como un producto sin costo por el programa de beneficios", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)

@@ -28,10 +28,10 @@ Partial Public Class cajFrmCapturaVentas
 
             ' Quantities above 9999999 are refused before any lookup.
             If codigoRelacionado = "" Then
-                Call mostrarMensaje(39)
+                Call mostrarMensaje(RespuestaValidaproducto.NoSeCapturoCodigoProducto)
                 Return RespuestaValidaproducto.NoSeCapturoCodigoProducto
             ElseIf cantidadArticulos > 9999999 Then
-                Call mostrarMensaje(139)
+                Call mostrarMensaje(RespuestaValidaproducto.CantidadDeProductosMuyGrande)
                 Return RespuestaValidaproducto.CantidadDeProductosMuyGrande
             End If
 
