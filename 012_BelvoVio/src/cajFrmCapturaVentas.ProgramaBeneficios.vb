@@ -26,7 +26,7 @@ Partial Public Class cajFrmCapturaVentas
             ' Committing pending changes first means the copy and Select calls below see only the
             ' current lines. Lines deleted in the grid are already gone.
             VentasDS1.VentasDetDT.AcceptChanges()
-            lClsConfiguracionGeneral.fillDataComboProgramas(comboProgramas, 3)
+            lClsConfiguracionGeneral.fillDataComboProgramas(comboProgramas, cajFrmCapturaVentasProgramasBeneficios.UsoDelPrograma.lealtad)
             If comboProgramas.Rows.Count = 0 Then
                 mostrarMensaje("No hay programas de beneficios activos. Revise su configuración.", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)
                 Exit Sub
