@@ -65,7 +65,7 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
 
     Private Sub ActualizarTarjeta()
         Try
-            Dim wsActuliazacion As New CirculoDeLaSaludWS.WSCirculodelaSalud
+            Dim wsCirculoDeLaSalud As New CirculoDeLaSaludWS.WSCirculodelaSalud
             Dim resultado As New CirculoDeLaSaludWS.ResponseUpdatePatient
             Dim requerimiento As New CirculoDeLaSaludWS.RequestUpdatePatient
             Dim sexo As String
@@ -98,7 +98,7 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
                 ' Any exception while assigning the URL is reported as a configuration error and
                 ' stops the update before anything is sent.
                 Try
-                    wsActuliazacion.Url = campos(7)
+                    wsCirculoDeLaSalud.Url = campos(7)
                 Catch ex As Exception
                     mostrarMensaje("Formato de URL incorrecto. Revise su configuración", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoError)
                     Exit Sub
@@ -144,7 +144,7 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
                 .Email = txtCSEmailAct.Text
             End With
 
-            resultado = wsActuliazacion.UpdatePatient(lSesionIniciada, requerimiento)
+            resultado = wsCirculoDeLaSalud.UpdatePatient(lSesionIniciada, requerimiento)
 
             ' On a service error the panel stays open with the entered data, so it can be
             ' corrected and sent again.
@@ -297,8 +297,8 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
 
     Private Sub ActivarTarjeta()
         Try
-            Dim wsActuliazacion As New CirculoDeLaSaludWS.WSCirculodelaSalud
-            Dim resultadoActulizacion As CirculoDeLaSaludWS.ResponseActivateCard
+            Dim wsCirculoDeLaSalud As New CirculoDeLaSaludWS.WSCirculodelaSalud
+            Dim resultadoActivacion As CirculoDeLaSaludWS.ResponseActivateCard
             Dim resultadoLogin As CirculoDeLaSaludWS.ResponseLogin
             Dim tarjeta As CirculoDeLaSaludWS.Tarjeta
             Dim sexo As String
@@ -317,7 +317,7 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
             If resultadoConsulta.Rows.Count > 0 Then
                 campos = resultadoConsulta.Rows(0)
                 Try
-                    wsActuliazacion.Url = campos(7)
+                    wsCirculoDeLaSalud.Url = campos(7)
                 Catch ex As Exception
                     mostrarMensaje("Formato de URL incorrecto. Revise su configuración", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoError)
                     Exit Sub
@@ -334,16 +334,16 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
 
             ' The trimmed card number is activated under the stored session and the logged-in user
             ' name.
-            resultadoActulizacion = wsActuliazacion.ActivateCardUser(lSesionCirculoDeLaSalud, lClsConfiguracionGeneral.prUsuarioLogueado.NombUsuario, txtNumeroTarjeta.Text.Trim, _
+            resultadoActivacion = wsCirculoDeLaSalud.ActivateCardUser(lSesionCirculoDeLaSalud, lClsConfiguracionGeneral.prUsuarioLogueado.NombUsuario, txtNumeroTarjeta.Text.Trim, _
                                                                              txtATNombre.Text.Trim, txtATApellidoPaterno.Text.Trim, txtATApellidoMaterno.Text.Trim, _
                                                                              txtATTelefono.Text.Trim, txtATEmail.Text.Trim, IIf(rbATMasculino.Checked, "M", "F"), _
                                                                              CDate(fechaNacimiento), txtATCP.Text.Trim)
-            If Not resultadoActulizacion.HuboError Then
+            If Not resultadoActivacion.HuboError Then
                 mostrarMensaje("Tarjeta activada", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoInfomacion)
                 ' Activation closes the session it used, then logs in again from the same
                 ' configuration row. The new session and the chain and branch codes replace the
                 ' stored ones before the card is read.
-                wsActuliazacion.Logout(lSesionCirculoDeLaSalud)
+                wsCirculoDeLaSalud.Logout(lSesionCirculoDeLaSalud)
                 'Inicia la sesion
                 If rbCirculoSalud.Checked Then
                     tipoPrograma = 1
@@ -354,7 +354,7 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
                 If resultadoConsulta.Rows.Count > 0 Then
                     campos = resultadoConsulta.Rows(0)
                     Try
-                        wsActuliazacion.Url = campos(7)
+                        wsCirculoDeLaSalud.Url = campos(7)
                     Catch ex As Exception
                         mostrarMensaje("Formato de URL incorrecto. Revise su configuración", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoError)
                         Exit Sub
@@ -362,7 +362,7 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
 
                     ' Columns 3 to 6 of the configuration row are the login arguments. Columns 5
                     ' and 6 are also kept as the chain and branch codes for later calls.
-                    resultadoLogin = wsActuliazacion.Login(campos(3), campos(4), campos(5), campos(6))
+                    resultadoLogin = wsCirculoDeLaSalud.Login(campos(3), campos(4), campos(5), campos(6))
                     If resultadoLogin.HuboError Then
                         mostrarMensaje(resultadoLogin.MensajeError, cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                         Exit Sub
@@ -375,7 +375,7 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
                     Exit Sub
                 End If
                 'Leemos tarjeta
-                tarjeta = wsActuliazacion.GetInfoCard(lSesionCirculoDeLaSalud, txtNumeroTarjeta.Text.Trim)
+                tarjeta = wsCirculoDeLaSalud.GetInfoCard(lSesionCirculoDeLaSalud, txtNumeroTarjeta.Text.Trim)
                 If tarjeta.HuboError Then
                     mostrarMensaje(tarjeta.MensajeError, cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                     Exit Sub
@@ -394,7 +394,7 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
                 BloqueaPanelTarjeta(False)
                 ' When activation fails, the session is closed and the session, chain and branch
                 ' codes are blanked, so none of them is reused.
-                wsActuliazacion.Logout(lSesionCirculoDeLaSalud)
+                wsCirculoDeLaSalud.Logout(lSesionCirculoDeLaSalud)
                 lSesionCirculoDeLaSalud = ""
                 lCodigoCadenaProgramaBeneficios = ""
                 lCodigoSucursalProgramaBeneficios = ""
