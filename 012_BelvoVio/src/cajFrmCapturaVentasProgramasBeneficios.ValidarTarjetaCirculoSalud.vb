@@ -368,15 +368,15 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
                 Exit Sub
             End If
 
-            Dim responseStatementPaient As CirculoDeLaSaludWS.ResponseStatementPatientProducts
-            responseStatementPaient = wsCirculoDeLaSalud.GetStatementPatientProducts(lSesionIniciada, lNumeroTarjetaIniciada)
-            If Not responseStatementPaient.IsError Then
-                If responseStatementPaient.Detalles.Length = 0 Then
+            Dim responseStatementPatient As CirculoDeLaSaludWS.ResponseStatementPatientProducts
+            responseStatementPatient = wsCirculoDeLaSalud.GetStatementPatientProducts(lSesionIniciada, lNumeroTarjetaIniciada)
+            If Not responseStatementPatient.IsError Then
+                If responseStatementPatient.Detalles.Length = 0 Then
                     mostrarMensaje("La tarjeta no cuenta con movimientos registrados.", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)
                     Exit Sub
                 End If
             Else
-                mostrarMensaje(responseStatementPaient.Mensaje, cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)
+                mostrarMensaje(responseStatementPatient.Mensaje, cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)
                 Exit Sub
             End If
 
@@ -395,10 +395,10 @@ Partial Public Class cajFrmCapturaVentasProgramasBeneficios
                 .Columns.Add("programa", GetType(String))
             End With
 
-            If responseStatementPaient.Detalles.Length > 0 Then
+            If responseStatementPatient.Detalles.Length > 0 Then
                 Dim ldia, lMes, lyear, ldiaRectificado As String
-                For iRow As Integer = 0 To responseStatementPaient.Detalles.Length - 1
-                    With responseStatementPaient.Detalles(iRow)
+                For iRow As Integer = 0 To responseStatementPatient.Detalles.Length - 1
+                    With responseStatementPatient.Detalles(iRow)
 
                         ' Fecha must have at least ten characters, or Substring throws
                         ' ArgumentOutOfRangeException. The first two three-character pieces are
