@@ -447,7 +447,7 @@ Public Class cajFrmResumenDiario
     Private Sub configuraCombo()
         Try
             Dim strColIDPersona As String
-            Dim strColNombPesona As String
+            Dim strColNombPersona As String
             Dim dvCombo As DataView
 
             If lclsUsuarios.FillDataListadoTodos Then
@@ -458,22 +458,22 @@ Public Class cajFrmResumenDiario
                 dvCombo.Sort = "IDUsuario"
 
                 strColIDPersona = lclsUsuarios.prListadoDT.IDUsuarioCifradoColumn.ColumnName
-                strColNombPesona = lclsUsuarios.prListadoDT.NombUsuarioColumn.ColumnName
+                strColNombPersona = lclsUsuarios.prListadoDT.NombUsuarioColumn.ColumnName
 
                 With cboUsuarios
                     .DataSource = dvCombo
                     .ValueMember = strColIDPersona
-                    .DisplayMember = strColNombPesona
+                    .DisplayMember = strColNombPersona
 
                     .Splits(0).DisplayColumns(lclsUsuarios.prListadoDT.IDUsuarioColumn.ColumnName).Visible = False
                     .Splits(0).DisplayColumns(lclsUsuarios.prListadoDT.LogInColumn.ColumnName).Visible = False
                     .Splits(0).DisplayColumns(lclsUsuarios.prListadoDT.RolColumn.ColumnName).Visible = False
                     .Splits(0).DisplayColumns(lclsUsuarios.prListadoDT.EstatusColumn.ColumnName).Visible = False
                     .Splits(0).DisplayColumns(lclsUsuarios.prListadoDT.IDUsuarioCifradoColumn.ColumnName).Visible = False
-                    .Splits(0).DisplayColumns(strColNombPesona).Width = 287
-                    .Splits(0).DisplayColumns(strColNombPesona).AllowSizing = False
+                    .Splits(0).DisplayColumns(strColNombPersona).Width = 287
+                    .Splits(0).DisplayColumns(strColNombPersona).AllowSizing = False
 
-                    .Columns(strColNombPesona).Caption = "Seleccione Usuario"
+                    .Columns(strColNombPersona).Caption = "Seleccione Usuario"
 
                     .AutoCompletion = True
                     .LimitToList = True
