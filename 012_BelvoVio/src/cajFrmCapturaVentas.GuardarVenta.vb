@@ -21,7 +21,7 @@ Partial Public Class cajFrmCapturaVentas
             Dim lNumeroReceta As String = ""
             Dim lCedulaProfesionalMedico As String = ""
             Dim lTrama As String = ""
-            Dim lrefence As String = ""
+            Dim lHandleRespuesta As String = ""
             Dim lRespuestaLDI As String = ""
             Dim lMontoMSI As String = ""
             Dim lNumeroRefLDI As String = ""
@@ -200,10 +200,10 @@ Partial Public Class cajFrmCapturaVentas
 
                             Me.Refresh()
 
-                            lclsServiciosElectronicos.LDI_SolicitarAutorizacion("127.0.0.1", 3700, lClsConfiguracionGeneral.prEmpresaLDI, lClsConfiguracionGeneral.prCodigoSucursal.ToString, lClsConfiguracionGeneral.prCodigoCaja.ToString, ModuloVentas.ServiciosElectronicos.LDI_trxType.LDI_SVA_TRX, ModuloVentas.ServiciosElectronicos.LDI_Telefonicas_TrxSubType.LDI_SVA_TRX, .importeCantidad, lclsVentas.prFolioVenta, "10002", lTrama, lrefence, "", "Referencia Emisor", "", "", lMontoMSI, lClsConfiguracionGeneral.prNumeroAfiliacionLDI, lClsConfiguracionGeneral.prColumnasTicket, lClsConfiguracionGeneral.prImprimirVoucherEnPinPadLDI)
+                            lclsServiciosElectronicos.LDI_SolicitarAutorizacion("127.0.0.1", 3700, lClsConfiguracionGeneral.prEmpresaLDI, lClsConfiguracionGeneral.prCodigoSucursal.ToString, lClsConfiguracionGeneral.prCodigoCaja.ToString, ModuloVentas.ServiciosElectronicos.LDI_trxType.LDI_SVA_TRX, ModuloVentas.ServiciosElectronicos.LDI_Telefonicas_TrxSubType.LDI_SVA_TRX, .importeCantidad, lclsVentas.prFolioVenta, "10002", lTrama, lHandleRespuesta, "", "Referencia Emisor", "", "", lMontoMSI, lClsConfiguracionGeneral.prNumeroAfiliacionLDI, lClsConfiguracionGeneral.prColumnasTicket, lClsConfiguracionGeneral.prImprimirVoucherEnPinPadLDI)
                             'se manda a solicitar la autorizacion, prNumeroAfiliacionLDI = 1 siempre para pago con credito
 
-                            lRespuestaLDI = lclsServiciosElectronicos.LDI_ObtieneRespuesta(lrefence, ModuloVentas.ServiciosElectronicos.LDI_FieldsID.PROD_User5)
+                            lRespuestaLDI = lclsServiciosElectronicos.LDI_ObtieneRespuesta(lHandleRespuesta, ModuloVentas.ServiciosElectronicos.LDI_FieldsID.PROD_User5)
                             pnlPagoConTarjeta.Visible = False
                             limpiarPnlPagoTarjeta()
 
@@ -212,7 +212,7 @@ Partial Public Class cajFrmCapturaVentas
                             If lRespuestaLDI = "0" Then
                                 lHuboVentaConTarjeta = True
                             Else
-                                lRespuestaLDI = lclsServiciosElectronicos.LDI_ObtieneRespuesta(lrefence, ModuloVentas.ServiciosElectronicos.LDI_FieldsID.RespMsg)
+                                lRespuestaLDI = lclsServiciosElectronicos.LDI_ObtieneRespuesta(lHandleRespuesta, ModuloVentas.ServiciosElectronicos.LDI_FieldsID.RespMsg)
                                 mostrarMensaje("La transacción no fue aprobada, Motivo: " & lRespuestaLDI, cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoError)
 
                                 lAbortaGuardarVta = False
@@ -228,16 +228,16 @@ Partial Public Class cajFrmCapturaVentas
 
                             'envio de impresion para impresora matricial
                             If lClsConfiguracionGeneral.prImprimirVoucherEnPinPadLDI = False Then
-                                Dim lDatosTicketLDI As String = lclsServiciosElectronicos.LDI_ObtieneRespuesta(lrefence, ModuloVentas.ServiciosElectronicos.LDI_FieldsID.ReceiptData)
+                                Dim lDatosTicketLDI As String = lclsServiciosElectronicos.LDI_ObtieneRespuesta(lHandleRespuesta, ModuloVentas.ServiciosElectronicos.LDI_FieldsID.ReceiptData)
                                 Dim lDataTicketReplace As String = Replace(lDatosTicketLDI, vbLf, " ")
                                 lDataTicketReplace = lDataTicketReplace.Replace("@dd", ":")
                                 lDataTicketReplace = lDataTicketReplace.Replace("@logo1", "@cnb HSBC")
                                 Dim lDatosImpresionLDI() As String = lDataTicketReplace.Split("@"c)
 
-                                .numeroDocumento = lclsServiciosElectronicos.LDI_ObtieneRespuesta(lrefence, ModuloVentas.ServiciosElectronicos.LDI_FieldsID.STAN)
-                                .numeroAutorizacion = lclsServiciosElectronicos.LDI_ObtieneRespuesta(lrefence, ModuloVentas.ServiciosElectronicos.LDI_FieldsID.AuthCode)
+                                .numeroDocumento = lclsServiciosElectronicos.LDI_ObtieneRespuesta(lHandleRespuesta, ModuloVentas.ServiciosElectronicos.LDI_FieldsID.STAN)
+                                .numeroAutorizacion = lclsServiciosElectronicos.LDI_ObtieneRespuesta(lHandleRespuesta, ModuloVentas.ServiciosElectronicos.LDI_FieldsID.AuthCode)
 
-                                lblMensaje.Text = "Respuesta: " & lclsServiciosElectronicos.LDI_ObtieneRespuesta(lrefence, ModuloVentas.ServiciosElectronicos.LDI_FieldsID.RespMsg) & vbNewLine
+                                lblMensaje.Text = "Respuesta: " & lclsServiciosElectronicos.LDI_ObtieneRespuesta(lHandleRespuesta, ModuloVentas.ServiciosElectronicos.LDI_FieldsID.RespMsg) & vbNewLine
                                 lblMensaje.Text &= "Nro. Operación: " & .numeroDocumento & vbNewLine
                                 lblMensaje.Text &= "Autorización: " & .numeroAutorizacion
 
