@@ -768,7 +768,7 @@ Public Class cajFrmVentasRemesas
     End Function
     Private Function ProcesarPago() As Boolean
         Try
-            Dim n As String
+            Dim lFolio As String
             Dim p As String
             Dim norden As Integer
             Dim compañia As String
@@ -817,7 +817,7 @@ Public Class cajFrmVentasRemesas
 
                 '*******************************************************************************************************
 
-                n = ""
+                lFolio = ""
                 p = ""
                 norden = 0
                 subServicio = ""
@@ -877,9 +877,9 @@ Public Class cajFrmVentasRemesas
                 ' turns it back on for every exit.
                 btnContinuar.Enabled = False
 
-                ' The folio n is the key shared by the service detail row, the cash income row and
+                ' The folio lFolio is the key shared by the service detail row, the cash income row and
                 ' the printed ticket. It is generated inside the transaction.
-                n = lClsFolios.GeneraFolio(ConfiguracionesEspeciales.Foliadores.PagoServiciosEx)
+                lFolio = lClsFolios.GeneraFolio(ConfiguracionesEspeciales.Foliadores.PagoServiciosEx)
 
                 'constantes
                 norden = 0
@@ -977,15 +977,15 @@ Public Class cajFrmVentasRemesas
                     Dim ImporComisionSI As Double = .importeComision - (.importeComision / (1 + (lClsConfiguracionGeneral.prTasaIVASucursal / 100)))
 
                     ' The sender's phone, the provider folio, the beneficiary phone and the
-                    ' success code are all stored in this one detail row under folio n.
+                    ' success code are all stored in this one detail row under folio lFolio.
                     ' La comisión va sin IVA y su IVA aparte, como en tiempo aire y pago de servicios: el ticket y el corte suman las dos
-                    VentasDS.PagosServiciosDetDT.AddPagosServiciosDetDTRow(n, .codigoServicioElectronico, lClsConfiguracionGeneral.prCodigoSucursal, lClsConfiguracionGeneral.prCodigoCaja, CType(2, Short), lFecha, .SKU, lSenderMobile, referenciaBase, referenciaAbono, .importe, lIva, compañia, subServicio, codigoBarra, mensajePie, .importeComision - ImporComisionSI, ImporComisionSI, manejaComision, imprimirCB, totalxOperacion, lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado)
+                    VentasDS.PagosServiciosDetDT.AddPagosServiciosDetDTRow(lFolio, .codigoServicioElectronico, lClsConfiguracionGeneral.prCodigoSucursal, lClsConfiguracionGeneral.prCodigoCaja, CType(2, Short), lFecha, .SKU, lSenderMobile, referenciaBase, referenciaAbono, .importe, lIva, compañia, subServicio, codigoBarra, mensajePie, .importeComision - ImporComisionSI, ImporComisionSI, manejaComision, imprimirCB, totalxOperacion, lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado)
                 End With
 
                 VentasDS.IngresosCajaDT.Clear()
                 ' The cash income records the amount tendered, not the sale total. Its date and
                 ' time come from the local clock, not from fechaActual.
-                VentasDS.IngresosCajaDT.AddIngresosCajaDTRow(n, 1, lClsConfiguracionGeneral.prCodigoSucursal, lClsConfiguracionGeneral.prCodigoCaja, lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado, New Date(Date.Now.Year, Date.Now.Month, Date.Now.Day), New Date(Date.Now.Year, Date.Now.Month, Date.Now.Day, TimeOfDay.Hour, TimeOfDay.Minute, TimeOfDay.Second), "", "", montoOperacion, 1)
+                VentasDS.IngresosCajaDT.AddIngresosCajaDTRow(lFolio, 1, lClsConfiguracionGeneral.prCodigoSucursal, lClsConfiguracionGeneral.prCodigoCaja, lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado, New Date(Date.Now.Year, Date.Now.Month, Date.Now.Day), New Date(Date.Now.Year, Date.Now.Month, Date.Now.Day, TimeOfDay.Hour, TimeOfDay.Minute, TimeOfDay.Second), "", "", montoOperacion, 1)
 
                 lClsVentas.prIngresosCaja = VentasDS.IngresosCajaDT
 
@@ -1032,10 +1032,10 @@ Public Class cajFrmVentasRemesas
                                 ' as the missing-printer check above.
                                 Try
                                     If preaprobado = True Then
-                                        lClsVentas.TicketServiciosElectronicos(n, False, True, lClsConfiguracionGeneral, 0, New DataTable, preaprobado)
+                                        lClsVentas.TicketServiciosElectronicos(lFolio, False, True, lClsConfiguracionGeneral, 0, New DataTable, preaprobado)
                                     Else
 
-                                        lClsVentas.TicketServiciosElectronicos(n, False, True, lClsConfiguracionGeneral, 0, New DataTable, False)
+                                        lClsVentas.TicketServiciosElectronicos(lFolio, False, True, lClsConfiguracionGeneral, 0, New DataTable, False)
                                     End If
 
                                 Catch ex As Exception
