@@ -14,23 +14,23 @@ Partial Public Class cajFrmVentasTiempoAire
             ' A value outside 1 to 10 leaves telefonica as Nothing, so the header ends in
             ' "Recargas TAE - " with no name.
             Select Case TelefonicaSeleccionada
-                Case 1
+                Case Telefonicas.Telcel
                     telefonica = "Telcel"
-                Case 2
+                Case Telefonicas.Movistar
                     telefonica = "Movistar"
-                Case 3
+                Case Telefonicas.Iusacell
                     telefonica = "AT&T-Iusacell"
-                Case 4
+                Case Telefonicas.Unefon
                     telefonica = "Unefón"
-                Case 5
+                Case Telefonicas.Nextel
                     telefonica = "AT&T-NXTL"
-                Case 6
+                Case Telefonicas.Virgin
                     telefonica = "Virgin Mobile"
-                Case 7
+                Case Telefonicas.MazTiempo
                     telefonica = "Maz Tiempo"
-                Case 8
+                Case Telefonicas.Tuenti
                     telefonica = "Tuenti"
-                Case 9
+                Case Telefonicas.Cierto
                     telefonica = "Cierto"
                 Case 10
                     telefonica = "Mas Recarga"
@@ -73,39 +73,39 @@ Partial Public Class cajFrmVentasTiempoAire
             ' All three picture boxes get the same logo, so the amount, phone and payment panels
             ' match.
             Select Case TelefonicaSeleccionada
-                Case 1
+                Case Telefonicas.Telcel
                     pbMonto.BackgroundImage = My.Resources.LogoTelefonicaTelcel
                     pbNumeroTelefono.BackgroundImage = My.Resources.LogoTelefonicaTelcel
                     pbRegistroPago.BackgroundImage = My.Resources.LogoTelefonicaTelcel
-                Case 2
+                Case Telefonicas.Movistar
                     pbMonto.BackgroundImage = My.Resources.LogoTelefonicaMovistar
                     pbNumeroTelefono.BackgroundImage = My.Resources.LogoTelefonicaMovistar
                     pbRegistroPago.BackgroundImage = My.Resources.LogoTelefonicaMovistar
-                Case 3
+                Case Telefonicas.Iusacell
                     pbMonto.BackgroundImage = My.Resources.ATTIUSATrans
                     pbNumeroTelefono.BackgroundImage = My.Resources.ATTIUSATrans
                     pbRegistroPago.BackgroundImage = My.Resources.ATTIUSATrans
-                Case 4
+                Case Telefonicas.Unefon
                     pbMonto.BackgroundImage = My.Resources.LogoUnefon
                     pbNumeroTelefono.BackgroundImage = My.Resources.LogoUnefon
                     pbRegistroPago.BackgroundImage = My.Resources.LogoUnefon
-                Case 5
+                Case Telefonicas.Nextel
                     pbMonto.BackgroundImage = My.Resources.Logo_ATT_Trans
                     pbNumeroTelefono.BackgroundImage = My.Resources.Logo_ATT_Trans
                     pbRegistroPago.BackgroundImage = My.Resources.Logo_ATT_Trans
-                Case 6
+                Case Telefonicas.Virgin
                     pbMonto.BackgroundImage = My.Resources.Virgin1
                     pbNumeroTelefono.BackgroundImage = My.Resources.Virgin1
                     pbRegistroPago.BackgroundImage = My.Resources.Virgin1
-                Case 7
+                Case Telefonicas.MazTiempo
                     pbMonto.BackgroundImage = My.Resources.MAZTIEMPO_Chico
                     pbNumeroTelefono.BackgroundImage = My.Resources.MAZTIEMPO_Chico
                     pbRegistroPago.BackgroundImage = My.Resources.MAZTIEMPO_Chico
-                Case 8
+                Case Telefonicas.Tuenti
                     pbMonto.BackgroundImage = My.Resources.tuenti_logo
                     pbNumeroTelefono.BackgroundImage = My.Resources.tuenti_logo
                     pbRegistroPago.BackgroundImage = My.Resources.tuenti_logo
-                Case 9
+                Case Telefonicas.Cierto
                     pbMonto.BackgroundImage = My.Resources.cierto_logo
                     pbNumeroTelefono.BackgroundImage = My.Resources.cierto_logo
                     pbRegistroPago.BackgroundImage = My.Resources.cierto_logo
