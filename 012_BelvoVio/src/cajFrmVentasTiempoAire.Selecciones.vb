@@ -50,7 +50,7 @@ Partial Public Class cajFrmVentasTiempoAire
 
                 telefonicaBD = proveedor
 
-            ElseIf proveedor = 4 Then
+            ElseIf proveedor = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.Digital3V Then
 
                 If servyTAEActivo = True And TelefonicaSeleccionada > 1 Then
                     telefonicaBD = 5
@@ -59,7 +59,7 @@ Partial Public Class cajFrmVentasTiempoAire
                 End If
 
 
-            ElseIf proveedor = 5 Then
+            ElseIf proveedor = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.ServyTAE Then
 
                 telefonicaBD = 5
 

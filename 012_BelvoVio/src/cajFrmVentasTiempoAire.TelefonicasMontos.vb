@@ -120,18 +120,18 @@ Partial Public Class cajFrmVentasTiempoAire : Inherits cnfFrmBase
         ' 4, ServyTAE 5. ServyTAE enabled together with 3V Digital keeps proveedor at 4 and only
         ' sets servyTAEActivo.
         If lClsConfiguracionGeneral.prVentaTAEDatalogic Then
-            proveedor = 3
+            proveedor = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.Datalogic
         ElseIf lClsConfiguracionGeneral.prVentaTAELDI Then
-            proveedor = 2
+            proveedor = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.LDI
         ElseIf lClsConfiguracionGeneral.prVentaTAEPagatodo Then
-            proveedor = 1
+            proveedor = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.Pagatodo
         ElseIf lClsConfiguracionGeneral.prVentaTAE3VDigital Then
-            proveedor = 4
+            proveedor = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.Digital3V
             If lClsConfiguracionGeneral.prVentaTAEServyTAE Then
                 servyTAEActivo = True
             End If
         ElseIf lClsConfiguracionGeneral.prVentaTAEServyTAE Then
-            proveedor = 5
+            proveedor = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.ServyTAE
         Else
             mostrarMensaje("Ningún proveedor de venta de TAE ha sido seleccionado. Revise su configuración.", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
             Me.Dispose()
@@ -183,7 +183,7 @@ Partial Public Class cajFrmVentasTiempoAire : Inherits cnfFrmBase
                 gbConsultaSaldosST.Visible = True
 
                 'se escondieron las demás telefónicas cuando se supo que 3V Digital y Servy Digital iban a tener todos los productos (S610)
-                If proveedor = 4 And Not servyTAEActivo Then
+                If proveedor = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.Digital3V And Not servyTAEActivo Then
                     btnTelcel.Visible = True
                     btnMovistar.Visible = False
                     btnIusacell.Visible = False
@@ -197,7 +197,7 @@ Partial Public Class cajFrmVentasTiempoAire : Inherits cnfFrmBase
 
                     btnMasRecarga.Visible = False
 
-                ElseIf proveedor = 4 And servyTAEActivo Then
+                ElseIf proveedor = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.Digital3V And servyTAEActivo Then
                     btnTelcel.Visible = True
                     btnMovistar.Visible = True
                     btnIusacell.Visible = True
@@ -212,7 +212,7 @@ Partial Public Class cajFrmVentasTiempoAire : Inherits cnfFrmBase
 
                     btnMasRecarga.Visible = False
 
-                ElseIf proveedor = 5 Then
+                ElseIf proveedor = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.ServyTAE Then
                     btnTelcel.Visible = False
                     btnMovistar.Visible = True
                     btnIusacell.Visible = True
@@ -230,7 +230,7 @@ Partial Public Class cajFrmVentasTiempoAire : Inherits cnfFrmBase
             Else
 
                 ' For Datalogic, the extra top-ups button takes the place of btnMazTiempo.
-                If proveedor = 3 Then
+                If proveedor = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.Datalogic Then
                     'Mostrar el botón para las demás recargas
                     btnMasRecarga.Visible = True
                     btnMasRecarga.Location = New Point(28, 256)
@@ -274,7 +274,7 @@ Partial Public Class cajFrmVentasTiempoAire : Inherits cnfFrmBase
                 ElseIf ServiciosDS.telefonicasDT.Rows.Count = 7 Then
                     btnNextel.Visible = True
                     btnVirgin.Visible = True
-                    If proveedor = 3 Then
+                    If proveedor = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.Datalogic Then
                         'Mostrar el botón para las demás recargas
                         btnMasRecarga.Visible = True
                         btnMasRecarga.Location = New Point(28, 256)
