@@ -572,7 +572,7 @@ Public Class cajFrmVentasRemesas
             ' Only the value 1 changes the logos. Entering this step through Continuar without
             ' pressing the provider button leaves the value unchanged (0 at start).
             Select Case EmpresaRemesasSelecciona
-                Case 1
+                Case Remesas.PoniPIN
                     pbSeleccionMonto.BackgroundImage = My.Resources.PoniPin_Logo
                     pbSeleccionMonto.BackgroundImage = My.Resources.PoniPin_Logo
                     pbRegistroPago.BackgroundImage = My.Resources.PoniPin_Logo
