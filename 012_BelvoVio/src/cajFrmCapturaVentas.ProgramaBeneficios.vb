@@ -221,14 +221,14 @@ Partial Public Class cajFrmCapturaVentas
                                     ' precioMaximoPublico. Otherwise it is taken off the current
                                     ' price with IVA, after stripping the IVA. For example, 100
                                     ' less 10% is 90, and with 16% IVA that gives 104.40.
-                                    If lTipoPrecioVenta = 0 Then
+                                    If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                         precioOferta = CDbl(ventadet(0).precioMaximoPublico) - CDbl(ventadet(0).precioMaximoPublico) * (benef.PorcentajeDescuento / 100)
                                     Else
                                         Dim precioSinDescuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
                                         precioOferta = precioSinDescuentoFinal - precioSinDescuentoFinal * (benef.PorcentajeDescuento / 100)
                                     End If
                                 Else
-                                    If lTipoPrecioVenta = 0 Then
+                                    If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                         precioOferta = CDbl(ventadet(0).precioMaximoPublico) - CDbl(ventadet(0).precioMaximoPublico) * (benef.PorcentajeDescuento / 100)
                                     Else
                                         Dim precioSinDescuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
@@ -238,14 +238,14 @@ Partial Public Class cajFrmCapturaVentas
                                 precioOferta = precioOferta + (precioOferta * (ventadet(0).porcentajeTasaIVA / 100))
                             ElseIf benef.MontoDescuento > 0 Then
                                 If benef.TipoPrecioDescuento = 1 Then
-                                    If lTipoPrecioVenta = 0 Then
+                                    If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                         precioOferta = CDbl(ventadet(0).precioMaximoPublico - benef.MontoDescuento)
                                     Else
                                         Dim precioSinDescuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
                                         precioOferta = precioSinDescuentoFinal - CDbl(benef.MontoDescuento)
                                     End If
                                 Else
-                                    If lTipoPrecioVenta = 0 Then
+                                    If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                         precioOferta = CDbl(ventadet(0).precioMaximoPublico - benef.MontoDescuento)
                                     Else
                                         Dim precioSinDescuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
@@ -317,7 +317,7 @@ Partial Public Class cajFrmCapturaVentas
                                     If .Item("tipoPrecioDescuento") = 1 Then
                                         ' Worked example: precioMaximoPublico 100, 10%, IVA 16%.
                                         ' That gives discount 10, IVA 14.40 and unit price 104.40.
-                                        If lTipoPrecioVenta = 0 Then
+                                        If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                             ventadet(0).porcDescuento = .Item("porcentajeDescuento")
                                             ventadet(0).importeTotalDescuento = ventadet(0).precioMaximoPublico * (.Item("porcentajeDescuento") / 100)
                                             ventadet(0).importeTasaIVA = CDbl(ventadet(0).precioMaximoPublico - ventadet(0).importeTotalDescuento) * (ventadet(0).porcentajeTasaIVA / 100)
@@ -335,7 +335,7 @@ Partial Public Class cajFrmCapturaVentas
                                             ventadet(0).importeTasaIVA = CDbl(ventadet(0).precioMaximoPublico - ventadet(0).importeTotalDescuento) * (ventadet(0).porcentajeTasaIVA / 100)
                                         End If
                                     Else
-                                        If lTipoPrecioVenta = 0 Then
+                                        If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                             ventadet(0).porcDescuento = .Item("porcentajeDescuento")
                                             ventadet(0).importeTotalDescuento = ventadet(0).precioMaximoPublico * (.Item("porcentajeDescuento") / 100)
                                             ventadet(0).importeTasaIVA = CDbl(ventadet(0).precioMaximoPublico - ventadet(0).importeTotalDescuento) * (ventadet(0).porcentajeTasaIVA / 100)
@@ -353,7 +353,7 @@ Partial Public Class cajFrmCapturaVentas
 
                                 ElseIf .Item("montoDescuento") > 0 Then
                                     If .Item("tipoPrecioDescuento") = 1 Then
-                                        If lTipoPrecioVenta = 0 Then
+                                        If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                             ventadet(0).importeTotalDescuento = .Item("montoDescuento")
                                             ventadet(0).porcDescuento = .Item("porcentajeDescuento")
                                             ventadet(0).importeTasaIVA = CDbl(ventadet(0).precioMaximoPublico - ventadet(0).importeTotalDescuento) * (ventadet(0).porcentajeTasaIVA / 100)
@@ -368,7 +368,7 @@ Partial Public Class cajFrmCapturaVentas
                                             ventadet(0).importeTasaIVA = CDbl(ventadet(0).precioMaximoPublico - ventadet(0).importeTotalDescuento) * (ventadet(0).porcentajeTasaIVA / 100)
                                         End If
                                     Else
-                                        If lTipoPrecioVenta = 0 Then
+                                        If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                             ventadet(0).importeTotalDescuento = .Item("montoDescuento")
                                             ventadet(0).porcDescuento = .Item("porcentajeDescuento")
                                             ventadet(0).importeTasaIVA = CDbl(ventadet(0).precioMaximoPublico - ventadet(0).importeTotalDescuento) * (ventadet(0).porcentajeTasaIVA / 100)
