@@ -26,7 +26,7 @@ Partial Public Class cajFrmCapturaVentas
             ' Committing pending changes first means the copy and Select calls below see only the
             ' current lines. Lines deleted in the grid are already gone.
             VentasDS1.VentasDetDT.AcceptChanges()
-            lClsConfiguracionGeneral.fillDataComboProgramas(comboProgramas, 3)
+            lClsConfiguracionGeneral.fillDataComboProgramas(comboProgramas, cajFrmCapturaVentasProgramasBeneficios.UsoDelPrograma.lealtad)
             If comboProgramas.Rows.Count = 0 Then
                 mostrarMensaje("No hay programas de beneficios activos. Revise su configuración.", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)
                 Exit Sub
@@ -221,35 +221,35 @@ Partial Public Class cajFrmCapturaVentas
                                     ' precioMaximoPublico. Otherwise it is taken off the current
                                     ' price with IVA, after stripping the IVA. For example, 100
                                     ' less 10% is 90, and with 16% IVA that gives 104.40.
-                                    If lTipoPrecioVenta = 0 Then
+                                    If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                         precioOferta = CDbl(ventadet(0).precioMaximoPublico) - CDbl(ventadet(0).precioMaximoPublico) * (benef.PorcentajeDescuento / 100)
                                     Else
-                                        Dim precioSinSesuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
-                                        precioOferta = precioSinSesuentoFinal - precioSinSesuentoFinal * (benef.PorcentajeDescuento / 100)
+                                        Dim precioSinDescuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
+                                        precioOferta = precioSinDescuentoFinal - precioSinDescuentoFinal * (benef.PorcentajeDescuento / 100)
                                     End If
                                 Else
-                                    If lTipoPrecioVenta = 0 Then
+                                    If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                         precioOferta = CDbl(ventadet(0).precioMaximoPublico) - CDbl(ventadet(0).precioMaximoPublico) * (benef.PorcentajeDescuento / 100)
                                     Else
-                                        Dim precioSinSesuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
-                                        precioOferta = precioSinSesuentoFinal - precioSinSesuentoFinal * (benef.PorcentajeDescuento / 100)
+                                        Dim precioSinDescuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
+                                        precioOferta = precioSinDescuentoFinal - precioSinDescuentoFinal * (benef.PorcentajeDescuento / 100)
                                     End If
                                 End If
                                 precioOferta = precioOferta + (precioOferta * (ventadet(0).porcentajeTasaIVA / 100))
                             ElseIf benef.MontoDescuento > 0 Then
                                 If benef.TipoPrecioDescuento = 1 Then
-                                    If lTipoPrecioVenta = 0 Then
+                                    If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                         precioOferta = CDbl(ventadet(0).precioMaximoPublico - benef.MontoDescuento)
                                     Else
-                                        Dim precioSinSesuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
-                                        precioOferta = precioSinSesuentoFinal - CDbl(benef.MontoDescuento)
+                                        Dim precioSinDescuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
+                                        precioOferta = precioSinDescuentoFinal - CDbl(benef.MontoDescuento)
                                     End If
                                 Else
-                                    If lTipoPrecioVenta = 0 Then
+                                    If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                         precioOferta = CDbl(ventadet(0).precioMaximoPublico - benef.MontoDescuento)
                                     Else
-                                        Dim precioSinSesuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
-                                        precioOferta = precioSinSesuentoFinal - CDbl(benef.MontoDescuento)
+                                        Dim precioSinDescuentoFinal = ImporteIVA / (1 + (ventadet(0).porcentajeTasaIVA / 100))
+                                        precioOferta = precioSinDescuentoFinal - CDbl(benef.MontoDescuento)
                                     End If
                                 End If
                                 precioOferta = precioOferta + (precioOferta * (ventadet(0).porcentajeTasaIVA / 100))
@@ -317,7 +317,7 @@ Partial Public Class cajFrmCapturaVentas
                                     If .Item("tipoPrecioDescuento") = 1 Then
                                         ' Worked example: precioMaximoPublico 100, 10%, IVA 16%.
                                         ' That gives discount 10, IVA 14.40 and unit price 104.40.
-                                        If lTipoPrecioVenta = 0 Then
+                                        If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                             ventadet(0).porcDescuento = .Item("porcentajeDescuento")
                                             ventadet(0).importeTotalDescuento = ventadet(0).precioMaximoPublico * (.Item("porcentajeDescuento") / 100)
                                             ventadet(0).importeTasaIVA = CDbl(ventadet(0).precioMaximoPublico - ventadet(0).importeTotalDescuento) * (ventadet(0).porcentajeTasaIVA / 100)
@@ -335,7 +335,7 @@ Partial Public Class cajFrmCapturaVentas
                                             ventadet(0).importeTasaIVA = CDbl(ventadet(0).precioMaximoPublico - ventadet(0).importeTotalDescuento) * (ventadet(0).porcentajeTasaIVA / 100)
                                         End If
                                     Else
-                                        If lTipoPrecioVenta = 0 Then
+                                        If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                             ventadet(0).porcDescuento = .Item("porcentajeDescuento")
                                             ventadet(0).importeTotalDescuento = ventadet(0).precioMaximoPublico * (.Item("porcentajeDescuento") / 100)
                                             ventadet(0).importeTasaIVA = CDbl(ventadet(0).precioMaximoPublico - ventadet(0).importeTotalDescuento) * (ventadet(0).porcentajeTasaIVA / 100)
@@ -353,7 +353,7 @@ Partial Public Class cajFrmCapturaVentas
 
                                 ElseIf .Item("montoDescuento") > 0 Then
                                     If .Item("tipoPrecioDescuento") = 1 Then
-                                        If lTipoPrecioVenta = 0 Then
+                                        If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                             ventadet(0).importeTotalDescuento = .Item("montoDescuento")
                                             ventadet(0).porcDescuento = .Item("porcentajeDescuento")
                                             ventadet(0).importeTasaIVA = CDbl(ventadet(0).precioMaximoPublico - ventadet(0).importeTotalDescuento) * (ventadet(0).porcentajeTasaIVA / 100)
@@ -368,7 +368,7 @@ Partial Public Class cajFrmCapturaVentas
                                             ventadet(0).importeTasaIVA = CDbl(ventadet(0).precioMaximoPublico - ventadet(0).importeTotalDescuento) * (ventadet(0).porcentajeTasaIVA / 100)
                                         End If
                                     Else
-                                        If lTipoPrecioVenta = 0 Then
+                                        If lTipoPrecioVenta = tipoPrecio.MaximoPublico Then
                                             ventadet(0).importeTotalDescuento = .Item("montoDescuento")
                                             ventadet(0).porcDescuento = .Item("porcentajeDescuento")
                                             ventadet(0).importeTasaIVA = CDbl(ventadet(0).precioMaximoPublico - ventadet(0).importeTotalDescuento) * (ventadet(0).porcentajeTasaIVA / 100)

@@ -285,7 +285,7 @@ Partial Public Class cajFrmVentasTiempoAire
 
             ElseIf ProveedorVentaTAE = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.V3Digital Or ProveedorVentaTAE = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.ServyTAE Then
 
-                Dim eesTrxprod As Boolean = False
+                Dim esDigital3V As Boolean = False
                 Dim lURL_WS As String
 
                 ' Telcel always goes to V3Digital and every other carrier to ServyTAE, whichever
@@ -293,14 +293,14 @@ Partial Public Class cajFrmVentasTiempoAire
                 ' section later picks the matching legend.
                 If lTelefonica = ModuloVentas.ServiciosElectronicos.Telefonica.Telcel Then
                     ProveedorVentaTAE = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.V3Digital
-                    eesTrxprod = True
+                    esDigital3V = True
                     iUsuario = lClsConfiguracionGeneral.prUsuario3VDigital
                     iPass = lClsConfiguracionGeneral.prPassword3VDigital
                     lURL_WS = lClsConfiguracionGeneral.prURL3VDigital
-                    iCompania = 1
+                    iCompania = Companias3VDigital.Telcel
                 Else
                     ProveedorVentaTAE = ModuloVentas.ServiciosElectronicos.ProveeedorTAE.ServyTAE 'se cambia porque todas las demás telefonías se usaŕán con el proveedor ServyTAE
-                    eesTrxprod = False
+                    esDigital3V = False
 
                     'Proveedor servy tae
                     iUsuario = lClsConfiguracionGeneral.prUsuarioServyTAE
@@ -311,21 +311,21 @@ Partial Public Class cajFrmVentasTiempoAire
                     ' held.
                     Select Case lTelefonica
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Movistar
-                            iCompania = 1
+                            iCompania = CompaniasServyTAE.Movistar
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Iusacell
-                            iCompania = 3
+                            iCompania = CompaniasServyTAE.Iusacell
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Unefon
-                            iCompania = 2
+                            iCompania = CompaniasServyTAE.Unefon
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Nextel
-                            iCompania = 4
+                            iCompania = CompaniasServyTAE.Nextel
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Virgin
-                            iCompania = 5
+                            iCompania = CompaniasServyTAE.Virgin
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Maztiempo
-                            iCompania = 8
+                            iCompania = CompaniasServyTAE.MazTiempo
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Tuenti
-                            iCompania = 7
+                            iCompania = CompaniasServyTAE.Tuenti
                         Case Is = ModuloVentas.ServiciosElectronicos.Telefonica.Cierto
-                            iCompania = 6
+                            iCompania = CompaniasServyTAE.Cierto
                     End Select
                 End If
                 iImporte = lImporteVenta
@@ -336,7 +336,7 @@ Partial Public Class cajFrmVentasTiempoAire
                 Dim iNumeroTransaccion As String = ""
                 Dim iReferencia As String = ""
                 Dim iFechaEmision As Date = Date.Now
-                lClsServiciosElectronicos.SolicitudServyTAE(eesTrxprod, iUsuario, iPass, iCompania, iImporte, iNumeroTelefono, iReferenciaUnica, lURL_WS, iAutorizacion, iEsrespuestaError, iNumeroTransaccion, iReferencia, iFechaEmision)
+                lClsServiciosElectronicos.SolicitudServyTAE(esDigital3V, iUsuario, iPass, iCompania, iImporte, iNumeroTelefono, iReferenciaUnica, lURL_WS, iAutorizacion, iEsrespuestaError, iNumeroTransaccion, iReferencia, iFechaEmision)
 
                 ' On success the provider returns a transaction number and a reference. On error,
                 ' iAutorizacion holds the rejection text.

@@ -59,7 +59,7 @@ Partial Public Class cajFrmCapturaVentas
         End Try
     End Sub
 
-    Private Sub venFrmCapturaVentas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub cajFrmCapturaVentas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             txtEntradaDatos.Focus()
         Catch ex As Exception
@@ -132,9 +132,9 @@ Partial Public Class cajFrmCapturaVentas
 
             ' Escape closes the search. Text that is only a search is cleared; otherwise
             ' everything from the first "?" on is cut. Example: "3*?asp" becomes "3*".
-            If e.KeyChar = ChrW(27) Then
+            If e.KeyChar = ChrW(Keys.Escape) Then
                 grdConsulta.Visible = False
-                If CInt(txtEntradaDatos.Text.Trim.Length) > 0 Then
+                If txtEntradaDatos.Text.Trim.Length > 0 Then
                     If txtEntradaDatos.Text.Substring(0, 1) = "?" Then
                         txtEntradaDatos.Text = ""
                     Else
@@ -148,7 +148,7 @@ Partial Public Class cajFrmCapturaVentas
                     End If
                 End If
             End If
-            If e.KeyChar = ChrW(8) Then
+            If e.KeyChar = ChrW(Keys.Back) Then
                 ' Backspacing over a trailing "$", "*" or "%" resets the capture state through
                 ' InicializaObjetos. Backspace itself is never blocked.
                 If Microsoft.VisualBasic.Right(txtEntradaDatos.Text, 1) = "$" Or Microsoft.VisualBasic.Right(txtEntradaDatos.Text, 1) = "*" Or Microsoft.VisualBasic.Right(txtEntradaDatos.Text, 1) = "%" Then
@@ -170,7 +170,7 @@ Partial Public Class cajFrmCapturaVentas
             If lSuprimeProducto Then Exit Sub
 
             If Not IsNumeric(e.KeyChar) Then
-                If CInt(txtEntradaDatos.Text.Trim.Length) > 0 Then
+                If txtEntradaDatos.Text.Trim.Length > 0 Then
                     If e.KeyChar = "?" Then
                         ' A second "?" is always rejected, so the text holds at most one search
                         ' marker. The first one is accepted whether or not a "*" comes before it.
@@ -404,7 +404,7 @@ Partial Public Class cajFrmCapturaVentas
                         Case RespuestaValidaproducto.CantidadDeProductosMuyGrande
                             txtEntradaDatos.Value = ""
                         Case RespuestaValidaproducto.ProductoNoEsGranel
-                            mostrarMensaje(187)
+                            mostrarMensaje(RespuestaValidaproducto.ProductoNoEsGranel)
                             txtEntradaDatos.Value = ""
                         Case RespuestaValidaproducto.ProductoNoAgregadoEsGratisCS
                             mostrarMensaje("El producto ya se encuentra en la pantalla de ventas como un producto sin costo por el programa de beneficios", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)
@@ -432,7 +432,7 @@ Partial Public Class cajFrmCapturaVentas
             ' result, so the two must stay in step.
             If e.KeyCode = Keys.Escape Then
                 grdConsulta.Visible = False
-                If CInt(txtEntradaDatos.Text.Trim.Length) > 0 Then
+                If txtEntradaDatos.Text.Trim.Length > 0 Then
                     If txtEntradaDatos.Text.Substring(0, 1) = "?" Then
                         txtEntradaDatos.Text = ""
                     Else
@@ -464,7 +464,7 @@ Partial Public Class cajFrmCapturaVentas
             ' Filtering runs only while the search grid is open.
             If grdConsulta.Visible Then
 
-                If CInt(txtEntradaDatos.Text.Trim.Length) > 0 Then
+                If txtEntradaDatos.Text.Trim.Length > 0 Then
                     ' KeyPress allows a single "?", so this builds one filter from the text after
                     ' it. Example: "2*?asp" sets RowFilter to "[field] LIKE '*asp*'", which
                     ' matches "asp" anywhere in column 2.
@@ -555,7 +555,7 @@ Partial Public Class cajFrmCapturaVentas
                     Case RespuestaValidaproducto.CantidadDeProductosMuyGrande
                         txtEntradaDatos.Value = ""
                     Case RespuestaValidaproducto.ProductoNoEsGranel
-                        mostrarMensaje(187)
+                        mostrarMensaje(RespuestaValidaproducto.ProductoNoEsGranel)
                         txtEntradaDatos.Value = ""
                     Case RespuestaValidaproducto.ProductoNoAgregadoEsGratisCS
                         mostrarMensaje("El producto ya se encuentra en la pantalla de ventas como un producto sin costo por el programa de beneficios", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)
