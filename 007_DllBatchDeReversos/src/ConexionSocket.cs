@@ -121,7 +121,7 @@ namespace DllBatchDeReversos
                             {
                                 if (this.recuperaMensaje(out respuestaEnBytes))
                                 {
-                                    if (this.Recibe(respuestaEnBytes, out respuestaEnBytes))
+                                    if (this.quitaCabecera(respuestaEnBytes, out respuestaEnBytes))
                                     {
                                         try
                                         {
@@ -242,18 +242,18 @@ namespace DllBatchDeReversos
             }
             return sePudoRecuperarElMensaje;
         }
-        private bool Recibe(byte[] arregloIn,out byte[] arregloOut)
+        private bool quitaCabecera(byte[] arregloIn,out byte[] arregloOut)
         {
-            Int32 Con_Long = 0;
+            Int32 longitudDelMensaje = 0;
             bool sePudoLimpiarElArreglo = false;
             
-            Con_Long = arregloIn[0] * 256 + arregloIn[1];
+            longitudDelMensaje = arregloIn[0] * 256 + arregloIn[1];
             
-            arregloOut = new Byte[Con_Long];
+            arregloOut = new Byte[longitudDelMensaje];
 
             try
             {
-                System.Buffer.BlockCopy(arregloIn, 2, arregloOut, 0, Con_Long);
+                System.Buffer.BlockCopy(arregloIn, 2, arregloOut, 0, longitudDelMensaje);
                 sePudoLimpiarElArreglo = true;
             }
             catch (Exception){}
