@@ -119,10 +119,10 @@ namespace DllBatchDeReversos
 					sw = File.CreateText(ruta);
 				sw.Close();
 
-				using (StreamWriter pdf = new StreamWriter(ruta, false))
+				using (StreamWriter escritor = new StreamWriter(ruta, false))
 				{
-					pdf.Write("");
-					pdf.Close();
+					escritor.Write("");
+					escritor.Close();
 				}
 			}
 			catch (Exception)
