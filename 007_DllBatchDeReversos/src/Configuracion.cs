@@ -99,7 +99,7 @@ namespace DllBatchDeReversos
 			foreach (Atributo atributo in listaDeAtributos)
 				if (atributo.param.CompareTo(param) == 0)
 				{
-					listaDeAtributos.Remove((Atributo)atributo);
+					listaDeAtributos.Remove(atributo);
 					return true;
 				}
 			return false;
