@@ -31,9 +31,7 @@ namespace DllBatchDeReversos
 		        int charCount = decoder.GetCharCount(todecode_byte, 0, todecode_byte.Length);
 		        char[] decoded_char = new char[charCount];
 		        decoder.GetChars(todecode_byte, 0, todecode_byte.Length, decoded_char, 0);
-		        string result = new String(decoded_char);
-		
-		        return result; 
+		        return new String(decoded_char);
 			}
 			catch
 			{
@@ -46,8 +44,7 @@ namespace DllBatchDeReversos
 			{
 		        byte[] encData_byte = new byte[data.Length];
 		        encData_byte = System.Text.Encoding.UTF8.GetBytes(data);
-		        string encodedData = Convert.ToBase64String(encData_byte);
-		        return encodedData;
+		        return Convert.ToBase64String(encData_byte);
 			}
 			catch
 			{
