@@ -1626,8 +1626,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         Private lfechaVenta As String
         Public Property PuntoVenta() As String
             Get
-                Dim PuntoVentaRet As String = lpuntoDeVenta
-                Return PuntoVentaRet
+                Return lpuntoDeVenta
             End Get
             Set(ByVal Value As String)
                 lpuntoDeVenta = Value
@@ -1635,8 +1634,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         End Property
         Public Property Password() As String
             Get
-                Dim passwordRet As String = lpassword
-                Return passwordRet
+                Return lpassword
             End Get
             Set(ByVal Value As String)
                 lpassword = Value
@@ -1644,8 +1642,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         End Property
         Public Property Producto() As String
             Get
-                Dim productoRet As String = lproducto
-                Return productoRet
+                Return lproducto
             End Get
             Set(ByVal Value As String)
                 lproducto = Value
@@ -1653,8 +1650,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         End Property
         Public Property RequestMobile() As String
             Get
-                Dim consultaRet As String = lrequestMobile
-                Return consultaRet
+                Return lrequestMobile
             End Get
             Set(ByVal Value As String)
                 lrequestMobile = Value
@@ -1662,8 +1658,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         End Property
         Public Property SenderMobile() As String
             Get
-                Dim senderMobileRet As String = lsenderMobile
-                Return senderMobileRet
+                Return lsenderMobile
             End Get
             Set(ByVal Value As String)
                 lsenderMobile = Value
@@ -1671,8 +1666,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         End Property
         Public Property FolioCaja() As String
             Get
-                Dim folioCajaRet As String = lfolioCaja
-                Return folioCajaRet
+                Return lfolioCaja
             End Get
             Set(ByVal Value As String)
                 lfolioCaja = Value
@@ -1680,8 +1674,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         End Property
         Public Property Fecha() As String
             Get
-                Dim fechaRet As String = lfechaVenta
-                Return fechaRet
+                Return lfechaVenta
             End Get
             Set(ByVal Value As String)
                 lfechaVenta = Value
@@ -1695,8 +1688,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
 
         Public Property Confirmacion() As String
             Get
-                Dim confirmacionRet As String = lConfirmacion
-                Return confirmacionRet
+                Return lConfirmacion
             End Get
             Set(ByVal Value As String)
                 lConfirmacion = Value
@@ -1705,8 +1697,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
 
         Public Property Descripcion() As String
             Get
-                Dim confirmacionRet As String = lDescripcion
-                Return confirmacionRet
+                Return lDescripcion
             End Get
             Set(ByVal Value As String)
                 lDescripcion = Value
@@ -1715,8 +1706,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
 
         Public Property Folio() As String
             Get
-                Dim confirmacionRet As String = lFolio
-                Return confirmacionRet
+                Return lFolio
             End Get
             Set(ByVal Value As String)
                 lFolio = Value
@@ -1735,8 +1725,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         Private lFolioCaja As String
         Public Property puntoVenta() As String
             Get
-                Dim puntoVentaRet As String = lPuntoVenta
-                Return puntoVentaRet
+                Return lPuntoVenta
             End Get
             Set(ByVal Value As String)
                 lPuntoVenta = Value
@@ -1744,8 +1733,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         End Property
         Public Property password() As String
             Get
-                Dim passwordRet As String = lPassword
-                Return passwordRet
+                Return lPassword
             End Get
             Set(ByVal Value As String)
                 lPassword = Value
@@ -1753,8 +1741,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         End Property
         Public Property producto() As String
             Get
-                Dim productoRet As String = lProducto
-                Return productoRet
+                Return lProducto
             End Get
             Set(ByVal Value As String)
                 lProducto = Value
@@ -1762,8 +1749,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         End Property
         Public Property senderMobile() As String
             Get
-                Dim senderMobileRet As String = lSenderMobile
-                Return senderMobileRet
+                Return lSenderMobile
             End Get
             Set(ByVal Value As String)
                 lSenderMobile = Value
@@ -1771,8 +1757,7 @@ Public Class ServiciosElectronicos 'REVISADA NO NECESITA SER LLENADA
         End Property
         Public Property folioCaja() As String
             Get
-                Dim folioCajaRet As String = lFolioCaja
-                Return folioCajaRet
+                Return lFolioCaja
             End Get
             Set(ByVal Value As String)
                 lFolioCaja = Value
