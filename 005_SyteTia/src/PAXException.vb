@@ -34,8 +34,6 @@ Public Class PAXException
         Dim errorNumber As Integer = CInt(message.Substring(0, indexOf - 1))
         Dim errorMessage As String = message.Substring(indexOf + 1)
 
-        Dim e As New PAXException(errorMessage, errorNumber)
-
-        Return e
+        Return New PAXException(errorMessage, errorNumber)
     End Function
 End Class

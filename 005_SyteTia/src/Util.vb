@@ -14,14 +14,12 @@ Public Class Util
     ''' </summary>
     Public Function tomaCerificado(ByVal sRutaCertiicado As String) As String
         Dim lcert As X509Certificate2
-        Dim sRuta As String = sRutaCertiicado
         Dim binCert As Byte()
-        binCert = My.Computer.FileSystem.ReadAllBytes(sRuta)
+        binCert = My.Computer.FileSystem.ReadAllBytes(sRutaCertiicado)
         ' The constructor parses the bytes, so a file that is not a certificate throws here before
         ' any Base64 is built (Import is not supported on Mono).
         lcert = New X509Certificate2(binCert)
-        Dim sCert As String = Convert.ToBase64String(binCert)
-        Return sCert
+        Return Convert.ToBase64String(binCert)
     End Function
     ''' <summary>
     ''' Finds a certificate by thumbprint and returns its public part only, DER-encoded as Base64.
