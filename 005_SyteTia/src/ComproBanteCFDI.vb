@@ -827,7 +827,7 @@ Imports SyteTia.ServicioTimbrado
         settings.Schemas.Add("http://www.sat.gob.mx/cfd/3", "cfdV3.xsd")
         settings.ValidationType = ValidationType.Schema
         AddHandler settings.ValidationEventHandler, _
-           New ValidationEventHandler(AddressOf booksSettingsValidationEventHandler)
+           New ValidationEventHandler(AddressOf validacionEsquemaEventHandler)
         ' Create the XmlReader object.
         Dim xmlRdr As XmlReader = XmlReader.Create(ruta, settings)
         ' Parse the file.
@@ -849,7 +849,7 @@ Imports SyteTia.ServicioTimbrado
         ms.Write(buf, 0, buf.Length)
 
         AddHandler settings.ValidationEventHandler, _
-           New ValidationEventHandler(AddressOf booksSettingsValidationEventHandler)
+           New ValidationEventHandler(AddressOf validacionEsquemaEventHandler)
         ' Create the XmlReader object.
         ms.Seek(0, SeekOrigin.Begin)
         Dim xmlRdr As XmlReader = XmlReader.Create(ms, settings)
@@ -1110,7 +1110,7 @@ Imports SyteTia.ServicioTimbrado
     ''' <summary>
     ''' Only errors clear CVALIDO. Schema warnings are ignored.
     ''' </summary>
-    Private Sub booksSettingsValidationEventHandler(ByVal sender As Object, ByVal e As ValidationEventArgs)
+    Private Sub validacionEsquemaEventHandler(ByVal sender As Object, ByVal e As ValidationEventArgs)
         If e.Severity = XmlSeverityType.Error Then
             CVALIDO = False
 

@@ -773,7 +773,7 @@ Public Class Comprobante
         ' XmlRoot namespace on this class, or the root element is not validated against it.
         opciones.Schemas.Add("http://www.sat.gob.mx/cfd/2", "cfdV2.xsd")
         opciones.ValidationType = ValidationType.Schema
-        AddHandler opciones.ValidationEventHandler, New ValidationEventHandler(AddressOf booksSettingsValidationEventHandler)
+        AddHandler opciones.ValidationEventHandler, New ValidationEventHandler(AddressOf validacionEsquemaEventHandler)
         Dim cfdiv As XmlReader = XmlReader.Create(ruta, opciones)
         ' Reading to the end is what drives schema validation. Schema errors reach the handler,
         ' but malformed XML raises an XmlException instead of returning False.
@@ -799,7 +799,7 @@ Public Class Comprobante
         Dim lCadena As String = Replace(Replace(Replace(fnComprobanteATextoXml(Me), vbCrLf, ""), Chr(0), ""), Chr(13), "")
         Dim message As Byte() = System.Text.UTF8Encoding.UTF8.GetBytes(lCadena)
         lms.Write(message, 0, message.Length)
-        AddHandler opciones.ValidationEventHandler, New ValidationEventHandler(AddressOf booksSettingsValidationEventHandler)
+        AddHandler opciones.ValidationEventHandler, New ValidationEventHandler(AddressOf validacionEsquemaEventHandler)
         lms.Seek(0, SeekOrigin.Begin)
         Dim cfdiv As XmlReader = XmlReader.Create(lms, opciones)
         lms.Seek(0, SeekOrigin.Begin)
@@ -1019,7 +1019,7 @@ Public Class Comprobante
 #End Region
 
 
-    Private Sub booksSettingsValidationEventHandler(ByVal sender As Object, ByVal e As ValidationEventArgs)
+    Private Sub validacionEsquemaEventHandler(ByVal sender As Object, ByVal e As ValidationEventArgs)
         ' Only errors mark the invoice invalid. Warnings are ignored.
         If e.Severity = XmlSeverityType.Error Then
             cValido = False

@@ -968,7 +968,7 @@ Public Class ComprobanteCFD2012
             Dim doreader As New System.Xml.XmlNodeReader(docT.DocumentElement)
 
 
-            AddHandler xmlSetting.ValidationEventHandler, AddressOf booksSettingsValidationEventHandler
+            AddHandler xmlSetting.ValidationEventHandler, AddressOf validacionEsquemaEventHandler
             xmlFile = System.Xml.XmlReader.Create(doreader, xmlSetting)
             ' Validation happens as a side effect of reading; the loop has to reach the closing
             ' Comprobante tag for every node to be checked.
@@ -1027,7 +1027,7 @@ Public Class ComprobanteCFD2012
         End Try
     End Sub
 
-    Private Sub booksSettingsValidationEventHandler(ByVal sender As Object, ByVal e As System.Xml.Schema.ValidationEventArgs)
+    Private Sub validacionEsquemaEventHandler(ByVal sender As Object, ByVal e As System.Xml.Schema.ValidationEventArgs)
         ' Warnings are ignored; only errors mark the invoice invalid and are added to Errores.
         If e.Severity = System.Xml.Schema.XmlSeverityType.Error Then
             cvalido = False

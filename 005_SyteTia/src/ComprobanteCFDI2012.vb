@@ -788,7 +788,7 @@ Public Class ComprobanteCFDI2012
             Dim textreadernodemanager As New XmlNodeReader(xmldocument.DocumentElement)
             ' XmlReader.Create copies the settings, so the handler has to be attached before the
             ' reader is created.
-            AddHandler settings.ValidationEventHandler, AddressOf booksSettingsValidationEventHandler
+            AddHandler settings.ValidationEventHandler, AddressOf validacionEsquemaEventHandler
             Dim tmpReader As XmlReader = XmlReader.Create(textreadernodemanager, settings)
             ' The loop stops only at the end tag named cfdi:Comprobante, so the root must carry
             ' the "cfdi" prefix. With any other prefix, Read keeps returning False at end of input
@@ -1510,7 +1510,7 @@ Public Class ComprobanteCFDI2012
     ''' <summary>
     ''' Only Error severity counts. Messages are joined with "|", so two errors give "first|second".
     ''' </summary>
-    Private Sub booksSettingsValidationEventHandler(ByVal sender As Object, ByVal e As System.Xml.Schema.ValidationEventArgs)
+    Private Sub validacionEsquemaEventHandler(ByVal sender As Object, ByVal e As System.Xml.Schema.ValidationEventArgs)
         If e.Severity = Schema.XmlSeverityType.Error Then
             cvalido = False
             lerroresValidacion += If(String.IsNullOrEmpty(lerroresValidacion.Trim()), String.Empty, "|") & e.Message

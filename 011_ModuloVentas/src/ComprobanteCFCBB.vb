@@ -34,7 +34,7 @@ Public Class ComprobanteCFCBB
     Private limpuestos As Impuestos
     Private lespecificaDescuento As Boolean
     ''' <summary>
-    ''' Starts True. Only booksSettingsValidationEventHandler changes it, and only to False, so both
+    ''' Starts True. Only validacionEsquemaEventHandler changes it, and only to False, so both
     ''' ComprobanteValido overloads report this shared flag.
     ''' </summary>
     Private cValido As Boolean = True
@@ -564,7 +564,7 @@ Public Class ComprobanteCFCBB
         Dim setXML As New XmlReaderSettings()
         setXML.Schemas.Add("http://www.sat.gob.mx/cfd/2", "cfdV2.xsd")
         setXML.ValidationType = ValidationType.Schema
-        AddHandler setXML.ValidationEventHandler, AddressOf booksSettingsValidationEventHandler
+        AddHandler setXML.ValidationEventHandler, AddressOf validacionEsquemaEventHandler
         Dim readerXml = XmlReader.Create(ruta, setXML)
 
         While (readerXml.Read)
@@ -585,7 +585,7 @@ Public Class ComprobanteCFCBB
         Dim textoComprobante As String = Replace(Replace(Replace(fnComprobanteATextoXml(Me), vbCrLf, ""), vbNullChar, ""), vbCr, "")
         Dim datosBytes As Byte() = Encoding.UTF8.GetBytes(textoComprobante)
         ms.Write(datosBytes, 0, datosBytes.Length)
-        AddHandler setXML.ValidationEventHandler, AddressOf booksSettingsValidationEventHandler
+        AddHandler setXML.ValidationEventHandler, AddressOf validacionEsquemaEventHandler
         ms.Seek(0, SeekOrigin.Begin)
         Dim readerXml = XmlReader.Create(ms, setXML)
         ms.Seek(0, SeekOrigin.Begin)
@@ -803,7 +803,7 @@ Public Class ComprobanteCFCBB
         Return (texto & " " & Right(Str(Centimos + 1000), 2) & "/100 M.N.")
     End Function
 
-    Private Sub booksSettingsValidationEventHandler(ByVal sender As Object, ByVal e As ValidationEventArgs)
+    Private Sub validacionEsquemaEventHandler(ByVal sender As Object, ByVal e As ValidationEventArgs)
         ' Only errors clear the flag. Warnings leave the result unchanged.
         If e.Severity = XmlSeverityType.Error Then
             cValido = False
