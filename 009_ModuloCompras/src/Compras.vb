@@ -582,7 +582,7 @@ Partial Public Class Compras
     Public Property prCOmprasDetDT() As ComprasDS.ComprasDetDTDataTable
         Get
             Try
-                Return CType(ldtComprasDet, ComprasDS.ComprasDetDTDataTable)
+                Return ldtComprasDet
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer la propiedad.", ex)
             End Try
