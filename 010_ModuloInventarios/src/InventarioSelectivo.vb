@@ -1422,17 +1422,17 @@ Public Class InventarioSelectivo : Inherits ProyectoBase.ClaseBase
                     Case 2
                         ' Field one is the code and field two the quantity. The fixed 1 and the
                         ' empty and zero arguments fill the remaining columns.
-                        dtLecturaDatos.AddConteoDTRow(CInt(0), strDetalles(0).Trim, CStr(""), CStr(strDetalles(1).Trim), 1, CStr(""), CStr(""), CStr(""), CShort(0))
+                        dtLecturaDatos.AddConteoDTRow(0, strDetalles(0).Trim, "", strDetalles(1).Trim, 1, "", "", "", CShort(0))
                     Case 3
                         ' With three fields, the third goes where the five-field form puts its
                         ' third field.
-                        dtLecturaDatos.AddConteoDTRow(CInt(0), strDetalles(0).Trim, CStr(""), CStr(strDetalles(1).Trim), 1, CStr(strDetalles(2).Trim), CStr(""), CStr(""), CShort(0))
+                        dtLecturaDatos.AddConteoDTRow(0, strDetalles(0).Trim, "", strDetalles(1).Trim, 1, strDetalles(2).Trim, "", "", CShort(0))
                     Case 4
                         ' With four fields, fields three and four go where the five-field form
                         ' puts its fourth and fifth.
-                        dtLecturaDatos.AddConteoDTRow(CInt(0), strDetalles(0).Trim, CStr(""), CStr(strDetalles(1).Trim), 1, CStr(""), CStr(strDetalles(2).Trim), CStr(strDetalles(3).Trim), CShort(0))
+                        dtLecturaDatos.AddConteoDTRow(0, strDetalles(0).Trim, "", strDetalles(1).Trim, 1, "", strDetalles(2).Trim, strDetalles(3).Trim, CShort(0))
                     Case 5
-                        dtLecturaDatos.AddConteoDTRow(CInt(0), strDetalles(0).Trim, CStr(""), CStr(strDetalles(1).Trim), 1, CStr(strDetalles(2).Trim), CStr(strDetalles(3).Trim), CStr(strDetalles(4).Trim), CShort(0))
+                        dtLecturaDatos.AddConteoDTRow(0, strDetalles(0).Trim, "", strDetalles(1).Trim, 1, strDetalles(2).Trim, strDetalles(3).Trim, strDetalles(4).Trim, CShort(0))
                 End Select
 
             Next

@@ -158,7 +158,7 @@ Public Class InventariosLote
     Public Property prDTinventariosLotes() As InventariosLoteDS.ExistenciasLoteDTDataTable
         Get
             Try
-                Return CType(Me.ldtExistenciasLote, InventariosLoteDS.ExistenciasLoteDTDataTable)
+                Return Me.ldtExistenciasLote
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer la propiedad.", ex)
             End Try
@@ -167,7 +167,7 @@ Public Class InventariosLote
             Try
                 ' Replaces the working table. The row properties and the second Guardar then
                 ' operate on the caller's rows.
-                ldtExistenciasLote = CType(value, InventariosLoteDS.ExistenciasLoteDTDataTable)
+                ldtExistenciasLote = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de asignar a la propiedad.", ex)
             End Try
