@@ -431,8 +431,7 @@ Public Class ComprobanteCFD2012
         Set(ByVal value As String)
             ' Null throws here; only "ingreso" and "egreso" are recognized, case-insensitively,
             ' and any other text leaves the current type unchanged.
-            Dim vtc As String = value.ToLower
-            Select Case vtc
+            Select Case value.ToLower
 
                 Case "ingreso"
                     ltipoComprobante = TipoComprobantes.ETiposComprobante.Ingreso

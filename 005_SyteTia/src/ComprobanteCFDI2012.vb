@@ -283,8 +283,7 @@ Public Class ComprobanteCFDI2012
         Set(ByVal value As String)
             ' Only ingreso and egreso are recognised, in any case. Any other text leaves the type
             ' as it was, and Nothing throws on ToLower.
-            Dim s As String = value.ToLower()
-            Select Case s
+            Select Case value.ToLower()
                 Case "ingreso"
                     ltipoComprobante = TipoComprobantes.ETiposComprobante.Ingreso
                 Case "egreso"
