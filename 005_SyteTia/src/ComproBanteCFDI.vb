@@ -239,10 +239,10 @@ Imports SyteTia.ServicioTimbrado
         Set(ByVal value As String)
             ' Matching ignores case. Values other than ingreso or egreso leave the stored type
             ' unchanged.
-            Dim tcom As String = value.ToLower
-            If tcom = "ingreso" Then
+            Dim tipo As String = value.ToLower
+            If tipo = "ingreso" Then
                 ltipoComprobante = TipoComprobantes.ETiposComprobante.Ingreso
-            ElseIf tcom = "egreso" Then
+            ElseIf tipo = "egreso" Then
                 ltipoComprobante = TipoComprobantes.ETiposComprobante.Egreso
             End If
         End Set
