@@ -135,7 +135,7 @@ ByRef dtConsulta As InventariosDS.ExistenciasDTDataTable, Optional ByVal opcion 
     Public Function CostoPromedio(ByVal codigoProducto As Integer, ByVal codigoSucursal As Short, ByVal periodo As String, _
 ByVal CostoEntrada As Double, ByVal CantidadEntrada As Double, ByVal TipoMov As String) As Double
         Dim ldtExis As New InventariosDS.ExistenciasDTDataTable
-        Dim DptoNull As Double
+        Dim costoPromedioNuevo As Double
         Try
             Dim existenciaAnt, costoPromAnt As Double
             ConsultaExistencias(uTipoConsulta.DatosEstructura, codigoProducto, codigoSucursal, periodo, ldtExis, Consulta.Catalogo, Consulta.Catalogo)
@@ -150,23 +150,23 @@ ByVal CostoEntrada As Double, ByVal CantidadEntrada As Double, ByVal TipoMov As 
             ' handled; any other value returns 0.
             If TipoMov.Trim = "E" Then
                 If existenciaAnt + CantidadEntrada = 0 Then
-                    DptoNull = 0
+                    costoPromedioNuevo = 0
                 Else
                     ' Entry example: 10 units at 5.00 plus 5 units at 8.00 gives (50 + 40) / 15 =
                     ' 6.00. When the new stock would be exactly zero, the result is 0 to avoid
                     ' dividing by zero.
-                    DptoNull = ((costoPromAnt * existenciaAnt) + (CostoEntrada * CantidadEntrada)) / (existenciaAnt + CantidadEntrada)
+                    costoPromedioNuevo = ((costoPromAnt * existenciaAnt) + (CostoEntrada * CantidadEntrada)) / (existenciaAnt + CantidadEntrada)
                 End If
             ElseIf TipoMov.Trim = "S" Then
                 If existenciaAnt - CantidadEntrada = 0 Then
-                    DptoNull = 0
+                    costoPromedioNuevo = 0
                 Else
                     ' Exit example: 10 units at 6.00 minus 4 units at 6.00 gives (60 - 24) / 6 =
                     ' 6.00. A stock that lands on exactly zero returns 0 instead of dividing.
-                    DptoNull = ((costoPromAnt * existenciaAnt) - (CostoEntrada * CantidadEntrada)) / (existenciaAnt - CantidadEntrada)
+                    costoPromedioNuevo = ((costoPromAnt * existenciaAnt) - (CostoEntrada * CantidadEntrada)) / (existenciaAnt - CantidadEntrada)
                 End If
             End If
-            Return DptoNull
+            Return costoPromedioNuevo
         Catch ex As Exception
 
             Throw New Exception("Error al tratar de cargar los datos", ex)
