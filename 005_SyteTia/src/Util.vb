@@ -212,16 +212,16 @@ Public Class Util
             ' The total always has six decimals, so 1500.5 becomes 1500.500000. The separator
             ' follows the current culture.
             cadena = "?re=" + rfcEmisor + "&rr=" + rfcReceptor + "&tt=" + String.Format("{0:0.000000}", total) + "&id=" + uuid
-            Dim e As New ThoughtWorks.QRCode.Codec.QRCodeEncoder
+            Dim codificadorQR As New ThoughtWorks.QRCode.Codec.QRCodeEncoder
             ' BYTE mode accepts any character in the text. Version 0 leaves the symbol size to the
             ' encoder, and a scale of 4 draws each module 4 pixels wide.
-            e.QRCodeEncodeMode = ThoughtWorks.QRCode.Codec.QRCodeEncoder.ENCODE_MODE.BYTE
-            e.QRCodeScale = 4
-            e.QRCodeErrorCorrect = ThoughtWorks.QRCode.Codec.QRCodeEncoder.ERROR_CORRECTION.M
-            e.QRCodeVersion = 0
-            e.QRCodeBackgroundColor = System.Drawing.Color.White
-            e.QRCodeForegroundColor = System.Drawing.Color.Black
-            Using bmp As System.Drawing.Bitmap = e.Encode(cadena, System.Text.Encoding.UTF8)
+            codificadorQR.QRCodeEncodeMode = ThoughtWorks.QRCode.Codec.QRCodeEncoder.ENCODE_MODE.BYTE
+            codificadorQR.QRCodeScale = 4
+            codificadorQR.QRCodeErrorCorrect = ThoughtWorks.QRCode.Codec.QRCodeEncoder.ERROR_CORRECTION.M
+            codificadorQR.QRCodeVersion = 0
+            codificadorQR.QRCodeBackgroundColor = System.Drawing.Color.White
+            codificadorQR.QRCodeForegroundColor = System.Drawing.Color.Black
+            Using bmp As System.Drawing.Bitmap = codificadorQR.Encode(cadena, System.Text.Encoding.UTF8)
                 bmp.Save(filename, System.Drawing.Imaging.ImageFormat.Jpeg)
             End Using
             Return True
@@ -236,14 +236,14 @@ Public Class Util
         Try
             Dim cadena As String = ""
             cadena = "?re=" + rfcEmisor + "&rr=" + rfcReceptor + "&tt=" + String.Format("{0:0.000000}", total) + "&id=" + uuid
-            Dim e As New ThoughtWorks.QRCode.Codec.QRCodeEncoder
-            e.QRCodeEncodeMode = ThoughtWorks.QRCode.Codec.QRCodeEncoder.ENCODE_MODE.BYTE
-            e.QRCodeScale = 4
-            e.QRCodeErrorCorrect = ThoughtWorks.QRCode.Codec.QRCodeEncoder.ERROR_CORRECTION.M
-            e.QRCodeVersion = 0
-            e.QRCodeBackgroundColor = System.Drawing.Color.White
-            e.QRCodeForegroundColor = System.Drawing.Color.Black
-            Using bmp As System.Drawing.Bitmap = e.Encode(cadena, System.Text.Encoding.UTF8)
+            Dim codificadorQR As New ThoughtWorks.QRCode.Codec.QRCodeEncoder
+            codificadorQR.QRCodeEncodeMode = ThoughtWorks.QRCode.Codec.QRCodeEncoder.ENCODE_MODE.BYTE
+            codificadorQR.QRCodeScale = 4
+            codificadorQR.QRCodeErrorCorrect = ThoughtWorks.QRCode.Codec.QRCodeEncoder.ERROR_CORRECTION.M
+            codificadorQR.QRCodeVersion = 0
+            codificadorQR.QRCodeBackgroundColor = System.Drawing.Color.White
+            codificadorQR.QRCodeForegroundColor = System.Drawing.Color.Black
+            Using bmp As System.Drawing.Bitmap = codificadorQR.Encode(cadena, System.Text.Encoding.UTF8)
                 bmp.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
             End Using
             Return True
