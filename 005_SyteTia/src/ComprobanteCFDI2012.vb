@@ -283,8 +283,7 @@ Public Class ComprobanteCFDI2012
         Set(ByVal value As String)
             ' Only ingreso and egreso are recognised, in any case. Any other text leaves the type
             ' as it was, and Nothing throws on ToLower.
-            Dim s As String = value.ToLower()
-            Select Case s
+            Select Case value.ToLower()
                 Case "ingreso"
                     ltipoComprobante = TipoComprobantes.ETiposComprobante.Ingreso
                 Case "egreso"
@@ -788,7 +787,7 @@ Public Class ComprobanteCFDI2012
             Dim textreadernodemanager As New XmlNodeReader(xmldocument.DocumentElement)
             ' XmlReader.Create copies the settings, so the handler has to be attached before the
             ' reader is created.
-            AddHandler settings.ValidationEventHandler, AddressOf booksSettingsValidationEventHandler
+            AddHandler settings.ValidationEventHandler, AddressOf validacionEsquemaEventHandler
             Dim tmpReader As XmlReader = XmlReader.Create(textreadernodemanager, settings)
             ' The loop stops only at the end tag named cfdi:Comprobante, so the root must carry
             ' the "cfdi" prefix. With any other prefix, Read keeps returning False at end of input
@@ -1510,7 +1509,7 @@ Public Class ComprobanteCFDI2012
     ''' <summary>
     ''' Only Error severity counts. Messages are joined with "|", so two errors give "first|second".
     ''' </summary>
-    Private Sub booksSettingsValidationEventHandler(ByVal sender As Object, ByVal e As System.Xml.Schema.ValidationEventArgs)
+    Private Sub validacionEsquemaEventHandler(ByVal sender As Object, ByVal e As System.Xml.Schema.ValidationEventArgs)
         If e.Severity = Schema.XmlSeverityType.Error Then
             cvalido = False
             lerroresValidacion += If(String.IsNullOrEmpty(lerroresValidacion.Trim()), String.Empty, "|") & e.Message
