@@ -83,9 +83,7 @@ Public Class CachedvenRptRitmoDeVentas
     ''' Returning Nothing supplies no custom cache key.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-
-        Return key
+        Return Nothing
     End Function
 
     ''' <summary>

@@ -107,9 +107,7 @@ Public Class CachedvenRptSeguimientoCedula
     ''' Nothing means no custom cache key is supplied.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-
-        Return key
+        Return Nothing
     End Function
 
     ''' <summary>

@@ -105,9 +105,7 @@ Public Class CachedvenRptVentasDetalle
     ''' No custom cache key is supplied.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-
-        Return key
+        Return Nothing
     End Function
 
     ''' <summary>
