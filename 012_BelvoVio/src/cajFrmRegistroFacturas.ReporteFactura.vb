@@ -304,11 +304,11 @@ Partial Public Class cajFrmRegistroFacturas
                         ' The QR image is built from issuer RFC, receptor RFC, total and UUID,
                         ' written to the jpg path, then read back as bytes for the report.
                         lclsFacturacion.GenerarCodigoBidimensional(cp.Emisor.rfc, cp.Receptor.rfc, cp.total, cp.Complemento.Any(0).GetAttribute("UUID"), lstrNombreArchJpg)
-                        Dim Ficha As System.IO.FileStream
-                        Ficha = New System.IO.FileStream(lstrNombreArchJpg, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                        Dim bytes(Ficha.Length) As Byte
-                        Ficha.Read(bytes, 0, Ficha.Length)
-                        Ficha.Close()
+                        Dim fsCBB As System.IO.FileStream
+                        fsCBB = New System.IO.FileStream(lstrNombreArchJpg, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                        Dim bytes(fsCBB.Length) As Byte
+                        fsCBB.Read(bytes, 0, fsCBB.Length)
+                        fsCBB.Close()
                         ldtFacturasImagenesDT.Item(0).logoCodigoBidimensional = bytes
                         ldtFacturasImagenesDT.AcceptChanges()
                     Case uTipoComprobante.CFCBB

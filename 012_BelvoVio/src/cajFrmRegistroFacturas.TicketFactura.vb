@@ -559,13 +559,13 @@ Partial Public Class cajFrmRegistroFacturas
                     lclsFacturacion.GenerarCodigoBidimensional(cp.Emisor.rfc, cp.Receptor.rfc, cp.total, cp.Complemento.Any(0).GetAttribute("UUID"), archivoJPG)
 
                     Dim fsCBB As New IO.FileStream(archivoJPG, IO.FileMode.Open, IO.FileAccess.Read)
-                    ' A VB array bound is the last index, so bb has one byte more than the file;
+                    ' A VB array bound is the last index, so bytes has one byte more than the file;
                     ' that last byte stays zero.
-                    Dim bb(CInt(fsCBB.Length)) As Byte
-                    fsCBB.Read(bb, 0, CInt(fsCBB.Length))
+                    Dim bytes(CInt(fsCBB.Length)) As Byte
+                    fsCBB.Read(bytes, 0, CInt(fsCBB.Length))
                     fsCBB.Close()
 
-                    tmpTicket.prImagenCodigoBidimensional = ModuloCatalogos.ConfiguracionGeneral.Bytes2Image(bb)
+                    tmpTicket.prImagenCodigoBidimensional = ModuloCatalogos.ConfiguracionGeneral.Bytes2Image(bytes)
 
 
                 Case uTipoComprobante.CFCBB
