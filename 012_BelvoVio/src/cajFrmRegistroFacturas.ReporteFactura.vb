@@ -329,8 +329,8 @@ Partial Public Class cajFrmRegistroFacturas
                     ' CFCBB PDFs go to the user's temp folder and no XML is saved. The other types
                     ' save the XML and the PDF side by side in the configured folder, both named
                     ' serie-folio_yyyyMMdd-hhmmss.
-                    Dim blah As String = My.Computer.FileSystem.SpecialDirectories.Temp
-                    lstrNombreArchPDF = blah & "\" & lstrSerieFolio & "_" & DateTime.Parse(cp.fecha).ToString("yyyyMMdd-hhmmss") & ".pdf"
+                    Dim lDirectorioTemporal As String = My.Computer.FileSystem.SpecialDirectories.Temp
+                    lstrNombreArchPDF = lDirectorioTemporal & "\" & lstrSerieFolio & "_" & DateTime.Parse(cp.fecha).ToString("yyyyMMdd-hhmmss") & ".pdf"
                 Else
                     lstrNombreArchJpg = lstrRuta & lstrSerieFolio & "_" & DateTime.Parse(cp.fecha).ToString("yyyyMMdd-hhmmss") & ".xml"
                     cp.GuardaComprobanteXml(lstrNombreArchJpg, cp)
