@@ -25,13 +25,13 @@ Partial Public Class cajFrmRegistroFacturas
             ' Left untyped so any of the five comprobante classes can be held here and handed on
             ' to the ticket or report through late binding.
             Dim larrComprobanteFinal
-            Dim dmp As XmlDocument
-            dmp = New XmlDocument()
+            Dim xmlComprobante As XmlDocument
+            xmlComprobante = New XmlDocument()
 
             If lblFolioFactura.Text.Length > 0 AndAlso lclsFacturacion.hayDatosFacturaElectronica Then
 
-                dmp.LoadXml(lclsFacturacion.prFacturasElectronicas(ModuloVentas.Facturas.facturasEletronicas.comprobanteXML))
-                Dim root As XmlNode = dmp.DocumentElement
+                xmlComprobante.LoadXml(lclsFacturacion.prFacturasElectronicas(ModuloVentas.Facturas.facturasEletronicas.comprobanteXML))
+                Dim root As XmlNode = xmlComprobante.DocumentElement
                 ' A stored XML with no version attribute throws here, and the error reaches
                 ' mostrarMensaje without printing anything.
                 Dim vVersion As String = root.Attributes("version").Value
@@ -89,7 +89,7 @@ Partial Public Class cajFrmRegistroFacturas
             ' A separate Facturas instance is used here, so browsing line items does not reload
             ' lclsFacturacion, which the print button reads.
             Dim lclsFacturasClase As New ModuloVentas.Facturas(lcnConexion)
-            Dim xcmp As New System.Xml.XmlDocument
+            Dim xmlComprobante As New System.Xml.XmlDocument
 
             ' Detail is reloaded only when the row changes. A move between columns of the same row
             ' keeps the current detail.
@@ -98,9 +98,9 @@ Partial Public Class cajFrmRegistroFacturas
                     If .Item(.Row, 0) IsNot Nothing Then
                         If .Item(.Row, 0).ToString <> "" Then
                             If lclsFacturasClase.fillDataElectronica(.Item(.Row, 0).ToString, lClsConfiguracionGeneral.prCodigoSucursal) Then
-                                xcmp.LoadXml(lclsFacturasClase.prFacturasElectronicas(ModuloVentas.Facturas.facturasEletronicas.comprobanteXML))
+                                xmlComprobante.LoadXml(lclsFacturasClase.prFacturasElectronicas(ModuloVentas.Facturas.facturasEletronicas.comprobanteXML))
 
-                                Dim root As XmlNode = xcmp.DocumentElement
+                                Dim root As XmlNode = xmlComprobante.DocumentElement
                                 Dim vComprobanteFE As String = root.Attributes("version").Value
 
                                 Dim larrComprobanteCFDI As Object
