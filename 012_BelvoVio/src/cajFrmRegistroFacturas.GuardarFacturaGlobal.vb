@@ -365,7 +365,7 @@ Partial Public Class cajFrmRegistroFacturas
                     End With
                 End If
 
-                Dim lcur As Integer = 1
+                Dim lNoIdentificacion As Integer = 1
 
                 Dim lcTraslados As New SyteTia.Impuestos
 
@@ -377,7 +377,7 @@ Partial Public Class cajFrmRegistroFacturas
                 For c = 0 To ldtResultado.Rows.Count - 1
                     With ldtResultado(c)
                         listaConceptos(c) = New SyteTia.Concepto
-                        listaConceptos(c).noIdentificacion = lcur.ToString
+                        listaConceptos(c).noIdentificacion = lNoIdentificacion.ToString
                         listaConceptos(c).cantidad = 1
                         listaConceptos(c).descripcion = "Tasa IVA " & Math.Round(.porcentajeTasaIVA, 0).ToString & "%"
 
