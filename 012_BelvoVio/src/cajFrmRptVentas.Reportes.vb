@@ -83,7 +83,7 @@ Partial Public Class cajFrmRptVentas
         ' This local hides the class field of the same name, so this method always works from a
         ' freshly filled listing and never from the shared one.
         Dim lClsUsuarios As ModuloCatalogos.UsuariosRoles
-        Dim lsr As Torvavan.TI.CalleRo.UsuarioRolDS.UsuariosConsRapidaDescifradaRow()
+        Dim lFilasUsuario As Torvavan.TI.CalleRo.UsuarioRolDS.UsuariosConsRapidaDescifradaRow()
 
         Try
             lDatosReporte = New ModuloVentas.VentasDS.ReporteVentasDTDataTable
@@ -109,11 +109,11 @@ Partial Public Class cajFrmRptVentas
                 For iContador As Integer = 0 To lDatosReporte.Rows.Count - 1
                     ' Cashier codes are matched against the encrypted user id. Only the first
                     ' match is used, and a code with no match is left as stored.
-                    lsr = lClsUsuarios.prListadoDT.Select("idUsuarioCifrado='" & lDatosReporte(iContador).codigoUsuarioCajero & "'")
-                    If lsr.Length > 0 Then
+                    lFilasUsuario = lClsUsuarios.prListadoDT.Select("idUsuarioCifrado='" & lDatosReporte(iContador).codigoUsuarioCajero & "'")
+                    If lFilasUsuario.Length > 0 Then
                         ' After this loop the column holds user names, not codes, so nothing after
                         ' it can look users up by that column.
-                        lDatosReporte(iContador).codigoUsuarioCajero = lsr(0).NombUsuario
+                        lDatosReporte(iContador).codigoUsuarioCajero = lFilasUsuario(0).NombUsuario
                     End If
                 Next
 
