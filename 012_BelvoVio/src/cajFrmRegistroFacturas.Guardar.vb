@@ -240,9 +240,9 @@ Partial Public Class cajFrmRegistroFacturas
                             ' "P" selects CFD2012, "T" selects CFDI2012, and any other value
                             ' selects CFCBB. The same mapping is repeated for printing below and
                             ' must stay in step with this one.
-                            If lClsConfiguracionGeneral.prFETipoFacturacion = "P" Then
+                            If lClsConfiguracionGeneral.prFETipoFacturacion = MEDIOSPROPIOS Then
                                 lstrComprobanteXML = lclsComprobanteCFD2012.fnComprobanteATextoXml(lclsComprobanteCFD2012)
-                            ElseIf lClsConfiguracionGeneral.prFETipoFacturacion = "T" Then
+                            ElseIf lClsConfiguracionGeneral.prFETipoFacturacion = TERCEROS Then
                                 lstrComprobanteXML = lclsComprobanteCFDI2012.fnComprobanteATextoXml(lclsComprobanteCFDI2012)
                             Else
                                 lstrComprobanteXML = lclsComprobanteCFCBB.fnComprobanteATextoXml(lclsComprobanteCFCBB)
@@ -296,18 +296,18 @@ Partial Public Class cajFrmRegistroFacturas
 
                                 '----tipo de boleta 1 generara la impresion de tickets
                                 If lClsConfiguracionGeneral.prFEimpresionEnTicket Then
-                                    If lClsConfiguracionGeneral.prFETipoFacturacion = "P" Then
+                                    If lClsConfiguracionGeneral.prFETipoFacturacion = MEDIOSPROPIOS Then
                                         ticketFactura(lclsComprobanteCFD2012, False)
-                                    ElseIf lClsConfiguracionGeneral.prFETipoFacturacion = "T" Then
+                                    ElseIf lClsConfiguracionGeneral.prFETipoFacturacion = TERCEROS Then
                                         ticketFactura(lclsComprobanteCFDI2012, False)
                                     Else
                                         ticketFactura(lclsComprobanteCFCBB, False)
                                     End If
                                 Else
                                     'REGISTROS - Impresion de Facturas
-                                    If lClsConfiguracionGeneral.prFETipoFacturacion = "P" Then
+                                    If lClsConfiguracionGeneral.prFETipoFacturacion = MEDIOSPROPIOS Then
                                         reporteFactura(lclsComprobanteCFD2012)
-                                    ElseIf lClsConfiguracionGeneral.prFETipoFacturacion = "T" Then
+                                    ElseIf lClsConfiguracionGeneral.prFETipoFacturacion = TERCEROS Then
                                         reporteFactura(lclsComprobanteCFDI2012)
                                     Else
                                         reporteFactura(lclsComprobanteCFCBB)

@@ -288,7 +288,7 @@ Partial Public Class cajFrmRegistroFacturas
                 Dim ComprobanteXML As Object
                 ' "P" fills the CFD 2012 comprobante, "T" the CFDI 2012 one, and anything else the
                 ' CBB one. The XML step below uses the same test.
-                If lClsConfiguracionGeneral.prFETipoFacturacion = "P" Then
+                If lClsConfiguracionGeneral.prFETipoFacturacion = MEDIOSPROPIOS Then
                     With lclsComprobanteCFD2012
                         .Emisor = lcEmisor
                         .Receptor = lcReceptor
@@ -316,7 +316,7 @@ Partial Public Class cajFrmRegistroFacturas
                         .metodoDePago = "EFECTIVO"
                         .LugarExpedicion = lclsSucursales.prExpedidoCiudad & ", " & lclsSucursales.prExpedidoMunicipioDelegacion & ", " & lclsSucursales.prExpedidoEstado
                     End With
-                ElseIf lClsConfiguracionGeneral.prFETipoFacturacion = "T" Then
+                ElseIf lClsConfiguracionGeneral.prFETipoFacturacion = TERCEROS Then
                     With lclsComprobanteCFDI2012
                         .Emisor = lcEmisor
                         .Receptor = lcReceptor
@@ -423,10 +423,10 @@ Partial Public Class cajFrmRegistroFacturas
                 '---------------------------------------------------------------------------------------------------------------------------------------------------------------
                 'Leo el archivo dentro del xml
                 '---------------------------------------------------------------------------------------------------------------------------------------------------------------
-                If lClsConfiguracionGeneral.prFETipoFacturacion = "P" Then
+                If lClsConfiguracionGeneral.prFETipoFacturacion = MEDIOSPROPIOS Then
                     XMLComp = lclsComprobanteCFD2012.fnComprobanteATextoXml(lclsComprobanteCFD2012)
                     ComprobanteXML = lclsComprobanteCFD2012
-                ElseIf lClsConfiguracionGeneral.prFETipoFacturacion = "T" Then
+                ElseIf lClsConfiguracionGeneral.prFETipoFacturacion = TERCEROS Then
                     XMLComp = lclsComprobanteCFDI2012.fnComprobanteATextoXml(lclsComprobanteCFDI2012)
                     ComprobanteXML = lclsComprobanteCFDI2012
                 Else
