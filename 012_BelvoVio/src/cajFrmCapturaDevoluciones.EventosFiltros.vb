@@ -198,7 +198,7 @@ Partial Public Class cajFrmCapturaDevoluciones
             If e.KeyCode = Keys.Enter AndAlso Me.txtConsultaProducto.Text.Trim <> "" Then
                 lstrCodigoRelacionado = obtenerCodigoRelacionado()
                 If lstrCodigoRelacionado.Length = 0 Then
-                    mostrarMensaje(40) 'Codigo incorrecto
+                    mostrarMensaje(cnfFrmMensajes.titulosMensaje.CodigoProductoNoExiste) 'Codigo incorrecto
                     ' An unresolved code clears the whole capture state as well as the box.
                     InicializaObjetos()
                     txtConsultaProducto.Value = String.Empty
@@ -303,7 +303,7 @@ Partial Public Class cajFrmCapturaDevoluciones
                         Me.grdListadoVentas.Refresh()
                         Me.grdDetalleVenta.Splits(0).Rows.Clear()
                         Me.grdDetalleVenta.Refresh()
-                        Me.mostrarMensaje(27)
+                        Me.mostrarMensaje(MENSAJE.NO_HAY_INFORMACION)
                     Else
                         ' Used only to read the sale headers for the invoiced check below.
                         Dim lDevolucionesDS1 As New VentasDS

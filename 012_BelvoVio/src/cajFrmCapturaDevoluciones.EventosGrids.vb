@@ -295,7 +295,7 @@ Partial Public Class cajFrmCapturaDevoluciones
                 ' An empty related code means the product was not found. The box is cleared and
                 ' the product is not added.
                 If lCodigoRelacionado.Length = 0 Then
-                    mostrarMensaje(40)
+                    mostrarMensaje(cnfFrmMensajes.titulosMensaje.CodigoProductoNoExiste)
                     txtConsultaProducto.Value = String.Empty
                     txtConsultaProducto.Focus()
                     Exit Sub
@@ -362,7 +362,7 @@ Partial Public Class cajFrmCapturaDevoluciones
 
 
                     If lCodigoRelacionado.Length = 0 Then
-                        mostrarMensaje(40)
+                        mostrarMensaje(cnfFrmMensajes.titulosMensaje.CodigoProductoNoExiste)
                         txtConsultaProducto.Value = String.Empty
                         txtConsultaProducto.Focus()
                         Exit Sub

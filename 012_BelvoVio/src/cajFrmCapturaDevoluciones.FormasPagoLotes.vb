@@ -410,7 +410,7 @@ Partial Public Class cajFrmCapturaDevoluciones
                             ' The return is blocked only when the product needs lots and the
                             ' capture left no rows.
                             If caducidad Then
-                                mostrarMensaje(251)
+                                mostrarMensaje(cnfFrmMensajes.titulosMensaje.ErrorLoteCaducidadIncompleto)
                                 Return False
                             End If
                         End If
@@ -522,7 +522,7 @@ Partial Public Class cajFrmCapturaDevoluciones
                 Me.grdListadoVentas.Refresh()
                 Me.grdDetalleVenta.Splits(0).Rows.Clear()
                 Me.grdDetalleVenta.Refresh()
-                mostrarMensaje(27)
+                mostrarMensaje(MENSAJE.NO_HAY_INFORMACION)
                 Exit Sub
             End If
             Me.grdListadoVentas.DataSource = VentasListadoDS1

@@ -314,7 +314,7 @@ Partial Public Class cajFrmRegistroFacturas
             End If
 
             If Not lclsFacturacion.fillDataListado(txtFiltroFactura.Text, lClsConfiguracionGeneral.prCodigoSucursal, lFechaFin, lFechaInicio, ldtFacturasListado) Then
-                mostrarMensaje(27)
+                mostrarMensaje(MENSAJE.NO_HAY_INFORMACION)
             Else
                 With grdListadoFacturas
                     ldtFacturasDetalle.Rows.Clear()

@@ -62,7 +62,7 @@ Partial Public Class cajFrmRegistroFacturas
             End If
             ' The answer is returned through respuesta; txtRFC_TextChanged decides from it whether
             ' to clear the screen or restore the RFC.
-            Select Case mostrarMensaje(36) 'Pregunta si desea guardar los cambios
+            Select Case mostrarMensaje(mensajes.msgGuardarInsert) 'Pregunta si desea guardar los cambios
                 Case DialogResult.Yes 'Si desea guardar los cambios 
                     respuesta = DialogResult.Yes
                     If validaDatosAntesGuardar() Then
@@ -555,7 +555,7 @@ Partial Public Class cajFrmRegistroFacturas
                     grdListadoVentas.Refresh()
                     grdDetalleVenta.Splits(0).Rows.Clear()
                     grdDetalleVenta.Refresh()
-                    mostrarMensaje(27)
+                    mostrarMensaje(MENSAJE.NO_HAY_INFORMACION)
                     Exit Sub
 
                 End If

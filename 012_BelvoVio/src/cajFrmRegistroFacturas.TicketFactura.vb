@@ -599,7 +599,7 @@ Partial Public Class cajFrmRegistroFacturas
                 tmpTicket.ImprimirTicket()
             Catch ex As Exception
                 If ex.GetBaseException.Message = "239" Then
-                    mostrarMensaje(239)
+                    mostrarMensaje(mensajes.cjMEnsajeImpresora)
                 Else
                     mostrarMensaje("Problemas al tratar de imprimir el ticket de la factura. " & ex.GetBaseException.Message, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                 End If
