@@ -402,7 +402,7 @@ Partial Public Class cajFrmCapturaDevoluciones
                     If lDSVentas.VentasCabDT.Rows.Count > 0 Then
                         ' "C" is a cash sale and needs refund methods. Any other value takes the
                         ' credit path, which never shows the payment methods.
-                        If lDSVentas.VentasCabDT(0).tipoVenta = "C" Then 'CONTADO--------------------------
+                        If lDSVentas.VentasCabDT(0).tipoVenta = lcVentaContado Then 'CONTADO--------------------------
                             If pnlFormasPago.Visible = True Then
                                 ' With NoMasTickets enabled, this press confirms and validates but
                                 ' does not call Guardar. It opens the email and ticket panel and
@@ -429,7 +429,7 @@ Partial Public Class cajFrmCapturaDevoluciones
                                         ' check only applies to a "C" return, while the lot and
                                         ' expiry check applies to any return.
                                         If DevolucionesDS1.venDevolucionesCab.Rows.Count > 0 Then
-                                            If DevolucionesDS1.venDevolucionesCab(0).tipoDevolucion = "C" Then
+                                            If DevolucionesDS1.venDevolucionesCab(0).tipoDevolucion = lcVentaContado Then
                                                 If validaDatosAntesGuardar() = False Then
                                                     Exit Sub
                                                 End If
@@ -481,7 +481,7 @@ Partial Public Class cajFrmCapturaDevoluciones
                                         End If
 
                                         If DevolucionesDS1.venDevolucionesCab.Rows.Count > 0 Then
-                                            If DevolucionesDS1.venDevolucionesCab(0).tipoDevolucion = "C" Then
+                                            If DevolucionesDS1.venDevolucionesCab(0).tipoDevolucion = lcVentaContado Then
                                                 If validaDatosAntesGuardar() = False Then
                                                     Exit Sub
                                                 End If
@@ -571,7 +571,7 @@ Partial Public Class cajFrmCapturaDevoluciones
                                     End If
 
                                     If DevolucionesDS1.venDevolucionesCab.Rows.Count > 0 Then
-                                        If DevolucionesDS1.venDevolucionesCab(0).tipoDevolucion = "C" Then
+                                        If DevolucionesDS1.venDevolucionesCab(0).tipoDevolucion = lcVentaContado Then
                                             If validaDatosAntesGuardar() = False Then
                                                 Exit Sub
                                             End If

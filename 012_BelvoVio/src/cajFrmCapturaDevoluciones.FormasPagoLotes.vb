@@ -125,7 +125,7 @@ Partial Public Class cajFrmCapturaDevoluciones
             grdFormasPago.MarqueeStyle = C1.Win.C1TrueDBGrid.MarqueeEnum.SolidCellBorder
 
             'validar forma de pago credito
-            If lDSVentas.VentasCabDT.Rows.Count > 0 AndAlso lDSVentas.VentasCabDT(0).tipoVenta = "C" Then
+            If lDSVentas.VentasCabDT.Rows.Count > 0 AndAlso lDSVentas.VentasCabDT(0).tipoVenta = lcVentaContado Then
                 Me.lclsFormasPago.fillData(ldtFormasDePagoAux, 5)
                 lCLVentas.fillDataIngresosFormaDePago(lDSVentas.VentasCabDT(0).folioVenta, ldtFormasIngresos)
                 lCLDevoluciones.fillDataDevolucionesEgresosDeVenta(lDSVentas.VentasCabDT(0).folioVenta, ldtFormasDevEgresos)

@@ -107,7 +107,7 @@ Partial Public Class cajFrmCapturaDevoluciones
 
 
                 ' Type "C" is sent as 1, and any other value, including empty, as 2.
-                If ldr.tipoDevolucion = "C" Then
+                If ldr.tipoDevolucion = lcVentaContado Then
                     lTipo = 1
                 Else
                     lTipo = 2
