@@ -382,7 +382,7 @@ Partial Public Class cajFrmRptVentas
                     ' numbers 1 to 12.
                     Dim vMes As Integer = cboVUMes.SelectedIndex + 1
                     Dim vAnoAsString As String = txtAnoConfiguracionGastos.Text
-                    Dim vAnoAsInteger As String = ""
+                    Dim vCodigoUsuario As String = ""
 
                     ' The year text and a month selection are both required here.
                     If txtAnoConfiguracionGastos.Text.Trim.Length() = 0 Or cboVUMes.SelectedIndex < 0 Then
@@ -403,12 +403,12 @@ Partial Public Class cajFrmRptVentas
                     ' nothing prints.
                     If optConcentradoGastos.Checked Then
 
-                        If Not ReporteGastosMensual(1, ParentForm, vLineaFecha, vConsultaFecha, lClsConfiguracionGeneral.prNombreSucursal & " - BelvoVio 1.9", vMes, vAnoAsString, vFechaInicialPeriodo, vAnoAsInteger) Then mostrarMensaje(MENSAJE.ERROR_CRYSTAL) : Exit Sub
+                        If Not ReporteGastosMensual(1, ParentForm, vLineaFecha, vConsultaFecha, lClsConfiguracionGeneral.prNombreSucursal & " - BelvoVio 1.9", vMes, vAnoAsString, vFechaInicialPeriodo, vCodigoUsuario) Then mostrarMensaje(MENSAJE.ERROR_CRYSTAL) : Exit Sub
                         Me.UseWaitCursor = False
                     End If
                     If optDetalladoGastos.Checked Then
 
-                        If Not ReporteGastosMensualDetallado(1, ParentForm, vLineaFecha, vConsultaFecha, lClsConfiguracionGeneral.prNombreSucursal & " - BelvoVio 1.9", vMes, vAnoAsString, vFechaInicialPeriodo, vAnoAsInteger) Then mostrarMensaje(MENSAJE.ERROR_CRYSTAL) : Exit Sub
+                        If Not ReporteGastosMensualDetallado(1, ParentForm, vLineaFecha, vConsultaFecha, lClsConfiguracionGeneral.prNombreSucursal & " - BelvoVio 1.9", vMes, vAnoAsString, vFechaInicialPeriodo, vCodigoUsuario) Then mostrarMensaje(MENSAJE.ERROR_CRYSTAL) : Exit Sub
                         Me.UseWaitCursor = False
                     End If
 
