@@ -304,11 +304,11 @@ Partial Public Class cajFrmRegistroFacturas
                         ' The QR image is built from issuer RFC, receptor RFC, total and UUID,
                         ' written to the jpg path, then read back as bytes for the report.
                         lclsFacturacion.GenerarCodigoBidimensional(cp.Emisor.rfc, cp.Receptor.rfc, cp.total, cp.Complemento.Any(0).GetAttribute("UUID"), lstrNombreArchJpg)
-                        Dim Ficha As System.IO.FileStream
-                        Ficha = New System.IO.FileStream(lstrNombreArchJpg, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                        Dim bytes(Ficha.Length) As Byte
-                        Ficha.Read(bytes, 0, Ficha.Length)
-                        Ficha.Close()
+                        Dim fsCBB As System.IO.FileStream
+                        fsCBB = New System.IO.FileStream(lstrNombreArchJpg, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                        Dim bytes(fsCBB.Length) As Byte
+                        fsCBB.Read(bytes, 0, fsCBB.Length)
+                        fsCBB.Close()
                         ldtFacturasImagenesDT.Item(0).logoCodigoBidimensional = bytes
                         ldtFacturasImagenesDT.AcceptChanges()
                     Case uTipoComprobante.CFCBB
@@ -329,8 +329,8 @@ Partial Public Class cajFrmRegistroFacturas
                     ' CFCBB PDFs go to the user's temp folder and no XML is saved. The other types
                     ' save the XML and the PDF side by side in the configured folder, both named
                     ' serie-folio_yyyyMMdd-hhmmss.
-                    Dim blah As String = My.Computer.FileSystem.SpecialDirectories.Temp
-                    lstrNombreArchPDF = blah & "\" & lstrSerieFolio & "_" & DateTime.Parse(cp.fecha).ToString("yyyyMMdd-hhmmss") & ".pdf"
+                    Dim lDirectorioTemporal As String = My.Computer.FileSystem.SpecialDirectories.Temp
+                    lstrNombreArchPDF = lDirectorioTemporal & "\" & lstrSerieFolio & "_" & DateTime.Parse(cp.fecha).ToString("yyyyMMdd-hhmmss") & ".pdf"
                 Else
                     lstrNombreArchJpg = lstrRuta & lstrSerieFolio & "_" & DateTime.Parse(cp.fecha).ToString("yyyyMMdd-hhmmss") & ".xml"
                     cp.GuardaComprobanteXml(lstrNombreArchJpg, cp)
