@@ -472,7 +472,6 @@ Partial Public Class ConfiguracionGeneral
     ''' </summary>
     Private Function TraerRutaImpresora() As String
         Try
-            Dim valorRutaImpresora As String
             Dim regstro As Microsoft.Win32.RegistryKey
             regstro = Microsoft.Win32.Registry.LocalMachine
 
@@ -487,8 +486,7 @@ Partial Public Class ConfiguracionGeneral
             If regstro.GetValue("Ruta_Impresora") Is Nothing Then
                 Return ""
             End If
-            valorRutaImpresora = regstro.GetValue("Ruta_Impresora")
-            Return valorRutaImpresora
+            Return regstro.GetValue("Ruta_Impresora")
 
         Catch ex As Exception
             Return ""

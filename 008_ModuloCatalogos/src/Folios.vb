@@ -271,8 +271,7 @@ Public Class Folios
 
             End If
             ' For example, prefijo "F" with folio "A123" gives "F000000123".
-            Dim Consecutivo As String = prefijo & Microsoft.VisualBasic.Right("000000000" & Numero, 9)
-            Return Consecutivo
+            Return prefijo & Microsoft.VisualBasic.Right("000000000" & Numero, 9)
         Catch ex As Exception
             Throw New Exception("Error al tratar de rellenar el folio", ex)
         End Try
