@@ -383,17 +383,17 @@ Partial Public Class ConfiguracionGeneral
             ' That identity needs permission to back up basedatos on servidor.
             constructor.IntegratedSecurity = True
             constructor.InitialCatalog = basedatos
-            Dim strConexion As SqlConnection = New SqlConnection(constructor.ConnectionString)
+            Dim sqlConexion As SqlConnection = New SqlConnection(constructor.ConnectionString)
             Try
                 Dim sqlCommand As SqlCommand
                 Dim backup As String
                 backup = basedatos + ".bak"
-                strConexion.Open()
+                sqlConexion.Open()
                 ' BACKUP runs on the SQL Server machine, so ruta is a folder as seen by the
                 ' server, not by the client. INIT overwrites the backup sets already in the file,
                 ' so each run replaces the previous copy. STATS = 10 reports progress every 10
                 ' percent.
-                sqlCommand = New SqlCommand("BACKUP DATABASE @basedatos TO DISK = @archivo WITH NOFORMAT, INIT, NAME = @nombre, SKIP, STATS = 10", strConexion)
+                sqlCommand = New SqlCommand("BACKUP DATABASE @basedatos TO DISK = @archivo WITH NOFORMAT, INIT, NAME = @nombre, SKIP, STATS = 10", sqlConexion)
                 sqlCommand.Parameters.Add("@basedatos", SqlDbType.NVarChar).Value = basedatos
                 ' With ruta "D:\Respaldos" and basedatos "Ventas", the file is
                 ' "D:\Respaldos\Ventas.bak". The name carries nothing that changes per run, so
@@ -406,7 +406,7 @@ Partial Public Class ConfiguracionGeneral
                 Respaldo = False
             Finally
                 ' The connection is closed whether the backup succeeded or failed.
-                strConexion.Close()
+                sqlConexion.Close()
             End Try
         Catch exs As Exception
             Respaldo = False

@@ -24,11 +24,11 @@ Partial Public Class ConfiguracionGeneral
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
                 ' Always row 0. With one row allowed there is no key lookup, and no ID can be
                 ' passed in.
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
                 ' The read-only flag is cleared here as well. The getter therefore changes the
                 ' table's schema as a side effect of a plain read.
                 ldtConfiguracionFacturaElectronica.fechaAprobacionCBBColumn.ReadOnly = False
-                Return _Rows.fechaAprobacionCBB
+                Return _Fila.fechaAprobacionCBB
             Catch ex As Exception
                 ' Every failure is rethrown with the same generic message. Callers must read
                 ' InnerException to tell an empty table from a duplicate row or a null column.
@@ -38,11 +38,11 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As Date)
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
                 ' A column marked read-only makes the assignment below throw ReadOnlyException, so
                 ' the flag is cleared before writing the date.
                 ldtConfiguracionFacturaElectronica.fechaAprobacionCBBColumn.ReadOnly = False
-                _Rows.fechaAprobacionCBB = value
+                _Fila.fechaAprobacionCBB = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -58,13 +58,13 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
                 ' The typed row accessor throws StrongTypingException on DBNull, so a missing
                 ' image is checked first and returned as Nothing.
-                If _Rows.IsimagenCBBNull Then
+                If _Fila.IsimagenCBBNull Then
                     Return Nothing
                 End If
-                Return Bytes2Image(_Rows.imagenCBB)
+                Return Bytes2Image(_Fila.imagenCBB)
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -72,7 +72,7 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As Image)
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
                 Dim _Imagen As Image = value
                 ' Nothing clears the stored bytes instead of encoding an empty image.
                 If Not value Is Nothing Then
@@ -81,9 +81,9 @@ Partial Public Class ConfiguracionGeneral
                     ' Transparency and exact pixels are lost, so a value read back can differ from
                     ' the one written.
                     _Imagen.Save(_Memory, System.Drawing.Imaging.ImageFormat.Jpeg)
-                    _Rows.imagenCBB = _Memory.ToArray()
+                    _Fila.imagenCBB = _Memory.ToArray()
                 Else
-                    _Rows.imagenCBB = Nothing
+                    _Fila.imagenCBB = Nothing
                 End If
             Catch ex As Exception
                 ' The message text differs from the other setters, so don't match on it when
@@ -102,10 +102,10 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
                 ' No null check here or in the other string getters. A DBNull column makes the
                 ' typed accessor throw, and that surfaces as the generic read error.
-                Return _Rows.tipoPersona
+                Return _Fila.tipoPersona
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -113,8 +113,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As String)
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                _Rows.tipoPersona = value
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                _Fila.tipoPersona = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -129,8 +129,8 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                Return _Rows.facturaGlobal
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                Return _Fila.facturaGlobal
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -138,8 +138,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As String)
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                _Rows.facturaGlobal = value
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                _Fila.facturaGlobal = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -155,8 +155,8 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                Return _Rows.urlTimbradoPAX
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                Return _Fila.urlTimbradoPAX
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -164,8 +164,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As String)
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                _Rows.urlTimbradoPAX = value
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                _Fila.urlTimbradoPAX = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -180,8 +180,8 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                Return _Rows.usuarioTimbradoPAX
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                Return _Fila.usuarioTimbradoPAX
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -189,8 +189,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As String)
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                _Rows.usuarioTimbradoPAX = value
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                _Fila.usuarioTimbradoPAX = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -205,8 +205,8 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                Return _Rows.contrasenaTimbradoPAX
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                Return _Fila.contrasenaTimbradoPAX
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -214,8 +214,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As String)
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                _Rows.contrasenaTimbradoPAX = value
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                _Fila.contrasenaTimbradoPAX = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -230,8 +230,8 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                Return _Rows.urlCancelacionPAX
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                Return _Fila.urlCancelacionPAX
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -239,8 +239,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As String)
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                _Rows.urlCancelacionPAX = value
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                _Fila.urlCancelacionPAX = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -254,8 +254,8 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                Return _Rows.usuarioCancelacionPAX
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                Return _Fila.usuarioCancelacionPAX
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -263,8 +263,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As String)
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                _Rows.usuarioCancelacionPAX = value
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                _Fila.usuarioCancelacionPAX = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -278,8 +278,8 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                Return _Rows.contrasenaCancelacionPAX
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                Return _Fila.contrasenaCancelacionPAX
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -287,8 +287,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As String)
             Try
                 If ldtConfiguracionFacturaElectronica.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
-                _Rows.contrasenaCancelacionPAX = value
+                Dim _Fila As ConfiguracionGeneralDS.ConfiguracionFacturaElectronicaDTRow = ldtConfiguracionFacturaElectronica.Rows(0)
+                _Fila.contrasenaCancelacionPAX = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -305,8 +305,8 @@ Partial Public Class ConfiguracionGeneral
                 ' More than one loaded program row throws. Only a table holding exactly one
                 ' program can be read or written through these properties.
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
-                Return _Rows.codigoProgramaBeneficios
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                Return _Fila.codigoProgramaBeneficios
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -314,8 +314,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As Integer)
             Try
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
-                _Rows.codigoProgramaBeneficios = value
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                _Fila.codigoProgramaBeneficios = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -329,8 +329,8 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
-                Return _Rows.usuario
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                Return _Fila.usuario
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -338,8 +338,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As String)
             Try
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
-                _Rows.usuario = value
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                _Fila.usuario = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -353,8 +353,8 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
-                Return _Rows.password
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                Return _Fila.password
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -362,8 +362,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As String)
             Try
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
-                _Rows.password = value
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                _Fila.password = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -377,8 +377,8 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
-                Return _Rows.codigoCadena
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                Return _Fila.codigoCadena
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -386,8 +386,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As String)
             Try
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
-                _Rows.codigoCadena = value
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                _Fila.codigoCadena = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -401,8 +401,8 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
-                Return _Rows.codigoSucursal
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                Return _Fila.codigoSucursal
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -410,8 +410,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As String)
             Try
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
-                _Rows.codigoSucursal = value
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                _Fila.codigoSucursal = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -425,8 +425,8 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
-                Return _Rows.webService
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                Return _Fila.webService
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -434,8 +434,8 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As String)
             Try
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
-                _Rows.webService = value
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                _Fila.webService = value
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
@@ -449,10 +449,10 @@ Partial Public Class ConfiguracionGeneral
         Get
             Try
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
                 ' Any nonzero byte reads as True, so both 255 written by this setter and 1 written
                 ' elsewhere come back as True.
-                Return CBool(_Rows.estatus)
+                Return CBool(_Fila.estatus)
             Catch ex As Exception
                 Throw New Exception("Error al tratar de leer esta propiedad", ex)
             End Try
@@ -460,10 +460,10 @@ Partial Public Class ConfiguracionGeneral
         Set(ByVal value As Boolean)
             Try
                 If ldtProgramasBeneficios.Rows.Count > 1 Then Throw New Exception("Debe de indicar el ID del registro")
-                Dim _Rows As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
+                Dim _Fila As ProgramasBeneficiosDS.programasBeneficiosDTRow = ldtProgramasBeneficios.Rows(0)
                 ' True is stored as 255, not 1, because VB converts True to a Byte with all bits
                 ' set; False is stored as 0.
-                _Rows.estatus = CByte(value)
+                _Fila.estatus = CByte(value)
             Catch ex As Exception
                 Throw New Exception("Error al tratar de escribir en esta propiedad", ex)
             End Try
