@@ -448,18 +448,18 @@ Public Class UsuariosRoles
       Throw New Exception("Debe de especificar la clave del elemento a buscar.")
     End If
 
-    Dim lIDCliente As Integer
+    Dim lIDUsuario As Integer
 
     Try
       Dim lrwUser As CalleRo.UsuarioRolDS.UsuariosRow
       lrwUser = CType(ldtUserRol.Rows(0), CalleRo.UsuarioRolDS.UsuariosRow)
 
-      lIDCliente = CInt(lCifraDecifra.Decifrar(lrwUser.IDUsuario).Trim())
+      lIDUsuario = CInt(lCifraDecifra.Decifrar(lrwUser.IDUsuario).Trim())
     Catch ex As Exception
       Throw New Exception("Error al trara de actualizar la informacion.", ex)
     End Try
 
-    UpdateData(lIDCliente, LogIn, Password, NombUsuario, Rol, ExpiraPassword, FechaExpiracionPassword, ExpiraVigencia, FechaVigencia, EstatusActivo)
+    UpdateData(lIDUsuario, LogIn, Password, NombUsuario, Rol, ExpiraPassword, FechaExpiracionPassword, ExpiraVigencia, FechaVigencia, EstatusActivo)
   End Sub
 
   Friend Sub UpdateData(ByVal IDUsuario As Integer, ByVal LogIn As String, ByVal Password As String, ByVal NombUsuario As String, ByVal Rol As Boolean, ByVal ExpiraPassword As Boolean, ByVal FechaExpiracionPassword As Date, ByVal ExpiraVigencia As Boolean, ByVal FechaVigencia As Date, ByVal EstatusActivo As Boolean)
@@ -631,8 +631,8 @@ Public Class UsuariosRoles
     Try
       Dim lrwAsig As CalleRo.UsuarioRolDS.UsuariosAsignadosDecifradosRow
 
-      Dim ldtRol As CalleRo.UsuarioRolDS.UsuariosRow
-      ldtRol = CType(ldtUserRol.Rows(0), CalleRo.UsuarioRolDS.UsuariosRow)
+      Dim lrwRol As CalleRo.UsuarioRolDS.UsuariosRow
+      lrwRol = CType(ldtUserRol.Rows(0), CalleRo.UsuarioRolDS.UsuariosRow)
 
       If bUsaTransaccionInterna Then lcnConexion.BeginTran()
 
@@ -645,9 +645,9 @@ Public Class UsuariosRoles
             With .Parameters
               .Clear()
 
-              .Add("@IDUsuario", SqlDbType.Char, 5).Value = ldtRol.IDUsuario
+              .Add("@IDUsuario", SqlDbType.Char, 5).Value = lrwRol.IDUsuario
               .Add("@Seg_IDUsuario", SqlDbType.Char, 5).Value = lrwAsig.IDUsuarioCifrado
-              .Add("@CabeceroEsRol", SqlDbType.Bit).Value = (lCifraDecifra.Decifrar(ldtRol.Rol) = "T")
+              .Add("@CabeceroEsRol", SqlDbType.Bit).Value = (lCifraDecifra.Decifrar(lrwRol.Rol) = "T")
               .Add("@Pertenece", SqlDbType.Bit).Value = lrwAsig.chk
             End With
           End With
