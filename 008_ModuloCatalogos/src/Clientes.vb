@@ -284,9 +284,9 @@ Partial Public Class Clientes
 
     Private Function afectarBD() As Boolean
         Try
-            Dim _Tabla As String = ""
+            Dim _Procedimiento As String = ""
             Dim _Key As String = ""
-            Dim lintIdentidad As Integer
+            Dim lintOpcion As Integer
 
             ' The procedure is chosen from the row state: insert for added rows, delete for
             ' removed ones and update for modified ones.
@@ -300,22 +300,22 @@ Partial Public Class Clientes
                     End If
 
                     If .RowState = DataRowState.Added Then
-                        _Tabla = "upIClientes"
+                        _Procedimiento = "upIClientes"
                         _Key = "codigoCliente"
-                        lintIdentidad = 0
+                        lintOpcion = 0
                     ElseIf .RowState = DataRowState.Deleted Then
-                        _Tabla = "upEClientes"
+                        _Procedimiento = "upEClientes"
                         _Key = ""
-                        lintIdentidad = 1
+                        lintOpcion = 1
                     ElseIf .RowState = DataRowState.Modified Then
-                        _Tabla = "upMClientes"
+                        _Procedimiento = "upMClientes"
                         _Key = ""
-                        lintIdentidad = 1
+                        lintOpcion = 1
                     ElseIf .RowState = DataRowState.Unchanged Then
                         Continue For
                     End If
 
-                    Call MyBase.afectarBD("catClientesCat", _Tabla, _Key, lintIdentidad, "codigoCliente", .codigoCliente, "nombreCliente", .nombreCliente,
+                    Call MyBase.afectarBD("catClientesCat", _Procedimiento, _Key, lintOpcion, "codigoCliente", .codigoCliente, "nombreCliente", .nombreCliente,
                                         "aliasCliente", .aliasCliente, "RFC", .RFC, "fechaAlta", .fechaAlta, "estatus", .estatus, "tipoCliente", .tipoCliente, "direccion", .direccion,
                                         "colonia", .colonia, "codigoPostal", .codigoPostal, "ciudad", .ciudad, "municipioDelegacion", .municipioDelegacion, "estado", .estado,
                                         "telefono", .telefono, "observaciones", .observaciones, "mensaje", .mensaje, "tipoPrecio", .tipoPrecio, "correoElectronico", .correoElectronico, "codigoFormaPagoFacturaCredito", .codigoFormaPagoFacturaCredito)
@@ -347,16 +347,16 @@ Partial Public Class Clientes
                     If .RowState = DataRowState.Deleted OrElse .RowState = DataRowState.Unchanged Then Continue For
 
                     If .RowState = DataRowState.Added Then
-                        _Tabla = "upIClientesInformacionCredito"
+                        _Procedimiento = "upIClientesInformacionCredito"
                         _Key = "codigoCliente"
-                        lintIdentidad = 0
+                        lintOpcion = 0
                     ElseIf .RowState = DataRowState.Modified Then
-                        _Tabla = "upMClientesInformacionCredito"
+                        _Procedimiento = "upMClientesInformacionCredito"
                         _Key = ""
-                        lintIdentidad = 1
+                        lintOpcion = 1
                     End If
 
-                    Call MyBase.afectarBD("catClientesInformacionCredito", _Tabla, "", lintIdentidad, "codigoCliente", .codigoCliente, "tipoPrecio", .tipoPrecio, "limiteCredito", .limiteCredito,
+                    Call MyBase.afectarBD("catClientesInformacionCredito", _Procedimiento, "", lintOpcion, "codigoCliente", .codigoCliente, "tipoPrecio", .tipoPrecio, "limiteCredito", .limiteCredito,
                             "diasCredito", .diasCredito, "descuentoGeneral", .descuentoGeneral, "emitirContraVales", .emitirContraVales, "limitarCredito", .limitarCredito,
                             "suspendido", .suspendido, "porcentajeCopago", .porcentajeCopago, "importeCopago", .importeCopago)
 
@@ -745,11 +745,11 @@ Partial Public Class Clientes
             Ticket.AnadirLineaCabeza(" ")
             Ticket.AnadirLineaCabeza(" ")
 
-            Dim fecha1 As String = ""
+            Dim lineaTicket As String = ""
 
-            fecha1 = ((fechaPago.Date.ToString("dd/MMM/yyyy").ToUpper) & " " & (String.Format("{0:t}", fechaPago).ToUpper))
+            lineaTicket = ((fechaPago.Date.ToString("dd/MMM/yyyy").ToUpper) & " " & (String.Format("{0:t}", fechaPago).ToUpper))
 
-            Ticket.AnadirLineaCabeza(Ticket.alinearTextoDerecha(fecha1))
+            Ticket.AnadirLineaCabeza(Ticket.alinearTextoDerecha(lineaTicket))
             Ticket.AnadirLineaCabeza("CLIENTE: " & dtCliente(0).nombreCliente.Trim.ToUpper)
             Ticket.AnadirLineaCabeza("CAJERO: " & strCajero.Trim)
             Ticket.AnadirLineaSubcabeza(StrDup(cantidadColumnas, "-"))
@@ -759,15 +759,15 @@ Partial Public Class Clientes
             ' "IMPORTE ABONO: " is 15 characters and the amount is padded to 12, so subtracting 27
             ' makes the amount end on the last column. Example: with 40 columns, 13 spaces go
             ' between them. Fewer than 27 columns makes Space throw.
-            fecha1 = ("IMPORTE ABONO: " & Space(cantidadColumnas - 27) & Right(Space(12) & Format(importePago, "$ ###,##0.00"), 12))
-            fecha1 = Ticket.cambiarCaracteres(fecha1)
+            lineaTicket = ("IMPORTE ABONO: " & Space(cantidadColumnas - 27) & Right(Space(12) & Format(importePago, "$ ###,##0.00"), 12))
+            lineaTicket = Ticket.cambiarCaracteres(lineaTicket)
 
-            Ticket.AnadirElemento(Ticket.alinearTextoDerecha(fecha1))
+            Ticket.AnadirElemento(Ticket.alinearTextoDerecha(lineaTicket))
             Ticket.AnadirElemento(" ")
             Ticket.AnadirElemento(" ")
 
-            fecha1 = ("Son: (") & Ticket.ConLetra(importePago) & " )"
-            Ticket.AnadirTotal(fecha1)
+            lineaTicket = ("Son: (") & Ticket.ConLetra(importePago) & " )"
+            Ticket.AnadirTotal(lineaTicket)
 
             Ticket.AnadirTotal(" ")
             If folioPago <> "" Then
