@@ -315,7 +315,7 @@ Partial Public Class Proveedores
                                   ByVal codigoUsuarioCancelacion As String) As Boolean
         Try
             'Se cancela el pago
-            Dim liveres As Integer = afectarBD("comPagos", "upMPagosCompras", "", 1, _
+            Dim lwRes As Integer = afectarBD("comPagos", "upMPagosCompras", "", 1, _
                               "folioPago", folioPago, _
                               "codigoSucursal", codigoSucursal, _
                               "codigoProveedor", codigoProveedor, _
@@ -340,7 +340,7 @@ Partial Public Class Proveedores
 
             ' The result reflects only the update of the payment rows. The other three steps
             ' do not change it.
-            Return liveres > 0
+            Return lwRes > 0
         Catch ex As Exception
             Throw New Exception("Error al tratar de cancelar el pago a proveedor", ex)
         End Try
