@@ -130,11 +130,11 @@ Partial Public Class Clientes
             If ldtGeneral.Rows.Count > 0 Then
                 ' The customer code is read from the first column of the first row found by name,
                 ' so with several matches only the first customer's data is loaded.
-                traeDatos("catClientesInformacionCredito", "upCClientesInformacionCredito", ldtClientesInformacionCredito, 1, "codigoCliente", ldtGeneral.Rows(0).Item(0))
-                traeDatos("venVentasCredito", "upCVentasCredito", ldtClientesVentasCreditoCab, 2, "codigoCliente", ldtGeneral.Rows(0).Item(0), "codigoSucursal", codigoSucursal)
+                traeDatos("catClientesInformacionCredito", "upCClientesInformacionCredito", ldtClientesInformacionCredito, 1, "codigoCliente", ldtGeneral.Rows(0).Item(campo.codigoCliente))
+                traeDatos("venVentasCredito", "upCVentasCredito", ldtClientesVentasCreditoCab, 2, "codigoCliente", ldtGeneral.Rows(0).Item(campo.codigoCliente), "codigoSucursal", codigoSucursal)
 
-                traeDatos("venVentasCredito", "upCVentasCredito", ldtClientesVentasCreditoDet, 4, "codigoCliente", ldtGeneral.Rows(0).Item(0), "codigoSucursal", codigoSucursal)
-                traeDatos("venPagos", "upCPagos", ldtPagos, 1, "codigoCliente", ldtGeneral.Rows(0).Item(0), "codigoSucursal", codigoSucursal)
+                traeDatos("venVentasCredito", "upCVentasCredito", ldtClientesVentasCreditoDet, 4, "codigoCliente", ldtGeneral.Rows(0).Item(campo.codigoCliente), "codigoSucursal", codigoSucursal)
+                traeDatos("venPagos", "upCPagos", ldtPagos, 1, "codigoCliente", ldtGeneral.Rows(0).Item(campo.codigoCliente), "codigoSucursal", codigoSucursal)
             End If
             Return ldtGeneral.Rows.Count > 0
         Catch ex As Exception
@@ -326,12 +326,12 @@ Partial Public Class Clientes
                     If .RowState = DataRowState.Added Then
                         ' The code column must be writable before the generated value can be
                         ' stored in it.
-                        ldtGeneral.Columns(0).ReadOnly = False
+                        ldtGeneral.Columns(campo.codigoCliente).ReadOnly = False
                         .Item(campo.codigoCliente) = lcnConexion.Command.Parameters("@" & _Key).Value
                         ' Customers are saved before credit information so that the credit rows
                         ' carry the new code when they are inserted below.
                         For Each rowCliente As ClientesDS.ClientesInformacionCreditoDTRow In ldtClientesInformacionCredito
-                            rowCliente.codigoCliente = .Item(0)
+                            rowCliente.codigoCliente = .Item(campo.codigoCliente)
                         Next
                     ElseIf .RowState = DataRowState.Modified Then
 

@@ -260,8 +260,8 @@ Public Class Productos
             If ldtProductosCodigos.Rows.Count > 0 Then
                 traeDatos("catProductosCat", "upCProductos", ldtGeneral, opcion, "codigoProducto", ldtProductosCodigos.Item(0).codigoProducto)
                 If ldtGeneral.Rows.Count > 0 Then
-                    ldtGeneral.Columns.Item(9).ReadOnly = False
-                    ldtGeneral.Columns.Item(27).ReadOnly = False
+                    ldtGeneral.Columns.Item(campo.codigoLaboratorio).ReadOnly = False
+                    ldtGeneral.Columns.Item(campo.caducidad).ReadOnly = False
                 End If
 
             End If
@@ -295,7 +295,7 @@ Public Class Productos
             limpiarDatos()
             traeDatos("catProductosCat", "upCProductos", ldtGeneral, 2, "descripcionProducto", descripcionProducto)
             If ldtGeneral.Rows.Count > 0 Then
-                traeDatos("catProductosCodigosCat", "upCProductosCodigos", ldtProductosCodigos, 1, "codigoProducto", ldtGeneral.Rows(0).Item(0))
+                traeDatos("catProductosCodigosCat", "upCProductosCodigos", ldtProductosCodigos, 1, "codigoProducto", ldtGeneral.Rows(0).Item(campo.codigoProducto))
             End If
             Return ldtGeneral.Rows.Count > 0
         Catch ex As Exception
@@ -534,7 +534,7 @@ Public Class Productos
                     If (.RowState = DataRowState.Added Or .codigoProducto = 0) Then
                         ' The generated key column is read-only in the typed table, so the flag is
                         ' lifted before writing the returned key.
-                        ldtGeneral.Columns(0).ReadOnly = False
+                        ldtGeneral.Columns(campo.codigoProducto).ReadOnly = False
                         Me(campo.codigoProducto) = lcnConexion.Command.Parameters("@" + ls2).Value
                     End If
                     'Recorremos datos y afectamos...codigosproductos

@@ -65,7 +65,7 @@ Partial Public Class Proveedores
                                 "diasCredito", .diasCredito)
 
                     If .RowState = DataRowState.Added Then
-                        ldtGeneral.Columns(0).ReadOnly = False
+                        ldtGeneral.Columns(campo.codigoProveedor).ReadOnly = False
                         ' The new supplier code comes back in the output parameter named by
                         ' lsParametroAReturn ("@codigoProveedor"). It is copied into the inserted
                         ' row, and column 0 is made
