@@ -491,7 +491,7 @@ Public Class Vademecum
         Return producto
     End Function
 
-    Private Function WorkOrderNumberMatch(ByVal item As ResultadoBusqueda, ByVal searchArg As String) As Boolean
+    Private Function DescripcionCoincide(ByVal item As ResultadoBusqueda, ByVal searchArg As String) As Boolean
         Return item.prDescripcion.Equals(searchArg)
     End Function
 
