@@ -455,9 +455,9 @@ Public Class Productos
         Dim ldrProductosProveedoresCodigos As ProductosDS.ProveedoresCodigosDTRow
         Try
             'Recorremos datos y afectamos...productos
-            Dim ls As String = ""
-            Dim ls2 As String = ""
-            Dim resultado As Integer
+            Dim lsProcedimiento As String = ""
+            Dim lsParametroAReturn As String = ""
+            Dim liOpcion As Integer
 
             For Each ldrProductos In ldtGeneral.Rows
 
@@ -471,33 +471,33 @@ Public Class Productos
                     End If
                     ' Procedure choice by row state. Added rows, and Modified rows with
                     ' codigoProducto 0, are inserted and read back the key. Deleted rows go to
-                    ' upEProductos and other modified rows go to upMProductos. resultado is 0 for
+                    ' upEProductos and other modified rows go to upMProductos. liOpcion is 0 for
                     ' inserts and 1 otherwise and is passed through unchanged to the base method.
                     If .RowState = DataRowState.Added Then
-                        ls = "upIProductos"
-                        ls2 = "codigoProducto"
-                        resultado = 0
+                        lsProcedimiento = "upIProductos"
+                        lsParametroAReturn = "codigoProducto"
+                        liOpcion = 0
                     ElseIf .RowState = DataRowState.Deleted Then
-                        ls = "upEProductos"
-                        ls2 = ""
-                        resultado = 1
+                        lsProcedimiento = "upEProductos"
+                        lsParametroAReturn = ""
+                        liOpcion = 1
                     ElseIf .RowState = DataRowState.Modified Then
                         If ldrProductos.codigoProducto = 0 Then
-                            ls = "upIProductos"
-                            ls2 = "codigoProducto"
-                            resultado = 0
+                            lsProcedimiento = "upIProductos"
+                            lsParametroAReturn = "codigoProducto"
+                            liOpcion = 0
                         Else
-                            ls = "upMProductos"
-                            ls2 = ""
-                            resultado = 1
+                            lsProcedimiento = "upMProductos"
+                            lsParametroAReturn = ""
+                            liOpcion = 1
                         End If
                     End If
 
 
                     MyBase.afectarBD("catProductosCat", _
-                                            ls, _
-                                            ls2, _
-                                            resultado, _
+                                            lsProcedimiento, _
+                                            lsParametroAReturn, _
+                                            liOpcion, _
                                             "codigoProducto", .codigoProducto, _
                                             "descripcionProducto", .descripcionProducto, _
                                             "estatus", .estatus, _
@@ -528,14 +528,14 @@ Public Class Productos
                                             "caducidad", .caducidad)
                     ' A product inserted by this pass, including a Modified row whose
                     ' codigoProducto was still 0, gets its key back from the output parameter
-                    ' named by ls2 ("@codigoProducto"). The key is written through the default
+                    ' named by lsParametroAReturn ("@codigoProducto"). The key is written through the default
                     ' property, which always targets row 0 of ldtGeneral. Saving assumes the
                     ' product being saved is that first row.
                     If (.RowState = DataRowState.Added Or .codigoProducto = 0) Then
                         ' The generated key column is read-only in the typed table, so the flag is
                         ' lifted before writing the returned key.
                         ldtGeneral.Columns(campo.codigoProducto).ReadOnly = False
-                        Me(campo.codigoProducto) = lcnConexion.Command.Parameters("@" + ls2).Value
+                        Me(campo.codigoProducto) = lcnConexion.Command.Parameters("@" + lsParametroAReturn).Value
                     End If
                     'Recorremos datos y afectamos...codigosproductos
                     For Each ldrProductosCodigos In ldtProductosCodigos
