@@ -750,12 +750,12 @@ Public Class Productos
     ''' with no transaction opened here.
     ''' </summary>
     Public Sub AfectaBDMensajes(ByVal MensajesDT As ProductosDS.MensajesGridDTDataTable)
-        Dim ldrProductos As ProductosDS.MensajesGridDTRow
+        Dim ldrMensaje As ProductosDS.MensajesGridDTRow
         Try
 
-            For Each ldrProductos In MensajesDT
+            For Each ldrMensaje In MensajesDT
 
-                With ldrProductos
+                With ldrMensaje
                     If (.RowState = DataRowState.Added _
                    OrElse .RowState = DataRowState.Deleted _
                    OrElse .RowState = DataRowState.Modified) Then
@@ -772,7 +772,7 @@ Public Class Productos
 
                 End With
 
-            Next ldrProductos
+            Next ldrMensaje
 
         Catch ex As Exception
             Throw New Exception("Error al tratar de guardar la información en el catalogo", ex)
