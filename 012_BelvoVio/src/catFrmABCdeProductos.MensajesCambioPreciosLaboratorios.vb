@@ -770,7 +770,7 @@ Partial Public Class catFrmABCdeProductos
         Try
             Select Case e.ColIndex
                 Case 1
-                    Dim lLaboratorio As String = CType(lControl.Item(lControl.Row, 1), Object).ToString
+                    Dim lLaboratorio As String = lControl.Item(lControl.Row, 1).ToString
                     ' A blank name on a row that never had one gets code 0 and Modificar 0 and is
                     ' then removed with the grid's Delete. A blank name on a row that had one gets
                     ' its old name back instead, so a saved laboratory cannot be left without a
@@ -831,14 +831,14 @@ Partial Public Class catFrmABCdeProductos
 
             Select Case grdLaboratorios.Col
                 Case 1
-                    If CType(grdLaboratorios.Item(grdLaboratorios.Row, 1), Object).ToString.Trim.Length > 0 Then
-                        grdLaboratorios.Item(grdLaboratorios.Row, 1) = CType(grdLaboratorios.Item(grdLaboratorios.Row, 1), Object).ToString.ToUpper()
+                    If grdLaboratorios.Item(grdLaboratorios.Row, 1).ToString.Trim.Length > 0 Then
+                        grdLaboratorios.Item(grdLaboratorios.Row, 1) = grdLaboratorios.Item(grdLaboratorios.Row, 1).ToString.ToUpper()
                     End If
                     ' BeforeColUpdate runs before AfterColUpdate for the same edit, so this keeps
                     ' the text as it was before the edit. AfterColUpdate puts it back when the new
                     ' name is blank or repeated, and an empty value there means the row had no
                     ' earlier name.
-                    lLaboratorioAnterior = CType(e.OldValue, Object).ToString
+                    lLaboratorioAnterior = e.OldValue.ToString
             End Select
         Catch ex As Exception
             mostrarMensaje(ex)
@@ -861,10 +861,10 @@ Partial Public Class catFrmABCdeProductos
     Private Sub grdLaboratorios_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdLaboratorios.KeyDown
         Try
             If e.KeyCode = Keys.Delete Then
-                If CType(grdLaboratorios.Item(grdLaboratorios.Row, 2), Object).ToString = "" Then
+                If grdLaboratorios.Item(grdLaboratorios.Row, 2).ToString = "" Then
                     Exit Sub
                 End If
-                If CType(grdLaboratorios.Item(grdLaboratorios.Row, 2), Object) = 0 Then
+                If grdLaboratorios.Item(grdLaboratorios.Row, 2) = 0 Then
                     ' The edit is ended first so the grid does not write a pending value into a
                     ' row that is being removed.
                     grdLaboratorios.EditActive = False
