@@ -364,7 +364,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
                 GridConsultaRapidaColumnaFiltro = "nombreProveedor"
                 ' This records which input opened the grid. The grid's Enter and double-click
                 ' handlers act only when it matches txtNombreProveedor.
-                EntradaDatosConsultaRapida = CType(sender, Object).Name()
+                EntradaDatosConsultaRapida = sender.Name()
 
                 ' The supplier list is reloaded on each "?". If FillDataListado fails,
                 ' ldtProveedoresListado keeps the rows from the last successful load.
@@ -390,8 +390,8 @@ Partial Public Class catFrmABCdeProductosImportarExportar
                 ' the caret after the trimmed text.
                 grdConsultaRapida.Focus()
                 grdConsultaRapida.Row = 0
-                CType(sender, Object).Focus()
-                CType(sender, Object).SelectionStart = CType(sender, Object).Text.Trim.Length
+                sender.Focus()
+                sender.SelectionStart = sender.Text.Trim.Length
             End If
 
         Catch ex As Exception
