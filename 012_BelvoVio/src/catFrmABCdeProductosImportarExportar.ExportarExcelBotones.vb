@@ -129,9 +129,9 @@ Partial Public Class catFrmABCdeProductosImportarExportar
             rangos = hoja.Range("A1:" & nombreColumna(dt.Columns.Count) & (dt.Rows.Count + 1).ToString)
             rangos.Select()
             rangos.Columns.AutoFit()
-            ' -4143 is Excel's XlFileFormat value xlWorkbookNormal, so the file is written in the
-            ' workbook format rather than taken from the extension of ruta.
-            Exc.ActiveWorkbook.SaveAs(ruta, -4143)
+            ' xlWorkbookNormal writes the file in the workbook format rather than taking it from
+            ' the extension of ruta.
+            Exc.ActiveWorkbook.SaveAs(ruta, Microsoft.Office.Interop.Excel.XlFileFormat.xlWorkbookNormal)
             ' Excel is quit, the COM references are dropped, and a collection is forced so the
             ' Excel process started above can end.
             Exc.Quit()
