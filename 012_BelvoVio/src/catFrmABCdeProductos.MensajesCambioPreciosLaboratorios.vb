@@ -84,8 +84,8 @@ Partial Public Class catFrmABCdeProductos
         codigoProductoProveedor
     End Enum
     ''' <summary>
-    ''' The grdLaboratorios handlers use the literal indexes 0, 1 and 2 in this order, so the grid
-    ''' columns must stay in this order: code, description, Modificar.
+    ''' The grdLaboratorios handlers index the grid by these members, so the grid columns must stay
+    ''' in this order: code, description, Modificar.
     ''' </summary>
     Private Enum colLab As Integer
         codigoLaboratorio
@@ -769,19 +769,19 @@ Partial Public Class catFrmABCdeProductos
         Dim lControl As C1.Win.C1TrueDBGrid.C1TrueDBGrid = CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid)
         Try
             Select Case e.ColIndex
-                Case 1
-                    Dim lLaboratorio As String = lControl.Item(lControl.Row, 1).ToString
+                Case colLab.descripcionLaboratorio
+                    Dim lLaboratorio As String = lControl.Item(lControl.Row, colLab.descripcionLaboratorio).ToString
                     ' A blank name on a row that never had one gets code 0 and Modificar 0 and is
                     ' then removed with the grid's Delete. A blank name on a row that had one gets
                     ' its old name back instead, so a saved laboratory cannot be left without a
                     ' name.
                     If lLaboratorio = "" Then
                         If lLaboratorioAnterior = "" Then
-                            lControl.Item(lControl.Row, 0) = 0
-                            lControl.Item(lControl.Row, 2) = 0
+                            lControl.Item(lControl.Row, colLab.codigoLaboratorio) = 0
+                            lControl.Item(lControl.Row, colLab.Modificar) = 0
                             lControl.Delete()
                         Else
-                            lControl.Item(lControl.Row, 1) = lLaboratorioAnterior
+                            lControl.Item(lControl.Row, colLab.descripcionLaboratorio) = lLaboratorioAnterior
                         End If
                     Else
                         ' The name is matched against every row already in LaboratoriosGridDT,
@@ -800,7 +800,7 @@ Partial Public Class catFrmABCdeProductos
                             End If
                             grdLaboratorios.Focus()
                             grdLaboratorios.Row = grdLaboratorios.Row + 1
-                            grdLaboratorios.Col = 1
+                            grdLaboratorios.Col = colLab.descripcionLaboratorio
                         Else
                             ' On a repeated name, message 83 is shown. The row is then either
                             ' removed, when it had no previous name, or set back to its previous
@@ -809,7 +809,7 @@ Partial Public Class catFrmABCdeProductos
                             If lLaboratorioAnterior = "" Then
                                 lControl.Delete()
                             Else
-                                lControl.Item(lControl.Row, 1) = lLaboratorioAnterior
+                                lControl.Item(lControl.Row, colLab.descripcionLaboratorio) = lLaboratorioAnterior
                             End If
                         End If
                     End If
@@ -830,9 +830,9 @@ Partial Public Class catFrmABCdeProductos
             Dim lcolumna As Integer = grdLaboratorios.Col
 
             Select Case grdLaboratorios.Col
-                Case 1
-                    If grdLaboratorios.Item(grdLaboratorios.Row, 1).ToString.Trim.Length > 0 Then
-                        grdLaboratorios.Item(grdLaboratorios.Row, 1) = grdLaboratorios.Item(grdLaboratorios.Row, 1).ToString.ToUpper()
+                Case colLab.descripcionLaboratorio
+                    If grdLaboratorios.Item(grdLaboratorios.Row, colLab.descripcionLaboratorio).ToString.Trim.Length > 0 Then
+                        grdLaboratorios.Item(grdLaboratorios.Row, colLab.descripcionLaboratorio) = grdLaboratorios.Item(grdLaboratorios.Row, colLab.descripcionLaboratorio).ToString.ToUpper()
                     End If
                     ' BeforeColUpdate runs before AfterColUpdate for the same edit, so this keeps
                     ' the text as it was before the edit. AfterColUpdate puts it back when the new
@@ -861,10 +861,10 @@ Partial Public Class catFrmABCdeProductos
     Private Sub grdLaboratorios_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdLaboratorios.KeyDown
         Try
             If e.KeyCode = Keys.Delete Then
-                If grdLaboratorios.Item(grdLaboratorios.Row, 2).ToString = "" Then
+                If grdLaboratorios.Item(grdLaboratorios.Row, colLab.Modificar).ToString = "" Then
                     Exit Sub
                 End If
-                If grdLaboratorios.Item(grdLaboratorios.Row, 2) = 0 Then
+                If grdLaboratorios.Item(grdLaboratorios.Row, colLab.Modificar) = 0 Then
                     ' The edit is ended first so the grid does not write a pending value into a
                     ' row that is being removed.
                     grdLaboratorios.EditActive = False
