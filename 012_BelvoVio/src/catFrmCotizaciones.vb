@@ -138,7 +138,7 @@ Public Class catFrmCotizaciones
                 .AllowRowSizing = C1.Win.C1TrueDBGrid.RowSizingEnum.None
                 .AllowVerticalSplit = False
                 .Splits(0).DisplayColumns(ColumnaGridConsultaClientes.codigoCliente).Visible = False
-                .Splits(0).DisplayColumns(1).Visible = True
+                .Splits(0).DisplayColumns(ColumnaGridConsultaClientes.nombreCliente).Visible = True
                 .Columns(ColumnaGridConsultaClientes.nombreCliente).Caption = "Cliente"
                 .Splits(0).DisplayColumns(ColumnaGridConsultaClientes.codigoCliente).Locked = True
                 .Splits(0).DisplayColumns(ColumnaGridConsultaClientes.nombreCliente).Locked = True
@@ -642,9 +642,8 @@ Public Class catFrmCotizaciones
             ' text still matches the chosen client.
             If EntradaDatosConsultaRapida = txtFiltro.Name Then
                 lcodigoCliente = ConsultaRapidaValorRegresado
-                ' Column 1 is nombreCliente of the client lookup.
-                lnombreCliente = grdConsultaRapida(grdConsultaRapida.Row, 1)
-                txtFiltro.Text = grdConsultaRapida(grdConsultaRapida.Row, 1)
+                lnombreCliente = grdConsultaRapida(grdConsultaRapida.Row, ColumnaGridConsultaClientes.nombreCliente)
+                txtFiltro.Text = grdConsultaRapida(grdConsultaRapida.Row, ColumnaGridConsultaClientes.nombreCliente)
             End If
         Catch ex As Exception
             mostrarMensaje(ex)
@@ -656,8 +655,8 @@ Public Class catFrmCotizaciones
             If e.KeyCode = Keys.Enter Then
                 If EntradaDatosConsultaRapida = txtFiltro.Name Then
                     lcodigoCliente = ConsultaRapidaValorRegresado
-                    lnombreCliente = grdConsultaRapida(grdConsultaRapida.Row, 1)
-                    txtFiltro.Text = grdConsultaRapida(grdConsultaRapida.Row, 1)
+                    lnombreCliente = grdConsultaRapida(grdConsultaRapida.Row, ColumnaGridConsultaClientes.nombreCliente)
+                    txtFiltro.Text = grdConsultaRapida(grdConsultaRapida.Row, ColumnaGridConsultaClientes.nombreCliente)
                 End If
             End If
         Catch ex As Exception
