@@ -776,11 +776,11 @@ Public Class catFrmConsultaVademecum
     End Sub
 
     ''' <summary>
-    ''' Despite the name of hidegColumns, True shows Presentación and División and False hides them.
+    ''' With showColumns True, Presentación and División are shown; False hides them.
     ''' With both shown, the visible widths are 40 + widthColumn_1 + 225 + 225, for example 40 + 300
     ''' + 450 = 790 for a brand search.
     ''' </summary>
-    Private Sub SettingMainGrid(ByVal height As Integer, ByVal headerCaption As String, ByVal widthColumn_1 As Integer, Optional ByVal hidegColumns As Boolean = True)
+    Private Sub SettingMainGrid(ByVal height As Integer, ByVal headerCaption As String, ByVal widthColumn_1 As Integer, Optional ByVal showColumns As Boolean = True)
         Try
             Me.grdMain.Height = height
             ' Positions 0 to 3 are fixed as No., the searched field, Presentación and División.
@@ -795,8 +795,8 @@ Public Class catFrmConsultaVademecum
             Me.grdMain.Splits(0).DisplayColumns(2).Width = 225
             Me.grdMain.Splits(0).DisplayColumns(3).Width = 225
 
-            Me.grdMain.Splits(0).DisplayColumns(2).Visible = hidegColumns
-            Me.grdMain.Splits(0).DisplayColumns(3).Visible = hidegColumns
+            Me.grdMain.Splits(0).DisplayColumns(2).Visible = showColumns
+            Me.grdMain.Splits(0).DisplayColumns(3).Visible = showColumns
 
             Me.grdMain.Splits(0).DisplayColumns(0).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Near
         Catch ex As Exception
@@ -840,11 +840,11 @@ Public Class catFrmConsultaVademecum
     End Sub
 
     ''' <summary>
-    ''' hideLastCcolumns is a String. Boolean arguments become "True" or "False" and convert back to
-    ''' Boolean when assigned to Visible. Despite the name, True shows Presentación and División and
-    ''' False hides them.
+    ''' showColumns is a String. Boolean arguments become "True" or "False" and convert back to
+    ''' Boolean when assigned to Visible. True shows Presentación and División and False hides
+    ''' them.
     ''' </summary>
-    Private Sub SettingMarksGrid(ByVal grdWith As Integer, ByVal colWith_1 As Integer, ByVal colHeader As String, ByVal colWith_2 As Integer, ByVal colWith_3 As Integer, ByVal colWith_4 As Integer, Optional ByVal hideLastCcolumns As String = "True")
+    Private Sub SettingMarksGrid(ByVal grdWith As Integer, ByVal colWith_1 As Integer, ByVal colHeader As String, ByVal colWith_2 As Integer, ByVal colWith_3 As Integer, ByVal colWith_4 As Integer, Optional ByVal showColumns As String = "True")
         Try
             Me.grdMarcas.Width = grdWith
             Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(0).Width = colWith_1
@@ -858,8 +858,8 @@ Public Class catFrmConsultaVademecum
             Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(2).Width = colWith_3
             Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(3).Width = colWith_4
 
-            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(2).Visible = hideLastCcolumns
-            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(3).Visible = hideLastCcolumns
+            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(2).Visible = showColumns
+            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(3).Visible = showColumns
 
             Me.grdMain.Splits(0).DisplayColumns(0).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Near
         Catch ex As Exception
@@ -867,7 +867,7 @@ Public Class catFrmConsultaVademecum
         End Try
     End Sub
 
-    Private Sub SettingOthersGrid(ByVal grdWith As Integer, ByVal colWith_1 As Integer, ByVal colHeader As String, ByVal colWith_2 As Integer, ByVal colWith_3 As Integer, ByVal colWith_4 As Integer, Optional ByVal hideLastCcolumns As String = "True")
+    Private Sub SettingOthersGrid(ByVal grdWith As Integer, ByVal colWith_1 As Integer, ByVal colHeader As String, ByVal colWith_2 As Integer, ByVal colWith_3 As Integer, ByVal colWith_4 As Integer, Optional ByVal showColumns As String = "True")
         Try
             Me.grdOtraInformacion.Width = grdWith
             Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(0).Width = colWith_1
@@ -881,8 +881,8 @@ Public Class catFrmConsultaVademecum
             Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(2).Width = colWith_3
             Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(3).Width = colWith_4
 
-            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(2).Visible = hideLastCcolumns
-            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(3).Visible = hideLastCcolumns
+            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(2).Visible = showColumns
+            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(3).Visible = showColumns
 
             Me.grdMain.Splits(0).DisplayColumns(0).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Near
         Catch ex As Exception
