@@ -382,7 +382,7 @@ Public Class catFrmConsultaVademecum
     Private Sub catFrmConsultaVademecum_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             'Carga parámetros iniciales
-            Call LoadintInitiaValues()
+            Call LoadInitialValues()
             Call LoadMarkQuery()
             ' SelectedIndex moves from no selection to 0 here, which raises SelectedIndexChanged
             ' and applies the marca layout through LoadMarkQuery.
@@ -544,20 +544,20 @@ Public Class catFrmConsultaVademecum
                     resultadoEsperado = Me.clsVademecum.ObtenerInformacionPorMarca(Me.txtEditor.Text)
                     ' In this mode the not-found reset runs before binding. The grid is then sized
                     ' for brand rows with Presentación and División shown.
-                    If Not resultadoEsperado Then Call ShowMeesageInformationNotFound()
+                    If Not resultadoEsperado Then Call ShowMessageInformationNotFound()
                     If Me.clsVademecum.prInformacionGeneral.Count > 0 Then Me.grdMain.DataSource = Me.clsVademecum.prInformacionGeneral
                     Call SettingMainGrid(300, "Marca", 300, True)
                 Case TipoConsultaVademecum.principioActivo
                     resultadoEsperado = Me.clsVademecum.ObtenerInformacionPorPrincipio(Me.txtEditor.Text)
                     ' The other modes bind first. When the query reports nothing, the reset in
-                    ' ShowMeesageInformationNotFound clears the grid again.
+                    ' ShowMessageInformationNotFound clears the grid again.
                     If Me.clsVademecum.prInformacionGeneral.Count > 0 Then Me.grdMain.DataSource = Me.clsVademecum.prInformacionGeneral
                     If resultadoEsperado Then
                         ' Row 0 fills the secondary grids right after a search. Later rows are
                         ' loaded through grdMain_RowColChange.
                         Call LoadAddInformationPrincipioActivo(0)
                     Else
-                        Call ShowMeesageInformationNotFound()
+                        Call ShowMessageInformationNotFound()
                     End If
                 Case TipoConsultaVademecum.indicaciones
                     resultadoEsperado = Me.clsVademecum.ObtenerInformacionPorIndicaciones(Me.txtEditor.Text)
@@ -565,15 +565,15 @@ Public Class catFrmConsultaVademecum
                     If resultadoEsperado Then
                         Call LoadInformationToIndicationQuery(0)
                     Else
-                        Call ShowMeesageInformationNotFound()
+                        Call ShowMessageInformationNotFound()
                     End If
                 Case TipoConsultaVademecum.contraindicaciones
                     resultadoEsperado = Me.clsVademecum.ObtenerInforamcionPorContraIndiciones(Me.txtEditor.Text)
                     If Me.clsVademecum.prInformacionGeneral.Count > 0 Then Me.grdMain.DataSource = Me.clsVademecum.prInformacionGeneral
                     If resultadoEsperado Then
-                        Call LoadInformationToContrandicationQuery(0)
+                        Call LoadInformationToContraindicationQuery(0)
                     Else
-                        Call ShowMeesageInformationNotFound()
+                        Call ShowMessageInformationNotFound()
                     End If
                 Case TipoConsultaVademecum.contraindicacionesPorMarca
                     ' The brand lookup is shared with marca. Only the per-row detail differs:
@@ -581,9 +581,9 @@ Public Class catFrmConsultaVademecum
                     resultadoEsperado = Me.clsVademecum.ObtenerInformacionPorMarca(Me.txtEditor.Text)
                     If Me.clsVademecum.prInformacionGeneral.Count > 0 Then Me.grdMain.DataSource = Me.clsVademecum.prInformacionGeneral
                     If resultadoEsperado Then
-                        Call LoadInformationToContrandicationAndMarkQuery(0)
+                        Call LoadInformationToContraindicationAndMarkQuery(0)
                     Else
-                        Call ShowMeesageInformationNotFound()
+                        Call ShowMessageInformationNotFound()
                     End If
                 Case TipoConsultaVademecum.interacciones
                     resultadoEsperado = Me.clsVademecum.ObtenerInformacionPorInteracciones(Me.txtEditor.Text)
@@ -591,7 +591,7 @@ Public Class catFrmConsultaVademecum
                     If resultadoEsperado Then
                         Call LoadInformationToInteraction(0)
                     Else
-                        Call ShowMeesageInformationNotFound()
+                        Call ShowMessageInformationNotFound()
                     End If
             End Select
             Me.leventTime = resultadoEsperado
@@ -608,7 +608,7 @@ Public Class catFrmConsultaVademecum
     ''' result therefore empties all three grids and the typed search text, and leaves the layout of
     ''' the current mode.
     ''' </summary>
-    Private Sub ShowMeesageInformationNotFound()
+    Private Sub ShowMessageInformationNotFound()
         Try
             Call mostrarMensaje("No existe información con el dato de consulta proporcionado", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
             Select Case Me.cboTipoConsulta.SelectedIndex + 1
@@ -673,7 +673,7 @@ Public Class catFrmConsultaVademecum
         End Try
     End Sub
 
-    Private Sub LoadInformationToContrandicationQuery(ByVal indice As Integer)
+    Private Sub LoadInformationToContraindicationQuery(ByVal indice As Integer)
         Try
 
             Dim descripcion As String = Me.grdMain.Item(indice, "prDescripcion").ToString()
@@ -688,7 +688,7 @@ Public Class catFrmConsultaVademecum
         End Try
     End Sub
 
-    Private Sub LoadInformationToContrandicationAndMarkQuery(ByVal indice As Integer)
+    Private Sub LoadInformationToContraindicationAndMarkQuery(ByVal indice As Integer)
         Try
             Dim descripcion As String = Me.grdMain.Item(indice, "prDescripcion").ToString()
 
@@ -735,7 +735,7 @@ Public Class catFrmConsultaVademecum
         End Try
     End Sub
 
-    Private Sub LoadintInitiaValues()
+    Private Sub LoadInitialValues()
         Try
             Me.cboTipoConsulta.SelectedValue = ModuloCatalogos.TipoConsultaVademecum.marca
             Me.txtEditor.Focus()
@@ -844,19 +844,19 @@ Public Class catFrmConsultaVademecum
     ''' Boolean when assigned to Visible. True shows Presentación and División and False hides
     ''' them.
     ''' </summary>
-    Private Sub SettingMarksGrid(ByVal grdWith As Integer, ByVal colWith_1 As Integer, ByVal colHeader As String, ByVal colWith_2 As Integer, ByVal colWith_3 As Integer, ByVal colWith_4 As Integer, Optional ByVal showColumns As String = "True")
+    Private Sub SettingMarksGrid(ByVal grdWidth As Integer, ByVal colWidth_1 As Integer, ByVal colHeader As String, ByVal colWidth_2 As Integer, ByVal colWidth_3 As Integer, ByVal colWidth_4 As Integer, Optional ByVal showColumns As String = "True")
         Try
-            Me.grdMarcas.Width = grdWith
-            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(0).Width = colWith_1
+            Me.grdMarcas.Width = grdWidth
+            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(0).Width = colWidth_1
 
             Me.grdMarcas.Columns(0).Caption = "No."
             Me.grdMarcas.Columns(1).Caption = colHeader
             Me.grdMarcas.Columns(2).Caption = "Presentación"
             Me.grdMarcas.Columns(3).Caption = "División"
 
-            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(1).Width = colWith_2
-            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(2).Width = colWith_3
-            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(3).Width = colWith_4
+            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(1).Width = colWidth_2
+            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(2).Width = colWidth_3
+            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(3).Width = colWidth_4
 
             Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(2).Visible = showColumns
             Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(3).Visible = showColumns
@@ -867,19 +867,19 @@ Public Class catFrmConsultaVademecum
         End Try
     End Sub
 
-    Private Sub SettingOthersGrid(ByVal grdWith As Integer, ByVal colWith_1 As Integer, ByVal colHeader As String, ByVal colWith_2 As Integer, ByVal colWith_3 As Integer, ByVal colWith_4 As Integer, Optional ByVal showColumns As String = "True")
+    Private Sub SettingOthersGrid(ByVal grdWidth As Integer, ByVal colWidth_1 As Integer, ByVal colHeader As String, ByVal colWidth_2 As Integer, ByVal colWidth_3 As Integer, ByVal colWidth_4 As Integer, Optional ByVal showColumns As String = "True")
         Try
-            Me.grdOtraInformacion.Width = grdWith
-            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(0).Width = colWith_1
+            Me.grdOtraInformacion.Width = grdWidth
+            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(0).Width = colWidth_1
 
             Me.grdOtraInformacion.Columns(0).Caption = "No."
             Me.grdOtraInformacion.Columns(1).Caption = colHeader
             Me.grdOtraInformacion.Columns(2).Caption = "Presentación"
             Me.grdOtraInformacion.Columns(3).Caption = "División"
 
-            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(1).Width = colWith_2
-            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(2).Width = colWith_3
-            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(3).Width = colWith_4
+            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(1).Width = colWidth_2
+            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(2).Width = colWidth_3
+            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(3).Width = colWidth_4
 
             Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(2).Visible = showColumns
             Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(3).Visible = showColumns
@@ -1078,12 +1078,12 @@ Public Class catFrmConsultaVademecum
                     Call Me.LoadInformationToIndicationQuery(Me.grdMain.Row)
 
                 ElseIf Me.cboTipoConsulta.SelectedIndex + 1 = ModuloCatalogos.TipoConsultaVademecum.contraindicaciones Then
-                    Call Me.LoadInformationToContrandicationQuery(Me.grdMain.Row)
+                    Call Me.LoadInformationToContraindicationQuery(Me.grdMain.Row)
 
                 ElseIf Me.cboTipoConsulta.SelectedIndex + 1 = ModuloCatalogos.TipoConsultaVademecum.contraindicacionesPorMarca Then
                     ' This reapplies the full contraindicacionesPorMarca layout each time the row
                     ' changes, not just the data.
-                    Call Me.LoadInformationToContrandicationAndMarkQuery(Me.grdMain.Row)
+                    Call Me.LoadInformationToContraindicationAndMarkQuery(Me.grdMain.Row)
 
                 ElseIf Me.cboTipoConsulta.SelectedIndex + 1 = ModuloCatalogos.TipoConsultaVademecum.interacciones Then
                     Call Me.LoadInformationToInteraction(Me.grdMain.Row)
