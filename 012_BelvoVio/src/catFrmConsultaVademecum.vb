@@ -25,7 +25,7 @@ Public Class catFrmConsultaVademecum
     ''' <summary>
     ''' True only after the last search found data; see SearchingInformation.
     ''' </summary>
-    Dim leventTime As Boolean = False
+    Dim lBusquedaConResultado As Boolean = False
 #Region "Clases"
 
     Dim lCLProductos As Productos
@@ -392,7 +392,7 @@ Public Class catFrmConsultaVademecum
         End Try
     End Sub
 
-    Private Sub catFrmCotizaciones_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub catFrmConsultaVademecum_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         Try
 
         Catch ex As Exception
@@ -516,7 +516,7 @@ Public Class catFrmConsultaVademecum
     Private Sub SearchingInformation()
         ' Cleared first so an empty field, a failed credential check or an exception leaves it
         ' False. It becomes True only at the end, when the selected query reported a result.
-        Me.leventTime = False
+        Me.lBusquedaConResultado = False
         If Me.txtEditor.Text = String.Empty Then
             Call mostrarMensaje("Proporcione el dato por el cual se desea consultar", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
             ' The marker stays until the next search clears it.
@@ -594,10 +594,10 @@ Public Class catFrmConsultaVademecum
                         Call ShowMessageInformationNotFound()
                     End If
             End Select
-            Me.leventTime = resultadoEsperado
+            Me.lBusquedaConResultado = resultadoEsperado
         Catch ex As Exception
             ' Any exception here, including one from the credential check, is reported as a
-            ' connection error. leventTime stays False.
+            ' connection error. lBusquedaConResultado stays False.
             Call mostrarMensaje("Ocurrió un error de conexión para la consulta, favor de verificar con su proveedor de sistemas", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
         End Try
 
