@@ -114,9 +114,9 @@ Partial Public Class catFrmABCdeClientes
 #Region "VALIDACION DE RFC"
     Private Function validaRFC(ByVal RFC As String) As Boolean
         Try
-            ' Despite its name, this flag holds the result: True means the RFC passed. Any
-            ' position that fails sets it False, and the loops carry on to the end.
-            Dim lblnError As Boolean = True
+            ' True means the RFC passed. Any position that fails sets it False, and the loops
+            ' carry on to the end.
+            Dim lblnValido As Boolean = True
             Dim i As Integer
             ' An RFC is 12 or 13 characters. At 12 the layout is 3 letters, 6 digits and 3 letters
             ' or digits, as in "ABC850101XY1". At 13 it is 4 letters, 6 digits and 3 letters or
@@ -126,41 +126,41 @@ Partial Public Class catFrmABCdeClientes
                 If RFC.Trim.Length = 12 Then
                     For i = 0 To 2
                         If Not Char.IsLetter(RFC.Chars(i)) Then
-                            lblnError = False
+                            lblnValido = False
                         End If
                     Next
                     For i = 3 To 8
                         If Not Char.IsNumber(RFC.Chars(i)) Then
-                            lblnError = False
+                            lblnValido = False
                         End If
                     Next
                     For i = 9 To 11
                         If Not Char.IsLetterOrDigit(RFC.Chars(i)) Then
-                            lblnError = False
+                            lblnValido = False
                         End If
                     Next
                 Else
                     For i = 0 To 3
                         If Not Char.IsLetter(RFC.Chars(i)) Then
-                            lblnError = False
+                            lblnValido = False
                         End If
                     Next
                     For i = 4 To 9
                         If Not Char.IsNumber(RFC.Chars(i)) Then
-                            lblnError = False
+                            lblnValido = False
                         End If
                     Next
                     For i = 10 To 12
                         If Not Char.IsLetterOrDigit(RFC.Chars(i)) Then
-                            lblnError = False
+                            lblnValido = False
                         End If
                     Next
                 End If
             Else
-                lblnError = False
+                lblnValido = False
             End If
 
-            Return lblnError
+            Return lblnValido
         Catch ex As Exception
             Throw New Exception("Error al validar el RFC", ex)
         End Try
