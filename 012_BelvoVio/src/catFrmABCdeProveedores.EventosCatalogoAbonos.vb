@@ -182,7 +182,7 @@ Partial Public Class catFrmABCdeProveedores
     Private Sub btnAbonar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbonar.Click
 
         Try
-            Dim mValorMaximo As Integer
+            Dim lCodigoProveedor As Integer
             Dim resp As DialogResult
             Dim lGuardado As Boolean
             ' Runs only before the components are set up: keep the record that prUnRegistro
@@ -190,7 +190,7 @@ Partial Public Class catFrmABCdeProveedores
             ' record. Once set up, Buscar loads the selected supplier, and the panel opens only if
             ' it returns True.
             If lComponentesInicializados = False Then
-                mValorMaximo = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
+                lCodigoProveedor = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
             Else
                 If Me.Buscar Then
                     mostrarPanelAbonos(True)
@@ -210,7 +210,7 @@ Partial Public Class catFrmABCdeProveedores
 
                 limpiarControles(Me.Controls)
                 limpiar()
-                traeDatos(mValorMaximo)
+                traeDatos(lCodigoProveedor)
                 mostrarPanelAbonos(True)
 
             End If
@@ -224,11 +224,11 @@ Partial Public Class catFrmABCdeProveedores
     Private Sub btnDetalleAbonos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDetalleAbonos.Click
 
         Try
-            Dim mValorMaximo As Integer
+            Dim lCodigoProveedor As Integer
             Dim resp As DialogResult
             Dim lGuardado As Boolean
             If lComponentesInicializados = False Then
-                mValorMaximo = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
+                lCodigoProveedor = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
             Else
                 If Me.Buscar Then
                     mostrarPanelDetalleAbonos()
@@ -245,7 +245,7 @@ Partial Public Class catFrmABCdeProveedores
 
                 limpiarControles(Me.Controls)
                 limpiar()
-                traeDatos(mValorMaximo)
+                traeDatos(lCodigoProveedor)
                 mostrarPanelDetalleAbonos()
 
             End If
@@ -403,11 +403,11 @@ Partial Public Class catFrmABCdeProveedores
     Private Sub btnEstadoCuenta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEstadoCuenta.Click
 
         Try
-            Dim mValorMaximo As Integer
+            Dim lCodigoProveedor As Integer
             Dim resp As DialogResult
             Dim lGuardado As Boolean
             If lComponentesInicializados = False Then
-                mValorMaximo = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
+                lCodigoProveedor = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
             Else
                 If Me.Buscar Then
                     mostrarPanelEstadoDeCuenta()
@@ -430,7 +430,7 @@ Partial Public Class catFrmABCdeProveedores
 
                 limpiarControles(Me.Controls)
                 limpiar()
-                traeDatos(mValorMaximo)
+                traeDatos(lCodigoProveedor)
                 mostrarPanelEstadoDeCuenta()
                 If CType(claseCatalogos, Proveedores).prComprasCreditoCabDT.Rows.Count = 0 Then
                     mostrarMensaje(99) 'No hay compras pendientes de pago para este proveedor
@@ -657,7 +657,7 @@ Partial Public Class catFrmABCdeProveedores
 
                     ' Read before saving because limpiar clears the form. This value reloads the
                     ' same supplier's statement afterwards.
-                    Dim lValorMaximo As Integer = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
+                    Dim lCodigoProveedor As Integer = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
                     Dim resp As DialogResult
                     Dim lGuardado As Boolean
                     lGuardado = guardaAbonoProveedor(resp)
@@ -669,13 +669,13 @@ Partial Public Class catFrmABCdeProveedores
                         mostrarMensaje(12)
                         limpiar()
                         llenaListado()
-                        traeDatos(lValorMaximo)
+                        traeDatos(lCodigoProveedor)
                         mostrarPanelEstadoDeCuenta()
                     Else
                         If resp = System.Windows.Forms.DialogResult.No Then
                             limpiar()
                             llenaListado()
-                            traeDatos(lValorMaximo)
+                            traeDatos(lCodigoProveedor)
                             mostrarPanelEstadoDeCuenta()
                         End If
                     End If
