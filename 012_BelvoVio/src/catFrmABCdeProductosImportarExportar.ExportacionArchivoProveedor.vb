@@ -482,7 +482,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
 
                         ' The local file name is also used as the remote file name in the FTP
                         ' directory.
-                        Dim strNombreAbrhivo As String = My.Computer.FileSystem.GetName(archivodestino)
+                        Dim strNombreArchivo As String = My.Computer.FileSystem.GetName(archivodestino)
 
                         ' Suppliers whose name contains this text are downloaded with
                         ' FtpWebRequest in active mode. All other suppliers go through WebClient,
@@ -492,7 +492,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
                             If Not rutaFTP.EndsWith("/") Then rutaFTP &= "/"
                             Dim RutaOrigen As String = archivodestino
 
-                            Dim reqFTPDescargar As System.Net.FtpWebRequest = DirectCast(System.Net.WebRequest.Create(rutaFTP & strNombreAbrhivo), System.Net.FtpWebRequest)
+                            Dim reqFTPDescargar As System.Net.FtpWebRequest = DirectCast(System.Net.WebRequest.Create(rutaFTP & strNombreArchivo), System.Net.FtpWebRequest)
 
                             'Aqui se establecen los credenciales de inicio
                             reqFTPDescargar.Credentials = New System.Net.NetworkCredential(usuarioFTP, passwordFTP)
@@ -545,7 +545,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
 
                                 If Not rutaFTP.EndsWith("/") Then rutaFTP &= "/"
 
-                                client.DownloadFile(rutaFTP & strNombreAbrhivo, _
+                                client.DownloadFile(rutaFTP & strNombreArchivo, _
                                archivodestino)
                             End Using
 
