@@ -453,29 +453,29 @@ Partial Public Class catFrmABCdeProveedores
                 lblnError = True
             End If
 
-            Dim d1, d2, d3 As Double
+            Dim lSubTotal, lIva, lTotal As Double
 
             If txtSubTotal.Text.Length = 0 Then
-                d1 = 0
+                lSubTotal = 0
             Else
-                d1 = CDbl(txtSubTotal.Text)
+                lSubTotal = CDbl(txtSubTotal.Text)
             End If
 
             If txtIVA.Text.Length = 0 Then
-                d2 = 0
+                lIva = 0
             Else
-                d2 = CDbl(txtIVA.Text)
+                lIva = CDbl(txtIVA.Text)
             End If
 
             If TxtTotal.Text.Length = 0 Then
-                d3 = 0
+                lTotal = 0
             Else
-                d3 = CDbl(TxtTotal.Text)
+                lTotal = CDbl(TxtTotal.Text)
             End If
 
             ' Subtotal plus IVA must equal the total to the cent. Example: 100.00 + 16.00 = 116.00
             ' passes, but a total of 116.01 is flagged.
-            If Math.Round(d1 + d2, 2) <> Math.Round(d3, 2) Then
+            If Math.Round(lSubTotal + lIva, 2) <> Math.Round(lTotal, 2) Then
                 ErrorProvider1.SetError(TxtTotal, "Los importes de Subtotal, IVA y Total no coinciden, favor de verificar")
                 lblnError = True
             End If
