@@ -26,7 +26,7 @@ Partial Public Class catFrmABCdeProveedores
             Dim registroMovimientosCaja As ListadoMovimientosCajaDTRow
             For i As Integer = 0 To ldtMovimientosCaja.Rows.Count - 1
                 registroMovimientosCaja = ldtMovimientosCaja.Item(i)
-                If CBool(registroMovimientosCaja.aplicar) = True Then
+                If registroMovimientosCaja.aplicar = True Then
                     importeTotalSumaNotasCredito = importeTotalSumaNotasCredito + registroMovimientosCaja.importe
                 End If
                 registroMovimientosCaja = Nothing
@@ -35,7 +35,7 @@ Partial Public Class catFrmABCdeProveedores
             Dim registroNotaCredito As ProveedoresDS.NotasCreditoDTRow
             For i As Integer = 0 To CType(claseCatalogos, Proveedores).prNotasCreditoDT.Rows.Count - 1
                 registroNotaCredito = CType(claseCatalogos, Proveedores).prNotasCreditoDT.Item(i)
-                If CBool(registroNotaCredito.aplicar) = True Then
+                If registroNotaCredito.aplicar = True Then
                     importeTotalNotasCredito = importeTotalNotasCredito + registroNotaCredito.importe
                 End If
                 registroNotaCredito = Nothing
