@@ -593,7 +593,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
             Me.ldtProductosIntegracion.Rows.Clear()
             ' The fill depends on the Yes/No answer given when the file was chosen. Any other
             ' value leaves the table empty.
-            Select Case CType(lTipoIntegracion, UtipoIntegracion)
+            Select Case lTipoIntegracion
                 Case catFrmABCdeProductosImportarExportar.UtipoIntegracion.actualizacion
                     lclsProductos.fillDataCatalogoProductosAImportarActualizacion(Me.ldtProductosIntegracion)
 
