@@ -412,7 +412,7 @@ Partial Class catFrmABCdeClientes
 
     Private Sub grdListadoClientes_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles grdListadoClientes.KeyDown
         Try
-            With CType(Me.grdListadoClientes, C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+            With Me.grdListadoClientes
                 Select Case e.KeyCode
 
                     Case Keys.Enter

@@ -253,7 +253,7 @@ Partial Public Class catFrmABCdeClientes
             cli = Nothing
 
             ' Cancel payment is offered only when the customer has payments on record.
-            If CType(CType(Me.claseCatalogos, Clientes).prPagosDT, DataTable).Rows.Count > 0 Then
+            If CType(Me.claseCatalogos, Clientes).prPagosDT.Rows.Count > 0 Then
                 Me.btnCancelarPago.Visible = True
             Else
                 Me.btnCancelarPago.Visible = False
@@ -327,7 +327,7 @@ Partial Public Class catFrmABCdeClientes
 
     Public Function fnReporte(ByVal objFormMdi As System.Windows.Forms.Form, ByVal Texto As String, ByVal FechaActual As String, ByVal nombreCliente As String, ByVal opcion As Byte) As Boolean
         Try
-            If (CType(lclsClientesListado.prListadoDT, DataTable).Rows.Count > 0) Then
+            If (lclsClientesListado.prListadoDT.Rows.Count > 0) Then
                 Dim objForm As New cnfFrmVisorReportes(lcnConexion, New catRptClientes(), objFormMdi, "Listado de Clientes")
                 With objForm
                     objForm("ClientesListadoDT") = lclsClientesListado.prListadoDT
@@ -385,7 +385,7 @@ Partial Public Class catFrmABCdeClientes
         Try
             ' With no payments this shows its own notice and still returns True, so Imprimir does
             ' not add message 7 as well.
-            If (CType(CType(Me.claseCatalogos, Clientes).prPagosDT, DataTable).Rows.Count <= 0) Then
+            If (CType(Me.claseCatalogos, Clientes).prPagosDT.Rows.Count <= 0) Then
                 mostrarMensaje("No hay abonos registrados para el cliente", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)
                 Return True
             End If
@@ -467,7 +467,7 @@ Partial Public Class catFrmABCdeClientes
                 mostrarPanelEstadoDeCuenta()
                 ' An empty credit-sales table still shows the statement panel, followed by message
                 ' 9.
-                If CType(CType(Me.claseCatalogos, Clientes).prVentasCreditoCabDT, DataTable).Rows.Count = 0 Then
+                If CType(Me.claseCatalogos, Clientes).prVentasCreditoCabDT.Rows.Count = 0 Then
                     mostrarMensaje(9)
                 End If
             End If
@@ -478,7 +478,7 @@ Partial Public Class catFrmABCdeClientes
 
     Public Overloads Function Buscar() As Boolean
         Try
-            If CType(lclsClientesListado.prListadoDT, DataTable).Rows.Count > 0 Then
+            If lclsClientesListado.prListadoDT.Rows.Count > 0 Then
                 If lComponentesInicializados Then
                     ' The customer code is read from column 0 of the selected grid row. Val gives
                     ' 0 for text that is not numeric.
