@@ -232,7 +232,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
             If (grdCargaPrevia.Columns("estatus").CellText(e.Row).ToString.Trim <> "") Then
                 e.CellStyle.BackColor = Color.Tomato
             Else
-                e.CellStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+                e.CellStyle.BackColor = System.Drawing.Color.FromArgb(255, 255, 255, 255)
             End If
         Catch ex As Exception
             mostrarMensaje(ex)
