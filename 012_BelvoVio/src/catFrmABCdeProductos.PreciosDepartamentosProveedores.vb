@@ -350,20 +350,20 @@ Partial Public Class catFrmABCdeProductos
         Try
             With grdDepartamentos
                 Select Case e.ColIndex
-                    Case 1
-                        lBuscar = .Item(.Row, 1).ToString
+                    Case coldep.descripcionDepartamento
+                        lBuscar = .Item(.Row, coldep.descripcionDepartamento).ToString
                         If lBuscar = "" Then
                             ' A blank description with no previous name means a new row, so its
                             ' numeric columns are zeroed and the row is deleted. Otherwise the
                             ' previous name comes back, because an existing department cannot be
                             ' blanked.
                             If lDepartamentoAnterior = "" Then
-                                .Item(.Row, 0) = 0
-                                .Item(.Row, 2) = 0
-                                .Item(.Row, 3) = 0
+                                .Item(.Row, coldep.codigoDepartamento) = 0
+                                .Item(.Row, coldep.diasInventario) = 0
+                                .Item(.Row, coldep.Modificar) = 0
                                 .Delete()
                             Else
-                                .Item(.Row, 1) = lDepartamentoAnterior
+                                .Item(.Row, coldep.descripcionDepartamento) = lDepartamentoAnterior
                             End If
                         Else
                             ' Single quotes are doubled so that an apostrophe in the name does not
@@ -376,11 +376,11 @@ Partial Public Class catFrmABCdeProductos
                                     'Pone aqui
                                     Me.DepartamentosDS1.DepartamentoGridDT.AddDepartamentoGridDTRow(0, lBuscar, 0, 0)
                                     Me.grdDepartamentos.Focus()
-                                    Me.grdDepartamentos.Col = 2
+                                    Me.grdDepartamentos.Col = coldep.diasInventario
                                 End If
                                 ' Once a new name is accepted, the cursor moves on to column 2.
                                 Me.grdDepartamentos.Focus()
-                                Me.grdDepartamentos.Col = 2
+                                Me.grdDepartamentos.Col = coldep.diasInventario
                             Else
                                 ' A duplicate name is rejected. A new row is deleted; an existing
                                 ' one gets its old name back and column 2 reset to 0.
@@ -388,21 +388,21 @@ Partial Public Class catFrmABCdeProductos
                                 If lDepartamentoAnterior = "" Then
                                     .Delete()
                                 Else
-                                    .Item(.Row, 1) = lDepartamentoAnterior
-                                    .Item(.Row, 2) = 0
+                                    .Item(.Row, coldep.descripcionDepartamento) = lDepartamentoAnterior
+                                    .Item(.Row, coldep.diasInventario) = 0
                                 End If
                             End If
                         End If
-                    Case 2
+                    Case coldep.diasInventario
                         With Me.grdDepartamentos
                             ' An empty column 2 is stored as 0, then the cursor jumps to column 1
                             ' of the next row for quick entry.
-                            If .Item(.Row, 2) Is DBNull.Value Then
+                            If .Item(.Row, coldep.diasInventario) Is DBNull.Value Then
                                 .Item(.Row, .Col) = 0
                             End If
                         End With
                         Me.grdDepartamentos.Row += 1
-                        Me.grdDepartamentos.Col = 1
+                        Me.grdDepartamentos.Col = coldep.descripcionDepartamento
                 End Select
             End With
         Catch ex As Exception
@@ -417,10 +417,10 @@ Partial Public Class catFrmABCdeProductos
             lColumna = Me.grdDepartamentos.Col
             Select Case lColumna
                 ' Column 2 cannot be edited until the row has a non-blank description.
-                Case 2
-                    If grdDepartamentos.Item(grdDepartamentos.Row, 1) Is DBNull.Value Then
+                Case coldep.diasInventario
+                    If grdDepartamentos.Item(grdDepartamentos.Row, coldep.descripcionDepartamento) Is DBNull.Value Then
                         e.Cancel = True
-                    ElseIf grdDepartamentos.Item(grdDepartamentos.Row, 1).ToString.Trim.Length = 0 Then
+                    ElseIf grdDepartamentos.Item(grdDepartamentos.Row, coldep.descripcionDepartamento).ToString.Trim.Length = 0 Then
                         e.Cancel = True
                     End If
 
@@ -437,9 +437,9 @@ Partial Public Class catFrmABCdeProductos
             lColumna = Me.grdDepartamentos.Col
 
             Select Case lColumna
-                Case 1
-                    If Me.grdDepartamentos.Item(Me.grdDepartamentos.Row, 1).ToString.Trim.Length > 0 Then
-                        Me.grdDepartamentos.Item(Me.grdDepartamentos.Row, 1) = Me.grdDepartamentos.Item(Me.grdDepartamentos.Row, 1).ToString.ToUpper()
+                Case coldep.descripcionDepartamento
+                    If Me.grdDepartamentos.Item(Me.grdDepartamentos.Row, coldep.descripcionDepartamento).ToString.Trim.Length > 0 Then
+                        Me.grdDepartamentos.Item(Me.grdDepartamentos.Row, coldep.descripcionDepartamento) = Me.grdDepartamentos.Item(Me.grdDepartamentos.Row, coldep.descripcionDepartamento).ToString.ToUpper()
                     End If
 
                     ' The old value is kept so that AfterColUpdate can restore it on a blank or
@@ -466,10 +466,10 @@ Partial Public Class catFrmABCdeProductos
             If e.KeyCode = Keys.Delete Then
                 ' A row whose column 3 is empty ignores Delete. Only rows whose column 3 is 0 are
                 ' removed; any other row stays. Edit mode is ended before the row goes.
-                If grdDepartamentos.Item(grdDepartamentos.Row, 3).ToString = "" Then
+                If grdDepartamentos.Item(grdDepartamentos.Row, coldep.Modificar).ToString = "" Then
                     Exit Sub
                 End If
-                If grdDepartamentos.Item(grdDepartamentos.Row, 3) = 0 Then
+                If grdDepartamentos.Item(grdDepartamentos.Row, coldep.Modificar) = 0 Then
                     Me.grdDepartamentos.EditActive = False
                     Me.grdDepartamentos.Delete()
                     Me.grdDepartamentos.Refresh()
@@ -487,7 +487,7 @@ Partial Public Class catFrmABCdeProductos
 
     Private Sub grdDepartamentos_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles grdDepartamentos.KeyPress
         Try
-            If Me.grdDepartamentos.Col = 2 Then
+            If Me.grdDepartamentos.Col = coldep.diasInventario Then
                 ' Column 2 accepts only digits and Backspace. A minus sign or decimal point is
                 ' rejected, so it holds whole non-negative numbers.
                 If Not IsNumeric(e.KeyChar) And Not e.KeyChar = vbBack Then

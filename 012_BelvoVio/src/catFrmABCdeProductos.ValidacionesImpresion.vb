@@ -401,18 +401,18 @@ Partial Public Class catFrmABCdeProductos
             ' column 2 must both be non-blank.
             For I = 0 To DepartamentosDS1.DepartamentoGridDT.DefaultView.Count - 1
 
-                If IsDBNull(grdDepartamentos(I, 1)) = True Then
+                If IsDBNull(grdDepartamentos(I, coldep.descripcionDepartamento)) = True Then
                     mostrarMensaje(84)
                     Return False
-                ElseIf grdDepartamentos(I, 1).ToString.Trim.Length = 0 Then
+                ElseIf grdDepartamentos(I, coldep.descripcionDepartamento).ToString.Trim.Length = 0 Then
                     mostrarMensaje(84)
                     Return False
                 End If
 
-                If IsDBNull(grdDepartamentos(I, 2)) = True Then
+                If IsDBNull(grdDepartamentos(I, coldep.diasInventario)) = True Then
                     mostrarMensaje(85)
                     Return False
-                ElseIf grdDepartamentos(I, 2).ToString.Trim.Length = 0 Then
+                ElseIf grdDepartamentos(I, coldep.diasInventario).ToString.Trim.Length = 0 Then
                     mostrarMensaje(85)
                     Return False
                 End If
