@@ -567,11 +567,11 @@ Partial Public Class catFrmABCdeProductos
                 Select Case e.ColIndex
                     ' The column 3 cell stays locked until column 1 of the same row holds a
                     ' related code.
-                    Case 3
-                        If .Item(.Row, 1) Is DBNull.Value Then
+                    Case colRel.unidad
+                        If .Item(.Row, colRel.codigoRelacionado) Is DBNull.Value Then
                             e.Cancel = True
                         End If
-                    Case 1
+                    Case colRel.codigoRelacionado
                         ' The flag set by F2 in KeyDown cancels exactly one edit of column 1 and
                         ' is then reset.
                         If lAbortaChange Then
@@ -591,7 +591,7 @@ Partial Public Class catFrmABCdeProductos
         Try
             With CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid)
                 Select Case e.ColIndex
-                    Case 1
+                    Case colRel.codigoRelacionado
                         ' The previous related code is kept before the change, with the text
                         ' "vacio" standing for an empty cell.
                         lCodigoRelacionadoAnterior = IIf(IsDBNull(e.OldValue), "vacio", e.OldValue.ToString)
@@ -623,7 +623,7 @@ Partial Public Class catFrmABCdeProductos
         ' On entry the cursor is always placed on column 1 of the first row, the related-code
         ' cell.
         grdCodigoBarras.MarqueeStyle = C1.Win.C1TrueDBGrid.MarqueeEnum.HighlightCell
-        grdCodigoBarras.Col = 1
+        grdCodigoBarras.Col = colRel.codigoRelacionado
         grdCodigoBarras.Row = 0
     End Sub
     Private Sub grdCodigoBarras_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdCodigoBarras.KeyDown
@@ -635,7 +635,7 @@ Partial Public Class catFrmABCdeProductos
                     If ldtProductosCodigos.Rows.Count > 0 Then
                         ' Rows with an empty first column are not deleted. The key is swallowed
                         ' instead.
-                        If grdCodigoBarras.Item(grdCodigoBarras.Row, 0).ToString.Trim.Length = 0 Then
+                        If grdCodigoBarras.Item(grdCodigoBarras.Row, colRel.codigoProducto).ToString.Trim.Length = 0 Then
                             e.Handled = True
                         Else
                             CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Delete()

@@ -280,7 +280,7 @@ Partial Public Class catFrmABCdeProductos
                                         CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Columns(1).Value = lCodigoRelacionadoAnterior
                                     End If
                                 End If
-                                Me.grdCodigoBarras.Col = 1
+                                Me.grdCodigoBarras.Col = colRel.codigoRelacionado
                                 Me.grdCodigoBarras.Focus()
                                 Exit Sub
                             End If
@@ -319,21 +319,21 @@ Partial Public Class catFrmABCdeProductos
                             End If
 
                             Me.grdCodigoBarras.Focus()
-                            .Col = 1
+                            .Col = colRel.codigoRelacionado
                             .Row = .Row + 1
                             Exit Sub
                         End If
                         ' Reset after an accepted edit so the next cell is treated as new.
                         lCodigoRelacionadoAnterior = "vacio"
 
-                        .Col = 3
+                        .Col = colRel.unidad
 
                     End With
                 Case colRel.unidad
                     With Me.grdCodigoBarras
                         ' An empty unit defaults to 1.
                         If .Item(.Row, .Col) Is DBNull.Value Then .Item(.Row, .Col) = 1
-                        .Col = 1
+                        .Col = colRel.codigoRelacionado
                         .Row = .Row + 1
                     End With
                 Case colRel.renglon
