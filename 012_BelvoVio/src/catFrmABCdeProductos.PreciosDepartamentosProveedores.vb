@@ -619,7 +619,7 @@ Partial Public Class catFrmABCdeProductos
         Try
             With grdCodigosProveedor
                 Select Case e.ColIndex
-                    Case 2
+                    Case colProv.nombreProveedor
                         ' The supplier comes from the combo. Nothing selected reads as 0, and the
                         ' row is removed.
                         lValor = IIf(cboProveedores.SelectedValue Is Nothing, 0, cboProveedores.SelectedValue)
@@ -635,30 +635,30 @@ Partial Public Class catFrmABCdeProductos
                                 ' Column 1 receives the supplier id. The code in column 3 is
                                 ' cleared and the cursor moves there, so a code must be typed for
                                 ' the new supplier.
-                                .Item(.Row, 1) = lValor
-                                .Item(.Row, 0) = 0
-                                .Item(.Row, 3) = ""
-                                .Col = 3
+                                .Item(.Row, colProv.codigoProveedor) = lValor
+                                .Item(.Row, colProv.codigoProducto) = 0
+                                .Item(.Row, colProv.codigoProductoProveedor) = ""
+                                .Col = colProv.codigoProductoProveedor
                             Else
                                 ' On a duplicate supplier, the previous name is restored, or the
                                 ' new row is dropped if there was none.
                                 mostrarMensaje(134)
                                 If lNombreProveedorAnterior.Length > 0 Then
-                                    .Item(.Row, 2) = lNombreProveedorAnterior
-                                    .Item(.Row, 0) = 0
+                                    .Item(.Row, colProv.nombreProveedor) = lNombreProveedorAnterior
+                                    .Item(.Row, colProv.codigoProducto) = 0
                                 Else
                                     .Delete()
                                     .Row += 1
-                                    .Col = 2
+                                    .Col = colProv.nombreProveedor
                                 End If
                                 .Focus()
                             End If
                             ' The name is cleared so that a later edit cannot restore a stale one.
                             lNombreProveedorAnterior = ""
                         End If
-                    Case 3
+                    Case colProv.codigoProductoProveedor
                         ' After a code is entered, the cursor moves to column 2 of the next row.
-                        .Col = 2
+                        .Col = colProv.nombreProveedor
                         .Row += 1
                 End Select
             End With
@@ -672,14 +672,14 @@ Partial Public Class catFrmABCdeProductos
         Try
             With grdCodigosProveedor
                 Select Case e.ColIndex
-                    Case 3
+                    Case colProv.codigoProductoProveedor
                         ' The code column stays locked until the row has a supplier name.
-                        If .Item(.Row, 2) Is DBNull.Value Then
+                        If .Item(.Row, colProv.nombreProveedor) Is DBNull.Value Then
                             e.Cancel = True
-                        ElseIf .Item(.Row, 2).ToString.Length = 0 Then
+                        ElseIf .Item(.Row, colProv.nombreProveedor).ToString.Length = 0 Then
                             e.Cancel = True
                         End If
-                    Case 2
+                    Case colProv.nombreProveedor
                         ' This is a one-shot cancel: the flag is lowered here, so only one edit is
                         ' blocked.
                         If lAbortaChange Then
@@ -697,7 +697,7 @@ Partial Public Class catFrmABCdeProductos
         Dim lValor As Integer
         Try
             Select Case e.ColIndex
-                Case 2
+                Case colProv.nombreProveedor
                     ' The old name is kept so it can be restored on a duplicate. The combo is
                     ' hidden when nothing was picked.
                     lNombreProveedorAnterior = e.OldValue.ToString
