@@ -211,12 +211,12 @@ Public Class catFrmABCdeProveedoresBonificacionesBuscar
             ' ticking the selection cell, does not query again.
             If e.LastRow <> grdListadoBonificaciones.Row Then
                 With Me.grdListadoBonificaciones
-                    ' Column 0 is the folio. Blank rows drawn by EmptyRows have no folio and are
-                    ' skipped, so the previous detail stays on screen.
-                    If Not .Item(.Row, 0) Is Nothing Then
-                        If .Item(.Row, 0).ToString <> "" Then
+                    ' Blank rows drawn by EmptyRows have no folio and are skipped, so the previous
+                    ' detail stays on screen.
+                    If Not .Item(.Row, colListado.folio) Is Nothing Then
+                        If .Item(.Row, colListado.folio).ToString <> "" Then
                             ldtBonificacionesListadoDet.Rows.Clear()
-                            lclsProveedores.fillDataListadoBonificacionesDet(Me.lClsConfiguracionGeneral.prCodigoSucursal, Me.lCodigoProveedor, CStr(.Item(.Row, 0)), Me.ldtBonificacionesListadoDet)
+                            lclsProveedores.fillDataListadoBonificacionesDet(Me.lClsConfiguracionGeneral.prCodigoSucursal, Me.lCodigoProveedor, CStr(.Item(.Row, colListado.folio)), Me.ldtBonificacionesListadoDet)
                         End If
                     End If
                 End With
