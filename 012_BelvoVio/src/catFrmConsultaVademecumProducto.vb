@@ -20,7 +20,7 @@ Public Class catFrmConsultaVademecumProducto
 
 #Region "Eventos"
 
-    Private Sub vtaFrmConsultaVademecumProducto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub catFrmConsultaVademecumProducto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Try
             With lproducto
@@ -76,7 +76,7 @@ Public Class catFrmConsultaVademecumProducto
 
     End Sub
 
-    Private Sub vtaFrmConsultaVademecumProducto_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub catFrmConsultaVademecumProducto_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
         Try
             ' The form sets CerrarPantallaEsc to False, so this handler is what closes the screen
