@@ -265,7 +265,7 @@ Partial Public Class catFrmABCdeClientes
                     ' current ticket "1045" limits the line grid to rows where folioVenta =
                     ' '1045'.
                     If Me.claseCatalogos.prVentasCreditoCabDT.Rows.Count > 0 Then
-                        Me.claseCatalogos.prVentasCreditoDetDT.DefaultView.RowFilter = "folioVenta ='" + Me.grdEstadoCuenta(Me.grdEstadoCuenta.Row, 0).ToString() + "'"
+                        Me.claseCatalogos.prVentasCreditoDetDT.DefaultView.RowFilter = "folioVenta ='" + Me.grdEstadoCuenta(Me.grdEstadoCuenta.Row, colEdoCab.folioVenta).ToString() + "'"
                     End If
 
                     If .prInformacionCredito(credito.saldo) > 0 AndAlso .prInformacionCredito(credito.saldoAfavor) > 0 Then

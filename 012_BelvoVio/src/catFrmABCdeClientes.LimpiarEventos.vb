@@ -339,7 +339,7 @@ Partial Class catFrmABCdeClientes
                     Me.btnAbonar.Enabled = True
                     Me.btnDetalleAbonos.Enabled = True
                     Me.btnEstadoCuenta.Enabled = True
-                    Me.grdListadoClientes.Col = 1
+                    Me.grdListadoClientes.Col = col.nombreCliente
                     Me.grdListadoClientes.Update()
                     Me.grdListadoClientes.UpdateData()
                 End If
@@ -400,7 +400,7 @@ Partial Class catFrmABCdeClientes
                 ' Column 0 of the account grid is the sale folio. Doubling single quotes keeps a
                 ' quote inside a folio from breaking the RowFilter expression. The filter is only
                 ' reset when the row actually changes.
-                Me.claseCatalogos.prVentasCreditoDetDT.DefaultView.RowFilter = "folioVenta ='" + Me.grdEstadoCuenta(Me.grdEstadoCuenta.Row, 0).ToString.Replace("'", "''") + "'"
+                Me.claseCatalogos.prVentasCreditoDetDT.DefaultView.RowFilter = "folioVenta ='" + Me.grdEstadoCuenta(Me.grdEstadoCuenta.Row, colEdoCab.folioVenta).ToString.Replace("'", "''") + "'"
             End If
 
         Catch ex As Exception
@@ -417,7 +417,7 @@ Partial Class catFrmABCdeClientes
 
                     Case Keys.Enter
                         ' Enter on a row whose first column is blank does nothing.
-                        If .Item(.Row, 0).ToString.Trim = "" Then Exit Sub
+                        If .Item(.Row, col.codigoCliente).ToString.Trim = "" Then Exit Sub
                         'Llamamos a Buscar que carga los datos
                         If lEsRolAdministrador Then
                             If Me.Buscar() Then
@@ -556,7 +556,7 @@ Partial Class catFrmABCdeClientes
                     Dim id As Integer = Me.claseCatalogos.prUnRegistro(ModuloCatalogos.Clientes.campo.idCliente)
                     Dim lsIDusuario As String = lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado
                     'nuevo filtro, el pago permite cancelar, solo en la fecha de abono
-                    If CDate(Me.grdDetalleAbonos(Me.grdDetalleAbonos.Row, 3)).Date < Today.Date Then
+                    If CDate(Me.grdDetalleAbonos(Me.grdDetalleAbonos.Row, colPagos.fechaPago)).Date < Today.Date Then
                         mostrarMensaje(cnfFrmMensajes.mNoPuedeCancelarElPagoPorbackDate)
                         Exit Sub
                     End If
@@ -566,7 +566,7 @@ Partial Class catFrmABCdeClientes
                     End If
                     ' Column 0 of the selected payment row is the folio handed to cancelarPago.
                     ' The logged-in user's IDUsuarioCifrado goes with it.
-                    If .cancelarPago(True, CType(Me.grdDetalleAbonos(Me.grdDetalleAbonos.Row, 0), String), lClsConfiguracionGeneral.prCodigoSucursal, id, lsIDusuario) Then
+                    If .cancelarPago(True, CType(Me.grdDetalleAbonos(Me.grdDetalleAbonos.Row, colPagos.folioPago), String), lClsConfiguracionGeneral.prCodigoSucursal, id, lsIDusuario) Then
                         mostrarMensaje(cnfFrmMensajes.mPagoCancelado)
                         Me.limpiarControles(Me.Controls)
                         Me.limpiar()

@@ -482,7 +482,7 @@ Partial Public Class catFrmABCdeClientes
                 If lComponentesInicializados Then
                     ' The customer code is read from column 0 of the selected grid row. Val gives
                     ' 0 for text that is not numeric.
-                    Dim lng_Cod As Integer = Val(Me.grdListadoClientes(Me.grdListadoClientes.Row, 0).ToString)
+                    Dim lng_Cod As Integer = Val(Me.grdListadoClientes(Me.grdListadoClientes.Row, col.codigoCliente).ToString)
                     Return Me.traeDatos(lng_Cod)
                 End If
                 ' Returns True without loading anything when components are not initialised.
