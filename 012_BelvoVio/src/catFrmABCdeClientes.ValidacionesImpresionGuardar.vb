@@ -466,9 +466,9 @@ Partial Public Class catFrmABCdeClientes
             If Buscar(codigoCliente) Then
                 mostrarPanelEstadoDeCuenta()
                 ' An empty credit-sales table still shows the statement panel, followed by message
-                ' 9.
+                ' mNoPuedoVerEC.
                 If CType(Me.claseCatalogos, Clientes).prVentasCreditoCabDT.Rows.Count = 0 Then
-                    mostrarMensaje(9)
+                    mostrarMensaje(cnfFrmMensajes.mNoPuedoVerEC)
                 End If
             End If
         Catch ex As Exception
@@ -596,9 +596,9 @@ Partial Public Class catFrmABCdeClientes
 
                             If lblnRes Then
                                 If Me.lComponentesInicializados Then
-                                    mostrarMensaje(4)
+                                    mostrarMensaje(mensajes.msgInserccion)
                                 Else
-                                    mostrarMensaje(5)
+                                    mostrarMensaje(mensajes.msgGuardadoCorrecto)
                                 End If
                                 ' After a successful save the form is cleared for the next entry.
                                 Nuevo(True)

@@ -281,7 +281,7 @@ Partial Public Class catFrmABCdeProveedores
 
             If cambiosNotaCredito() Then
 
-                lmensaje = mostrarMensaje(36)
+                lmensaje = mostrarMensaje(mensajes.msgGuardarInsert)
 
                 Select Case lmensaje
                     Case Windows.Forms.DialogResult.Yes
@@ -323,7 +323,7 @@ Partial Public Class catFrmABCdeProveedores
 
 
                                 If lResultado Then
-                                    mostrarMensaje(4)
+                                    mostrarMensaje(mensajes.msgInserccion)
                                     ' codProveedor was read above before this call, because
                                     ' limpiar clears claseCatalogos and the code would no longer
                                     ' be available for traeDatos.
@@ -541,9 +541,9 @@ Partial Public Class catFrmABCdeProveedores
                 Dim lmensaje As System.Windows.Forms.DialogResult
 
                 If lComponentesInicializados Then
-                    lmensaje = mostrarMensaje(36)
+                    lmensaje = mostrarMensaje(mensajes.msgGuardarInsert)
                 Else
-                    lmensaje = mostrarMensaje(37)
+                    lmensaje = mostrarMensaje(mensajes.msgGuardar)
                 End If
 
 
@@ -572,9 +572,9 @@ Partial Public Class catFrmABCdeProveedores
                                 lcnConexion.CommitTran()
                                 If lresultado Then
                                     If lComponentesInicializados Then
-                                        mostrarMensaje(4)
+                                        mostrarMensaje(mensajes.msgInserccion)
                                     Else
-                                        mostrarMensaje(5)
+                                        mostrarMensaje(mensajes.msgGuardadoCorrecto)
                                     End If
                                     Nuevo(True)
                                 End If

@@ -662,11 +662,11 @@ Partial Public Class catFrmABCdeProveedores
                     Dim lGuardado As Boolean
                     lGuardado = guardaAbonoProveedor(resp)
 
-                    ' On success, message 12 is shown and the list and statement are refreshed. A
-                    ' No answer discards the capture and refreshes the same way. Any other answer
-                    ' leaves the capture panel open with its amounts.
+                    ' On success, mensajePagoGuardado is shown and the list and statement are
+                    ' refreshed. A No answer discards the capture and refreshes the same way. Any
+                    ' other answer leaves the capture panel open with its amounts.
                     If lGuardado = True Then
-                        mostrarMensaje(12)
+                        mostrarMensaje(cnfFrmMensajes.mensajePagoGuardado)
                         limpiar()
                         llenaListado()
                         traeDatos(lCodigoProveedor)

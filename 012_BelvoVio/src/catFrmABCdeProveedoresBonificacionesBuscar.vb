@@ -146,9 +146,9 @@ Public Class catFrmABCdeProveedoresBonificacionesBuscar
     Private Sub Buscar()
         Try
             ' Only the date parts are compared, so the time of day in the pickers cannot trigger
-            ' message 115.
+            ' FECHA_INICIAL_INCORRECTA.
             If Me.dtpFechaIni.Value.Date > Me.dtpFechaFin.Value.Date Then
-                mostrarMensaje(115)
+                mostrarMensaje(MENSAJE.FECHA_INICIAL_INCORRECTA)
                 Exit Sub
             End If
 
