@@ -512,7 +512,7 @@ Partial Public Class catFrmABCdeProveedores
             If lComponentesInicializados = True Then
                 ' Column 0 of the current grid row holds the code; Val turns a non-numeric cell
                 ' into 0.
-                Dim lCodigoGrupo As Integer = Val(grdListadoProveedores(grdListadoProveedores.Row, 0).ToString)
+                Dim lCodigoGrupo As Integer = Val(grdListadoProveedores(grdListadoProveedores.Row, col.codigoProveedor).ToString)
 
                 lresultado = traeDatos(lCodigoGrupo)
                 Return lresultado

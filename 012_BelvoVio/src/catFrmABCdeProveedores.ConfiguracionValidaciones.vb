@@ -332,7 +332,7 @@ Partial Public Class catFrmABCdeProveedores
                     ' using its column 0 as the folio. It must run after configuraGrid, which
                     ' rebinds that grid just before.
                     If .prComprasCreditoCabDT.DefaultView.Count > 0 Then
-                        .prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra ='" & grdEstadoCuenta(grdEstadoCuenta.Row, 0).ToString.Replace("'", "''") & "'"
+                        .prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra ='" & grdEstadoCuenta(grdEstadoCuenta.Row, ColEdoCab.folioCompra).ToString.Replace("'", "''") & "'"
                     Else
                         .prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra =''"
                     End If

@@ -314,7 +314,7 @@ Partial Public Class catFrmABCdeProveedores
                     btnDetalleAbonos.Enabled = True
                     btnEstadoCuenta.Enabled = True
                     btnRegNotasCredito.Enabled = True
-                    Me.grdListadoProveedores.Col = 1
+                    Me.grdListadoProveedores.Col = col.nombreProveedor
                     grdListadoProveedores.Update()
                     grdListadoProveedores.UpdateData()
                 End If
@@ -360,7 +360,7 @@ Partial Public Class catFrmABCdeProveedores
                 Case Keys.Enter
 
                     ' Enter on a row whose first column is blank does nothing.
-                    If lgrd(lgrd.Row, 0).ToString.Trim = "" Then Exit Sub
+                    If lgrd(lgrd.Row, col.codigoProveedor).ToString.Trim = "" Then Exit Sub
 
                     If Me.Buscar Then
                         mostrarPanelDetalle()
@@ -392,7 +392,7 @@ Partial Public Class catFrmABCdeProveedores
             ' For example, folio 1050 gives folioCompra ='1050'.
             If grdEstadoCuenta.Row <> e.LastRow Then
 
-                CType(claseCatalogos, Proveedores).prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra ='" & grdEstadoCuenta.Item(grdEstadoCuenta.Row, 0).ToString.Replace("'", "''") & "'"
+                CType(claseCatalogos, Proveedores).prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra ='" & grdEstadoCuenta.Item(grdEstadoCuenta.Row, ColEdoCab.folioCompra).ToString.Replace("'", "''") & "'"
             End If
 
         Catch ex As Exception
@@ -511,7 +511,7 @@ Partial Public Class catFrmABCdeProveedores
 
             ' Only column 4 of the credit-note grid can be edited.
             Select Case e.ColIndex
-                Case 4
+                Case colNotasCredito.aplicar
                     e.Cancel = False
                 Case Else
                     e.Cancel = True
@@ -527,15 +527,15 @@ Partial Public Class catFrmABCdeProveedores
 
             With CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid)
                 Select Case e.ColIndex
-                    Case 6
+                    Case colCompCred.pago
                         ' A cleared payment cell becomes zero. A payment above the open balance in
                         ' column 5 is cut down to it. For example, 500 typed against a balance of
                         ' 350.00 is stored as 350.00.
-                        If .Item(.Row, 6) Is DBNull.Value Then
+                        If .Item(.Row, colCompCred.pago) Is DBNull.Value Then
                             .Item(.Row, .Col) = 0
                         Else
-                            If .Item(.Row, 6) > .Item(.Row, 5) Then
-                                .Item(.Row, 6) = .Item(.Row, 5)
+                            If .Item(.Row, colCompCred.pago) > .Item(.Row, colCompCred.importe) Then
+                                .Item(.Row, colCompCred.pago) = .Item(.Row, colCompCred.importe)
                             End If
                         End If
 
@@ -560,7 +560,7 @@ Partial Public Class catFrmABCdeProveedores
 
             ' Only the payment column (6) can be edited; purchase data stays read-only.
             Select Case e.ColIndex
-                Case 6
+                Case colCompCred.pago
                     e.Cancel = False
                 Case Else
                     e.Cancel = True
@@ -601,7 +601,7 @@ Partial Public Class catFrmABCdeProveedores
     Private Sub grdAbonoCompras_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdAbonoCompras.GotFocus
         Try
             ' Focus always lands on the payment column, the only editable one.
-            grdAbonoCompras.Col = 6
+            grdAbonoCompras.Col = colCompCred.pago
         Catch ex As Exception
             mostrarMensaje(ex)
         End Try
