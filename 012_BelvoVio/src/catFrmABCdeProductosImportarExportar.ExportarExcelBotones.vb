@@ -45,41 +45,41 @@ Partial Public Class catFrmABCdeProductosImportarExportar
                 ' table's column order must match these positions, or titles will sit over the
                 ' wrong data.
                 Select Case columna
-                    Case 0 'Columna Codigo
+                    Case col.codigoRelacionado 'Columna Codigo
                         nombreCol = "Código"
-                    Case 13 'Columna Activo
+                    Case col.activo 'Columna Activo
                         nombreCol = "Activo"
-                    Case 2 'Columna Aplica Iva
+                    Case col.aplicaIVA 'Columna Aplica Iva
                         nombreCol = "Aplica IVA"
-                    Case 17 'Columna Caducidad
+                    Case col.caducidad 'Columna Caducidad
                         nombreCol = "Caducidad"
-                    Case 15 'Columna Clave Mensaje
+                    Case col.claveMensaje 'Columna Clave Mensaje
                         nombreCol = "Clave Mensaje"
-                    Case 14 'Columna Departamento
+                    Case col.departamento 'Columna Departamento
                         nombreCol = "Departamento"
-                    Case 1
+                    Case col.descripcionProducto
                         nombreCol = "Descripción"
-                    Case 5
+                    Case col.descuento1
                         nombreCol = "% Descuento Precio Final Venta"
-                    Case 8
+                    Case col.descuento2
                         nombreCol = "% Descuento Precio Especial Venta"
-                    Case 10
+                    Case col.margenPrecioEspecialVenta
                         nombreCol = "Margen Precio Especial Venta"
-                    Case 7
+                    Case col.margenPrecioFinalVenta
                         nombreCol = "Margen Precio Final Venta"
-                    Case 16
+                    Case col.mensaje
                         nombreCol = "Mensaje"
-                    Case 9
+                    Case col.precioEspecialVenta
                         nombreCol = "Precio Especial Venta"
-                    Case 3
+                    Case col.precioFarmaciaCompra
                         nombreCol = "Precio Compra"
-                    Case 6
+                    Case col.precioFinalVenta
                         nombreCol = "Precio Final Venta"
-                    Case 4
+                    Case col.precioPublicoVenta
                         nombreCol = "Precio Maximo Público"
-                    Case 12
+                    Case col.seguimiento
                         nombreCol = "Seguimiento"
-                    Case 11
+                    Case col.tipoProducto
                         nombreCol = "Tipo Producto"
                 End Select
                 ' columna counts from 0 for the Select Case, while sheet columns count from 1.
