@@ -151,7 +151,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
 
             ' Copies only the checked rows into a table shaped like catProductosIntegracionTemp.
             For i As Integer = 0 To ldtProductosIntegracionBase.Rows.Count - 1
-                If (ldtProductosIntegracionBase.Rows(i).Item(0) = True) Then
+                If (ldtProductosIntegracionBase.Rows(i).Item(colBase.seleccionado) = True) Then
                     ldtProductosIntegracionTemporal.ImportRow(ldtProductosIntegracionBase.Item(i))
                 End If
             Next
@@ -217,7 +217,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
         Try
             ' Loops over the table's Rows, so rows hidden by a grid filter are checked as well.
             For i As Integer = 0 To ldtProductosIntegracionBase.Rows.Count - 1
-                ldtProductosIntegracionBase.Rows(i).Item(0) = True
+                ldtProductosIntegracionBase.Rows(i).Item(colBase.seleccionado) = True
             Next
         Catch ex As Exception
             mostrarMensaje(ex)
@@ -228,7 +228,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
         Try
             ' Like the select-all loop, this also unchecks rows hidden by a filter.
             For i As Integer = 0 To ldtProductosIntegracionBase.Rows.Count - 1
-                ldtProductosIntegracionBase.Rows(i).Item(0) = False
+                ldtProductosIntegracionBase.Rows(i).Item(colBase.seleccionado) = False
             Next
         Catch ex As Exception
             mostrarMensaje(ex)
