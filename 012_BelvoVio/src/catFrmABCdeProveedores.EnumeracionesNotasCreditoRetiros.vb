@@ -167,7 +167,7 @@ Partial Public Class catFrmABCdeProveedores
         Try
             Dim _Row As Integer
             Dim _RowSel As ModuloCatalogos.ProveedoresDS.ListadoMovimientosCajaDTRow()
-            Dim _lDTF As New ProveedoresDS.ListadoMovimientosCajaDTDataTable
+            Dim ldtMovimientosDelDia As New ProveedoresDS.ListadoMovimientosCajaDTDataTable
 
             ' Pending edits are accepted before copying, so the snapshot holds the current aplicar
             ' flags.
@@ -179,17 +179,17 @@ Partial Public Class catFrmABCdeProveedores
 
             ldtMovimientosCajaTemp.AcceptChanges()
 
-            CType(claseCatalogos, Proveedores).consultaMovimientosCajaDelDia(lClsConfiguracionGeneral.prCodigoSucursal, _lDTF)
+            CType(claseCatalogos, Proveedores).consultaMovimientosCajaDelDia(lClsConfiguracionGeneral.prCodigoSucursal, ldtMovimientosDelDia)
 
             ' The flag must be writable here so the merge can set it on the fetched rows.
-            _lDTF.aplicarColumn.ReadOnly = False
+            ldtMovimientosDelDia.aplicarColumn.ReadOnly = False
             ' The list is rebuilt from today's query. Movements the query no longer returns are
             ' dropped, along with their flags.
             ldtMovimientosCaja.Rows.Clear()
 
-            For _Row = 0 To _lDTF.Rows.Count - 1
+            For _Row = 0 To ldtMovimientosDelDia.Rows.Count - 1
 
-                Dim myRow As ModuloCatalogos.ProveedoresDS.ListadoMovimientosCajaDTRow = _lDTF(_Row)
+                Dim myRow As ModuloCatalogos.ProveedoresDS.ListadoMovimientosCajaDTRow = ldtMovimientosDelDia(_Row)
 
                 ' The earlier selection is matched to the freshly queried movements by folio.
                 _RowSel = ldtMovimientosCajaTemp.Select("folioMovimientoCaja='" & myRow.folioMovimientoCaja & "'")
