@@ -25,7 +25,7 @@ Public Class catFrmConsultaVademecum
     ''' <summary>
     ''' True only after the last search found data; see SearchingInformation.
     ''' </summary>
-    Dim leventTime As Boolean = False
+    Dim lBusquedaConResultado As Boolean = False
 #Region "Clases"
 
     Dim lCLProductos As Productos
@@ -382,7 +382,7 @@ Public Class catFrmConsultaVademecum
     Private Sub catFrmConsultaVademecum_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             'Carga parámetros iniciales
-            Call LoadintInitiaValues()
+            Call LoadInitialValues()
             Call LoadMarkQuery()
             ' SelectedIndex moves from no selection to 0 here, which raises SelectedIndexChanged
             ' and applies the marca layout through LoadMarkQuery.
@@ -392,7 +392,7 @@ Public Class catFrmConsultaVademecum
         End Try
     End Sub
 
-    Private Sub catFrmCotizaciones_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub catFrmConsultaVademecum_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         Try
 
         Catch ex As Exception
@@ -516,7 +516,7 @@ Public Class catFrmConsultaVademecum
     Private Sub SearchingInformation()
         ' Cleared first so an empty field, a failed credential check or an exception leaves it
         ' False. It becomes True only at the end, when the selected query reported a result.
-        Me.leventTime = False
+        Me.lBusquedaConResultado = False
         If Me.txtEditor.Text = String.Empty Then
             Call mostrarMensaje("Proporcione el dato por el cual se desea consultar", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
             ' The marker stays until the next search clears it.
@@ -544,20 +544,20 @@ Public Class catFrmConsultaVademecum
                     resultadoEsperado = Me.clsVademecum.ObtenerInformacionPorMarca(Me.txtEditor.Text)
                     ' In this mode the not-found reset runs before binding. The grid is then sized
                     ' for brand rows with Presentación and División shown.
-                    If Not resultadoEsperado Then Call ShowMeesageInformationNotFound()
+                    If Not resultadoEsperado Then Call ShowMessageInformationNotFound()
                     If Me.clsVademecum.prInformacionGeneral.Count > 0 Then Me.grdMain.DataSource = Me.clsVademecum.prInformacionGeneral
                     Call SettingMainGrid(300, "Marca", 300, True)
                 Case TipoConsultaVademecum.principioActivo
                     resultadoEsperado = Me.clsVademecum.ObtenerInformacionPorPrincipio(Me.txtEditor.Text)
                     ' The other modes bind first. When the query reports nothing, the reset in
-                    ' ShowMeesageInformationNotFound clears the grid again.
+                    ' ShowMessageInformationNotFound clears the grid again.
                     If Me.clsVademecum.prInformacionGeneral.Count > 0 Then Me.grdMain.DataSource = Me.clsVademecum.prInformacionGeneral
                     If resultadoEsperado Then
                         ' Row 0 fills the secondary grids right after a search. Later rows are
                         ' loaded through grdMain_RowColChange.
                         Call LoadAddInformationPrincipioActivo(0)
                     Else
-                        Call ShowMeesageInformationNotFound()
+                        Call ShowMessageInformationNotFound()
                     End If
                 Case TipoConsultaVademecum.indicaciones
                     resultadoEsperado = Me.clsVademecum.ObtenerInformacionPorIndicaciones(Me.txtEditor.Text)
@@ -565,15 +565,15 @@ Public Class catFrmConsultaVademecum
                     If resultadoEsperado Then
                         Call LoadInformationToIndicationQuery(0)
                     Else
-                        Call ShowMeesageInformationNotFound()
+                        Call ShowMessageInformationNotFound()
                     End If
                 Case TipoConsultaVademecum.contraindicaciones
                     resultadoEsperado = Me.clsVademecum.ObtenerInforamcionPorContraIndiciones(Me.txtEditor.Text)
                     If Me.clsVademecum.prInformacionGeneral.Count > 0 Then Me.grdMain.DataSource = Me.clsVademecum.prInformacionGeneral
                     If resultadoEsperado Then
-                        Call LoadInformationToContrandicationQuery(0)
+                        Call LoadInformationToContraindicationQuery(0)
                     Else
-                        Call ShowMeesageInformationNotFound()
+                        Call ShowMessageInformationNotFound()
                     End If
                 Case TipoConsultaVademecum.contraindicacionesPorMarca
                     ' The brand lookup is shared with marca. Only the per-row detail differs:
@@ -581,9 +581,9 @@ Public Class catFrmConsultaVademecum
                     resultadoEsperado = Me.clsVademecum.ObtenerInformacionPorMarca(Me.txtEditor.Text)
                     If Me.clsVademecum.prInformacionGeneral.Count > 0 Then Me.grdMain.DataSource = Me.clsVademecum.prInformacionGeneral
                     If resultadoEsperado Then
-                        Call LoadInformationToContrandicationAndMarkQuery(0)
+                        Call LoadInformationToContraindicationAndMarkQuery(0)
                     Else
-                        Call ShowMeesageInformationNotFound()
+                        Call ShowMessageInformationNotFound()
                     End If
                 Case TipoConsultaVademecum.interacciones
                     resultadoEsperado = Me.clsVademecum.ObtenerInformacionPorInteracciones(Me.txtEditor.Text)
@@ -591,13 +591,13 @@ Public Class catFrmConsultaVademecum
                     If resultadoEsperado Then
                         Call LoadInformationToInteraction(0)
                     Else
-                        Call ShowMeesageInformationNotFound()
+                        Call ShowMessageInformationNotFound()
                     End If
             End Select
-            Me.leventTime = resultadoEsperado
+            Me.lBusquedaConResultado = resultadoEsperado
         Catch ex As Exception
             ' Any exception here, including one from the credential check, is reported as a
-            ' connection error. leventTime stays False.
+            ' connection error. lBusquedaConResultado stays False.
             Call mostrarMensaje("Ocurrió un error de conexión para la consulta, favor de verificar con su proveedor de sistemas", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
         End Try
 
@@ -608,7 +608,7 @@ Public Class catFrmConsultaVademecum
     ''' result therefore empties all three grids and the typed search text, and leaves the layout of
     ''' the current mode.
     ''' </summary>
-    Private Sub ShowMeesageInformationNotFound()
+    Private Sub ShowMessageInformationNotFound()
         Try
             Call mostrarMensaje("No existe información con el dato de consulta proporcionado", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
             Select Case Me.cboTipoConsulta.SelectedIndex + 1
@@ -673,7 +673,7 @@ Public Class catFrmConsultaVademecum
         End Try
     End Sub
 
-    Private Sub LoadInformationToContrandicationQuery(ByVal indice As Integer)
+    Private Sub LoadInformationToContraindicationQuery(ByVal indice As Integer)
         Try
 
             Dim descripcion As String = Me.grdMain.Item(indice, "prDescripcion").ToString()
@@ -688,7 +688,7 @@ Public Class catFrmConsultaVademecum
         End Try
     End Sub
 
-    Private Sub LoadInformationToContrandicationAndMarkQuery(ByVal indice As Integer)
+    Private Sub LoadInformationToContraindicationAndMarkQuery(ByVal indice As Integer)
         Try
             Dim descripcion As String = Me.grdMain.Item(indice, "prDescripcion").ToString()
 
@@ -735,7 +735,7 @@ Public Class catFrmConsultaVademecum
         End Try
     End Sub
 
-    Private Sub LoadintInitiaValues()
+    Private Sub LoadInitialValues()
         Try
             Me.cboTipoConsulta.SelectedValue = ModuloCatalogos.TipoConsultaVademecum.marca
             Me.txtEditor.Focus()
@@ -776,11 +776,11 @@ Public Class catFrmConsultaVademecum
     End Sub
 
     ''' <summary>
-    ''' Despite the name of hidegColumns, True shows Presentación and División and False hides them.
+    ''' With showColumns True, Presentación and División are shown; False hides them.
     ''' With both shown, the visible widths are 40 + widthColumn_1 + 225 + 225, for example 40 + 300
     ''' + 450 = 790 for a brand search.
     ''' </summary>
-    Private Sub SettingMainGrid(ByVal height As Integer, ByVal headerCaption As String, ByVal widthColumn_1 As Integer, Optional ByVal hidegColumns As Boolean = True)
+    Private Sub SettingMainGrid(ByVal height As Integer, ByVal headerCaption As String, ByVal widthColumn_1 As Integer, Optional ByVal showColumns As Boolean = True)
         Try
             Me.grdMain.Height = height
             ' Positions 0 to 3 are fixed as No., the searched field, Presentación and División.
@@ -795,8 +795,8 @@ Public Class catFrmConsultaVademecum
             Me.grdMain.Splits(0).DisplayColumns(2).Width = 225
             Me.grdMain.Splits(0).DisplayColumns(3).Width = 225
 
-            Me.grdMain.Splits(0).DisplayColumns(2).Visible = hidegColumns
-            Me.grdMain.Splits(0).DisplayColumns(3).Visible = hidegColumns
+            Me.grdMain.Splits(0).DisplayColumns(2).Visible = showColumns
+            Me.grdMain.Splits(0).DisplayColumns(3).Visible = showColumns
 
             Me.grdMain.Splits(0).DisplayColumns(0).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Near
         Catch ex As Exception
@@ -840,26 +840,26 @@ Public Class catFrmConsultaVademecum
     End Sub
 
     ''' <summary>
-    ''' hideLastCcolumns is a String. Boolean arguments become "True" or "False" and convert back to
-    ''' Boolean when assigned to Visible. Despite the name, True shows Presentación and División and
-    ''' False hides them.
+    ''' showColumns is a String. Boolean arguments become "True" or "False" and convert back to
+    ''' Boolean when assigned to Visible. True shows Presentación and División and False hides
+    ''' them.
     ''' </summary>
-    Private Sub SettingMarksGrid(ByVal grdWith As Integer, ByVal colWith_1 As Integer, ByVal colHeader As String, ByVal colWith_2 As Integer, ByVal colWith_3 As Integer, ByVal colWith_4 As Integer, Optional ByVal hideLastCcolumns As String = "True")
+    Private Sub SettingMarksGrid(ByVal grdWidth As Integer, ByVal colWidth_1 As Integer, ByVal colHeader As String, ByVal colWidth_2 As Integer, ByVal colWidth_3 As Integer, ByVal colWidth_4 As Integer, Optional ByVal showColumns As String = "True")
         Try
-            Me.grdMarcas.Width = grdWith
-            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(0).Width = colWith_1
+            Me.grdMarcas.Width = grdWidth
+            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(0).Width = colWidth_1
 
             Me.grdMarcas.Columns(0).Caption = "No."
             Me.grdMarcas.Columns(1).Caption = colHeader
             Me.grdMarcas.Columns(2).Caption = "Presentación"
             Me.grdMarcas.Columns(3).Caption = "División"
 
-            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(1).Width = colWith_2
-            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(2).Width = colWith_3
-            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(3).Width = colWith_4
+            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(1).Width = colWidth_2
+            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(2).Width = colWidth_3
+            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(3).Width = colWidth_4
 
-            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(2).Visible = hideLastCcolumns
-            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(3).Visible = hideLastCcolumns
+            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(2).Visible = showColumns
+            Me.grdMarcas.Splits.Item(0).DisplayColumns.Item(3).Visible = showColumns
 
             Me.grdMain.Splits(0).DisplayColumns(0).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Near
         Catch ex As Exception
@@ -867,22 +867,22 @@ Public Class catFrmConsultaVademecum
         End Try
     End Sub
 
-    Private Sub SettingOthersGrid(ByVal grdWith As Integer, ByVal colWith_1 As Integer, ByVal colHeader As String, ByVal colWith_2 As Integer, ByVal colWith_3 As Integer, ByVal colWith_4 As Integer, Optional ByVal hideLastCcolumns As String = "True")
+    Private Sub SettingOthersGrid(ByVal grdWidth As Integer, ByVal colWidth_1 As Integer, ByVal colHeader As String, ByVal colWidth_2 As Integer, ByVal colWidth_3 As Integer, ByVal colWidth_4 As Integer, Optional ByVal showColumns As String = "True")
         Try
-            Me.grdOtraInformacion.Width = grdWith
-            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(0).Width = colWith_1
+            Me.grdOtraInformacion.Width = grdWidth
+            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(0).Width = colWidth_1
 
             Me.grdOtraInformacion.Columns(0).Caption = "No."
             Me.grdOtraInformacion.Columns(1).Caption = colHeader
             Me.grdOtraInformacion.Columns(2).Caption = "Presentación"
             Me.grdOtraInformacion.Columns(3).Caption = "División"
 
-            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(1).Width = colWith_2
-            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(2).Width = colWith_3
-            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(3).Width = colWith_4
+            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(1).Width = colWidth_2
+            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(2).Width = colWidth_3
+            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(3).Width = colWidth_4
 
-            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(2).Visible = hideLastCcolumns
-            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(3).Visible = hideLastCcolumns
+            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(2).Visible = showColumns
+            Me.grdOtraInformacion.Splits.Item(0).DisplayColumns.Item(3).Visible = showColumns
 
             Me.grdMain.Splits(0).DisplayColumns(0).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Near
         Catch ex As Exception
@@ -1078,12 +1078,12 @@ Public Class catFrmConsultaVademecum
                     Call Me.LoadInformationToIndicationQuery(Me.grdMain.Row)
 
                 ElseIf Me.cboTipoConsulta.SelectedIndex + 1 = ModuloCatalogos.TipoConsultaVademecum.contraindicaciones Then
-                    Call Me.LoadInformationToContrandicationQuery(Me.grdMain.Row)
+                    Call Me.LoadInformationToContraindicationQuery(Me.grdMain.Row)
 
                 ElseIf Me.cboTipoConsulta.SelectedIndex + 1 = ModuloCatalogos.TipoConsultaVademecum.contraindicacionesPorMarca Then
                     ' This reapplies the full contraindicacionesPorMarca layout each time the row
                     ' changes, not just the data.
-                    Call Me.LoadInformationToContrandicationAndMarkQuery(Me.grdMain.Row)
+                    Call Me.LoadInformationToContraindicationAndMarkQuery(Me.grdMain.Row)
 
                 ElseIf Me.cboTipoConsulta.SelectedIndex + 1 = ModuloCatalogos.TipoConsultaVademecum.interacciones Then
                     Call Me.LoadInformationToInteraction(Me.grdMain.Row)

@@ -182,7 +182,7 @@ Partial Public Class catFrmABCdeProveedores
     Private Sub btnAbonar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbonar.Click
 
         Try
-            Dim mValorMaximo As Integer
+            Dim lCodigoProveedor As Integer
             Dim resp As DialogResult
             Dim lGuardado As Boolean
             ' Runs only before the components are set up: keep the record that prUnRegistro
@@ -190,7 +190,7 @@ Partial Public Class catFrmABCdeProveedores
             ' record. Once set up, Buscar loads the selected supplier, and the panel opens only if
             ' it returns True.
             If lComponentesInicializados = False Then
-                mValorMaximo = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
+                lCodigoProveedor = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
             Else
                 If Me.Buscar Then
                     mostrarPanelAbonos(True)
@@ -210,7 +210,7 @@ Partial Public Class catFrmABCdeProveedores
 
                 limpiarControles(Me.Controls)
                 limpiar()
-                traeDatos(mValorMaximo)
+                traeDatos(lCodigoProveedor)
                 mostrarPanelAbonos(True)
 
             End If
@@ -224,11 +224,11 @@ Partial Public Class catFrmABCdeProveedores
     Private Sub btnDetalleAbonos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDetalleAbonos.Click
 
         Try
-            Dim mValorMaximo As Integer
+            Dim lCodigoProveedor As Integer
             Dim resp As DialogResult
             Dim lGuardado As Boolean
             If lComponentesInicializados = False Then
-                mValorMaximo = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
+                lCodigoProveedor = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
             Else
                 If Me.Buscar Then
                     mostrarPanelDetalleAbonos()
@@ -245,7 +245,7 @@ Partial Public Class catFrmABCdeProveedores
 
                 limpiarControles(Me.Controls)
                 limpiar()
-                traeDatos(mValorMaximo)
+                traeDatos(lCodigoProveedor)
                 mostrarPanelDetalleAbonos()
 
             End If
@@ -314,7 +314,7 @@ Partial Public Class catFrmABCdeProveedores
                     btnDetalleAbonos.Enabled = True
                     btnEstadoCuenta.Enabled = True
                     btnRegNotasCredito.Enabled = True
-                    Me.grdListadoProveedores.Col = 1
+                    Me.grdListadoProveedores.Col = col.nombreProveedor
                     grdListadoProveedores.Update()
                     grdListadoProveedores.UpdateData()
                 End If
@@ -360,7 +360,7 @@ Partial Public Class catFrmABCdeProveedores
                 Case Keys.Enter
 
                     ' Enter on a row whose first column is blank does nothing.
-                    If lgrd(lgrd.Row, 0).ToString.Trim = "" Then Exit Sub
+                    If lgrd(lgrd.Row, col.codigoProveedor).ToString.Trim = "" Then Exit Sub
 
                     If Me.Buscar Then
                         mostrarPanelDetalle()
@@ -392,7 +392,7 @@ Partial Public Class catFrmABCdeProveedores
             ' For example, folio 1050 gives folioCompra ='1050'.
             If grdEstadoCuenta.Row <> e.LastRow Then
 
-                CType(claseCatalogos, Proveedores).prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra ='" & grdEstadoCuenta.Item(grdEstadoCuenta.Row, 0).ToString.Replace("'", "''") & "'"
+                CType(claseCatalogos, Proveedores).prComprasCreditoDetDT.DefaultView.RowFilter = "folioCompra ='" & grdEstadoCuenta.Item(grdEstadoCuenta.Row, ColEdoCab.folioCompra).ToString.Replace("'", "''") & "'"
             End If
 
         Catch ex As Exception
@@ -403,11 +403,11 @@ Partial Public Class catFrmABCdeProveedores
     Private Sub btnEstadoCuenta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEstadoCuenta.Click
 
         Try
-            Dim mValorMaximo As Integer
+            Dim lCodigoProveedor As Integer
             Dim resp As DialogResult
             Dim lGuardado As Boolean
             If lComponentesInicializados = False Then
-                mValorMaximo = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
+                lCodigoProveedor = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
             Else
                 If Me.Buscar Then
                     mostrarPanelEstadoDeCuenta()
@@ -430,7 +430,7 @@ Partial Public Class catFrmABCdeProveedores
 
                 limpiarControles(Me.Controls)
                 limpiar()
-                traeDatos(mValorMaximo)
+                traeDatos(lCodigoProveedor)
                 mostrarPanelEstadoDeCuenta()
                 If CType(claseCatalogos, Proveedores).prComprasCreditoCabDT.Rows.Count = 0 Then
                     mostrarMensaje(99) 'No hay compras pendientes de pago para este proveedor
@@ -511,7 +511,7 @@ Partial Public Class catFrmABCdeProveedores
 
             ' Only column 4 of the credit-note grid can be edited.
             Select Case e.ColIndex
-                Case 4
+                Case colNotasCredito.aplicar
                     e.Cancel = False
                 Case Else
                     e.Cancel = True
@@ -527,15 +527,15 @@ Partial Public Class catFrmABCdeProveedores
 
             With CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid)
                 Select Case e.ColIndex
-                    Case 6
+                    Case colCompCred.pago
                         ' A cleared payment cell becomes zero. A payment above the open balance in
                         ' column 5 is cut down to it. For example, 500 typed against a balance of
                         ' 350.00 is stored as 350.00.
-                        If .Item(.Row, 6) Is DBNull.Value Then
+                        If .Item(.Row, colCompCred.pago) Is DBNull.Value Then
                             .Item(.Row, .Col) = 0
                         Else
-                            If .Item(.Row, 6) > .Item(.Row, 5) Then
-                                .Item(.Row, 6) = .Item(.Row, 5)
+                            If .Item(.Row, colCompCred.pago) > .Item(.Row, colCompCred.importe) Then
+                                .Item(.Row, colCompCred.pago) = .Item(.Row, colCompCred.importe)
                             End If
                         End If
 
@@ -560,7 +560,7 @@ Partial Public Class catFrmABCdeProveedores
 
             ' Only the payment column (6) can be edited; purchase data stays read-only.
             Select Case e.ColIndex
-                Case 6
+                Case colCompCred.pago
                     e.Cancel = False
                 Case Else
                     e.Cancel = True
@@ -601,7 +601,7 @@ Partial Public Class catFrmABCdeProveedores
     Private Sub grdAbonoCompras_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdAbonoCompras.GotFocus
         Try
             ' Focus always lands on the payment column, the only editable one.
-            grdAbonoCompras.Col = 6
+            grdAbonoCompras.Col = colCompCred.pago
         Catch ex As Exception
             mostrarMensaje(ex)
         End Try
@@ -657,25 +657,25 @@ Partial Public Class catFrmABCdeProveedores
 
                     ' Read before saving because limpiar clears the form. This value reloads the
                     ' same supplier's statement afterwards.
-                    Dim lValorMaximo As Integer = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
+                    Dim lCodigoProveedor As Integer = claseCatalogos.prUnRegistro(Proveedores.campo.codigoProveedor)
                     Dim resp As DialogResult
                     Dim lGuardado As Boolean
                     lGuardado = guardaAbonoProveedor(resp)
 
-                    ' On success, message 12 is shown and the list and statement are refreshed. A
-                    ' No answer discards the capture and refreshes the same way. Any other answer
-                    ' leaves the capture panel open with its amounts.
+                    ' On success, mensajePagoGuardado is shown and the list and statement are
+                    ' refreshed. A No answer discards the capture and refreshes the same way. Any
+                    ' other answer leaves the capture panel open with its amounts.
                     If lGuardado = True Then
-                        mostrarMensaje(12)
+                        mostrarMensaje(cnfFrmMensajes.mensajePagoGuardado)
                         limpiar()
                         llenaListado()
-                        traeDatos(lValorMaximo)
+                        traeDatos(lCodigoProveedor)
                         mostrarPanelEstadoDeCuenta()
                     Else
                         If resp = System.Windows.Forms.DialogResult.No Then
                             limpiar()
                             llenaListado()
-                            traeDatos(lValorMaximo)
+                            traeDatos(lCodigoProveedor)
                             mostrarPanelEstadoDeCuenta()
                         End If
                     End If

@@ -26,7 +26,7 @@ Partial Public Class catFrmABCdeProveedores
             Dim registroMovimientosCaja As ListadoMovimientosCajaDTRow
             For i As Integer = 0 To ldtMovimientosCaja.Rows.Count - 1
                 registroMovimientosCaja = ldtMovimientosCaja.Item(i)
-                If CBool(registroMovimientosCaja.aplicar) = True Then
+                If registroMovimientosCaja.aplicar = True Then
                     importeTotalSumaNotasCredito = importeTotalSumaNotasCredito + registroMovimientosCaja.importe
                 End If
                 registroMovimientosCaja = Nothing
@@ -35,7 +35,7 @@ Partial Public Class catFrmABCdeProveedores
             Dim registroNotaCredito As ProveedoresDS.NotasCreditoDTRow
             For i As Integer = 0 To CType(claseCatalogos, Proveedores).prNotasCreditoDT.Rows.Count - 1
                 registroNotaCredito = CType(claseCatalogos, Proveedores).prNotasCreditoDT.Item(i)
-                If CBool(registroNotaCredito.aplicar) = True Then
+                If registroNotaCredito.aplicar = True Then
                     importeTotalNotasCredito = importeTotalNotasCredito + registroNotaCredito.importe
                 End If
                 registroNotaCredito = Nothing
@@ -281,7 +281,7 @@ Partial Public Class catFrmABCdeProveedores
 
             If cambiosNotaCredito() Then
 
-                lmensaje = mostrarMensaje(36)
+                lmensaje = mostrarMensaje(mensajes.msgGuardarInsert)
 
                 Select Case lmensaje
                     Case Windows.Forms.DialogResult.Yes
@@ -323,7 +323,7 @@ Partial Public Class catFrmABCdeProveedores
 
 
                                 If lResultado Then
-                                    mostrarMensaje(4)
+                                    mostrarMensaje(mensajes.msgInserccion)
                                     ' codProveedor was read above before this call, because
                                     ' limpiar clears claseCatalogos and the code would no longer
                                     ' be available for traeDatos.
@@ -512,7 +512,7 @@ Partial Public Class catFrmABCdeProveedores
             If lComponentesInicializados = True Then
                 ' Column 0 of the current grid row holds the code; Val turns a non-numeric cell
                 ' into 0.
-                Dim lCodigoGrupo As Integer = Val(grdListadoProveedores(grdListadoProveedores.Row, 0).ToString)
+                Dim lCodigoGrupo As Integer = Val(grdListadoProveedores(grdListadoProveedores.Row, col.codigoProveedor).ToString)
 
                 lresultado = traeDatos(lCodigoGrupo)
                 Return lresultado
@@ -541,9 +541,9 @@ Partial Public Class catFrmABCdeProveedores
                 Dim lmensaje As System.Windows.Forms.DialogResult
 
                 If lComponentesInicializados Then
-                    lmensaje = mostrarMensaje(36)
+                    lmensaje = mostrarMensaje(mensajes.msgGuardarInsert)
                 Else
-                    lmensaje = mostrarMensaje(37)
+                    lmensaje = mostrarMensaje(mensajes.msgGuardar)
                 End If
 
 
@@ -572,9 +572,9 @@ Partial Public Class catFrmABCdeProveedores
                                 lcnConexion.CommitTran()
                                 If lresultado Then
                                     If lComponentesInicializados Then
-                                        mostrarMensaje(4)
+                                        mostrarMensaje(mensajes.msgInserccion)
                                     Else
-                                        mostrarMensaje(5)
+                                        mostrarMensaje(mensajes.msgGuardadoCorrecto)
                                     End If
                                     Nuevo(True)
                                 End If

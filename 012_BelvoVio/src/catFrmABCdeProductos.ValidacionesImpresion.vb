@@ -280,7 +280,7 @@ Partial Public Class catFrmABCdeProductos
                                         CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Columns(1).Value = lCodigoRelacionadoAnterior
                                     End If
                                 End If
-                                Me.grdCodigoBarras.Col = 1
+                                Me.grdCodigoBarras.Col = colRel.codigoRelacionado
                                 Me.grdCodigoBarras.Focus()
                                 Exit Sub
                             End If
@@ -319,21 +319,21 @@ Partial Public Class catFrmABCdeProductos
                             End If
 
                             Me.grdCodigoBarras.Focus()
-                            .Col = 1
+                            .Col = colRel.codigoRelacionado
                             .Row = .Row + 1
                             Exit Sub
                         End If
                         ' Reset after an accepted edit so the next cell is treated as new.
                         lCodigoRelacionadoAnterior = "vacio"
 
-                        .Col = 3
+                        .Col = colRel.unidad
 
                     End With
                 Case colRel.unidad
                     With Me.grdCodigoBarras
                         ' An empty unit defaults to 1.
                         If .Item(.Row, .Col) Is DBNull.Value Then .Item(.Row, .Col) = 1
-                        .Col = 1
+                        .Col = colRel.codigoRelacionado
                         .Row = .Row + 1
                     End With
                 Case colRel.renglon
@@ -401,18 +401,18 @@ Partial Public Class catFrmABCdeProductos
             ' column 2 must both be non-blank.
             For I = 0 To DepartamentosDS1.DepartamentoGridDT.DefaultView.Count - 1
 
-                If IsDBNull(grdDepartamentos(I, 1)) = True Then
+                If IsDBNull(grdDepartamentos(I, coldep.descripcionDepartamento)) = True Then
                     mostrarMensaje(84)
                     Return False
-                ElseIf grdDepartamentos(I, 1).ToString.Trim.Length = 0 Then
+                ElseIf grdDepartamentos(I, coldep.descripcionDepartamento).ToString.Trim.Length = 0 Then
                     mostrarMensaje(84)
                     Return False
                 End If
 
-                If IsDBNull(grdDepartamentos(I, 2)) = True Then
+                If IsDBNull(grdDepartamentos(I, coldep.diasInventario)) = True Then
                     mostrarMensaje(85)
                     Return False
-                ElseIf grdDepartamentos(I, 2).ToString.Trim.Length = 0 Then
+                ElseIf grdDepartamentos(I, coldep.diasInventario).ToString.Trim.Length = 0 Then
                     mostrarMensaje(85)
                     Return False
                 End If

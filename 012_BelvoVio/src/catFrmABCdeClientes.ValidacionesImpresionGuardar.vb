@@ -114,9 +114,9 @@ Partial Public Class catFrmABCdeClientes
 #Region "VALIDACION DE RFC"
     Private Function validaRFC(ByVal RFC As String) As Boolean
         Try
-            ' Despite its name, this flag holds the result: True means the RFC passed. Any
-            ' position that fails sets it False, and the loops carry on to the end.
-            Dim lblnError As Boolean = True
+            ' True means the RFC passed. Any position that fails sets it False, and the loops
+            ' carry on to the end.
+            Dim lblnValido As Boolean = True
             Dim i As Integer
             ' An RFC is 12 or 13 characters. At 12 the layout is 3 letters, 6 digits and 3 letters
             ' or digits, as in "ABC850101XY1". At 13 it is 4 letters, 6 digits and 3 letters or
@@ -126,41 +126,41 @@ Partial Public Class catFrmABCdeClientes
                 If RFC.Trim.Length = 12 Then
                     For i = 0 To 2
                         If Not Char.IsLetter(RFC.Chars(i)) Then
-                            lblnError = False
+                            lblnValido = False
                         End If
                     Next
                     For i = 3 To 8
                         If Not Char.IsNumber(RFC.Chars(i)) Then
-                            lblnError = False
+                            lblnValido = False
                         End If
                     Next
                     For i = 9 To 11
                         If Not Char.IsLetterOrDigit(RFC.Chars(i)) Then
-                            lblnError = False
+                            lblnValido = False
                         End If
                     Next
                 Else
                     For i = 0 To 3
                         If Not Char.IsLetter(RFC.Chars(i)) Then
-                            lblnError = False
+                            lblnValido = False
                         End If
                     Next
                     For i = 4 To 9
                         If Not Char.IsNumber(RFC.Chars(i)) Then
-                            lblnError = False
+                            lblnValido = False
                         End If
                     Next
                     For i = 10 To 12
                         If Not Char.IsLetterOrDigit(RFC.Chars(i)) Then
-                            lblnError = False
+                            lblnValido = False
                         End If
                     Next
                 End If
             Else
-                lblnError = False
+                lblnValido = False
             End If
 
-            Return lblnError
+            Return lblnValido
         Catch ex As Exception
             Throw New Exception("Error al validar el RFC", ex)
         End Try
@@ -253,7 +253,7 @@ Partial Public Class catFrmABCdeClientes
             cli = Nothing
 
             ' Cancel payment is offered only when the customer has payments on record.
-            If CType(CType(Me.claseCatalogos, Clientes).prPagosDT, DataTable).Rows.Count > 0 Then
+            If CType(Me.claseCatalogos, Clientes).prPagosDT.Rows.Count > 0 Then
                 Me.btnCancelarPago.Visible = True
             Else
                 Me.btnCancelarPago.Visible = False
@@ -327,7 +327,7 @@ Partial Public Class catFrmABCdeClientes
 
     Public Function fnReporte(ByVal objFormMdi As System.Windows.Forms.Form, ByVal Texto As String, ByVal FechaActual As String, ByVal nombreCliente As String, ByVal opcion As Byte) As Boolean
         Try
-            If (CType(lclsClientesListado.prListadoDT, DataTable).Rows.Count > 0) Then
+            If (lclsClientesListado.prListadoDT.Rows.Count > 0) Then
                 Dim objForm As New cnfFrmVisorReportes(lcnConexion, New catRptClientes(), objFormMdi, "Listado de Clientes")
                 With objForm
                     objForm("ClientesListadoDT") = lclsClientesListado.prListadoDT
@@ -385,7 +385,7 @@ Partial Public Class catFrmABCdeClientes
         Try
             ' With no payments this shows its own notice and still returns True, so Imprimir does
             ' not add message 7 as well.
-            If (CType(CType(Me.claseCatalogos, Clientes).prPagosDT, DataTable).Rows.Count <= 0) Then
+            If (CType(Me.claseCatalogos, Clientes).prPagosDT.Rows.Count <= 0) Then
                 mostrarMensaje("No hay abonos registrados para el cliente", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoInfomacion)
                 Return True
             End If
@@ -466,9 +466,9 @@ Partial Public Class catFrmABCdeClientes
             If Buscar(codigoCliente) Then
                 mostrarPanelEstadoDeCuenta()
                 ' An empty credit-sales table still shows the statement panel, followed by message
-                ' 9.
-                If CType(CType(Me.claseCatalogos, Clientes).prVentasCreditoCabDT, DataTable).Rows.Count = 0 Then
-                    mostrarMensaje(9)
+                ' mNoPuedoVerEC.
+                If CType(Me.claseCatalogos, Clientes).prVentasCreditoCabDT.Rows.Count = 0 Then
+                    mostrarMensaje(cnfFrmMensajes.mNoPuedoVerEC)
                 End If
             End If
         Catch ex As Exception
@@ -478,11 +478,11 @@ Partial Public Class catFrmABCdeClientes
 
     Public Overloads Function Buscar() As Boolean
         Try
-            If CType(lclsClientesListado.prListadoDT, DataTable).Rows.Count > 0 Then
+            If lclsClientesListado.prListadoDT.Rows.Count > 0 Then
                 If lComponentesInicializados Then
                     ' The customer code is read from column 0 of the selected grid row. Val gives
                     ' 0 for text that is not numeric.
-                    Dim lng_Cod As Integer = Val(Me.grdListadoClientes(Me.grdListadoClientes.Row, 0).ToString)
+                    Dim lng_Cod As Integer = Val(Me.grdListadoClientes(Me.grdListadoClientes.Row, col.codigoCliente).ToString)
                     Return Me.traeDatos(lng_Cod)
                 End If
                 ' Returns True without loading anything when components are not initialised.
@@ -596,9 +596,9 @@ Partial Public Class catFrmABCdeClientes
 
                             If lblnRes Then
                                 If Me.lComponentesInicializados Then
-                                    mostrarMensaje(4)
+                                    mostrarMensaje(mensajes.msgInserccion)
                                 Else
-                                    mostrarMensaje(5)
+                                    mostrarMensaje(mensajes.msgGuardadoCorrecto)
                                 End If
                                 ' After a successful save the form is cleared for the next entry.
                                 Nuevo(True)
