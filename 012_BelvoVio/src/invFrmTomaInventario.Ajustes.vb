@@ -17,11 +17,11 @@ Partial Public Class invFrmTomaInventario
             Dim intCancelar As Integer = 0
 
 
-            If CInt(InventarioSelectivoDS1.invListadosInventarioDetDT.Rows.Count) > 0 Then
+            If InventarioSelectivoDS1.invListadosInventarioDetDT.Rows.Count > 0 Then
 
                 If ldtListadoDet.Rows.Count > 0 Then
-                    lblEntradas.Text = CInt(0)
-                    lblSalidas.Text = CInt(0)
+                    lblEntradas.Text = "0"
+                    lblSalidas.Text = "0"
                     lblListado.Text = ""
                     If ldtListadoCab.Rows.Count > 0 Then
                         Dim linStr As InventarioSelectivoDS.invListadosInventarioDetDTRow
@@ -377,8 +377,8 @@ Partial Public Class invFrmTomaInventario
                         ldtListadoDet.Clear()
                         Call InventarioSelectivoDS1.Clear()
 
-                        lblEntradas.Text = CInt(0)
-                        lblSalidas.Text = CInt(0)
+                        lblEntradas.Text = "0"
+                        lblSalidas.Text = "0"
                         lblListado.Text = ""
 
                         lclsInventarioSelectivo.fnFillDataListados("", lClsConfiguracionGeneral.prCodigoSucursal, 0, Date.Now, Date.Now, Date.Now.Year, 1, InventarioSelectivoDS1)

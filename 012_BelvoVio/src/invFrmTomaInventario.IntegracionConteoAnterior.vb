@@ -365,7 +365,7 @@ Partial Public Class invFrmTomaInventario
 
                                         ' A direct code match adds the file quantity as it is,
                                         ' without a unit factor.
-                                        If CType(.codigoRelacionado.Trim, String) = ldrProducto("Codigo") Then
+                                        If .codigoRelacionado.Trim = ldrProducto("Codigo") Then
 
                                             Dim lCosto As Double = 0
                                             Dim lLote As String = ""
