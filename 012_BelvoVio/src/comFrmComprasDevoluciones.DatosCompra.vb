@@ -40,7 +40,7 @@ Partial Public Class comFrmComprasDevoluciones
                     y.cantidadDevuelta = dr.Cantidad
                     ' Lot capture runs as an outgoing movement for the new total quantity, and
                     ' only when the code has a return detail row.
-                    agregarLotesCaducidad(CInt(dr.Codigo), CStr(dr.CodRelacionado), CDbl(dr.Cantidad), False)
+                    agregarLotesCaducidad(dr.Codigo, dr.CodRelacionado, CDbl(dr.Cantidad), False)
                 End If
 
                 txtConsultaProducto.Focus()
