@@ -87,20 +87,20 @@ Partial Public Class comFrmComprasDevoluciones
                 Dim contador As Integer
                 If filasCompra.Length > 0 Then
                     For contador = 0 To filasCompra.Length - 1
-                        Dim importeBoolPedido As Double = 0
+                        Dim importeBonificacionNC As Double = 0
                         If lClsBonificacionesNC.hayDatos Then
                             ' The bonus amount is taken from the first matching credit-note line,
                             ' or 0 when there is none.
                             Dim filasBoniNC() As BonificacionesNCDS.BonificacionesNCDetDTRow = CType(lClsBonificacionesNC.prBonificacionesNCDet.Select("codigoRelacionado= '" & filasCompra(contador).codigoRelacionado & "'"), BonificacionesNCDS.BonificacionesNCDetDTRow())
                             If filasBoniNC.Length > 0 Then
-                                importeBoolPedido = CDbl(filasBoniNC(0).importeBonificacion)
+                                importeBonificacionNC = CDbl(filasBoniNC(0).importeBonificacion)
                             End If
                         End If
 
                         ' The quantity column holds what can still be returned, cantidadCompra -
                         ' cantidadDevuelta. For example, bought 10 and already returned 3 gives 7.
                         ' BuscaProducto uses this as the upper limit.
-                        DevolucionesDS.comDevolucionesDet.AddcomDevolucionesDetRow("", lClsConfiguracionGeneral.prCodigoSucursal, filasCompra(contador).codigoProducto, 0, filasCompra(contador).codigoRelacionado, filasCompra(contador).descripcionProducto, filasCompra(contador).cantidadCompra - filasCompra(contador).cantidadDevuelta, 0, filasCompra(contador).precioUnitario, CDbl(filasCompra(contador).porcentajeOferta), filasCompra(contador).importeOferta, CDbl(filasCompra(contador).porcentajeFinanciero), filasCompra(contador).importeFinanciero, filasCompra(contador).codigoTasaIVA, filasCompra(contador).porcentajeTasaIVA, CInt(filasCompra(contador).importeTasaIVA), 0, "", importeBoolPedido)
+                        DevolucionesDS.comDevolucionesDet.AddcomDevolucionesDetRow("", lClsConfiguracionGeneral.prCodigoSucursal, filasCompra(contador).codigoProducto, 0, filasCompra(contador).codigoRelacionado, filasCompra(contador).descripcionProducto, filasCompra(contador).cantidadCompra - filasCompra(contador).cantidadDevuelta, 0, filasCompra(contador).precioUnitario, CDbl(filasCompra(contador).porcentajeOferta), filasCompra(contador).importeOferta, CDbl(filasCompra(contador).porcentajeFinanciero), filasCompra(contador).importeFinanciero, filasCompra(contador).codigoTasaIVA, filasCompra(contador).porcentajeTasaIVA, CInt(filasCompra(contador).importeTasaIVA), 0, "", importeBonificacionNC)
                     Next
                 End If
 
@@ -178,7 +178,7 @@ Partial Public Class comFrmComprasDevoluciones
 
     Private Sub BuscaProducto(ByVal codigoRelacionado As String)
         Try
-            Dim intCantMul As Double = 0
+            Dim dblCantMul As Double = 0
             Dim intOpMul As Integer = 0
             Dim dblCantFindevolucion As Double = 0
             Dim dblCantFinDevolucion2 As Double = 0
@@ -190,12 +190,12 @@ Partial Public Class comFrmComprasDevoluciones
             intOpMul = InStr(txtConsultaProducto.Text.Trim, "*")
 
             If intOpMul > 0 Then
-                intCantMul = CDbl(Mid(txtConsultaProducto.Text.Trim, 1, intOpMul - 1))
-                If intCantMul = 0 Then
-                    intCantMul = 1
+                dblCantMul = CDbl(Mid(txtConsultaProducto.Text.Trim, 1, intOpMul - 1))
+                If dblCantMul = 0 Then
+                    dblCantMul = 1
                 End If
             Else
-                intCantMul = 1
+                dblCantMul = 1
             End If
 
             Dim dt As ComprasDS.ComprasDetDTRow() = ComprasDs1.ComprasDetDT.Select("codigoRelacionado = '" & codigoRelacionado & "'")
@@ -245,7 +245,7 @@ Partial Public Class comFrmComprasDevoluciones
             ElseIf dt.Length > 0 Then
                 ' A fractional quantity is accepted only when the product currently loaded in
                 ' lClsProductos has tasaIVA "G".
-                If intCantMul.ToString.Contains(".") Then
+                If dblCantMul.ToString.Contains(".") Then
                     If lClsProductos.prUnRegistro(Productos.campo.tasaIVA) <> "G" Then
                         mostrarMensaje(188)
                         Exit Sub
@@ -278,13 +278,13 @@ Partial Public Class comFrmComprasDevoluciones
                 ' what is still returnable. For example, with 5 returnable and 5 on the grid, 0 +
                 ' 5 + 1 > 5 and the scan is rejected.
                 If (intOpMul <= 0) Then 'NO ENTRA POR CODIGO DE BARRAS
-                    If (dblCantDecomprada + dblCantFindevolucion + intCantMul) > dblCantFinDevolucion2 Then
+                    If (dblCantDecomprada + dblCantFindevolucion + dblCantMul) > dblCantFinDevolucion2 Then
                         mostrarMensaje(80)
                         txtConsultaProducto.Focus()
                         Exit Sub
                     End If
                 Else  'ENTRA POR CODIGO DE BARRAS
-                    If intCantMul > dblCantFinDevolucion2 Then
+                    If dblCantMul > dblCantFinDevolucion2 Then
                         mostrarMensaje(80)
                         txtConsultaProducto.Focus()
                         Exit Sub
@@ -292,23 +292,23 @@ Partial Public Class comFrmComprasDevoluciones
                 End If
 
                 Dim dr() As DevolucionesDS.DevolucionDTRow = DevolucionesDS.DevolucionDT.Select("CodRelacionado= '" & codigoRelacionado & "'")
-                Dim dblCantAgregada As Double = intCantMul
+                Dim dblCantAgregada As Double = dblCantMul
 
                 ' A new line is created first and then given its quantity through agregaCantidad,
                 ' which also opens lot capture.
                 If dr.Length = 0 Then
                     Dim drProd As ComprasDS.ComprasDetDTRow = dt(0)
-                    Me.agregaDevoluciones(drProd.codigoProducto, drProd.descripcionProducto, intCantMul, CDbl(drProd.precioUnitario), CDbl(drProd.importeOferta), CDbl(drProd.importeFinanciero), CDbl(drProd.precioUnitario) * intCantMul, drProd.codigoRelacionado)
+                    Me.agregaDevoluciones(drProd.codigoProducto, drProd.descripcionProducto, dblCantMul, CDbl(drProd.precioUnitario), CDbl(drProd.importeOferta), CDbl(drProd.importeFinanciero), CDbl(drProd.precioUnitario) * dblCantMul, drProd.codigoRelacionado)
                     Dim dr2() As DevolucionesDS.DevolucionDTRow = DevolucionesDS.DevolucionDT.Select("CodRelacionado= '" & codigoRelacionado & "'")
 
 
-                    agregaCantidad(dr2(0), intCantMul)
+                    agregaCantidad(dr2(0), dblCantMul)
                 Else
                     ' On an existing line, "N*code" sets the quantity to N and a plain scan adds
                     ' one.
                     If intOpMul > 0 Then
-                        dblCantAgregada = intCantMul - CDbl(dr(0).Cantidad)
-                        agregaCantidad(dr(0), intCantMul)
+                        dblCantAgregada = dblCantMul - CDbl(dr(0).Cantidad)
+                        agregaCantidad(dr(0), dblCantMul)
                     Else
                         agregaCantidad(dr(0), 0)
                     End If

@@ -108,18 +108,18 @@ Partial Public Class comFrmComprasDevoluciones
                     lnombreProveedor = CStr(grdConsultaRapida(grdConsultaRapida.Row, 1))
                     Me.txtFiltro.Value = grdConsultaRapida(grdConsultaRapida.Row, 1)
                     grdConsultaRapida.Visible = False
-                    Dim dtLisatdoComprasCab As DataTable
+                    Dim dtListadoComprasCab As DataTable
                     ' A supplier code of 0 lists purchases from all suppliers in the range.
                     If lcodigoProveedor > 0 Then
                         ComprasDS = Me.lClsCompras.FillData(fechaInicio, fechaFin, lcodigoProveedor, lClsConfiguracionGeneral.prCodigoSucursal, "", "", 1)
                     Else
                         ComprasDS = Me.lClsCompras.FillData(fechaInicio, fechaFin, 0, lClsConfiguracionGeneral.prCodigoSucursal, "", "", 1)
                     End If
-                    dtLisatdoComprasCab = ComprasDS.ListadoComprasCab
+                    dtListadoComprasCab = ComprasDS.ListadoComprasCab
 
                     ' On an empty result both tables and both grids are cleared, and the stored
                     ' supplier is reset so a later search does not reuse it.
-                    If dtLisatdoComprasCab.Rows.Count = 0 Then
+                    If dtListadoComprasCab.Rows.Count = 0 Then
                         ComprasDS.ListadoComprasCab.Rows.Clear()
                         ComprasDS.ListadoComprasDet.Rows.Clear()
                         grdListadoCompras.Splits(0).Rows.Clear()
@@ -245,16 +245,16 @@ Partial Public Class comFrmComprasDevoluciones
                     txtConsultaProducto.Value = NombreProducto
                     txtConsultaProducto.Text = NombreProducto
                 Else
-                    Dim tiene90 As Boolean = False
+                    Dim tieneAsterisco As Boolean = False
                     For i = 0 To txtConsultaProducto.Text.Trim.Length - 1
                         If txtConsultaProducto.Text.Substring(i, 1) = "*" Then
-                            tiene90 = True
+                            tieneAsterisco = True
                         End If
                     Next
                     ' When the text contains "*", everything before the first "?" is kept and the
                     ' chosen name is appended. For example, "2*?asp" with the pick "X" becomes
                     ' "2*X".
-                    If tiene90 = True Then
+                    If tieneAsterisco = True Then
                         Dim nombreCompuesto As String = ""
                         Dim cont As Integer
                         For cont = 0 To txtConsultaProducto.Text.Trim.Length - 1
@@ -344,14 +344,14 @@ Partial Public Class comFrmComprasDevoluciones
                     lnombreProveedor = grdConsultaRapida(grdConsultaRapida.Row, 1)
                     Me.txtFiltro.Text = grdConsultaRapida(grdConsultaRapida.Row, 1)
                     grdConsultaRapida.Visible = False
-                    Dim dtLisatdoComprasCab As DataTable
+                    Dim dtListadoComprasCab As DataTable
                     If lcodigoProveedor > 0 Then
                         ComprasDS = Me.lClsCompras.FillData(fechaInicio, fechaFin, lcodigoProveedor, lClsConfiguracionGeneral.prCodigoSucursal, "", "", 1)
                     Else
                         ComprasDS = Me.lClsCompras.FillData(fechaInicio, fechaFin, 0, lClsConfiguracionGeneral.prCodigoSucursal, "", "", 1)
                     End If
-                    dtLisatdoComprasCab = ComprasDS.ListadoComprasCab
-                    If dtLisatdoComprasCab.Rows.Count = 0 Then
+                    dtListadoComprasCab = ComprasDS.ListadoComprasCab
+                    If dtListadoComprasCab.Rows.Count = 0 Then
                         ComprasDS.ListadoComprasCab.Rows.Clear()
                         ComprasDS.ListadoComprasDet.Rows.Clear()
                         grdListadoCompras.Splits(0).Rows.Clear()
@@ -391,13 +391,13 @@ Partial Public Class comFrmComprasDevoluciones
                         txtConsultaProducto.Value = NombreProducto
                         txtConsultaProducto.Text = NombreProducto
                     Else
-                        Dim tiene90 As Boolean = False
+                        Dim tieneAsterisco As Boolean = False
                         For i = 0 To txtConsultaProducto.Text.Trim.Length - 1
                             If txtConsultaProducto.Text.Substring(i, 1) = "*" Then
-                                tiene90 = True
+                                tieneAsterisco = True
                             End If
                         Next
-                        If tiene90 = True Then
+                        If tieneAsterisco = True Then
                             Dim nombreCompuesto As String = ""
                             Dim cont As Integer
                             For cont = 0 To txtConsultaProducto.Text.Trim.Length - 1
