@@ -17,9 +17,9 @@ Partial Public Class invFrmTomaInventario
     ''' criterion gives no products. Errors are rethrown with the original as inner exception.
     ''' </summary>
     Private Function generarDetalleLista() As Boolean
-        Dim lRengon As Integer
+        Dim lRenglon As Integer
         Dim contador As Integer
-        Dim lExistecitem As Boolean
+        Dim lAgregado As Boolean
         Try
             ' Seeds Rnd from the system timer so each new list draws a different sample.
             Randomize()
@@ -46,18 +46,18 @@ Partial Public Class invFrmTomaInventario
                     contador = 0
                     ' Indexes 0 to 9 give 10 picks.
                     While contador <= 9
-                        lExistecitem = False
+                        lAgregado = False
                         ' Draws again until the product is not already in
                         ' ldtSeleccionadosAuxiliar, so each code appears once.
-                        While lExistecitem = False
+                        While lAgregado = False
                             ' Rnd is in [0,1) and the Double result is rounded to the Integer
                             ' index. For example, 11 rows give 10 * Rnd in [0,10), rounded to an
                             ' index from 0 to 10, which is always a valid row.
-                            lRengon = ((lclsInventarioSelectivo.pdtListadoSeleccionados.Rows.Count - 1) * Rnd())
-                            If ldtSeleccionadosAuxiliar.Select("codigoProducto = " & lclsInventarioSelectivo.pdtListadoSeleccionados(lRengon).codigoProducto.ToString).Length = 0 Then
-                                ldtSeleccionadosAuxiliar.ImportRow(lclsInventarioSelectivo.pdtListadoSeleccionados.Rows(lRengon))
+                            lRenglon = ((lclsInventarioSelectivo.pdtListadoSeleccionados.Rows.Count - 1) * Rnd())
+                            If ldtSeleccionadosAuxiliar.Select("codigoProducto = " & lclsInventarioSelectivo.pdtListadoSeleccionados(lRenglon).codigoProducto.ToString).Length = 0 Then
+                                ldtSeleccionadosAuxiliar.ImportRow(lclsInventarioSelectivo.pdtListadoSeleccionados.Rows(lRenglon))
                                 ldtSeleccionadosAuxiliar.AcceptChanges()
-                                lExistecitem = True
+                                lAgregado = True
                             End If
                         End While
                         contador += 1
@@ -71,13 +71,13 @@ Partial Public Class invFrmTomaInventario
                 If lclsInventarioSelectivo.pdtListadoSeleccionados.Rows.Count > 20 Then
                     contador = 0
                     While contador <= lCagregado
-                        lExistecitem = False
-                        While lExistecitem = False
-                            lRengon = ((lclsInventarioSelectivo.pdtListadoSeleccionados.Rows.Count - 1) * Rnd())
-                            If ldtSeleccionadosAuxiliar.Select("codigoProducto = " & lclsInventarioSelectivo.pdtListadoSeleccionados(lRengon).codigoProducto.ToString).Length = 0 Then
-                                ldtSeleccionadosAuxiliar.ImportRow(lclsInventarioSelectivo.pdtListadoSeleccionados.Rows(lRengon))
+                        lAgregado = False
+                        While lAgregado = False
+                            lRenglon = ((lclsInventarioSelectivo.pdtListadoSeleccionados.Rows.Count - 1) * Rnd())
+                            If ldtSeleccionadosAuxiliar.Select("codigoProducto = " & lclsInventarioSelectivo.pdtListadoSeleccionados(lRenglon).codigoProducto.ToString).Length = 0 Then
+                                ldtSeleccionadosAuxiliar.ImportRow(lclsInventarioSelectivo.pdtListadoSeleccionados.Rows(lRenglon))
                                 ldtSeleccionadosAuxiliar.AcceptChanges()
-                                lExistecitem = True
+                                lAgregado = True
                             End If
                         End While
                         contador += 1
@@ -90,13 +90,13 @@ Partial Public Class invFrmTomaInventario
                     contador = 0
                     ' Indexes 0 to 49 give 50 picks.
                     While contador <= 49
-                        lExistecitem = False
-                        While lExistecitem = False
-                            lRengon = ((lclsInventarioSelectivo.pdtListadoSeleccionados.Rows.Count - 1) * Rnd())
-                            If ldtSeleccionadosAuxiliar.Select("codigoProducto = " & lclsInventarioSelectivo.pdtListadoSeleccionados(lRengon).codigoProducto.ToString).Length = 0 Then
-                                ldtSeleccionadosAuxiliar.ImportRow(lclsInventarioSelectivo.pdtListadoSeleccionados.Rows(lRengon))
+                        lAgregado = False
+                        While lAgregado = False
+                            lRenglon = ((lclsInventarioSelectivo.pdtListadoSeleccionados.Rows.Count - 1) * Rnd())
+                            If ldtSeleccionadosAuxiliar.Select("codigoProducto = " & lclsInventarioSelectivo.pdtListadoSeleccionados(lRenglon).codigoProducto.ToString).Length = 0 Then
+                                ldtSeleccionadosAuxiliar.ImportRow(lclsInventarioSelectivo.pdtListadoSeleccionados.Rows(lRenglon))
                                 ldtSeleccionadosAuxiliar.AcceptChanges()
-                                lExistecitem = True
+                                lAgregado = True
                             End If
                         End While
                         contador += 1
@@ -125,7 +125,7 @@ Partial Public Class invFrmTomaInventario
         Dim rowSeleccionado As InventarioSelectivoDS.catProductosSeleccionadosDTRow
 
         Try
-            Dim lRengon As Long = 1
+            Dim lRenglon As Long = 1
             Dim lrecepcionLotes As InventariosLote
             Dim lContadorAux As Integer
             Dim lAnioActual As String
@@ -157,8 +157,8 @@ Partial Public Class invFrmTomaInventario
                             ' expected count.
                             For lContadorAux = 0 To lrecepcionLotes.prDTinventariosLotes.Rows.Count - 1
                                 .prExistenciaTeorica = Convert.ToDouble(lrecepcionLotes.prDTinventariosLotes(lContadorAux).existenciaActual)
-                                .prRenglon = lRengon
-                                lRengon += 1
+                                .prRenglon = lRenglon
+                                lRenglon += 1
                                 .prCodigoProductoDet = rowSeleccionado.codigoProducto
                                 .prCodigoRelacionado = rowSeleccionado.codigoRelacionado
                                 .prNumeroLote = lrecepcionLotes.prDTinventariosLotes(lContadorAux).numeroLote
@@ -169,8 +169,8 @@ Partial Public Class invFrmTomaInventario
                             ' A product with expiry but no lot rows gets one line with zero stock,
                             ' an empty lot, and 1900-01-01 as the no-expiry date.
                             .prExistenciaTeorica = 0
-                            .prRenglon = lRengon
-                            lRengon += 1
+                            .prRenglon = lRenglon
+                            lRenglon += 1
                             .prCodigoProductoDet = rowSeleccionado.codigoProducto
                             .prCodigoRelacionado = rowSeleccionado.codigoRelacionado
                             .prNumeroLote = ""
@@ -186,8 +186,8 @@ Partial Public Class invFrmTomaInventario
                         Else
                             .prExistenciaTeorica = 0
                         End If
-                        .prRenglon = lRengon
-                        lRengon += 1
+                        .prRenglon = lRenglon
+                        lRenglon += 1
                         .prCodigoProductoDet = rowSeleccionado.codigoProducto
                         .prCodigoRelacionado = rowSeleccionado.codigoRelacionado
                         .prNumeroLote = ""

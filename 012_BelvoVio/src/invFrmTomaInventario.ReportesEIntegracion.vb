@@ -213,46 +213,46 @@ Partial Public Class invFrmTomaInventario
             Dim i As Integer
             For i = 0 To ldtListadoDet.Rows.Count - 1
                 'Creamos una fila temporal que guardara los datos de cada una de las filas.
-                Dim filafila As InventarioSelectivoDS.invListadosInventarioDetDTRow
-                filafila = ldtListadoDet(i)
+                Dim fila As InventarioSelectivoDS.invListadosInventarioDetDTRow
+                fila = ldtListadoDet(i)
                 'Calculo de Ajustes
-                If filafila.existenciaTeorica < 0 Then
+                If fila.existenciaTeorica < 0 Then
                     ' A negative theoretical stock is first brought back up to zero and then up to
                     ' the counted amount. For example, theoretical -3 and physical 5 give an
                     ' incoming adjustment of 8.
-                    filafila.Ajuste = filafila.existenciaTeorica * (-1) + filafila.existenciaFisica
-                    filafila.tipoAjuste = "Entrada"
+                    fila.Ajuste = fila.existenciaTeorica * (-1) + fila.existenciaFisica
+                    fila.tipoAjuste = "Entrada"
                 Else
-                    If filafila.existenciaTeorica > 0 Then
+                    If fila.existenciaTeorica > 0 Then
                         ' For example, theoretical 10 and physical 7 give an outgoing adjustment
                         ' of 3. Equal values leave Ajuste 0 and an empty tipoAjuste, which posting
                         ' skips.
-                        If filafila.existenciaTeorica > filafila.existenciaFisica Then
-                            filafila.Ajuste = filafila.existenciaTeorica - filafila.existenciaFisica
-                            filafila.tipoAjuste = "Salida"
-                        ElseIf filafila.existenciaTeorica < filafila.existenciaFisica Then
-                            filafila.Ajuste = filafila.existenciaFisica - filafila.existenciaTeorica
-                            filafila.tipoAjuste = "Entrada"
+                        If fila.existenciaTeorica > fila.existenciaFisica Then
+                            fila.Ajuste = fila.existenciaTeorica - fila.existenciaFisica
+                            fila.tipoAjuste = "Salida"
+                        ElseIf fila.existenciaTeorica < fila.existenciaFisica Then
+                            fila.Ajuste = fila.existenciaFisica - fila.existenciaTeorica
+                            fila.tipoAjuste = "Entrada"
 
                         Else 'Se detecta que son iguales
-                            filafila.Ajuste = 0
-                            filafila.tipoAjuste = ""
+                            fila.Ajuste = 0
+                            fila.tipoAjuste = ""
                         End If
                     Else
                         ' Zero theoretical stock posts the whole physical count as incoming. A
                         ' zero count posts nothing.
-                        If filafila.existenciaFisica > 0 Then
-                            filafila.Ajuste = filafila.existenciaFisica
-                            filafila.tipoAjuste = "Entrada"
+                        If fila.existenciaFisica > 0 Then
+                            fila.Ajuste = fila.existenciaFisica
+                            fila.tipoAjuste = "Entrada"
                         Else
-                            filafila.Ajuste = 0
-                            filafila.tipoAjuste = ""
+                            fila.Ajuste = 0
+                            fila.tipoAjuste = ""
                         End If
                     End If
                 End If
                 ' The computed Ajuste and tipoAjuste are accepted into the row, so the row no
                 ' longer shows them as pending changes.
-                filafila.AcceptChanges()
+                fila.AcceptChanges()
             Next
             ' The entry and exit labels are only refreshed here, after every row has its
             ' adjustment.
@@ -266,16 +266,16 @@ Partial Public Class invFrmTomaInventario
     Private Sub Calculos()
         Try
             Dim lcantidad As String = ""
-            Dim filafila As InventarioSelectivoDS.invListadosInventarioDetDTRow
+            Dim fila As InventarioSelectivoDS.invListadosInventarioDetDTRow
             Dim laut() As String
             Dim lentrada As Decimal = 0.0
             Dim lsalida As Decimal = 0.0
             Dim lFlag As Boolean
             ' With no detail rows, both labels keep their previous text.
             If ldtListadoDet.Rows.Count > 0 Then
-                For Each filafila In ldtListadoDet
+                For Each fila In ldtListadoDet
                     'Calculo para determinar cuanto es el total de entradas
-                    With filafila
+                    With fila
                         If .Ajuste > 0 Then
                             If .tipoAjuste = "Entrada" Then
                                 ' Any row with a positive adjustment that is not "Entrada" counts
@@ -287,7 +287,7 @@ Partial Public Class invFrmTomaInventario
                             End If
                         End If
                     End With
-                Next filafila
+                Next fila
                 '///////////////// Entrada //////////////////
                 lFlag = False
                 ' The total becomes a string in the current culture. Three decimals are shown only
