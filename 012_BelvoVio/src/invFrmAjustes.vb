@@ -571,7 +571,7 @@ Public Class invFrmAjustes
     Private Function validaLotesCaducidad() As Boolean
         'dt de existencias por lote de caducidad
         Dim drExistenciasLote() As ModuloInventarios.InventariosLoteDS.ExistenciasLoteDTRow
-        Dim errorCadudidad As Boolean = False
+        Dim errorCaducidad As Boolean = False
         Dim cantidadExistenciaTotal As Double
         Dim Unidad As Short
         Dim i, j, k As Integer
@@ -585,8 +585,8 @@ Public Class invFrmAjustes
                         ' The ByRef flag tells apart "no lots because the product does not need
                         ' them" (False) from "lots required but none captured" (True). Only the
                         ' latter stops the save.
-                        If Not Me.agregarLotesCaducidad(.codigoProducto, .codigoRelacionado, .cantidad, Me.rbEntrada.Checked, errorCadudidad) Then
-                            If errorCadudidad Then
+                        If Not Me.agregarLotesCaducidad(.codigoProducto, .codigoRelacionado, .cantidad, Me.rbEntrada.Checked, errorCaducidad) Then
+                            If errorCaducidad Then
                                 'mostramos el mensaje que indica que no se capturo todos los lotes
                                 mostrarMensaje(cnfFrmMensajes.titulosMensaje.ErrorLoteCaducidadIncompleto)
                                 Return False
