@@ -14,12 +14,12 @@ Public Class invFrmInventarioIndividual
     Private lClsFolios As ModuloCatalogos.Folios
 
     Dim lClsInventariosLote As ModuloInventarios.InventariosLote
-    Dim ldtAjutesLote As ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
+    Dim ldtAjustesLote As ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
     ''' <summary>
     ''' This is a snapshot of the lots as loaded. It is never edited, and cambiosLotes compares
     ''' against it.
     ''' </summary>
-    Dim ldtAjutesLoteCopia As ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
+    Dim ldtAjustesLoteCopia As ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
 
     Private lCodigoProducto As String
     Private lCodigoEntero As Integer
@@ -49,9 +49,9 @@ Public Class invFrmInventarioIndividual
             lClsFolios = New ModuloCatalogos.Folios(cn)
             lClsInventariosLote = New ModuloInventarios.InventariosLote(cn)
 
-            ' Both tables must exist before configuraGrid binds the grid to ldtAjutesLote.
-            ldtAjutesLote = New ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
-            ldtAjutesLoteCopia = New ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
+            ' Both tables must exist before configuraGrid binds the grid to ldtAjustesLote.
+            ldtAjustesLote = New ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
+            ldtAjustesLoteCopia = New ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
 
             MuestraEtiquetaResaltada(lblCantidadInventario, cnfFrmBase.AlineacionTexto.Derecha)
             MuestraEtiquetaResaltada(lblProducto, cnfFrmBase.AlineacionTexto.Izquierda)
@@ -86,8 +86,8 @@ Public Class invFrmInventarioIndividual
                 .AllowSort() = False
                 .AllowUpdateOnBlur = True
 
-                .DataSource = Me.ldtAjutesLote
-                .DataMember = Me.ldtAjutesLote.TableName
+                .DataSource = Me.ldtAjustesLote
+                .DataMember = Me.ldtAjustesLote.TableName
                 .AllowUpdate = True
                 .AllowDelete = True
 
@@ -226,8 +226,8 @@ Public Class invFrmInventarioIndividual
             If lClsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.controlarLoteCaducidad) And lClsConfiguracionGeneral.prPedirLoteCaducidad Then
 
 
-                For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                    ls += Me.ldtAjutesLote(i).existenciaFisica
+                For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                    ls += Me.ldtAjustesLote(i).existenciaFisica
                 Next
                 ' For lot-tracked products the lot counts must add up to the counted total. For
                 ' example, lots counted 4 and 6 pass only with a count of 10.
@@ -392,8 +392,8 @@ Public Class invFrmInventarioIndividual
         Try
             ldTotales = 0
             ldTotalesTeorica = 0
-            For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                With Me.ldtAjutesLote(i)
+            For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                With Me.ldtAjustesLote(i)
                     ldTotalesTeorica += .existenciaTeorica
                     ldTotales += .existenciaFisica
                 End With
@@ -407,8 +407,8 @@ Public Class invFrmInventarioIndividual
     'Esta funcion verifica que no se repitan los Numeros de Lotes cuando ya ingresó uno en otro renglon
     Private Function verificaLotesRepetidos(ByVal numeroLote As String, ByVal renglon As Short, ByVal existencia As Integer) As Boolean
         Try
-            For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                With Me.ldtAjutesLote(i)
+            For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                With Me.ldtAjustesLote(i)
                     If i <> renglon Then
                         If .numeroLote = numeroLote Then
                             Return True
@@ -424,8 +424,8 @@ Public Class invFrmInventarioIndividual
     'Esta funcion verifica que no se repitan los Numeros de Lotes con las mismas fechas
     Private Function verificaLotesFechaRepetidos(ByVal fecha As Date, ByVal numeroLote As String, ByVal renglon As Short) As Boolean
         Try
-            For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                With Me.ldtAjutesLote(i)
+            For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                With Me.ldtAjustesLote(i)
                     If i <> renglon Then
                         If .fechaCaducidad = fecha And .numeroLote = numeroLote Then
                             Return True
@@ -444,8 +444,8 @@ Public Class invFrmInventarioIndividual
             Me.pnlAjusteExistenciaPorLote.Visible = mostrar
             ' Both tables are cleared even when the panel is hidden, so a product without lot
             ' control never carries lot rows from the previous product into Guardar.
-            Me.ldtAjutesLote.Clear()
-            Me.ldtAjutesLoteCopia.Clear()
+            Me.ldtAjustesLote.Clear()
+            Me.ldtAjustesLoteCopia.Clear()
             If mostrar Then
                 If lClsInventariosLote.fillData(lClsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.codigo), "", lClsConfiguracionGeneral.prCodigoSucursal) Then
                     For i = 0 To Me.lClsInventariosLote.prDTinventariosLotes.Rows.Count - 1
@@ -455,15 +455,15 @@ Public Class invFrmInventarioIndividual
                             ' whole stock. Loaded rows get eliminar False, which BeforeColEdit and
                             ' the Delete key use to lock their lot number and date and to keep
                             ' them from being deleted.
-                            Me.ldtAjutesLote.AddAjustesLoteDTRow(.codigoProducto, .codigoSucursal, .numeroLote, .fechaCaducidad, .existenciaActual, 0, False)
-                            Me.ldtAjutesLoteCopia.AddAjustesLoteDTRow(.codigoProducto, .codigoSucursal, .numeroLote, .fechaCaducidad, .existenciaActual, 0, False)
+                            Me.ldtAjustesLote.AddAjustesLoteDTRow(.codigoProducto, .codigoSucursal, .numeroLote, .fechaCaducidad, .existenciaActual, 0, False)
+                            Me.ldtAjustesLoteCopia.AddAjustesLoteDTRow(.codigoProducto, .codigoSucursal, .numeroLote, .fechaCaducidad, .existenciaActual, 0, False)
                         End With
                     Next
                 End If
                 calcularTotales()
             End If
-            Me.ldtAjutesLote.AcceptChanges()
-            Me.ldtAjutesLoteCopia.AcceptChanges()
+            Me.ldtAjustesLote.AcceptChanges()
+            Me.ldtAjustesLoteCopia.AcceptChanges()
         Catch ex As Exception
             Throw New Exception("Error al tratar de mostrar el detalle por lote", ex)
         End Try
@@ -486,8 +486,8 @@ Public Class invFrmInventarioIndividual
             ' returns.
             fechaInicio = New Date(fechaInicio.Year, fechaInicio.Month, 1)
 
-            For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                With Me.ldtAjutesLote(i)
+            For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                With Me.ldtAjustesLote(i)
                     If .numeroLote = "" Then
                         Me.mostrarMensaje("Falta capturar el Número de Lote para la fecha " & CDate(.fechaCaducidad).ToString("MMM/yyyy").ToUpper, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                         grdDetalle.Col = 2
@@ -572,13 +572,13 @@ Public Class invFrmInventarioIndividual
 
     Private Function cambiosLotes() As Boolean
         Try
-            ' ldtAjutesLoteCopia is never edited after loading, so a different row count means
+            ' ldtAjustesLoteCopia is never edited after loading, so a different row count means
             ' lots were added or removed in the grid.
-            If Me.ldtAjutesLote.Rows.Count <> Me.ldtAjutesLoteCopia.Rows.Count Then
+            If Me.ldtAjustesLote.Rows.Count <> Me.ldtAjustesLoteCopia.Rows.Count Then
                 Return True
             Else
-                For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                    With Me.ldtAjutesLote(i)
+                For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                    With Me.ldtAjustesLote(i)
                         If .existenciaTeorica > .existenciaFisica Then
                             Return True
                         ElseIf .existenciaTeorica < .existenciaFisica Then
@@ -614,8 +614,8 @@ Public Class invFrmInventarioIndividual
             ' When usaTransaccionInterna is False the caller owns the transaction, and this method
             ' never begins, commits or rolls back.
             If usaTransaccionInterna Then lcnConexion.BeginTran()
-            For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                With Me.ldtAjutesLote(i)
+            For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                With Me.ldtAjustesLote(i)
                     ' ldtLotesSobrantes receives the lots counted below their system quantity and
                     ' holds the missing amount. ldtLotesFaltantes receives the lots counted above
                     ' it and holds the extra. Lots that match go to neither table. For example,
@@ -1094,8 +1094,8 @@ Public Class invFrmInventarioIndividual
             With Me.grdDetalle
                 Select Case e.KeyCode
                     Case Keys.Delete
-                        If Me.ldtAjutesLote.Rows.Count > 0 Then
-                            If .Row < Me.ldtAjutesLote.Rows.Count Then
+                        If Me.ldtAjustesLote.Rows.Count > 0 Then
+                            If .Row < Me.ldtAjustesLote.Rows.Count Then
                                 ' Only lots not loaded from stock can be deleted. The row must be
                                 ' a data row, since the grid shows empty rows past the end, and no
                                 ' cell may be in edit.
@@ -1105,7 +1105,7 @@ Public Class invFrmInventarioIndividual
                                     ' left in Deleted state would still be counted, and reading
                                     ' its fields in calcularTotales, cambiosLotes or the
                                     ' validation loops would throw.
-                                    Me.ldtAjutesLote.AcceptChanges()
+                                    Me.ldtAjustesLote.AcceptChanges()
                                     Me.calcularTotales()
                                 End If
                             End If
