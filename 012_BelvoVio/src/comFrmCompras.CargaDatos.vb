@@ -330,7 +330,7 @@ Partial Public Class comFrmCompras
                         End If
                         ' Totals are recalculated once, after all lines are in, rather than once
                         ' per line.
-                        calculcaTotales()
+                        calculaTotales()
                     End If
                 End With
                 Return True
@@ -424,7 +424,7 @@ Partial Public Class comFrmCompras
                 If ldtComprasDetGrid.Rows.Count > 0 Then
                     lblDescripcionProducto.Text = ldtComprasDetGrid(0).descripcionProducto
                 End If
-                calculcaTotales()
+                calculaTotales()
                 Return True
             Else
                 Return False
@@ -486,7 +486,7 @@ Partial Public Class comFrmCompras
                         ' increment path, so the lot count follows cantidadCompra.
                         agregarLotesCaducidad(lCodigoProducto, codigoRelacionado, 1, True, False)
                         lblDescripcionProducto.Text = lDescripcion
-                        calculcaTotales()
+                        calculaTotales()
                         ' A new row is appended at the end, so moving to the last row selects the
                         ' product just added.
                         grdDetalleCompra.MoveLast()
@@ -510,7 +510,7 @@ Partial Public Class comFrmCompras
                 ldtComprasDetGrid.AcceptChanges()
                 agregarLotesCaducidad(lCodigoProducto, codigoRelacionado, 1, True, False)
                 lblDescripcionProducto.Text = lDescripcion
-                calculcaTotales()
+                calculaTotales()
 
             End If
         Catch ex As Exception

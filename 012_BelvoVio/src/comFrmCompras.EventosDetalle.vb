@@ -215,7 +215,7 @@ Partial Public Class comFrmCompras
                 End Select
             End With
             ' Totals are recomputed after every committed cell edit, whichever column changed.
-            calculcaTotales()
+            calculaTotales()
             grdDetalleCompra.Row = grdDetalleCompra.Row
 
         Catch ex As Exception
@@ -288,7 +288,7 @@ Partial Public Class comFrmCompras
                         End With
                         grdDetalleCompra.Delete()
                         ldtComprasDetGrid.AcceptChanges()
-                        calculcaTotales()
+                        calculaTotales()
                         ' With the last line gone RowColChange has no row to show, so the labels
                         ' are cleared here.
                         If ldtComprasDetGrid.Rows.Count = 0 Then

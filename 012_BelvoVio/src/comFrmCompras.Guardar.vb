@@ -12,7 +12,7 @@ Partial Public Class comFrmCompras
 
 #Region "Métodos Privados"
 
-    Private Sub calculcaTotales()
+    Private Sub calculaTotales()
         Try
             Dim ldblTotalBonificacionesNC As Double
             Dim ldblTotalImporteOferta As Double
