@@ -434,7 +434,7 @@ Partial Public Class invFrmTomaInventario
                 ' The lot header movement carries quantity 0. The product's quantity change is
                 ' posted separately by the caller through AfectarInventario, so it is not counted
                 ' twice.
-                If lclsinventario.AfectarInventario(folioMovimientoGeneral, codigoProducto, lClsConfiguracionGeneral.prCodigoSucursal, fechaCorte, lCagregado, folioMovimientoLote, codigoRelacionado, renglon, 0, costo, lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado) = False Then
+                If lclsinventario.AfectarInventario(folioMovimientoGeneral, codigoProducto, lClsConfiguracionGeneral.prCodigoSucursal, fechaCorte, 19, folioMovimientoLote, codigoRelacionado, renglon, 0, costo, lClsConfiguracionGeneral.prUsuarioLogueado.IDUsuarioCifrado) = False Then
                     mensaje = "No se pudo realizar el ajuste de inventario"
                     If usaTransaccionInterna = True Then
                         Call lcnConexion.RollbackTran()

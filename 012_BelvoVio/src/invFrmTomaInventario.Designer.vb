@@ -168,8 +168,8 @@ Partial Class invFrmTomaInventario
         Me.Label7.ForeColor = System.Drawing.Color.DarkRed
         Me.Label7.Location = New System.Drawing.Point(420, 24)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(216, lCNoLeido)
-        Me.Label7.TabIndex = lCCapturaAbortada
+        Me.Label7.Size = New System.Drawing.Size(216, 13)
+        Me.Label7.TabIndex = 14
         Me.Label7.Text = "< F5 > Para cambiar el tipo de inventario"
         '
         'rbInventarioSelectivo
@@ -208,7 +208,7 @@ Partial Class invFrmTomaInventario
         Me.gpoRangoFechas.Location = New System.Drawing.Point(22, 88)
         Me.gpoRangoFechas.Name = "gpoRangoFechas"
         Me.gpoRangoFechas.Size = New System.Drawing.Size(555, 55)
-        Me.gpoRangoFechas.TabIndex = lCNoLeido
+        Me.gpoRangoFechas.TabIndex = 13
         '
         'dtpFin
         '
@@ -225,7 +225,7 @@ Partial Class invFrmTomaInventario
         Me.Label4.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label4.Location = New System.Drawing.Point(68, 22)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(27, lCcostoArchvo)
+        Me.Label4.Size = New System.Drawing.Size(27, 17)
         Me.Label4.TabIndex = 5
         Me.Label4.Text = "Del"
         '
@@ -235,7 +235,7 @@ Partial Class invFrmTomaInventario
         Me.Label3.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(287, 22)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(lCagregado, lCcostoArchvo)
+        Me.Label3.Size = New System.Drawing.Size(19, 17)
         Me.Label3.TabIndex = 6
         Me.Label3.Text = "Al"
         '
@@ -254,23 +254,23 @@ Partial Class invFrmTomaInventario
         Me.gpoDepartamento.Location = New System.Drawing.Point(22, 88)
         Me.gpoDepartamento.Name = "gpoDepartamento"
         Me.gpoDepartamento.Size = New System.Drawing.Size(555, 55)
-        Me.gpoDepartamento.TabIndex = lCCapturaAbortada
+        Me.gpoDepartamento.TabIndex = 14
         '
         'cboDepartamento
         '
         Me.cboDepartamento.AddItemSeparator = Global.Microsoft.VisualBasic.ChrW(59)
         Me.cboDepartamento.Caption = ""
-        Me.cboDepartamento.CaptionHeight = lCcostoArchvo
+        Me.cboDepartamento.CaptionHeight = 17
         Me.cboDepartamento.CaptionStyle = Style1
         Me.cboDepartamento.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
-        Me.cboDepartamento.ColumnCaptionHeight = lCcostoArchvo
-        Me.cboDepartamento.ColumnFooterHeight = lCcostoArchvo
-        Me.cboDepartamento.ContentHeight = lCcostoArchvo
+        Me.cboDepartamento.ColumnCaptionHeight = 17
+        Me.cboDepartamento.ColumnFooterHeight = 17
+        Me.cboDepartamento.ContentHeight = 17
         Me.cboDepartamento.DeadAreaBackColor = System.Drawing.Color.Empty
         Me.cboDepartamento.EditorBackColor = System.Drawing.SystemColors.Window
         Me.cboDepartamento.EditorFont = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboDepartamento.EditorForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboDepartamento.EditorHeight = lCcostoArchvo
+        Me.cboDepartamento.EditorHeight = 17
         Me.cboDepartamento.EvenRowStyle = Style2
         Me.cboDepartamento.FlatStyle = C1.Win.C1List.FlatModeEnum.System
         Me.cboDepartamento.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -279,7 +279,7 @@ Partial Class invFrmTomaInventario
         Me.cboDepartamento.HeadingStyle = Style4
         Me.cboDepartamento.HighLightRowStyle = Style5
         Me.cboDepartamento.Images.Add(CType(resources.GetObject("cboDepartamento.Images"), System.Drawing.Image))
-        Me.cboDepartamento.ItemHeight = lCcodigoRelacionadoAnterior
+        Me.cboDepartamento.ItemHeight = 15
         Me.cboDepartamento.Location = New System.Drawing.Point(44, 22)
         Me.cboDepartamento.MatchEntryTimeout = CType(2000, Long)
         Me.cboDepartamento.MaxDropDownItems = CType(5, Short)
@@ -301,10 +301,10 @@ Partial Class invFrmTomaInventario
         '
         Me.Label8.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label8.ForeColor = System.Drawing.Color.DarkRed
-        Me.Label8.Location = New System.Drawing.Point(22, lCNoLeido)
+        Me.Label8.Location = New System.Drawing.Point(22, 13)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(551, 20)
-        Me.Label8.TabIndex = lCcodigoRelacionadoAnterior
+        Me.Label8.TabIndex = 15
         Me.Label8.Text = "< F6 > Para cambiar el tipo de Inventario Selectivo"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -346,7 +346,7 @@ Partial Class invFrmTomaInventario
         Me.btnRangoPrecios.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
         Me.btnRangoPrecios.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnRangoPrecios.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnRangoPrecios.Location = New System.Drawing.Point(lCagregado, 36)
+        Me.btnRangoPrecios.Location = New System.Drawing.Point(19, 36)
         Me.btnRangoPrecios.Name = "btnRangoPrecios"
         Me.btnRangoPrecios.Size = New System.Drawing.Size(185, 40)
         Me.btnRangoPrecios.TabIndex = 9
@@ -373,7 +373,7 @@ Partial Class invFrmTomaInventario
         Me.Label9.ForeColor = System.Drawing.Color.DarkRed
         Me.Label9.Location = New System.Drawing.Point(0, 45)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(551, lCagregado)
+        Me.Label9.Size = New System.Drawing.Size(551, 19)
         Me.Label9.TabIndex = 16
         Me.Label9.Text = "< F7 > Para cambiar la cantidad de productos"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -423,7 +423,7 @@ Partial Class invFrmTomaInventario
         Me.gpoRangoPrecios.Location = New System.Drawing.Point(22, 88)
         Me.gpoRangoPrecios.Name = "gpoRangoPrecios"
         Me.gpoRangoPrecios.Size = New System.Drawing.Size(555, 55)
-        Me.gpoRangoPrecios.TabIndex = lCTipoAjuste
+        Me.gpoRangoPrecios.TabIndex = 12
         '
         'txtPrecioFin
         '
@@ -465,7 +465,7 @@ Partial Class invFrmTomaInventario
         Me.Label1.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.Location = New System.Drawing.Point(68, 21)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(27, lCcostoArchvo)
+        Me.Label1.Size = New System.Drawing.Size(27, 17)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Del"
         '
@@ -475,7 +475,7 @@ Partial Class invFrmTomaInventario
         Me.Label2.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(287, 23)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(lCagregado, lCcostoArchvo)
+        Me.Label2.Size = New System.Drawing.Size(19, 17)
         Me.Label2.TabIndex = 1
         Me.Label2.Text = "Al"
         '
@@ -483,7 +483,7 @@ Partial Class invFrmTomaInventario
         '
         Me.rbInventarioTotal.AutoSize = True
         Me.rbInventarioTotal.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.rbInventarioTotal.Location = New System.Drawing.Point(48, lCcostoArchvo)
+        Me.rbInventarioTotal.Location = New System.Drawing.Point(48, 17)
         Me.rbInventarioTotal.Name = "rbInventarioTotal"
         Me.rbInventarioTotal.Size = New System.Drawing.Size(120, 22)
         Me.rbInventarioTotal.TabIndex = 3
@@ -507,7 +507,7 @@ Partial Class invFrmTomaInventario
         Me.pnlCaptura.Controls.Add(Me.btnF8Ajustar)
         Me.pnlCaptura.Controls.Add(Me.btnF5Integrar)
         Me.pnlCaptura.Controls.Add(Me.grdMovimientos)
-        Me.pnlCaptura.Location = New System.Drawing.Point(lCTipoAjuste, 43)
+        Me.pnlCaptura.Location = New System.Drawing.Point(12, 43)
         Me.pnlCaptura.Name = "pnlCaptura"
         Me.pnlCaptura.Size = New System.Drawing.Size(875, 570)
         Me.pnlCaptura.TabIndex = 149
@@ -603,7 +603,7 @@ Partial Class invFrmTomaInventario
         Me.Label10.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label10.Location = New System.Drawing.Point(284, 464)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(97, lCcodigoRelacionadoAnterior)
+        Me.Label10.Size = New System.Drawing.Size(97, 15)
         Me.Label10.TabIndex = 143
         Me.Label10.Text = "Listado"
         Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -642,7 +642,7 @@ Partial Class invFrmTomaInventario
         Me.Label6.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label6.Location = New System.Drawing.Point(7, 491)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(82, lCcostoArchvo)
+        Me.Label6.Size = New System.Drawing.Size(82, 17)
         Me.Label6.TabIndex = 134
         Me.Label6.Text = "Total Salidas"
         '
@@ -652,7 +652,7 @@ Partial Class invFrmTomaInventario
         Me.Label5.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label5.Location = New System.Drawing.Point(7, 452)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(92, lCcostoArchvo)
+        Me.Label5.Size = New System.Drawing.Size(92, 17)
         Me.Label5.TabIndex = 133
         Me.Label5.Text = "Total Entradas"
         '
@@ -786,7 +786,7 @@ Partial Class invFrmTomaInventario
         Me.grdMovimientos.AllowSort = False
         Me.grdMovimientos.AlternatingRows = True
         Me.grdMovimientos.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.grdMovimientos.CaptionHeight = lCcostoArchvo
+        Me.grdMovimientos.CaptionHeight = 17
         Me.grdMovimientos.Cursor = System.Windows.Forms.Cursors.Default
         Me.grdMovimientos.EmptyRows = True
         Me.grdMovimientos.ExtendRightColumn = True
@@ -809,7 +809,7 @@ Partial Class invFrmTomaInventario
         Me.grdMovimientos.PreviewInfo.ZoomFactor = 75
         Me.grdMovimientos.PrintInfo.PageSettings = CType(resources.GetObject("grdMovimientos.PrintInfo.PageSettings"), System.Drawing.Printing.PageSettings)
         Me.grdMovimientos.RecordSelectors = False
-        Me.grdMovimientos.RecordSelectorWidth = lCcostoArchvo
+        Me.grdMovimientos.RecordSelectorWidth = 17
         Me.grdMovimientos.RowDivider.Color = System.Drawing.Color.DarkGray
         Me.grdMovimientos.RowDivider.Style = C1.Win.C1TrueDBGrid.LineStyleEnum.[None]
         Me.grdMovimientos.RowHeight = 22

@@ -292,10 +292,10 @@ Partial Public Class invFrmTomaInventario
                 With ldtConteo(I)
                     ' Only count rows that have an incident type above zero go into the report.
                     If .tipoIncidencia > 0 Then
-                        ' The truncation to lCNoLeido characters is written into the count row
+                        ' The truncation to 13 characters is written into the count row
                         ' itself, not only into the report copy.
-                        If .codigoRelacionado.Trim.Length > lCNoLeido Then
-                            .codigoRelacionado = .codigoRelacionado.Substring(0, lCNoLeido)
+                        If .codigoRelacionado.Trim.Length > 13 Then
+                            .codigoRelacionado = .codigoRelacionado.Substring(0, 13)
                         End If
                         ldt.AddArticulosIncidentesOsinLecturaDTRow(.tipoIncidencia.ToString, .codigoRelacionado, .descripcionProducto, .cantidad)
                     End If

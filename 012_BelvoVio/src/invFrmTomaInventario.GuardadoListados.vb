@@ -70,7 +70,7 @@ Partial Public Class invFrmTomaInventario
             ElseIf rb20.Checked Then
                 If lclsInventarioSelectivo.pdtListadoSeleccionados.Rows.Count > 20 Then
                     contador = 0
-                    While contador <= lCagregado
+                    While contador <= 19
                         lAgregado = False
                         While lAgregado = False
                             lRenglon = ((lclsInventarioSelectivo.pdtListadoSeleccionados.Rows.Count - 1) * Rnd())

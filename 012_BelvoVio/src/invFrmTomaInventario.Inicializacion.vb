@@ -296,15 +296,13 @@ Partial Public Class invFrmTomaInventario
                 .Columns(6).NumberFormat = "MMM/yyyy"
                 .Columns(6).Editor = dtpFechaCaducidad
 
-                ' lCNoLeido is 13, so the code column accepts at most 13 characters. Changing that
-                ' constant also changes this limit.
-                .Splits(0).DisplayColumns(3).DataColumn.DataWidth = lCNoLeido
+                ' The code column accepts at most 13 characters.
+                .Splits(0).DisplayColumns(3).DataColumn.DataWidth = 13
                 ' Counted quantity accepts at most 8 characters, separators included.
                 .Splits(0).DisplayColumns(9).DataColumn.DataWidth = 8
 
-                ' lCcodigoRelacionadoAnterior is 15, so the lot column accepts at most 15
-                ' characters.
-                .Splits(0).DisplayColumns(5).DataColumn.DataWidth = lCcodigoRelacionadoAnterior
+                ' The lot column accepts at most 15 characters.
+                .Splits(0).DisplayColumns(5).DataColumn.DataWidth = 15
                 .Splits(0).DisplayColumns(5).HeadingStyle.HorizontalAlignment = AlignHorzEnum.Center
                 .Splits(0).DisplayColumns(5).Style.HorizontalAlignment = AlignHorzEnum.Center
 

@@ -365,7 +365,7 @@ Partial Public Class invFrmTomaInventario
                     With ldtConteoTMP(i)
                         linventarioControlaLote = False
                         'se valida que todos tengan codigos numericos
-                        If (.codigoRelacionado.Length = 0 Or .codigoRelacionado.Length > lCNoLeido Or Not IsNumeric(.codigoRelacionado)) Then
+                        If (.codigoRelacionado.Length = 0 Or .codigoRelacionado.Length > 13 Or Not IsNumeric(.codigoRelacionado)) Then
                             .tipoIncidencia = 1 'No leido 
                             .descripcionProducto = "Código EAN incorrecto: '" & .codigoRelacionado & "'"
                             'se valida que las cantidades sean numericas
@@ -396,9 +396,8 @@ Partial Public Class invFrmTomaInventario
                                         .tipoIncidencia = 1
                                         .descripcionProducto &= " - Producto caducable y no trae Número Lote" 'Producto vacio movimiento
                                         Continue For
-                                    ' The lot is limited to 15 characters through
-                                    ' lCcodigoRelacionadoAnterior, which matches the message text.
-                                    ElseIf .numeroLote.Trim.Length > lCcodigoRelacionadoAnterior Then
+                                    ' The lot is limited to 15 characters, which matches the message text.
+                                    ElseIf .numeroLote.Trim.Length > 15 Then
                                         .tipoIncidencia = 1
                                         .descripcionProducto &= " - Número Lote mayor a 15 caracteres"
                                         Continue For
