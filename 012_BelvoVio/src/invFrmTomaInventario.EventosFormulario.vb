@@ -40,7 +40,7 @@ Partial Public Class invFrmTomaInventario
 
                             ' Exit Sub here skips the Delete below, so only a successfully added
                             ' row survives.
-                            grdMovimientos.Col = 5
+                            grdMovimientos.Col = lCnumeroLote
                             grdMovimientos.Focus()
                             Exit Sub
 
@@ -59,7 +59,7 @@ Partial Public Class invFrmTomaInventario
             grdMovimientos.Delete()
 
             grdMovimientos.Focus()
-            grdMovimientos.Col = 3
+            grdMovimientos.Col = lCcodigoRelacionado
             grdMovimientos.Row += 1
 
         Catch ex As Exception

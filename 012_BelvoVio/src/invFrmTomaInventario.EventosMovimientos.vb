@@ -14,9 +14,9 @@ Partial Public Class invFrmTomaInventario
 
         Try
             Select Case e.ColIndex
-                Case 3
-                    agregarProducto(grdMovimientos.Item(grdMovimientos.Row, 3).ToString.Trim)
-                Case 9
+                Case lCcodigoRelacionado
+                    agregarProducto(grdMovimientos.Item(grdMovimientos.Row, lCcodigoRelacionado).ToString.Trim)
+                Case lCexistenciaFisica
                     ' Ajuste holds the size of the adjustment and tipoAjuste its direction. For
                     ' example, theoretical 10 and physical 7 gives 3 "Salida"; theoretical 5 and
                     ' physical 8 gives 3 "Entrada"; theoretical -4 and physical 10 gives 14
@@ -54,25 +54,25 @@ Partial Public Class invFrmTomaInventario
                     ' Calculos runs only after the row holds the new Ajuste, so it works from the
                     ' updated values.
                     Calculos()
-                Case 5
+                Case lCnumeroLote
                     With grdMovimientos
                         ' On a repeated lot, the lot typed before this edit is put back. That
                         ' value was captured in BeforeColUpdate, which fires before this handler.
                         ' It is then cleared so it cannot be reused for another row.
-                        If verificaLotesRepetidos(.Item(.Row, 1), .Item(.Row, 5), .Row) Then
+                        If verificaLotesRepetidos(.Item(.Row, lCcodigoProducto), .Item(.Row, lCnumeroLote), .Row) Then
                             mostrarMensaje(EnumMensajes.lotesRepetidos)
-                            .Col = 5
-                            .Item(.Row, 5) = lLoteAnterior
+                            .Col = lCnumeroLote
+                            .Item(.Row, lCnumeroLote) = lLoteAnterior
                             .Focus()
                             lLoteAnterior = ""
                         Else
 
-                            If .Item(.Row, 6) IsNot DBNull.Value AndAlso IsDate(.Item(.Row, 6)) Then
-                                Dim lDTLoteFechaCaducidad As Date = .Item(.Row, 6)
+                            If .Item(.Row, lCfechaCaducidad) IsNot DBNull.Value AndAlso IsDate(.Item(.Row, lCfechaCaducidad)) Then
+                                Dim lDTLoteFechaCaducidad As Date = .Item(.Row, lCfechaCaducidad)
                                 ' The expiry is cut to the first of its month and written back as
                                 ' upper-case "MMM/yyyy". The month abbreviation depends on the
                                 ' current culture. Any day within a month gives the same text.
-                                .Item(.Row, 6) = New Date(lDTLoteFechaCaducidad.Year, lDTLoteFechaCaducidad.Month, 1).ToString("MMM/yyyy").ToUpper
+                                .Item(.Row, lCfechaCaducidad) = New Date(lDTLoteFechaCaducidad.Year, lDTLoteFechaCaducidad.Month, 1).ToString("MMM/yyyy").ToUpper
                                 ' The normalized cell is committed before the lookup, which reads
                                 ' product, lot and expiry back from the grid.
                                 .UpdateData()
@@ -81,18 +81,18 @@ Partial Public Class invFrmTomaInventario
                                 ' stored with another expiry. The first stored row then replaces
                                 ' what the user entered, so one lot never carries two expiry
                                 ' months.
-                                If oBusca.BuscaLotesRepetidos(.Item(.Row, 1), _
+                                If oBusca.BuscaLotesRepetidos(.Item(.Row, lCcodigoProducto), _
                                                                          lClsConfiguracionGeneral.prCodigoSucursal, _
-                                                                         .Item(.Row, 5), _
-                                                                         .Item(.Row, 6)) Then
-                                    mostrarMensaje("El lote '" + .Item(.Row, 5).ToString + _
+                                                                         .Item(.Row, lCnumeroLote), _
+                                                                         .Item(.Row, lCfechaCaducidad)) Then
+                                    mostrarMensaje("El lote '" + .Item(.Row, lCnumeroLote).ToString + _
                                                    "' se encuentra registrado con una fecha de caducidad diferente '" + _
                                                    oBusca.prDTinventariosLotes(0).fechaCaducidad.ToString("MMM/yyyy").ToUpper + _
                                                    "' es necesario que tenga la misma fecha de caducidad", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                                     lDTLoteFechaCaducidad = oBusca.prDTinventariosLotes(0).fechaCaducidad
-                                    .Item(.Row, 6) = New Date(lDTLoteFechaCaducidad.Year, lDTLoteFechaCaducidad.Month, 1).ToString("MMM/yyyy").ToUpper
+                                    .Item(.Row, lCfechaCaducidad) = New Date(lDTLoteFechaCaducidad.Year, lDTLoteFechaCaducidad.Month, 1).ToString("MMM/yyyy").ToUpper
                                     .UpdateData()
-                                    .Col = 9
+                                    .Col = lCexistenciaFisica
                                     ' Leaves focus on the quantity column instead of moving on to
                                     ' the expiry column.
                                     Exit Sub
@@ -100,38 +100,38 @@ Partial Public Class invFrmTomaInventario
 
                             End If
 
-                            .Col = 6
+                            .Col = lCfechaCaducidad
                             .Focus()
 
                         End If
 
                     End With
-                Case 6
+                Case lCfechaCaducidad
                     With grdMovimientos
-                        If (.Item(.Row, 6) IsNot DBNull.Value) Then
-                            If IsDate(.Item(.Row, 6)) Then
-                                Dim lDTLoteFechaCaducidad As Date = .Item(.Row, 6)
+                        If (.Item(.Row, lCfechaCaducidad) IsNot DBNull.Value) Then
+                            If IsDate(.Item(.Row, lCfechaCaducidad)) Then
+                                Dim lDTLoteFechaCaducidad As Date = .Item(.Row, lCfechaCaducidad)
 
 
                                 ' The same normalization and lot check as for the lot column, now
                                 ' run when the expiry itself is edited.
-                                .Item(.Row, 6) = New Date(lDTLoteFechaCaducidad.Year, lDTLoteFechaCaducidad.Month, 1).ToString("MMM/yyyy").ToUpper
+                                .Item(.Row, lCfechaCaducidad) = New Date(lDTLoteFechaCaducidad.Year, lDTLoteFechaCaducidad.Month, 1).ToString("MMM/yyyy").ToUpper
                                 .UpdateData()
                                 Dim oBusca As New ModuloInventarios.InventariosLote(lcnConexion)
-                                If oBusca.BuscaLotesRepetidos(.Item(.Row, 1), _
+                                If oBusca.BuscaLotesRepetidos(.Item(.Row, lCcodigoProducto), _
                                                                          lClsConfiguracionGeneral.prCodigoSucursal, _
-                                                                         .Item(.Row, 5), _
-                                                                         .Item(.Row, 6)) Then
-                                    mostrarMensaje("El lote '" + .Item(.Row, 5).ToString + _
+                                                                         .Item(.Row, lCnumeroLote), _
+                                                                         .Item(.Row, lCfechaCaducidad)) Then
+                                    mostrarMensaje("El lote '" + .Item(.Row, lCnumeroLote).ToString + _
                                                    "' se encuentra registrado con una fecha de caducidad diferente '" + _
                                                    oBusca.prDTinventariosLotes(0).fechaCaducidad.ToString("MMM/yyyy").ToUpper + _
                                                    "' es necesario que tenga la misma fecha de caducidad", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                                     lDTLoteFechaCaducidad = oBusca.prDTinventariosLotes(0).fechaCaducidad
-                                    .Item(.Row, 6) = New Date(lDTLoteFechaCaducidad.Year, lDTLoteFechaCaducidad.Month, 1).ToString("MMM/yyyy").ToUpper
+                                    .Item(.Row, lCfechaCaducidad) = New Date(lDTLoteFechaCaducidad.Year, lDTLoteFechaCaducidad.Month, 1).ToString("MMM/yyyy").ToUpper
                                     .UpdateData()
-                                    .Col = 9
+                                    .Col = lCexistenciaFisica
                                 Else
-                                    .Col = 9
+                                    .Col = lCexistenciaFisica
                                     .Focus()
                                 End If
 
@@ -150,7 +150,8 @@ Partial Public Class invFrmTomaInventario
     ''' These edit rules hold: nothing is editable while the list is empty, and any edit is allowed
     ''' while the filter bar is active. The product code can be typed only where column lCagregado
     ''' is DBNull. Lot and expiry need a product code. On rows whose lCagregado is 0, they also need
-    ''' the lCcaducidad flag to be 1 and column 8 to be zero or less. Quantity needs a product code.
+    ''' the lCcaducidad flag to be 1 and column lCexistenciaTeorica to be zero or less. Quantity
+    ''' needs a product code.
     ''' </summary>
     Private Sub grdMovimientos_BeforeColEdit(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.BeforeColEditEventArgs) Handles grdMovimientos.BeforeColEdit
         Try
@@ -158,19 +159,19 @@ Partial Public Class invFrmTomaInventario
                 If ldtListadoDet.Rows.Count > 0 Then
                     If .FilterActive Then Exit Sub
                     Select Case e.ColIndex
-                        Case 3
+                        Case lCcodigoRelacionado
                             If .Item(.Row, lCagregado) Is DBNull.Value Then
                             Else
                                 e.Cancel = True
                             End If
 
-                        Case 5, 6
-                            If .Item(.Row, 3) Is DBNull.Value Then
+                        Case lCnumeroLote, lCfechaCaducidad
+                            If .Item(.Row, lCcodigoRelacionado) Is DBNull.Value Then
                                 e.Cancel = True
-                            ElseIf .Item(.Row, 3).ToString.Length > 0 Then
+                            ElseIf .Item(.Row, lCcodigoRelacionado).ToString.Length > 0 Then
                                 If .Item(.Row, lCagregado) IsNot DBNull.Value AndAlso .Item(.Row, lCagregado) = 0 Then
                                     If .Item(.Row, lCcaducidad) = 1 Then
-                                        If .Item(.Row, 8) > 0 Then
+                                        If .Item(.Row, lCexistenciaTeorica) > 0 Then
                                             e.Cancel = True
                                         End If
                                     Else
@@ -180,10 +181,10 @@ Partial Public Class invFrmTomaInventario
                             Else
                                 e.Cancel = True
                             End If
-                        Case 9
-                            If .Item(.Row, 3) Is DBNull.Value Then
+                        Case lCexistenciaFisica
+                            If .Item(.Row, lCcodigoRelacionado) Is DBNull.Value Then
                                 e.Cancel = True
-                            ElseIf .Item(.Row, 3).ToString.Length <= 0 Then
+                            ElseIf .Item(.Row, lCcodigoRelacionado).ToString.Length <= 0 Then
                                 e.Cancel = True
                             End If
                     End Select
@@ -376,9 +377,9 @@ Partial Public Class invFrmTomaInventario
             Dim grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid = sender
             Select Case e.ColIndex
                 'ESTO FUE NECESARIO PORQUE EL OLDVALUE VIENE FORMATEADO DE LA FORMA DD/MM/YYY
-                Case 6
+                Case lCfechaCaducidad
                     lFechaAnterior = e.OldValue.ToString
-                Case 5
+                Case lCnumeroLote
                     lLoteAnterior = e.OldValue.ToString
             End Select
         Catch ex As Exception
@@ -404,9 +405,9 @@ Partial Public Class invFrmTomaInventario
                         If dtpFechaCaducidad.Visible Then
                             dtpFechaCaducidad.Visible = False
                             If .FilterActive Then
-                                .Columns(6).FilterText = ""
+                                .Columns(lCfechaCaducidad).FilterText = ""
                             Else
-                                .Item(.Row, 6) = ""
+                                .Item(.Row, lCfechaCaducidad) = ""
                             End If
                             .Focus()
                         End If
@@ -422,24 +423,24 @@ Partial Public Class invFrmTomaInventario
         Try
             With grdMovimientos
                 Select Case .Col
-                    Case 9
+                    Case lCexistenciaFisica
                         ' The quantity column accepts digits, Backspace (8) and a period (46). A
                         ' second period is refused by scanning the current cell value.
                         If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 46 Then
                             e.Handled = True
                         ElseIf Asc(e.KeyChar) = 46 Then
-                            For i As Integer = 0 To grdMovimientos.Columns(9).Value.ToString.Length - 1 Step 1
-                                If grdMovimientos.Columns(9).Value.ToString.Substring(i, 1) = "." Then e.Handled = True
+                            For i As Integer = 0 To grdMovimientos.Columns(lCexistenciaFisica).Value.ToString.Length - 1 Step 1
+                                If grdMovimientos.Columns(lCexistenciaFisica).Value.ToString.Substring(i, 1) = "." Then e.Handled = True
                             Next
 
                         End If
-                    Case 5
+                    Case lCnumeroLote
                         lClsConfiguracionGeneral.CampoAlfanumerico(e.KeyChar, "")
                         ' Lots are stored without spaces and in upper case, which keeps the
                         ' repeated-lot comparisons consistent.
                         If e.KeyChar = " " Then e.KeyChar = ""
                         e.KeyChar = lClsConfiguracionGeneral.CampoMayusculas(e.KeyChar)
-                    Case 3, 8, 11
+                    Case lCcodigoRelacionado, lCexistenciaTeorica, lCAjuste
                         lClsConfiguracionGeneral.CampoNumerico(e.KeyChar, "")
                 End Select
             End With
@@ -481,9 +482,9 @@ Partial Public Class invFrmTomaInventario
             dtpFechaCaducidad.Visible = False
             ' Each picker exit writes the chosen month as the first day in "MMM/yyyy", the same
             ' form the grid produces after edits.
-            grdMovimientos.Item(grdMovimientos.Row, 6) = New Date(dtpFechaCaducidad.Value.Year, dtpFechaCaducidad.Value.Month, 1).ToString("MMM/yyyy").ToUpper
+            grdMovimientos.Item(grdMovimientos.Row, lCfechaCaducidad) = New Date(dtpFechaCaducidad.Value.Year, dtpFechaCaducidad.Value.Month, 1).ToString("MMM/yyyy").ToUpper
             grdMovimientos.Focus()
-            grdMovimientos.Col = 6
+            grdMovimientos.Col = lCfechaCaducidad
             grdMovimientos.UpdateData()
         Catch ex As Exception
             mostrarMensaje(ex)
@@ -504,9 +505,9 @@ Partial Public Class invFrmTomaInventario
                 Case Keys.Enter
                     dtpFechaCaducidad.Visible = False
                     ' Unlike the other picker handlers, this one does not call UpdateData.
-                    grdMovimientos.Item(grdMovimientos.Row, 6) = New Date(dtpFechaCaducidad.Value.Year, dtpFechaCaducidad.Value.Month, 1).ToString("MMM/yyyy").ToUpper
+                    grdMovimientos.Item(grdMovimientos.Row, lCfechaCaducidad) = New Date(dtpFechaCaducidad.Value.Year, dtpFechaCaducidad.Value.Month, 1).ToString("MMM/yyyy").ToUpper
                     grdMovimientos.Focus()
-                    grdMovimientos.Col = 6
+                    grdMovimientos.Col = lCfechaCaducidad
             End Select
         Catch ex As Exception
             My.Forms.cnfFrmBase.mostrarMensaje(ex)
@@ -525,9 +526,9 @@ Partial Public Class invFrmTomaInventario
         Try
 
             dtpFechaCaducidad.Visible = False
-            grdMovimientos.Item(grdMovimientos.Row, 6) = New Date(dtpFechaCaducidad.Value.Year, dtpFechaCaducidad.Value.Month, 1).ToString("MMM/yyyy").ToUpper
+            grdMovimientos.Item(grdMovimientos.Row, lCfechaCaducidad) = New Date(dtpFechaCaducidad.Value.Year, dtpFechaCaducidad.Value.Month, 1).ToString("MMM/yyyy").ToUpper
             grdMovimientos.Focus()
-            grdMovimientos.Col = 6
+            grdMovimientos.Col = lCfechaCaducidad
             grdMovimientos.UpdateData()
         Catch ex As Exception
             mostrarMensaje(ex)
@@ -537,9 +538,9 @@ Partial Public Class invFrmTomaInventario
     Private Sub dtpFechaCaducidad_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dtpFechaCaducidad.Validating
         Try
             dtpFechaCaducidad.Visible = False
-            grdMovimientos.Item(grdMovimientos.Row, 6) = New Date(dtpFechaCaducidad.Value.Year, dtpFechaCaducidad.Value.Month, 1).ToString("MMM/yyyy").ToUpper
+            grdMovimientos.Item(grdMovimientos.Row, lCfechaCaducidad) = New Date(dtpFechaCaducidad.Value.Year, dtpFechaCaducidad.Value.Month, 1).ToString("MMM/yyyy").ToUpper
             grdMovimientos.Focus()
-            grdMovimientos.Col = 6
+            grdMovimientos.Col = lCfechaCaducidad
             grdMovimientos.UpdateData()
         Catch ex As Exception
             mostrarMensaje(ex)

@@ -178,136 +178,133 @@ Partial Public Class invFrmTomaInventario
 
                 ' Grid columns are mapped by position 0 to 17. The designer layout must provide at
                 ' least these 18 columns, plus the ones named "caducidad" and "agregado" below.
-                .Columns(0).DataField = ldtListadoDet.folioListadoColumn.ColumnName
-                .Columns(1).DataField = ldtListadoDet.codigoProductoColumn.ColumnName
-                .Columns(2).DataField = ldtListadoDet.renglonColumn.ColumnName
-                .Columns(3).DataField = ldtListadoDet.codigoRelacionadoColumn.ColumnName
-                .Columns(4).DataField = ldtListadoDet.descripcionProductoColumn.ColumnName
-                .Columns(5).DataField = ldtListadoDet.numeroLoteColumn.ColumnName
-                .Columns(6).DataField = ldtListadoDet.fechaCaducidadColumn.ColumnName
-                .Columns(7).DataField = ldtListadoDet.costoPromedioColumn.ColumnName
-                .Columns(8).DataField = ldtListadoDet.existenciaTeoricaColumn.ColumnName
-                .Columns(9).DataField = ldtListadoDet.existenciaFisicaColumn.ColumnName
-                .Columns(10).DataField = ldtListadoDet.unidadColumn.ColumnName
-                .Columns(11).DataField = ldtListadoDet.AjusteColumn.ColumnName
-                ' lCTipoAjuste, lCNoLeido, lCCapturaAbortada, lCcodigoRelacionadoAnterior and
-                ' lCcostoArchvo are these grid column positions (12, 13, 14, 15, 17). Position 16
-                ' has no constant.
+                .Columns(lCfolioListado).DataField = ldtListadoDet.folioListadoColumn.ColumnName
+                .Columns(lCcodigoProducto).DataField = ldtListadoDet.codigoProductoColumn.ColumnName
+                .Columns(lCrenglon).DataField = ldtListadoDet.renglonColumn.ColumnName
+                .Columns(lCcodigoRelacionado).DataField = ldtListadoDet.codigoRelacionadoColumn.ColumnName
+                .Columns(lCdescripcionProducto).DataField = ldtListadoDet.descripcionProductoColumn.ColumnName
+                .Columns(lCnumeroLote).DataField = ldtListadoDet.numeroLoteColumn.ColumnName
+                .Columns(lCfechaCaducidad).DataField = ldtListadoDet.fechaCaducidadColumn.ColumnName
+                .Columns(lCcostoPromedio).DataField = ldtListadoDet.costoPromedioColumn.ColumnName
+                .Columns(lCexistenciaTeorica).DataField = ldtListadoDet.existenciaTeoricaColumn.ColumnName
+                .Columns(lCexistenciaFisica).DataField = ldtListadoDet.existenciaFisicaColumn.ColumnName
+                .Columns(lCunidad).DataField = ldtListadoDet.unidadColumn.ColumnName
+                .Columns(lCAjuste).DataField = ldtListadoDet.AjusteColumn.ColumnName
                 .Columns(lCTipoAjuste).DataField = ldtListadoDet.tipoAjusteColumn.ColumnName
                 .Columns(lCNoLeido).DataField = ldtListadoDet.NoLeidoColumn.ColumnName
                 .Columns(lCCapturaAbortada).DataField = ldtListadoDet.capturaAbortadaColumn.ColumnName
                 .Columns(lCcodigoRelacionadoAnterior).DataField = ldtListadoDet.codigoRelacionadoAnteriorColumn.ColumnName
-                .Columns(16).DataField = ldtListadoDet.codigoRelacionadoSiguienteColumn.ColumnName
+                .Columns(lCcodigoRelacionadoSiguiente).DataField = ldtListadoDet.codigoRelacionadoSiguienteColumn.ColumnName
                 .Columns(lCcostoArchvo).DataField = ldtListadoDet.costoArchivoColumn.ColumnName
 
-                .Splits(0).DisplayColumns(0).Visible = False
-                .Splits(0).DisplayColumns(1).Visible = False
-                .Splits(0).DisplayColumns(2).Visible = False
-                .Splits(0).DisplayColumns(3).Visible = True
-                .Splits(0).DisplayColumns(4).Visible = True
+                .Splits(0).DisplayColumns(lCfolioListado).Visible = False
+                .Splits(0).DisplayColumns(lCcodigoProducto).Visible = False
+                .Splits(0).DisplayColumns(lCrenglon).Visible = False
+                .Splits(0).DisplayColumns(lCcodigoRelacionado).Visible = True
+                .Splits(0).DisplayColumns(lCdescripcionProducto).Visible = True
 
-                .Splits(0).DisplayColumns(7).Visible = False
-                .Splits(0).DisplayColumns(8).Visible = True
-                .Splits(0).DisplayColumns(9).Visible = True
-                .Splits(0).DisplayColumns(10).Visible = False
-                .Splits(0).DisplayColumns(11).Visible = True
+                .Splits(0).DisplayColumns(lCcostoPromedio).Visible = False
+                .Splits(0).DisplayColumns(lCexistenciaTeorica).Visible = True
+                .Splits(0).DisplayColumns(lCexistenciaFisica).Visible = True
+                .Splits(0).DisplayColumns(lCunidad).Visible = False
+                .Splits(0).DisplayColumns(lCAjuste).Visible = True
                 .Splits(0).DisplayColumns(lCTipoAjuste).Visible = True
 
                 .Splits(0).DisplayColumns(lCNoLeido).Visible = False
                 .Splits(0).DisplayColumns(lCCapturaAbortada).Visible = False
                 .Splits(0).DisplayColumns(lCcodigoRelacionadoAnterior).Visible = False
-                .Splits(0).DisplayColumns(16).Visible = False
+                .Splits(0).DisplayColumns(lCcodigoRelacionadoSiguiente).Visible = False
                 .Splits(0).DisplayColumns(lCcostoArchvo).Visible = False
 
                 ' Lot and expiry columns are shown only when the configuration asks for them.
                 If lClsConfiguracionGeneral.prPedirLoteCaducidad = False Then
-                    .Splits(0).DisplayColumns(5).Visible = False
-                    .Splits(0).DisplayColumns(6).Visible = False
+                    .Splits(0).DisplayColumns(lCnumeroLote).Visible = False
+                    .Splits(0).DisplayColumns(lCfechaCaducidad).Visible = False
                 End If
 
                 .Splits(0).DisplayColumns("caducidad").Visible = False 'oculto para que siempre grabe
                 .Splits(0).DisplayColumns("agregado").Visible = False 'oculto para que siempre grabe
 
                 ' Description, system quantity, adjustment and adjustment type are read-only.
-                ' Counted quantity, column 9, is left editable for the count.
-                .Splits(0).DisplayColumns(4).Locked = True
-                .Splits(0).DisplayColumns(7).Locked = False
-                .Splits(0).DisplayColumns(8).Locked = True
-                .Splits(0).DisplayColumns(11).Locked = True
+                ' Counted quantity, lCexistenciaFisica, is left editable for the count.
+                .Splits(0).DisplayColumns(lCdescripcionProducto).Locked = True
+                .Splits(0).DisplayColumns(lCcostoPromedio).Locked = False
+                .Splits(0).DisplayColumns(lCexistenciaTeorica).Locked = True
+                .Splits(0).DisplayColumns(lCAjuste).Locked = True
                 .Splits(0).DisplayColumns(lCTipoAjuste).Locked = True
                 .Splits(0).DisplayColumns(lCNoLeido).Locked = True
 
 
-                .Splits(0).DisplayColumns(0).AllowSizing = False
-                .Splits(0).DisplayColumns(1).AllowSizing = False
-                .Splits(0).DisplayColumns(2).AllowSizing = False
-                .Splits(0).DisplayColumns(3).AllowSizing = False
-                .Splits(0).DisplayColumns(4).AllowSizing = False
-                .Splits(0).DisplayColumns(5).AllowSizing = False
-                .Splits(0).DisplayColumns(6).AllowSizing = False
-                .Splits(0).DisplayColumns(7).AllowSizing = False
-                .Splits(0).DisplayColumns(8).AllowSizing = False
-                .Splits(0).DisplayColumns(9).AllowSizing = False
-                .Splits(0).DisplayColumns(10).AllowSizing = False
-                .Splits(0).DisplayColumns(11).AllowSizing = False
+                .Splits(0).DisplayColumns(lCfolioListado).AllowSizing = False
+                .Splits(0).DisplayColumns(lCcodigoProducto).AllowSizing = False
+                .Splits(0).DisplayColumns(lCrenglon).AllowSizing = False
+                .Splits(0).DisplayColumns(lCcodigoRelacionado).AllowSizing = False
+                .Splits(0).DisplayColumns(lCdescripcionProducto).AllowSizing = False
+                .Splits(0).DisplayColumns(lCnumeroLote).AllowSizing = False
+                .Splits(0).DisplayColumns(lCfechaCaducidad).AllowSizing = False
+                .Splits(0).DisplayColumns(lCcostoPromedio).AllowSizing = False
+                .Splits(0).DisplayColumns(lCexistenciaTeorica).AllowSizing = False
+                .Splits(0).DisplayColumns(lCexistenciaFisica).AllowSizing = False
+                .Splits(0).DisplayColumns(lCunidad).AllowSizing = False
+                .Splits(0).DisplayColumns(lCAjuste).AllowSizing = False
                 .Splits(0).DisplayColumns(lCTipoAjuste).AllowSizing = False
                 .Splits(0).DisplayColumns(lCNoLeido).AllowSizing = False
                 .Splits(0).DisplayColumns(lCCapturaAbortada).AllowSizing = False
                 .Splits(0).DisplayColumns(lCcodigoRelacionadoAnterior).AllowSizing = False
-                .Splits(0).DisplayColumns(16).AllowSizing = False
+                .Splits(0).DisplayColumns(lCcodigoRelacionadoSiguiente).AllowSizing = False
                 .Splits(0).DisplayColumns(lCcostoArchvo).AllowSizing = False
 
-                .Splits(0).DisplayColumns(3).Width = 120
+                .Splits(0).DisplayColumns(lCcodigoRelacionado).Width = 120
                 ' The description column gets the width the lot and expiry columns would otherwise
                 ' take.
                 If lClsConfiguracionGeneral.prPedirLoteCaducidad Then
-                    .Splits(0).DisplayColumns(4).Width = 160
+                    .Splits(0).DisplayColumns(lCdescripcionProducto).Width = 160
                 Else
-                    .Splits(0).DisplayColumns(4).Width = 340
+                    .Splits(0).DisplayColumns(lCdescripcionProducto).Width = 340
                 End If
 
-                .Splits(0).DisplayColumns(8).Width = 90
-                .Splits(0).DisplayColumns(9).Width = 90
-                .Splits(0).DisplayColumns(11).Width = 90
+                .Splits(0).DisplayColumns(lCexistenciaTeorica).Width = 90
+                .Splits(0).DisplayColumns(lCexistenciaFisica).Width = 90
+                .Splits(0).DisplayColumns(lCAjuste).Width = 90
                 .Splits(0).DisplayColumns(lCTipoAjuste).Width = 80
 
-                .Splits(0).DisplayColumns(5).Width = 100
-                .Splits(0).DisplayColumns(6).Width = 100
+                .Splits(0).DisplayColumns(lCnumeroLote).Width = 100
+                .Splits(0).DisplayColumns(lCfechaCaducidad).Width = 100
 
-                .Columns(3).Caption = "Código"
-                .Columns(4).Caption = "Descripción"
-                .Columns(5).Caption = "Lote"
-                .Columns(6).Caption = "Fecha Caducidad"
-                .Columns(8).Caption = "Piezas Sistema"
-                .Columns(9).Caption = "Piezas Contadas"
-                .Columns(11).Caption = "Ajuste"
+                .Columns(lCcodigoRelacionado).Caption = "Código"
+                .Columns(lCdescripcionProducto).Caption = "Descripción"
+                .Columns(lCnumeroLote).Caption = "Lote"
+                .Columns(lCfechaCaducidad).Caption = "Fecha Caducidad"
+                .Columns(lCexistenciaTeorica).Caption = "Piezas Sistema"
+                .Columns(lCexistenciaFisica).Caption = "Piezas Contadas"
+                .Columns(lCAjuste).Caption = "Ajuste"
                 .Columns(lCTipoAjuste).Caption = ""
 
                 ' "###,##0.###" shows up to three decimals with thousands separators. For example,
                 ' 1234.5 shows as 1,234.5 and 0 shows as 0.
-                .Splits(0).DisplayColumns(8).DataColumn.NumberFormat = "###,##0.###"
-                .Splits(0).DisplayColumns(9).DataColumn.NumberFormat = "###,##0.###"
-                .Splits(0).DisplayColumns(11).DataColumn.NumberFormat = "###,##0.###"
+                .Splits(0).DisplayColumns(lCexistenciaTeorica).DataColumn.NumberFormat = "###,##0.###"
+                .Splits(0).DisplayColumns(lCexistenciaFisica).DataColumn.NumberFormat = "###,##0.###"
+                .Splits(0).DisplayColumns(lCAjuste).DataColumn.NumberFormat = "###,##0.###"
 
                 dtpFechaCaducidad.Format = DateTimePickerFormat.Custom
                 dtpFechaCaducidad.CustomFormat = "MMM/yyyy"
 
                 ' Expiry is edited through dtpFechaCaducidad and shown as month and year only.
-                .Columns(6).NumberFormat = "MMM/yyyy"
-                .Columns(6).Editor = dtpFechaCaducidad
+                .Columns(lCfechaCaducidad).NumberFormat = "MMM/yyyy"
+                .Columns(lCfechaCaducidad).Editor = dtpFechaCaducidad
 
                 ' The code column accepts at most 13 characters.
-                .Splits(0).DisplayColumns(3).DataColumn.DataWidth = 13
+                .Splits(0).DisplayColumns(lCcodigoRelacionado).DataColumn.DataWidth = 13
                 ' Counted quantity accepts at most 8 characters, separators included.
-                .Splits(0).DisplayColumns(9).DataColumn.DataWidth = 8
+                .Splits(0).DisplayColumns(lCexistenciaFisica).DataColumn.DataWidth = 8
 
                 ' The lot column accepts at most 15 characters.
-                .Splits(0).DisplayColumns(5).DataColumn.DataWidth = 15
-                .Splits(0).DisplayColumns(5).HeadingStyle.HorizontalAlignment = AlignHorzEnum.Center
-                .Splits(0).DisplayColumns(5).Style.HorizontalAlignment = AlignHorzEnum.Center
+                .Splits(0).DisplayColumns(lCnumeroLote).DataColumn.DataWidth = 15
+                .Splits(0).DisplayColumns(lCnumeroLote).HeadingStyle.HorizontalAlignment = AlignHorzEnum.Center
+                .Splits(0).DisplayColumns(lCnumeroLote).Style.HorizontalAlignment = AlignHorzEnum.Center
 
-                .Splits(0).DisplayColumns(11).HeadingStyle.HorizontalAlignment = AlignHorzEnum.Justify
-                .Splits(0).DisplayColumns(11).Style.HorizontalAlignment = AlignHorzEnum.Justify
+                .Splits(0).DisplayColumns(lCAjuste).HeadingStyle.HorizontalAlignment = AlignHorzEnum.Justify
+                .Splits(0).DisplayColumns(lCAjuste).Style.HorizontalAlignment = AlignHorzEnum.Justify
 
                 .Splits(0).DisplayColumns(lCTipoAjuste).HeadingStyle.HorizontalAlignment = AlignHorzEnum.Center
                 .Splits(0).DisplayColumns(lCTipoAjuste).Style.HorizontalAlignment = AlignHorzEnum.Center
