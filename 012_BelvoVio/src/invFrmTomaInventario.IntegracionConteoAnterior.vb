@@ -372,7 +372,7 @@ Partial Public Class invFrmTomaInventario
                                             Dim lFecha As String = ""
 
                                             If ldrProducto("Costo").ToString.Trim.Length = 0 Then
-                                                lCosto = CType(0, Double)
+                                                lCosto = 0
                                             Else
                                                 lCosto = ldrProducto("Costo")
                                             End If
