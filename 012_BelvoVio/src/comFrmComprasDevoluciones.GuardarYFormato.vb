@@ -259,33 +259,33 @@ Partial Public Class comFrmComprasDevoluciones
                 .Width = 600
 
                 'División de columnas
-                .Splits(0).DisplayColumns(0).Visible = False
-                .Splits(0).DisplayColumns(1).Visible = True
-                .Splits(0).DisplayColumns(2).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridConsultaProveedores.codigoProveedor).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridConsultaProveedores.nombreProveedor).Visible = True
+                .Splits(0).DisplayColumns(ColumnaGridConsultaProveedores.estatus).Visible = False
                 '--------------
 
                 'Nombre de columnas
-                .Columns(0).Caption = "codigo"
-                .Columns(1).Caption = "Proveedor"
-                .Columns(2).Caption = "Estatus"
+                .Columns(ColumnaGridConsultaProveedores.codigoProveedor).Caption = "codigo"
+                .Columns(ColumnaGridConsultaProveedores.nombreProveedor).Caption = "Proveedor"
+                .Columns(ColumnaGridConsultaProveedores.estatus).Caption = "Estatus"
                 '--------------
 
                 'Bloquear columnas
-                .Splits(0).DisplayColumns(0).Locked = True
-                .Splits(0).DisplayColumns(1).Locked = True
-                .Splits(0).DisplayColumns(2).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridConsultaProveedores.codigoProveedor).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridConsultaProveedores.nombreProveedor).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridConsultaProveedores.estatus).Locked = True
                 '--------------
 
                 'Ancho de columnas
-                .Splits(0).DisplayColumns(0).Width = 10
-                .Splits(0).DisplayColumns(1).Width = 600
-                .Splits(0).DisplayColumns(2).Width = 132
+                .Splits(0).DisplayColumns(ColumnaGridConsultaProveedores.codigoProveedor).Width = 10
+                .Splits(0).DisplayColumns(ColumnaGridConsultaProveedores.nombreProveedor).Width = 600
+                .Splits(0).DisplayColumns(ColumnaGridConsultaProveedores.estatus).Width = 132
                 '--------------
 
                 'Impedir cambio de tamaño
-                .Splits(0).DisplayColumns(0).AllowSizing = False
-                .Splits(0).DisplayColumns(1).AllowSizing = False
-                .Splits(0).DisplayColumns(2).AllowSizing = False
+                .Splits(0).DisplayColumns(ColumnaGridConsultaProveedores.codigoProveedor).AllowSizing = False
+                .Splits(0).DisplayColumns(ColumnaGridConsultaProveedores.nombreProveedor).AllowSizing = False
+                .Splits(0).DisplayColumns(ColumnaGridConsultaProveedores.estatus).AllowSizing = False
                 '--------------
             End With
         Catch ex As Exception
@@ -308,44 +308,44 @@ Partial Public Class comFrmComprasDevoluciones
                 .Width = 860
 
                 'Nombre de columnas
-                .Columns(0).Caption = "Folio Compra"
-                .Columns(1).Caption = "Documento"
-                .Columns(2).Caption = "Fecha"
-                .Columns(4).Caption = "Proveedor"
-                .Columns(5).Caption = "Folio Factura"
-                .Columns(6).Caption = "Pedido"
+                .Columns(ColumnaGridListadoCompras.folioCompra).Caption = "Folio Compra"
+                .Columns(ColumnaGridListadoCompras.documento).Caption = "Documento"
+                .Columns(ColumnaGridListadoCompras.fechaCompra).Caption = "Fecha"
+                .Columns(ColumnaGridListadoCompras.nombreProveedor).Caption = "Proveedor"
+                .Columns(ColumnaGridListadoCompras.folioFactura).Caption = "Folio Factura"
+                .Columns(ColumnaGridListadoCompras.folioPedido).Caption = "Pedido"
                 '--------------
 
                 'Bloquear columnas
-                .Splits(0).DisplayColumns(0).Locked = True
-                .Splits(0).DisplayColumns(2).Locked = True
-                .Splits(0).DisplayColumns(3).Locked = True
-                .Splits(0).DisplayColumns(4).Locked = True
-                .Splits(0).DisplayColumns(1).Locked = True
-                .Splits(0).DisplayColumns(5).Locked = True
-                .Splits(0).DisplayColumns(6).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.folioCompra).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.fechaCompra).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.codigoProveedor).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.nombreProveedor).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.documento).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.folioFactura).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.folioPedido).Locked = True
                 '--------------
 
                 'Ocultar columnas del grid
-                .Splits(0).DisplayColumns(0).Visible = False
-                .Splits(0).DisplayColumns(3).Visible = False
-                .Splits(0).DisplayColumns(5).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.folioCompra).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.codigoProveedor).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.folioFactura).Visible = False
                 '--------------
 
                 'División de columnas
-                .Splits(0).DisplayColumns(1).Width = 100
-                .Splits(0).DisplayColumns(2).Width = 100
-                .Splits(0).DisplayColumns(4).Width = 310
-                .Splits(0).DisplayColumns(6).Width = 100
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.documento).Width = 100
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.fechaCompra).Width = 100
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.nombreProveedor).Width = 310
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.folioPedido).Width = 100
                 '--------------
 
-                .Splits(0).DisplayColumns(1).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
-                .Splits(0).DisplayColumns(2).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
-                .Splits(0).DisplayColumns(4).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
-                .Splits(0).DisplayColumns(6).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.documento).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.fechaCompra).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.nombreProveedor).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.folioPedido).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
 
-                .Splits(0).DisplayColumns(2).Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
-                .Splits(0).DisplayColumns(2).DataColumn.NumberFormat = "dd/MMM/yyyy"
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.fechaCompra).Style.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
+                .Splits(0).DisplayColumns(ColumnaGridListadoCompras.fechaCompra).DataColumn.NumberFormat = "dd/MMM/yyyy"
             End With
         Catch ex As Exception
             Throw New Exception(ex.ToString)
@@ -366,53 +366,53 @@ Partial Public Class comFrmComprasDevoluciones
                 .Width = 860
 
                 'División de columnas
-                .Splits(0).DisplayColumns(0).Visible = False
-                .Splits(0).DisplayColumns(1).Visible = False
-                .Splits(0).DisplayColumns(2).Visible = True
-                .Splits(0).DisplayColumns(3).Visible = True
-                .Splits(0).DisplayColumns(4).Visible = True
-                .Splits(0).DisplayColumns(6).Visible = False
-                .Splits(0).DisplayColumns(7).Visible = False
-                .Splits(0).DisplayColumns(8).Visible = False
-                .Splits(0).DisplayColumns(9).Visible = False
-                .Splits(0).DisplayColumns(10).Visible = False
-                .Splits(0).DisplayColumns(11).Visible = False
-                .Splits(0).DisplayColumns(12).Visible = False
-                .Splits(0).DisplayColumns(13).Visible = False
-                .Splits(0).DisplayColumns(5).Visible = False
-                .Splits(0).DisplayColumns(14).Visible = True
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.folioCompra).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.codigoProducto).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.codigoRelacionado).Visible = True
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.descripcionProducto).Visible = True
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.cantidadCompra).Visible = True
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.precioUnitario).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.porcentajeOferta).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.importeOferta).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.porcentajeFinanciero).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.importeFinanciero).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.codigoTasaIVA).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.porcentajeTasaIVA).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.importeTasaIVA).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.cantidadDevuelta).Visible = False
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.precioConIVA).Visible = True
                 '--------------
 
                 'Nombre de columnas
-                .Columns(0).Caption = "Folio Venta"
-                .Columns(2).Caption = "Código"
-                .Columns(3).Caption = "Descripción"
-                .Columns(4).Caption = "Cantidad"
-                .Columns(14).Caption = "Precio"
+                .Columns(ColumnaGridDetalleCompras.folioCompra).Caption = "Folio Venta"
+                .Columns(ColumnaGridDetalleCompras.codigoRelacionado).Caption = "Código"
+                .Columns(ColumnaGridDetalleCompras.descripcionProducto).Caption = "Descripción"
+                .Columns(ColumnaGridDetalleCompras.cantidadCompra).Caption = "Cantidad"
+                .Columns(ColumnaGridDetalleCompras.precioConIVA).Caption = "Precio"
                 '--------------
 
                 'Bloquear columnas
-                .Splits(0).DisplayColumns(0).Locked = True
-                .Splits(0).DisplayColumns(2).Locked = True
-                .Splits(0).DisplayColumns(3).Locked = True
-                .Splits(0).DisplayColumns(4).Locked = True
-                .Splits(0).DisplayColumns(14).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.folioCompra).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.codigoRelacionado).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.descripcionProducto).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.cantidadCompra).Locked = True
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.precioConIVA).Locked = True
                 '--------------
 
-                .Splits(0).DisplayColumns(0).Width = 10
-                .Splits(0).DisplayColumns(2).Width = 105
-                .Splits(0).DisplayColumns(3).Width = 340
-                .Splits(0).DisplayColumns(4).Width = 85
-                .Splits(0).DisplayColumns(14).Width = 85
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.folioCompra).Width = 10
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.codigoRelacionado).Width = 105
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.descripcionProducto).Width = 340
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.cantidadCompra).Width = 85
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.precioConIVA).Width = 85
 
-                .Splits(0).DisplayColumns(0).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
-                .Splits(0).DisplayColumns(2).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
-                .Splits(0).DisplayColumns(3).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
-                .Splits(0).DisplayColumns(4).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
-                .Splits(0).DisplayColumns(14).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.folioCompra).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.codigoRelacionado).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.descripcionProducto).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Center
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.cantidadCompra).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.precioConIVA).HeadingStyle.HorizontalAlignment = C1.Win.C1TrueDBGrid.AlignHorzEnum.Far
 
-                .Splits(0).DisplayColumns(4).DataColumn.NumberFormat = "###,##0.##0"
-                .Splits(0).DisplayColumns(14).DataColumn.NumberFormat = "###,##0.00"
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.cantidadCompra).DataColumn.NumberFormat = "###,##0.##0"
+                .Splits(0).DisplayColumns(ColumnaGridDetalleCompras.precioConIVA).DataColumn.NumberFormat = "###,##0.00"
             End With
         Catch ex As Exception
             Throw New Exception(ex.ToString)
