@@ -38,28 +38,28 @@ Partial Public Class comFrmCompras
             grd.AllowRowSizing = C1.Win.C1TrueDBGrid.RowSizingEnum.None
             grd.AllowVerticalSplit = False
 
-            grd.Splits(0).DisplayColumns(1).Visible = False
-            grd.Splits(0).DisplayColumns(2).Visible = False
+            grd.Splits(0).DisplayColumns(colPed.codigoSucursal).Visible = False
+            grd.Splits(0).DisplayColumns(colPed.codigoProveedor).Visible = False
             '******************************************************************
-            grd.Splits(0).DisplayColumns(0).Width = 100
-            grd.Columns(0).Caption = "Fólio Pedido"
-            grd.Splits(0).DisplayColumns(3).Width = 100
-            grd.Columns(3).Caption = "Fecha Pedido"
-            grd.Columns(3).NumberFormat = "dd/MMM/yyyy"
-            grd.Splits(0).DisplayColumns(4).Width = 195
-            grd.Columns(4).Caption = "Proveedor"
+            grd.Splits(0).DisplayColumns(colPed.folioPedido).Width = 100
+            grd.Columns(colPed.folioPedido).Caption = "Fólio Pedido"
+            grd.Splits(0).DisplayColumns(colPed.fechaPedido).Width = 100
+            grd.Columns(colPed.fechaPedido).Caption = "Fecha Pedido"
+            grd.Columns(colPed.fechaPedido).NumberFormat = "dd/MMM/yyyy"
+            grd.Splits(0).DisplayColumns(colPed.nombreProveedor).Width = 195
+            grd.Columns(colPed.nombreProveedor).Caption = "Proveedor"
             '******************************************************************
-            grd.Splits(0).DisplayColumns(0).AllowSizing = False
-            grd.Splits(0).DisplayColumns(1).AllowSizing = False
-            grd.Splits(0).DisplayColumns(2).AllowSizing = False
-            grd.Splits(0).DisplayColumns(3).AllowSizing = False
-            grd.Splits(0).DisplayColumns(4).AllowSizing = False
+            grd.Splits(0).DisplayColumns(colPed.folioPedido).AllowSizing = False
+            grd.Splits(0).DisplayColumns(colPed.codigoSucursal).AllowSizing = False
+            grd.Splits(0).DisplayColumns(colPed.codigoProveedor).AllowSizing = False
+            grd.Splits(0).DisplayColumns(colPed.fechaPedido).AllowSizing = False
+            grd.Splits(0).DisplayColumns(colPed.nombreProveedor).AllowSizing = False
             '******************************************************************
-            grd.Splits(0).DisplayColumns(0).Locked = True
-            grd.Splits(0).DisplayColumns(1).Locked = True
-            grd.Splits(0).DisplayColumns(2).Locked = True
-            grd.Splits(0).DisplayColumns(3).Locked = True
-            grd.Splits(0).DisplayColumns(4).Locked = True
+            grd.Splits(0).DisplayColumns(colPed.folioPedido).Locked = True
+            grd.Splits(0).DisplayColumns(colPed.codigoSucursal).Locked = True
+            grd.Splits(0).DisplayColumns(colPed.codigoProveedor).Locked = True
+            grd.Splits(0).DisplayColumns(colPed.fechaPedido).Locked = True
+            grd.Splits(0).DisplayColumns(colPed.nombreProveedor).Locked = True
             grd = Nothing
         Catch ex As Exception
             Throw New Exception("Error al tratar de configurar el grid de consulta rapida de pedidos", ex)
@@ -84,13 +84,13 @@ Partial Public Class comFrmCompras
             grd.AllowFilter = False
             grd.AllowSort = False
             grd.Width = 500
-            grd.Splits(0).DisplayColumns(0).Visible = False
-            grd.Splits(0).DisplayColumns(0).Visible = False
-            grd.Splits(0).DisplayColumns(2).Visible = False
-            grd.Splits(0).DisplayColumns(2).Visible = False
+            grd.Splits(0).DisplayColumns(colProv.codigoProveedor).Visible = False
+            grd.Splits(0).DisplayColumns(colProv.codigoProveedor).Visible = False
+            grd.Splits(0).DisplayColumns(colProv.estatus).Visible = False
+            grd.Splits(0).DisplayColumns(colProv.estatus).Visible = False
             '******************************************************************
-            grd.Splits(0).DisplayColumns(1).Width = 500
-            grd.Columns(1).Caption = "Proveedor"
+            grd.Splits(0).DisplayColumns(colProv.nombreProveedor).Width = 500
+            grd.Columns(colProv.nombreProveedor).Caption = "Proveedor"
             grd = Nothing
         Catch ex As Exception
             Throw New Exception("Error al tratar de configurar el grid de consulta rapida de proveedores", ex)
@@ -116,52 +116,52 @@ Partial Public Class comFrmCompras
             grd.AllowFilter = False
             grd.AllowSort = False
             grd.Width = 627
-            grd.Splits(0).DisplayColumns(0).Visible = False
-            grd.Splits(0).DisplayColumns(2).Visible = False
-            grd.Splits(0).DisplayColumns(4).Visible = False
-            grd.Splits(0).DisplayColumns(6).Visible = True
-            grd.Splits(0).DisplayColumns(9).Visible = False
-            grd.Splits(0).DisplayColumns(3).Visible = True
-            grd.Splits(0).DisplayColumns(8).Visible = True
-            grd.Splits(0).DisplayColumns(11).Visible = True
-            grd.Splits(0).DisplayColumns(5).Visible = True
-            grd.Splits(0).DisplayColumns(7).Visible = True
-            grd.Splits(0).DisplayColumns(10).Visible = True
-            grd.Splits(0).DisplayColumns(12).Visible = False
+            grd.Splits(0).DisplayColumns(colProd.codigoProducto).Visible = False
+            grd.Splits(0).DisplayColumns(colProd.codigoRelacionado).Visible = False
+            grd.Splits(0).DisplayColumns(colProd.costo).Visible = False
+            grd.Splits(0).DisplayColumns(colProd.precio2).Visible = True
+            grd.Splits(0).DisplayColumns(colProd.precioNeto).Visible = False
+            grd.Splits(0).DisplayColumns(colProd.precioPublico).Visible = True
+            grd.Splits(0).DisplayColumns(colProd.precioEspecial).Visible = True
+            grd.Splits(0).DisplayColumns(colProd.margen).Visible = True
+            grd.Splits(0).DisplayColumns(colProd.descuento1).Visible = True
+            grd.Splits(0).DisplayColumns(colProd.descuento2).Visible = True
+            grd.Splits(0).DisplayColumns(colProd.margenPV).Visible = True
+            grd.Splits(0).DisplayColumns(colProd.porcentajeTasaIVA).Visible = False
 
 
-            grd.Splits(0).DisplayColumns(1).Locked = True
-            grd.Splits(0).DisplayColumns(8).Locked = False
-            grd.Splits(0).DisplayColumns(11).Locked = True
-            grd.Splits(0).DisplayColumns(10).Locked = True
-            grd.Splits(0).DisplayColumns(3).Locked = True
+            grd.Splits(0).DisplayColumns(colProd.descripcion).Locked = True
+            grd.Splits(0).DisplayColumns(colProd.precioEspecial).Locked = False
+            grd.Splits(0).DisplayColumns(colProd.margen).Locked = True
+            grd.Splits(0).DisplayColumns(colProd.margenPV).Locked = True
+            grd.Splits(0).DisplayColumns(colProd.precioPublico).Locked = True
             '******************************************************************
 
 
             '******************************************************************
-            grd.Splits(0).DisplayColumns(1).Width = 140
-            grd.Columns(1).Caption = "Descripción"
-            grd.Splits(0).DisplayColumns(3).Width = 65
-            grd.Columns(3).Caption = "Precio Público"
-            grd.Columns(3).NumberFormat = "##,##0.00"
-            grd.Splits(0).DisplayColumns(5).Width = 65
-            grd.Columns(5).Caption = "Descto. 1"
-            grd.Columns(5).NumberFormat = "##,##0.00"
-            grd.Splits(0).DisplayColumns(6).Width = 65
-            grd.Columns(6).Caption = "Precio Venta"
-            grd.Columns(6).NumberFormat = "##,##0.00"
-            grd.Splits(0).DisplayColumns(7).Width = 65
-            grd.Columns(7).Caption = "Descto. 2"
-            grd.Columns(7).NumberFormat = "##,##0.00"
-            grd.Splits(0).DisplayColumns(8).Width = 65
-            grd.Columns(8).Caption = "Precio Especial"
-            grd.Columns(8).NumberFormat = "##,##0.00"
-            grd.Splits(0).DisplayColumns(11).Width = 65
-            grd.Columns(11).Caption = "Margen P.E. %"
-            grd.Columns(11).NumberFormat = "##,##0.00"
-            grd.Splits(0).DisplayColumns(10).Width = 65
-            grd.Columns(10).Caption = "Margen P.V. %"
-            grd.Columns(10).NumberFormat = "##,##0.00"
+            grd.Splits(0).DisplayColumns(colProd.descripcion).Width = 140
+            grd.Columns(colProd.descripcion).Caption = "Descripción"
+            grd.Splits(0).DisplayColumns(colProd.precioPublico).Width = 65
+            grd.Columns(colProd.precioPublico).Caption = "Precio Público"
+            grd.Columns(colProd.precioPublico).NumberFormat = "##,##0.00"
+            grd.Splits(0).DisplayColumns(colProd.descuento1).Width = 65
+            grd.Columns(colProd.descuento1).Caption = "Descto. 1"
+            grd.Columns(colProd.descuento1).NumberFormat = "##,##0.00"
+            grd.Splits(0).DisplayColumns(colProd.precio2).Width = 65
+            grd.Columns(colProd.precio2).Caption = "Precio Venta"
+            grd.Columns(colProd.precio2).NumberFormat = "##,##0.00"
+            grd.Splits(0).DisplayColumns(colProd.descuento2).Width = 65
+            grd.Columns(colProd.descuento2).Caption = "Descto. 2"
+            grd.Columns(colProd.descuento2).NumberFormat = "##,##0.00"
+            grd.Splits(0).DisplayColumns(colProd.precioEspecial).Width = 65
+            grd.Columns(colProd.precioEspecial).Caption = "Precio Especial"
+            grd.Columns(colProd.precioEspecial).NumberFormat = "##,##0.00"
+            grd.Splits(0).DisplayColumns(colProd.margen).Width = 65
+            grd.Columns(colProd.margen).Caption = "Margen P.E. %"
+            grd.Columns(colProd.margen).NumberFormat = "##,##0.00"
+            grd.Splits(0).DisplayColumns(colProd.margenPV).Width = 65
+            grd.Columns(colProd.margenPV).Caption = "Margen P.V. %"
+            grd.Columns(colProd.margenPV).NumberFormat = "##,##0.00"
 
             ' The current cell is highlighted rather than the whole row, which suits editing a
             ' single price.
