@@ -64,8 +64,7 @@ Public Class invFrmInventarioIndividual
     End Sub
 
     ''' <summary>
-    ''' These indices follow the column order filled by AddAjustesLoteDTRow. configuraGrid and the
-    ''' grid events also use the raw numbers 3 and 6.
+    ''' These indices follow the column order filled by AddAjustesLoteDTRow.
     ''' </summary>
     Private Enum col
         codigoProducto = 0
@@ -92,26 +91,26 @@ Public Class invFrmInventarioIndividual
                 .AllowDelete = True
 
                 ' These hide the code, branch and eliminar columns.
-                .Splits(0).DisplayColumns(0).Visible = False
-                .Splits(0).DisplayColumns(1).Visible = False
-                .Splits(0).DisplayColumns(6).Visible = False
+                .Splits(0).DisplayColumns(col.codigoProducto).Visible = False
+                .Splits(0).DisplayColumns(col.codigoSucursal).Visible = False
+                .Splits(0).DisplayColumns(col.eliminar).Visible = False
 
-                .Columns(2).Caption = "Número Lote"
+                .Columns(col.numeroLote).Caption = "Número Lote"
                 ' A DataWidth of 15 limits lot numbers to 15 characters.
-                .Columns(2).DataWidth = 15
-                .Splits(0).DisplayColumns(2).Width = 140
-                .Columns(3).Caption = "Fecha Caducidad"
-                .Columns(3).Editor = dtFechaCaducidad
-                .Columns(3).NumberFormat = "MMMM/yyyy"
-                .Splits(0).DisplayColumns(3).Width = 140
-                .Columns(4).Caption = "Piezas en Sistema"
-                .Columns(4).NumberFormat = "###,###,##0"
-                .Columns(4).DataWidth = 9
-                .Splits(0).DisplayColumns(4).Width = 145
-                .Columns(5).Caption = "Piezas Contadas"
-                .Columns(5).NumberFormat = "###,###,##0"
-                .Columns(5).DataWidth = 9
-                .Splits(0).DisplayColumns(5).Width = 145
+                .Columns(col.numeroLote).DataWidth = 15
+                .Splits(0).DisplayColumns(col.numeroLote).Width = 140
+                .Columns(col.fechaCaducidad).Caption = "Fecha Caducidad"
+                .Columns(col.fechaCaducidad).Editor = dtFechaCaducidad
+                .Columns(col.fechaCaducidad).NumberFormat = "MMMM/yyyy"
+                .Splits(0).DisplayColumns(col.fechaCaducidad).Width = 140
+                .Columns(col.existenciaTeorica).Caption = "Piezas en Sistema"
+                .Columns(col.existenciaTeorica).NumberFormat = "###,###,##0"
+                .Columns(col.existenciaTeorica).DataWidth = 9
+                .Splits(0).DisplayColumns(col.existenciaTeorica).Width = 145
+                .Columns(col.existenciaFisica).Caption = "Piezas Contadas"
+                .Columns(col.existenciaFisica).NumberFormat = "###,###,##0"
+                .Columns(col.existenciaFisica).DataWidth = 9
+                .Splits(0).DisplayColumns(col.existenciaFisica).Width = 145
 
                 .MarqueeStyle = C1.Win.C1TrueDBGrid.MarqueeEnum.HighlightCell
             End With
@@ -490,7 +489,7 @@ Public Class invFrmInventarioIndividual
                 With Me.ldtAjustesLote(i)
                     If .numeroLote = "" Then
                         Me.mostrarMensaje("Falta capturar el Número de Lote para la fecha " & CDate(.fechaCaducidad).ToString("MMM/yyyy").ToUpper, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-                        grdDetalle.Col = 2
+                        grdDetalle.Col = col.numeroLote
                         grdDetalle.Row = i
                         grdDetalle.Focus()
 
@@ -500,7 +499,7 @@ Public Class invFrmInventarioIndividual
                     ' expiry and lot-date checks.
                     ElseIf .eliminar = True And .existenciaFisica <= 0 Then
                         Me.mostrarMensaje("La cantidad del Lote Número '" & .numeroLote & "' debe ser mayor a cero", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-                        grdDetalle.Col = 5
+                        grdDetalle.Col = col.existenciaFisica
                         grdDetalle.Row = i
                         grdDetalle.Focus()
 
@@ -515,7 +514,7 @@ Public Class invFrmInventarioIndividual
 
                             If mesesDif < lClsConfiguracionGeneral.prMesesCaducidad Then
                                 Me.mostrarMensaje(246)
-                                grdDetalle.Col = 3
+                                grdDetalle.Col = col.fechaCaducidad
                                 grdDetalle.Row = i
                                 grdDetalle.Focus()
 
@@ -525,7 +524,7 @@ Public Class invFrmInventarioIndividual
 
                         If Me.lClsInventariosLote.BuscaLotesRepetidos(lCodigoProducto, lClsConfiguracionGeneral.prCodigoSucursal, .numeroLote, .fechaCaducidad) Then
                             Me.mostrarMensaje("El lote '" & .numeroLote & "' se encuentra registrado con una fecha de caducidad diferente '" & Me.lClsInventariosLote.prDTinventariosLotes.Rows(0).Item("fechaCaducidad").ToString("MMM/yyyy") & "' es necesario que tenga la misma fecha de caducidad", cnfFrmMensajes.tipoBotones.OK, 1)
-                            grdDetalle.Col = 3
+                            grdDetalle.Col = col.fechaCaducidad
                             grdDetalle.Row = i
                             grdDetalle.Focus()
 
@@ -544,7 +543,7 @@ Public Class invFrmInventarioIndividual
                                 ' The quantity shown here is the lot stock divided by the
                                 ' product's unidad.
                                 Me.mostrarMensaje("La existencia disponible del lote '" & .numeroLote.ToString.ToUpper & "' es de " & Me.lClsInventariosLote.prExistenciaActual / Me.lClsProductos.prProductosCodigosDT(0).unidad, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-                                grdDetalle.Col = 5
+                                grdDetalle.Col = col.existenciaFisica
                                 grdDetalle.Row = i
                                 grdDetalle.Focus()
                                 Return False
@@ -1028,11 +1027,11 @@ Public Class invFrmInventarioIndividual
             With Me.grdDetalle
                 Select Case e.ColIndex
                     Case col.numeroLote, col.fechaCaducidad
-                        ' Column 6 is col.eliminar. Rows loaded from stock hold False, while a new
+                        ' Rows loaded from stock hold False in col.eliminar, while a new
                         ' row holds True or an empty cell, so its lot and date stay editable. The
                         ' date needs a lot number first and the count needs a date, which keeps
                         ' the entry order lot, date, count.
-                        If Me.grdDetalle.Item(.Row, 6).ToString = "False" Then
+                        If Me.grdDetalle.Item(.Row, col.eliminar).ToString = "False" Then
                             e.Cancel = True
                         End If
                         ' 3 is col.fechaCaducidad.
@@ -1099,7 +1098,7 @@ Public Class invFrmInventarioIndividual
                                 ' Only lots not loaded from stock can be deleted. The row must be
                                 ' a data row, since the grid shows empty rows past the end, and no
                                 ' cell may be in edit.
-                                If Me.grdDetalle.Item(.Row, 6).ToString <> "False" And .EditActive = False Then
+                                If Me.grdDetalle.Item(.Row, col.eliminar).ToString <> "False" And .EditActive = False Then
                                     .Delete()
                                     ' The delete is accepted at once so the row leaves Rows. A row
                                     ' left in Deleted state would still be counted, and reading
