@@ -97,15 +97,15 @@ Public Class invFrmConsultaMovimientos
                 .AllowUpdate = False
                 .AllowSort = False
                 .AllowDelete = False
-                .Splits(0).DisplayColumns(0).Visible = True
-                .Splits(0).DisplayColumns(1).Visible = True
-                .Splits(0).DisplayColumns(2).Visible = True
-                .Splits(0).DisplayColumns(3).Visible = True
-                .Splits(0).DisplayColumns(4).Visible = True
-                .Splits(0).DisplayColumns(5).Visible = True
+                .Splits(0).DisplayColumns(ColumnasGridMovimientos.lColFecha).Visible = True
+                .Splits(0).DisplayColumns(ColumnasGridMovimientos.lColTipoMovimiento).Visible = True
+                .Splits(0).DisplayColumns(ColumnasGridMovimientos.lColReferencia).Visible = True
+                .Splits(0).DisplayColumns(ColumnasGridMovimientos.lColEntrada).Visible = True
+                .Splits(0).DisplayColumns(ColumnasGridMovimientos.lColSalida).Visible = True
+                .Splits(0).DisplayColumns(ColumnasGridMovimientos.lColExistencia).Visible = True
                 ' Column 6 holds the movement folio. It stays hidden but is still read on row
                 ' change to link the lot rows.
-                .Splits(0).DisplayColumns(6).Visible = False
+                .Splits(0).DisplayColumns(ColumnasGridMovimientos.lColFolioMovimiento).Visible = False
 
                 .Columns(ColumnasGridMovimientos.lColFecha).Caption = "Fecha"
                 .Columns(ColumnasGridMovimientos.lColTipoMovimiento).Caption = "Movimiento"
