@@ -52,14 +52,14 @@ Public Class comFrmConsultaSaldosProveedores
                 .AllowColSelect = False
                 .AllowUpdate = False
                 .AllowSort = False
-                .Splits.Item(0).DisplayColumns(0).Visible = True
-                .Splits.Item(0).DisplayColumns(1).Visible = True
-                .Splits.Item(0).DisplayColumns(2).Visible = True
-                .Splits.Item(0).DisplayColumns(3).Visible = True
-                .Splits.Item(0).DisplayColumns(4).Visible = True
+                .Splits.Item(0).DisplayColumns(ColumnasGridSaldoProveedores.lColNombreProveedor).Visible = True
+                .Splits.Item(0).DisplayColumns(ColumnasGridSaldoProveedores.lColSaldo).Visible = True
+                .Splits.Item(0).DisplayColumns(ColumnasGridSaldoProveedores.lColNotasCredito).Visible = True
+                .Splits.Item(0).DisplayColumns(ColumnasGridSaldoProveedores.lColSaldoNeto).Visible = True
+                .Splits.Item(0).DisplayColumns(ColumnasGridSaldoProveedores.lColFechaUltimaCompra).Visible = True
                 ' codigoProveedor is hidden but stays bound, because opening a statement reads it
                 ' from the current row.
-                .Splits.Item(0).DisplayColumns(5).Visible = False
+                .Splits.Item(0).DisplayColumns(ColumnasGridSaldoProveedores.lColCodigoProveedor).Visible = False
 
                 .Columns(ColumnasGridSaldoProveedores.lColNombreProveedor).Caption = "Proveedor"
                 .Columns(ColumnasGridSaldoProveedores.lColSaldo).Caption = " Saldo ($)"
