@@ -14,12 +14,12 @@ Public Class invFrmInventarioIndividual
     Private lClsFolios As ModuloCatalogos.Folios
 
     Dim lClsInventariosLote As ModuloInventarios.InventariosLote
-    Dim ldtAjutesLote As ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
+    Dim ldtAjustesLote As ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
     ''' <summary>
     ''' This is a snapshot of the lots as loaded. It is never edited, and cambiosLotes compares
     ''' against it.
     ''' </summary>
-    Dim ldtAjutesLoteCopia As ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
+    Dim ldtAjustesLoteCopia As ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
 
     Private lCodigoProducto As String
     Private lCodigoEntero As Integer
@@ -49,9 +49,9 @@ Public Class invFrmInventarioIndividual
             lClsFolios = New ModuloCatalogos.Folios(cn)
             lClsInventariosLote = New ModuloInventarios.InventariosLote(cn)
 
-            ' Both tables must exist before configuraGrid binds the grid to ldtAjutesLote.
-            ldtAjutesLote = New ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
-            ldtAjutesLoteCopia = New ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
+            ' Both tables must exist before configuraGrid binds the grid to ldtAjustesLote.
+            ldtAjustesLote = New ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
+            ldtAjustesLoteCopia = New ModuloInventarios.InventariosLoteDS.AjustesLoteDTDataTable
 
             MuestraEtiquetaResaltada(lblCantidadInventario, cnfFrmBase.AlineacionTexto.Derecha)
             MuestraEtiquetaResaltada(lblProducto, cnfFrmBase.AlineacionTexto.Izquierda)
@@ -64,8 +64,7 @@ Public Class invFrmInventarioIndividual
     End Sub
 
     ''' <summary>
-    ''' These indices follow the column order filled by AddAjustesLoteDTRow. configuraGrid and the
-    ''' grid events also use the raw numbers 3 and 6.
+    ''' These indices follow the column order filled by AddAjustesLoteDTRow.
     ''' </summary>
     Private Enum col
         codigoProducto = 0
@@ -86,32 +85,32 @@ Public Class invFrmInventarioIndividual
                 .AllowSort() = False
                 .AllowUpdateOnBlur = True
 
-                .DataSource = Me.ldtAjutesLote
-                .DataMember = Me.ldtAjutesLote.TableName
+                .DataSource = Me.ldtAjustesLote
+                .DataMember = Me.ldtAjustesLote.TableName
                 .AllowUpdate = True
                 .AllowDelete = True
 
                 ' These hide the code, branch and eliminar columns.
-                .Splits(0).DisplayColumns(0).Visible = False
-                .Splits(0).DisplayColumns(1).Visible = False
-                .Splits(0).DisplayColumns(6).Visible = False
+                .Splits(0).DisplayColumns(col.codigoProducto).Visible = False
+                .Splits(0).DisplayColumns(col.codigoSucursal).Visible = False
+                .Splits(0).DisplayColumns(col.eliminar).Visible = False
 
-                .Columns(2).Caption = "Número Lote"
+                .Columns(col.numeroLote).Caption = "Número Lote"
                 ' A DataWidth of 15 limits lot numbers to 15 characters.
-                .Columns(2).DataWidth = 15
-                .Splits(0).DisplayColumns(2).Width = 140
-                .Columns(3).Caption = "Fecha Caducidad"
-                .Columns(3).Editor = dtFechaCaducidad
-                .Columns(3).NumberFormat = "MMMM/yyyy"
-                .Splits(0).DisplayColumns(3).Width = 140
-                .Columns(4).Caption = "Piezas en Sistema"
-                .Columns(4).NumberFormat = "###,###,##0"
-                .Columns(4).DataWidth = 9
-                .Splits(0).DisplayColumns(4).Width = 145
-                .Columns(5).Caption = "Piezas Contadas"
-                .Columns(5).NumberFormat = "###,###,##0"
-                .Columns(5).DataWidth = 9
-                .Splits(0).DisplayColumns(5).Width = 145
+                .Columns(col.numeroLote).DataWidth = 15
+                .Splits(0).DisplayColumns(col.numeroLote).Width = 140
+                .Columns(col.fechaCaducidad).Caption = "Fecha Caducidad"
+                .Columns(col.fechaCaducidad).Editor = dtFechaCaducidad
+                .Columns(col.fechaCaducidad).NumberFormat = "MMMM/yyyy"
+                .Splits(0).DisplayColumns(col.fechaCaducidad).Width = 140
+                .Columns(col.existenciaTeorica).Caption = "Piezas en Sistema"
+                .Columns(col.existenciaTeorica).NumberFormat = "###,###,##0"
+                .Columns(col.existenciaTeorica).DataWidth = 9
+                .Splits(0).DisplayColumns(col.existenciaTeorica).Width = 145
+                .Columns(col.existenciaFisica).Caption = "Piezas Contadas"
+                .Columns(col.existenciaFisica).NumberFormat = "###,###,##0"
+                .Columns(col.existenciaFisica).DataWidth = 9
+                .Splits(0).DisplayColumns(col.existenciaFisica).Width = 145
 
                 .MarqueeStyle = C1.Win.C1TrueDBGrid.MarqueeEnum.HighlightCell
             End With
@@ -226,8 +225,8 @@ Public Class invFrmInventarioIndividual
             If lClsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.controlarLoteCaducidad) And lClsConfiguracionGeneral.prPedirLoteCaducidad Then
 
 
-                For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                    ls += Me.ldtAjutesLote(i).existenciaFisica
+                For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                    ls += Me.ldtAjustesLote(i).existenciaFisica
                 Next
                 ' For lot-tracked products the lot counts must add up to the counted total. For
                 ' example, lots counted 4 and 6 pass only with a count of 10.
@@ -392,8 +391,8 @@ Public Class invFrmInventarioIndividual
         Try
             ldTotales = 0
             ldTotalesTeorica = 0
-            For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                With Me.ldtAjutesLote(i)
+            For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                With Me.ldtAjustesLote(i)
                     ldTotalesTeorica += .existenciaTeorica
                     ldTotales += .existenciaFisica
                 End With
@@ -407,8 +406,8 @@ Public Class invFrmInventarioIndividual
     'Esta funcion verifica que no se repitan los Numeros de Lotes cuando ya ingresó uno en otro renglon
     Private Function verificaLotesRepetidos(ByVal numeroLote As String, ByVal renglon As Short, ByVal existencia As Integer) As Boolean
         Try
-            For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                With Me.ldtAjutesLote(i)
+            For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                With Me.ldtAjustesLote(i)
                     If i <> renglon Then
                         If .numeroLote = numeroLote Then
                             Return True
@@ -424,8 +423,8 @@ Public Class invFrmInventarioIndividual
     'Esta funcion verifica que no se repitan los Numeros de Lotes con las mismas fechas
     Private Function verificaLotesFechaRepetidos(ByVal fecha As Date, ByVal numeroLote As String, ByVal renglon As Short) As Boolean
         Try
-            For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                With Me.ldtAjutesLote(i)
+            For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                With Me.ldtAjustesLote(i)
                     If i <> renglon Then
                         If .fechaCaducidad = fecha And .numeroLote = numeroLote Then
                             Return True
@@ -444,8 +443,8 @@ Public Class invFrmInventarioIndividual
             Me.pnlAjusteExistenciaPorLote.Visible = mostrar
             ' Both tables are cleared even when the panel is hidden, so a product without lot
             ' control never carries lot rows from the previous product into Guardar.
-            Me.ldtAjutesLote.Clear()
-            Me.ldtAjutesLoteCopia.Clear()
+            Me.ldtAjustesLote.Clear()
+            Me.ldtAjustesLoteCopia.Clear()
             If mostrar Then
                 If lClsInventariosLote.fillData(lClsProductos.prUnRegistro(ModuloCatalogos.Productos.campo.codigo), "", lClsConfiguracionGeneral.prCodigoSucursal) Then
                     For i = 0 To Me.lClsInventariosLote.prDTinventariosLotes.Rows.Count - 1
@@ -455,15 +454,15 @@ Public Class invFrmInventarioIndividual
                             ' whole stock. Loaded rows get eliminar False, which BeforeColEdit and
                             ' the Delete key use to lock their lot number and date and to keep
                             ' them from being deleted.
-                            Me.ldtAjutesLote.AddAjustesLoteDTRow(.codigoProducto, .codigoSucursal, .numeroLote, .fechaCaducidad, .existenciaActual, 0, False)
-                            Me.ldtAjutesLoteCopia.AddAjustesLoteDTRow(.codigoProducto, .codigoSucursal, .numeroLote, .fechaCaducidad, .existenciaActual, 0, False)
+                            Me.ldtAjustesLote.AddAjustesLoteDTRow(.codigoProducto, .codigoSucursal, .numeroLote, .fechaCaducidad, .existenciaActual, 0, False)
+                            Me.ldtAjustesLoteCopia.AddAjustesLoteDTRow(.codigoProducto, .codigoSucursal, .numeroLote, .fechaCaducidad, .existenciaActual, 0, False)
                         End With
                     Next
                 End If
                 calcularTotales()
             End If
-            Me.ldtAjutesLote.AcceptChanges()
-            Me.ldtAjutesLoteCopia.AcceptChanges()
+            Me.ldtAjustesLote.AcceptChanges()
+            Me.ldtAjustesLoteCopia.AcceptChanges()
         Catch ex As Exception
             Throw New Exception("Error al tratar de mostrar el detalle por lote", ex)
         End Try
@@ -486,11 +485,11 @@ Public Class invFrmInventarioIndividual
             ' returns.
             fechaInicio = New Date(fechaInicio.Year, fechaInicio.Month, 1)
 
-            For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                With Me.ldtAjutesLote(i)
+            For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                With Me.ldtAjustesLote(i)
                     If .numeroLote = "" Then
                         Me.mostrarMensaje("Falta capturar el Número de Lote para la fecha " & CDate(.fechaCaducidad).ToString("MMM/yyyy").ToUpper, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-                        grdDetalle.Col = 2
+                        grdDetalle.Col = col.numeroLote
                         grdDetalle.Row = i
                         grdDetalle.Focus()
 
@@ -500,7 +499,7 @@ Public Class invFrmInventarioIndividual
                     ' expiry and lot-date checks.
                     ElseIf .eliminar = True And .existenciaFisica <= 0 Then
                         Me.mostrarMensaje("La cantidad del Lote Número '" & .numeroLote & "' debe ser mayor a cero", cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-                        grdDetalle.Col = 5
+                        grdDetalle.Col = col.existenciaFisica
                         grdDetalle.Row = i
                         grdDetalle.Focus()
 
@@ -515,7 +514,7 @@ Public Class invFrmInventarioIndividual
 
                             If mesesDif < lClsConfiguracionGeneral.prMesesCaducidad Then
                                 Me.mostrarMensaje(246)
-                                grdDetalle.Col = 3
+                                grdDetalle.Col = col.fechaCaducidad
                                 grdDetalle.Row = i
                                 grdDetalle.Focus()
 
@@ -525,7 +524,7 @@ Public Class invFrmInventarioIndividual
 
                         If Me.lClsInventariosLote.BuscaLotesRepetidos(lCodigoProducto, lClsConfiguracionGeneral.prCodigoSucursal, .numeroLote, .fechaCaducidad) Then
                             Me.mostrarMensaje("El lote '" & .numeroLote & "' se encuentra registrado con una fecha de caducidad diferente '" & Me.lClsInventariosLote.prDTinventariosLotes.Rows(0).Item("fechaCaducidad").ToString("MMM/yyyy") & "' es necesario que tenga la misma fecha de caducidad", cnfFrmMensajes.tipoBotones.OK, 1)
-                            grdDetalle.Col = 3
+                            grdDetalle.Col = col.fechaCaducidad
                             grdDetalle.Row = i
                             grdDetalle.Focus()
 
@@ -544,7 +543,7 @@ Public Class invFrmInventarioIndividual
                                 ' The quantity shown here is the lot stock divided by the
                                 ' product's unidad.
                                 Me.mostrarMensaje("La existencia disponible del lote '" & .numeroLote.ToString.ToUpper & "' es de " & Me.lClsInventariosLote.prExistenciaActual / Me.lClsProductos.prProductosCodigosDT(0).unidad, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-                                grdDetalle.Col = 5
+                                grdDetalle.Col = col.existenciaFisica
                                 grdDetalle.Row = i
                                 grdDetalle.Focus()
                                 Return False
@@ -572,13 +571,13 @@ Public Class invFrmInventarioIndividual
 
     Private Function cambiosLotes() As Boolean
         Try
-            ' ldtAjutesLoteCopia is never edited after loading, so a different row count means
+            ' ldtAjustesLoteCopia is never edited after loading, so a different row count means
             ' lots were added or removed in the grid.
-            If Me.ldtAjutesLote.Rows.Count <> Me.ldtAjutesLoteCopia.Rows.Count Then
+            If Me.ldtAjustesLote.Rows.Count <> Me.ldtAjustesLoteCopia.Rows.Count Then
                 Return True
             Else
-                For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                    With Me.ldtAjutesLote(i)
+                For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                    With Me.ldtAjustesLote(i)
                         If .existenciaTeorica > .existenciaFisica Then
                             Return True
                         ElseIf .existenciaTeorica < .existenciaFisica Then
@@ -614,8 +613,8 @@ Public Class invFrmInventarioIndividual
             ' When usaTransaccionInterna is False the caller owns the transaction, and this method
             ' never begins, commits or rolls back.
             If usaTransaccionInterna Then lcnConexion.BeginTran()
-            For i = 0 To Me.ldtAjutesLote.Rows.Count - 1
-                With Me.ldtAjutesLote(i)
+            For i = 0 To Me.ldtAjustesLote.Rows.Count - 1
+                With Me.ldtAjustesLote(i)
                     ' ldtLotesSobrantes receives the lots counted below their system quantity and
                     ' holds the missing amount. ldtLotesFaltantes receives the lots counted above
                     ' it and holds the extra. Lots that match go to neither table. For example,
@@ -1028,11 +1027,11 @@ Public Class invFrmInventarioIndividual
             With Me.grdDetalle
                 Select Case e.ColIndex
                     Case col.numeroLote, col.fechaCaducidad
-                        ' Column 6 is col.eliminar. Rows loaded from stock hold False, while a new
+                        ' Rows loaded from stock hold False in col.eliminar, while a new
                         ' row holds True or an empty cell, so its lot and date stay editable. The
                         ' date needs a lot number first and the count needs a date, which keeps
                         ' the entry order lot, date, count.
-                        If Me.grdDetalle.Item(.Row, 6).ToString = "False" Then
+                        If Me.grdDetalle.Item(.Row, col.eliminar).ToString = "False" Then
                             e.Cancel = True
                         End If
                         ' 3 is col.fechaCaducidad.
@@ -1094,18 +1093,18 @@ Public Class invFrmInventarioIndividual
             With Me.grdDetalle
                 Select Case e.KeyCode
                     Case Keys.Delete
-                        If Me.ldtAjutesLote.Rows.Count > 0 Then
-                            If .Row < Me.ldtAjutesLote.Rows.Count Then
+                        If Me.ldtAjustesLote.Rows.Count > 0 Then
+                            If .Row < Me.ldtAjustesLote.Rows.Count Then
                                 ' Only lots not loaded from stock can be deleted. The row must be
                                 ' a data row, since the grid shows empty rows past the end, and no
                                 ' cell may be in edit.
-                                If Me.grdDetalle.Item(.Row, 6).ToString <> "False" And .EditActive = False Then
+                                If Me.grdDetalle.Item(.Row, col.eliminar).ToString <> "False" And .EditActive = False Then
                                     .Delete()
                                     ' The delete is accepted at once so the row leaves Rows. A row
                                     ' left in Deleted state would still be counted, and reading
                                     ' its fields in calcularTotales, cambiosLotes or the
                                     ' validation loops would throw.
-                                    Me.ldtAjutesLote.AcceptChanges()
+                                    Me.ldtAjustesLote.AcceptChanges()
                                     Me.calcularTotales()
                                 End If
                             End If

@@ -365,14 +365,14 @@ Partial Public Class invFrmTomaInventario
 
                                         ' A direct code match adds the file quantity as it is,
                                         ' without a unit factor.
-                                        If CType(.codigoRelacionado.Trim, String) = ldrProducto("Codigo") Then
+                                        If .codigoRelacionado.Trim = ldrProducto("Codigo") Then
 
                                             Dim lCosto As Double = 0
                                             Dim lLote As String = ""
                                             Dim lFecha As String = ""
 
                                             If ldrProducto("Costo").ToString.Trim.Length = 0 Then
-                                                lCosto = CType(0, Double)
+                                                lCosto = 0
                                             Else
                                                 lCosto = ldrProducto("Costo")
                                             End If
