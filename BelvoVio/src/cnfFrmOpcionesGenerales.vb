@@ -79,15 +79,23 @@ Public Class cnfFrmOpcionesGenerales
     End Sub
 
 
+    ''' <summary>
+    ''' Abre en lformaGeneral la pantalla de la barra con la conexión y la configuración; si Instanciar no la
+    ''' pudo abrir, lo avisa.
+    ''' </summary>
+    Private Sub abrirPantalla(ByVal nombrePantalla As String)
+        If Not lCreaInstancia.Instanciar(lformaGeneral, nombrePantalla, New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
+            cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
+        End If
+    End Sub
+
     Private Sub btnConsultaMovtos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConsultaMovtos.Click
         Try
             ' Cleared first, so Instanciar receives Nothing here rather than a form from an
             ' earlier click. Instanciar throws nothing: a screen that fails to open makes it
-            ' return False, and the message below says so.
+            ' return False, and abrirPantalla says so.
             lformaGeneral = Nothing
-            If Not lCreaInstancia.Instanciar(lformaGeneral, "invFrmConsultaMovimientos", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
-                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-            End If
+            abrirPantalla("invFrmConsultaMovimientos")
         Catch ex As Exception
         End Try
     End Sub
@@ -95,9 +103,7 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnConsultaSaldosClientes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConsultaSaldosClientes.Click
         Try
             lformaGeneral = Nothing
-            If Not lCreaInstancia.Instanciar(lformaGeneral, "cajFrmConsultaSaldoClientes", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
-                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-            End If
+            abrirPantalla("cajFrmConsultaSaldoClientes")
         Catch ex As Exception
         End Try
     End Sub
@@ -105,9 +111,7 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnConsultaSaldosProveedores_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConsultaSaldosProveedores.Click
         Try
             lformaGeneral = Nothing
-            If Not lCreaInstancia.Instanciar(lformaGeneral, "comFrmConsultaSaldosProveedores", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
-                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-            End If
+            abrirPantalla("comFrmConsultaSaldosProveedores")
         Catch ex As Exception
         End Try
     End Sub
@@ -125,9 +129,7 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnIngresosCaja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIngresosCaja.Click
         Try
             lformaGeneral = Nothing
-            If Not lCreaInstancia.Instanciar(lformaGeneral, "cajFrmIngresosCaja", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
-                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-            End If
+            abrirPantalla("cajFrmIngresosCaja")
         Catch ex As Exception
         End Try
     End Sub
@@ -135,9 +137,7 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnRetirosCaja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetirosCaja.Click
         Try
             lformaGeneral = Nothing
-            If Not lCreaInstancia.Instanciar(lformaGeneral, "cajFrmRetirosCaja", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
-                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-            End If
+            abrirPantalla("cajFrmRetirosCaja")
         Catch ex As Exception
         End Try
     End Sub
@@ -145,9 +145,7 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnTiempoAire_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTiempoAire.Click
         Try
             lformaGeneral = Nothing
-            If Not lCreaInstancia.Instanciar(lformaGeneral, "cajFrmVentasTiempoAire", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
-                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-            End If
+            abrirPantalla("cajFrmVentasTiempoAire")
         Catch ex As Exception
         End Try
     End Sub
@@ -155,9 +153,7 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnPagoServiciosElectronicos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPagoServiciosElectronicos.Click
         Try
             lformaGeneral = Nothing
-            If Not lCreaInstancia.Instanciar(lformaGeneral, "cajFrmPagoServicios", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
-                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-            End If
+            abrirPantalla("cajFrmPagoServicios")
         Catch ex As Exception
         End Try
     End Sub
@@ -187,9 +183,7 @@ Public Class cnfFrmOpcionesGenerales
     Private Sub btnVademecum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVademecum.Click
         Try
             lformaGeneral = Nothing
-            If Not lCreaInstancia.Instanciar(lformaGeneral, "catFrmConsultaVademecum", New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
-                cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
-            End If
+            abrirPantalla("catFrmConsultaVademecum")
         Catch ex As Exception
         End Try
     End Sub
