@@ -90,20 +90,24 @@ Partial Public Class ConfiguracionGeneral
     Private Sub AfectarBDLayOuts(ByVal accion As uTipoActualizacion, ByVal ldsLayOut As ConfiguracionGeneralDS)
         Try
             Dim codigoSucursal As Integer
+            Dim version As DataRowVersion
 
             For Each reng As ConfiguracionGeneralDS.LayOutProveedoresDTRow In ldsLayOut.LayOutProveedoresDT
                 With reng
                     If .RowState = DataRowState.Added Or .RowState = DataRowState.Modified Then
-                        codigoSucursal = .codigoSucursal
+                        version = DataRowVersion.Current
                     Else
-                        ' Added and modified rows take the branch code from the current version.
+                        ' Added and modified rows take their fields from the current version.
                         ' Every other state reads the original version, because a deleted row
                         ' keeps only that one.
-                        codigoSucursal = reng(ldsLayOut.LayOutProveedoresDT.codigoSucursalColumn, DataRowVersion.Original)
+                        version = DataRowVersion.Original
                     End If
+                    codigoSucursal = reng(ldsLayOut.LayOutProveedoresDT.codigoSucursalColumn, version)
 
                     ' Each supplier row is sent with option 1, whatever the value of accion.
-                    GuardarLayOutProveedores(codigoSucursal, .codigoProveedor, .codigoZonaProveedor, .codigoPrincipalProveedor, .codigoAlternoProveedor, .codigoGrupoProveedor, 1)
+                    With ldsLayOut.LayOutProveedoresDT
+                        GuardarLayOutProveedores(codigoSucursal, reng(.codigoProveedorColumn, version), reng(.codigoZonaProveedorColumn, version), reng(.codigoPrincipalProveedorColumn, version), reng(.codigoAlternoProveedorColumn, version), reng(.codigoGrupoProveedorColumn, version), 1)
+                    End With
                 End With
             Next
 

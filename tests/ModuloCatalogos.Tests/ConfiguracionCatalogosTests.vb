@@ -66,4 +66,30 @@ Public Class ConfiguracionCatalogosTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' El layout de un proveedor se guarda aunque su renglón de proveedor se haya borrado del data set:
+    ''' el renglón borrado se lee en su versión original y el layout de cambio de precios queda guardado.
+    ''' </summary>
+    <Fact>
+    Public Sub ElLayoutSeGuardaConElRenglonDelProveedorBorrado()
+        Dim cn As Conexion = NuevaConexion()
+        Dim lConfiguracion As New ConfiguracionGeneral(cn)
+        Try
+            lConfiguracion.GuardarLayOutProveedores(1, 9861, "Z1", "P1", "A1", "G1", 1)
+            cn.ExecScalar("INSERT INTO cnfLayOutCambioPreciosCnf (codigoProveedor, rutaArchivo) VALUES (9861, 'precios.txt')")
+            Dim lds As New ConfiguracionGeneralDS
+            lConfiguracion.FillDataLayOut(1, 9861, lds, 1)
+            lds.LayOutProveedoresDT(0).Delete()
+            lds.LayOutCambioPreciosDT(0).rutaArchivo = "cambios.txt"
+            Assert.True(lConfiguracion.InsertaLayOut(lds, False))
+
+            Dim ldsLeido As New ConfiguracionGeneralDS
+            Call New ConfiguracionGeneral(NuevaConexion()).FillDataLayOut(1, 9861, ldsLeido, 1)
+            Assert.Equal("cambios.txt", ldsLeido.LayOutCambioPreciosDT(0).rutaArchivo)
+        Finally
+            cn.ExecScalar("DELETE FROM cnfLayOutCambioPreciosCnf WHERE codigoProveedor = 9861")
+            cn.ExecScalar("DELETE FROM cnfLayOutsProveedoresCnf WHERE codigoProveedor = 9861")
+        End Try
+    End Sub
+
 End Class
