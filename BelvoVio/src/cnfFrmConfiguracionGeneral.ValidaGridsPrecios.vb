@@ -35,6 +35,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                     End Select
                 Next
             End With
+            Return True
         Catch ex As Exception
             ' The original exception is kept as the inner exception.
             Throw New Exception("Error al tratar de validar los grid de LayOut de proveedores", ex)

@@ -144,4 +144,25 @@ Public Class ConfiguracionGeneralTest
         End Try
     End Sub
 
+    ''' <summary>
+    ''' En el layout de cambio de precios cada renglón lleva sus dos límites o ninguno: la rejilla vacía y la
+    ''' llena pasan la validación; un renglón con sólo el límite Del no.
+    ''' </summary>
+    <Fact>
+    Public Sub LosLimitesDelLayoutDeCambioDePreciosVanEnPares()
+        Dim cn As New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
+        EnLaPantalla(cn, Sub(f, mensajes)
+                             Llamar(f, "MuestraBotonSeleccionado", 9)
+                             Dim grd As C1.Win.C1TrueDBGrid.C1TrueDBGrid = CType(Miembro(f, "grdCambioPrecios"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+                             Assert.True(f.ValidaGridsLayOuts())
+                             For lRenglon As Integer = 0 To 2
+                                 grd(lRenglon, 2) = "00" & (lRenglon + 1)
+                                 grd(lRenglon, 3) = "01" & (lRenglon + 1)
+                             Next
+                             Assert.True(f.ValidaGridsLayOuts())
+                             grd(2, 3) = ""
+                             Assert.False(f.ValidaGridsLayOuts())
+                         End Sub)
+    End Sub
+
 End Class
