@@ -506,7 +506,7 @@ Partial Public Class cajFrmCapturaVentas
                                         precioUnitario = 0
                                         cantidad = piezasComprar + piezasGratis
                                     Else
-                                        precioUnitario = (piezasComprar * precioUnitario) / (piezasComprar + piezasGratis)
+                                        precioUnitario = (piezasComprar * precioVenta) / (piezasComprar + piezasGratis)
                                         cantidad = piezasComprar + piezasGratis
                                     End If
                                     If cantidad <> 0 Then

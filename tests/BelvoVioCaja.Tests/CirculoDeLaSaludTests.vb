@@ -1,3 +1,9 @@
+Imports System.Data.SqlClient
+Imports System.Net
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports System.Xml
+Imports System.Xml.Serialization
 Imports BelvoVio.CirculoDeLaSaludWS
 Imports Torvavan.ConexionSQL
 
@@ -5,8 +11,10 @@ Imports Torvavan.ConexionSQL
 ''' El cliente del programa de beneficios Círculo de la Salud (012) como lo llaman la venta y su pantalla de
 ''' programas de beneficios, contra el sustituto de stubs/CirculoDeLaSalud que arranca build-and-test.sh: la
 ''' dirección y la cuenta salen del renglón del programa en la base (columnas 3 a 7, como las lee la pantalla),
-''' que cada prueba escribe y deja como estaba. Tarjetas y reglas: las de Datos/CirculoDeLaSalud.xml.
+''' que cada prueba escribe y deja como estaba. Tarjetas y reglas: las de Datos/CirculoDeLaSalud.xml. La de la
+''' venta abre su pantalla: va en la colección de las pantallas.
 ''' </summary>
+<Collection("Pantallas")>
 Public Class CirculoDeLaSaludTests
     Implements IDisposable
 
@@ -109,6 +117,124 @@ Public Class CirculoDeLaSaludTests
         Dim renglon As DetalleCompras = estado.Detalles.Last(Function(d) d.Codigo = Metformina)
         Assert.Equal({"2", "1"}, {renglon.PiezasCompradas, renglon.ObsequiosEntregados})
         Assert.Equal(acumuladas + 2, Bono(ws.GetBonusProductList(sesionVenta, TarjetaActiva, productos), Metformina).PiezasAcumuladas)
+    End Sub
+
+    ''' <summary>
+    ''' En la venta (cajFrmCapturaVentas) con una pieza de un producto de 100, el programa regresa otro producto, de 50,
+    ''' que no está en la venta con 2 piezas por comprar y 1 gratis; aplicados los beneficios (F9 en su pantalla), su
+    ''' renglón nuevo lleva las 3 piezas y cobra las 2 pagadas: 100 repartidos en las 3, no 0.01 cada una. El programa
+    ''' es un servicio de la prueba que contesta GetBonusProductList con ese beneficio (el sustituto sólo regresa
+    ''' productos que no están en la venta con sus piezas pendientes, sin piezas por comprar).
+    ''' </summary>
+    <Fact>
+    Public Sub ProductoDelBeneficioFueraDeLaVentaCobraSusPiezasPorComprar()
+        Dim azar As New Random()
+        Dim enVenta As Integer = 250000 + azar.Next(49999)
+        Dim beneficio As Integer = enVenta + 50000
+        Dim bono As New ResponseBonusList With {.Sku = "98" & beneficio & "01", .PiezasPorComprar = 2, .PiezasGratis = 1}
+        Dim escucha As New HttpListener
+        Dim puerto As Integer = 8190 + azar.Next(50)
+        escucha.Prefixes.Add(String.Format("http://127.0.0.1:{0}/", puerto))
+        escucha.Start()
+        Dim servicio As New Threading.Thread(Sub() ContestarBonos(escucha, bono)) With {.IsBackground = True}
+        servicio.Start()
+        Dim mensajes As New List(Of String)
+        Dim contestador As New Timer With {.Interval = 200}
+        AddHandler contestador.Tick, Sub(s, e)
+                                         ContestarMensajes(mensajes)
+                                         For Each b As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "cajFrmCapturaVentasProgramasBeneficios" AndAlso x.Visible).ToList()
+                                             Oprimir(b, "btnF9AplicarBeneficios")
+                                         Next
+                                     End Sub
+        Dim publicidad As Form = Nothing
+        Dim f As Form = Nothing
+        Try
+            Producto(enVenta, 100)
+            Producto(beneficio, 50)
+            Actualizar(True, "farmacia", "circulo-suplente", "25", "1", String.Format("http://127.0.0.1:{0}/WSCirculodelaSalud.asmx", puerto))
+            Dim cnf As ModuloCatalogos.ConfiguracionGeneral = ConfiguracionConAcceso(cn)
+            cnf.prExistenciaNegativo = False
+            publicidad = New BelvoVio.cnfFrmPublicidad(cn)
+            publicidad.Show()
+            f = New BelvoVio.cajFrmCapturaVentas(cn, cnf)
+            f.Show()
+            Application.DoEvents()
+            contestador.Start()
+            Dim entrada As Control = Miembro(f, "txtEntradaDatos")
+            entrada.Text = "98" & enVenta & "01"
+            GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(entrada, {New PreviewKeyDownEventArgs(Keys.Enter)})
+            ' la tarjeta ya leída y su sesión, como las deja el primer clic del botón
+            For Each campo As String() In {New String() {"lProgramaBeneficiosSeleccionado", "1"}, New String() {"lSesionCirculoDeLaSalud", "S1"}, New String() {"lNumeroTarjetaCirculoDeLaSalud", TarjetaActiva}}
+                Dim c As FieldInfo = f.GetType().GetField(campo(0), BindingFlags.NonPublic Or BindingFlags.Instance)
+                c.SetValue(f, If(c.FieldType.IsEnum, [Enum].ToObject(c.FieldType, CInt(campo(1))), CObj(campo(1))))
+            Next
+            Oprimir(f, "btnProgramaBeneficios")
+            contestador.Stop()
+
+            Dim venta As ModuloVentas.VentasDS = Miembro(f, "VentasDS1")
+            Dim renglon As ModuloVentas.VentasDS.VentasDetDTRow = venta.VentasDetDT.Cast(Of ModuloVentas.VentasDS.VentasDetDTRow).SingleOrDefault(Function(r) r.codigoRelacionado = bono.Sku)
+            Assert.True(renglon IsNot Nothing, String.Join(" / ", mensajes))
+            Assert.Equal(3.0, CDbl(renglon.cantidad))
+            Assert.Equal(100.0, Math.Round(CDbl(renglon.precioUnitario) * CDbl(renglon.cantidad), 2))
+        Finally
+            contestador.Start()
+            If f IsNot Nothing Then f.Close()
+            If publicidad IsNot Nothing Then publicidad.Close()
+            contestador.Stop()
+            escucha.Close()
+            For Each producto As Integer In {enVenta, beneficio}
+                For Each tabla As String In {"invExistencias", "catProductosCodigosCat", "catProductosCat"}
+                    Ejecutar("DELETE FROM " & tabla & " WHERE codigoProducto = @p", producto)
+                Next
+            Next
+        End Try
+    End Sub
+
+    ''' <summary>Un producto sin IVA de ese precio (público y final), con código 98PRODUCTO01 y 10 piezas en la sucursal 1 este año.</summary>
+    Private Sub Producto(ByVal producto As Integer, ByVal precio As Integer)
+        Ejecutar("INSERT INTO catProductosCat (codigoProducto, descripcionProducto, estatus, gravaIVA, codigoFamilia, codigoSubFamilia, " &
+                 "codigoSsbFamilia, codigoSssFamilia, tipoProducto, codigoClasificacionSSA, sinDescuento, sinDevolucion, descomponerPastillero, " &
+                 "paquete, tiempoAire, tipoPrecio, precioFinalVenta, precioPublicoVenta, precioFarmaciaCompra, ultimoCosto, recalcularOptimo, " &
+                 "codigoLaboratorio, codigoUbicacion, codigoDepartamento, precioEspecialVenta, seguimiento, codigoMensaje, caducidad) VALUES (@p, " &
+                 "'PRODUCTO DE PRUEBA', 'A', 0, '', '', '', '', 'U', '', 0, 0, 0, 0, 0, 'P', @precio, @precio, 50, 50, 1, 0, 0, 0, @precio, 0, '', 0)", producto, precio)
+        Ejecutar("INSERT INTO catProductosCodigosCat (codigoProducto, codigoRelacionado, renglon, unidad, codigoPedido) VALUES (@p, CONCAT('98', @p, '01'), 1, 1, 0)", producto)
+        Ejecutar("INSERT INTO invExistencias (codigoProducto, codigoSucursal, periodo, existenciaActual, costoPromedio, ultimoCosto) VALUES (@p, 1, YEAR(NOW()), 10, 50, 50)", producto)
+    End Sub
+
+    Private Sub Ejecutar(ByVal sentencia As String, ByVal producto As Integer, Optional ByVal precio As Integer = 0)
+        Using c As New SqlConnection("Data Source=127.0.0.1;Initial Catalog=BDBelvoVioDesarrollo;User ID=sa;Password=suplente")
+            c.Open()
+            Using cmd As New SqlCommand(sentencia, c)
+                cmd.Parameters.AddWithValue("@p", producto)
+                cmd.Parameters.AddWithValue("@precio", precio)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>Contesta cada GetBonusProductList con el beneficio dado, como lo escribe el servicio (SOAP document/literal).</summary>
+    Private Shared Sub ContestarBonos(ByVal escucha As HttpListener, ByVal bono As ResponseBonusList)
+        Dim salida As XmlReflectionMember() = {New XmlReflectionMember With {.MemberName = "GetBonusProductListResult", .MemberType = GetType(ResponseBonusList())}}
+        Dim serializador As XmlSerializer = XmlSerializer.FromMappings({New XmlReflectionImporter().ImportMembersMapping("GetBonusProductListResponse", "http://tempuri.org/", salida, True)})(0)
+        Try
+            While escucha.IsListening
+                Dim contexto As HttpListenerContext = escucha.GetContext()
+                contexto.Request.InputStream.CopyTo(IO.Stream.Null)
+                Dim respuesta As New IO.MemoryStream
+                Using escritor As XmlWriter = XmlWriter.Create(respuesta, New XmlWriterSettings With {.Encoding = New Text.UTF8Encoding(False)})
+                    escritor.WriteStartElement("soap", "Envelope", "http://schemas.xmlsoap.org/soap/envelope/")
+                    escritor.WriteStartElement("Body", "http://schemas.xmlsoap.org/soap/envelope/")
+                    serializador.Serialize(escritor, New Object() {New ResponseBonusList() {bono}})
+                    escritor.WriteEndElement()
+                    escritor.WriteEndElement()
+                End Using
+                contexto.Response.ContentType = "text/xml; charset=utf-8"
+                contexto.Response.OutputStream.Write(respuesta.ToArray(), 0, CInt(respuesta.Length))
+                contexto.Response.Close()
+            End While
+        Catch ex As HttpListenerException
+        Catch ex As ObjectDisposedException
+        End Try
     End Sub
 
 End Class
