@@ -390,9 +390,8 @@ Public Class ComprobanteCFCBB
         Dim mstxml As New MemoryStream()
         Dim XmlConstructor As New XmlSerializer(GetType(ComprobanteCFCBB))
         XmlConstructor.Serialize(mstxml, comprobante)
-        ' GetBuffer returns the stream's whole internal buffer, which can run past the written
-        ' bytes with zeros. ComprobanteValido() strips those NUL characters before parsing.
-        Return Encoding.UTF8.GetString(mstxml.GetBuffer())
+        ' ToArray returns only the bytes written, without the unused zeros of the internal buffer.
+        Return Encoding.UTF8.GetString(mstxml.ToArray())
     End Function
 
     Public Function fnCargarComprobante(ByVal ruta As String) As ComprobanteCFCBB
@@ -580,8 +579,7 @@ Public Class ComprobanteCFCBB
         setXML.ValidationType = ValidationType.Schema
         Dim doc As New XmlDocument()
         Dim ms As New MemoryStream()
-        ' NUL characters come from the padding noted in fnComprobanteATextoXml. Line breaks are
-        ' removed along with them.
+        ' Any NUL characters are removed, and line breaks along with them.
         Dim textoComprobante As String = Replace(Replace(Replace(fnComprobanteATextoXml(Me), vbCrLf, ""), vbNullChar, ""), vbCr, "")
         Dim datosBytes As Byte() = Encoding.UTF8.GetBytes(textoComprobante)
         ms.Write(datosBytes, 0, datosBytes.Length)

@@ -667,9 +667,8 @@ Imports SyteTia.ServicioTimbrado
         Dim memoryStream As New MemoryStream()
         Dim serializer As New XmlSerializer(GetType(ComproBanteCFDI))
         serializer.Serialize(memoryStream, comprobante)
-        ' GetBuffer returns the whole internal buffer, which can run past the written length with
-        ' zero bytes. ComprobanteValido strips Chr(0) from this output for that case.
-        Dim strcomprobante As String = System.Text.UTF8Encoding.UTF8.GetString(memoryStream.GetBuffer)
+        ' ToArray takes only the bytes written, not the unused zero bytes of the internal buffer.
+        Dim strcomprobante As String = System.Text.UTF8Encoding.UTF8.GetString(memoryStream.ToArray)
         Dim xcomproba As New XmlDocument
         xcomproba.LoadXml(strcomprobante)
         ' The serializer writes the cfd/3 namespace as the default xmlns. That declaration is
@@ -842,8 +841,7 @@ Imports SyteTia.ServicioTimbrado
         settings.ValidationType = ValidationType.Schema
         Dim xdoc As New XmlDocument
         Dim ms As IO.MemoryStream = New IO.MemoryStream()
-        ' Removes line breaks and the zero bytes that the serialization buffer can leave behind
-        ' before the text is validated.
+        ' Removes line breaks and any NUL characters before the text is validated.
         Dim strcomp As String = Replace(Replace(Replace(Me.fnComprobanteATextoXml(Me), vbCrLf, ""), Chr(0), ""), vbCr, "")
         Dim buf As Byte() = Text.ASCIIEncoding.UTF8.GetBytes(strcomp)
         ms.Write(buf, 0, buf.Length)
@@ -1068,7 +1066,7 @@ Imports SyteTia.ServicioTimbrado
             ' element take the tfd prefix at 958 once the default xmlns is removed.
             Dim serializer As New XmlSerializer(GetType(TimbreFiscalDigital), "http://www.sat.gob.mx/TimbreFiscalDigital")
             serializer.Serialize(memoryStream, timbre)
-            Dim StrComplemento As String = System.Text.UTF8Encoding.UTF8.GetString(memoryStream.GetBuffer)
+            Dim StrComplemento As String = System.Text.UTF8Encoding.UTF8.GetString(memoryStream.ToArray)
             memoryStream.Close()
             Dim xcomproba As New XmlDocument
             xcomproba.LoadXml(StrComplemento)

@@ -564,7 +564,7 @@ Public Class Comprobante
         Dim xs As New XmlSerializer(GetType(Comprobante))
         xs.Serialize(lms, comprobante)
 
-        Return System.Text.Encoding.UTF8.GetString(lms.GetBuffer())
+        Return System.Text.Encoding.UTF8.GetString(lms.ToArray())
     End Function
 
     Public Function fnCargarComprobante(ByVal ruta As String) As Comprobante Implements IComprobante.fnCargarComprobante
@@ -793,9 +793,7 @@ Public Class Comprobante
         Dim lXml As New XmlDocument
         Dim lms As New MemoryStream()
 
-        ' GetBuffer returns the whole internal buffer, including unused capacity, so the text can
-        ' carry trailing NUL characters. They are stripped here along with CR/LF before the text
-        ' is parsed again.
+        ' Any NUL characters are stripped here along with CR/LF before the text is parsed again.
         Dim lCadena As String = Replace(Replace(Replace(fnComprobanteATextoXml(Me), vbCrLf, ""), Chr(0), ""), Chr(13), "")
         Dim message As Byte() = System.Text.UTF8Encoding.UTF8.GetBytes(lCadena)
         lms.Write(message, 0, message.Length)

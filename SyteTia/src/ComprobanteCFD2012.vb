@@ -915,7 +915,7 @@ Public Class ComprobanteCFD2012
 
             Dim serializador As New System.Xml.Serialization.XmlSerializer(GetType(ComprobanteCFD2012))
             serializador.Serialize(ms, comprobante)
-            Dim xmlcomp = System.Text.Encoding.UTF8.GetString(ms.GetBuffer())
+            Dim xmlcomp = System.Text.Encoding.UTF8.GetString(ms.ToArray())
 
             Dim xmlDocument As New System.Xml.XmlDocument
             xmlDocument.LoadXml(xmlcomp)

@@ -567,9 +567,8 @@ Public Class ComprobanteCFDI2012
             Dim xmlserializado As Xml.Serialization.XmlSerializer
             xmlserializado = New Xml.Serialization.XmlSerializer(GetType(ComprobanteCFDI2012))
             xmlserializado.Serialize(ms, comprobante)
-            ' GetBuffer returns the stream's whole internal buffer, which can be longer than the
-            ' bytes written.
-            Dim xmlResultadoString As String = System.Text.Encoding.UTF8.GetString(ms.GetBuffer())
+            ' ToArray takes only the bytes written; the internal buffer can be longer.
+            Dim xmlResultadoString As String = System.Text.Encoding.UTF8.GetString(ms.ToArray())
             Dim xmlDocument As New System.Xml.XmlDocument()
             xmlDocument.LoadXml(xmlResultadoString)
             ' The first child is taken to be the declaration the serializer wrote. The provider
@@ -1473,8 +1472,8 @@ Public Class ComprobanteCFDI2012
             Dim ms As New System.IO.MemoryStream()
             Dim xmlser As New XmlSerializer(GetType(ServicioTimbrado.TimbreFiscalDigital), "http://www.sat.gob.mx/TimbreFiscalDigital")
             xmlser.Serialize(ms, timbre)
-            ' GetBuffer can include unused bytes past the written data.
-            serializationXml = System.Text.Encoding.UTF8.GetString(ms.GetBuffer())
+            ' ToArray leaves out the unused bytes past the written data.
+            serializationXml = System.Text.Encoding.UTF8.GetString(ms.ToArray())
             ms.Close()
             Dim xmlDocComplemento As New XmlDocument()
             xmlDocComplemento.LoadXml(serializationXml)

@@ -1,0 +1,36 @@
+Imports SyteTia
+
+''' <summary>
+''' El comprobante CFD 2.0 (Comprobante): su texto xml.
+''' </summary>
+Public Class ComprobanteTests
+
+    Private Shared Function NuevoComprobante() As Comprobante
+        Dim c As New Comprobante()
+        c.serie = "A" : c.folio = "15"
+        c.noAprobacion = 12345 : c.anoAprobacion = 2010
+        c.formaDePago = "PAGO EN UNA SOLA EXHIBICION"
+        c.tipoDeComprobante = "ingreso"
+        c.subTotal = 200D : c.total = 232D
+        c.Emisor.rfc = "AAA010101AAA" : c.Emisor.nombre = "FARMACIA DEL CENTRO"
+        With c.Emisor.DomicilioFiscal
+            .calle = "JUAREZ" : .municipio = "MONTERREY" : .estado = "NUEVO LEON" : .pais = "MEXICO" : .codigoPostal = "64000"
+        End With
+        c.Receptor.rfc = "XAXX010101000" : c.Receptor.nombre = "PUBLICO EN GENERAL"
+        c.AgregarConcepto(New Concepto With {.cantidad = 2, .unidad = "PIEZA", .descripcion = "PARACETAMOL 500MG", .valorUnitario = 100, .importe = 200})
+        Return c
+    End Function
+
+    ''' <summary>
+    ''' El texto xml de un comprobante de varios renglones termina en su raíz, sin los ceros que sobran en
+    ''' el búfer.
+    ''' </summary>
+    <Fact>
+    Public Sub TextoXmlTerminaEnLaRaiz()
+        Dim c As Comprobante = NuevoComprobante()
+        For i As Integer = 1 To 5
+            c.AgregarConcepto(New Concepto With {.cantidad = 1, .unidad = "PIEZA", .descripcion = "AMOXICILINA 500MG", .valorUnitario = 80, .importe = 80})
+        Next
+        Assert.EndsWith("</Comprobante>", c.fnComprobanteATextoXml(c), StringComparison.Ordinal)
+    End Sub
+End Class
