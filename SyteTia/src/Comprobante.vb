@@ -647,8 +647,9 @@ Public Class Comprobante
                 Return False
             End If
 
-            ' When anoAprobacion is 0, none of the checks in the Else branch run.
+            ' An approval year of 0 counts as missing too, like the approval number.
             If Me.anoAprobacion = Nothing Then
+                Return False
             Else
                 If String.IsNullOrEmpty(Me.formaDePago) Then
                     Return False

@@ -1,7 +1,7 @@
 Imports SyteTia
 
 ''' <summary>
-''' El comprobante CFD 2.0 (Comprobante): su texto xml.
+''' El comprobante CFD 2.0 (Comprobante): su validación antes de la cadena original y su texto xml.
 ''' </summary>
 Public Class ComprobanteTests
 
@@ -20,6 +20,19 @@ Public Class ComprobanteTests
         c.AgregarConcepto(New Concepto With {.cantidad = 2, .unidad = "PIEZA", .descripcion = "PARACETAMOL 500MG", .valorUnitario = 100, .importe = 200})
         Return c
     End Function
+
+    ''' <summary>
+    ''' Sin año de aprobación el comprobante está incompleto como cualquier otro: no da cadena original,
+    ''' aunque también le falte el RFC del emisor.
+    ''' </summary>
+    <Fact>
+    Public Sub SinAnoDeAprobacionNoHayCadenaOriginal()
+        Dim c As Comprobante = NuevoComprobante()
+        Assert.StartsWith("||2.0|A|15|", c.fnObtenerCadenaOriginal())
+        c.anoAprobacion = 0
+        c.Emisor.rfc = Nothing
+        Assert.Equal("", c.fnObtenerCadenaOriginal())
+    End Sub
 
     ''' <summary>
     ''' El texto xml de un comprobante de varios renglones termina en su raíz, sin los ceros que sobran en
