@@ -854,8 +854,7 @@ Public Class ComprobanteCFDI2012
         requesTimbrado.InfoBasica.RfcReceptor = comprobante.Receptor.rfc
         Try
             Dim timbre As ServicioTimbrado.TimbreFiscalDigital = servicio.timbradoCFD(requesTimbrado)
-            ' The stamp is attached to Complemento only while it holds no element; it is returned
-            ' either way.
+            ' The stamp is added to Complemento after any element it already holds, and returned.
             AdjuntarComplementoTimbreFiscal(timbre)
             Return timbre
         Catch ex As SoapException
@@ -1464,7 +1463,7 @@ Public Class ComprobanteCFDI2012
     ''' <summary>
     ''' The stamp is serialized with its namespace as default, then moved to the tfd prefix with its
     ''' own schema location, the same way fnComprobanteATextoXml handles the cfdi elements. It is
-    ''' attached only while Complemento.Any is empty.
+    ''' added after any element Complemento.Any already holds, such as the payroll node.
     ''' </summary>
     Private Sub AdjuntarComplementoTimbreFiscal(ByVal timbre As ServicioTimbrado.TimbreFiscalDigital)
         Try
@@ -1487,7 +1486,10 @@ Public Class ComprobanteCFDI2012
             If Me.Complemento.Any Is Nothing Then
                 Me.Complemento.Any = New Xml.XmlElement() {xmlDocComplemento.DocumentElement}
             Else
-
+                ' The payroll node attached before stamping stays, and the stamp goes after it.
+                Dim elementos As New List(Of Xml.XmlElement)(Me.Complemento.Any)
+                elementos.Add(xmlDocComplemento.DocumentElement)
+                Me.Complemento.Any = elementos.ToArray()
             End If
         Catch ex As Exception
             Throw New Exception("Error al tratar de asignar el timbre al comprobante", ex)

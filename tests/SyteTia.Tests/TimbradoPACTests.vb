@@ -70,6 +70,21 @@ Partial Public Class ComprobanteCFDI2012Tests
         Assert.True(c.CancelarCFDI_Diverza(BUZON_CANCELACION, Ruta("emisor.cer"), timbre.UUID, "15A", "AAA010101AAA", "XAXX010101000"))
     End Sub
 
+    ''' <summary>
+    ''' Un recibo de nómina: la nómina se adjunta antes de sellar, como pide adjuntarComplementoNomina, y el
+    ''' timbre queda en el complemento junto a ella.
+    ''' </summary>
+    <Fact>
+    Public Sub NominaTimbradaGuardaSuTimbre()
+        Dim c As ComprobanteCFDI2012 = Sellado()
+        c.adjuntarComplementoNomina(New Nomina With {.NumEmpleado = "15", .CURP = "XEXX010101HNEXXXA4", .TipoRegimen = 2, .FechaPago = "2013-05-15",
+                                                     .FechaInicialPago = "2013-05-01", .FechaFinalPago = "2013-05-15", .NumDiasPagados = 15, .PeriodicidadPago = "QUINCENAL"})
+        c.sello = New Util().sellodigitalSha1(Ruta("emisor.key"), Ruta("emisor.cer"), "clave123", c.fnObtenerCadenaOriginal())
+        Dim timbre As ITimbreFiscalDigital = c.TimbrarCDFI(BUZON_TIMBRADO, Ruta("emisor.cer"), c)
+        TimbreVerifica(timbre, c, c.sello)
+        Assert.Equal("15", c.fnObtenerComplementoNomina().NumEmpleado)
+    End Sub
+
     <Theory>
     <InlineData(False)>
     <InlineData(True)>
