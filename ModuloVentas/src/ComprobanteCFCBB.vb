@@ -587,7 +587,8 @@ Public Class ComprobanteCFCBB
         ms.Seek(0, SeekOrigin.Begin)
         Dim readerXml = XmlReader.Create(ms, setXML)
         ms.Seek(0, SeekOrigin.Begin)
-        While Not (readerXml.Name = "Comprobante" And readerXml.NodeType = XmlNodeType.EndElement)
+        ' The serialized root is named after the class, and reading stops at its end tag.
+        While Not (readerXml.Name = "ComprobanteCFCBB" And readerXml.NodeType = XmlNodeType.EndElement)
             readerXml.Read()
 
         End While

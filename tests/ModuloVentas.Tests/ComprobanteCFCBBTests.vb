@@ -1,7 +1,9 @@
+Imports System.IO
+Imports System.Threading.Tasks
 Imports ModuloVentas
 
 ''' <summary>
-''' El comprobante con código de barras bidimensional (ComprobanteCFCBB): su texto xml.
+''' El comprobante con código de barras bidimensional (ComprobanteCFCBB): su texto xml y su validación.
 ''' </summary>
 Public Class ComprobanteCFCBBTests
 
@@ -17,5 +19,28 @@ Public Class ComprobanteCFCBBTests
             c.AgregarConcepto(New SyteTia.Concepto With {.cantidad = 1, .unidad = "PIEZA", .descripcion = "AMOXICILINA 500MG", .valorUnitario = 80, .importe = 80})
         Next
         Assert.EndsWith("</ComprobanteCFCBB>", c.fnComprobanteATextoXml(c), StringComparison.Ordinal)
+    End Sub
+
+    ''' <summary>
+    ''' La validación contra el esquema del CFD (el 2.2 de 005, en la carpeta de trabajo como cfdV2.xsd) lee
+    ''' el texto del comprobante hasta su fin y termina.
+    ''' </summary>
+    <Fact>
+    Public Sub ComprobanteValidoTermina()
+        Dim esquema As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "SyteTia", "src", "My", "Resources", "cfdv22.xsd")
+        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "cfcbb-pruebas-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(carpeta)
+        File.Copy(esquema, Path.Combine(carpeta, "cfdV2.xsd"))
+        Dim anterior As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = carpeta
+        Try
+            Dim c As New ComprobanteCFCBB()
+            c.folio = "15"
+            Dim validacion As Task(Of Boolean) = Task.Run(Function() c.ComprobanteValido())
+            Assert.True(validacion.Wait(30000), "ComprobanteValido no terminó")
+        Finally
+            Environment.CurrentDirectory = anterior
+            Directory.Delete(carpeta, True)
+        End Try
     End Sub
 End Class
