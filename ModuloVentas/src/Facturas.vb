@@ -965,16 +965,22 @@ Public Class Facturas
             For Each filaFacturaCab In ldtFacturasCab
                 With filaFacturaCab
                     ' accion is 0 for inserts and 1 for deletes and updates. The procedure name is
-                    ' taken from the row's state.
+                    ' taken from the row's state; unchanged rows have nothing to write.
                     If .RowState = Data.DataRowState.Added Then
                         spEjecutar = "upIFacturasCab"
                         accion = 0
                     ElseIf .RowState = Data.DataRowState.Deleted Then
                         spEjecutar = "upEFacturasCab"
                         accion = 1
+                        ' A deleted row can only be read in its original version, and upEFacturasCab
+                        ' needs only the key.
+                        MyBase.afectarBD("venFacturasCab", spEjecutar, "", accion, "folioFactura", .Item("folioFactura", DataRowVersion.Original), "codigoSucursal", .Item("codigoSucursal", DataRowVersion.Original))
+                        Continue For
                     ElseIf .RowState = Data.DataRowState.Modified Then
                         spEjecutar = "upMFacturasCab"
                         accion = 1
+                    Else
+                        Continue For
                     End If
 
                     MyBase.afectarBD("venFacturasCab", spEjecutar, "", accion, "folioFactura", .folioFactura, "codigoSucursal", .codigoSucursal, "fechaFactura", .fechaFactura, "RFC", .RFC, "tipoFactura", .tipoFactura, "subTotal", .subTotal, "importeDescuento", .importeDescuento, "importeIVA", .importeIVA, "ImporteCopago", .ImporteCopago, "importeRedondeo", .importeRedondeo, "estatus", .estatus, "fechaCancelacion", .fechaCancelacion, "observaciones", .observaciones)
@@ -990,9 +996,14 @@ Public Class Facturas
                     ElseIf .RowState = Data.DataRowState.Deleted Then
                         spEjecutar = "upEFacturasDet"
                         accion = 1
+                        ' As with the header, a deleted line is read in its original version.
+                        MyBase.afectarBD("venFacturasDet", spEjecutar, "", accion, "folioFactura", .Item("folioFactura", DataRowVersion.Original), "codigoSucursal", .Item("codigoSucursal", DataRowVersion.Original), "codigoProducto", .Item("codigoProducto", DataRowVersion.Original), "renglon", .Item("renglon", DataRowVersion.Original))
+                        Continue For
                     ElseIf .RowState = Data.DataRowState.Modified Then
                         spEjecutar = "upMFacturasDet"
                         accion = 1
+                    Else
+                        Continue For
                     End If
 
                     MyBase.afectarBD("venFacturasDet", spEjecutar, "", accion, "folioFactura", .folioFactura, "codigoSucursal", .codigoSucursal, "codigoProducto", .codigoProducto, "renglon", .renglon, "codigoRelacionado", .codigoRelacionado, "cantidad", .cantidad, "precioUnitario", .precioUnitario, "importeDescuento", .importeDescuento, "porcentajeDescuento", .porcentajeDescuento, "codigoTasaIVA", .codigoTasaIVA, "porcentajeTasaIVA", .porcentajeTasaIVA, "importeTasaIVA", .importeTasaIVA, "importeCopago", .importeCopago)

@@ -366,6 +366,29 @@ Public Class CajaTests
     End Sub
 
     ''' <summary>
+    ''' Una factura guardada se vuelve a cargar, cabecera y renglones, y se le quita su renglón: al guardarla
+    ''' la cabecera, sin cambios, queda como estaba y el renglón sale de la base.
+    ''' </summary>
+    <Fact>
+    Public Sub FacturaCargadaSeGuardaSinElRenglonBorrado()
+        Dim folioFactura As String = Folio("A")
+        Dim facturas As New Facturas(cn)
+        facturas.AddItemCab(folioFactura, 1, Now, rfc, "C", 100, 0, 16, 0, 0, "V", Today, "")
+        facturas.prFacturasDetDT.AddFacturasDetDTRow(folioFactura, 1, producto, 1, codigo, 2, 50, 0, 0, 0, 16, 8, 0)
+        Assert.True(facturas.Guardar(True))
+
+        Dim cargada As New Facturas(cn)
+        Assert.True(cargada.fillDataCab(folioFactura, 1))
+        Assert.True(cargada.fillDataDet(folioFactura, 1))
+        cargada.prFacturasDetDT(0).Delete()
+        Assert.True(cargada.Guardar(True))
+        Assert.False(New Facturas(cn).fillDataDet(folioFactura, 1))
+        Dim leida As New Facturas(cn)
+        Assert.True(leida.fillDataCab(folioFactura, 1))
+        Assert.Equal(rfc, leida(Facturas.facturasCab.RFC).ToString)
+    End Sub
+
+    ''' <summary>
     ''' La factura global del día (cajFrmRegistroFacturas, F7) lleva sólo las ventas sin facturar del cliente
     ''' de caja, las que la pantalla revisa antes de hacerla: la venta a crédito de un cliente del catálogo no
     ''' entra en su subtotal ni en su IVA.
