@@ -564,7 +564,7 @@ Public Class Comprobante
         Dim xs As New XmlSerializer(GetType(Comprobante))
         xs.Serialize(lms, comprobante)
 
-        Return System.Text.Encoding.UTF8.GetString(lms.GetBuffer())
+        Return System.Text.Encoding.UTF8.GetString(lms.ToArray())
     End Function
 
     Public Function fnCargarComprobante(ByVal ruta As String) As Comprobante Implements IComprobante.fnCargarComprobante
@@ -647,8 +647,9 @@ Public Class Comprobante
                 Return False
             End If
 
-            ' When anoAprobacion is 0, none of the checks in the Else branch run.
+            ' An approval year of 0 counts as missing too, like the approval number.
             If Me.anoAprobacion = Nothing Then
+                Return False
             Else
                 If String.IsNullOrEmpty(Me.formaDePago) Then
                     Return False
@@ -793,9 +794,7 @@ Public Class Comprobante
         Dim lXml As New XmlDocument
         Dim lms As New MemoryStream()
 
-        ' GetBuffer returns the whole internal buffer, including unused capacity, so the text can
-        ' carry trailing NUL characters. They are stripped here along with CR/LF before the text
-        ' is parsed again.
+        ' Any NUL characters are stripped here along with CR/LF before the text is parsed again.
         Dim lCadena As String = Replace(Replace(Replace(fnComprobanteATextoXml(Me), vbCrLf, ""), Chr(0), ""), Chr(13), "")
         Dim message As Byte() = System.Text.UTF8Encoding.UTF8.GetBytes(lCadena)
         lms.Write(message, 0, message.Length)

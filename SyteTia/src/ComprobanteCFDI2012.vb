@@ -567,9 +567,8 @@ Public Class ComprobanteCFDI2012
             Dim xmlserializado As Xml.Serialization.XmlSerializer
             xmlserializado = New Xml.Serialization.XmlSerializer(GetType(ComprobanteCFDI2012))
             xmlserializado.Serialize(ms, comprobante)
-            ' GetBuffer returns the stream's whole internal buffer, which can be longer than the
-            ' bytes written.
-            Dim xmlResultadoString As String = System.Text.Encoding.UTF8.GetString(ms.GetBuffer())
+            ' ToArray takes only the bytes written; the internal buffer can be longer.
+            Dim xmlResultadoString As String = System.Text.Encoding.UTF8.GetString(ms.ToArray())
             Dim xmlDocument As New System.Xml.XmlDocument()
             xmlDocument.LoadXml(xmlResultadoString)
             ' The first child is taken to be the declaration the serializer wrote. The provider
@@ -855,8 +854,7 @@ Public Class ComprobanteCFDI2012
         requesTimbrado.InfoBasica.RfcReceptor = comprobante.Receptor.rfc
         Try
             Dim timbre As ServicioTimbrado.TimbreFiscalDigital = servicio.timbradoCFD(requesTimbrado)
-            ' The stamp is attached to Complemento only while it holds no element; it is returned
-            ' either way.
+            ' The stamp is added to Complemento after any element it already holds, and returned.
             AdjuntarComplementoTimbreFiscal(timbre)
             Return timbre
         Catch ex As SoapException
@@ -1465,7 +1463,7 @@ Public Class ComprobanteCFDI2012
     ''' <summary>
     ''' The stamp is serialized with its namespace as default, then moved to the tfd prefix with its
     ''' own schema location, the same way fnComprobanteATextoXml handles the cfdi elements. It is
-    ''' attached only while Complemento.Any is empty.
+    ''' added after any element Complemento.Any already holds, such as the payroll node.
     ''' </summary>
     Private Sub AdjuntarComplementoTimbreFiscal(ByVal timbre As ServicioTimbrado.TimbreFiscalDigital)
         Try
@@ -1473,8 +1471,8 @@ Public Class ComprobanteCFDI2012
             Dim ms As New System.IO.MemoryStream()
             Dim xmlser As New XmlSerializer(GetType(ServicioTimbrado.TimbreFiscalDigital), "http://www.sat.gob.mx/TimbreFiscalDigital")
             xmlser.Serialize(ms, timbre)
-            ' GetBuffer can include unused bytes past the written data.
-            serializationXml = System.Text.Encoding.UTF8.GetString(ms.GetBuffer())
+            ' ToArray leaves out the unused bytes past the written data.
+            serializationXml = System.Text.Encoding.UTF8.GetString(ms.ToArray())
             ms.Close()
             Dim xmlDocComplemento As New XmlDocument()
             xmlDocComplemento.LoadXml(serializationXml)
@@ -1488,7 +1486,10 @@ Public Class ComprobanteCFDI2012
             If Me.Complemento.Any Is Nothing Then
                 Me.Complemento.Any = New Xml.XmlElement() {xmlDocComplemento.DocumentElement}
             Else
-
+                ' The payroll node attached before stamping stays, and the stamp goes after it.
+                Dim elementos As New List(Of Xml.XmlElement)(Me.Complemento.Any)
+                elementos.Add(xmlDocComplemento.DocumentElement)
+                Me.Complemento.Any = elementos.ToArray()
             End If
         Catch ex As Exception
             Throw New Exception("Error al tratar de asignar el timbre al comprobante", ex)
