@@ -540,15 +540,24 @@ Public Class Conexion
     Public Overloads Function ExecSPQuery(ByVal sp As String, ByVal parametros As SqlParameter(), ByRef dt As DataTable, Optional ByVal FillSchema As Boolean = True, Optional ByVal type As SchemaType = SchemaType.Source) As Integer
         Try
             open()
+            ' A new command is built per call with sp and parametros, as in the reader overload.
+            cmCmd = New SqlCommand
+            cmCmd.Connection = cnBase
+            cmCmd.CommandType = CommandType.StoredProcedure
+            cmCmd.CommandText = sp
+            If Not trnTransaccion Is Nothing Then cmCmd.Transaction = trnTransaccion
+            Dim prmp As SqlParameter
+            For Each prmp In parametros
+                cmCmd.Parameters.Add(prmp)
+            Next
             da.SelectCommand = cmCmd
             If FillSchema Then
                 da.MissingSchemaAction = MissingSchemaAction.AddWithKey
             Else
                 da.MissingSchemaAction = MissingSchemaAction.Ignore
             End If
-            da.Fill(dt)
-            Dim prmp As SqlParameter
-            rdrRec = cmCmd.ExecuteReader
+            ' The procedure runs once, to fill dt; the count of rows added is returned.
+            Return da.Fill(dt)
         Catch ex As SqlException
             Throw ex
         Catch ex As Exception

@@ -56,6 +56,23 @@ Public Class ConexionTests
     End Sub
 
     <Fact>
+    Public Sub ExecSPQueryConNombreYParametrosLlenaLaTablaUnaVez()
+        Dim cn As Conexion = NuevaConexion()
+        Dim parametros As SqlParameter() = ParametrosAlta("POR NOMBRE")
+        cn.ExecSPNonQuery("upIDepartamentos", parametros)
+        Dim codigo As Integer = CInt(parametros(0).Value)
+        Dim dt As New DataTable
+        Assert.Equal(1, cn.ExecSPQuery("upCDepartamentos",
+                                       {New SqlParameter("@codigoDepartamento", SqlDbType.Int) With {.Value = codigo},
+                                        New SqlParameter("@descripcionDepartamento", SqlDbType.Char, 13) With {.Value = ""},
+                                        New SqlParameter("@diasInventario", SqlDbType.SmallInt) With {.Value = 0},
+                                        New SqlParameter("@opcion", SqlDbType.TinyInt) With {.Value = 2}}, dt))
+        Assert.Equal("POR NOMBRE", dt.Rows.Cast(Of DataRow).Single()("descripcionDepartamento"))
+        ' Sin un lector abierto, la misma conexion sigue sirviendo
+        Assert.Single(ConsultaDepartamentos(cn, 2, codigo).Rows)
+    End Sub
+
+    <Fact>
     Public Sub ExecCmdPasaLaSentenciaPorUP_Select()
         Dim cn As Conexion = NuevaConexion()
         cn.ExecSPNonQuery("upIDepartamentos", ParametrosAlta("SENTENCIA"))
