@@ -308,6 +308,13 @@ BEGIN
     END IF;
 END //
 
+-- Baja de una función del catálogo con su renglón del menú
+CREATE OR REPLACE PROCEDURE upEFunciones(IN `@IDAplicacion` INT, IN `@IDModulo` INT, IN `@IDFuncion` INT)
+BEGIN
+    DELETE FROM segMenu WHERE IDAplicacion = `@IDAplicacion` AND IDModulo = `@IDModulo` AND IDFuncion = `@IDFuncion`;
+    DELETE FROM segFuncionesCat WHERE IDAplicacion = `@IDAplicacion` AND IDModulo = `@IDModulo` AND IDFuncion = `@IDFuncion`;
+END //
+
 -- El rastreo borra el menú antes de volverlo a armar
 CREATE OR REPLACE PROCEDURE upEMenu()
 BEGIN

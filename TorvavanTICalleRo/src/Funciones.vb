@@ -482,6 +482,7 @@ Public Class Funciones
             With lcnConexion.Command
                 ' Added rows go to upIFunciones with every function and menu field. Modified rows
                 ' go to upMFunciones, which receives only the key, NombMenu and EsElementoMenu.
+                ' Deleted rows go to upEFunciones with the key alone.
                 If EstadoRow = DataRowState.Added Then
                     .CommandText = "dbo.upIFunciones"
 
@@ -520,9 +521,19 @@ Public Class Funciones
                         .Add("@NombMenu", SqlDbType.VarChar, 100).Value = NombMenu
                         .Add("@EsElementoMenu", SqlDbType.Bit).Value = EsElementoMenu
                     End With
+                ElseIf EstadoRow = DataRowState.Deleted Then
+                    .CommandText = "dbo.upEFunciones"
+
+                    With .Parameters
+                        .Clear()
+
+                        .Add("@IDAplicacion", SqlDbType.Int).Value = IDAplicacion
+                        .Add("@IDModulo", SqlDbType.Int).Value = IDModulo
+                        .Add("@IDFuncion", SqlDbType.Int).Value = IDFuncion
+                    End With
                 End If
 
-                ' Set after both branches, so it applies to upIFunciones and upMFunciones alike.
+                ' Set after the branches, so it applies to the three procedures alike.
                 .CommandType = CommandType.StoredProcedure
             End With
 

@@ -1,0 +1,56 @@
+Imports System.Reflection
+Imports Torvavan.TI.CalleRo
+Imports Torvavan.ConexionSQL
+
+''' <summary>
+''' Bajas en los catálogos de seguridad (funciones, campos de una operación, usuarios/roles) contra
+''' el suplente de SQL Server y la base de db/: un renglón borrado y guardado sale de la base. Cada
+''' caso usa claves que la semilla no tiene y las quita al final.
+''' </summary>
+Public Class CatalogosSeguridadTests
+
+    Private Const Llave As String = "torvavan"
+    Private Const Miembros As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+
+    Private Function NuevaConexion() As Conexion
+        Return New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
+    End Function
+
+    ''' <summary>
+    ''' Los métodos y propiedades de estas clases son Friend: se llaman por reflexión
+    ''' </summary>
+    Private Function Llamar(ByVal objeto As Object, ByVal nombre As String, ByVal ParamArray argumentos() As Object) As Object
+        Return objeto.GetType().InvokeMember(nombre, BindingFlags.InvokeMethod Or Miembros, Nothing, objeto, argumentos)
+    End Function
+
+    Private Function Propiedad(ByVal objeto As Object, ByVal nombre As String) As Object
+        Return objeto.GetType().InvokeMember(nombre, BindingFlags.GetProperty Or Miembros, Nothing, objeto, Nothing)
+    End Function
+
+    ''' <summary>
+    ''' La tabla privada que la clase guarda, para borrar en ella un renglón ya cargado
+    ''' </summary>
+    Private Function Campo(ByVal objeto As Object, ByVal nombre As String) As Object
+        Return objeto.GetType().GetField(nombre, Miembros).GetValue(objeto)
+    End Function
+
+    <Fact>
+    Public Sub FuncionBorradaSaleDelCatalogo()
+        Dim cn As Conexion = NuevaConexion()
+        Dim lFunciones As New Funciones(cn)
+        Llamar(lFunciones, "AddItem", 90, 90, 0, "Función de prueba", "frmPrueba", "Prueba", 0, True, CByte(2), 0, 0, False, False)
+        Llamar(lFunciones, "Guardar", True)
+        Try
+            Dim liFuncion As Integer = CInt(Propiedad(lFunciones, "IDFuncion"))
+            lFunciones = New Funciones(cn)
+            Llamar(lFunciones, "FillData", 90, 90, liFuncion)
+            CType(Campo(lFunciones, "ldsFunciones"), FuncionesDS).Funciones.Rows(0).Delete()
+            Llamar(lFunciones, "Guardar", True)
+            Assert.Equal(0, CInt(cn.ExecScalar("SELECT COUNT(*) FROM segFuncionesCat WHERE IDAplicacion = 90")))
+        Finally
+            cn.ExecScalar("DELETE FROM segMenu WHERE IDAplicacion = 90")
+            cn.ExecScalar("DELETE FROM segFuncionesCat WHERE IDAplicacion = 90")
+        End Try
+    End Sub
+
+End Class
