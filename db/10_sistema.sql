@@ -380,9 +380,14 @@ BEGIN
     END IF;
 END //
 
-CREATE OR REPLACE PROCEDURE upPAsignarOperacionCampo(IN `@IDOperacion` INT, IN `@IDCampo` INT)
+-- Accion (segClaseBase.uTipoActualizacion) 1: liga el campo a la operación; 2: quita la liga
+CREATE OR REPLACE PROCEDURE upPAsignarOperacionCampo(IN `@IDOperacion` INT, IN `@IDCampo` INT, IN `@Accion` TINYINT)
 BEGIN
-    INSERT IGNORE INTO segOperacionesCampos (IDOperacion, IDCampo) VALUES (`@IDOperacion`, `@IDCampo`);
+    IF `@Accion` = 2 THEN
+        DELETE FROM segOperacionesCampos WHERE IDOperacion = `@IDOperacion` AND IDCampo = `@IDCampo`;
+    ELSE
+        INSERT IGNORE INTO segOperacionesCampos (IDOperacion, IDCampo) VALUES (`@IDOperacion`, `@IDCampo`);
+    END IF;
 END //
 
 -- Liga una operación (o un campo de ella) a una función; la liga que ya existe devuelve su clave

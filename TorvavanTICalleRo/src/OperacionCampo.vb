@@ -125,6 +125,8 @@ Public Class OperacionCampo
                     .Clear()
                     .Add("@IDOperacion", SqlDbType.Int).Value = IDOperacion
                     .Add("@IDCampo", SqlDbType.Int).Value = IDCampo
+                    ' vEliminar removes the link; vGuardar makes it.
+                    .Add("@Accion", SqlDbType.TinyInt).Value = uAccion
                 End With
 
                 lRegAfectados = lcnConexion.ExecSPNonQuery()

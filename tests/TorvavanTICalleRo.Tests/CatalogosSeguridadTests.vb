@@ -53,4 +53,22 @@ Public Class CatalogosSeguridadTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub CampoBorradoSaleDeSuOperacion()
+        Dim cn As Conexion = NuevaConexion()
+        Dim lOpeCamp As New OperacionCampo(cn)
+        Llamar(lOpeCamp, "AddItem", 9001, 9002)
+        Llamar(lOpeCamp, "Guardar", True)
+        Try
+            Assert.Equal(1, CInt(cn.ExecScalar("SELECT COUNT(*) FROM segOperacionesCampos WHERE IDOperacion = 9001")))
+            Dim ldtCampos As DataTable = CType(Propiedad(lOpeCamp, "dtCampos"), DataTable)
+            ldtCampos.AcceptChanges()
+            ldtCampos.Rows(0).Delete()
+            Llamar(lOpeCamp, "Guardar", True)
+            Assert.Equal(0, CInt(cn.ExecScalar("SELECT COUNT(*) FROM segOperacionesCampos WHERE IDOperacion = 9001")))
+        Finally
+            cn.ExecScalar("DELETE FROM segOperacionesCampos WHERE IDOperacion = 9001")
+        End Try
+    End Sub
+
 End Class
