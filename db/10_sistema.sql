@@ -559,6 +559,14 @@ BEGIN
     END IF;
 END //
 
+-- Baja de un usuario o rol con sus pertenencias y sus derechos
+CREATE OR REPLACE PROCEDURE upEUsuariosRoles(IN `@IDUsuario` VARCHAR(5))
+BEGIN
+    DELETE FROM segDerechos WHERE IDUsuario = `@IDUsuario`;
+    DELETE FROM segUsuariosAsignados WHERE IDRol = `@IDUsuario` OR IDUsuario = `@IDUsuario`;
+    DELETE FROM segUsuariosRoles WHERE IDUsuario = `@IDUsuario`;
+END //
+
 CREATE OR REPLACE PROCEDURE upCFotoUsuario(IN `@IDUsuario` VARCHAR(5))
 BEGIN
     SELECT Foto FROM segUsuariosRoles WHERE IDUsuario = `@IDUsuario`;

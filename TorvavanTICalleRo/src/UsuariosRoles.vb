@@ -874,7 +874,15 @@ Public Class UsuariosRoles
             ldDatos = ldtUserRol.FindByIDUsuario(IDUsuario)
             With lcnConexion
                 With .Command
-                    Select Case ldDatos.RowState
+                    ' A deleted row is not found by FindByIDUsuario, and vEliminar deletes whatever
+                    ' the row's state, so the action decides before the row does.
+                    Select Case If(uAccion = uTipoActualizacion.vEliminar, DataRowState.Deleted, ldDatos.RowState)
+                        Case DataRowState.Deleted
+                            .CommandText = "dbo.upEUsuariosRoles"
+                            With .Parameters
+                                .Clear()
+                                .Add("@IDUsuario", SqlDbType.Char, 5).Value = IDUsuario
+                            End With
                         Case DataRowState.Added
                             .CommandText = "dbo.upIUsuariosRoles"
                             With .Parameters
@@ -917,7 +925,7 @@ Public Class UsuariosRoles
                     .CommandType = CommandType.StoredProcedure
                 End With
                 lnIdxActualizados = .ExecSPNonQuery()
-                If (uAccion = uTipoActualizacion.vGuardar) And (ldDatos.RowState = DataRowState.Added) Then ldDatos.IDUsuario = IDUsuario_New
+                If (uAccion = uTipoActualizacion.vGuardar) AndAlso (ldDatos.RowState = DataRowState.Added) Then ldDatos.IDUsuario = IDUsuario_New
             End With
 
         Catch ex As Exception
@@ -1157,7 +1165,7 @@ Public Class UsuariosRoles
                         MessageBox.Show("El nombre del " & CStr(IIf(lCifraDecifra.Decifrar(ldr.Rol) = "T", "rol", "usuario")) & " no puede estar en blanco.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Return False
                     End If
-                    If lCifraDecifra.Decifrar(ldr.Rol) = "F" Then
+                    If .RowState <> DataRowState.Deleted AndAlso lCifraDecifra.Decifrar(ldr.Rol) = "F" Then
                         If .RowState <> DataRowState.Deleted AndAlso lCifraDecifra.Decifrar(.Password).Trim.Length = 0 Then
                             MessageBox.Show("El password del usuario no puede estar en blanco.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Return False

@@ -71,4 +71,36 @@ Public Class CatalogosSeguridadTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub UsuarioBorradoSaleDelCatalogo()
+        Dim cn As Conexion = NuevaConexion()
+        Dim lnUltimo As Integer = CInt(cn.ExecScalar("SELECT MAX(Id) FROM segUsuariosRoles"))
+        Dim lUsuarios As New UsuariosRoles(cn, Llave)
+        lUsuarios.AddItem(0, "prueba", "clave", "Usuario de prueba", False, False, Now.Date, False, Now.Date, "T")
+        Try
+            Assert.True(CBool(Llamar(lUsuarios, "Guardar", True, New Byte() {}, New Byte() {}, CShort(0), New Byte() {})))
+            Dim lnID As Integer = lUsuarios.IDUsuario
+            lUsuarios = New UsuariosRoles(cn, Llave)
+            lUsuarios.FillData(lnID)
+            CType(Campo(lUsuarios, "ldtUserRol"), DataTable).Rows(0).Delete()
+            Assert.True(CBool(Llamar(lUsuarios, "Guardar", True, New Byte() {}, New Byte() {}, CShort(0), New Byte() {})))
+            Assert.Equal(0, CInt(DespuesDe("SELECT COUNT(*) FROM segUsuariosRoles WHERE Id > @ultimo", lnUltimo)))
+        Finally
+            DespuesDe("DELETE FROM segUsuariosRoles WHERE Id > @ultimo", lnUltimo)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Corre la sentencia con @ultimo, el último Id que había antes de la prueba
+    ''' </summary>
+    Private Function DespuesDe(ByVal sentencia As String, ByVal ultimo As Integer) As Object
+        Using c As New SqlClient.SqlConnection("Data Source=127.0.0.1;Initial Catalog=BDBelvoVioDesarrollo;User ID=sa;Password=suplente")
+            c.Open()
+            Using cmd As New SqlClient.SqlCommand(sentencia, c)
+                cmd.Parameters.AddWithValue("@ultimo", ultimo)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
 End Class
