@@ -308,6 +308,13 @@ BEGIN
     END IF;
 END //
 
+-- Baja de una función del catálogo con su renglón del menú
+CREATE OR REPLACE PROCEDURE upEFunciones(IN `@IDAplicacion` INT, IN `@IDModulo` INT, IN `@IDFuncion` INT)
+BEGIN
+    DELETE FROM segMenu WHERE IDAplicacion = `@IDAplicacion` AND IDModulo = `@IDModulo` AND IDFuncion = `@IDFuncion`;
+    DELETE FROM segFuncionesCat WHERE IDAplicacion = `@IDAplicacion` AND IDModulo = `@IDModulo` AND IDFuncion = `@IDFuncion`;
+END //
+
 -- El rastreo borra el menú antes de volverlo a armar
 CREATE OR REPLACE PROCEDURE upEMenu()
 BEGIN
@@ -373,9 +380,14 @@ BEGIN
     END IF;
 END //
 
-CREATE OR REPLACE PROCEDURE upPAsignarOperacionCampo(IN `@IDOperacion` INT, IN `@IDCampo` INT)
+-- Accion (segClaseBase.uTipoActualizacion) 1: liga el campo a la operación; 2: quita la liga
+CREATE OR REPLACE PROCEDURE upPAsignarOperacionCampo(IN `@IDOperacion` INT, IN `@IDCampo` INT, IN `@Accion` TINYINT)
 BEGIN
-    INSERT IGNORE INTO segOperacionesCampos (IDOperacion, IDCampo) VALUES (`@IDOperacion`, `@IDCampo`);
+    IF `@Accion` = 2 THEN
+        DELETE FROM segOperacionesCampos WHERE IDOperacion = `@IDOperacion` AND IDCampo = `@IDCampo`;
+    ELSE
+        INSERT IGNORE INTO segOperacionesCampos (IDOperacion, IDCampo) VALUES (`@IDOperacion`, `@IDCampo`);
+    END IF;
 END //
 
 -- Liga una operación (o un campo de ella) a una función; la liga que ya existe devuelve su clave
@@ -545,6 +557,14 @@ BEGIN
                ImagenHuella = IFNULL(`@ImagenHuella`, ImagenHuella)
          WHERE IDUsuario = `@IDUsuario`;
     END IF;
+END //
+
+-- Baja de un usuario o rol con sus pertenencias y sus derechos
+CREATE OR REPLACE PROCEDURE upEUsuariosRoles(IN `@IDUsuario` VARCHAR(5))
+BEGIN
+    DELETE FROM segDerechos WHERE IDUsuario = `@IDUsuario`;
+    DELETE FROM segUsuariosAsignados WHERE IDRol = `@IDUsuario` OR IDUsuario = `@IDUsuario`;
+    DELETE FROM segUsuariosRoles WHERE IDUsuario = `@IDUsuario`;
 END //
 
 CREATE OR REPLACE PROCEDURE upCFotoUsuario(IN `@IDUsuario` VARCHAR(5))
