@@ -275,15 +275,7 @@ Partial Public Class catFrmABCdeProductosImportarExportar
             Return True
 
         Catch ex As Exception
-            If xlApp IsNot Nothing Then
-                Try
-                    xlApp.DisplayAlerts = False
-                    xlApp.Quit()
-                Catch
-                End Try
-                xlApp = Nothing
-                GC.Collect()
-            End If
+            cerrarExcel(xlApp)
             Throw New Exception("Error al tratar de exportar el archivo de texto a excel con Interop", ex)
         End Try
     End Function

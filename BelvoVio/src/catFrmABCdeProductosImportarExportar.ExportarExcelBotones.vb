@@ -141,18 +141,25 @@ Partial Public Class catFrmABCdeProductosImportarExportar
             System.GC.Collect()
             Return True
         Catch ex As Exception
-            If Exc IsNot Nothing Then
-                Try
-                    Exc.DisplayAlerts = False
-                    Exc.Quit()
-                Catch
-                End Try
-                Exc = Nothing
-                System.GC.Collect()
-            End If
+            cerrarExcel(Exc)
             Throw New Exception("Error al tratar de exportar a excel por partes", ex)
         End Try
     End Function
+
+    ''' <summary>
+    ''' Cierra, sin avisos de guardar, el Excel que una exportación dejó abierto al fallar y suelta su referencia.
+    ''' </summary>
+    Private Sub cerrarExcel(ByRef aplicacion As Microsoft.Office.Interop.Excel.Application)
+        If aplicacion IsNot Nothing Then
+            Try
+                aplicacion.DisplayAlerts = False
+                aplicacion.Quit()
+            Catch
+            End Try
+            aplicacion = Nothing
+            System.GC.Collect()
+        End If
+    End Sub
 
     ''' <summary>
     ''' Maps a 1-based column number to its Excel letters, e.g. 1 -&gt; "A", 27 -&gt; "AA", 256
