@@ -234,10 +234,7 @@ Partial Public Class comFrmRptCompras
                     cboFiltroDato2.DataSource = Nothing
                     cboFiltroDato2.Items.Clear()
                     cboFiltro2.SelectedIndex = -1
-                    cboFiltro3.Text = Nothing
-                    cboFiltroDato3.Text = Nothing
-                    cboFiltro3.Enabled = False
-                    cboFiltroDato3.Enabled = False
+                    deshabilitarFiltro3(cboFiltro3, cboFiltroDato3)
                     Exit Sub
                 End If
                 'Llenar Dato Filtro
@@ -246,15 +243,22 @@ Partial Public Class comFrmRptCompras
                 ' Only the Text of filter 3 and of its value combo is cleared. The value combo
                 ' keeps its items and binding.
                 cboFiltroDato2.Text = Nothing
-                cboFiltro3.Text = Nothing
-                cboFiltroDato3.Text = Nothing
-                cboFiltro3.Enabled = False
-                cboFiltroDato3.Enabled = False
+                deshabilitarFiltro3(cboFiltro3, cboFiltroDato3)
             End If
 
         Catch ex As Exception
             mostrarMensaje(ex)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Deja vacío y deshabilitado el tercer filtro de un juego, cuando su segundo filtro se borra o repite otro.
+    ''' </summary>
+    Private Sub deshabilitarFiltro3(ByVal cboFiltro3 As ComboBox, ByVal cboFiltroDato3 As ComboBox)
+        cboFiltro3.Text = Nothing
+        cboFiltroDato3.Text = Nothing
+        cboFiltro3.Enabled = False
+        cboFiltroDato3.Enabled = False
     End Sub
 
     Private Sub cboFiltro3_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cboFiltro3.Validating
@@ -562,20 +566,14 @@ Partial Public Class comFrmRptCompras
                     cboFiltroDato2Compras.DataSource = Nothing
                     cboFiltroDato2Compras.Items.Clear()
                     cboFiltro2Compras.SelectedIndex = -1
-                    cboFiltro3Compras.Text = Nothing
-                    cboFiltroDato3Compras.Text = Nothing
-                    cboFiltro3Compras.Enabled = False
-                    cboFiltroDato3Compras.Enabled = False
+                    deshabilitarFiltro3(cboFiltro3Compras, cboFiltroDato3Compras)
                     Exit Sub
                 End If
                 'Llenar Dato Filtro
                 llenarfiltrodatos(cboFiltro2Compras.SelectedIndex, cboFiltroDato2Compras)
             ElseIf cboFiltro2Compras.Text = Nothing Then
                 cboFiltroDato2Compras.Text = Nothing
-                cboFiltro3Compras.Text = Nothing
-                cboFiltroDato3Compras.Text = Nothing
-                cboFiltro3Compras.Enabled = False
-                cboFiltroDato3Compras.Enabled = False
+                deshabilitarFiltro3(cboFiltro3Compras, cboFiltroDato3Compras)
             End If
 
         Catch ex As Exception

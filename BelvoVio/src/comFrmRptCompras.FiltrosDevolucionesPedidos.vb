@@ -32,10 +32,7 @@ Partial Public Class comFrmRptCompras
                     ' Dropping the selection makes the user choose a different filter before
                     ' moving on.
                     cboFiltro2Dev.SelectedIndex = -1
-                    cboFiltro3Dev.Text = Nothing
-                    cboFiltroDato3Dev.Text = Nothing
-                    cboFiltro3Dev.Enabled = False
-                    cboFiltroDato3Dev.Enabled = False
+                    deshabilitarFiltro3(cboFiltro3Dev, cboFiltroDato3Dev)
                     Exit Sub
                 Else
                     llenarfiltrodatos(cboFiltro2Dev.SelectedIndex, cboFiltroDato2Dev)
@@ -45,10 +42,7 @@ Partial Public Class comFrmRptCompras
                 ' stands without a second.
                 cboFiltroDato2Dev.Text = Nothing
 
-                cboFiltro3Dev.Text = Nothing
-                cboFiltroDato3Dev.Text = Nothing
-                cboFiltro3Dev.Enabled = False
-                cboFiltroDato3Dev.Enabled = False
+                deshabilitarFiltro3(cboFiltro3Dev, cboFiltroDato3Dev)
             End If
         Catch ex As Exception
             mostrarMensaje(ex)
