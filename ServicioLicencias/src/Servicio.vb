@@ -242,12 +242,18 @@ registryKeyAplicacionServidor, False)
     ''' <remarks></remarks>
     Private Sub nuevaConexion(ByVal endpoint As System.Net.IPEndPoint) Handles servidor.NuevaConexion
         Try
-            IO.File.AppendAllText(String.Concat(Environment.GetEnvironmentVariable("windir"), "\System32\bitacoraServicio.txt"), String.Format("Usuario Conectado con la ip: {0}", endpoint.ToString) & Environment.NewLine)
+            anotarBitacora(String.Format("Usuario Conectado con la ip: {0}", endpoint.ToString))
 
         Catch ex As Exception
-            IO.File.AppendAllText(String.Concat(Environment.GetEnvironmentVariable("windir"), "\System32\bitacoraServicio.txt"), String.Format("Error:{0} ;Mensaje: {1}", ex.Message, ex.GetType.ToString) & Environment.NewLine)
+            anotarBitacora(String.Format("Error:{0} ;Mensaje: {1}", ex.Message, ex.GetType.ToString))
         End Try
 
+    End Sub
+    ''' <summary>
+    ''' Agrega un renglón a la bitácora del servicio
+    ''' </summary>
+    Private Sub anotarBitacora(ByVal texto As String)
+        IO.File.AppendAllText(String.Concat(Environment.GetEnvironmentVariable("windir"), "\System32\bitacoraServicio.txt"), texto & Environment.NewLine)
     End Sub
     Private Sub RecibirDatos()
         Try
@@ -272,8 +278,7 @@ registryKeyAplicacionServidor, False)
                     If ex.ErrorCode = 10040 Then
                         strmensaje += "[truncado]"
                     ElseIf Not Saliendo Then
-                        IO.File.AppendAllText(String.Concat(Environment.GetEnvironmentVariable("windir"), "\System32\bitacoraServicio.txt"), "Error '" & ex.ErrorCode.ToString & "' " _
-                            & ex.Message & Environment.NewLine)
+                        anotarBitacora("Error '" & ex.ErrorCode.ToString & "' " & ex.Message)
                     End If
                 End Try
 
@@ -288,7 +293,7 @@ registryKeyAplicacionServidor, False)
             End While
         Catch ex As Exception
             If Not Saliendo Then
-                IO.File.AppendAllText(String.Concat(Environment.GetEnvironmentVariable("windir"), "\System32\bitacoraServicio.txt"), String.Format("Error:{0} ;Mensaje: {1}", ex.Message, ex.GetType.ToString) & Environment.NewLine)
+                anotarBitacora(String.Format("Error:{0} ;Mensaje: {1}", ex.Message, ex.GetType.ToString))
                 lThread = New Threading.Thread(AddressOf RecibirDatos)
                 lThread.Start()
             End If
