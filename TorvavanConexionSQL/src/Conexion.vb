@@ -339,6 +339,7 @@ Public Class Conexion
             cmCmd.Connection = cnBase
             cmCmd.CommandType = CommandType.StoredProcedure
             cmCmd.CommandText = sp
+            If Not trnTransaccion Is Nothing Then cmCmd.Transaction = trnTransaccion
             Me.prmparametros = parametros
             cmCmd.Parameters.Clear()
 
@@ -397,10 +398,16 @@ Public Class Conexion
         Try
             open()
             cm.Connection = cnBase
+            If Not trnTransaccion Is Nothing Then cm.Transaction = trnTransaccion
             ' CommandText is taken from the SQL property, replacing whatever cm carried.
             cm.CommandText = strSQL
             cm.CommandType = CommandType.StoredProcedure
             Me.prmparametros = parametros
+
+            Dim parametro As SqlParameter
+            For Each parametro In parametros
+                cm.Parameters.Add(parametro)
+            Next
             Return cm.ExecuteNonQuery
         Catch sqlEx As SqlException
             Throw sqlEx
@@ -580,6 +587,7 @@ Public Class Conexion
             cmCmd.Connection = cnBase
             cmCmd.CommandType = CommandType.StoredProcedure
             cmCmd.CommandText = sp
+            If Not trnTransaccion Is Nothing Then cmCmd.Transaction = trnTransaccion
             Dim parametro As SqlParameter
             For Each parametro In parametros
                 cmCmd.Parameters.Add(parametro)
@@ -631,6 +639,7 @@ Public Class Conexion
         Try
             open()
             cm.Connection = cnBase
+            If Not trnTransaccion Is Nothing Then cm.Transaction = trnTransaccion
             cm.CommandType = CommandType.StoredProcedure
             ' cm is not stored in cmCmd, so Parametro does not see this command's values.
             Me.prmparametros = parametros

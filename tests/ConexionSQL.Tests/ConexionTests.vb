@@ -99,6 +99,43 @@ Public Class ConexionTests
     End Sub
 
     <Fact>
+    Public Sub ProcedimientoConNombreYParametrosSeUneALaTransaccion()
+        Dim cn As Conexion = NuevaConexion()
+        cn.BeginTran()
+        Dim parametros As SqlParameter() = ParametrosAlta("EN TRANSACCION")
+        Assert.Equal(1, cn.ExecSPNonQuery("upIDepartamentos", parametros))
+        Dim codigo As Integer = CInt(parametros(0).Value)
+        Dim lector As SqlDataReader = cn.ExecSPQuery("upCDepartamentos",
+                                       {New SqlParameter("@codigoDepartamento", SqlDbType.Int) With {.Value = codigo},
+                                        New SqlParameter("@descripcionDepartamento", SqlDbType.Char, 13) With {.Value = ""},
+                                        New SqlParameter("@diasInventario", SqlDbType.SmallInt) With {.Value = 0},
+                                        New SqlParameter("@opcion", SqlDbType.TinyInt) With {.Value = 2}})
+        Assert.True(lector.Read())
+        lector.Close()
+        cn.RollbackTran()
+        Assert.Empty(ConsultaDepartamentos(NuevaConexion(), 2, codigo).Rows)
+    End Sub
+
+    <Fact>
+    Public Sub ComandoConParametrosSeUneALaTransaccion()
+        Dim cn As Conexion = NuevaConexion()
+        Dim parametros As SqlParameter() = ParametrosAlta("CON COMANDO")
+        cn.BeginTran()
+        cn.SQL = "upIDepartamentos"
+        Assert.Equal(1, cn.ExecSPNonQuery(New SqlCommand, parametros))
+        Dim codigo As Integer = CInt(parametros(0).Value)
+        Dim lector As SqlDataReader = cn.ExecSPQuery(New SqlCommand With {.CommandText = "upCDepartamentos"},
+                                       {New SqlParameter("@codigoDepartamento", SqlDbType.Int) With {.Value = codigo},
+                                        New SqlParameter("@descripcionDepartamento", SqlDbType.Char, 13) With {.Value = ""},
+                                        New SqlParameter("@diasInventario", SqlDbType.SmallInt) With {.Value = 0},
+                                        New SqlParameter("@opcion", SqlDbType.TinyInt) With {.Value = 2}})
+        Assert.True(lector.Read())
+        lector.Close()
+        cn.CommitTran()
+        Assert.Equal("CON COMANDO", ConsultaDepartamentos(NuevaConexion(), 2, codigo).Rows(0)("descripcionDepartamento"))
+    End Sub
+
+    <Fact>
     Public Sub ErrorDelProcedimientoLlegaComoSqlException()
         Dim parametros As SqlParameter() = ParametrosAlta("DUPLICADO")
         NuevaConexion().ExecSPNonQuery("upIDepartamentos", parametros)
