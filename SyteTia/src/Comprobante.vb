@@ -505,12 +505,13 @@ Public Class Comprobante
                         For Each ret As Retencion In Me.Impuestos.Retenciones
                             cadena.Append(ret.impuesto & "|")
                             cadena.Append(ret.importe.ToString & "|")
-                            If Me.Impuestos.TotalImpuestosRetenidosSpecified Then
-                                If lhayErrores Then
-                                    cadena.Append(Me.Impuestos.totalImpuestosRetenidos.ToString & "|")
-                                End If
-                            End If
                         Next
+                        ' The withheld-tax total is appended once, after all withholdings.
+                        If Me.Impuestos.TotalImpuestosRetenidosSpecified Then
+                            If lhayErrores Then
+                                cadena.Append(Me.Impuestos.totalImpuestosRetenidos.ToString & "|")
+                            End If
+                        End If
                     End If
                 Catch ex As Exception
 

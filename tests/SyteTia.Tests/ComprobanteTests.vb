@@ -46,4 +46,15 @@ Public Class ComprobanteTests
         Next
         Assert.EndsWith("</Comprobante>", c.fnComprobanteATextoXml(c), StringComparison.Ordinal)
     End Sub
+
+    ''' <summary>
+    ''' Con dos retenciones el total retenido va una sola vez, después de la última, como el total trasladado.
+    ''' </summary>
+    <Fact>
+    Public Sub TotalRetenidoVaUnaVezTrasLasRetenciones()
+        Dim c As Comprobante = NuevoComprobante()
+        c.Impuestos.Retenciones = New Retencion() {New Retencion With {.impuesto = "ISR", .importe = 20}, New Retencion With {.impuesto = "IVA", .importe = 21.33D}}
+        c.Impuestos.totalImpuestosRetenidos = 41.33D
+        Assert.EndsWith("|ISR|20.0000|IVA|21.3300|41.33||", c.fnObtenerCadenaOriginal())
+    End Sub
 End Class
