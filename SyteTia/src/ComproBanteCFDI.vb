@@ -237,13 +237,15 @@ Imports SyteTia.ServicioTimbrado
             End Select
         End Get
         Set(ByVal value As String)
-            ' Matching ignores case. Values other than ingreso or egreso leave the stored type
-            ' unchanged.
+            ' Matching ignores case. Values other than ingreso, egreso or traslado leave the
+            ' stored type unchanged.
             Dim tipo As String = value.ToLower
             If tipo = "ingreso" Then
                 ltipoComprobante = TipoComprobantes.ETiposComprobante.Ingreso
             ElseIf tipo = "egreso" Then
                 ltipoComprobante = TipoComprobantes.ETiposComprobante.Egreso
+            ElseIf tipo = "traslado" Then
+                ltipoComprobante = TipoComprobantes.ETiposComprobante.Traslado
             End If
         End Set
     End Property

@@ -256,13 +256,15 @@ Public Class Comprobante
             End Select
         End Get
         Set(ByVal value As String)
-            ' Only "ingreso" and "egreso" are recognized, in any letter case. Any other text
-            ' leaves the previous value unchanged, and Nothing throws on ToLower.
+            ' Only "ingreso", "egreso" and "traslado" are recognized, in any letter case. Any
+            ' other text leaves the previous value unchanged, and Nothing throws on ToLower.
             Select Case value.ToLower()
                 Case "ingreso"
                     ltipoComprobante = TipoComprobantes.ETiposComprobante.Ingreso
                 Case "egreso"
                     ltipoComprobante = TipoComprobantes.ETiposComprobante.Egreso
+                Case "traslado"
+                    ltipoComprobante = TipoComprobantes.ETiposComprobante.Traslado
             End Select
         End Set
     End Property

@@ -429,8 +429,8 @@ Public Class ComprobanteCFD2012
             End Select
         End Get
         Set(ByVal value As String)
-            ' Null throws here; only "ingreso" and "egreso" are recognized, case-insensitively,
-            ' and any other text leaves the current type unchanged.
+            ' Null throws here; only "ingreso", "egreso" and "traslado" are recognized,
+            ' case-insensitively, and any other text leaves the current type unchanged.
             Select Case value.ToLower
 
                 Case "ingreso"
@@ -438,6 +438,9 @@ Public Class ComprobanteCFD2012
 
                 Case "egreso"
                     ltipoComprobante = TipoComprobantes.ETiposComprobante.Egreso
+
+                Case "traslado"
+                    ltipoComprobante = TipoComprobantes.ETiposComprobante.Traslado
             End Select
         End Set
     End Property

@@ -281,13 +281,15 @@ Public Class ComprobanteCFDI2012
             End Select
         End Get
         Set(ByVal value As String)
-            ' Only ingreso and egreso are recognised, in any case. Any other text leaves the type
-            ' as it was, and Nothing throws on ToLower.
+            ' Only ingreso, egreso and traslado are recognised, in any case. Any other text leaves
+            ' the type as it was, and Nothing throws on ToLower.
             Select Case value.ToLower()
                 Case "ingreso"
                     ltipoComprobante = TipoComprobantes.ETiposComprobante.Ingreso
                 Case "egreso"
                     ltipoComprobante = TipoComprobantes.ETiposComprobante.Egreso
+                Case "traslado"
+                    ltipoComprobante = TipoComprobantes.ETiposComprobante.Traslado
             End Select
         End Set
     End Property

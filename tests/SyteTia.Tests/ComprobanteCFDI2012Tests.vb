@@ -94,4 +94,14 @@ Partial Public Class ComprobanteCFDI2012Tests
         Assert.NotEmpty(util.sellodigitalSha1(llave, cer, "clave123", "||3.2|cadena||"))
         Assert.False(File.Exists(llave & ".pem"))
     End Sub
+
+    ''' <summary>
+    ''' Un CFDI de traslado pasado a texto y vuelto a cargar sigue siendo de traslado.
+    ''' </summary>
+    <Fact>
+    Public Sub ComprobanteDeTrasladoConservaSuTipo()
+        Dim c As ComprobanteCFDI2012 = NuevoComprobante()
+        c.tipoDeComprobante = "traslado"
+        Assert.Equal("traslado", c.fnCargarComprobanteXml(c.fnComprobanteATextoXml(c)).tipoDeComprobante)
+    End Sub
 End Class

@@ -1,3 +1,4 @@
+Imports System.IO
 Imports SyteTia
 
 ''' <summary>
@@ -56,5 +57,18 @@ Public Class ComprobanteTests
         c.Impuestos.Retenciones = New Retencion() {New Retencion With {.impuesto = "ISR", .importe = 20}, New Retencion With {.impuesto = "IVA", .importe = 21.33D}}
         c.Impuestos.totalImpuestosRetenidos = 41.33D
         Assert.EndsWith("|ISR|20.0000|IVA|21.3300|41.33||", c.fnObtenerCadenaOriginal())
+    End Sub
+
+    ''' <summary>
+    ''' Un comprobante de traslado guardado y vuelto a cargar sigue siendo de traslado.
+    ''' </summary>
+    <Fact>
+    Public Sub ComprobanteDeTrasladoConservaSuTipo()
+        Dim c As Comprobante = NuevoComprobante()
+        c.tipoDeComprobante = "traslado"
+        Dim ruta As String = Path.GetTempFileName()
+        c.GuardaComprobanteXml(ruta, c)
+        Assert.Equal("traslado", c.fnCargarComprobante(ruta).tipoDeComprobante)
+        File.Delete(ruta)
     End Sub
 End Class
