@@ -72,10 +72,7 @@ Public Class Comprobante
             lversion = value
         End Set
     End Property
-    ''' <summary>
-    ''' Without XmlAttribute, XmlSerializer writes serie as a child element rather than an attribute
-    ''' like the other header values.
-    ''' </summary>
+    <System.Xml.Serialization.XmlAttribute()> _
     Public Property serie() As String Implements IComprobante.serie
         Get
             Return lserie

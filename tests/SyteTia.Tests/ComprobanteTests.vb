@@ -71,4 +71,16 @@ Public Class ComprobanteTests
         Assert.Equal("traslado", c.fnCargarComprobante(ruta).tipoDeComprobante)
         File.Delete(ruta)
     End Sub
+
+    ''' <summary>
+    ''' La serie va como atributo de la raíz, igual que el folio, como pide el esquema.
+    ''' </summary>
+    <Fact>
+    Public Sub SerieEsAtributoDelComprobante()
+        Dim c As Comprobante = NuevoComprobante()
+        Dim xml As New Xml.XmlDocument()
+        xml.LoadXml(c.fnComprobanteATextoXml(c))
+        Assert.Equal("A", xml.DocumentElement.GetAttribute("serie"))
+        Assert.Empty(xml.DocumentElement.GetElementsByTagName("serie"))
+    End Sub
 End Class
