@@ -965,15 +965,17 @@ Imports SyteTia.ServicioTimbrado
                 End If
             Case Is < 1000000000
                 numzeros = 3
+                ' Groups are counted from the right, whatever the number of digits; the millions
+                ' group takes the digits left over after the leading space.
                 Grupos(1) = Right(Right(Str(cantidad), Len(Str(cantidad))), 3)
-                Grupos(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), 3, 3)
-                Grupos(3) = Left(Right(Str(cantidad), Len(Str(cantidad))), 2)
+                Grupos(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), Len(Str(cantidad)) - 5, 3)
+                Grupos(3) = Left(Right(Str(cantidad), Len(Str(cantidad)) - 1), Len(Str(cantidad)) - 7)
             Case Is < 1000000000000.0#
                 numzeros = 4
                 Grupos(1) = Right(Right(Str(cantidad), Len(Str(cantidad))), 3)
-                Grupos(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), 7, 3)
-                Grupos(3) = Mid(Right(Str(cantidad), Len(Str(cantidad))), 4, 3)
-                Grupos(4) = Left(Right(Str(cantidad), Len(Str(cantidad))), 2)
+                Grupos(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), Len(Str(cantidad)) - 5, 3)
+                Grupos(3) = Mid(Right(Str(cantidad), Len(Str(cantidad))), Len(Str(cantidad)) - 8, 3)
+                Grupos(4) = Left(Right(Str(cantidad), Len(Str(cantidad)) - 1), Len(Str(cantidad)) - 10)
         End Select
         look = 1
         ' Walks the groups from the highest down. numzeros is both the group index and the index

@@ -917,15 +917,17 @@ Public Class Comprobante
                 End If
             Case Is < 1000000000
                 iPos = 3
+                ' Groups are counted from the right, whatever the number of digits; the millions
+                ' group takes the digits left over after the leading space.
                 NumeroS(1) = Right(Right(Str(cantidad), Len(Str(cantidad))), 3)
-                NumeroS(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), 3, 3)
-                NumeroS(3) = Left(Right(Str(cantidad), Len(Str(cantidad))), 2)
+                NumeroS(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), Len(Str(cantidad)) - 5, 3)
+                NumeroS(3) = Left(Right(Str(cantidad), Len(Str(cantidad)) - 1), Len(Str(cantidad)) - 7)
             Case Is < 1000000000000
                 iPos = 4
                 NumeroS(1) = Right(Right(Str(cantidad), Len(Str(cantidad))), 3)
-                NumeroS(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), 7, 3)
-                NumeroS(3) = Mid(Right(Str(cantidad), Len(Str(cantidad))), 4, 3)
-                NumeroS(4) = Left(Right(Str(cantidad), Len(Str(cantidad))), 2)
+                NumeroS(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), Len(Str(cantidad)) - 5, 3)
+                NumeroS(3) = Mid(Right(Str(cantidad), Len(Str(cantidad))), Len(Str(cantidad)) - 8, 3)
+                NumeroS(4) = Left(Right(Str(cantidad), Len(Str(cantidad)) - 1), Len(Str(cantidad)) - 10)
         End Select
         lg = 1
         Do While lg <> 0

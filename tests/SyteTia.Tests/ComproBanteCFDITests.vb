@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports SyteTia
 
 ''' <summary>
@@ -18,5 +19,15 @@ Public Class ComproBanteCFDITests
         c.GuardaComprobanteXml(ruta, c)
         Assert.Equal("traslado", c.fnCargarComprobante(ruta).tipoDeComprobante)
         File.Delete(ruta)
+    End Sub
+
+    ''' <summary>
+    ''' Un importe de ocho cifras se parte en grupos de tres desde la derecha para decirlo con letra.
+    ''' </summary>
+    <Fact>
+    Public Sub ImporteDeMillonesConLetra()
+        Dim conLetra As MethodInfo = GetType(ComproBanteCFDI).GetMethod("fnCantidadALetras", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Assert.Equal(" DOCE MILLONES CUATROCIENTOS CINCUENTA Y SEIS MIL SETECIENTOS OCHENTA Y NUEVE PESOS 50/100 M.N.",
+                     conLetra.Invoke(New ComproBanteCFDI(), New Object() {12456789.5}))
     End Sub
 End Class

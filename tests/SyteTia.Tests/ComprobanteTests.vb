@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports SyteTia
 
 ''' <summary>
@@ -82,5 +83,15 @@ Public Class ComprobanteTests
         xml.LoadXml(c.fnComprobanteATextoXml(c))
         Assert.Equal("A", xml.DocumentElement.GetAttribute("serie"))
         Assert.Empty(xml.DocumentElement.GetElementsByTagName("serie"))
+    End Sub
+
+    ''' <summary>
+    ''' Un importe de ocho cifras se parte en grupos de tres desde la derecha para decirlo con letra.
+    ''' </summary>
+    <Fact>
+    Public Sub ImporteDeMillonesConLetra()
+        Dim conLetra As MethodInfo = GetType(Comprobante).GetMethod("fnCantidadALetras", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Assert.Equal(" DOCE MILLONES CUATROCIENTOS CINCUENTA Y SEIS MIL SETECIENTOS OCHENTA Y NUEVE PESOS 50/100 M.N.",
+                     conLetra.Invoke(New Comprobante(), New Object() {12456789.5}))
     End Sub
 End Class
