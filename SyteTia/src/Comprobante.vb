@@ -72,10 +72,7 @@ Public Class Comprobante
             lversion = value
         End Set
     End Property
-    ''' <summary>
-    ''' Without XmlAttribute, XmlSerializer writes serie as a child element rather than an attribute
-    ''' like the other header values.
-    ''' </summary>
+    <System.Xml.Serialization.XmlAttribute()> _
     Public Property serie() As String Implements IComprobante.serie
         Get
             Return lserie
@@ -256,13 +253,15 @@ Public Class Comprobante
             End Select
         End Get
         Set(ByVal value As String)
-            ' Only "ingreso" and "egreso" are recognized, in any letter case. Any other text
-            ' leaves the previous value unchanged, and Nothing throws on ToLower.
+            ' Only "ingreso", "egreso" and "traslado" are recognized, in any letter case. Any
+            ' other text leaves the previous value unchanged, and Nothing throws on ToLower.
             Select Case value.ToLower()
                 Case "ingreso"
                     ltipoComprobante = TipoComprobantes.ETiposComprobante.Ingreso
                 Case "egreso"
                     ltipoComprobante = TipoComprobantes.ETiposComprobante.Egreso
+                Case "traslado"
+                    ltipoComprobante = TipoComprobantes.ETiposComprobante.Traslado
             End Select
         End Set
     End Property
@@ -505,12 +504,13 @@ Public Class Comprobante
                         For Each ret As Retencion In Me.Impuestos.Retenciones
                             cadena.Append(ret.impuesto & "|")
                             cadena.Append(ret.importe.ToString & "|")
-                            If Me.Impuestos.TotalImpuestosRetenidosSpecified Then
-                                If lhayErrores Then
-                                    cadena.Append(Me.Impuestos.totalImpuestosRetenidos.ToString & "|")
-                                End If
-                            End If
                         Next
+                        ' The withheld-tax total is appended once, after all withholdings.
+                        If Me.Impuestos.TotalImpuestosRetenidosSpecified Then
+                            If lhayErrores Then
+                                cadena.Append(Me.Impuestos.totalImpuestosRetenidos.ToString & "|")
+                            End If
+                        End If
                     End If
                 Catch ex As Exception
 
@@ -917,15 +917,17 @@ Public Class Comprobante
                 End If
             Case Is < 1000000000
                 iPos = 3
+                ' Groups are counted from the right, whatever the number of digits; the millions
+                ' group takes the digits left over after the leading space.
                 NumeroS(1) = Right(Right(Str(cantidad), Len(Str(cantidad))), 3)
-                NumeroS(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), 3, 3)
-                NumeroS(3) = Left(Right(Str(cantidad), Len(Str(cantidad))), 2)
+                NumeroS(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), Len(Str(cantidad)) - 5, 3)
+                NumeroS(3) = Left(Right(Str(cantidad), Len(Str(cantidad)) - 1), Len(Str(cantidad)) - 7)
             Case Is < 1000000000000
                 iPos = 4
                 NumeroS(1) = Right(Right(Str(cantidad), Len(Str(cantidad))), 3)
-                NumeroS(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), 7, 3)
-                NumeroS(3) = Mid(Right(Str(cantidad), Len(Str(cantidad))), 4, 3)
-                NumeroS(4) = Left(Right(Str(cantidad), Len(Str(cantidad))), 2)
+                NumeroS(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), Len(Str(cantidad)) - 5, 3)
+                NumeroS(3) = Mid(Right(Str(cantidad), Len(Str(cantidad))), Len(Str(cantidad)) - 8, 3)
+                NumeroS(4) = Left(Right(Str(cantidad), Len(Str(cantidad)) - 1), Len(Str(cantidad)) - 10)
         End Select
         lg = 1
         Do While lg <> 0

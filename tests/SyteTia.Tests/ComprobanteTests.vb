@@ -1,3 +1,5 @@
+Imports System.IO
+Imports System.Reflection
 Imports SyteTia
 
 ''' <summary>
@@ -45,5 +47,51 @@ Public Class ComprobanteTests
             c.AgregarConcepto(New Concepto With {.cantidad = 1, .unidad = "PIEZA", .descripcion = "AMOXICILINA 500MG", .valorUnitario = 80, .importe = 80})
         Next
         Assert.EndsWith("</Comprobante>", c.fnComprobanteATextoXml(c), StringComparison.Ordinal)
+    End Sub
+
+    ''' <summary>
+    ''' Con dos retenciones el total retenido va una sola vez, después de la última, como el total trasladado.
+    ''' </summary>
+    <Fact>
+    Public Sub TotalRetenidoVaUnaVezTrasLasRetenciones()
+        Dim c As Comprobante = NuevoComprobante()
+        c.Impuestos.Retenciones = New Retencion() {New Retencion With {.impuesto = "ISR", .importe = 20}, New Retencion With {.impuesto = "IVA", .importe = 21.33D}}
+        c.Impuestos.totalImpuestosRetenidos = 41.33D
+        Assert.EndsWith("|ISR|20.0000|IVA|21.3300|41.33||", c.fnObtenerCadenaOriginal())
+    End Sub
+
+    ''' <summary>
+    ''' Un comprobante de traslado guardado y vuelto a cargar sigue siendo de traslado.
+    ''' </summary>
+    <Fact>
+    Public Sub ComprobanteDeTrasladoConservaSuTipo()
+        Dim c As Comprobante = NuevoComprobante()
+        c.tipoDeComprobante = "traslado"
+        Dim ruta As String = Path.GetTempFileName()
+        c.GuardaComprobanteXml(ruta, c)
+        Assert.Equal("traslado", c.fnCargarComprobante(ruta).tipoDeComprobante)
+        File.Delete(ruta)
+    End Sub
+
+    ''' <summary>
+    ''' La serie va como atributo de la raíz, igual que el folio, como pide el esquema.
+    ''' </summary>
+    <Fact>
+    Public Sub SerieEsAtributoDelComprobante()
+        Dim c As Comprobante = NuevoComprobante()
+        Dim xml As New Xml.XmlDocument()
+        xml.LoadXml(c.fnComprobanteATextoXml(c))
+        Assert.Equal("A", xml.DocumentElement.GetAttribute("serie"))
+        Assert.Empty(xml.DocumentElement.GetElementsByTagName("serie"))
+    End Sub
+
+    ''' <summary>
+    ''' Un importe de ocho cifras se parte en grupos de tres desde la derecha para decirlo con letra.
+    ''' </summary>
+    <Fact>
+    Public Sub ImporteDeMillonesConLetra()
+        Dim conLetra As MethodInfo = GetType(Comprobante).GetMethod("fnCantidadALetras", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Assert.Equal(" DOCE MILLONES CUATROCIENTOS CINCUENTA Y SEIS MIL SETECIENTOS OCHENTA Y NUEVE PESOS 50/100 M.N.",
+                     conLetra.Invoke(New Comprobante(), New Object() {12456789.5}))
     End Sub
 End Class
