@@ -507,6 +507,7 @@ Public Class ComprobanteCFCBB
                 If String.IsNullOrEmpty(Emisor.ExpedidoEn.codigoPostal) Then
                     Return False
                 End If
+            End If
                 If lconceptos.Count = 0 Then
                     Return False
                 End If
@@ -545,8 +546,6 @@ Public Class ComprobanteCFCBB
                         End With
                     End If
                 Next
-
-            End If
 
             Return True
         Catch ex As Exception

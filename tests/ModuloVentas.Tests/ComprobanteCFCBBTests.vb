@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports System.Threading.Tasks
 Imports ModuloVentas
 
@@ -43,4 +44,31 @@ Public Class ComprobanteCFCBBTests
             Directory.Delete(carpeta, True)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Un comprobante con sus datos y su emisor, pero sin domicilio de expedición (que es opcional) y sin
+    ''' renglones, no es válido: la lista de conceptos se revisa aunque falte ExpedidoEn.
+    ''' </summary>
+    <Fact>
+    Public Sub ComprobanteSinExpedidoEnNiConceptosNoEsValido()
+        Dim c As New ComprobanteCFCBB()
+        c.folio = "15"
+        c.noAprobacionSICOFI = 123456
+        c.formaDePago = "PAGO EN UNA SOLA EXHIBICION"
+        c.tipoDeComprobante = "ingreso"
+        c.subTotal = 100
+        c.total = 116
+        c.Emisor.rfc = "FAR010101AB1"
+        c.Emisor.nombre = "FARMACIA DE PRUEBA"
+        With c.Emisor.DomicilioFiscal
+            .calle = "JUAREZ"
+            .municipio = "CULIACAN"
+            .estado = "SINALOA"
+            .pais = "MEXICO"
+            .codigoPostal = "80000"
+        End With
+        c.Emisor.ExpedidoEn = Nothing
+        Assert.False(CBool(GetType(ComprobanteCFCBB).GetMethod("fnValidarComprobante", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, Nothing)))
+    End Sub
+
 End Class
