@@ -777,7 +777,7 @@ Public Class ComprobanteCFCBB
             ElseIf texto = "MENOS UN MILLONES" Then
                 texto = "MENOS UN MILLON DE" & Moneda(1)
             ElseIf Left(texto, 12) = "MENOS UN MIL" And Not Left(texto, 13) = "MENOS UN MILL" Then
-                texto = Replace(texto, 6, 3, "")
+                texto = Left(texto, 5) & Mid(texto, 9)
             End If
         End If
 
@@ -793,8 +793,8 @@ Public Class ComprobanteCFCBB
             texto &= Moneda(1)
         End If
 
-        If Left(texto, 12) = " UN MILLON" Then
-            texto = Replace(texto, 11, 2, "")
+        If Left(texto, 12) = " UN MILLONES" Then
+            texto = Left(texto, 10) & Mid(texto, 13)
         End If
 
         ' Adding 1000 keeps two digits for the cents. For example, 5 gives " 1005", so "05".

@@ -71,4 +71,15 @@ Public Class ComprobanteCFCBBTests
         Assert.False(CBool(GetType(ComprobanteCFCBB).GetMethod("fnValidarComprobante", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, Nothing)))
     End Sub
 
+    ''' <summary>
+    ''' El importe con letra de un negativo de miles quita el «UN» de «MENOS UN MIL», y el de un millón y
+    ''' fracción dice «UN MILLON».
+    ''' </summary>
+    <Fact>
+    Public Sub ImporteConLetraDeMilesNegativosYDeUnMillon()
+        Dim letras As MethodInfo = GetType(ComprobanteCFCBB).GetMethod("fnCantidadALetras", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim c As New ComprobanteCFCBB()
+        Assert.Equal("MENOS MIL QUINIENTOS PESOS 00/100 M.N.", CStr(letras.Invoke(c, New Object() {-1500.0})))
+        Assert.Equal(" UN MILLON QUINIENTOS MIL PESOS 00/100 M.N.", CStr(letras.Invoke(c, New Object() {1500000.0})))
+    End Sub
 End Class
