@@ -282,7 +282,7 @@ Public Class Cotizaciones
                         .Add("@codigoProducto", SqlDbType.Int).Value = codigoProducto
                         .Add("@renglon", SqlDbType.Int).Value = renglon
                         .Add("@codigoRelacionado", SqlDbType.VarChar, 13).Value = codigoRelacionado
-                        .Add("@cantidad", SqlDbType.Int).Value = cantidad
+                        .Add("@cantidad", SqlDbType.SmallMoney).Value = cantidad
                         .Add("@precioUnitario", SqlDbType.Money).Value = precioUnitario
                         .Add("@porcentajeDescuento", SqlDbType.Money).Value = porcentajeDescuento
                         .Add("@importeDescuento", SqlDbType.Money).Value = importeDescuento

@@ -366,6 +366,23 @@ Public Class CajaTests
     End Sub
 
     ''' <summary>
+    ''' El renglón de una cotización guarda su cantidad con fracción.
+    ''' </summary>
+    <Fact>
+    Public Sub CotizacionGuardaLaCantidadConFraccion()
+        Dim cotizaciones As New Cotizaciones(cn)
+        Dim folioCotizacion As String = Folio("Z")
+        Dim ds As New CotizacionesDS
+        ds.venCotizaconesCab.AddvenCotizaconesCabRow(folioCotizacion, 1, Now, Now.AddHours(48), "C", cliente, 0, 0, usuario, usuario, 1, 72.5, 0, 11.6, 0, 0, "P", "V", "", "", New Date(1900, 1, 1))
+        ds.venCotizacionesDet.AddvenCotizacionesDetRow(folioCotizacion, 1, producto, 1, "", codigo, 1.25, 58, 0, 0, 0, 1, 16, 11.6, 20)
+        Assert.True(cotizaciones.Guardar(True, ds.venCotizaconesCab, ds.venCotizacionesDet))
+
+        Dim leida As New CotizacionesDS
+        cotizaciones.FillData(folioCotizacion, 1, False, leida)
+        Assert.Equal(1.25, leida.venCotizacionesDet(0).cantidad)
+    End Sub
+
+    ''' <summary>
     ''' Una factura guardada se vuelve a cargar, cabecera y renglones, y se le quita su renglón: al guardarla
     ''' la cabecera, sin cambios, queda como estaba y el renglón sale de la base.
     ''' </summary>
