@@ -710,15 +710,17 @@ Public Class ComprobanteCFCBB
                 End If
             Case Is < 1000000000
                 Grupo = 3
+                ' Groups are counted from the right, whatever the number of digits; the millions
+                ' group takes the digits left over after the leading space.
                 Posicion(1) = Right(Right(Str(cantidad), Len(Str(cantidad))), 3)
-                Posicion(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), 3, 3)
-                Posicion(3) = Left(Right(Str(cantidad), Len(Str(cantidad))), 2)
+                Posicion(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), Len(Str(cantidad)) - 5, 3)
+                Posicion(3) = Left(Right(Str(cantidad), Len(Str(cantidad)) - 1), Len(Str(cantidad)) - 7)
             Case Is < 1000000000000
                 Grupo = 4
                 Posicion(1) = Right(Right(Str(cantidad), Len(Str(cantidad))), 3)
-                Posicion(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), 7, 3)
-                Posicion(3) = Mid(Right(Str(cantidad), Len(Str(cantidad))), 4, 3)
-                Posicion(4) = Left(Right(Str(cantidad), Len(Str(cantidad))), 2)
+                Posicion(2) = Mid(Right(Str(cantidad), Len(Str(cantidad))), Len(Str(cantidad)) - 5, 3)
+                Posicion(3) = Mid(Right(Str(cantidad), Len(Str(cantidad))), Len(Str(cantidad)) - 8, 3)
+                Posicion(4) = Left(Right(Str(cantidad), Len(Str(cantidad)) - 1), Len(Str(cantidad)) - 10)
         End Select
 
         NumeroPalabras = 1

@@ -986,7 +986,7 @@ Public Class Comprobante
             ElseIf SsNumero = "MENOS UN MILLONES" Then
                 SsNumero = "MENOS UN MILLON DE" + Sign(1)
             ElseIf Left(SsNumero, 12) = "MENOS UN MIL" And Left(SsNumero, 13) <> "MENOS UN MILL" Then
-                SsNumero = Replace(SsNumero, 6, 3, "")
+                SsNumero = Left(SsNumero, 5) & Mid(SsNumero, 9)
             End If
         End If
 
@@ -996,7 +996,7 @@ Public Class Comprobante
             SsNumero = SsNumero + " DE" + Sign(1)
         End If
         If Right(SsNumero, Len(Sign(1))) <> Sign(1) Then SsNumero = SsNumero + Sign(1)
-        If Left(SsNumero, 12) = " UN MILLON" Then SsNumero = Replace(SsNumero, 11, 2, "")
+        If Left(SsNumero, 12) = " UN MILLONES" Then SsNumero = Left(SsNumero, 10) & Mid(SsNumero, 13)
         ' Adding 1000 keeps two digits for the cents. 5 cents gives " 1005", which becomes "05".
         Return SsNumero + " " + Right(Str(Centavos + 1000), 2) + "/100 M.N."
     End Function

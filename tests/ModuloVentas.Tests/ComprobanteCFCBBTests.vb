@@ -76,10 +76,12 @@ Public Class ComprobanteCFCBBTests
     ''' fracción dice «UN MILLON».
     ''' </summary>
     <Fact>
-    Public Sub ImporteConLetraDeMilesNegativosYDeUnMillon()
+    Public Sub ImporteConLetraDeMilesNegativosYDeMillones()
         Dim letras As MethodInfo = GetType(ComprobanteCFCBB).GetMethod("fnCantidadALetras", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim c As New ComprobanteCFCBB()
         Assert.Equal("MENOS MIL QUINIENTOS PESOS 00/100 M.N.", CStr(letras.Invoke(c, New Object() {-1500.0})))
         Assert.Equal(" UN MILLON QUINIENTOS MIL PESOS 00/100 M.N.", CStr(letras.Invoke(c, New Object() {1500000.0})))
+        Assert.Equal(" DOCE MILLONES CUATROCIENTOS CINCUENTA Y SEIS MIL SETECIENTOS OCHENTA Y NUEVE PESOS 50/100 M.N.",
+                     CStr(letras.Invoke(c, New Object() {12456789.5})))
     End Sub
 End Class

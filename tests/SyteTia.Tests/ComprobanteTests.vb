@@ -89,9 +89,11 @@ Public Class ComprobanteTests
     ''' Un importe de ocho cifras se parte en grupos de tres desde la derecha para decirlo con letra.
     ''' </summary>
     <Fact>
-    Public Sub ImporteDeMillonesConLetra()
+    Public Sub ImporteConLetraDeMillonesYDeMilesNegativos()
         Dim conLetra As MethodInfo = GetType(Comprobante).GetMethod("fnCantidadALetras", BindingFlags.NonPublic Or BindingFlags.Instance)
         Assert.Equal(" DOCE MILLONES CUATROCIENTOS CINCUENTA Y SEIS MIL SETECIENTOS OCHENTA Y NUEVE PESOS 50/100 M.N.",
                      conLetra.Invoke(New Comprobante(), New Object() {12456789.5}))
+        Assert.Equal("MENOS MIL QUINIENTOS PESOS 00/100 M.N.", conLetra.Invoke(New Comprobante(), New Object() {-1500.0}))
+        Assert.Equal(" UN MILLON QUINIENTOS MIL PESOS 00/100 M.N.", conLetra.Invoke(New Comprobante(), New Object() {1500000.0}))
     End Sub
 End Class
