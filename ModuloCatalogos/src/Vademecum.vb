@@ -474,7 +474,7 @@ Public Class Vademecum
                         .prPropaganda = nodeBase("a:PROPAGANDA").InnerXml
                         .prRegistro = nodeBase("a:REGISTRO").InnerXml
                         .prClasificacion = nodeBase("a:CLASIFICACIONSSA").InnerXml
-                        .prFechaActualizacion = IIf(nodeBase("a:FECHAACTUALIZACION").InnerXml.Length = 8, nodeBase("a:FECHAACTUALIZACION").InnerXml.ToString.Substring(6, 2) & "/" & nodeBase("a:FECHAACTUALIZACION").InnerXml.Substring(4, 2) & "/" & nodeBase("a:FECHAACTUALIZACION").InnerXml.Substring(0, 4), nodeBase("a:FECHAACTUALIZACION").InnerXml)
+                        .prFechaActualizacion = If(nodeBase("a:FECHAACTUALIZACION").InnerXml.Length = 8, nodeBase("a:FECHAACTUALIZACION").InnerXml.ToString.Substring(6, 2) & "/" & nodeBase("a:FECHAACTUALIZACION").InnerXml.Substring(4, 2) & "/" & nodeBase("a:FECHAACTUALIZACION").InnerXml.Substring(0, 4), nodeBase("a:FECHAACTUALIZACION").InnerXml)
                         .prIngredientes = nodeBase("a:LSINGREDIENTE").InnerXml
                         .prIndicaciones = nodeBase("a:LSINDICACION").InnerXml
                         .prContraindicaciones = nodeBase("a:LSCONTRAINDICACION").InnerXml

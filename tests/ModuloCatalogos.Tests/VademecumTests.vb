@@ -34,4 +34,16 @@ Public Class VademecumTests
         Assert.Equal(New String() {"RESFRIX", "DOLOFLEX"}, vademecum.MarcasPorPrincipioActivo("PARACETAMOL", False).Select(Function(m) m.prDescripcion).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub ProductoSinFechaDeActualizacionSeCarga()
+        Dim vademecum As New Vademecum
+        Assert.True(vademecum.ObtenerInformacionPorMarca("IBUNAL"))
+        ' La respuesta trae la fecha de actualización vacía
+        Dim respuesta As Xml.XmlDocument = GetType(Vademecum).GetField("lresult", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(vademecum)
+        respuesta.GetElementsByTagName("a:FECHAACTUALIZACION")(0).InnerXml = ""
+        Dim producto As VademecumProducto = vademecum.ObtenerProducto("IBUNAL", "TABLETAS 400 MG, CAJA CON 10", TipoConsultaVademecum.Marca)
+        Assert.Equal("", producto.prFechaActualizacion)
+        Assert.Equal("IBUPROFENO", producto.prIngredientes)
+    End Sub
+
 End Class
