@@ -325,7 +325,7 @@ Public Class Vademecum
         If lnodeList.Count > 0 Then
             Return New ValidaCredencialesResult(lnodeList(0).ChildNodes(0).InnerXml, lnodeList(0).ChildNodes(1).InnerXml)
         End If
-        Return New ValidaCredencialesResult(String.Empty, String.Empty)
+        Return New ValidaCredencialesResult("0", String.Empty)
     End Function
 
     Public Function ObtenerInformacionPorMarca(ByVal texto As String) As Boolean

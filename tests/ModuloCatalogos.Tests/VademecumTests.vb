@@ -46,4 +46,28 @@ Public Class VademecumTests
         Assert.Equal("IBUPROFENO", producto.prIngredientes)
     End Sub
 
+    <Fact>
+    Public Sub ValidacionSinResultadoDaUnResultadoVacio()
+        Dim puerto As Integer = 8240 + New Random().Next(50)
+        Dim escucha As New Net.HttpListener
+        escucha.Prefixes.Add(String.Format("http://127.0.0.1:{0}/", puerto))
+        escucha.Start()
+        Try
+            ' El servicio contesta sin el nodo ValidaCredencialesXResult
+            Task.Run(Sub()
+                         Dim contexto As Net.HttpListenerContext = escucha.GetContext()
+                         Dim cuerpo As Byte() = Text.Encoding.UTF8.GetBytes("<ValidaCredencialesXResponse xmlns=""http://tempuri.org/"" />")
+                         contexto.Response.OutputStream.Write(cuerpo, 0, cuerpo.Length)
+                         contexto.Response.Close()
+                     End Sub)
+            Dim vademecum As New Vademecum
+            GetType(Vademecum).GetField("URL_SERVICIO", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(vademecum, String.Format("http://127.0.0.1:{0}/wsMobile.svc/", puerto))
+            Dim resultado As ValidaCredencialesResult = vademecum.ValidarCredenciales()
+            Assert.Equal(0, resultado.Codigo)
+            Assert.Equal("", resultado.Mensaje)
+        Finally
+            escucha.Close()
+        End Try
+    End Sub
+
 End Class
