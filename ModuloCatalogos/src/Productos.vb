@@ -444,9 +444,10 @@ Public Class Productos
     ''' Writes the loaded product and its child rows through the inherited afectarBD. Products go
     ''' first so that a newly generated codigoProducto can be stamped on the barcode and supplier
     ''' rows before they are inserted. Every barcode and supplier row is inserted on each save,
-    ''' whatever its own row state. For an existing product the old child rows are deleted first, so
-    ''' the child tables must hold the full set, not just the changes. Runs inside whatever
-    ''' transaction the connection has open; Guardar opens one when asked.
+    ''' whatever its own row state, except after a deleted product, whose codes go with it. For an
+    ''' existing product the old child rows are deleted first, so the child tables must hold the
+    ''' full set, not just the changes. Runs inside whatever transaction the connection has open;
+    ''' Guardar opens one when asked.
     ''' </summary>
     Private Function afectarBD() As Boolean
         Dim ldrProductos As ProductosDS.ProductosDTRow
@@ -464,9 +465,12 @@ Public Class Productos
 
                 With ldrProductos
                     ' A deleted row can only be read in its original version: upEProductos gets its
-                    ' code and removes the product with its codes.
+                    ' code and removes the product with its codes. The codes loaded for it are
+                    ' dropped too, so the loops below do not insert them again.
                     If .RowState = DataRowState.Deleted Then
                         MyBase.afectarBD("catProductosCat", "upEProductos", "", 1, "codigoProducto", .Item("codigoProducto", DataRowVersion.Original))
+                        ldtProductosCodigos.Clear()
+                        ldtProductosProveedoresCodigos.Clear()
                         Continue For
                     End If
                     ' Procedure choice by row state. Added rows, and Modified rows with

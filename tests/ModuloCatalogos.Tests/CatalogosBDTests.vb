@@ -130,6 +130,7 @@ Public Class CatalogosBDTests
             Assert.True(cambiado.Guardar(True))
             Assert.False(New Productos(NuevaConexion()).fillData(codigoProducto))
             Assert.False(New Productos(NuevaConexion()).fillData(codigo))
+            Assert.Equal(0L, CLng(Ejecutar("SELECT COUNT(*) FROM catProductosCodigosCat WHERE codigoProducto = @p0", codigoProducto)))
             Assert.Equal(0L, CLng(Ejecutar("SELECT COUNT(*) FROM catProductosProveedoresCodigosCat WHERE codigoProducto = @p0", codigoProducto)))
         Finally
             Ejecutar("DELETE FROM catProductosCodigosCat WHERE codigoRelacionado LIKE @p0", "75" & sufijo & "%")
