@@ -39,17 +39,41 @@ CREATE TABLE IF NOT EXISTS catFormasPagoDenominacionesCat (
 
 DELIMITER //
 
--- Opcion 1: el foliador (FoliosDT); 4: el folio siguiente, prefijo y nueve dígitos (FolioConsecutivoDT).
--- Los foliadores que comparten prefijo (recargas, pagos de servicios y pagos electrónicos van a la misma
--- tabla y los busca la letra S) siguen un solo consecutivo: el mayor de los del mismo prefijo, más uno.
+-- Opcion 1: el foliador (FoliosDT); 4: el folio siguiente, prefijo y nueve dígitos (FolioConsecutivoDT), que
+-- queda dado: el consecutivo del foliador avanza a él en el mismo paso. Los foliadores que comparten prefijo
+-- (recargas, pagos de servicios y pagos electrónicos van a la misma tabla y los busca la letra S) siguen un
+-- solo consecutivo: el mayor de los del mismo prefijo, más uno. Cada foliador del prefijo se lee bloqueado por
+-- su llave, en orden, hasta que termina la transacción (la del llamador, o una propia si no hay), así que dos
+-- usuarios que piden folio del mismo prefijo a la vez no reciben el mismo y los de otros prefijos no esperan.
 CREATE OR REPLACE PROCEDURE upCFolios(IN `@codigoFolio` SMALLINT, IN `@descripcionFolio` VARCHAR(20),
                                       IN `@tipoConsulta` TINYINT, IN `@consulta` TINYINT, IN `@opcion` TINYINT)
 BEGIN
+    DECLARE vPrefijo VARCHAR(1);
+    DECLARE vCodigo SMALLINT;
+    DECLARE vConsecutivo INT;
+    DECLARE vFin TINYINT(1) DEFAULT 0;
+    DECLARE vPropia TINYINT(1) DEFAULT @@in_transaction = 0;
+    DECLARE cPrefijo CURSOR FOR SELECT codigoFolio FROM cnfFoliosCnf WHERE LEFT(prefijoFolio, 1) = vPrefijo ORDER BY codigoFolio;
+    DECLARE CONTINUE HANDLER FOR NOT FOUND SET vFin = 1;
+    DECLARE EXIT HANDLER FOR SQLEXCEPTION
+    BEGIN
+        IF vPropia THEN ROLLBACK; END IF;
+        RESIGNAL;
+    END;
     IF `@opcion` = 4 THEN
-        SELECT CONCAT(LEFT(f.prefijoFolio, 1), LPAD(MAX(o.consecutivo) + 1, 9, '0')) AS Folio
-          FROM cnfFoliosCnf f JOIN cnfFoliosCnf o ON LEFT(o.prefijoFolio, 1) = LEFT(f.prefijoFolio, 1)
-         WHERE f.codigoFolio = `@codigoFolio`
-         GROUP BY f.prefijoFolio;
+        IF vPropia THEN START TRANSACTION; END IF;
+        SELECT LEFT(prefijoFolio, 1) INTO vPrefijo FROM cnfFoliosCnf WHERE codigoFolio = `@codigoFolio`;
+        OPEN cPrefijo;
+        foliadores: LOOP
+            FETCH cPrefijo INTO vCodigo;
+            IF vFin THEN LEAVE foliadores; END IF;
+            SELECT GREATEST(IFNULL(vConsecutivo, consecutivo), consecutivo) INTO vConsecutivo FROM cnfFoliosCnf
+             WHERE codigoFolio = vCodigo FOR UPDATE;
+        END LOOP;
+        CLOSE cPrefijo;
+        UPDATE cnfFoliosCnf SET consecutivo = vConsecutivo + 1 WHERE codigoFolio = `@codigoFolio`;
+        IF vPropia THEN COMMIT; END IF;
+        SELECT CONCAT(vPrefijo, LPAD(vConsecutivo + 1, 9, '0')) AS Folio FROM DUAL WHERE vPrefijo IS NOT NULL;
     ELSE
         SELECT codigoFolio, descripcionFolio, prefijoFolio, consecutivo FROM cnfFoliosCnf
          WHERE `@tipoConsulta` <> 1 OR codigoFolio = `@codigoFolio`

@@ -172,18 +172,13 @@ Public Class Folios
     Public Function GeneraFolio(ByVal foliador As ConfiguracionesEspeciales.Foliadores) As String
         Try
             Dim Foliodt As New FoliosDS.FolioConsecutivoDTDataTable
-            ' The foliador value is passed as the short folio code. Option 4 reads the current
-            ' folio.
+            ' The foliador value is passed as the short folio code. Option 4 gives the next folio
+            ' and advances the foliador to it in the same step, with the foliadores locked, so two
+            ' users asking at the same moment never get the same folio.
             Foliodt = TraeFolio(foliador, uTipoConsulta.Uno, Consulta.Catalogo, 4)
             If Foliodt.Rows.Count > 0 Then
                 Dim row As FoliosDS.FolioConsecutivoDTRow = Foliodt.Rows(0)
                 Dim Folio As String = row.Folio
-                ' The last 9 characters must be digits or the conversion throws. For example,
-                ' Folio "F000001234" gives 1234.
-                Dim Consecutivo As Integer = Microsoft.VisualBasic.Right(Folio, 9)
-                ' Option 2 of dbo.upMFolios receives the number just read. No transaction is
-                ' opened here, unlike ActualizaFolioTransaccion.
-                ActualizaConsecutivo(foliador, Consecutivo, 2)
                 Return Folio
             Else
                 ' An empty string means no folio row was found. No update is made in that case.
@@ -218,6 +213,7 @@ Public Class Folios
     Public Function GeneraFolioVenta(ByVal codigoFolio As Short, ByVal Año As String) As String
         Try
             Dim Foliodt As New FoliosDS.FolioConsecutivoDTDataTable
+            ' Option 4 gives the next folio and advances the foliador to it, as in GeneraFolio.
             Foliodt = TraeFolio(codigoFolio, uTipoConsulta.Uno, Consulta.Catalogo, 4)
             If Foliodt.Rows.Count > 0 Then
                 Dim row As FoliosDS.FolioConsecutivoDTRow = Foliodt.Rows(0)
@@ -229,7 +225,6 @@ Public Class Folios
                 ' example "V" & Año & "0001234". PadLeft never cuts, so a number of 8 or more
                 ' digits makes the folio longer.
                 Folio = Tipo & Año & Consecutivo.ToString.Trim.PadLeft(7, "0")
-                ActualizaConsecutivo(codigoFolio, Consecutivo, 2)
                 Return Folio
             Else
                 Return ""

@@ -52,4 +52,27 @@ Public Class FoliosContadorTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub DosUsuariosALaVezNoRepitenFolios()
+        Dim lFoliador As ConfiguracionesEspeciales.Foliadores = ConfiguracionesEspeciales.Foliadores.Cotizaciones
+        Dim lsPrimero As String = New Folios(NuevaConexion()).GeneraFolio(lFoliador)
+        Dim lDados As New Concurrent.ConcurrentBag(Of String)
+        'dos cajas, cada una con su conexión, piden folios del mismo foliador al mismo tiempo
+        Dim lCaja As Threading.ThreadStart = Sub()
+                                                 Dim lFolios As New Folios(NuevaConexion())
+                                                 For i As Integer = 1 To 25
+                                                     lDados.Add(lFolios.GeneraFolio(lFoliador))
+                                                 Next
+                                             End Sub
+        Dim lCajas As New List(Of Threading.Thread) From {New Threading.Thread(lCaja), New Threading.Thread(lCaja)}
+        Try
+            lCajas.ForEach(Sub(t) t.Start())
+            lCajas.ForEach(Sub(t) t.Join())
+            Assert.Equal(50, lDados.Count)
+            Assert.Equal(50, lDados.Distinct().Count())
+        Finally
+            Call New Folios(NuevaConexion()).ActualizaConsecutivo(lFoliador, CInt(lsPrimero.Substring(1)) - 1, 2)
+        End Try
+    End Sub
+
 End Class
