@@ -313,12 +313,13 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
     Private Sub txtCodigoPostal_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtCodigoPostal.Validating
         Try
-            ' This handler never updates codigoPostal, so the guard compares against the code last
-            ' stored by LLenaColoniasPorCP.
+            ' codigoPostal holds the code whose neighbourhoods are loaded, so an unchanged code
+            ' skips the refill.
             If codigoPostal = txtCodigoPostal.Text Then Exit Sub
 
-            ' An empty postal code leaves the neighbourhood table as it was.
+            ' An empty postal code leaves the neighbourhood table, and codigoPostal, as they were.
             If txtCodigoPostal.Text.Length > 0 Then
+                codigoPostal = txtCodigoPostal.Text
                 lSucursales.FillDataColonias(ldtColonias, txtCodigoPostal.Text)
             End If
 
@@ -535,11 +536,12 @@ Partial Public Class cnfFrmConfiguracionGeneral
 
         Try
 
-            ' codigoExpedidoPostal changes only in LLenaColoniasPorCPExpedido and the copy code,
-            ' not in this handler.
+            ' codigoExpedidoPostal holds the code whose invoice neighbourhoods are loaded (or the
+            ' code the copy code set), so an unchanged code skips the refill.
             If codigoExpedidoPostal = txtExpedidoCP.Text Then Exit Sub
 
             If txtExpedidoCP.Text.Length > 0 Then
+                codigoExpedidoPostal = txtExpedidoCP.Text
                 lSucursales.FillDataColonias(ldtExpedidoColonias, txtExpedidoCP.Text)
             End If
 

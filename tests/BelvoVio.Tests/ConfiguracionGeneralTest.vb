@@ -165,4 +165,45 @@ Public Class ConfiguracionGeneralTest
                          End Sub)
     End Sub
 
+    ''' <summary>
+    ''' En los datos de la farmacia, al salir del código postal se llenan las colonias del código escrito: con otro
+    ''' código salen las suyas, y al regresar al código con que abrió la pantalla vuelven las de ese código.
+    ''' </summary>
+    <Fact>
+    Public Sub RegresarAlCodigoPostalCargadoVuelveALlenarSusColonias()
+        Dim cn As New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
+        Dim anterior As Object = Nothing
+        Using c As New SqlClient.SqlConnection("Data Source=127.0.0.1;Initial Catalog=BDBelvoVioDesarrollo;User ID=sa;Password=suplente")
+            c.Open()
+            Dim cmd As New SqlClient.SqlCommand("SELECT codigoPostal FROM catSucursalesCat WHERE codigoSucursal = 1", c)
+            anterior = cmd.ExecuteScalar()
+            cmd.CommandText = "UPDATE catSucursalesCat SET codigoPostal = '99801' WHERE codigoSucursal = 1"
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = "INSERT INTO catColoniasCPCat (codigoPais, codigoEstado, codigoMunicipio, codigoPostal, colonia) VALUES " &
+                              "(484, 0, '0', '99801', 'COLONIA CNF UNO'), (484, 0, '0', '99802', 'COLONIA CNF DOS')"
+            cmd.ExecuteNonQuery()
+        End Using
+        Try
+            EnLaPantalla(cn, Sub(f, mensajes)
+                                 Dim cp As C1.Win.C1Input.C1TextBox = CType(Miembro(f, "txtCodigoPostal"), C1.Win.C1Input.C1TextBox)
+                                 Dim colonias As DataTable = CType(Miembro(f, "ldtColonias"), DataTable)
+                                 Assert.Equal("99801", cp.Text)
+                                 For Each codigo As String In {"99802", "99801"}
+                                     cp.Value = codigo
+                                     Llamar(f, "txtCodigoPostal_Validating", cp, New System.ComponentModel.CancelEventArgs())
+                                     Assert.Equal({If(codigo = "99801", "COLONIA CNF UNO", "COLONIA CNF DOS")}, colonias.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("colonia"))).ToArray())
+                                 Next
+                             End Sub)
+        Finally
+            Using c As New SqlClient.SqlConnection("Data Source=127.0.0.1;Initial Catalog=BDBelvoVioDesarrollo;User ID=sa;Password=suplente")
+                c.Open()
+                Dim cmd As New SqlClient.SqlCommand("UPDATE catSucursalesCat SET codigoPostal = @cp WHERE codigoSucursal = 1", c)
+                cmd.Parameters.AddWithValue("@cp", If(anterior, DBNull.Value))
+                cmd.ExecuteNonQuery()
+                cmd.CommandText = "DELETE FROM catColoniasCPCat WHERE codigoPostal IN ('99801', '99802')"
+                cmd.ExecuteNonQuery()
+            End Using
+        End Try
+    End Sub
+
 End Class
