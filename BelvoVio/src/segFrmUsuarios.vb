@@ -378,6 +378,7 @@ Public Class segFrmUsuarios
             End If
             Return lExito
         Catch ex As Exception
+            lcnConexion.RollbackTran()
             Throw New Exception("Error al tratar de guardar el usuario", ex)
         End Try
     End Function
