@@ -456,7 +456,8 @@ Partial Public Class cajFrmCapturaVentas
                                     End If
 
                                     ' A loaded customer's price level selects the sale price.
-                                    ' Without a customer, the final price is used.
+                                    ' Without a customer, the final price is used, and it is also
+                                    ' the maximum public price, net of IVA as in the customer branch.
                                     If lclsClientes.hayDatos Then
                                         Select Case lclsClientes.prUnRegistro(Clientes.campo.precio)
                                             Case tipoPrecio.FinalVenta
@@ -484,6 +485,10 @@ Partial Public Class cajFrmCapturaVentas
                                         lImporteDescuento = lPrecioMaximoPublico - precioVentaNuevoSinIva
                                     Else
                                         precioVenta = lclsProductos.prUnRegistro(Productos.campo.precioFinal)
+                                        lPrecioMaximoPublico = precioVenta
+                                        If CBool(lclsProductos.prUnRegistro(Productos.campo.precio)) Then
+                                            lPrecioMaximoPublico = lPrecioMaximoPublico / (1 + (lClsConfiguracionGeneral.prTasaIVASucursal / 100))
+                                        End If
                                     End If
                                     Dim piezasComprar As Double = CDbl(.Item("piezasPorComprar"))
                                     Dim piezasGratis As Double = CDbl(.Item("piezasGratis") + .Item("piezasPendientes"))

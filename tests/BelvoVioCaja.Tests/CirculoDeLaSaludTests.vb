@@ -122,12 +122,15 @@ Public Class CirculoDeLaSaludTests
     ''' <summary>
     ''' En la venta (cajFrmCapturaVentas) con una pieza de un producto de 100, el programa regresa otro producto, de 50,
     ''' que no está en la venta con 2 piezas por comprar y 1 gratis; aplicados los beneficios (F9 en su pantalla), su
-    ''' renglón nuevo lleva las 3 piezas y cobra las 2 pagadas: 100 repartidos en las 3, no 0.01 cada una. El programa
+    ''' renglón nuevo lleva las 3 piezas y cobra las 2 pagadas: 100 repartidos en las 3, no 0.01 cada una; su precio
+    ''' máximo es el suyo, 50, con el cliente de la venta y sin cliente (no los 100 del producto que ya estaba). El programa
     ''' es un servicio de la prueba que contesta GetBonusProductList con ese beneficio (el sustituto sólo regresa
     ''' productos que no están en la venta con sus piezas pendientes, sin piezas por comprar).
     ''' </summary>
-    <Fact>
-    Public Sub ProductoDelBeneficioFueraDeLaVentaCobraSusPiezasPorComprar()
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub ProductoDelBeneficioFueraDeLaVentaCobraSusPiezasPorComprar(ByVal sinCliente As Boolean)
         Dim azar As New Random()
         Dim enVenta As Integer = 250000 + azar.Next(49999)
         Dim beneficio As Integer = enVenta + 50000
@@ -160,6 +163,7 @@ Public Class CirculoDeLaSaludTests
             f.Show()
             Application.DoEvents()
             contestador.Start()
+            If sinCliente Then f.GetType().GetField("lclsClientes", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, New ModuloCatalogos.Clientes(cn))
             Dim entrada As Control = Miembro(f, "txtEntradaDatos")
             entrada.Text = "98" & enVenta & "01"
             GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(entrada, {New PreviewKeyDownEventArgs(Keys.Enter)})
@@ -176,6 +180,7 @@ Public Class CirculoDeLaSaludTests
             Assert.True(renglon IsNot Nothing, String.Join(" / ", mensajes))
             Assert.Equal(3.0, CDbl(renglon.cantidad))
             Assert.Equal(100.0, Math.Round(CDbl(renglon.precioUnitario) * CDbl(renglon.cantidad), 2))
+            Assert.Equal(50.0, CDbl(renglon.precioMaximoPublico))
         Finally
             contestador.Start()
             If f IsNot Nothing Then f.Close()
