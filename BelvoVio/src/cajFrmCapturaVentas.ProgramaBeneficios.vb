@@ -519,15 +519,23 @@ Partial Public Class cajFrmCapturaVentas
                                             precioUnitario = 0.01
                                         End If
 
-                                        importeTotalDescuento = lPrecioMaximoPublico - (precioUnitario / (1 + (lClsConfiguracionGeneral.prTasaIVASucursal / 100)))
-                                        porcentajeDescuento = (1 - (precioUnitario / (1 + (lClsConfiguracionGeneral.prTasaIVASucursal / 100))) / lPrecioMaximoPublico) * 100
+                                        ' The discount compares net prices: IVA is taken out of the unit
+                                        ' price only when the product's price carries it, as it is out of
+                                        ' lPrecioMaximoPublico.
+                                        Dim factorIvaProducto As Double = 1
+                                        If CBool(lclsProductos.prUnRegistro(Productos.campo.precio)) Then
+                                            factorIvaProducto = 1 + (lClsConfiguracionGeneral.prTasaIVASucursal / 100)
+                                        End If
+                                        importeTotalDescuento = lPrecioMaximoPublico - (precioUnitario / factorIvaProducto)
+                                        porcentajeDescuento = (1 - (precioUnitario / factorIvaProducto) / lPrecioMaximoPublico) * 100
+                                        ' The line amount is computed from this price, with or without IVA.
+                                        precioUnitarioIVA = precioUnitario
                                         Dim importeIVA As Decimal
                                         Dim tasaIVA As Decimal
                                         ' Tax fields are filled only when the product's price
                                         ' carries IVA. Otherwise the rate and amount are 0.
                                         If CBool(lclsProductos.prUnRegistro(Productos.campo.precio)) Then
                                             importeIVA = (lPrecioMaximoPublico - importeTotalDescuento) * (lClsConfiguracionGeneral.prTasaIVASucursal / 100)
-                                            precioUnitarioIVA = precioUnitario
                                             tasaIVA = lClsConfiguracionGeneral.prTasaIVASucursal
                                         Else
                                             importeIVA = 0

@@ -122,8 +122,9 @@ Public Class CirculoDeLaSaludTests
     ''' <summary>
     ''' En la venta (cajFrmCapturaVentas) con una pieza de un producto de 100, el programa regresa otro producto, de 50,
     ''' que no está en la venta con 2 piezas por comprar y 1 gratis; aplicados los beneficios (F9 en su pantalla), su
-    ''' renglón nuevo lleva las 3 piezas y cobra las 2 pagadas: 100 repartidos en las 3, no 0.01 cada una; su precio
-    ''' máximo es el suyo, 50, con el cliente de la venta y sin cliente (no los 100 del producto que ya estaba). El programa
+    ''' renglón nuevo lleva las 3 piezas y cobra las 2 pagadas: 100 repartidos en las 3, no 0.01 cada una, y su importe
+    ''' es ese, no 0. Su precio máximo es el suyo, 50, con el cliente de la venta y sin cliente (no los 100 del producto
+    ''' que ya estaba), y como no lleva IVA su descuento es 50 − 33.33 sin quitarle IVA al precio. El programa
     ''' es un servicio de la prueba que contesta GetBonusProductList con ese beneficio (el sustituto sólo regresa
     ''' productos que no están en la venta con sus piezas pendientes, sin piezas por comprar).
     ''' </summary>
@@ -181,6 +182,7 @@ Public Class CirculoDeLaSaludTests
             Assert.Equal(3.0, CDbl(renglon.cantidad))
             Assert.Equal(100.0, Math.Round(CDbl(renglon.precioUnitario) * CDbl(renglon.cantidad), 2))
             Assert.Equal(50.0, CDbl(renglon.precioMaximoPublico))
+            Assert.Equal({100.0, 16.67}, {Math.Round(CDbl(renglon.importe), 2), Math.Round(CDbl(renglon.importeTotalDescuento), 2)})
         Finally
             contestador.Start()
             If f IsNot Nothing Then f.Close()
