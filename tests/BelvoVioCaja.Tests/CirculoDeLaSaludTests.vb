@@ -122,12 +122,16 @@ Public Class CirculoDeLaSaludTests
     ''' <summary>
     ''' En la venta (cajFrmCapturaVentas) con una pieza de un producto de 100, el programa regresa otro producto, de 50,
     ''' que no está en la venta con 2 piezas por comprar y 1 gratis; aplicados los beneficios (F9 en su pantalla), su
-    ''' renglón nuevo lleva las 3 piezas y cobra las 2 pagadas: 100 repartidos en las 3, no 0.01 cada una. El programa
+    ''' renglón nuevo lleva las 3 piezas y cobra las 2 pagadas: 100 repartidos en las 3, no 0.01 cada una, y su importe
+    ''' es ese, no 0. Su precio máximo es el suyo, 50, con el cliente de la venta y sin cliente (no los 100 del producto
+    ''' que ya estaba), y como no lleva IVA su descuento es 50 − 33.33 sin quitarle IVA al precio. El programa
     ''' es un servicio de la prueba que contesta GetBonusProductList con ese beneficio (el sustituto sólo regresa
     ''' productos que no están en la venta con sus piezas pendientes, sin piezas por comprar).
     ''' </summary>
-    <Fact>
-    Public Sub ProductoDelBeneficioFueraDeLaVentaCobraSusPiezasPorComprar()
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub ProductoDelBeneficioFueraDeLaVentaCobraSusPiezasPorComprar(ByVal sinCliente As Boolean)
         Dim azar As New Random()
         Dim enVenta As Integer = 250000 + azar.Next(49999)
         Dim beneficio As Integer = enVenta + 50000
@@ -160,6 +164,7 @@ Public Class CirculoDeLaSaludTests
             f.Show()
             Application.DoEvents()
             contestador.Start()
+            If sinCliente Then f.GetType().GetField("lclsClientes", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, New ModuloCatalogos.Clientes(cn))
             Dim entrada As Control = Miembro(f, "txtEntradaDatos")
             entrada.Text = "98" & enVenta & "01"
             GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(entrada, {New PreviewKeyDownEventArgs(Keys.Enter)})
@@ -176,6 +181,8 @@ Public Class CirculoDeLaSaludTests
             Assert.True(renglon IsNot Nothing, String.Join(" / ", mensajes))
             Assert.Equal(3.0, CDbl(renglon.cantidad))
             Assert.Equal(100.0, Math.Round(CDbl(renglon.precioUnitario) * CDbl(renglon.cantidad), 2))
+            Assert.Equal(50.0, CDbl(renglon.precioMaximoPublico))
+            Assert.Equal({100.0, 16.67}, {Math.Round(CDbl(renglon.importe), 2), Math.Round(CDbl(renglon.importeTotalDescuento), 2)})
         Finally
             contestador.Start()
             If f IsNot Nothing Then f.Close()
