@@ -20,6 +20,16 @@ Public Class ConexionTests
     End Function
 
     ''' <summary>
+    ''' Los cuatro parametros de upCDepartamentos para un departamento (opcion 2)
+    ''' </summary>
+    Private Function ParametrosConsulta(ByVal codigo As Integer) As SqlParameter()
+        Return {New SqlParameter("@codigoDepartamento", SqlDbType.Int) With {.Value = codigo},
+                New SqlParameter("@descripcionDepartamento", SqlDbType.Char, 13) With {.Value = ""},
+                New SqlParameter("@diasInventario", SqlDbType.SmallInt) With {.Value = 0},
+                New SqlParameter("@opcion", SqlDbType.TinyInt) With {.Value = 2}}
+    End Function
+
+    ''' <summary>
     ''' upCDepartamentos con sus cuatro parametros, como lo arma Departamentos (008)
     ''' </summary>
     Private Function ConsultaDepartamentos(ByVal cn As Conexion, ByVal opcion As Integer, Optional ByVal codigo As Integer = 0) As DataTable
@@ -62,11 +72,7 @@ Public Class ConexionTests
         cn.ExecSPNonQuery("upIDepartamentos", parametros)
         Dim codigo As Integer = CInt(parametros(0).Value)
         Dim dt As New DataTable
-        Assert.Equal(1, cn.ExecSPQuery("upCDepartamentos",
-                                       {New SqlParameter("@codigoDepartamento", SqlDbType.Int) With {.Value = codigo},
-                                        New SqlParameter("@descripcionDepartamento", SqlDbType.Char, 13) With {.Value = ""},
-                                        New SqlParameter("@diasInventario", SqlDbType.SmallInt) With {.Value = 0},
-                                        New SqlParameter("@opcion", SqlDbType.TinyInt) With {.Value = 2}}, dt))
+        Assert.Equal(1, cn.ExecSPQuery("upCDepartamentos", ParametrosConsulta(codigo), dt))
         Assert.Equal("POR NOMBRE", dt.Rows.Cast(Of DataRow).Single()("descripcionDepartamento"))
         ' Sin un lector abierto, la misma conexion sigue sirviendo
         Assert.Single(ConsultaDepartamentos(cn, 2, codigo).Rows)
@@ -105,11 +111,7 @@ Public Class ConexionTests
         Dim parametros As SqlParameter() = ParametrosAlta("EN TRANSACCION")
         Assert.Equal(1, cn.ExecSPNonQuery("upIDepartamentos", parametros))
         Dim codigo As Integer = CInt(parametros(0).Value)
-        Dim lector As SqlDataReader = cn.ExecSPQuery("upCDepartamentos",
-                                       {New SqlParameter("@codigoDepartamento", SqlDbType.Int) With {.Value = codigo},
-                                        New SqlParameter("@descripcionDepartamento", SqlDbType.Char, 13) With {.Value = ""},
-                                        New SqlParameter("@diasInventario", SqlDbType.SmallInt) With {.Value = 0},
-                                        New SqlParameter("@opcion", SqlDbType.TinyInt) With {.Value = 2}})
+        Dim lector As SqlDataReader = cn.ExecSPQuery("upCDepartamentos", ParametrosConsulta(codigo))
         Assert.True(lector.Read())
         lector.Close()
         cn.RollbackTran()
@@ -124,11 +126,7 @@ Public Class ConexionTests
         cn.SQL = "upIDepartamentos"
         Assert.Equal(1, cn.ExecSPNonQuery(New SqlCommand, parametros))
         Dim codigo As Integer = CInt(parametros(0).Value)
-        Dim lector As SqlDataReader = cn.ExecSPQuery(New SqlCommand With {.CommandText = "upCDepartamentos"},
-                                       {New SqlParameter("@codigoDepartamento", SqlDbType.Int) With {.Value = codigo},
-                                        New SqlParameter("@descripcionDepartamento", SqlDbType.Char, 13) With {.Value = ""},
-                                        New SqlParameter("@diasInventario", SqlDbType.SmallInt) With {.Value = 0},
-                                        New SqlParameter("@opcion", SqlDbType.TinyInt) With {.Value = 2}})
+        Dim lector As SqlDataReader = cn.ExecSPQuery(New SqlCommand With {.CommandText = "upCDepartamentos"}, ParametrosConsulta(codigo))
         Assert.True(lector.Read())
         lector.Close()
         cn.CommitTran()
