@@ -3,25 +3,11 @@ Imports System.Windows.Forms
 Imports Torvavan.ConexionSQL
 
 ''' <summary>
-''' La pantalla de usuarios (segFrmUsuarios) con la configuración 1 y el Administrador que entró; sus mensajes se
-''' contestan con Sí (la pregunta de guardar los cambios, como diga la prueba). Cada prueba borra los usuarios que
-''' agregó.
+''' La pantalla de usuarios (segFrmUsuarios) con la configuración 1 y el Administrador que entró (PantallasDePrueba);
+''' sus mensajes se contestan con Sí (la pregunta de guardar los cambios, como diga la prueba). Cada prueba borra los
+''' usuarios que agregó.
 ''' </summary>
 Public Class UsuariosTest
-
-    Private Const BF As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
-
-    Private Shared Function Miembro(ByVal f As Form, ByVal nombre As String) As Object
-        Dim campo As FieldInfo = GetType(BelvoVio.segFrmUsuarios).GetField(nombre, BF)
-        If campo IsNot Nothing Then Return campo.GetValue(f)
-        Return GetType(BelvoVio.segFrmUsuarios).GetProperty(nombre, BF).GetValue(f)
-    End Function
-
-    Private Shared Sub Oprimir(ByVal f As Form, ByVal nombre As String)
-        Dim boton As Object = Miembro(f, nombre)
-        boton.GetType().GetMethod("PerformClick", Type.EmptyTypes).Invoke(boton, Nothing)
-        Application.DoEvents()
-    End Sub
 
     ''' <summary>Oprime Nuevo, escribe un usuario operativo y oprime Guardar.</summary>
     Private Shared Sub GuardarNuevo(ByVal f As BelvoVio.segFrmUsuarios, ByVal nombre As String, ByVal login As String)
@@ -37,7 +23,8 @@ Public Class UsuariosTest
     ''' <summary>Los usuarios del listado de la pantalla (login y clave cifrada), leídos de nuevo.</summary>
     Private Shared Function Listado(ByVal f As BelvoVio.segFrmUsuarios) As List(Of DataRow)
         f.llenaListado()
-        Return CType(Miembro(f, "lclsUsuarios"), ModuloCatalogos.UsuariosRoles).prListadoDT.Rows.Cast(Of DataRow).ToList()
+        Dim usuarios As Object = GetType(BelvoVio.segFrmUsuarios).GetField("lclsUsuarios", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+        Return CType(usuarios, ModuloCatalogos.UsuariosRoles).prListadoDT.Rows.Cast(Of DataRow).ToList()
     End Function
 
     ''' <summary>
@@ -47,23 +34,12 @@ Public Class UsuariosTest
     <Fact>
     Public Sub TrasUnGuardadoFallidoElSiguienteUsuarioSeGuarda()
         Dim cn As New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
-        Dim cnf As New ModuloCatalogos.ConfiguracionGeneral(cn)
-        cnf.FillData(1)
-        cnf.prUsuarioLogueado = New Torvavan.TI.CalleRo.UsuarioLogueado(cn, "torvavan")
-        Assert.True(cnf.prUsuarioLogueado.Loguear("Administrador", "<password_admin>", 1))
+        Dim cnf As ModuloCatalogos.ConfiguracionGeneral = ConfiguracionConAcceso(cn)
         Dim sufijo As String = (Now.Ticks Mod 100000).ToString()
         Dim mensajes As New List(Of String)
         Dim guardarCambios As DialogResult = DialogResult.Yes
         Dim contestador As New Timer With {.Interval = 100}
-        AddHandler contestador.Tick, Sub()
-                                         For Each m As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                             If TypeOf m Is BelvoVio.cnfFrmMensajes AndAlso m.Visible Then
-                                                 mensajes.Add(String.Join(" ", m.Controls.Cast(Of Control).Where(Function(c) Not TypeOf c Is ButtonBase).Select(Function(c) c.Text)))
-                                                 m.DialogResult = If(mensajes.Last().Contains("guardar los cambios"), guardarCambios, DialogResult.Yes)
-                                                 m.Close()
-                                             End If
-                                         Next
-                                     End Sub
+        AddHandler contestador.Tick, Sub() ContestarMensajes(mensajes, Function(texto) If(texto.Contains("guardar los cambios"), guardarCambios, DialogResult.Yes))
         Dim f As New BelvoVio.segFrmUsuarios(cn, cnf)
         Dim agregados As New List(Of String)
         Try
@@ -74,7 +50,7 @@ Public Class UsuariosTest
             Dim borrado As DataRow = Listado(f).SingleOrDefault(Function(r) CStr(r("LogIn")) = "BORRADO" & sufijo)
             Assert.True(borrado IsNot Nothing, String.Join(" / ", mensajes))
             agregados.Add(CStr(borrado("IDUsuarioCifrado")))
-            GetType(BelvoVio.segFrmUsuarios).GetMethod("traeDatos", BF).Invoke(f, {CStr(borrado("IDUsuario"))})
+            GetType(BelvoVio.segFrmUsuarios).GetMethod("traeDatos", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(f, {CStr(borrado("IDUsuario"))})
             Ejecutar("DELETE FROM segUsuariosRoles WHERE IDUsuario = @id", agregados(0))
             CType(Miembro(f, "txtNombre"), Control).Text = "USUARIO BORRADO CAMBIADO"
             Oprimir(f, "btnGuardar")
