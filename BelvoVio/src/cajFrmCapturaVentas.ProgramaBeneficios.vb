@@ -455,6 +455,13 @@ Partial Public Class cajFrmCapturaVentas
                                         End If
                                     End If
 
+                                    ' Prices are made net by this factor, which is 1 when the
+                                    ' product's price carries no IVA.
+                                    Dim factorIvaProducto As Double = 1
+                                    If CBool(lclsProductos.prUnRegistro(Productos.campo.precio)) Then
+                                        factorIvaProducto = 1 + (lClsConfiguracionGeneral.prTasaIVASucursal / 100)
+                                    End If
+
                                     ' A loaded customer's price level selects the sale price.
                                     ' Without a customer, the final price is used, and it is also
                                     ' the maximum public price, net of IVA as in the customer branch.
@@ -485,10 +492,7 @@ Partial Public Class cajFrmCapturaVentas
                                         lImporteDescuento = lPrecioMaximoPublico - precioVentaNuevoSinIva
                                     Else
                                         precioVenta = lclsProductos.prUnRegistro(Productos.campo.precioFinal)
-                                        lPrecioMaximoPublico = precioVenta
-                                        If CBool(lclsProductos.prUnRegistro(Productos.campo.precio)) Then
-                                            lPrecioMaximoPublico = lPrecioMaximoPublico / (1 + (lClsConfiguracionGeneral.prTasaIVASucursal / 100))
-                                        End If
+                                        lPrecioMaximoPublico = precioVenta / factorIvaProducto
                                     End If
                                     Dim piezasComprar As Double = CDbl(.Item("piezasPorComprar"))
                                     Dim piezasGratis As Double = CDbl(.Item("piezasGratis") + .Item("piezasPendientes"))
@@ -522,10 +526,6 @@ Partial Public Class cajFrmCapturaVentas
                                         ' The discount compares net prices: IVA is taken out of the unit
                                         ' price only when the product's price carries it, as it is out of
                                         ' lPrecioMaximoPublico.
-                                        Dim factorIvaProducto As Double = 1
-                                        If CBool(lclsProductos.prUnRegistro(Productos.campo.precio)) Then
-                                            factorIvaProducto = 1 + (lClsConfiguracionGeneral.prTasaIVASucursal / 100)
-                                        End If
                                         importeTotalDescuento = lPrecioMaximoPublico - (precioUnitario / factorIvaProducto)
                                         porcentajeDescuento = (1 - (precioUnitario / factorIvaProducto) / lPrecioMaximoPublico) * 100
                                         ' The line amount is computed from this price, with or without IVA.
