@@ -318,10 +318,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
             If codigoPostal = txtCodigoPostal.Text Then Exit Sub
 
             ' An empty postal code leaves the neighbourhood table, and codigoPostal, as they were.
-            If txtCodigoPostal.Text.Length > 0 Then
-                codigoPostal = txtCodigoPostal.Text
-                lSucursales.FillDataColonias(ldtColonias, txtCodigoPostal.Text)
-            End If
+            LLenaColoniasPorCP()
 
             ' Runs even when the postal code is empty, so the invoice postal code follows it.
             ' Recording codigoExpedidoPostal keeps the invoice side from refilling its
@@ -540,10 +537,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
             ' code the copy code set), so an unchanged code skips the refill.
             If codigoExpedidoPostal = txtExpedidoCP.Text Then Exit Sub
 
-            If txtExpedidoCP.Text.Length > 0 Then
-                codigoExpedidoPostal = txtExpedidoCP.Text
-                lSucursales.FillDataColonias(ldtExpedidoColonias, txtExpedidoCP.Text)
-            End If
+            LLenaColoniasPorCPExpedido()
 
         Catch ex As Exception
             Throw New Exception(ex.ToString)
