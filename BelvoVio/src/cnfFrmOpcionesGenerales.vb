@@ -84,6 +84,9 @@ Public Class cnfFrmOpcionesGenerales
     ''' pudo abrir, lo avisa.
     ''' </summary>
     Private Sub abrirPantalla(ByVal nombrePantalla As String)
+        ' Cleared first, so Instanciar receives Nothing here rather than a form from an earlier
+        ' click. Instanciar throws nothing: a screen that fails to open makes it return False.
+        lformaGeneral = Nothing
         If Not lCreaInstancia.Instanciar(lformaGeneral, nombrePantalla, New Object() {lcnConexion, lClsConfiguracionGeneral}, Me.MdiParent) Then
             cnfFrmBase.mostrarMensaje("No se pudo abrir la pantalla", cnfFrmMensajes.tipoBotones.OK, cnfFrmMensajes.tipoIcono.tipoExclamacion)
         End If
@@ -91,10 +94,6 @@ Public Class cnfFrmOpcionesGenerales
 
     Private Sub btnConsultaMovtos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConsultaMovtos.Click
         Try
-            ' Cleared first, so Instanciar receives Nothing here rather than a form from an
-            ' earlier click. Instanciar throws nothing: a screen that fails to open makes it
-            ' return False, and abrirPantalla says so.
-            lformaGeneral = Nothing
             abrirPantalla("invFrmConsultaMovimientos")
         Catch ex As Exception
         End Try
@@ -102,7 +101,6 @@ Public Class cnfFrmOpcionesGenerales
 
     Private Sub btnConsultaSaldosClientes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConsultaSaldosClientes.Click
         Try
-            lformaGeneral = Nothing
             abrirPantalla("cajFrmConsultaSaldoClientes")
         Catch ex As Exception
         End Try
@@ -110,7 +108,6 @@ Public Class cnfFrmOpcionesGenerales
 
     Private Sub btnConsultaSaldosProveedores_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConsultaSaldosProveedores.Click
         Try
-            lformaGeneral = Nothing
             abrirPantalla("comFrmConsultaSaldosProveedores")
         Catch ex As Exception
         End Try
@@ -128,7 +125,6 @@ Public Class cnfFrmOpcionesGenerales
 
     Private Sub btnIngresosCaja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIngresosCaja.Click
         Try
-            lformaGeneral = Nothing
             abrirPantalla("cajFrmIngresosCaja")
         Catch ex As Exception
         End Try
@@ -136,7 +132,6 @@ Public Class cnfFrmOpcionesGenerales
 
     Private Sub btnRetirosCaja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetirosCaja.Click
         Try
-            lformaGeneral = Nothing
             abrirPantalla("cajFrmRetirosCaja")
         Catch ex As Exception
         End Try
@@ -144,7 +139,6 @@ Public Class cnfFrmOpcionesGenerales
 
     Private Sub btnTiempoAire_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTiempoAire.Click
         Try
-            lformaGeneral = Nothing
             abrirPantalla("cajFrmVentasTiempoAire")
         Catch ex As Exception
         End Try
@@ -152,7 +146,6 @@ Public Class cnfFrmOpcionesGenerales
 
     Private Sub btnPagoServiciosElectronicos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPagoServiciosElectronicos.Click
         Try
-            lformaGeneral = Nothing
             abrirPantalla("cajFrmPagoServicios")
         Catch ex As Exception
         End Try
@@ -182,7 +175,6 @@ Public Class cnfFrmOpcionesGenerales
 
     Private Sub btnVademecum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVademecum.Click
         Try
-            lformaGeneral = Nothing
             abrirPantalla("catFrmConsultaVademecum")
         Catch ex As Exception
         End Try
