@@ -280,7 +280,7 @@ Partial Public Class cajFrmCapturaVentas
                 ' that client is reloaded. Copago and price list were not touched yet, so they
                 ' need no restore.
                 If Not lclsClientes.hayDatos Then
-                    mostrarMensaje(50)
+                    mostrarMensaje(msgClienteEliminado)
                     lCodigoCliente = lIntCodigoAnteriorCliente
                     lclsClientes = New Clientes(lcnConexion)
                     lclsClientes.FillData(lCodigoCliente, lClsConfiguracionGeneral.prCodigoSucursal)
@@ -404,7 +404,7 @@ Partial Public Class cajFrmCapturaVentas
                     lclsClientes = New Clientes(lcnConexion)
                     lclsClientes.FillData(CType(lCodigoBuscarCliente, Integer), lClsConfiguracionGeneral.prCodigoSucursal)
                     If Not lclsClientes.hayDatos Then
-                        mostrarMensaje(50)
+                        mostrarMensaje(msgClienteEliminado)
                         lCodigoCliente = lIntCodigoAnteriorCliente
                         lclsClientes = New Clientes(lcnConexion)
                         lclsClientes.FillData(lCodigoCliente, lClsConfiguracionGeneral.prCodigoSucursal)

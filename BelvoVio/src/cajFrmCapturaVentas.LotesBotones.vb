@@ -107,7 +107,7 @@ Partial Public Class cajFrmCapturaVentas
                     If filtroLoteCaducidad.Length = 0 Then
                         If Not agregarLotesCaducidad(.codigoProducto, .codigoRelacionado, .cantidad, False, lblnLoteCaducidad) Then
                             If lblnLoteCaducidad Then
-                                mostrarMensaje(251)
+                                mostrarMensaje(cnfFrmMensajes.titulosMensaje.ErrorLoteCaducidadIncompleto)
                                 Return False
                             End If
                         End If

@@ -1024,7 +1024,7 @@ Public Class cajFrmVentasRemesas
                         ElseIf lClsConfiguracionGeneral.prRutaImpresora.Trim <> "" Then 'Si hay ruta de impresora
 
                             If Not lClsConfiguracionGeneral.existeImpresora Then
-                                mostrarMensaje(239)
+                                mostrarMensaje(cnfFrmMensajes.tiposMensaje.SinImpresora)
                             Else
 
                                 ' Ticket errors are shown and not rethrown, because the payment is
@@ -1040,7 +1040,7 @@ Public Class cajFrmVentasRemesas
 
                                 Catch ex As Exception
                                     If ex.GetBaseException.Message = "239" Then
-                                        mostrarMensaje(239)
+                                        mostrarMensaje(cnfFrmMensajes.tiposMensaje.SinImpresora)
                                     Else
                                         mostrarMensaje(ex.GetBaseException.Message, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                                     End If

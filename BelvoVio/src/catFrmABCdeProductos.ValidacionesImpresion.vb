@@ -277,7 +277,7 @@ Partial Public Class catFrmABCdeProductos
                                         CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Delete()
                                         Me.grdCodigoBarras.Row = Me.grdCodigoBarras.Row + 1
                                     Else
-                                        CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Columns(1).Value = lCodigoRelacionadoAnterior
+                                        CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Columns(colRel.codigoRelacionado).Value = lCodigoRelacionadoAnterior
                                     End If
                                 End If
                                 Me.grdCodigoBarras.Col = colRel.codigoRelacionado
@@ -315,7 +315,7 @@ Partial Public Class catFrmABCdeProductos
                                 If lCodigoRelacionadoAnterior <> lstrCodigoR Then
                                     mostrarMensaje(157)
                                 End If
-                                CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Columns(1).Value = lCodigoRelacionadoAnterior
+                                CType(sender, C1.Win.C1TrueDBGrid.C1TrueDBGrid).Columns(colRel.codigoRelacionado).Value = lCodigoRelacionadoAnterior
                             End If
 
                             Me.grdCodigoBarras.Focus()

@@ -409,7 +409,7 @@ Partial Public Class comFrmCompras
                                            lrowComprasDet.cantidadCompra, True, _
                                            lbooCaducidad) Then
                         If lbooCaducidad Then
-                            mostrarMensaje(251)
+                            mostrarMensaje(cnfFrmMensajes.titulosMensaje.ErrorLoteCaducidadIncompleto)
                             Return False
                         End If
                     End If

@@ -31,7 +31,7 @@ Partial Public Class comFrmComprasDevoluciones
                 If ldtExistenciasLote.Select("codigoRelacionado='" & DevolucionesDS.DevolucionDT(i).CodRelacionado.Trim & "'").Length = 0 _
                 AndAlso Not agregarLotesCaducidad(DevolucionesDS.DevolucionDT(i).Codigo, DevolucionesDS.DevolucionDT(i).CodRelacionado, DevolucionesDS.DevolucionDT(i).Cantidad, False, lErrorAlAgregarLotes) Then
                     If lErrorAlAgregarLotes Then
-                        mostrarMensaje(251)
+                        mostrarMensaje(cnfFrmMensajes.titulosMensaje.ErrorLoteCaducidadIncompleto)
                         Return False
                     End If
 

@@ -674,7 +674,7 @@ Public Class comFrmPedidoSugerido
                         Try
                             If lClsConfiguracionGeneral.prImprimirTicketVenta = True And lClsConfiguracionGeneral.prRutaImpresora.Trim <> "" Then
                                 If lClsConfiguracionGeneral.existeImpresora = False Then
-                                    mostrarMensaje(239)
+                                    mostrarMensaje(Mensaje.impresoraNoDisponible)
                                 Else
                                     Try
                                         ' The first ticket that fails stops printing for the
@@ -684,7 +684,7 @@ Public Class comFrmPedidoSugerido
                                         Next
                                     Catch ex As Exception
                                         If ex.GetBaseException.Message = "239" Then
-                                            mostrarMensaje(239)
+                                            mostrarMensaje(Mensaje.impresoraNoDisponible)
                                         Else
                                             mostrarMensaje(ex.GetBaseException.Message, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                                         End If

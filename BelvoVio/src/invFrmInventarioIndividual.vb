@@ -1034,8 +1034,7 @@ Public Class invFrmInventarioIndividual
                         If Me.grdDetalle.Item(.Row, col.eliminar).ToString = "False" Then
                             e.Cancel = True
                         End If
-                        ' 3 is col.fechaCaducidad.
-                        If e.ColIndex = 3 Then
+                        If e.ColIndex = col.fechaCaducidad Then
                             If Me.grdDetalle.Item(.Row, col.numeroLote).ToString = "" Then
                                 e.Cancel = True
                             End If

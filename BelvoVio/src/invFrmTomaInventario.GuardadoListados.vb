@@ -333,7 +333,7 @@ Partial Public Class invFrmTomaInventario
                                 ' short-circuit.
                                 If lClsConfiguracionGeneral.prImprimirTicketVenta And lClsConfiguracionGeneral.prRutaImpresora.Trim <> "" Then
                                     If Not lClsConfiguracionGeneral.existeImpresora Then
-                                        mostrarMensaje(239)
+                                        mostrarMensaje(Mensaje.impresoraNoDisponible)
                                     Else
                                         Try
                                             lclsInventarioSelectivo.TicketListadoInventario(lFolio, False, lClsConfiguracionGeneral)
@@ -342,7 +342,7 @@ Partial Public Class invFrmTomaInventario
                                             ' message 239, the same one shown when the printer is
                                             ' missing. Any other message is shown as text.
                                             If ex.GetBaseException.Message = "239" Then
-                                                mostrarMensaje(239)
+                                                mostrarMensaje(Mensaje.impresoraNoDisponible)
                                             Else
                                                 mostrarMensaje(ex.GetBaseException.Message, cnfFrmMensajes.tipoBotones.SinBotones, cnfFrmMensajes.tipoIcono.tipoExclamacion)
                                             End If

@@ -156,7 +156,7 @@ Partial Public Class mdiFrmMenu
                     Dim lmFormularioNuevo As String
                     Dim lform As Object
 
-                    lClsConfiguracionGeneral.prUsuarioLogueado.Derechos(True, 1)
+                    lClsConfiguracionGeneral.prUsuarioLogueado.Derechos(True, cnfFrmBase.pcIDAplicacion)
                     ' The Tag string carries several parts. NombreForma is the form name, and it must
                     ' equal both a Case below and the Name of the form once it is open.
                     lmFormularioNuevo = lsegClaseMenu.SepararItemSeguridad(Torvavan.TI.CalleRo.Menu.DatosItem.NombreForma, CType(e.Command.Tag, String))

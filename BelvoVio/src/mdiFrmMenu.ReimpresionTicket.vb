@@ -254,7 +254,7 @@ Partial Public Class mdiFrmMenu
             ' Only a base exception whose message is "239" produces a user message, shown as
             ' message number 239. Every other failure returns False silently.
             If ex.GetBaseException.Message = "239" Then
-                lfrmBase.mostrarMensaje(239)
+                lfrmBase.mostrarMensaje(Mensaje.impresoraNoDisponible)
             End If
             Return False
         End Try
