@@ -34,8 +34,8 @@ Public Class ComprobanteCFCBB
     Private limpuestos As Impuestos
     Private lespecificaDescuento As Boolean
     ''' <summary>
-    ''' Starts True. Only validacionEsquemaEventHandler changes it, and only to False, so both
-    ''' ComprobanteValido overloads report this shared flag.
+    ''' Both ComprobanteValido overloads set it to True before reading and report it; only
+    ''' validacionEsquemaEventHandler sets it to False.
     ''' </summary>
     Private cValido As Boolean = True
     ''' <summary>
@@ -559,6 +559,7 @@ Public Class ComprobanteCFCBB
     ''' what drives validation, because schema errors are raised only while nodes are read.
     ''' </summary>
     Public Function ComprobanteValido(ByVal ruta As String) As Boolean
+        cValido = True
         Dim setXML As New XmlReaderSettings()
         setXML.Schemas.Add("http://www.sat.gob.mx/cfd/2", "cfdV2.xsd")
         setXML.ValidationType = ValidationType.Schema
@@ -568,11 +569,13 @@ Public Class ComprobanteCFCBB
         While (readerXml.Read)
 
         End While
+        readerXml.Close()
 
         Return cValido
     End Function
 
     Public Function ComprobanteValido() As Boolean
+        cValido = True
         Dim setXML As New XmlReaderSettings()
         setXML.Schemas.Add("http://www.sat.gob.mx/cfd/2", "cfdV2.xsd")
         setXML.ValidationType = ValidationType.Schema

@@ -12,8 +12,8 @@ Imports SyteTia.ServicioTimbrado
 <XmlRootAttribute("Comprobante", [Namespace]:="http://www.sat.gob.mx/cfd/3")> <Guid("79705E44-3ED7-42eb-83E3-EFF549D73D16")> <ComVisible(True)> Public Class ComproBanteCFDI
     Dim prefix As String = "cfdi"
     ''' <summary>
-    ''' Starts True and is only ever set to False, by the validation handler. Once one validation
-    ''' fails, every later ComprobanteValido call on the same instance returns False.
+    ''' Each ComprobanteValido call sets it to True before reading, and the validation handler sets
+    ''' it to False on a schema error.
     ''' </summary>
     Dim CVALIDO As Boolean = True
 
@@ -823,6 +823,7 @@ Imports SyteTia.ServicioTimbrado
     End Function
 
     Public Function ComprobanteValido(ByVal ruta As String) As Boolean
+        CVALIDO = True
         Dim settings As New XmlReaderSettings()
         ' The schema file is looked up relative to the current directory.
         settings.Schemas.Add("http://www.sat.gob.mx/cfd/3", "cfdV3.xsd")
@@ -834,10 +835,12 @@ Imports SyteTia.ServicioTimbrado
         ' Parse the file.
         While xmlRdr.Read()
         End While
+        xmlRdr.Close()
         Return CVALIDO
     End Function
 
     Public Function ComprobanteValido() As Boolean
+        CVALIDO = True
         Dim settings As New XmlReaderSettings()
         settings.Schemas.Add("http://www.sat.gob.mx/cfd/3", "cfdV3.xsd")
         settings.ValidationType = ValidationType.Schema

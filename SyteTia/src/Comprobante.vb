@@ -12,9 +12,8 @@ Imports System.Xml.Schema
 Public Class Comprobante
     Implements IComprobante
     ''' <summary>
-    ''' Starts True, and only the validation handler assigns it, always to False. Nothing resets it,
-    ''' so ComprobanteValido reports False once any earlier validation run on this instance has
-    ''' failed.
+    ''' Each ComprobanteValido call sets it to True before reading, and the validation handler sets
+    ''' it to False on a schema error.
     ''' </summary>
     Dim cValido As Boolean = True
 
@@ -769,6 +768,7 @@ Public Class Comprobante
 
 
     Public Function ComprobanteValido(ByVal ruta As String) As Boolean Implements IComprobante.ComprobanteValido
+        cValido = True
         Dim opciones As XmlReaderSettings = New XmlReaderSettings
         ' "cfdV2.xsd" is resolved against the current directory. The namespace must match the
         ' XmlRoot namespace on this class, or the root element is not validated against it.
@@ -781,11 +781,13 @@ Public Class Comprobante
         While (cfdiv.Read())
             'verificar si el xml es valido segun el esquema
         End While
+        cfdiv.Close()
 
         Return cValido
     End Function
 
     Public Function ComprobanteValido() As Boolean
+        cValido = True
         Dim opciones As XmlReaderSettings = New XmlReaderSettings
         opciones.Schemas.Add("http://www.sat.gob.mx/cfd/2", "cfdV2.xsd")
         ' Reads the serialized XML of this instance back through a schema-validating reader. The

@@ -46,6 +46,36 @@ Public Class ComprobanteCFCBBTests
     End Sub
 
     ''' <summary>
+    ''' Un archivo que no pasa el esquema (le falta el RFC del receptor), corregido y validado otra vez con la misma
+    ''' instancia, es válido.
+    ''' </summary>
+    <Fact>
+    Public Sub ArchivoCorregidoEsValido()
+        Dim esquema As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "SyteTia", "src", "My", "Resources", "cfdv22.xsd")
+        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "cfcbb-pruebas-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(carpeta)
+        File.Copy(esquema, Path.Combine(carpeta, "cfdV2.xsd"))
+        Dim anterior As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = carpeta
+        Try
+            Dim bueno As String = "<Comprobante xmlns=""http://www.sat.gob.mx/cfd/2"" version=""2.2"" folio=""15"" noAprobacion=""12345"" anoAprobacion=""2010""" &
+                " fecha=""2013-05-07T14:03:09"" sello=""c2VsbG8="" formaDePago=""PAGO EN UNA SOLA EXHIBICION"" noCertificado=""30001000000300023708"" certificado=""MIIC""" &
+                " subTotal=""200"" total=""232"" tipoDeComprobante=""ingreso"" metodoDePago=""EFECTIVO"" LugarExpedicion=""CULIACAN""><Emisor rfc=""FAR010101AB1"">" &
+                "<RegimenFiscal Regimen=""REGIMEN GENERAL""/></Emisor><Receptor rfc=""XAXX010101000""/><Conceptos><Concepto cantidad=""1"" unidad=""PIEZA""" &
+                " descripcion=""AMOXICILINA 500MG"" valorUnitario=""200"" importe=""200""/></Conceptos><Impuestos/></Comprobante>"
+            Dim ruta As String = Path.Combine(carpeta, "comprobante.xml")
+            Dim c As New ComprobanteCFCBB()
+            File.WriteAllText(ruta, bueno.Replace(" rfc=""XAXX010101000""", ""))
+            Assert.False(c.ComprobanteValido(ruta))
+            File.WriteAllText(ruta, bueno)
+            Assert.True(c.ComprobanteValido(ruta))
+        Finally
+            Environment.CurrentDirectory = anterior
+            Directory.Delete(carpeta, True)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Un comprobante con sus datos y su emisor, pero sin domicilio de expedición (que es opcional) y sin
     ''' renglones, no es válido: la lista de conceptos se revisa aunque falte ExpedidoEn.
     ''' </summary>

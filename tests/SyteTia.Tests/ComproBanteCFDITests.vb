@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports SyteTia
 
 ''' <summary>
-''' El comprobante CFDI 3.0 (ComproBanteCFDI): su guardado, su carga y el importe con letra.
+''' El comprobante CFDI 3.0 (ComproBanteCFDI): su guardado, su carga, su validación y el importe con letra.
 ''' </summary>
 Public Class ComproBanteCFDITests
 
@@ -19,6 +19,17 @@ Public Class ComproBanteCFDITests
         c.GuardaComprobanteXml(ruta, c)
         Assert.Equal("traslado", c.fnCargarComprobante(ruta).tipoDeComprobante)
         File.Delete(ruta)
+    End Sub
+
+    ''' <summary>
+    ''' Un archivo que no pasa el esquema, corregido y validado otra vez con la misma instancia, es válido.
+    ''' </summary>
+    <Fact>
+    Public Sub ArchivoCorregidoEsValido()
+        Dim c As New ComproBanteCFDI()
+        Assert.Equal(New Boolean() {False, True}, ComprobanteTests.ValidarMaloYCorregido(AddressOf c.ComprobanteValido, "cfdv32.xsd", "cfdV3.xsd",
+                     ComprobanteTests.DocumentoCompleto("http://www.sat.gob.mx/cfd/3", "version=""3.2""", ""),
+                     ComprobanteTests.DocumentoCompleto("http://www.sat.gob.mx/cfd/3", "version=""3.2""")))
     End Sub
 
     ''' <summary>
