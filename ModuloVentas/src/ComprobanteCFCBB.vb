@@ -217,14 +217,15 @@ Public Class ComprobanteCFCBB
             End Select
         End Get
         Set(ByVal value As String)
-            ' Only "ingreso" and "egreso" are recognised, in any letter case. Any other value,
-            ' "traslado" included, leaves the previous type unchanged. A Nothing value throws on
-            ' ToLower.
+            ' "ingreso", "egreso" and "traslado" are recognised, in any letter case. Any other value
+            ' leaves the previous type unchanged. A Nothing value throws on ToLower.
             Select Case value.ToLower
                 Case "ingreso"
                     ltipoComprobante = TipoComprobantes.ETiposComprobante.Ingreso
                 Case "egreso"
                     ltipoComprobante = TipoComprobantes.ETiposComprobante.Egreso
+                Case "traslado"
+                    ltipoComprobante = TipoComprobantes.ETiposComprobante.Traslado
             End Select
         End Set
     End Property

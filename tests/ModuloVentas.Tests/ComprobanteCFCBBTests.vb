@@ -4,7 +4,7 @@ Imports System.Threading.Tasks
 Imports ModuloVentas
 
 ''' <summary>
-''' El comprobante con código de barras bidimensional (ComprobanteCFCBB): su texto xml y su validación.
+''' El comprobante con código de barras bidimensional (ComprobanteCFCBB): su texto xml, su carga y su validación.
 ''' </summary>
 Public Class ComprobanteCFCBBTests
 
@@ -73,6 +73,20 @@ Public Class ComprobanteCFCBBTests
             Environment.CurrentDirectory = anterior
             Directory.Delete(carpeta, True)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Un recibo de traslado guardado y vuelto a cargar sigue siendo de traslado.
+    ''' </summary>
+    <Fact>
+    Public Sub ComprobanteDeTrasladoConservaSuTipo()
+        Dim c As New ComprobanteCFCBB()
+        c.folio = "15"
+        c.tipoDeComprobante = "traslado"
+        Dim ruta As String = Path.GetTempFileName()
+        c.GuardaComprobanteXml(ruta, c)
+        Assert.Equal("traslado", c.fnCargarComprobante(ruta).tipoDeComprobante)
+        File.Delete(ruta)
     End Sub
 
     ''' <summary>
