@@ -1207,7 +1207,7 @@ Public Class ComprobanteCFDI2012
             Catch exweb As WebException
                 ' On a timeout the stamp may already have been applied. The same XML is sent to
                 ' ObtenerComprobante, and if a UUID came back, the stamped copy replaces
-                ' comprobante.
+                ' comprobante. Any other network error is thrown.
                 If exweb.Status = WebExceptionStatus.Timeout Then
                     Try
                         Dim tmpresobtecomp As TimbradoAxosnet.ComprobanteResult = servicio.ObtenerComprobante(rfc, sucursalaxos, comprobante.fnComprobanteATextoXml(comprobante))
@@ -1221,7 +1221,8 @@ Public Class ComprobanteCFDI2012
                     Catch exinside As Exception
                         Throw exinside
                     End Try
-
+                Else
+                    Throw exweb
                 End If
             Catch ex As Exception
                 Throw ex

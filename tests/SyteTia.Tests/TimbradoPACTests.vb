@@ -122,6 +122,43 @@ Partial Public Class ComprobanteCFDI2012Tests
         Assert.StartsWith("El token de la transacción es invalido", ex.Message)
     End Sub
 
+    ''' <summary>
+    ''' Un servicio de Axosnet (aquí uno propio en un puerto libre) que entrega y valida el token pero al timbrar
+    ''' contesta 503, no disponible: el error llega al llamador y el comprobante queda sin timbre.
+    ''' </summary>
+    <Fact>
+    Public Sub AxosnetNoDisponibleAlTimbrarEsError()
+        Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        libre.Start()
+        Dim url As String = "http://127.0.0.1:" & CType(libre.LocalEndpoint, Net.IPEndPoint).Port & "/wstimbrado.asmx"
+        libre.Stop()
+        Using servicio As New Net.HttpListener()
+            servicio.Prefixes.Add(url.Replace("wstimbrado.asmx", ""))
+            servicio.Start()
+            Threading.Tasks.Task.Run(
+                Sub()
+                    Do
+                        Dim contexto As Net.HttpListenerContext = servicio.GetContext()
+                        Dim operacion As String = contexto.Request.Headers("SOAPAction").Trim(""""c).Replace("http://axosnet.com/", "")
+                        If operacion = "TimbradoNoSap" Then
+                            contexto.Response.StatusCode = 503
+                            contexto.Response.Close()
+                        Else
+                            Dim respuesta As Byte() = Text.Encoding.UTF8.GetBytes(String.Format(
+                                "<soap:Envelope xmlns:soap=""http://schemas.xmlsoap.org/soap/envelope/""><soap:Body><{0}Response xmlns=""http://axosnet.com""><{0}Result>{1}</{0}Result></{0}Response></soap:Body></soap:Envelope>",
+                                operacion, If(operacion = "ConsigueTokenServicio", "<tokenServ>token</tokenServ>", "true")))
+                            contexto.Response.ContentType = "text/xml; charset=utf-8"
+                            contexto.Response.OutputStream.Write(respuesta, 0, respuesta.Length)
+                            contexto.Response.Close()
+                        End If
+                    Loop
+                End Sub)
+            Dim c As ComprobanteCFDI2012 = NuevoComprobante()
+            Assert.IsType(Of Net.WebException)(Record.Exception(Sub() c.TimbrarCFDI_AXOSNET(url, 1, "AAA010101AAA", CONTRASENA, 7, c)))
+            Assert.Null(c.Complemento)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ComprobanteAlteradoDespuesDeSellarLoRechazaCadaProveedor()
         Dim c As ComprobanteCFDI2012 = Sellado()
