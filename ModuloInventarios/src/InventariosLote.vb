@@ -383,29 +383,28 @@ Public Class InventariosLote
     ''' <summary>
     ''' Checks the lot's current stock before subtracting. An exit equal to the stock is allowed and
     ''' leaves the lot at zero. For example, with 5 in stock an exit of 5 goes through, while an
-    ''' exit of 6 writes mensaje and returns False without touching stock.
+    ''' exit of 6, or any exit from a lot with no stock row, writes mensaje and returns False
+    ''' without touching stock.
     ''' </summary>
     Public Function salida(ByVal codigoProducto As Integer, ByVal codigoRelacionado As String, ByVal codigoSucursal As Integer, ByVal numeroLote As String, ByVal fechaCaducidad As Date, ByVal cantidad As Double, Optional ByRef mensaje As String = "") As Boolean
         Try
             Dim ldt As New InventariosLoteDS.ExistenciasLoteDTDataTable
             traeDatos(codigoProducto, codigoRelacionado, codigoSucursal, fechaCaducidad, numeroLote, 0, 1, ldt)
-            If ldt.Rows.Count > 0 Then
-                ' Only the first returned row is compared, so this relies on opcion 1 matching a
-                ' single lot for the product, branch, lot number and expiry date.
-                If CType(ldt.Rows(0), InventariosLoteDS.ExistenciasLoteDTRow).existenciaActual >= cantidad Then
-                    Me.afectaBD(codigoProducto, codigoSucursal, numeroLote, fechaCaducidad, cantidad, False)
+            ' Only the first returned row is compared, so this relies on opcion 1 matching a
+            ' single lot for the product, branch, lot number and expiry date.
+            If ldt.Rows.Count > 0 AndAlso CType(ldt.Rows(0), InventariosLoteDS.ExistenciasLoteDTRow).existenciaActual >= cantidad Then
+                Me.afectaBD(codigoProducto, codigoSucursal, numeroLote, fechaCaducidad, cantidad, False)
+            Else
+                Dim prod As New Productos(lcnConexion)
+                prod.fillData(codigoProducto)
+                If prod.hayDatos Then
+                    ' The fallback message below shows the internal code when the product
+                    ' lookup returns nothing.
+                    mensaje = "El producto '" & prod.prUnRegistro(1) & "' no tiene existencia suficiente para la salida, favor de verificar"
                 Else
-                    Dim prod As New Productos(lcnConexion)
-                    prod.fillData(codigoProducto)
-                    If prod.hayDatos Then
-                        ' The fallback message below shows the internal code when the product
-                        ' lookup returns nothing.
-                        mensaje = "El producto '" & prod.prUnRegistro(1) & "' no tiene existencia suficiente para la salida, favor de verificar"
-                    Else
-                        mensaje = "El producto con codigo interno '" & codigoProducto.ToString & "' no tiene existencia suficiente para la salida, favor de verificar"
-                    End If
-                    Return False
+                    mensaje = "El producto con codigo interno '" & codigoProducto.ToString & "' no tiene existencia suficiente para la salida, favor de verificar"
                 End If
+                Return False
             End If
             Return True
         Catch ex As Exception

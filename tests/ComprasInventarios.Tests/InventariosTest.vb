@@ -217,4 +217,21 @@ Public Class InventariosBDTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' La salida de un lote que nunca entró (sin renglón de existencia) se rechaza como la que no
+    ''' alcanza: con su mensaje y sin movimiento del lote.
+    ''' </summary>
+    <Fact>
+    Public Sub SalidaDeLoteSinExistenciaSeRechazaComoLaQueNoAlcanza()
+        Using datos As New DatosPrueba(True)
+            Dim cn As Torvavan.ConexionSQL.Conexion = datos.NuevaConexion()
+            Dim salida As New InventariosLote(cn)
+            salida.prDTinventariosLotes.AddExistenciasLoteDTRow(datos.Producto, datos.Codigo, DatosPrueba.Sucursal, "L" & datos.Producto, Today.AddMonths(6), 2)
+            Dim mensaje As String = ""
+            Assert.False(salida.Guardar(True, InventariosLote.uTipoMovimiento.salida, "S" & datos.Producto, mensaje))
+            Assert.Contains("no tiene existencia suficiente para la salida", mensaje)
+            Assert.Equal(0L, CLng(datos.Ejecutar("SELECT COUNT(*) FROM invMovimientosInventarioGeneralLote WHERE codigoProducto = @p", "@p", datos.Producto)))
+        End Using
+    End Sub
+
 End Class
