@@ -662,9 +662,16 @@ BEGIN
         costoArchivo = VALUES(costoArchivo), fechaCaducidad = VALUES(fechaCaducidad);
 END //
 
-CREATE OR REPLACE PROCEDURE upEListadoTomaInventarioDet(IN `@folioListado` VARCHAR(10))
+-- Borra los renglones del listado; con producto (y lote), solo ese renglon. Recibe los parametros de
+-- upIListadoTomaInventarioDet: InventarioSelectivo le manda asi el renglon que se borro
+CREATE OR REPLACE PROCEDURE upEListadoTomaInventarioDet(IN `@folioListado` VARCHAR(10), IN `@codigoProducto` INT, IN `@codigoRelacionado` VARCHAR(13),
+                                                        IN `@renglon` INT, IN `@existenciaTeorica` DECIMAL(19,4),
+                                                        IN `@existenciaFisica` DECIMAL(19,4), IN `@capturaAbortada` TINYINT,
+                                                        IN `@numeroLote` VARCHAR(15), IN `@fechaCaducidad` DATETIME)
 BEGIN
-    DELETE FROM invListadoTomaInventarioDet WHERE folioListado = TRIM(`@folioListado`);
+    DELETE FROM invListadoTomaInventarioDet
+     WHERE folioListado = TRIM(`@folioListado`)
+       AND (`@codigoProducto` IS NULL OR (codigoProducto = `@codigoProducto` AND numeroLote = TRIM(IFNULL(`@numeroLote`, ''))));
 END //
 
 -- Listados de toma de inventario de la sucursal: 1 los vigentes (encabezados, renglones y los

@@ -1028,8 +1028,9 @@ Public Class InventarioSelectivo : Inherits ProyectoBase.ClaseBase
             With lcnConexion.Command
 
                 ' Every detail row goes through the insert procedure, including rows in Modified
-                ' state. The accion argument does not change the procedure used.
-                .CommandText = "dbo.upIListadoTomaInventarioDet"
+                ' state. Only Baja sends the same parameters to the delete procedure, which removes
+                ' the line with this product and lot.
+                .CommandText = If(accion = uTipoActualizacion.Baja, "dbo.upEListadoTomaInventarioDet", "dbo.upIListadoTomaInventarioDet")
                 .CommandType = CommandType.StoredProcedure
 
                 With .Parameters
@@ -1312,7 +1313,10 @@ Public Class InventarioSelectivo : Inherits ProyectoBase.ClaseBase
                         End If
 
                         If .RowState = DataRowState.Deleted OrElse accion = uTipoActualizacion.Baja Then
-                            afectarBDDet(uTipoActualizacion.Baja, folios, .codigoProducto, .codigoRelacionado, .renglon, .existenciaTeorica, .existenciaFisica, .capturaAbortada, .numeroLote, .fechaCaducidad)
+                            ' As with the folio, a row that is not new is read in its original
+                            ' version; a deleted row has no current one.
+                            Dim version As DataRowVersion = If(.RowState = DataRowState.Added, DataRowVersion.Current, DataRowVersion.Original)
+                            afectarBDDet(uTipoActualizacion.Baja, folios, CInt(.Item("codigoProducto", version)), CStr(.Item("codigoRelacionado", version)), CInt(.Item("renglon", version)), CDbl(.Item("existenciaTeorica", version)), CDbl(.Item("existenciaFisica", version)), CBool(.Item("capturaAbortada", version)), CStr(.Item("numeroLote", version)), CDate(.Item("fechaCaducidad", version)))
                         Else
                             afectarBDDet(uTipoActualizacion.Modificacion, folios, .codigoProducto, .codigoRelacionado, .renglon, .existenciaTeorica, .existenciaFisica, .capturaAbortada, .numeroLote, .fechaCaducidad)
                         End If
