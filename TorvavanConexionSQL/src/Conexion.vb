@@ -524,9 +524,10 @@ Public Class Conexion
             ' as a stored procedure.
             cmCmd.CommandText = strSQL
             cmCmd.CommandType = CommandType.StoredProcedure
-            ' CloseConnection ties cnBase to the reader, so closing the returned reader also
-            ' closes the connection.
-            rdrRec = cmCmd.ExecuteReader(CommandBehavior.CloseConnection)
+            If Not trnTransaccion Is Nothing Then cmCmd.Transaction = trnTransaccion
+            ' Outside a transaction, CloseConnection ties cnBase to the reader, so closing the
+            ' returned reader also closes the connection. A pending transaction keeps it open.
+            rdrRec = cmCmd.ExecuteReader(If(trnTransaccion Is Nothing, CommandBehavior.CloseConnection, CommandBehavior.Default))
             Return rdrRec
         Catch ex As SqlException
             Throw ex
@@ -716,12 +717,13 @@ Public Class Conexion
         Try
             If trnTransaccion Is Nothing = False Then
                 ' SqlTransaction.Connection becomes Nothing once the transaction is finished,
-                ' including a rollback done by the server. Rollback would throw in that state.
+                ' including a rollback done by the server. Rollback would throw in that state, but
+                ' the finished transaction is still cleared so the connection can close.
                 If trnTransaccion.Connection Is Nothing = False Then
                     trnTransaccion.Rollback()
-                    trnTransaccion.Dispose()
-                    trnTransaccion = Nothing
                 End If
+                trnTransaccion.Dispose()
+                trnTransaccion = Nothing
             End If
             ConexionCerrar()
         Catch ex As SqlException

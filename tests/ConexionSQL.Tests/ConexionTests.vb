@@ -134,6 +134,39 @@ Public Class ConexionTests
     End Sub
 
     <Fact>
+    Public Sub LectorSinParametrosSeUneALaTransaccion()
+        Dim cn As Conexion = NuevaConexion()
+        cn.BeginTran()
+        Dim parametros As SqlParameter() = ParametrosAlta("LECTOR SIN PARAMETROS")
+        cn.ExecSPNonQuery("upIDepartamentos", parametros)
+        Dim codigo As Integer = CInt(parametros(0).Value)
+        cn.Command.Parameters.Clear()
+        cn.Command.Parameters.AddRange(ParametrosConsulta(codigo))
+        cn.SQL = "upCDepartamentos"
+        Dim lector As SqlDataReader = cn.ExecSPQuery()
+        Assert.True(lector.Read())
+        lector.Close()
+        ' Cerrar el lector no cierra la conexion que la transaccion necesita
+        Assert.Single(ConsultaDepartamentos(cn, 2, codigo).Rows)
+        cn.RollbackTran()
+        Assert.Empty(ConsultaDepartamentos(NuevaConexion(), 2, codigo).Rows)
+    End Sub
+
+    <Fact>
+    Public Sub RollbackDeUnaTransaccionYaTerminadaLaLibera()
+        Dim cn As Conexion = NuevaConexion()
+        cn.BeginTran()
+        ' La transaccion termina fuera de RollbackTran, como cuando el servidor la revierte
+        cn.Conection.Close()
+        cn.RollbackTran()
+        Dim parametros As SqlParameter() = ParametrosAlta("TRAS LA TERMINADA")
+        Assert.Equal(1, cn.ExecSPNonQuery("upIDepartamentos", parametros))
+        ' Sin transaccion pendiente, la conexion se cierra al terminar, como antes del BeginTran
+        Assert.Equal(ConnectionState.Closed, cn.Conection.State)
+        Assert.Single(ConsultaDepartamentos(NuevaConexion(), 2, CInt(parametros(0).Value)).Rows)
+    End Sub
+
+    <Fact>
     Public Sub ErrorDelProcedimientoLlegaComoSqlException()
         Dim parametros As SqlParameter() = ParametrosAlta("DUPLICADO")
         NuevaConexion().ExecSPNonQuery("upIDepartamentos", parametros)
