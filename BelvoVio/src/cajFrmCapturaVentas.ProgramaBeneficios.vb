@@ -397,11 +397,11 @@ Partial Public Class cajFrmCapturaVentas
                                 If productosSinVentas Then
                                     ' Free and pending pieces are cut to whatever stock is left
                                     ' after the paid pieces. For example, stock 5, buy 3 and free
-                                    ' 4 gives 2 free. When stock exactly covers the paid pieces,
-                                    ' no free pieces are given. The reduced figure is written back
-                                    ' to the benefits row.
+                                    ' 4 gives 2 free. When stock covers no more than the paid
+                                    ' pieces, no free pieces are given. The reduced figure is
+                                    ' written back to the benefits row.
                                     If piezasComprar + piezasGratis > .Item("existencia") Then
-                                        If .Item("existencia") - piezasComprar = 0 Then
+                                        If .Item("existencia") - piezasComprar <= 0 Then
                                             piezasGratis = 0
                                             .Item("piezasGratis") = 0
                                         ElseIf piezasGratis > .Item("existencia") - piezasComprar Then
@@ -499,7 +499,7 @@ Partial Public Class cajFrmCapturaVentas
 
                                     If productosSinVentas Then
                                         If piezasComprar + piezasGratis > .Item("existencia") Then
-                                            If .Item("existencia") - piezasComprar = 0 Then
+                                            If .Item("existencia") - piezasComprar <= 0 Then
                                                 piezasGratis = 0
                                                 .Item("piezasGratis") = 0
                                             ElseIf piezasGratis > .Item("existencia") - piezasComprar Then

@@ -124,18 +124,43 @@ Public Class CirculoDeLaSaludTests
     ''' que no está en la venta con 2 piezas por comprar y 1 gratis; aplicados los beneficios (F9 en su pantalla), su
     ''' renglón nuevo lleva las 3 piezas y cobra las 2 pagadas: 100 repartidos en las 3, no 0.01 cada una, y su importe
     ''' es ese, no 0. Su precio máximo es el suyo, 50, con el cliente de la venta y sin cliente (no los 100 del producto
-    ''' que ya estaba), y como no lleva IVA su descuento es 50 − 33.33 sin quitarle IVA al precio. El programa
-    ''' es un servicio de la prueba que contesta GetBonusProductList con ese beneficio (el sustituto sólo regresa
-    ''' productos que no están en la venta con sus piezas pendientes, sin piezas por comprar).
+    ''' que ya estaba), y como no lleva IVA su descuento es 50 − 33.33 sin quitarle IVA al precio.
     ''' </summary>
     <Theory>
     <InlineData(False)>
     <InlineData(True)>
     Public Sub ProductoDelBeneficioFueraDeLaVentaCobraSusPiezasPorComprar(ByVal sinCliente As Boolean)
+        Dim renglon As ModuloVentas.VentasDS.VentasDetDTRow = VentaConBeneficio(New ResponseBonusList With {.PiezasPorComprar = 2, .PiezasGratis = 1}, False, 10, sinCliente)
+        Assert.Equal(3.0, CDbl(renglon.cantidad))
+        Assert.Equal(100.0, Math.Round(CDbl(renglon.precioUnitario) * CDbl(renglon.cantidad), 2))
+        Assert.Equal(50.0, CDbl(renglon.precioMaximoPublico))
+        Assert.Equal({100.0, 16.67}, {Math.Round(CDbl(renglon.importe), 2), Math.Round(CDbl(renglon.importeTotalDescuento), 2)})
+    End Sub
+
+    ''' <summary>
+    ''' Con 1 pieza en existencia y el beneficio de 2 piezas por comprar y 1 gratis no hay piezas gratis: el renglón, el
+    ''' del producto de la venta (100) o el nuevo (50), lleva las 2 piezas por comprar a su precio, no 1 al precio de 2.
+    ''' </summary>
+    <Theory>
+    <InlineData(True, 100)>
+    <InlineData(False, 50)>
+    Public Sub ExistenciaMenorQueLasPiezasPorComprarNoDaPiezasGratis(ByVal enLaVenta As Boolean, ByVal precio As Double)
+        Dim renglon As ModuloVentas.VentasDS.VentasDetDTRow = VentaConBeneficio(New ResponseBonusList With {.PiezasPorComprar = 2, .PiezasGratis = 1}, enLaVenta, 1, False)
+        Assert.Equal({2.0, precio}, {CDbl(renglon.cantidad), Math.Round(CDbl(renglon.precioUnitario), 2)})
+    End Sub
+
+    ''' <summary>
+    ''' En la venta (cajFrmCapturaVentas) con una pieza de un producto de 100 aplica (F9 en su pantalla) el beneficio dado
+    ''' a ese producto (enLaVenta) o a otro, de 50, que no está en la venta; el del beneficio tiene la existencia dada y el
+    ''' otro 10. Regresa el renglón del producto del beneficio. El programa es un servicio de la prueba que contesta
+    ''' GetBonusProductList con ese beneficio (el sustituto sólo regresa productos que no están en la venta con sus piezas
+    ''' pendientes, sin piezas por comprar).
+    ''' </summary>
+    Private Function VentaConBeneficio(ByVal bono As ResponseBonusList, ByVal enLaVenta As Boolean, ByVal existencia As Integer, ByVal sinCliente As Boolean) As ModuloVentas.VentasDS.VentasDetDTRow
         Dim azar As New Random()
         Dim enVenta As Integer = 250000 + azar.Next(49999)
         Dim beneficio As Integer = enVenta + 50000
-        Dim bono As New ResponseBonusList With {.Sku = "98" & beneficio & "01", .PiezasPorComprar = 2, .PiezasGratis = 1}
+        bono.Sku = "98" & If(enLaVenta, enVenta, beneficio) & "01"
         Dim escucha As New HttpListener
         Dim puerto As Integer = 8190 + azar.Next(50)
         escucha.Prefixes.Add(String.Format("http://127.0.0.1:{0}/", puerto))
@@ -153,8 +178,8 @@ Public Class CirculoDeLaSaludTests
         Dim publicidad As Form = Nothing
         Dim f As Form = Nothing
         Try
-            Producto(enVenta, 100)
-            Producto(beneficio, 50)
+            Producto(enVenta, 100, If(enLaVenta, existencia, 10))
+            Producto(beneficio, 50, If(enLaVenta, 10, existencia))
             Actualizar(True, "farmacia", "circulo-suplente", "25", "1", String.Format("http://127.0.0.1:{0}/WSCirculodelaSalud.asmx", puerto))
             Dim cnf As ModuloCatalogos.ConfiguracionGeneral = ConfiguracionConAcceso(cn)
             cnf.prExistenciaNegativo = False
@@ -179,10 +204,7 @@ Public Class CirculoDeLaSaludTests
             Dim venta As ModuloVentas.VentasDS = Miembro(f, "VentasDS1")
             Dim renglon As ModuloVentas.VentasDS.VentasDetDTRow = venta.VentasDetDT.Cast(Of ModuloVentas.VentasDS.VentasDetDTRow).SingleOrDefault(Function(r) r.codigoRelacionado = bono.Sku)
             Assert.True(renglon IsNot Nothing, String.Join(" / ", mensajes))
-            Assert.Equal(3.0, CDbl(renglon.cantidad))
-            Assert.Equal(100.0, Math.Round(CDbl(renglon.precioUnitario) * CDbl(renglon.cantidad), 2))
-            Assert.Equal(50.0, CDbl(renglon.precioMaximoPublico))
-            Assert.Equal({100.0, 16.67}, {Math.Round(CDbl(renglon.importe), 2), Math.Round(CDbl(renglon.importeTotalDescuento), 2)})
+            Return renglon
         Finally
             contestador.Start()
             If f IsNot Nothing Then f.Close()
@@ -195,25 +217,26 @@ Public Class CirculoDeLaSaludTests
                 Next
             Next
         End Try
-    End Sub
+    End Function
 
-    ''' <summary>Un producto sin IVA de ese precio (público y final), con código 98PRODUCTO01 y 10 piezas en la sucursal 1 este año.</summary>
-    Private Sub Producto(ByVal producto As Integer, ByVal precio As Integer)
+    ''' <summary>Un producto sin IVA de ese precio (público y final), con código 98PRODUCTO01 y esas piezas en la sucursal 1 este año.</summary>
+    Private Sub Producto(ByVal producto As Integer, ByVal precio As Integer, ByVal existencia As Integer)
         Ejecutar("INSERT INTO catProductosCat (codigoProducto, descripcionProducto, estatus, gravaIVA, codigoFamilia, codigoSubFamilia, " &
                  "codigoSsbFamilia, codigoSssFamilia, tipoProducto, codigoClasificacionSSA, sinDescuento, sinDevolucion, descomponerPastillero, " &
                  "paquete, tiempoAire, tipoPrecio, precioFinalVenta, precioPublicoVenta, precioFarmaciaCompra, ultimoCosto, recalcularOptimo, " &
                  "codigoLaboratorio, codigoUbicacion, codigoDepartamento, precioEspecialVenta, seguimiento, codigoMensaje, caducidad) VALUES (@p, " &
                  "'PRODUCTO DE PRUEBA', 'A', 0, '', '', '', '', 'U', '', 0, 0, 0, 0, 0, 'P', @precio, @precio, 50, 50, 1, 0, 0, 0, @precio, 0, '', 0)", producto, precio)
         Ejecutar("INSERT INTO catProductosCodigosCat (codigoProducto, codigoRelacionado, renglon, unidad, codigoPedido) VALUES (@p, CONCAT('98', @p, '01'), 1, 1, 0)", producto)
-        Ejecutar("INSERT INTO invExistencias (codigoProducto, codigoSucursal, periodo, existenciaActual, costoPromedio, ultimoCosto) VALUES (@p, 1, YEAR(NOW()), 10, 50, 50)", producto)
+        Ejecutar("INSERT INTO invExistencias (codigoProducto, codigoSucursal, periodo, existenciaActual, costoPromedio, ultimoCosto) VALUES (@p, 1, YEAR(NOW()), @existencia, 50, 50)", producto, 0, existencia)
     End Sub
 
-    Private Sub Ejecutar(ByVal sentencia As String, ByVal producto As Integer, Optional ByVal precio As Integer = 0)
+    Private Sub Ejecutar(ByVal sentencia As String, ByVal producto As Integer, Optional ByVal precio As Integer = 0, Optional ByVal existencia As Integer = 0)
         Using c As New SqlConnection("Data Source=127.0.0.1;Initial Catalog=BDBelvoVioDesarrollo;User ID=sa;Password=suplente")
             c.Open()
             Using cmd As New SqlCommand(sentencia, c)
                 cmd.Parameters.AddWithValue("@p", producto)
                 cmd.Parameters.AddWithValue("@precio", precio)
+                cmd.Parameters.AddWithValue("@existencia", existencia)
                 cmd.ExecuteNonQuery()
             End Using
         End Using
