@@ -136,7 +136,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         lValida6 = IIf(IsNumeric(lGrid.Item(2, 3)) = True, lGrid.Item(2, 3), 0)
                         ' Integer.Parse requires each value to read as a whole number. A value it
                         ' cannot parse throws, and the Catch below rethrows it.
-                        If Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Then
+                        If Integer.Parse(lValida1) <> 0 Or Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Then
                             lBoleanoCambiosPrecio = True
                             Return True
                         Else
@@ -222,7 +222,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         lValida8 = IIf(IsNumeric(lGrid.Item(3, 3)) = True, lGrid.Item(3, 3), 0)
                         lValida9 = IIf(IsNumeric(lGrid.Item(4, 2)) = True, lGrid.Item(4, 2), 0)
                         lValida10 = IIf(IsNumeric(lGrid.Item(4, 3)) = True, lGrid.Item(4, 3), 0)
-                        If Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Or Integer.Parse(lValida7) <> 0 Or Integer.Parse(lValida8) <> 0 Or Integer.Parse(lValida9) <> 0 Or Integer.Parse(lValida10) <> 0 Then
+                        If Integer.Parse(lValida1) <> 0 Or Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Or Integer.Parse(lValida7) <> 0 Or Integer.Parse(lValida8) <> 0 Or Integer.Parse(lValida9) <> 0 Or Integer.Parse(lValida10) <> 0 Then
                             lBoleanoPreciosPedido = True
                             Return True
                         Else
@@ -357,7 +357,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         lValida16 = IIf(IsNumeric(lGrid.Item(7, 3)) = True, lGrid.Item(7, 3), 0)
                         lValida17 = IIf(IsNumeric(lGrid.Item(8, 2)) = True, lGrid.Item(8, 2), 0)
                         lValida18 = IIf(IsNumeric(lGrid.Item(8, 3)) = True, lGrid.Item(8, 3), 0)
-                        If Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Or Integer.Parse(lValida7) <> 0 Or Integer.Parse(lValida8) <> 0 Or Integer.Parse(lValida9) <> 0 Or Integer.Parse(lValida10) <> 0 Or Integer.Parse(lValida11) <> 0 Or Integer.Parse(lValida12) <> 0 Or Integer.Parse(lValida13) <> 0 Or Integer.Parse(lValida14) <> 0 Or Integer.Parse(lValida15) <> 0 Or Integer.Parse(lValida16) <> 0 Or Integer.Parse(lValida17) <> 0 Or Integer.Parse(lValida18) <> 0 Then
+                        If Integer.Parse(lValida1) <> 0 Or Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Or Integer.Parse(lValida7) <> 0 Or Integer.Parse(lValida8) <> 0 Or Integer.Parse(lValida9) <> 0 Or Integer.Parse(lValida10) <> 0 Or Integer.Parse(lValida11) <> 0 Or Integer.Parse(lValida12) <> 0 Or Integer.Parse(lValida13) <> 0 Or Integer.Parse(lValida14) <> 0 Or Integer.Parse(lValida15) <> 0 Or Integer.Parse(lValida16) <> 0 Or Integer.Parse(lValida17) <> 0 Or Integer.Parse(lValida18) <> 0 Then
                             lBoleanoOfertasPedido = True
                             Return True
                         Else
@@ -497,7 +497,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         lValida20 = IIf(IsNumeric(lGrid.Item(9, 3)) = True, lGrid.Item(9, 3), 0)
                         lValida21 = IIf(IsNumeric(lGrid.Item(10, 2)) = True, lGrid.Item(10, 2), 0)
                         lValida22 = IIf(IsNumeric(lGrid.Item(10, 3)) = True, lGrid.Item(10, 3), 0)
-                        If Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Or Integer.Parse(lValida7) <> 0 Or Integer.Parse(lValida8) <> 0 Or Integer.Parse(lValida9) <> 0 Or Integer.Parse(lValida10) <> 0 Or Integer.Parse(lValida11) <> 0 Or Integer.Parse(lValida12) <> 0 Or Integer.Parse(lValida13) <> 0 Or Integer.Parse(lValida14) <> 0 Or Integer.Parse(lValida15) <> 0 Or Integer.Parse(lValida16) <> 0 Or Integer.Parse(lValida17) <> 0 Or Integer.Parse(lValida18) <> 0 Or Integer.Parse(lValida19) <> 0 Or Integer.Parse(lValida20) <> 0 Or Integer.Parse(lValida21) <> 0 Or Integer.Parse(lValida22) <> 0 Then
+                        If Integer.Parse(lValida1) <> 0 Or Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Or Integer.Parse(lValida7) <> 0 Or Integer.Parse(lValida8) <> 0 Or Integer.Parse(lValida9) <> 0 Or Integer.Parse(lValida10) <> 0 Or Integer.Parse(lValida11) <> 0 Or Integer.Parse(lValida12) <> 0 Or Integer.Parse(lValida13) <> 0 Or Integer.Parse(lValida14) <> 0 Or Integer.Parse(lValida15) <> 0 Or Integer.Parse(lValida16) <> 0 Or Integer.Parse(lValida17) <> 0 Or Integer.Parse(lValida18) <> 0 Or Integer.Parse(lValida19) <> 0 Or Integer.Parse(lValida20) <> 0 Or Integer.Parse(lValida21) <> 0 Or Integer.Parse(lValida22) <> 0 Then
                             lBoleanoFacturasElectronicas = True
                             Return True
                         Else
@@ -601,7 +601,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         lValida12 = IIf(IsNumeric(lGrid.Item(5, 3)) = True, lGrid.Item(5, 3), 0)
                         lValida13 = IIf(IsNumeric(lGrid.Item(6, 2)) = True, lGrid.Item(6, 2), 0)
                         lValida14 = IIf(IsNumeric(lGrid.Item(6, 3)) = True, lGrid.Item(6, 3), 0)
-                        If Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Or Integer.Parse(lValida7) <> 0 Or Integer.Parse(lValida8) <> 0 Or Integer.Parse(lValida9) <> 0 Or Integer.Parse(lValida10) <> 0 Or Integer.Parse(lValida11) <> 0 Or Integer.Parse(lValida12) <> 0 Or Integer.Parse(lValida13) <> 0 Or Integer.Parse(lValida14) <> 0 Then
+                        If Integer.Parse(lValida1) <> 0 Or Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Or Integer.Parse(lValida7) <> 0 Or Integer.Parse(lValida8) <> 0 Or Integer.Parse(lValida9) <> 0 Or Integer.Parse(lValida10) <> 0 Or Integer.Parse(lValida11) <> 0 Or Integer.Parse(lValida12) <> 0 Or Integer.Parse(lValida13) <> 0 Or Integer.Parse(lValida14) <> 0 Then
                             lBoleanoCatalogo = True
                             Return True
                         Else
@@ -683,7 +683,7 @@ Partial Public Class cnfFrmConfiguracionGeneral
                         lValida6 = IIf(IsNumeric(lGrid.Item(2, 3)) = True, lGrid.Item(2, 3), 0)
                         lValida7 = IIf(IsNumeric(lGrid.Item(3, 2)) = True, lGrid.Item(3, 2), 0)
                         lValida8 = IIf(IsNumeric(lGrid.Item(3, 3)) = True, lGrid.Item(3, 3), 0)
-                        If Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Or Integer.Parse(lValida7) <> 0 Or Integer.Parse(lValida8) <> 0 Then
+                        If Integer.Parse(lValida1) <> 0 Or Integer.Parse(lValida2) <> 0 Or Integer.Parse(lValida3) <> 0 Or Integer.Parse(lValida4) <> 0 Or Integer.Parse(lValida5) <> 0 Or Integer.Parse(lValida6) <> 0 Or Integer.Parse(lValida7) <> 0 Or Integer.Parse(lValida8) <> 0 Then
                             lBoleanoBonificacionNC = True
                             Return True
                         Else

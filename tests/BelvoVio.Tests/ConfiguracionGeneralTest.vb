@@ -166,6 +166,27 @@ Public Class ConfiguracionGeneralTest
     End Sub
 
     ''' <summary>
+    ''' Sin layout guardado para el proveedor, escribir sólo el primer límite del primer renglón de la rejilla de un
+    ''' layout (cambio de precios, precios y ofertas de pedido, facturas, catálogo, notas de crédito) es un cambio.
+    ''' </summary>
+    <Theory>
+    <InlineData(1, "grdCambioPrecios")>
+    <InlineData(2, "grdPreciosPedido")>
+    <InlineData(3, "grdOfertasPedido")>
+    <InlineData(4, "grdFacturas")>
+    <InlineData(5, "grdCatalogo")>
+    <InlineData(6, "grdNotasCreditoRecip")>
+    Public Sub ElPrimerLimiteDeUnLayoutNuevoEsUnCambio(ByVal opcion As Integer, ByVal rejilla As String)
+        Dim cn As New Conexion("127.0.0.1", "BDBelvoVioDesarrollo", "sa", "suplente")
+        EnLaPantalla(cn, Sub(f, mensajes)
+                             Llamar(f, "MuestraBotonSeleccionado", 9)
+                             GetType(cnfFrmConfiguracionGeneral).GetField("lCodigoProveedor", BF).SetValue(f, 9853)
+                             CType(Miembro(f, rejilla), C1.Win.C1TrueDBGrid.C1TrueDBGrid)(0, 2) = "001"
+                             Assert.True(CBool(GetType(cnfFrmConfiguracionGeneral).GetMethod("fnValidaCambiosGrids", BF).Invoke(f, New Object() {9853, CShort(opcion)})))
+                         End Sub)
+    End Sub
+
+    ''' <summary>
     ''' En los datos de la farmacia, al salir del código postal se llenan las colonias del código escrito: con otro
     ''' código salen las suyas, y al regresar al código con que abrió la pantalla vuelven las de ese código.
     ''' </summary>
