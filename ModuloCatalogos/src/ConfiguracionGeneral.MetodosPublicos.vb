@@ -234,6 +234,9 @@ Partial Public Class ConfiguracionGeneral
 
             Return lblnRetorno
         Catch ex As System.Exception
+            If usaTransaccionInterna Then
+                lcnConexion.RollbackTran()
+            End If
             Throw New Exception("Error al tratar de guardar la Configuracion", ex)
         End Try
     End Function
@@ -258,6 +261,9 @@ Partial Public Class ConfiguracionGeneral
 
             Return lblnRetorno
         Catch ex As System.Exception
+            If usaTransaccionInterna Then
+                lcnConexion.RollbackTran()
+            End If
             Throw New Exception("Error al tratar de guardar la Configuracion", ex)
         End Try
     End Function
@@ -282,6 +288,9 @@ Partial Public Class ConfiguracionGeneral
 
             Return lblnRetorno
         Catch ex As System.Exception
+            If usaTransaccionInterna Then
+                lcnConexion.RollbackTran()
+            End If
             Throw New Exception("Error al tratar de guardar la Configuracion", ex)
         End Try
     End Function

@@ -38,4 +38,31 @@ Public Class ConfiguracionTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Dar de alta la configuración de la sucursal 1, que ya la tiene: la base la rechaza, la
+    ''' transacción propia se deshace y la misma conexión sigue guardando.
+    ''' </summary>
+    <Fact>
+    Public Sub LaConfiguracionRechazadaNoDejaLaTransaccionAbierta()
+        Dim cn As Conexion = NuevaConexion()
+        Dim lConfiguracion As New ConfiguracionGeneral(cn)
+        lConfiguracion.FillData(2)
+        Dim liColumnas As Short = lConfiguracion.prColumnasTicket
+        Try
+            Assert.ThrowsAny(Of Exception)(Function() lConfiguracion.Insertar(True))
+            Assert.Null(cn.Transaccion)
+            lConfiguracion.prColumnasTicket = 42
+            Assert.True(lConfiguracion.Guardar(True))
+
+            Dim lLeida As New ConfiguracionGeneral(NuevaConexion())
+            lLeida.FillData(1)
+            Assert.Equal(42S, lLeida.prColumnasTicket)
+        Finally
+            Dim lRestaura As New ConfiguracionGeneral(NuevaConexion())
+            lRestaura.FillData(2)
+            lRestaura.prColumnasTicket = liColumnas
+            lRestaura.Guardar(True)
+        End Try
+    End Sub
+
 End Class
