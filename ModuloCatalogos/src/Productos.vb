@@ -280,6 +280,7 @@ Public Class Productos
         Try
             ldtProductosListado.Rows.Clear()
             TraeListadoProductos(0, codigoCliente, codigoSucursal, "", "", ldtProductosListado, opcion)
+            Return ldtProductosListado.Rows.Count > 0
         Catch ex As Exception
             Throw New Exception("Error al tratar de llenar los datos de productos por código interno.", ex)
         End Try
@@ -345,7 +346,7 @@ Public Class Productos
                                  dtProductos, _
                                  opcion)
         Catch ex As Exception
-
+            Throw New Exception("Error al tratar de llenar el listado de productos.", ex)
         End Try
 
 

@@ -142,6 +142,27 @@ Public Class CatalogosBDTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' El listado del catálogo (sucursal 1, público en general) dice si trajo productos, y el de las
+    ''' pantallas avisa cuando no se pudo consultar, aquí con una conexión que nunca se configuró.
+    ''' </summary>
+    <Fact>
+    Public Sub ListadoDeProductosDiceSiCargoYAvisaSiNoPudo()
+        Dim codigo As String = "78" & sufijo
+        Dim codigoProducto As Integer = CInt(AltaProducto(codigo)(Productos.campo.codigoProducto))
+        Try
+            Dim catalogo As New Productos(NuevaConexion())
+            Assert.True(catalogo.fillDataListado(1, 1, 2))
+            Assert.Single(catalogo.prProductosListadoDT.Select("codigoProducto = " & codigoProducto))
+
+            Dim listado As New ProductosDS.ListadoConsultaDTDataTable
+            Assert.ThrowsAny(Of Exception)(Sub() Call New Productos(New Conexion()).FillDataListadoProductos(0, 1, 1, listado, 1))
+        Finally
+            Ejecutar("DELETE FROM catProductosCodigosCat WHERE codigoProducto = @p0", codigoProducto)
+            Ejecutar("DELETE FROM catProductosCat WHERE codigoProducto = @p0", codigoProducto)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ClienteConInformacionDeCreditoSeGuardaSeLeeSeCambiaYSeBorra()
         Dim nombre As String = "CLIENTE " & sufijo
