@@ -444,8 +444,8 @@ Public Class Productos
     ''' <summary>
     ''' Writes the loaded product and its child rows through the inherited afectarBD. Products go
     ''' first so that a newly generated codigoProducto can be stamped on the barcode and supplier
-    ''' rows before they are inserted. Every barcode and supplier row is inserted on each save,
-    ''' whatever its own row state, except after a deleted product, whose codes go with it. For an
+    ''' rows before they are inserted. Every barcode and supplier row not marked deleted is inserted
+    ''' on each save, except after a deleted product, whose codes go with it. For an
     ''' existing product the old child rows are deleted first, so the child tables must hold the
     ''' full set, not just the changes. Runs inside whatever transaction the connection has open;
     ''' Guardar opens one when asked.
@@ -544,12 +544,15 @@ Public Class Productos
                     End If
                     'Recorremos datos y afectamos...codigosproductos
                     For Each ldrProductosCodigos In ldtProductosCodigos
+                        ' A code row marked deleted can't be written to and is not inserted again.
+                        If ldrProductosCodigos.RowState = DataRowState.Deleted Then Continue For
                         ' The codigoProducto column of the barcode table can be read-only after a
                         ' fill, so it is unlocked before assignment.
                         ldtProductosCodigos.Columns.Item("codigoProducto").ReadOnly = False
                         ldrProductosCodigos.codigoProducto = .codigoProducto
                     Next
                     For Each ldrProductosProveedoresCodigos In ldtProductosProveedoresCodigos
+                        If ldrProductosProveedoresCodigos.RowState = DataRowState.Deleted Then Continue For
                         ldrProductosProveedoresCodigos.codigoProducto = .codigoProducto
                     Next
 
@@ -583,7 +586,7 @@ Public Class Productos
             For Each ldrProductosCodigos In ldtProductosCodigos
 
                 With ldrProductosCodigos
-
+                    If .RowState = DataRowState.Deleted Then Continue For
 
                     MyBase.afectarBD("catProductosCodigosCat", _
                                         "upIProductosCodigos", _
@@ -601,7 +604,7 @@ Public Class Productos
             Next
             For Each ldrProductosProveedoresCodigos In ldtProductosProveedoresCodigos
                 With ldrProductosProveedoresCodigos
-
+                    If .RowState = DataRowState.Deleted Then Continue For
 
                     MyBase.afectarBD("catProductosProveedoresCodigosCat", _
                                         "upIProductosProveedoresCodigos", _

@@ -143,6 +143,37 @@ Public Class CatalogosBDTests
     End Sub
 
     ''' <summary>
+    ''' Como la rejilla del catálogo: la caja y el código del proveedor se marcan borrados en las
+    ''' tablas cargadas y el producto se guarda sin ellos.
+    ''' </summary>
+    <Fact>
+    Public Sub ProductoConCodigosMarcadosBorradosSeGuardaSinEllos()
+        Dim codigo As String = "77" & sufijo
+        Dim proveedor As Integer = AltaProveedor("PROVEEDOR CODIGOS " & sufijo)
+        Dim codigoProducto As Integer = CInt(AltaProducto(codigo, 1, 1, proveedor:=proveedor)(Productos.campo.codigoProducto))
+        Try
+            Dim leido As New Productos(NuevaConexion())
+            Assert.True(leido.fillData(codigoProducto))
+            Dim proveedoresCodigos As New ProductosDS.ProveedoresCodigosDTDataTable
+            Assert.True(leido.FillDataProveedoresCodigos(codigoProducto, proveedoresCodigos))
+            leido.prProductosProveedoresCodigosDT = proveedoresCodigos
+            leido.prUnRegistro(Productos.campo.precioFinalVenta) = "85.00"
+            leido.prProductosCodigosDT.Select("codigoRelacionado = '" & codigo & "9'")(0).Delete()
+            proveedoresCodigos(0).Delete()
+            Assert.True(leido.Guardar(True))
+
+            Assert.True(New Productos(NuevaConexion()).fillData(codigo))
+            Assert.False(New Productos(NuevaConexion()).fillData(codigo & "9"))
+            Assert.False(leido.FillDataProveedoresCodigos(codigoProducto, New ProductosDS.ProveedoresCodigosDTDataTable))
+        Finally
+            Ejecutar("DELETE FROM catProductosCodigosCat WHERE codigoProducto = @p0", codigoProducto)
+            Ejecutar("DELETE FROM catProductosProveedoresCodigosCat WHERE codigoProducto = @p0", codigoProducto)
+            Ejecutar("DELETE FROM catProductosCat WHERE codigoProducto = @p0", codigoProducto)
+            Ejecutar("DELETE FROM catProveedoresCat WHERE codigoProveedor = @p0", proveedor)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' El listado del catálogo (sucursal 1, público en general) dice si trajo productos, y el de las
     ''' pantallas avisa cuando no se pudo consultar, aquí con una conexión que nunca se configuró.
     ''' </summary>
