@@ -28,21 +28,13 @@ Public Class ComprobanteCFCBBTests
     ''' </summary>
     <Fact>
     Public Sub ComprobanteValidoTermina()
-        Dim esquema As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "SyteTia", "src", "My", "Resources", "cfdv22.xsd")
-        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "cfcbb-pruebas-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(carpeta)
-        File.Copy(esquema, Path.Combine(carpeta, "cfdV2.xsd"))
-        Dim anterior As String = Environment.CurrentDirectory
-        Environment.CurrentDirectory = carpeta
-        Try
-            Dim c As New ComprobanteCFCBB()
-            c.folio = "15"
-            Dim validacion As Task(Of Boolean) = Task.Run(Function() c.ComprobanteValido())
-            Assert.True(validacion.Wait(30000), "ComprobanteValido no terminó")
-        Finally
-            Environment.CurrentDirectory = anterior
-            Directory.Delete(carpeta, True)
-        End Try
+        EnCarpetaConEsquema("cfdv22.xsd", "cfdV2.xsd",
+                            Sub(carpeta)
+                                Dim c As New ComprobanteCFCBB()
+                                c.folio = "15"
+                                Dim validacion As Task(Of Boolean) = Task.Run(Function() c.ComprobanteValido())
+                                Assert.True(validacion.Wait(30000), "ComprobanteValido no terminó")
+                            End Sub)
     End Sub
 
     ''' <summary>
@@ -51,28 +43,10 @@ Public Class ComprobanteCFCBBTests
     ''' </summary>
     <Fact>
     Public Sub ArchivoCorregidoEsValido()
-        Dim esquema As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "SyteTia", "src", "My", "Resources", "cfdv22.xsd")
-        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "cfcbb-pruebas-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(carpeta)
-        File.Copy(esquema, Path.Combine(carpeta, "cfdV2.xsd"))
-        Dim anterior As String = Environment.CurrentDirectory
-        Environment.CurrentDirectory = carpeta
-        Try
-            Dim bueno As String = "<Comprobante xmlns=""http://www.sat.gob.mx/cfd/2"" version=""2.2"" folio=""15"" noAprobacion=""12345"" anoAprobacion=""2010""" &
-                " fecha=""2013-05-07T14:03:09"" sello=""c2VsbG8="" formaDePago=""PAGO EN UNA SOLA EXHIBICION"" noCertificado=""30001000000300023708"" certificado=""MIIC""" &
-                " subTotal=""200"" total=""232"" tipoDeComprobante=""ingreso"" metodoDePago=""EFECTIVO"" LugarExpedicion=""CULIACAN""><Emisor rfc=""FAR010101AB1"">" &
-                "<RegimenFiscal Regimen=""REGIMEN GENERAL""/></Emisor><Receptor rfc=""XAXX010101000""/><Conceptos><Concepto cantidad=""1"" unidad=""PIEZA""" &
-                " descripcion=""AMOXICILINA 500MG"" valorUnitario=""200"" importe=""200""/></Conceptos><Impuestos/></Comprobante>"
-            Dim ruta As String = Path.Combine(carpeta, "comprobante.xml")
-            Dim c As New ComprobanteCFCBB()
-            File.WriteAllText(ruta, bueno.Replace(" rfc=""XAXX010101000""", ""))
-            Assert.False(c.ComprobanteValido(ruta))
-            File.WriteAllText(ruta, bueno)
-            Assert.True(c.ComprobanteValido(ruta))
-        Finally
-            Environment.CurrentDirectory = anterior
-            Directory.Delete(carpeta, True)
-        End Try
+        Dim c As New ComprobanteCFCBB()
+        Dim atributos As String = "version=""2.2"" folio=""15"" noAprobacion=""12345"" anoAprobacion=""2010"""
+        Assert.Equal(New Boolean() {False, True}, ValidarMaloYCorregido(AddressOf c.ComprobanteValido, "cfdv22.xsd", "cfdV2.xsd",
+                     DocumentoCompleto("http://www.sat.gob.mx/cfd/2", atributos, ""), DocumentoCompleto("http://www.sat.gob.mx/cfd/2", atributos)))
     End Sub
 
     ''' <summary>

@@ -27,9 +27,9 @@ Public Class ComproBanteCFDITests
     <Fact>
     Public Sub ArchivoCorregidoEsValido()
         Dim c As New ComproBanteCFDI()
-        Assert.Equal(New Boolean() {False, True}, ComprobanteTests.ValidarMaloYCorregido(AddressOf c.ComprobanteValido, "cfdv32.xsd", "cfdV3.xsd",
-                     ComprobanteTests.DocumentoCompleto("http://www.sat.gob.mx/cfd/3", "version=""3.2""", ""),
-                     ComprobanteTests.DocumentoCompleto("http://www.sat.gob.mx/cfd/3", "version=""3.2""")))
+        Assert.Equal(New Boolean() {False, True}, ValidarMaloYCorregido(AddressOf c.ComprobanteValido, "cfdv32.xsd", "cfdV3.xsd",
+                     DocumentoCompleto("http://www.sat.gob.mx/cfd/3", "version=""3.2""", ""),
+                     DocumentoCompleto("http://www.sat.gob.mx/cfd/3", "version=""3.2""")))
     End Sub
 
     ''' <summary>
